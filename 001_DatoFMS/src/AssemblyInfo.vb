@@ -1,0 +1,3 @@
+Imports System.Reflection
+
+<Assembly: AssemblyVersion("1.4.0.0")>

@@ -1,0 +1,12 @@
+Public Class EnumDisplay
+
+    ''' <summary>
+    ''' NO_DISPONIBLE is 0, so an unset value reads as NO_DISPONIBLE.
+    ''' </summary>
+    Enum Displays
+        NO_DISPONIBLE = 0
+        BEMATECH = 1
+        BIXOLON = 2
+    End Enum
+
+End Class

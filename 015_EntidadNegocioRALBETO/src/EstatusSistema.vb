@@ -1,0 +1,8 @@
+''' <summary>
+''' SByte matches the type of Sistema.Estatus. Zero, a new Sistema's default, names no member.
+''' </summary>
+Public Enum EstatusSistema As SByte
+    Activo = 1
+    Eliminado = 2
+    Bloqueado = 3
+End Enum

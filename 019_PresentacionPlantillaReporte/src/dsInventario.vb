@@ -1,0 +1,2 @@
+Partial Class dsInventario
+End Class

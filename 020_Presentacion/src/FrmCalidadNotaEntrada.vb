@@ -1,0 +1,3 @@
+Public Class FrmCalidadNotaEntrada
+
+End Class

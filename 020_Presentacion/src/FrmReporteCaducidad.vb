@@ -1,0 +1,3 @@
+Public Class FrmReporteCaducidad
+
+End Class

@@ -1,0 +1,8 @@
+Imports LogicaNegocio.RALBETO
+Imports EntidadNegocio.RALBETO
+Imports LogicaNegocio.SDS
+Imports EntidadNegocio.SDS
+Imports EntidadNegocio.General
+Public Class FrmReporteEntradaCaducidad
+
+End Class

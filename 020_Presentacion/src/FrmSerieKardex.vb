@@ -1,0 +1,3 @@
+Public Class FrmSerieKardex
+
+End Class

@@ -1,0 +1,3 @@
+Public Class FrmSerieKardexHistorico
+
+End Class

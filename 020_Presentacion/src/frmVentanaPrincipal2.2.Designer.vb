@@ -1,0 +1,56 @@
+Partial Class frmVentanaPrincipal2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblNombreUsuario As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblNombreEquipo As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblNombreServidor As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tpInventario As System.Windows.Forms.TabPage
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbtnSalir1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tpCaja As System.Windows.Forms.TabPage
+    Friend WithEvents tpCompras As System.Windows.Forms.TabPage
+    Friend WithEvents tpVentas As System.Windows.Forms.TabPage
+    Friend WithEvents tpReportes As System.Windows.Forms.TabPage
+    Friend WithEvents tpConfiguracion As System.Windows.Forms.TabPage
+    Friend WithEvents tpSeguridad As System.Windows.Forms.TabPage
+    Friend WithEvents tsbtnProducto As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnAlmacen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnUbicacion As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnPresentacion As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnPrincipio As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnFabricante As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnTipoProducto As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnMotivoAjuste As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnAjuste As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnCategoria As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnSesion1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbtnSalir2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnApertura As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnCuadre As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnCierre As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnSesion2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbtnProveedor As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnOrdenCompra As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnRecepcionMercancia As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnSalir3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnSesion3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbtnPuntoVenta As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnCliente As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbtnSalir4 As System.Windows.Forms.ToolStripButton
+End Class

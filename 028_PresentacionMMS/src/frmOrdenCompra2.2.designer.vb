@@ -1,0 +1,50 @@
+Partial Class frmOrdenCompra2
+    Inherits Presentacion.Plantilla.FrmPlantilla
+
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents MenuInsertarSuprimir1 As Plantilla.MenuInsertarSuprimir
+    Friend WithEvents gpProductos As System.Windows.Forms.GroupBox
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TSTBxPromdioDias As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lbldiassug As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TSTBxDiasSugerido As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TSBtnSugerir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents gpProveedores As System.Windows.Forms.GroupBox
+    Friend WithEvents gpCabecera As System.Windows.Forms.GroupBox
+    Friend WithEvents MenuMaestro1 As Plantilla.MenuMaestro
+    Friend WithEvents dgProductos As System.Windows.Forms.DataGridView
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TxtNumeroOrden As System.Windows.Forms.TextBox
+    Friend WithEvents TxtFechaOrden As System.Windows.Forms.TextBox
+    Friend WithEvents TxtEstatus As System.Windows.Forms.TextBox
+    Friend WithEvents TxtProductos As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TxtMonto As System.Windows.Forms.TextBox
+    Friend WithEvents cstpMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ComprarAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents ImprimirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FichaProveedorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MarcarTodosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesmarcarTodosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents dgProveedores As System.Windows.Forms.DataGridView
+    Friend WithEvents cstpMenuProveedor As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MarcarTodosToolStripMenuProveedorItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesmarcarTodosToolStripMenuProveedorItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FichaProductoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FichaProveedorToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TSLblFallas As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TSLblExistencias As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents conSeleccionado As DataGridViewCheckBoxColumn
+End Class

@@ -1,0 +1,194 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmRptComprasDetallado
+    Inherits Presentacion.Plantilla.FrmPlantilla
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.MenuAceptarCancelar1 = New Presentacion.Plantilla.MenuAceptarCancelar()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.DateFechaInicio = New System.Windows.Forms.DateTimePicker()
+        Me.DateFechaFin = New System.Windows.Forms.DateTimePicker()
+        Me.txtProducto = New System.Windows.Forms.TextBox()
+        Me.chkProducto = New System.Windows.Forms.CheckBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.chkFactura = New System.Windows.Forms.CheckBox()
+        Me.GroupBox1.SuspendLayout()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'MenuAceptarCancelar1
+        '
+        Me.MenuAceptarCancelar1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.MenuAceptarCancelar1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuAceptarCancelar1.Name = "MenuAceptarCancelar1"
+        Me.MenuAceptarCancelar1.Size = New System.Drawing.Size(405, 24)
+        Me.MenuAceptarCancelar1.TabIndex = 0
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.GroupBox1.Controls.Add(Me.TableLayoutPanel1)
+        Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GroupBox1.Location = New System.Drawing.Point(0, 24)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(405, 141)
+        Me.GroupBox1.TabIndex = 1
+        Me.GroupBox1.TabStop = False
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.TableLayoutPanel1.ColumnCount = 5
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 62.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 109.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 53.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 109.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 66.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.Label1, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label2, 2, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.DateFechaInicio, 1, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.DateFechaFin, 3, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.txtProducto, 1, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.chkProducto, 4, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.Label3, 0, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.chkFactura, 1, 5)
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(3, 16)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 6
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 44.89796!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 55.10204!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 8.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 26.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 8.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 30.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(399, 122)
+        Me.TableLayoutPanel1.TabIndex = 0
+        '
+        'Label1
+        '
+        Me.Label1.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.Label1.Location = New System.Drawing.Point(18, 29)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(41, 13)
+        Me.Label1.TabIndex = 2
+        Me.Label1.Text = "Desde:"
+        '
+        'Label2
+        '
+        Me.Label2.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.Label2.Location = New System.Drawing.Point(183, 29)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(38, 13)
+        Me.Label2.TabIndex = 3
+        Me.Label2.Text = "Hasta:"
+        '
+        'DateFechaInicio
+        '
+        Me.DateFechaInicio.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DateFechaInicio.Location = New System.Drawing.Point(65, 25)
+        Me.DateFechaInicio.Name = "DateFechaInicio"
+        Me.DateFechaInicio.Size = New System.Drawing.Size(94, 20)
+        Me.DateFechaInicio.TabIndex = 4
+        '
+        'DateFechaFin
+        '
+        Me.DateFechaFin.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DateFechaFin.Location = New System.Drawing.Point(227, 25)
+        Me.DateFechaFin.Name = "DateFechaFin"
+        Me.DateFechaFin.Size = New System.Drawing.Size(103, 20)
+        Me.DateFechaFin.TabIndex = 5
+        '
+        'txtProducto
+        '
+        Me.txtProducto.BackColor = System.Drawing.Color.White
+        Me.TableLayoutPanel1.SetColumnSpan(Me.txtProducto, 3)
+        Me.txtProducto.Location = New System.Drawing.Point(65, 60)
+        Me.txtProducto.Name = "txtProducto"
+        Me.txtProducto.Size = New System.Drawing.Size(265, 20)
+        Me.txtProducto.TabIndex = 7
+        '
+        'chkProducto
+        '
+        Me.chkProducto.AutoSize = True
+        Me.chkProducto.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.chkProducto.Location = New System.Drawing.Point(336, 60)
+        Me.chkProducto.Name = "chkProducto"
+        Me.chkProducto.Size = New System.Drawing.Size(56, 17)
+        Me.chkProducto.TabIndex = 8
+        Me.chkProducto.Text = "Todos"
+        Me.chkProducto.UseVisualStyleBackColor = False
+        '
+        'Label3
+        '
+        Me.Label3.Anchor = System.Windows.Forms.AnchorStyles.Right
+        Me.Label3.AutoSize = True
+        Me.Label3.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.Label3.Location = New System.Drawing.Point(6, 63)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(53, 13)
+        Me.Label3.TabIndex = 6
+        Me.Label3.Text = "Producto:"
+        '
+        'chkFactura
+        '
+        Me.chkFactura.AutoSize = True
+        Me.chkFactura.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(249, Byte), Integer))
+        Me.chkFactura.Location = New System.Drawing.Point(65, 94)
+        Me.chkFactura.Name = "chkFactura"
+        Me.chkFactura.Size = New System.Drawing.Size(15, 14)
+        Me.chkFactura.TabIndex = 9
+        Me.chkFactura.UseVisualStyleBackColor = False
+        '
+        'frmRptComprasDetallado
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.ClientSize = New System.Drawing.Size(405, 165)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.MenuAceptarCancelar1)
+        Me.MaximizeBox = False
+        Me.MaximumSize = New System.Drawing.Size(421, 204)
+        Me.MinimumSize = New System.Drawing.Size(421, 204)
+        Me.Name = "frmRptComprasDetallado"
+        Me.Text = "Compras Detallado"
+        Me.GroupBox1.ResumeLayout(False)
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.TableLayoutPanel1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents MenuAceptarCancelar1 As Presentacion.Plantilla.MenuAceptarCancelar
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents DateFechaInicio As DateTimePicker
+    Friend WithEvents DateFechaFin As DateTimePicker
+    Friend WithEvents txtProducto As TextBox
+    Friend WithEvents chkProducto As CheckBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents chkFactura As CheckBox
+End Class

@@ -1,0 +1,66 @@
+Partial Class frmPuntoVenta
+    Inherits Presentacion.Plantilla.FrmPlantilla
+
+    Friend WithEvents ColDescripcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColCantidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColPrecio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GCColCodigo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DN As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DP As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Neto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents MenuPuntoVenta1 As Presentacion.Plantilla.MenuPuntoVenta
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents tabInformacionProducto As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel7 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtPrincipioActivo As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgCatalogo As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgEquivalencias As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents dgSucursales As System.Windows.Forms.DataGridView
+    Friend WithEvents tmrMensaje As System.Windows.Forms.Timer
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblNumeroArticulos As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblSubTotal As System.Windows.Forms.Label
+    Friend WithEvents lblDescuento As System.Windows.Forms.Label
+    Friend WithEvents lblImpuesto As System.Windows.Forms.Label
+    Friend WithEvents lblTotalAPagar As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents picImagen As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPsicotropico As System.Windows.Forms.Label
+    Friend WithEvents dgProductos As System.Windows.Forms.DataGridView
+    Friend WithEvents tlpMensaje As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblMensaje As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents sstRubros As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblMedicinas As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblMiscelaneos As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblPsicotropicos As System.Windows.Forms.ToolStripStatusLabel
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmPuntoVentaNew
+    Inherits Presentacion.Plantilla.FrmPlantilla
+
+    Friend WithEvents ColDescripcion As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColCantidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColPrecio As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GCColCodigo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DN As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DA As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DP As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Neto As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MenuPuntoVenta1 As Presentacion.Plantilla.MenuPuntoVenta
+    Friend WithEvents FichaClienteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FichaProductoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InventarioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgProductos As System.Windows.Forms.DataGridView
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblSubTotal As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblTotalAPagar As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents lblDescuento As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblImpuesto As System.Windows.Forms.Label
+    Friend WithEvents grbCatalogo As System.Windows.Forms.GroupBox
+    Friend WithEvents dgCatalogo As System.Windows.Forms.DataGridView
+    Friend WithEvents tlpMensaje As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblMensaje As System.Windows.Forms.Label
+    Friend WithEvents tmrMensaje As System.Windows.Forms.Timer
+    Friend WithEvents lblSubTotalDolares As System.Windows.Forms.Label
+    Friend WithEvents lblDescuentoDolares As System.Windows.Forms.Label
+    Friend WithEvents lblImpuestoDolares As System.Windows.Forms.Label
+    Friend WithEvents lblTotalAPagarDolares As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cstpMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CambiarDescuentoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents cstpMenuCatalogo As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents UbicacionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FichaDelProductoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+End Class
