@@ -5,9 +5,9 @@
 set -e
 REPO="$(cd "$(dirname "$0")/.." && pwd)"
 DB="$REPO/db"
-SQL=(mariadb --no-defaults --user=root --socket="$REPO/.run/mysqld.sock" --default-character-set=utf8mb4)
+SQL=(mariadb --no-defaults --user="$(id -un)" --socket="$REPO/.run/mysqld.sock" --default-character-set=utf8mb4)
 
-if [ "$1" = "--if-absent" ] && [ -n "$("${SQL[@]}" -N -e "SHOW DATABASES LIKE 'PRD'")" ]; then
+if [ "$1" = "--if-absent" ] && [ -n "$("${SQL[@]}" -N -e "SELECT 1 FROM information_schema.SCHEMATA WHERE SCHEMA_NAME = 'PRD'")" ]; then
     exit 0
 fi
 

@@ -2,6 +2,7 @@
 # Starts (or with "stop", stops) the database services the program and the tests use:
 # MariaDB on 127.0.0.1:3307 with its data under .run/, and the SQL Server stand-in
 # (stubs/SqlServer) on 127.0.0.1:1433, which hands every call to that MariaDB.
+# Names of tables and databases are case-insensitive there, as on SQL Server.
 # Each is started only when it is not already running. BuildRoot selects the build folder.
 set -e
 REPO="$(cd "$(dirname "$0")/.." && pwd)"
@@ -10,7 +11,8 @@ BUILD="${BuildRoot:-$REPO/build/}"
 BIN="${BUILD%/}/bin"
 SOCK="$RUN/mysqld.sock"
 DBPORT=3307
-TDSPORT="${TDS_PORT:-1433}"
+TDSPORT=1433
+MARIADBD="$(command -v mariadbd || command -v mysqld || echo /usr/sbin/mariadbd)"
 
 port_open() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 
@@ -39,15 +41,17 @@ fi
 mkdir -p "$RUN"
 if ! port_open $DBPORT; then
     if [ ! -d "$RUN/mariadb/mysql" ]; then
-        mariadb-install-db --user=root --datadir="$RUN/mariadb" --auth-root-authentication-method=socket >"$RUN/mariadb-install.log" 2>&1
+        mariadb-install-db --no-defaults --user=root --datadir="$RUN/mariadb" --auth-root-authentication-method=socket --skip-test-db \
+            --lower-case-table-names=1 >"$RUN/mariadb-install.log" 2>&1
     fi
-    mysqld --no-defaults --user=root --datadir="$RUN/mariadb" --bind-address=127.0.0.1 --port=$DBPORT \
+    "$MARIADBD" --no-defaults --user=root --datadir="$RUN/mariadb" --bind-address=127.0.0.1 --port=$DBPORT \
         --socket="$SOCK" --pid-file="$RUN/mariadb.pid" --log-error="$RUN/mariadb.log" \
-        --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci >/dev/null 2>&1 &
+        --character-set-server=utf8mb4 --collation-server=utf8mb4_general_ci --lower-case-table-names=1 >/dev/null 2>&1 &
     wait_port $DBPORT MariaDB
 fi
 
 if ! port_open "$TDSPORT"; then
+    [ -f "$BIN/SqlServer.exe" ] || { echo "services: $BIN/SqlServer.exe is not built" >&2; exit 1; }
     nohup mono "$BIN/SqlServer.exe" "$TDSPORT" 127.0.0.1 $DBPORT >"$RUN/sqlserver.log" 2>&1 &
     echo $! >"$RUN/sqlserver.pid"
     wait_port "$TDSPORT" "SQL Server stand-in"

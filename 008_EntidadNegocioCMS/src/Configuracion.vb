@@ -315,10 +315,12 @@ Public Class Configuracion
 #Region "Estructuras"
     ''' <summary>
     ''' Windows is the first member, so an Autenticacion that was never assigned reads as Windows.
+    ''' SqlServer is another name for SQL.
     ''' </summary>
     Public Enum TipoAutenticacion
         Windows
         SQL
+        SqlServer = SQL
     End Enum
 #End Region
 

@@ -45,6 +45,13 @@ Public Class Sucursal
     Public Property Direccion As String
     Public Property Estatus As EnumEstatus.Registro
     Public Property Edicion As EnumEstatus.Edicion = EnumEstatus.Edicion.Original
+    ''' <summary>
+    ''' The edit states of Edicion under the names the branch controller compares with;
+    ''' SinCambio is the unchanged state a branch starts in.
+    ''' </summary>
+    Public Enum EstadoEdicion
+        SinCambio = EnumEstatus.Edicion.Original
+    End Enum
     Public Property Empresa As Empresa
     ''' <summary>
     ''' Read-only with an initializer, so every branch always reports CMS.

@@ -13,6 +13,7 @@ Public Class EnumBuscarPor
 
     Enum AjusteInventarioCab
         Id = 1
+        IdAjuste = Id
     End Enum
 
     ''' <summary>
@@ -35,12 +36,17 @@ Public Class EnumBuscarPor
         NumeroCaja = 2
         NombreEstacion = 3
         Usuario = 4
+        EstacionUsuario = NombreEstacion
+        UsuarioCajero = Usuario
     End Enum
 
     Enum Caja
         Id = 1
         Serie = 2
         NombreEstacion = 3
+        Caja = Id
+        NumeroCaja = Id
+        Estacion = NombreEstacion
     End Enum
 
     Enum CierreCaja
@@ -57,13 +63,15 @@ Public Class EnumBuscarPor
         Referencia = 2
         Descripcion = 3
         Estatus = 4
-
+        CodigoTFI = TFI
+        EstadoTodos = Estatus
     End Enum
 
     Enum TipoProducto
         Id = 1
         Codigo = 2
         Descripcion = 3
+        Referencia = Codigo
     End Enum
 
     ''' <summary>
@@ -77,6 +85,20 @@ Public Class EnumBuscarPor
         Todo = 7
         ProductoServicio = 8
         Equivalentes = 9
+        Codigo = Id
+        IdProducto = Id
+        DescripcionProducto = Descripcion
+        Nombre = Descripcion
+        NombreComercial = Descripcion
+        Descripcion_Comercial = Descripcion
+        CodBarras = CodigoBarras
+        Codigo_Barras = CodigoBarras
+        CodigoBarra = CodigoBarras
+        Referencia = CodigoBarras
+        Principio = PrincipioActivoDescripcion
+        PrincipioActivo = PrincipioActivoDescripcion
+        PrincipiAndNombreAndCodBarra = Todo
+        EsServicio = ProductoServicio
     End Enum
 
 
@@ -84,6 +106,9 @@ Public Class EnumBuscarPor
         Id = 1
         Codigo = 2
         Descripcion = 3
+        Inventario = 4
+        Producto = Id
+        CodigoProductoDet = Codigo
     End Enum
 
 
@@ -102,6 +127,9 @@ Public Class EnumBuscarPor
         Id = 1
         Rif = 2
         Descripcion = 3
+        Codigo = Id
+        CodigoProveedor = Rif
+        Nombre = Descripcion
     End Enum
 
     Enum Sociedad
@@ -122,6 +150,7 @@ Public Class EnumBuscarPor
     Enum Categoria
         Id = 1
         Descripcion = 2
+        Codigo = Id
     End Enum
 
     Enum Comision
@@ -129,6 +158,11 @@ Public Class EnumBuscarPor
         Descripcion = 2
         FechaDesde = 3
         FechaHasta = 4
+        Codigo = Id
+        BuscarPorId = Id
+        BuscarPorDescripcion = Descripcion
+        BuscarPorFechaDesde = FechaDesde
+        BuscarPorFechaHasta = FechaHasta
     End Enum
 
     Enum Compra
@@ -139,12 +173,25 @@ Public Class EnumBuscarPor
         ProveedorDescripcion = 5
         EstatusCompra = 6
         AutomaticoDescrip = 7
+        Codigo = Id
+        NumFac = NumeroFactura
+        Fecha = FechaFactura
+        TEXTO = ProveedorID
+        IdProveedor = ProveedorID
+        Proveedor = ProveedorDescripcion
+        Status = EstatusCompra
+        Devolucion = EstatusCompra
+        Automatico = AutomaticoDescrip
     End Enum
 
     Enum Deposito
         Id = 1
         NumeroDeposito = 2
         Estatus = 3
+        Observacion = 4
+        NUMERO = NumeroDeposito
+        NroDeposito = NumeroDeposito
+        ESTADO = Estatus
     End Enum
 
 
@@ -155,6 +202,11 @@ Public Class EnumBuscarPor
         EstatusOrdenDescripcion = 4
         EstatusOrdenId = 5
         Fecha = 6
+        IdOrden = Id
+        IdProveedor = ProveedorID
+        Proveedor = ProveedorDescripcion
+        Estatus = EstatusOrdenId
+        Estado = EstatusOrdenId
     End Enum
 
 
@@ -163,6 +215,7 @@ Public Class EnumBuscarPor
         NumeroNota = 1
         NumeroFactura = 2
         FechaDevolucion = 3
+        Numero = NumeroNota
     End Enum
 
 
@@ -174,6 +227,14 @@ Public Class EnumBuscarPor
         ProveedorDescripcion = 5
         NumeroDevolucion = 6
         FechaDevolucion = 7
+        IdProveedor = 8
+        Nota = NumeroNota
+        Fecha_Nota = FechaNota
+        Factura = NumeroFactura
+        Fecha_Factura = FechaFactura
+        Proveedor = ProveedorDescripcion
+        Devolucion = NumeroDevolucion
+        Fecha_Devolucion = FechaDevolucion
     End Enum
 
     Enum Factura
@@ -181,6 +242,8 @@ Public Class EnumBuscarPor
         FechaFactura = 2
         CedulaRif = 3
         ClienteNombre = 4
+        Fecha = FechaFactura
+        Cliente = CedulaRif
     End Enum
 
     Enum FacturaDelivery
@@ -201,6 +264,13 @@ Public Class EnumBuscarPor
         ClienteRif = 6
         ClienteNombre = 7
         NotaEntrega = 8
+        NumeroCaja = 9
+        CodigoCliente = Cliente
+        NumeroCliente = Cliente
+        Nombre = ClienteNombre
+        RIF = ClienteRif
+        NumeroApertura = AperturaCaja
+        ConsultaNotaEntrega = NotaEntrega
     End Enum
 
     Enum Inventario
@@ -209,6 +279,11 @@ Public Class EnumBuscarPor
         LoteCodigo = 3
         LoteFechaExpiracion = 4
         Cantidad = 5
+        Producto = ProductoDescripcion
+        Ubicacion = UbicacionDescripcion
+        Lote = LoteCodigo
+        FechaExp = LoteFechaExpiracion
+        Fecha = LoteFechaExpiracion
     End Enum
 
     Enum Ubicacion
@@ -219,6 +294,13 @@ Public Class EnumBuscarPor
         Ptoreorden = 5
         PrioridadDespacho = 6
         TipoAlmacen = 7
+        Detalle = 8
+        Items = 9
+        Sede = 10
+        IdUbicacion = Id
+        Referencia = Codigo
+        PuntoReorden = Ptoreorden
+        PorAlmacen = IdAlmacen
     End Enum
 
     ''' <summary>

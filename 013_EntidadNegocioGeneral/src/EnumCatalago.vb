@@ -1,8 +1,8 @@
 Public Class EnumCatalago
 
     ''' <summary>
-    ''' Values run from 1 to 17 with no gaps, so a value outside that range names no catalogue
-    ''' kind.
+    ''' Values run from 1 to 23 with no gaps, so a value outside that range names no catalogue
+    ''' kind. The names after the first 23 are other names of those kinds.
     ''' </summary>
     Enum Catalogo
         Producto = 1
@@ -22,6 +22,61 @@ Public Class EnumCatalago
         ProductoProv = 15
         ProductoDetallado = 16
         Sociedad = 17
+        CATEGORIA_BDOL = 18
+        FACTURACOMPLETOCREDITOCAB = 19
+        FacturasVentaSeleccion = 20
+        Devolucion = 21
+        ListadoCtasPorCobrar = 22
+        ListadoInfMovimientos = 23
+
+        ' Other names the catalogue and its callers give the same kinds.
+        Catalogoproducto = Producto
+        Productos = Producto
+        ProductosActivos = Producto
+        ProductoSeleccionado = Producto
+        ProductosPorSociedad = Producto
+        IngresoProductos = Producto
+        Catalogoproveedor = Proveedor
+        Proveedores = Proveedor
+        Catalogocliente = Cliente
+        Clientes = Cliente
+        TipoProductos = TipoProducto
+        Tipos = TipoProducto
+        Categorias = Categoria
+        TipoCategoria = Categoria
+        SubCategorias = SubCategoria
+        TipoSubCategoria = SubCategoria
+        Fabricantes = Fabricante
+        FacturaCab = Factura
+        Facturas = Factura
+        FacturasCab = Factura
+        FacturasVenta = Factura
+        FacturaVenta = Factura
+        Factuas = Factura
+        FACTURACOMPLETOCAB = Factura
+        TodaFacturaCab = TodaFactura
+        TodasFacturasCab = TodaFactura
+        DevolucionCab = DevolucionVenta
+        Devoluciones = DevolucionVenta
+        DevolucionesVenta = DevolucionVenta
+        FACTURACOMPLETODEVCAB = DevolucionVenta
+        OrdenCompra = OrdenCompraCab
+        OrdenesCompra = OrdenCompraCab
+        Documento = OrdenCompraCab
+        Compra = CompraCab
+        ComprasCab = CompraCab
+        CatalogoDevolucionesPorProveedor = CompraCab
+        ComprasDet = CompraDet
+        DETALLECOMPRA = CompraDet
+        CatalogoProductosDevolucion = CompraDet
+        DevComprasCab = DevCompraCab
+        DevolucionCompra = DevCompraCab
+        DevolucionCompraCab = DevCompraCab
+        DevolucionesCompra = DevCompraCab
+        COMPRACABDEVOLUCIONCAB = DevCompraCab
+        CatalogoDevolucionesCompra = DevCompraCab
+        ProductoProveedor = ProductoProv
+        ProductoProveedores = ProductoProv
     End Enum
 
 End Class

@@ -7,6 +7,8 @@ Public Class EnumDisplay
         NO_DISPONIBLE = 0
         BEMATECH = 1
         BIXOLON = 2
+        _Bematech = BEMATECH
+        _Bixolon = BIXOLON
     End Enum
 
 End Class

@@ -7,6 +7,55 @@ Public Class EnumEstatus
         Normal = 0
         Nuevo = 1
         Editado = 2
+        Eliminado = 3
+
+        ' Other names the code gives these states.
+        Ninguno = Normal
+        None = Normal
+        Libre = Normal
+        SinCambio = Normal
+        Sin_cambios = Normal
+        SinEstatus = Normal
+        Original = Normal
+        N = Normal
+        Detectar = Normal
+        Automatico = Normal
+        EDITABLE = Normal
+        Finalizado = Normal
+        Insertado = Nuevo
+        Insertada = Nuevo
+        Insertar = Nuevo
+        Insert = Nuevo
+        Insercion = Nuevo
+        Inserccion = Nuevo
+        Inserción = Nuevo
+        Agregado = Nuevo
+        Agregar = Nuevo
+        Adicion = Nuevo
+        Crear = Nuevo
+        Creacion = Nuevo
+        Creado = Nuevo
+        NuevoRegistro = Nuevo
+        Registro_Nuevo = Nuevo
+        Registro = Nuevo
+        S = Nuevo
+        Modo = Nuevo
+        ModoEdicion = Nuevo
+        Habilitado = Nuevo
+        Activo = Nuevo
+        Modificado = Editado
+        Modificacion = Editado
+        Modificar = Editado
+        MODIFICAR_ORDEN = Editado
+        Actualizado = Editado
+        Actualizar = Editado
+        Actualizable = Editado
+        Update = Editado
+        Editada = Editado
+        registro_editado = Editado
+        EnLinea = Editado
+        Eliminar = Eliminado
+        Suprimido = Eliminado
     End Enum
 
     Enum EstadoDevolucion
@@ -15,6 +64,11 @@ Public Class EnumEstatus
         Eliminado = 2
         Rechazado = 3
         Procesado = 4
+        Actualizar = 5
+        NotaCredito = 6
+        Nuevo = Registrado
+        ANULADA = Eliminado
+        PROCESADA = Procesado
     End Enum
 
     Enum EstadoOrdenCompra
@@ -24,6 +78,29 @@ Public Class EnumEstatus
         IngresadaParcial = 3
         IngresadaTotal = 4
         Cancelada = 5
+        Pendiente = 6
+        Aprobación = 7
+        Aprobado = 8
+
+        ''' <summary>
+        ''' The names AdOrdenCompra2 gives the stored codes 0 to 5, and other names for the same states.
+        ''' </summary>
+        TEMPORAL = Abierta
+        Nuevo = Abierta
+        ACTIVO = Grabada
+        Creada = Grabada
+        Creado = Grabada
+        Generada = Grabada
+        EMITIDA = Enviada
+        Enviado = Enviada
+        Pedido = Enviada
+        RECIBIDA_PARCIAL = IngresadaParcial
+        RECIBIDA = IngresadaTotal
+        Liquidado = IngresadaTotal
+        CERRADA = Cancelada
+        Cerrado = Cancelada
+        Anulada = Cancelada
+        Anulado = Cancelada
     End Enum
 
     ''' <summary>
@@ -35,16 +112,36 @@ Public Class EnumEstatus
         Grabada = 2
         Ingresada = 3
         Eliminada = 4
+        Cerrada_Parcial = 5
+        Creada = Abierta
+        BORRADOR = Abierta
+        Recepcion = Abierta
+        Procesando = Abierta
+        INGRESADO = Grabada
+        Entrada_Inventario = Grabada
+        Procesada = Grabada
+        COMPLETADA = Ingresada
+        Cerrada = Ingresada
+        ANULADA = Eliminada
     End Enum
 
     Enum EstadoDeposito
         Registrado = 0
         Procesado = 1
+        ''' <summary>
+        ''' A deposit is stored as BACTIVO = CBool(Estatus), so Activo is nonzero and the other names are 0.
+        ''' </summary>
+        Activo = Procesado
+        Inactivo = Registrado
+        NoProcesado = Registrado
+        Pendiente = Registrado
     End Enum
 
     Enum EstadoPaseTesoreria
         Transito = 0
         Recibido = 1
+        PorConfirmar = Transito
+        RegistradoEnTesoreria = Recibido
     End Enum
 
     Enum EstadoOrdenDespacho
@@ -61,6 +158,8 @@ Public Class EnumEstatus
         DeliveryConsolidada = 6
         DeliveryConsolidadaFacturada = 7
         DeliveryAnulada = 8
+        EnProceso = Pausada
+        DeliveryEntregaPunto = Delivery
     End Enum
 
     Enum EstadoAperturaCaja
@@ -77,6 +176,15 @@ Public Class EnumEstatus
         FueraLinea = 4
         SinPapel = 5
         SinConexion = 6
+        Desconocido = 7
+        ImpresoraApagada = Apagada
+        ImpresoraEncendida = Encendida
+        ImpresoraEnLinea = EnLinea
+        ImpresoraFueraDeLinea = FueraLinea
+        ImpresoraSinPapel = SinPapel
+        ImpresoraSinConexion = SinConexion
+        Conectada = EnLinea
+        DesconectadaOApagada = Apagada
     End Enum
     Enum EstadoColaImpresion
 
@@ -89,12 +197,26 @@ Public Class EnumEstatus
         Falla = 7
         EnEspera = 8
         Cerrada = 9
+        Desconocido = 10
+        DocumentoRecibido = Recibida
+        DocumentoEnCola = EnCola
+        Procesando = EnProceso
+        DocumentoImpreso = Impresa
+        Impreso = Impresa
+        FallaEnImpresion = Falla
+        ErrorConImpresora = Falla
+        Pausado = EnPausa
+        Pendiente = EnEspera
+        ColaCerrada = Cerrada
+        CerradoPorUsuario = Cerrada
     End Enum
 
     Enum EstadoTFI
         Abierta = 0
         Procesada = 1
         Anulada = 2
+        Ninguno = Abierta
+        Finalizado = Procesada
     End Enum
 
     ''' <summary>
@@ -103,6 +225,38 @@ Public Class EnumEstatus
     Enum Registro
         Inactivo = 0
         Activo = 1
+        ''' <summary>
+        ''' A record is stored as BACTIVO = CBool(Estatus), so every name of an active record is 1 and
+        ''' every other name is 0.
+        ''' </summary>
+        AC = Activo
+        Alta = Activo
+        Confirmado = Activo
+        Registrado = Activo
+        Baja = Inactivo
+        Anulado = Inactivo
+        Borrado = Inactivo
+        Desactivo = Inactivo
+        Descativado = Inactivo
+        Eliminado = Inactivo
+        Eliminar = Inactivo
+        Inhabilitado = Inactivo
+        Suspendido = Inactivo
     End Enum
+
+    ''' <summary>
+    ''' Sort order given to the supplier catalogue entries built for an order.
+    ''' </summary>
+    Enum EstadoCatalogoProductoProveedor
+        ENPREPARACION = 1
+    End Enum
+
+    ''' <summary>
+    ''' Record states named directly on EnumEstatus; each is a Registro value.
+    ''' </summary>
+    Public Const RegistroActivo As Registro = Registro.Activo
+    Public Const RegistroInactivo As Registro = Registro.Inactivo
+    Public Const Eliminado As Registro = Registro.Inactivo
+    Public Const Suprimido As Registro = Registro.Inactivo
 
 End Class

@@ -8,6 +8,12 @@ Public Class EnumImpresoras
         BIXOLON = 2
         HKA = 3
         EPSON = 4
+        hNacional = 5
+        ImpresoraVirtual = 6
+        ImpresoraFiscal = 7
+        hAlmacenFiscal = HKA
+        FICHERO_FISCAL_TFHKA = HKA
+        FICHERO_FISCAL_EPSON = EPSON
     End Enum
 
 End Class

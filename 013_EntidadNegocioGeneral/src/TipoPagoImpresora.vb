@@ -24,11 +24,20 @@ Public Class TipoPagoImpresora
 
 
     ''' <summary>
-    ''' The property for this field is ITipoPagoImpresora, and the names differ, so bind by the
-    ''' property name.
+    ''' The field is read and written as TipoPagoImpresora and, under its older name,
+    ''' ITipoPagoImpresora.
     ''' </summary>
     Private _TipoPagoImpresora As Int32
     Property ITipoPagoImpresora() As Int32
+        Get
+            Return _TipoPagoImpresora
+        End Get
+        Set(ByVal value As Int32)
+            _TipoPagoImpresora = value
+        End Set
+    End Property
+
+    Property TipoPagoImpresora() As Int32
         Get
             Return _TipoPagoImpresora
         End Get

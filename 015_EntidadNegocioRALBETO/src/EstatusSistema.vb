@@ -5,4 +5,5 @@ Public Enum EstatusSistema As SByte
     Activo = 1
     Eliminado = 2
     Bloqueado = 3
+    Inactivo = 4
 End Enum

@@ -27,4 +27,34 @@ Public Enum TipoAcceso
     ''' Consultar
     ''' </summary>
     Consultar = 5
+
+    ''' <summary>
+    ''' Lectura
+    ''' </summary>
+    Lectura = 6
+
+    ''' <summary>
+    ''' Habilitado
+    ''' </summary>
+    Habilitado = 7
+
+    ''' <summary>
+    ''' Modificacion
+    ''' </summary>
+    Modificacion = 8
+
+    ''' <summary>
+    ''' Visibilidad
+    ''' </summary>
+    Visibilidad = 9
+
+    ''' <summary>
+    ''' Creacion
+    ''' </summary>
+    Creacion = 10
+
+    ''' <summary>
+    ''' Eliminacion
+    ''' </summary>
+    Eliminacion = 11
 End Enum

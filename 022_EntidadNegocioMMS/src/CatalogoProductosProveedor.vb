@@ -151,6 +151,24 @@ Public Class CatalogoProductosProveedor
             Return Me.Proveedor.Descripcion
         End Get
     End Property
+
+    ''' <summary>
+    ''' The supplier's id under the name the order forms use; the same value as ProveedorId.
+    ''' </summary>
+    Public ReadOnly Property IdProve() As Integer
+        Get
+            Return Me.Proveedor.Id
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The product's id, read through Producto.
+    ''' </summary>
+    Public ReadOnly Property IdProduc() As Integer
+        Get
+            Return Me.Producto.Id
+        End Get
+    End Property
     Public Property Ordenar() As Byte
         Get
             Return _ordenar

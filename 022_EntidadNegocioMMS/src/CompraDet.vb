@@ -367,6 +367,15 @@ Public Class CompraDet
     Public Property Subtotal() As Decimal
     Public Property Idcompra() As Integer
     Public Property IdProducto() As Integer
+
+    ''' <summary>
+    ''' The line's product id, read through Producto, as the reception form compares lines.
+    ''' </summary>
+    Public ReadOnly Property ProductoID() As Integer
+        Get
+            Return Producto.Id
+        End Get
+    End Property
     Public Property CostoBrutoD() As Decimal
     Public Property CostoNetoD() As Decimal
     Public Property PrecioCompraD() As Decimal

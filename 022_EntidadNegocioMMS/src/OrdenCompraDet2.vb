@@ -206,6 +206,12 @@ Public Class OrdenCompraDet2
         End Get
     End Property
 
+    Public ReadOnly Property ProductoCodigo As String
+        Get
+            Return Me.Producto.Codigo
+        End Get
+    End Property
+
     Public Property Existencia As Integer
         Get
             Return _existencia

@@ -1,0 +1,165 @@
+-- Rows a new installation needs, one section per part.
+
+-- ---------------------------------------------------------------------------------------------
+-- 023_DatoGeneral
+-- ---------------------------------------------------------------------------------------------
+-- The lists named by EnumTipos.TipoLista, under their fixed ids (new items are numbered after
+-- them).
+INSERT INTO TIPOLISTA (ITIPO, VREFERENCIA, VDESCRIPCION, ITIPO_F) VALUES
+    (1,  'TIPOCUENTA',              'TIPO DE CUENTA',                  NULL),
+    (4,  'ATRIBUTOSPRODUCTO',       'ATRIBUTOS DE PRODUCTO',           NULL),
+    (13, 'ATRIBUTOSPROVEEDOR',      'ATRIBUTOS DE PROVEEDOR',          NULL),
+    (16, 'DCTOPROVEEDOR',           'DESCUENTOS DE PROVEEDOR',         NULL),
+    (39, 'FLUJOCAJAENTRADA',        'FLUJO DE CAJA ENTRADA',           NULL),
+    (41, 'FLUJOCAJASALIDA',         'FLUJO DE CAJA SALIDA',            NULL),
+    (47, 'IMAGENPRODUCTO',          'IMAGEN DE PRODUCTO',              NULL),
+    (49, 'DEVOLUCIONENTRADA',       'DEVOLUCION ENTRADA',              NULL),
+    (51, 'DEVOLUCIONSALIDA',        'DEVOLUCION SALIDA',               NULL),
+    (64, 'COMISIONPRODUCTO',        'COMISION POR PRODUCTO',           NULL),
+    (65, 'COMISIONCATEGORIA',       'COMISION POR CATEGORIA',          NULL),
+    (66, 'COMISIONSUBCATEGORIA',    'COMISION POR SUBCATEGORIA',       NULL),
+    (67, 'COMISIONFABRICANTE',      'COMISION POR FABRICANTE',         NULL),
+    (68, 'COMISIONTIPOPRODUCTO',    'COMISION POR TIPO DE PRODUCTO',   NULL),
+    (69, 'MEDIOSCONTACTO',          'MEDIOS DE CONTACTO',              NULL),
+    (88, 'MOTIVOSAJUSTEINVENTARIO', 'MOTIVOS DE AJUSTE DE INVENTARIO', NULL);
+
+-- The origins of EnumTipos.OrigenAjuste.
+INSERT INTO ORIGENAJUSTE (IORIGEN, VDESCRIPCION) VALUES
+    (83, 'VENTAS'),
+    (84, 'DEVOLUCION EN VENTAS'),
+    (85, 'COMPRAS'),
+    (86, 'DEVOLUCION EN COMPRAS'),
+    (87, 'AJUSTE DE INVENTARIO');
+
+-- ---------------------------------------------------------------------------------------------
+-- 024_DatoRALBETO
+-- ---------------------------------------------------------------------------------------------
+-- User and role classes.
+INSERT INTO TCLASEUSUARIO (CODCLASEUSUARIO, NOMCLASEUSUARIO, EXPIRAPASSWD, EDITABLE) VALUES
+    ('ADM', 'ADMINISTRADOR', 0, 0),
+    ('EMP', 'EMPLEADO',      0, 1);
+INSERT INTO TCLASEGRUPO (CODCLASEGRUPO, NOMCLASEGRUPO, BDOMINIO) VALUES
+    ('ADM', 'ADMINISTRACION', 0),
+    ('OPE', 'OPERACIONES',    0);
+
+-- The first user: login ADMIN, password admin123, stored as Encriptacion.Encrypt("admin123").
+INSERT INTO TUSUARIO (IDUSUARIO, NOMUSUARIO, NOMBRE, CLAVE, ESTATUS, CEDULA, CODCLASEUSUARIO) VALUES
+    (1, 'ADMIN', 'ADMINISTRADOR', '8UYEXq8uwNmWil+0VohOxw==', 1, '000000', 'ADM');
+
+-- The administrator role, and the roles the authorization dialog asks for by name.
+INSERT INTO TGRUPO (IDGRUPO, NOMGRUPO, CLASEGRUPO, ESTATUS) VALUES
+    (1, 'ADMINISTRADOR',                'ADM', 'ACT'),
+    (2, 'CERRARCAJA',                   'OPE', 'ACT'),
+    (3, 'ENVIAROCDESDEOTRABASEDEDATOS', 'OPE', 'ACT');
+INSERT INTO TGRUPOUSUARIO (IDGRUPO, IDUSUARIO) VALUES (1, 1), (2, 1), (3, 1);
+
+-- The systems the controlled forms belong to.
+INSERT INTO TSISTEMA (IDSIST, CODSIST, NOMSIST, DESSIST, ESTATUS) VALUES
+    (1, 'MMS',     'INVENTARIO', 'INVENTARIO Y COMPRAS', 'ACT'),
+    (2, 'FMS',     'FINANZAS',   'FINANZAS',             'ACT'),
+    (3, 'SDS',     'VENTAS',     'VENTAS Y CAJA',        'ACT'),
+    (4, 'RALBETO', 'SEGURIDAD',  'SEGURIDAD Y SISTEMA',  'ACT');
+
+-- Each form the main windows check ("<Assembly>.dll" + "<Namespace.Form>"), one access to it with
+-- every operation, held by the administrator role.
+INSERT INTO TFORMULARIO (IDSIST, NOMFORMULARIO, ENSAMBLADO, NOMREFLEXION, EJECUTAR, INCLUIR, EDITAR, ELIMINAR, CONSULTAR) VALUES
+    (2, 'frmCliente', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmCliente', 1, 1, 1, 1, 1),
+    (2, 'frmCuadreCaja2', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmCuadreCaja2', 1, 1, 1, 1, 1),
+    (2, 'frmCuentas', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmCuentas', 1, 1, 1, 1, 1),
+    (2, 'frmRptAnalisisRentabilidad', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmRptAnalisisRentabilidad', 1, 1, 1, 1, 1),
+    (2, 'frmRptAnalisisRotacion', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmRptAnalisisRotacion', 1, 1, 1, 1, 1),
+    (2, 'frmRptCuadreCaja', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmRptCuadreCaja', 1, 1, 1, 1, 1),
+    (2, 'frmRptLibroCompras', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmRptLibroCompras', 1, 1, 1, 1, 1),
+    (2, 'frmRptLibroComprasInterno', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmRptLibroComprasInterno', 1, 1, 1, 1, 1),
+    (2, 'frmRptLibroVentas', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmRptLibroVentas', 1, 1, 1, 1, 1),
+    (2, 'frmRptLibroVentasInterno', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmRptLibroVentasInterno', 1, 1, 1, 1, 1),
+    (2, 'frmRptResumenlibros', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmRptResumenlibros', 1, 1, 1, 1, 1),
+    (1, 'FrmFichaProducto', 'Presentacion.MMS.dll', 'Presentacion.MMS.FrmFichaProducto', 1, 1, 1, 1, 1),
+    (1, 'frmActualizacionMasiva', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmActualizacionMasiva', 1, 1, 1, 1, 1),
+    (1, 'frmAjusteInventario', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmAjusteInventario', 1, 1, 1, 1, 1),
+    (1, 'frmAlmacen', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmAlmacen', 1, 1, 1, 1, 1),
+    (1, 'frmCategoria', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmCategoria', 1, 1, 1, 1, 1),
+    (1, 'frmFabricante', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmFabricante', 1, 1, 1, 1, 1),
+    (1, 'frmMonitorCompraRetencion', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmMonitorCompraRetencion', 1, 1, 1, 1, 1),
+    (1, 'frmMonitorOrdenCompra', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmMonitorOrdenCompra', 1, 1, 1, 1, 1),
+    (1, 'frmMotivoAjuste', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmMotivoAjuste', 1, 1, 1, 1, 1),
+    (1, 'frmOrdenCompra2', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmOrdenCompra2', 1, 1, 1, 1, 1),
+    (1, 'frmPresentacion', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmPresentacion', 1, 1, 1, 1, 1),
+    (1, 'frmPrincipioActivo', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmPrincipioActivo', 1, 1, 1, 1, 1),
+    (1, 'frmProductoServicio', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmProductoServicio', 1, 1, 1, 1, 1),
+    (1, 'frmProveedor', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmProveedor', 1, 1, 1, 1, 1),
+    (1, 'frmRecepcionMercancia2', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRecepcionMercancia2', 1, 1, 1, 1, 1),
+    (1, 'frmReporteHistoricoListaPrecio', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmReporteHistoricoListaPrecio', 1, 1, 1, 1, 1),
+    (1, 'frmReporteInventarioProveedor', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmReporteInventarioProveedor', 1, 1, 1, 1, 1),
+    (1, 'frmRptAjusteInventario', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRptAjusteInventario', 1, 1, 1, 1, 1),
+    (1, 'frmRptComprasDetallado', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRptComprasDetallado', 1, 1, 1, 1, 1),
+    (1, 'frmRptInventario', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRptInventario', 1, 1, 1, 1, 1),
+    (1, 'frmRptInventarioFiscal', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRptInventarioFiscal', 1, 1, 1, 1, 1),
+    (1, 'frmRptOrdenesCompra', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRptOrdenesCompra', 1, 1, 1, 1, 1),
+    (1, 'frmRptProducto', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRptProducto', 1, 1, 1, 1, 1),
+    (1, 'frmRptProductoLoteHistorico', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRptProductoLoteHistorico', 1, 1, 1, 1, 1),
+    (1, 'frmRptRecepcionMercancia', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRptRecepcionMercancia', 1, 1, 1, 1, 1),
+    (1, 'frmRptResumenInventario', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmRptResumenInventario', 1, 1, 1, 1, 1),
+    (1, 'frmTipoProducto', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmTipoProducto', 1, 1, 1, 1, 1),
+    (1, 'frmUbicacion', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmUbicacion', 1, 1, 1, 1, 1),
+    (4, 'frmAccesos', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmAccesos', 1, 1, 1, 1, 1),
+    (4, 'frmAsociarCajas', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmAsociarCajas', 1, 1, 1, 1, 1),
+    (4, 'frmBackUp', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmBackUp', 1, 1, 1, 1, 1),
+    (4, 'frmCargaMasiva', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmCargaMasiva', 1, 1, 1, 1, 1),
+    (4, 'frmCargaMasivaCliente', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmCargaMasivaCliente', 1, 1, 1, 1, 1),
+    (4, 'frmCargaMasivaProveedor', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmCargaMasivaProveedor', 1, 1, 1, 1, 1),
+    (4, 'frmCorrelativo', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmCorrelativo', 1, 1, 1, 1, 1),
+    (4, 'frmImpresoraFiscal', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmImpresoraFiscal', 1, 1, 1, 1, 1),
+    (4, 'frmImpresoraTiquera', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmImpresoraTiquera', 1, 1, 1, 1, 1),
+    (4, 'frmParametro', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmParametro', 1, 1, 1, 1, 1),
+    (4, 'frmRol', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmRol', 1, 1, 1, 1, 1),
+    (4, 'frmUsuario', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmUsuario', 1, 1, 1, 1, 1),
+    (3, 'frmAperturaCaja', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmAperturaCaja', 1, 1, 1, 1, 1),
+    (3, 'frmCierreCaja', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmCierreCaja', 1, 1, 1, 1, 1),
+    (3, 'frmConfigurarCaja2', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmConfigurarCaja2', 1, 1, 1, 1, 1),
+    (3, 'frmConfigurarTipoPagoImpresora', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmConfigurarTipoPagoImpresora', 1, 1, 1, 1, 1),
+    (3, 'frmDevolucionVenta', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmDevolucionVenta', 1, 1, 1, 1, 1),
+    (3, 'frmFlujoCaja', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmFlujoCaja', 1, 1, 1, 1, 1),
+    (3, 'frmFormaTipoPago', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmFormaTipoPago', 1, 1, 1, 1, 1),
+    (3, 'frmListaPrecio', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmListaPrecio', 1, 1, 1, 1, 1),
+    (3, 'frmMonitorPedidosWeb', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmMonitorPedidosWeb', 1, 1, 1, 1, 1),
+    (3, 'frmOrdenPuntoVenta', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmOrdenPuntoVenta', 1, 1, 1, 1, 1),
+    (3, 'frmPuntoVentaNew', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmPuntoVentaNew', 1, 1, 1, 1, 1),
+    (3, 'frmRptCobroNotas', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptCobroNotas', 1, 1, 1, 1, 1),
+    (3, 'frmRptCobroVenta', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptCobroVenta', 1, 1, 1, 1, 1),
+    (3, 'frmRptDevolucionVenta', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptDevolucionVenta', 1, 1, 1, 1, 1),
+    (3, 'frmRptFallas', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptFallas', 1, 1, 1, 1, 1),
+    (3, 'frmRptIgtf', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptIgtf', 1, 1, 1, 1, 1),
+    (3, 'frmRptListadePrecio', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptListadePrecio', 1, 1, 1, 1, 1),
+    (3, 'frmRptNotadeEntregaporVendedor', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptNotadeEntregaporVendedor', 1, 1, 1, 1, 1),
+    (3, 'frmRptNotasGeneral', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptNotasGeneral', 1, 1, 1, 1, 1),
+    (3, 'frmRptOrdenesDespacho', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptOrdenesDespacho', 1, 1, 1, 1, 1),
+    (3, 'frmRptRentabilidaProductos', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptRentabilidaProductos', 1, 1, 1, 1, 1),
+    (3, 'frmRptVentasDetallado', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptVentasDetallado', 1, 1, 1, 1, 1),
+    (3, 'frmRptVentasGeneral', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptVentasGeneral', 1, 1, 1, 1, 1),
+    (3, 'frmRptVentasMasVendido', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptVentasMasVendido', 1, 1, 1, 1, 1),
+    (3, 'frmRptVentasPausadas', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptVentasPausadas', 1, 1, 1, 1, 1),
+    (3, 'frmRptVentasporVendedor', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptVentasporVendedor', 1, 1, 1, 1, 1),
+    (3, 'frmRptX', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmRptX', 1, 1, 1, 1, 1);
+INSERT INTO TACCESO (IDFORMULARIO, EJECUTAR, INCLUIR, EDITAR, ELIMINAR, CONSULTAR)
+    SELECT IDFORMULARIO, 1, 1, 1, 1, 1 FROM TFORMULARIO ORDER BY IDFORMULARIO;
+INSERT INTO TGRUPOACCESO (IDGRUPO, IDACCESO) SELECT 1, IDACCESO FROM TACCESO;
+
+-- The parameters the program reads (ctrlParametro.ObtenerParametros), all of system OBVARIA.
+INSERT INTO TPARAMETRO (CODIGO, DESCRIPCION, TIPODATO, LONGITUDDATO, VALOR, REQUERIDO, EDITABLE, MODULO, SISTEMA) VALUES
+    ('RUTA_REPORTE',                 'CARPETA DE LOS REPORTES',                         'T', 255, 'Reportes',   1, 1, 'GENERAL',       'OBVARIA'),
+    ('RUTA_DOCUMENTO_PDF',           'CARPETA DE LOS DOCUMENTOS PDF',                   'T', 255, 'Documentos', 1, 1, 'GENERAL',       'OBVARIA'),
+    ('ID_FARMACIA_NUBE',             'IDENTIFICADOR DE LA FARMACIA EN LA NUBE',         'N', 10,  '0',          1, 1, 'GENERAL',       'OBVARIA'),
+    ('IMPUESTO_IGTF',                'APLICA IMPUESTO A LAS GRANDES TRANSACCIONES',     'B', 1,   '0',          1, 1, 'PUNTOVENTA',    'OBVARIA'),
+    ('MEDIOPAGO_UNICO_FACTURA',      'UN SOLO MEDIO DE PAGO POR FACTURA',               'B', 1,   '0',          1, 1, 'PUNTOVENTA',    'OBVARIA'),
+    ('FORMATO_NOTAENTREGA_80',       'REPORTE DE NOTA DE ENTREGA EN PAPEL DE 80 MM',    'T', 100, 'RptNotaEntrega80.rpt', 1, 1, 'PUNTOVENTA', 'OBVARIA'),
+    ('FORMATO_NOTAENTREGA_58',       'REPORTE DE NOTA DE ENTREGA EN PAPEL DE 58 MM',    'T', 100, 'RptNotaEntrega58.rpt', 1, 1, 'PUNTOVENTA', 'OBVARIA'),
+    ('POLITICA_REEMBOLSO',           'LA DEVOLUCION REEMBOLSA EL PAGO',                 'B', 1,   '0',          1, 1, 'NOTACREDITO',   'OBVARIA'),
+    ('RUTA_REPORTES_COLA_IMPRESION', 'CARPETA DE LOS REPORTES DE LA COLA DE IMPRESION', 'T', 255, 'Reportes',   1, 1, 'COLAIMPRESION', 'OBVARIA'),
+    ('CONSULTAR_FORMAPAGO_EN_CERO',  'EL CUADRE MUESTRA LAS FORMAS DE PAGO EN CERO',    'B', 1,   '0',          1, 1, 'CUADRECAJA',    'OBVARIA');
+
+-- The correlatives the correlatives form edits.
+INSERT INTO TCORRELATIVO (VREFERENCIA, INUMERO) VALUES ('RETENCIONISLR', 0), ('RETENCIONIVA', 0);
+
+-- The application version the login compares with (not mandatory).
+INSERT INTO TVERSIONAPP (VERSIONAPP, VERSIONBD, MANDATORIA) VALUES ('0.0.0.0', '1', 0);
