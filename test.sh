@@ -11,16 +11,23 @@ if [ -x scripts/services.sh ]; then scripts/services.sh; fi
 if [ -x db/load.sh ]; then db/load.sh; fi
 packages="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')"
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
-shopt -s nullglob
-tests=("$BuildRoot"bin/*.Tests.dll)
+# every test project listed in the solution, each in its own Mono process
+tests=$(grep -o 'tests\\[^\\]*\\[^"]*\.vbproj' PRD.sln | sed 's/.*\\//; s/\.vbproj$//')
 status=0
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "${tests[@]}" -noshadow -parallel none -xml "$BuildRoot"results.xml || status=$?
-python3 - "$BuildRoot"results.xml <<'PY'
-import sys, xml.etree.ElementTree as ET
-t = ET.parse(sys.argv[1]).getroot()
+rm -f "$BuildRoot"results-*.xml
+for t in $tests; do
+  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$BuildRoot"bin/$t.dll -noshadow -parallel none \
+    -xml "$BuildRoot"results-$t.xml || { echo "$t: failed (exit $?)"; status=1; }
+done
+python3 - "$BuildRoot" $tests <<'PY'
+import sys, os, xml.etree.ElementTree as ET
 p = f = s = 0
-for a in t.iter('assembly'):
-    p += int(a.get('passed', 0)); f += int(a.get('failed', 0)) + int(a.get('errors', 0)); s += int(a.get('skipped', 0))
+for t in sys.argv[2:]:
+    x = os.path.join(sys.argv[1], f"results-{t}.xml")
+    if not os.path.exists(x):
+        print(f"{t}: no results"); f += 1; continue
+    for a in ET.parse(x).getroot().iter('assembly'):
+        p += int(a.get('passed', 0)); f += int(a.get('failed', 0)) + int(a.get('errors', 0)); s += int(a.get('skipped', 0))
 print(f"{p} passed, {f} failed, {s} skipped")
 PY
 exit $status

@@ -89,9 +89,9 @@ Partial Public Class AdProducto
                 ' BACTIVO is read as Object and converted to Boolean at runtime, so a bit or a
                 ' numeric 0/1 both work. A NULL fails the conversion.
                 If dataReader.GetValue(dataReader.GetOrdinal("BACTIVO")) Then
-                    item.Producto.Estatus = General.EnumEstatus.Registro.Activo
+                    item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
                 Else
-                    item.Producto.Estatus = General.EnumEstatus.Registro.Inactivo
+                    item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inactivo
                 End If
                 ' Ganancia and Rentabilidad both come from GANANCIA.
                 item.Ganancia = dataReader.GetDecimal(dataReader.GetOrdinal("GANANCIA"))
@@ -186,9 +186,9 @@ Partial Public Class AdProducto
                 item.Producto.Iva.Id = dataReader.GetInt32(dataReader.GetOrdinal("IALICUOTA"))
                 item.Producto.Iva.Valor = dataReader.GetDecimal(dataReader.GetOrdinal("NALICUOTA"))
                 If dataReader.GetValue(dataReader.GetOrdinal("BACTIVO")) Then
-                    item.Producto.Estatus = General.EnumEstatus.Registro.Activo
+                    item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
                 Else
-                    item.Producto.Estatus = General.EnumEstatus.Registro.Inactivo
+                    item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inactivo
                 End If
 
                 item.Ganancia = dataReader.GetDecimal(dataReader.GetOrdinal("GANANCIA"))
@@ -249,9 +249,9 @@ Partial Public Class AdProducto
                 ' Same runtime Boolean conversion of BACTIVO as in the other readers. A NULL
                 ' fails the row.
                 If dataReader.GetValue(dataReader.GetOrdinal("BACTIVO")) Then
-                    item.Producto.Estatus = General.EnumEstatus.Registro.Activo
+                    item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
                 Else
-                    item.Producto.Estatus = General.EnumEstatus.Registro.Inactivo
+                    item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inactivo
                 End If
                 item.Ganancia = dataReader.GetDecimal(dataReader.GetOrdinal("GANANCIA"))
                 item.CostoBruto = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTOBRUTO"))
@@ -310,9 +310,9 @@ Partial Public Class AdProducto
                 item.Producto.Tipo.Id = dataReader.GetInt32(dataReader.GetOrdinal("ITIPO"))
                 item.Producto.Tipo.Descripcion = dataReader.GetString(dataReader.GetOrdinal("TIPO"))
                 If dataReader.GetValue(dataReader.GetOrdinal("BACTIVO")) Then
-                    item.Producto.Estatus = General.EnumEstatus.Registro.Activo
+                    item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
                 Else
-                    item.Producto.Estatus = General.EnumEstatus.Registro.Inactivo
+                    item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inactivo
                 End If
                 item.Ganancia = dataReader.GetDecimal(dataReader.GetOrdinal("GANANCIA"))
                 item.CostoBruto = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTOBRUTO"))

@@ -50,9 +50,9 @@ Public Class AdTipoProducto
                 _Tipo.Descripcion = _RegistroTipo.GetString(_RegistroTipo.GetOrdinal("VDESCRIPCION"))
 
                 If _RegistroTipo.GetValue(_RegistroTipo.GetOrdinal("BACTIVO")) Then
-                    _Tipo.Estatus = General.EnumEstatus.Registro.Activo
+                    _Tipo.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
                 Else
-                    _Tipo.Estatus = General.EnumEstatus.Registro.Inactivo
+                    _Tipo.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inactivo
                 End If
 
                 _Tipo.Seleccionado = False
@@ -77,7 +77,7 @@ Public Class AdTipoProducto
     End Function
 
 
-    Public Function ObtenerItems(ByVal texto As String, ByVal _buscarPor As General.EnumBuscarPor.TipoProducto) As List(Of TipoProducto)
+    Public Function ObtenerItems(ByVal texto As String, ByVal _buscarPor As EntidadNegocio.General.EnumBuscarPor.TipoProducto) As List(Of TipoProducto)
         Dim _ListaTipos As List(Of TipoProducto)
         Dim _RegistroTipo As IDataReader = Nothing
         Dim AccesoDatos As New AccesoDatos()
@@ -89,13 +89,13 @@ Public Class AdTipoProducto
             ' Only the parameter picked by _buscarPor gets the text, and the others go as
             ' DBNull. Empty text also becomes DBNull, so an empty search sends exactly the
             ' same parameters as the parameterless ObtenerItems.
-            If _buscarPor = General.EnumBuscarPor.TipoProducto.Referencia Then
+            If _buscarPor = EntidadNegocio.General.EnumBuscarPor.TipoProducto.Referencia Then
                 AccesoDatos.AgregarParametro("@VREFERENCIA", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)
             Else
                 AccesoDatos.AgregarParametro("@VREFERENCIA", DBNull.Value, ParameterDirection.Input)
             End If
 
-            If _buscarPor = General.EnumBuscarPor.TipoProducto.Descripcion Then
+            If _buscarPor = EntidadNegocio.General.EnumBuscarPor.TipoProducto.Descripcion Then
                 AccesoDatos.AgregarParametro("@VDESCRIPCION", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)
             Else
                 AccesoDatos.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input)
@@ -117,9 +117,9 @@ Public Class AdTipoProducto
                 _Tipo.Descripcion = _RegistroTipo.GetString(_RegistroTipo.GetOrdinal("VDESCRIPCION"))
 
                 If _RegistroTipo.GetValue(_RegistroTipo.GetOrdinal("BACTIVO")) Then
-                    _Tipo.Estatus = General.EnumEstatus.Registro.Activo
+                    _Tipo.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
                 Else
-                    _Tipo.Estatus = General.EnumEstatus.Registro.Inactivo
+                    _Tipo.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inactivo
                 End If
 
 
@@ -168,9 +168,9 @@ Public Class AdTipoProducto
                 _Tipo.Descripcion = _RegistroTipo.GetString(_RegistroTipo.GetOrdinal("VDESCRIPCION"))
 
                 If _RegistroTipo.GetValue(_RegistroTipo.GetOrdinal("BACTIVO")) Then
-                    _Tipo.Estatus = General.EnumEstatus.Registro.Activo
+                    _Tipo.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
                 Else
-                    _Tipo.Estatus = General.EnumEstatus.Registro.Inactivo
+                    _Tipo.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inactivo
                 End If
             End If
 
@@ -197,7 +197,7 @@ Public Class AdTipoProducto
         Dim _AccDatos As New AccesoDatos
 
         Try
-            If _tipo.Edicion = General.EnumEstatus.Edicion.Nuevo Then
+            If _tipo.Edicion = EntidadNegocio.General.EnumEstatus.Edicion.Nuevo Then
                 _AccDatos.AgregarParametro("@VREFERENCIA", _tipo.Codigo, ParameterDirection.Input)
                 _AccDatos.AgregarParametro("@VDESCRIPCION", _tipo.Descripcion, ParameterDirection.Input)
                 _AccDatos.EjecutarProcedimiento("USP_INCTIPO")

@@ -46,7 +46,7 @@ Public Class AdUbicacion
                     ' result. Passing this object to Guardar sends 0 for both.
                     _Ubicacion.PuntoReorden = 0
                     _Ubicacion.PrioridadDespacho = 0
-                    _Ubicacion.Estatus = IIf(_RegistroUbicacion.GetValue(_RegistroUbicacion.GetOrdinal("BACTIVO")), General.EnumEstatus.Registro.Activo, General.EnumEstatus.Registro.Inactivo)
+                    _Ubicacion.Estatus = IIf(_RegistroUbicacion.GetValue(_RegistroUbicacion.GetOrdinal("BACTIVO")), EntidadNegocio.General.EnumEstatus.Registro.Activo, EntidadNegocio.General.EnumEstatus.Registro.Inactivo)
                     _Ubicacion.Editable = _RegistroUbicacion.GetValue(_RegistroUbicacion.GetOrdinal("BEDITABLE"))
                     _Ubicacion.Seleccionado = False
                 End If
@@ -103,7 +103,7 @@ Public Class AdUbicacion
                     _Ubicacion.TipoUbicacion = EntidadNegocio.General.EnumTipos.TipoUbicacion.ALMACEN
 
 
-                    _Ubicacion.Estatus = IIf(_RegistroUbicacion.GetValue(_RegistroUbicacion.GetOrdinal("BACTIVO")), General.EnumEstatus.Registro.Activo, General.EnumEstatus.Registro.Inactivo)
+                    _Ubicacion.Estatus = IIf(_RegistroUbicacion.GetValue(_RegistroUbicacion.GetOrdinal("BACTIVO")), EntidadNegocio.General.EnumEstatus.Registro.Activo, EntidadNegocio.General.EnumEstatus.Registro.Inactivo)
                     _Ubicacion.Editable = _RegistroUbicacion.GetValue(_RegistroUbicacion.GetOrdinal("BEDITABLE"))
                     _Ubicacion.Seleccionado = False
 
@@ -123,7 +123,7 @@ Public Class AdUbicacion
         End Function
 
 
-        Public Function ObtenerItems(ByVal texto As String, ByVal _buscarPor As General.EnumBuscarPor.Ubicacion) As List(Of Ubicacion)
+        Public Function ObtenerItems(ByVal texto As String, ByVal _buscarPor As EntidadNegocio.General.EnumBuscarPor.Ubicacion) As List(Of Ubicacion)
             Dim _ListaUbicaciones As List(Of Ubicacion)
             Dim _RegistroUbicacion As IDataReader = Nothing
             Dim AccesoDatos As New AccesoDatos()
@@ -133,46 +133,46 @@ Public Class AdUbicacion
                 ' The same text goes to whichever single filter matches _buscarPor, and every
                 ' other filter is DBNull. Numeric filters such as IdAlmacen or PuntoReorden
                 ' receive the string as given. Empty text becomes DBNull, so no filter applies.
-                If _buscarPor = General.EnumBuscarPor.Ubicacion.IdAlmacen Then
+                If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Ubicacion.IdAlmacen Then
                     AccesoDatos.AgregarParametro("@IALMACEN", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)
                 Else
                     AccesoDatos.AgregarParametro("@IALMACEN", DBNull.Value, ParameterDirection.Input)
                 End If
 
-                If _buscarPor = General.EnumBuscarPor.Ubicacion.IdUbicacion Then
+                If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Ubicacion.IdUbicacion Then
                     AccesoDatos.AgregarParametro("@IUBICACION", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)
                 Else
                     AccesoDatos.AgregarParametro("@IUBICACION", DBNull.Value, ParameterDirection.Input)
                 End If
 
-                If _buscarPor = General.EnumBuscarPor.Ubicacion.Referencia Then
+                If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Ubicacion.Referencia Then
                     AccesoDatos.AgregarParametro("@VREFERENCIA", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)
                 Else
                     AccesoDatos.AgregarParametro("@VREFERENCIA", DBNull.Value, ParameterDirection.Input)
                 End If
 
 
-                If _buscarPor = General.EnumBuscarPor.Ubicacion.Descripcion Then
+                If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Ubicacion.Descripcion Then
                     AccesoDatos.AgregarParametro("@VDESCRIPCION", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)
                 Else
                     AccesoDatos.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input)
                 End If
 
 
-                If _buscarPor = General.EnumBuscarPor.Ubicacion.PuntoReorden Then
+                If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Ubicacion.PuntoReorden Then
                     AccesoDatos.AgregarParametro("@TPTOREORDEN", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)
                 Else
                     AccesoDatos.AgregarParametro("@TPTOREORDEN", DBNull.Value, ParameterDirection.Input)
                 End If
 
 
-                If _buscarPor = General.EnumBuscarPor.Ubicacion.PrioridadDespacho Then
+                If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Ubicacion.PrioridadDespacho Then
                     AccesoDatos.AgregarParametro("@TPRIORIDADESPACHO", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)
                 Else
                     AccesoDatos.AgregarParametro("@TPRIORIDADESPACHO", DBNull.Value, ParameterDirection.Input)
                 End If
 
-                If _buscarPor = General.EnumBuscarPor.Ubicacion.TipoAlmacen Then
+                If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Ubicacion.TipoAlmacen Then
                     AccesoDatos.AgregarParametro("@TTIPOALMACEN", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)
                 Else
                     AccesoDatos.AgregarParametro("@TTIPOALMACEN", DBNull.Value, ParameterDirection.Input)
@@ -202,7 +202,7 @@ Public Class AdUbicacion
                     _Ubicacion.Descripcion = _RegistroUbicacion.GetString(_RegistroUbicacion.GetOrdinal("VDESCRIPCION"))
                     _Ubicacion.PuntoReorden = 0
                     _Ubicacion.PrioridadDespacho = 0
-                    _Ubicacion.Estatus = IIf(_RegistroUbicacion.GetValue(_RegistroUbicacion.GetOrdinal("BACTIVO")), General.EnumEstatus.Registro.Activo, General.EnumEstatus.Registro.Inactivo)
+                    _Ubicacion.Estatus = IIf(_RegistroUbicacion.GetValue(_RegistroUbicacion.GetOrdinal("BACTIVO")), EntidadNegocio.General.EnumEstatus.Registro.Activo, EntidadNegocio.General.EnumEstatus.Registro.Inactivo)
                     _Ubicacion.Editable = _RegistroUbicacion.GetValue(_RegistroUbicacion.GetOrdinal("BEDITABLE"))
                     _Ubicacion.Seleccionado = False
 
@@ -234,7 +234,7 @@ Public Class AdUbicacion
 
             Try
 
-                If _ubicacion.Edicion = General.EnumEstatus.Edicion.Nuevo Then
+                If _ubicacion.Edicion = EntidadNegocio.General.EnumEstatus.Edicion.Nuevo Then
 
                     _AccesoDatos.AgregarParametro("@IALMACEN", _ubicacion.IdAlmacen, ParameterDirection.Input)
                     _AccesoDatos.AgregarParametro("@VREFERENCIA", _ubicacion.Codigo, ParameterDirection.Input)

@@ -397,7 +397,7 @@ Partial Public Class AdRestore
         If stMensaje <> "" And Not IsJSON(stMensaje) Then
             Lista = New XElement(Raiz,
                                  New XElement("Code", "ERR001"),
-                                 New XElement(IIf(xml = "3" Or xml = "7", "ResultDatosNube", "Result"), stMensaje))
+                                 New XElement(If(xml = "3" Or xml = "7", "ResultDatosNube", "Result"), stMensaje))
         Else
             Lista = Convertir(Lista)
         End If
