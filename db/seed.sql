@@ -163,3 +163,64 @@ INSERT INTO CORRELATIVO (VREFERENCIA, INUMERO) VALUES ('RETENCIONISLR', 0), ('RE
 
 -- The application version the login compares with (not mandatory).
 INSERT INTO APLICACIONVERSION (VERSIONAPP, VERSIONBD, MANDATORIA) VALUES ('0.0.0.0', '1', 0);
+
+-- ---------------------------------------------------------------------------------------------
+-- 017_DatoCMS
+-- ---------------------------------------------------------------------------------------------
+-- The company and its main branch, in a city with its municipality and state.
+INSERT INTO SOCIEDAD (ISOCIEDAD, VREFERENCIA, VDESCRIPCION) VALUES (1, 'J000000000', 'FARMACIA');
+INSERT INTO LOCALIDAD (ILOCALIDAD, VDESCRIPCION, INIVEL, ILOCALIDAD_F) VALUES
+    (1, 'DISTRITO CAPITAL', 1, 0),
+    (2, 'LIBERTADOR',       2, 1),
+    (3, 'CARACAS',          3, 2);
+INSERT INTO ENTIDAD (IENTIDAD, ISOCIEDAD, VREFERENCIA, VDESCRIPCION, ITIPOENTIDAD, ILOCALIDAD, VDIRECCION) VALUES
+    (1, 1, 'PRINCIPAL', 'SUCURSAL PRINCIPAL', 0, 3, 'CARACAS');
+
+-- The settings the program reads (EntidadNegocio.CMS.Configuracion, by setting and value id, and
+-- the synchronisation form by position), with the values of a new installation. Folders are
+-- relative to the program's folder; the central server of the restore is looked for on this
+-- machine.
+INSERT INTO CONFIGURACIONSISTEMA (ICONFIGURACIONSISTEMA, SDSIST, VREFERENCIA, VDESCRIPCION, BMULTIVALOR) VALUES
+    (1,  1, 'DESPACHOPUNTOVENTA',     'DESPACHO POR PUNTO DE VENTA',          0),
+    (6,  3, 'RUTAXMLORDENCOMPRA',     'CARPETA DE LOS XML DE ORDEN DE COMPRA', 0),
+    (7,  3, 'RENTABILIDADMINIMA',     'RENTABILIDAD MINIMA',                  0),
+    (8,  3, 'RUTAIMAGEN',             'CARPETA DE LAS IMAGENES DE PRODUCTO',  0),
+    (9,  1, 'PUNTOVENTAAUTOSERVICIO', 'PUNTO DE VENTA AUTOSERVICIO',          0),
+    (10, 2, 'CUADRECAJAGENERAL',      'CUADRE DE CAJA GENERAL',               0),
+    (11, 3, 'VALIDALOTE',             'VALIDA LOTE',                          0),
+    (12, 3, 'GANANCIAPRODUCTO',       'GANANCIA DEL PRODUCTO',                0),
+    (13, 1, 'LECTORBARRA',            'USA LECTOR DE CODIGO DE BARRA',        0),
+    (14, 4, 'RESTORE',                'IDENTIFICADOR DEL CLIENTE EN LA NUBE', 0),
+    (15, 2, 'MODOCOMISION',           'MODO COMISION',                        0),
+    (17, 1, 'IMPRESORAFISCAL',        'USA IMPRESORA FISCAL',                 0),
+    (18, 4, 'RUTAREPORTE',            'CARPETA DE LOS REPORTES',              0),
+    (20, 3, 'DESCARGAINVENTARIO',     'DESCARGA DE INVENTARIO FORANEO',       1),
+    (21, 3, 'DIASSTOCKINVENTARIO',    'DIAS DE STOCK DE INVENTARIO',          0),
+    (22, 4, 'MULTIPLESVENTANAS',      'PERMITE MULTIPLES VENTANAS',           0),
+    (23, 3, 'DESCUENTOPRODUCTO',      'DESCUENTO DEL PRODUCTO',               0),
+    (24, 4, 'SINCRONIZAR',            'CARPETA Y REGISTROS POR PAGINA',       1),
+    (26, 4, 'SERVIDORWEB',            'SERVIDOR WEB PRINCIPAL Y ALTERNO',     1);
+INSERT INTO CONFIGURACIONSISTEMADET (ICONFIGURACIONSISTEMADET, ICONFIGURACIONSISTEMA, VVALOR) VALUES
+    (1,  1,  'NO'),
+    (9,  6,  'OrdenesCompra'),
+    (7,  7,  '0'),
+    (13, 8,  'Imagenes'),
+    (14, 9,  'NO'),
+    (15, 10, 'NO'),
+    (16, 11, 'NO'),
+    (17, 12, '0'),
+    (18, 13, 'NO'),
+    (28, 14, '1'),
+    (19, 15, 'False'),
+    (20, 17, 'NO'),
+    (24, 18, 'Reportes'),
+    (21, 20, '0'),
+    (22, 20, '3600000'),
+    (23, 20, 'DescargaInventario'),
+    (25, 21, '30'),
+    (26, 22, 'SI'),
+    (27, 23, '0'),
+    (29, 24, 'Restore'),
+    (30, 24, '100'),
+    (56, 26, 'http://127.0.0.1'),
+    (57, 26, 'http://127.0.0.1');

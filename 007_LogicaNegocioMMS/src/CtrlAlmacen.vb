@@ -51,7 +51,7 @@ Public Class CtrlAlmacen
             Throw New Exception("Existen datos o registros con información incompleta")
         End If
         'REGISTROS DUPLICADOS
-        If _lstAlmacenes.FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro) _
+        If _lstAlmacenes.FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo) _
             .GroupBy(Function(g) g.Descripcion.ToUpper()) _
             .Where(Function(w) w.Count() > 1).ToList.Count > 0 Then
             Throw New Exception("Existen registros con datos repetidos")
@@ -64,7 +64,7 @@ Public Class CtrlAlmacen
     ''' must be non-Nothing, or ToUpper throws.
     ''' </summary>
     Public Function DatoDuplicado(ByVal _lstAlmacenes As List(Of EntidadNegocio.MMS.Almacen), ByVal descripcion As String) As Boolean
-        If _lstAlmacenes.FindAll(Function(f) f.Descripcion.ToUpper = descripcion.ToUpper And f.Estatus = EntidadNegocio.General.EnumEstatus.Registro).Count > 1 Then
+        If _lstAlmacenes.FindAll(Function(f) f.Descripcion.ToUpper = descripcion.ToUpper And f.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo).Count > 1 Then
             Return True
         Else
             Return False
@@ -156,7 +156,7 @@ Public Class CtrlAlmacen
                                                            New XElement("VDESCRIPCION", b.Descripcion), _
                                                            New XElement("BVENTA", IIf(b.Ventas = True, 1, 0)), _
                                                            New XElement("BCONSIGNADO", IIf(b.Consignacion = True, 1, 0)), _
-                                                           New XElement("BACTIVO", IIf(b.Estatus = EntidadNegocio.General.EnumEstatus.Registro, 1, 0))))
+                                                           New XElement("BACTIVO", IIf(b.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo, 1, 0))))
 
                 Return xml
             Else

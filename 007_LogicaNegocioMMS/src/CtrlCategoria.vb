@@ -48,7 +48,7 @@ Public Class CtrlCategoria
                 Dim xml = New XElement("MAESTROS", From b In _listaCategoria
                                        Select New XElement("DETALLE", New XElement("ICLASE", b.Id),
                                                                            New XElement("VDESCRIPCION", b.Descripcion),
-                                                                           New XElement("BACTIVO", IIf(b.Estatus = EntidadNegocio.General.EnumEstatus.Registro, True, False)),
+                                                                           New XElement("BACTIVO", IIf(b.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo, True, False)),
                                                                            New XElement("IPADRE", b.IdPadre)))
                 Return xml
             Else

@@ -30,7 +30,7 @@ Public Class CtrlMotivoAjuste
     Public Function DatoDuplicado(_listmotivoajustes As List(Of MotivoAjuste), Descripcion As String) As Boolean
         ' True only when at least two active entries share the description, ignoring case. The
         ' entry itself counts if it is in the list, e.g. "Merma" and "MERMA" both active gives 2.
-        Return _listmotivoajustes.FindAll(Function(f) f.Descripcion.ToUpper() = Descripcion.ToUpper And f.Estatus = EnumEstatus.Registro).Count > 1
+        Return _listmotivoajustes.FindAll(Function(f) f.Descripcion.ToUpper() = Descripcion.ToUpper And f.Estatus = EnumEstatus.Registro.Activo).Count > 1
     End Function
 
     ''' <summary>
@@ -43,7 +43,7 @@ Public Class CtrlMotivoAjuste
             Throw New Exception("Existen datos o registros con información incompleta")
         End If
         ' Inactive entries may repeat a description; only active ones are compared, ignoring case.
-        If _listmotivoajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro).GroupBy(Function(g) g.Descripcion.ToUpper()).Where(Function(w) w.Count > 1).ToList.Count > 0 Then
+        If _listmotivoajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo).GroupBy(Function(g) g.Descripcion.ToUpper()).Where(Function(w) w.Count > 1).ToList.Count > 0 Then
             Throw New Exception("Existen registros con datos repetidos")
         End If
         Return True
@@ -87,7 +87,7 @@ Public Class CtrlMotivoAjuste
                                           <IMOTIVO><%= _motivoajuste.Id %></IMOTIVO>
                                           <VDESCRIPCION><%= _motivoajuste.Descripcion %></VDESCRIPCION>
                                           <BEDITABLE><%= _motivoajuste.Editable %></BEDITABLE>
-                                          <BACTIVO><%= IIf(_motivoajuste.Estatus = EnumEstatus.Registro, True, False) %></BACTIVO>
+                                          <BACTIVO><%= IIf(_motivoajuste.Estatus = EnumEstatus.Registro.Activo, True, False) %></BACTIVO>
                                       </DETALLE>
                            %>
                        </MAESTROS>

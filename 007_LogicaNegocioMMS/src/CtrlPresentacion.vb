@@ -47,7 +47,7 @@ Public Class CtrlPresentacion
     Public Function DatoDuplicado(ByVal _lstPresentacion As List(Of EntidadNegocio.MMS.Presentacion), ByVal Descripcion As String) As Boolean
         ' Matching ignores case and counts only records with Estatus Registro. Neither the
         ' argument nor any record's Descripcion may be Nothing, because ToUpper is called on both.
-        Dim _lstPresentacionValidar = _lstPresentacion.FindAll(Function(a) a.Descripcion.ToUpper() = Descripcion.ToUpper() And a.Estatus = EnumEstatus.Registro)
+        Dim _lstPresentacionValidar = _lstPresentacion.FindAll(Function(a) a.Descripcion.ToUpper() = Descripcion.ToUpper() And a.Estatus = EnumEstatus.Registro.Activo)
         ' The record being checked matches itself, so only a second match is a duplicate. With
         ' "Jarabe" and "JARABE" both registered, the result is True.
         If _lstPresentacionValidar.Count > 1 Then
@@ -134,7 +134,7 @@ Public Class CtrlPresentacion
                                                                                Select New XElement(XName.Get("DETALLE"),
                                                                                 New XElement(XName.Get("IPRESENTACION"), p.IDPresentacion),
                                                                New XElement(XName.Get("VDESCRIPCION"), p.Descripcion),
-                                                               New XElement(XName.Get("BACTIVO"), IIf(p.Estatus = EnumEstatus.Registro, True, False)),
+                                                               New XElement(XName.Get("BACTIVO"), IIf(p.Estatus = EnumEstatus.Registro.Activo, True, False)),
                                                                New XElement(XName.Get("BEDITABLE"), p.Editable)))
 
                 Return eMaestro

@@ -48,7 +48,7 @@ Public Class CtrlPrincipioActivo
             Throw New Exception("Existen datos o registros con información incompleta")
         End If
         'VALIDAR QUE NO EXISTAN MAESTROS DUPLICADOS 
-        If (From p In _lstPrincipios.FindAll(Function(x) x.Estatus = EnumEstatus.Registro)
+        If (From p In _lstPrincipios.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo)
            Group By Descripcion = p.Descripcion.ToUpper
                Into g = Group
            Where g.Count > 1).Count > 0 Then
@@ -61,7 +61,7 @@ Public Class CtrlPrincipioActivo
     Public Function DatoDuplicado(ByVal _lstPrincipios As List(Of PrincipioActivo), ByVal Descripcion As String) As Boolean
         ' Matching ignores case and is limited to Estatus Registro. Descripcion must not be
         ' Nothing on the argument or on any record.
-        Dim _lstPrincipiosValidar = _lstPrincipios.FindAll(Function(a) a.Descripcion.ToUpper() = Descripcion.ToUpper() And a.Estatus = EnumEstatus.Registro)
+        Dim _lstPrincipiosValidar = _lstPrincipios.FindAll(Function(a) a.Descripcion.ToUpper() = Descripcion.ToUpper() And a.Estatus = EnumEstatus.Registro.Activo)
         ' The checked record matches itself, so two registered "Paracetamol" entries are needed to
         ' give True.
         If _lstPrincipiosValidar.Count > 1 Then
@@ -122,7 +122,7 @@ Public Class CtrlPrincipioActivo
                                                                                Select New XElement(XName.Get("DETALLE"),
                                                                                                    New XElement(XName.Get("IPRINCIPIOACTIVO"), p.IdPrincipio),
                                                                                                    New XElement(XName.Get("VDESCRIPCION"), p.Descripcion),
-                                                                                                   New XElement(XName.Get("BACTIVO"), IIf(p.Estatus = EnumEstatus.Registro, True, False)),
+                                                                                                   New XElement(XName.Get("BACTIVO"), IIf(p.Estatus = EnumEstatus.Registro.Activo, True, False)),
             New XElement(XName.Get("BEDITABLE"), p.Editable)))
                 Return eMaestro
             Else

@@ -47,7 +47,7 @@ Public Class CtrlTipoProducto
 
         ' Only active items (Estatus = Registro) count as duplicates, compared without case:
         ' "Caja" and "CAJA" both active throw, but with one inactive they pass.
-        Dim agrupados = _tipos.FindAll(Function(x) x.Estatus = EnumEstatus.Registro) _
+        Dim agrupados = _tipos.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo) _
                               .GroupBy(Function(g) g.Descripcion.ToUpper()) _
                               .Where(Function(w) w.Count() > 1).ToList()
 
@@ -64,7 +64,7 @@ Public Class CtrlTipoProducto
     Public Function DatoDuplicado(ByVal _tipos As List(Of TipoProducto), ByVal descripcion As String) As Boolean
         ' The count must exceed 1 because the list normally already holds the item being checked,
         ' so one match is that item itself.
-        If _tipos.FindAll(Function(t) t.Descripcion.ToUpper() = descripcion.ToUpper() And t.Estatus = EnumEstatus.Registro).Count > 1 Then
+        If _tipos.FindAll(Function(t) t.Descripcion.ToUpper() = descripcion.ToUpper() And t.Estatus = EnumEstatus.Registro.Activo).Count > 1 Then
             Return True
         End If
         Return False
@@ -149,7 +149,7 @@ Public Class CtrlTipoProducto
                                              Select New XElement("TIPO",
                                                              New XElement("ITIPO", u.Id),
                                                              New XElement("VDESCRIPCION", u.Descripcion),
-                                                             New XElement("BACTIVO", IIf(u.Estatus = EnumEstatus.Registro, 1, 0))))
+                                                             New XElement("BACTIVO", IIf(u.Estatus = EnumEstatus.Registro.Activo, 1, 0))))
             End If
             Return Nothing
         Catch ex As Exception

@@ -64,7 +64,7 @@ Public Class CtrlUbicacion
     Public Function DatoDuplicado(ByVal _lstUbicaciones As List(Of Ubicacion), ByVal Descripcion As String) As Boolean
         Dim _lista As List(Of Ubicacion)
         _lista = _lstUbicaciones.FindAll(Function(u) u.Descripcion.ToUpper = Descripcion.ToUpper _
-                            And u.Estatus = EnumEstatus.Registro)
+                            And u.Estatus = EnumEstatus.Registro.Activo)
         ' The list is expected to contain the entry being checked, so a duplicate means two or
         ' more active entries whose descriptions match regardless of case. A Nothing description
         ' throws.
@@ -152,7 +152,7 @@ Public Class CtrlUbicacion
                                        <IUBICACION><%= b.Id %></IUBICACION>
                                        <IALMACEN><%= b.IdAlmacen %></IALMACEN>
                                        <VDESCRIPCION><%= b.Descripcion %></VDESCRIPCION>
-                                       <BACTIVO><%= IIf(b.Estatus = EnumEstatus.Registro, 1, 0) %></BACTIVO>
+                                       <BACTIVO><%= IIf(b.Estatus = EnumEstatus.Registro.Activo, 1, 0) %></BACTIVO>
                                    </UBICACION>
                            %>
                        </ACTUBICACION>

@@ -1,8 +1,8 @@
 Public Class EnumCatalago
 
     ''' <summary>
-    ''' Values run from 1 to 23 with no gaps, so a value outside that range names no catalogue
-    ''' kind. The names after the first 23 are other names of those kinds.
+    ''' Values run from 1 to 24 with no gaps, so a value outside that range names no catalogue
+    ''' kind. The names after the first 24 are other names of those kinds.
     ''' </summary>
     Enum Catalogo
         Producto = 1
@@ -28,6 +28,7 @@ Public Class EnumCatalago
         Devolucion = 21
         ListadoCtasPorCobrar = 22
         ListadoInfMovimientos = 23
+        DevolucionesCompra = 24
 
         ' Other names the catalogue and its callers give the same kinds.
         Catalogoproducto = Producto
@@ -72,7 +73,6 @@ Public Class EnumCatalago
         DevComprasCab = DevCompraCab
         DevolucionCompra = DevCompraCab
         DevolucionCompraCab = DevCompraCab
-        DevolucionesCompra = DevCompraCab
         COMPRACABDEVOLUCIONCAB = DevCompraCab
         CatalogoDevolucionesCompra = DevCompraCab
         ProductoProveedor = ProductoProv

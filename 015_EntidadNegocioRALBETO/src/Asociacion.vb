@@ -8,4 +8,9 @@ Public Enum Asociacion
     USUARIOS_PERFIL = 4
     MIEMBROS_GRUPOLDAP = 5
     MAQUINAS_FORMULARIO = 6
+    ' Names frmAsociacion gives the same associations.
+    GrupoUsuario = ROLES_USUARIO
+    UsuarioGrupo = USUARIOS_ROL
+    GrupoAcceso = ACCESOS_ROL
+    UsuarioGrupoLDAP = MIEMBROS_GRUPOLDAP
 End Enum

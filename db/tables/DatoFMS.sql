@@ -79,8 +79,9 @@ CREATE TABLE IF NOT EXISTS DETDEPOSITO (
 
 -- Payment forms. One row serves both views the code has of it: the form (IFORMAPAGO,
 -- VREFERENCIA and its flags) and the system form (IFORMAPAGOSISTEMA, VFORMAPAGOSISTEMA) with
--- its rate, the payment kinds it is configured with (ITIPOPAGO..ITIPOPAGO10, TIPOPAGO) and its
--- fiscal printer form (ITIPOPAGOIMPRESORA, FORMAPAGOIMPRESORA).
+-- its rate, the payment kinds it is configured with (ITIPOPAGO..ITIPOPAGO10; the flags
+-- BCANTIDAD, BFACTOR, BPUNTOVENTA ... come from the TIPOPAGO of ITIPOPAGO) and its fiscal
+-- printer form (ITIPOPAGOIMPRESORA, FORMAPAGOIMPRESORA).
 CREATE TABLE IF NOT EXISTS FORMAPAGO (
     IFORMAPAGO           INT           NOT NULL AUTO_INCREMENT PRIMARY KEY,
     VREFERENCIA          VARCHAR(100)  NOT NULL,
@@ -93,9 +94,6 @@ CREATE TABLE IF NOT EXISTS FORMAPAGO (
     BNUMEROIDENTIFICADOR BOOLEAN       NOT NULL DEFAULT 0,
     BNUMEROTRANSACCION   BOOLEAN       NOT NULL DEFAULT 0,
     BFARMACIAVIRTUAL     BOOLEAN       NOT NULL DEFAULT 0,
-    BCANTIDAD            BOOLEAN       NOT NULL DEFAULT 0,
-    BFACTOR              BOOLEAN       NOT NULL DEFAULT 0,
-    BPUNTOVENTA          BOOLEAN       NOT NULL DEFAULT 0,
     NTASA                DECIMAL(18,4) NOT NULL DEFAULT 1,
     ITIPOPAGOIMPRESORA   INT           NOT NULL DEFAULT 0,
     IBANCO               INT           NOT NULL DEFAULT 0,

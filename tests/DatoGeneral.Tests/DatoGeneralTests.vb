@@ -79,7 +79,7 @@ Public Class DatoGeneralTests
         Dim demasiadoLarga As New String("X"c, 300)
         Dim atributo As New Atributo With {.Atributo = demasiadoLarga, .Descripcion = "X", .Edicion = EnumEstatus.Edicion.Modo}
 
-        Dim ex As ApplicationException = Assert.Throws(Of ApplicationException)(Sub() New AdAtributo().Guardar(atributo))
+        Dim ex As ApplicationException = Assert.Throws(Of ApplicationException)(Sub() Call New AdAtributo().Guardar(atributo))
 
         Assert.StartsWith("ERROR EN: .Guardar", ex.Message)
         Dim entrada As String = File.ReadAllText(log)

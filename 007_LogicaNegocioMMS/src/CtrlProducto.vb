@@ -1,0 +1,2 @@
+Public Class CtrlProducto
+End Class
