@@ -72,7 +72,7 @@ Public Class CtrlPresentacion
                                                    ' Only registered records are grouped. Empty
                                                    ' descriptions were already rejected above, so
                                                    ' ToUpper below never receives Nothing.
-                                                   Return a.Estatus = EnumEstatus.Registro
+                                                   Return a.Estatus = EnumEstatus.Registro.Activo
                                                End Function)
             Group By Descripcion = i.Descripcion.ToUpper()
                  Into j = Group
