@@ -224,3 +224,60 @@ INSERT INTO CONFIGURACIONSISTEMADET (ICONFIGURACIONSISTEMADET, ICONFIGURACIONSIS
     (30, 24, '100'),
     (56, 26, 'http://127.0.0.1'),
     (57, 26, 'http://127.0.0.1');
+
+-- ---------------------------------------------------------------------------------------------
+-- DatoFMS
+-- ---------------------------------------------------------------------------------------------
+-- The kinds a payment configuration takes; frmTipoPagoImpresora sets each kind's flags by id.
+INSERT INTO CONFIGURACIONTIPOPAGO (ITIPO, VDESCRIPCION) VALUES
+    (1, 'EFECTIVO'),
+    (2, 'EFECTIVO POR CANTIDAD'),
+    (3, 'BANCO CON REFERENCIA'),
+    (4, 'PUNTO DE VENTA'),
+    (5, 'OTROS');
+
+-- ---------------------------------------------------------------------------------------------
+-- DatoMMS
+-- ---------------------------------------------------------------------------------------------
+-- The "NO DEFINIDO" row of each master under id 1, the one the product sheet selects for a new
+-- product; it is not editable and the lists leave it out.
+INSERT INTO ALMACEN (IALMACEN, VREFERENCIA, VDESCRIPCION, BVENTA, BEDITABLE) VALUES (1, 'ND', 'NO DEFINIDO', 1, 0);
+INSERT INTO UBICACION (IUBICACION, IALMACEN, VREFERENCIA, VDESCRIPCION, BEDITABLE) VALUES (1, 1, 'ND', 'NO DEFINIDO', 0);
+INSERT INTO CLASE (ICLASE, VDESCRIPCION, IPADRE, BEDITABLE) VALUES (1, 'NO DEFINIDO', 0, 0);
+INSERT INTO FABRICANTE (IFABRICANTE, VREFERENCIA, VDESCRIPCION, BEDITABLE) VALUES (1, 'ND', 'NO DEFINIDO', 0);
+INSERT INTO PRESENTACION (IPRESENTACION, VDESCRIPCION, BEDITABLE) VALUES (1, 'NO DEFINIDO', 0);
+INSERT INTO PRINCIPIOACTIVO (IPRINCIPIOACTIVO, VDESCRIPCION, BEDITABLE) VALUES (1, 'NO DEFINIDO', 0);
+INSERT INTO TIPOPRODUCTO (ITIPO, VREFERENCIA, VDESCRIPCION, BEDITABLE) VALUES (1, 'ND', 'NO DEFINIDO', 0);
+
+-- Tax rates; a new product takes id 1.
+INSERT INTO ALICUOTA (IALICUOTA, VREFERENCIA, VDESCRIPCION, NALICUOTA) VALUES
+    (1, 'E', 'EXENTO',   0),
+    (2, 'G', 'GENERAL',  16),
+    (3, 'R', 'REDUCIDA', 8);
+
+-- The reason a move between locations is recorded under (the first one the move takes).
+INSERT INTO MOTIVOAJUSTE (IMOTIVO, VDESCRIPCION, BEDITABLE) VALUES
+    (1, 'TRASLADO ENTRE UBICACIONES', 0),
+    (2, 'AJUSTE POR CONTEO',          0);
+
+-- The behaviours a product can have.
+INSERT INTO COMPORTAMIENTOPRODUCTO (IPOSICION, VDESCRIPCION) VALUES
+    (1, 'DOLARIZADO'),
+    (2, 'BLOQVENTAS'),
+    (3, 'SENSIBLE');
+
+-- The product attributes (items of list 4) whose names the product entity reads.
+INSERT INTO TIPOLISTA (VREFERENCIA, VDESCRIPCION, VTIPODATO, ITIPO_F) VALUES
+    ('B_1', 'Regulado',                       'B', 4),
+    ('B_2', 'Gravado',                        'B', 4),
+    ('B_3', 'Descontinuado',                  'B', 4),
+    ('B_4', 'Controlado',                     'B', 4),
+    ('B_5', 'Psicotropico',                   'B', 4),
+    ('B_6', 'Sugerir Compra',                 'B', 4),
+    ('B_7', 'Necesita Recipe',                'B', 4),
+    ('B_8', 'Troquelado',                     'B', 4),
+    ('B_9', 'Disponible en Farcacia Virtual', 'B', 4),
+    ('N_1', 'Ganancia',                       'N', 4),
+    ('N_2', 'Dcto. Producto',                 'N', 4),
+    ('I_1', 'Unidades por Empaque',           'I', 4),
+    ('V_1', 'Imagen',                         'V', 4);

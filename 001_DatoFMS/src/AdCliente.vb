@@ -123,7 +123,7 @@ Public Class AdCliente
                 ' GetValue keeps the provider's type, so the conversion to Saldo happens on
                 ' assignment.
                 ItemInfo.Saldo = _Reader.GetValue(_Reader.GetOrdinal("NSALDO"))
-                ItemInfo.Grupo = New Grupo
+                ItemInfo.Grupo = New EntidadNegocio.FMS.Grupo
                 ItemInfo.Grupo.IdGrupo = _Reader.GetInt32(_Reader.GetOrdinal("IGRUPO"))
                 ItemInfo.Grupo.Descripcion = _Reader.GetString(_Reader.GetOrdinal("GRUPO"))
                 ItemInfo.Ciudades = _Reader.GetString(_Reader.GetOrdinal("VCIUDAD"))
@@ -280,7 +280,7 @@ Public Class AdCliente
                 ItemInfo.Rif = _Reader.GetString(_Reader.GetOrdinal("VREFERENCIA"))
                 ItemInfo.Nombre = _Reader.GetString(_Reader.GetOrdinal("VDESCRIPCION"))
                 ItemInfo.Saldo = _Reader.GetValue(_Reader.GetOrdinal("NSALDO"))
-                ItemInfo.Grupo = New Grupo
+                ItemInfo.Grupo = New EntidadNegocio.FMS.Grupo
                 ItemInfo.Grupo.IdGrupo = _Reader.GetInt32(_Reader.GetOrdinal("IGRUPO"))
                 ItemInfo.Grupo.Descripcion = _Reader.GetString(_Reader.GetOrdinal("GRUPO"))
                 ' Estado is always a new, empty Localidad; the row does not fill it.

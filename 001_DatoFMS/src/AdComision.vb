@@ -139,7 +139,8 @@ Public Class AdComision
                 _accesoDatos.AgregarParametro("@VDESCRIPCION", _comision.Descripcion, ParameterDirection.Input, 0)
                 _accesoDatos.AgregarParametro("@DFECHADESDE", _comision.FechaDesde, ParameterDirection.Input, 0)
                 _accesoDatos.AgregarParametro("@DFECHAHASTA", _comision.FechaHasta, ParameterDirection.Input, 0)
-                _accesoDatos.AgregarParametro("@DFECHAINACTIVO", _comision.FechaInactivo, ParameterDirection.Input, 0)
+                ' An unset FechaInactivo (Date.MinValue) is out of SQL Server's datetime range: it goes as NULL.
+                _accesoDatos.AgregarParametro("@DFECHAINACTIVO", IIf(_comision.FechaInactivo = Date.MinValue, DBNull.Value, _comision.FechaInactivo), ParameterDirection.Input, 0)
                 _accesoDatos.AgregarParametro("@TTIPOCOMISION", _comision.TipoComision, ParameterDirection.Input, 0)
                 _accesoDatos.EjecutarProcedimiento("USP_INCCOMISIONCAB")
             ElseIf _comision.Edicion = EntidadNegocio.General.EnumEstatus.Edicion.Modificar Then
@@ -147,7 +148,7 @@ Public Class AdComision
                 _accesoDatos.AgregarParametro("@VDESCRIPCION", _comision.Descripcion, ParameterDirection.Input, 0)
                 _accesoDatos.AgregarParametro("@DFECHADESDE", _comision.FechaDesde, ParameterDirection.Input, 0)
                 _accesoDatos.AgregarParametro("@DFECHAHASTA", _comision.FechaHasta, ParameterDirection.Input, 0)
-                _accesoDatos.AgregarParametro("@DFECHAINACTIVO", _comision.FechaInactivo, ParameterDirection.Input, 0)
+                _accesoDatos.AgregarParametro("@DFECHAINACTIVO", IIf(_comision.FechaInactivo = Date.MinValue, DBNull.Value, _comision.FechaInactivo), ParameterDirection.Input, 0)
                 _accesoDatos.EjecutarProcedimiento("USP_MODCOMISIONCAB")
             End If
 

@@ -68,7 +68,7 @@ Public Class AdDenominaciones
                 With oDenominaciones
                     .IdDenominacion = oIDataReader.GetInt32(oIDataReader.GetOrdinal("ICALCULADORA"))
                     .Orden = oIDataReader.GetInt32(oIDataReader.GetOrdinal("IORDEN"))
-                    .Factor = oIDataReader.GetDouble(oIDataReader.GetOrdinal("NFACTOR"))
+                    .Factor = oIDataReader.GetDecimal(oIDataReader.GetOrdinal("NFACTOR"))
                     .Descripcion = oIDataReader.GetString(oIDataReader.GetOrdinal("VREFERENCIA"))
                     .Status = IIf(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO")), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo)
                 End With

@@ -17,18 +17,18 @@ Public Class AdGrupo
     ''' The two groups are fixed here and never read from the database; callers always receive ids 1
     ''' and 2.
     ''' </summary>
-    Public Function ObtenerItems() As List(Of Grupo)
+    Public Function ObtenerItems() As List(Of EntidadNegocio.FMS.Grupo)
         Dim ac As New AccesoDatos
         Try
-            Dim _listagrupo As New List(Of Grupo)
-            Dim _grupo As New Grupo
+            Dim _listagrupo As New List(Of EntidadNegocio.FMS.Grupo)
+            Dim _grupo As New EntidadNegocio.FMS.Grupo
             _grupo.IdGrupo = 1
             _grupo.Descripcion = "CLIENTE"
             _grupo.Status = 1
             _listagrupo.Add(_grupo)
             ' A new instance is needed; reusing the first would leave both list entries pointing
             ' at EMPLEADO.
-            _grupo = New Grupo
+            _grupo = New EntidadNegocio.FMS.Grupo
             _grupo.IdGrupo = 2
             _grupo.Descripcion = "EMPLEADO"
             _grupo.Status = 1

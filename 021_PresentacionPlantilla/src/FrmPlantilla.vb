@@ -22,6 +22,16 @@ Public Class FrmPlantilla
         DecimalesComa = 5     '; Es usado en la ventana de mantenimiento de productos
         caracteres = 6        '; Es usado en la ventana de mantenimiento de productos
         DecimalesNegativo = 7 '; Es usado en la ventana de mantenimiento de productos
+        Mayuscula = 8         '; Same number as UtilidadPlantilla.TipoFormato.Mayuscula
+
+        ' Other names the screens give these formats.
+        Entero = Numeros
+        Numtero = Numeros
+        Numerico = Numeros
+        [Decimal] = Decimales
+        Numerico3Deci = Decimales
+        Moneda = Decimales
+        Codigo = NumeroLetras
     End Enum
 
     Private _columnIndex As Integer = 0

@@ -8,6 +8,20 @@ Public Class MenuMaestro
         Eliminar
         Cancelar
         Editar
+
+        ' Other names the screens give these actions.
+        AccionNuevo = Nuevo
+        Agregar = Nuevo
+        AGREGAR_REGISTRO = Nuevo
+        INSERTAR = Inicializar
+        Listar = Inicializar
+        BuscarItem = Buscar
+        Consultar = Buscar
+        Ver = Buscar
+        MOVER = Buscar
+        CARGAR_REGISTRO = Buscar
+        CancelarGuardar = Guardar
+        IniciarCancelar = Cancelar
     End Enum
 
     Public Event MenuNuevo(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -21,6 +21,32 @@ Public Class UtilidadPlantilla
         DecimalesComa = 5
         caracteres = 6
         FormatoFecha = 7
+        Mayuscula = 8
+        Listado = 9
+
+        ' Other names the screens give these formats.
+        Entero = Numeros
+        Numero = Numeros
+        Numerico = Numeros
+        TipoEntero = Numeros
+        FormatoEnteros = Numeros
+        Cantidad = Numeros
+        Cantidades = Numeros
+        [Decimal] = Decimales
+        DECIMAL_1 = Decimales
+        TipoDecimal = Decimales
+        Flotante = Decimales
+        Moneda = Decimales
+        Monetario = Decimales
+        Monto = Decimales
+        MontoDeciamles = Decimales
+        Precio = Decimales
+        Tasa = Decimales
+        Alfanumerico = NumeroLetras
+        Texto = caracteres
+        Cadena = caracteres
+        TipoFechaCorto = FormatoFecha
+        MAYUSCULA_ANGLOSAJON = Mayuscula
     End Enum
 
 #End Region

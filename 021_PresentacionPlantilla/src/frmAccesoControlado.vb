@@ -195,7 +195,7 @@ Public Class frmAccesoControlado
         End If
     End Sub
 
-    Private Sub btnCerrar_Click(sender As Object, e As EventArgs)
+    Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles Button1.Click
         RaiseEvent CerraPrograma()
     End Sub
 

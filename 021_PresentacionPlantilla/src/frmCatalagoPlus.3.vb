@@ -61,7 +61,7 @@ Partial Public Class frmCatalagoPlus
 
         If _multiSeleccion Then
             Me._facturasCab.RemoveAll(Function(p) p.Seleccionado = False)
-            For Each facturaCab In Me._ctrlFactura.ObtenerItems(Me.txtBuscar.Text, cab.NumeroCaja, Me.cboBuscarPor.SelectedValue)
+            For Each facturaCab As FacturaCab In Me._ctrlFactura.ObtenerItems(Me.txtBuscar.Text, cab.NumeroCaja, Me.cboBuscarPor.SelectedValue)
                 If Not Me._facturasCab.Exists(Function(p) p.NumeroFactura = facturaCab.NumeroFactura) Then
                     Me._facturasCab.Add(facturaCab)
                 End If
@@ -77,7 +77,7 @@ Partial Public Class frmCatalagoPlus
             Me._facturasCab.RemoveAll(Function(p) p.Seleccionado = False)
             ' _parametros(0) is used as the register instead of this station's register, so
             ' _parametros must hold at least one item.
-            For Each facturaCab In Me._ctrlFactura.ObtenerItems(Me.txtBuscar.Text, _parametros(0), Me.cboBuscarPor.SelectedValue)
+            For Each facturaCab As FacturaCab In Me._ctrlFactura.ObtenerItems(Me.txtBuscar.Text, _parametros(0), Me.cboBuscarPor.SelectedValue)
                 If Not Me._facturasCab.Exists(Function(p) p.NumeroFactura = facturaCab.NumeroFactura) Then
                     Me._facturasCab.Add(facturaCab)
                 End If

@@ -1,6 +1,5 @@
 Imports LogicaNegocio.MMS
 Imports EntidadNegocio.General.EnumCatalago
-Imports EntidadNegocio.General.EnumBuscarPor
 Imports LogicaNegocio.FMS
 Imports LogicaNegocio.SDS
 Imports LogicaNegocio.CMS

@@ -16,6 +16,8 @@ Public Class frmMensaje
     Public Enum TipoMensaje
         ImpresoraFiscal
         Espera
+        Informacion
+        Imprimiendo = ImpresoraFiscal
     End Enum
 
     ' Constructor de la clase

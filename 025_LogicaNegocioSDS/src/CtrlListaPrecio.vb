@@ -250,7 +250,7 @@ Public Class CtrlListaPrecio
             _result = _adListaPrecio.CalcularPrecioDetallado(ObtenerXml_ListaPrecioDetallado(_listPrecios))
 
             For Each item In _result
-                ' Only rows with Editable = EnumEstatus.Edicion were sent, so only those come back
+                ' Only rows with Editable = EnumEstatus.Edicion.Editado were sent, so only those come back
                 ' here. Every other row keeps its previous detailed prices. Each returned
                 ' IProductoDet must exist in _listPrecios, or Find returns Nothing and this
                 ' throws. If the list has duplicate IProductoDet values, only the first match is
@@ -272,7 +272,7 @@ Public Class CtrlListaPrecio
             If _listPrecios.Count > 0 Then
 
                 'Si hay Datos
-                Return New XElement("MAESTRO", From b In _listPrecios Where b.Editable = EnumEstatus.Edicion Select New XElement("DETALLE",
+                Return New XElement("MAESTRO", From b In _listPrecios Where b.Editable = EnumEstatus.Edicion.Editado Select New XElement("DETALLE",
                                                                                     New XElement("IPRODUCTO", b.IProductoDet),
                                                                                     New XElement("NPRECIO", b.PrecioOriginal),
                                                                                     New XElement("IUNIDADESDET", b.UnidadDetallada),

@@ -246,6 +246,16 @@ Partial Public Class Bixolon
             Throw ex
         End Try
     End Function
+    ''' <summary>
+    ''' The list-based overload ignores every argument and returns 1, like the one above.
+    ''' </summary>
+    Public Overrides Function EfectuarPago(_formapago As String, _valorformapago As String, _listpago As List(Of EntidadNegocio.SDS.FacturaPago), _tipoDocumento As Integer) As Integer
+        Try
+            Return 1
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Function
     Public Overrides Function FinalizarCierreComprobanteFactura(_mensaje As String) As Integer
         Try
 

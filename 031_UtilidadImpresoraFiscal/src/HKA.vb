@@ -37,7 +37,7 @@ Public Class HKA
 
     Dim localizador As String
     Dim _port As String
-    Public Property Port() As String
+    Public Shadows Property Port() As String
         Get
             Return _port
         End Get

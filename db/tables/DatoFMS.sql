@@ -1,7 +1,8 @@
 -- Tables written by 001_DatoFMS: customers and their contacts, banks and accounts, deposits,
 -- payment forms and rates, denominations, commissions and their assignment, cash flow and
 -- treasury passes, and the accounts payable and receivable documents with their payments.
--- The last section holds tables that 001 only reads; their writers are other parts (see there).
+-- 001 also reads PROVEEDOR (002_DatoMMS) and TIPOPAGO, FORMAPAGOIMPRESORA, CAJAFORMAPAGO,
+-- CAJABITACORA and CAJABITACORADET (003_DatoSDS), and TIPOLISTA (023_DatoGeneral).
 
 -- Customers. VREFERENCIA is the RIF or cedula; contacts and the bulk load find a customer by it.
 CREATE TABLE IF NOT EXISTS CLIENTE (
@@ -242,84 +243,4 @@ CREATE TABLE IF NOT EXISTS CUENTASPAGO (
     IBANCO      INT           NOT NULL DEFAULT 0,
     INOTA       INT           NOT NULL DEFAULT 0,
     DFECHA      DATETIME      NOT NULL DEFAULT CURRENT_TIMESTAMP
-);
-
--- Tables 001 reads whose writers are other parts' procedures. They stand here, in their
--- plainest form, until those parts' files hold them.
-
--- Suppliers (written by 002_DatoMMS, USP_ACTPROVEEDOR and the supplier screens).
-CREATE TABLE IF NOT EXISTS PROVEEDOR (
-    IPROVEEDOR   INT           NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    VREFERENCIA  VARCHAR(20)   NOT NULL,
-    VDESCRIPCION VARCHAR(150)  NOT NULL,
-    VCIUDAD      VARCHAR(100)  NOT NULL DEFAULT '',
-    VDIRECCION   VARCHAR(300)  NOT NULL DEFAULT '',
-    NSALDO       DECIMAL(18,4) NOT NULL DEFAULT 0,
-    BACTIVO      BOOLEAN       NOT NULL DEFAULT 1,
-    DACTREG      DATETIME      NOT NULL DEFAULT CURRENT_TIMESTAMP
-);
-
--- Payment kinds with their behaviour flags (written by 003_DatoSDS, USP_ACT_TIPOPAGOXML).
-CREATE TABLE IF NOT EXISTS TIPOPAGO (
-    ITIPOPAGO          INT          NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    VDESCRIPCION       VARCHAR(100) NOT NULL,
-    ITIPOPAGOIMPRESORA INT          NOT NULL DEFAULT 0,
-    BBANCO             BOOLEAN      NOT NULL DEFAULT 0,
-    BCANTIDAD          BOOLEAN      NOT NULL DEFAULT 0,
-    BFACTOR            BOOLEAN      NOT NULL DEFAULT 0,
-    BEFECTIVO          BOOLEAN      NOT NULL DEFAULT 0,
-    BPUNTOVENTA        BOOLEAN      NOT NULL DEFAULT 0,
-    BREFERENCIA        BOOLEAN      NOT NULL DEFAULT 0,
-    BEDITABLE          BOOLEAN      NOT NULL DEFAULT 1,
-    ITIPOPAGOCONF      INT          NOT NULL DEFAULT 0
-);
-
--- The payment forms of each fiscal printer (written by 003_DatoSDS, USP_ACT_TIPOPAGOIMPRESORAXML).
-CREATE TABLE IF NOT EXISTS FORMAPAGOIMPRESORA (
-    IFORMAPAGOIMPRESORA        INT          NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    VDESCRIPCION               VARCHAR(100) NOT NULL,
-    IFORMAPAGOIMPRESORAFISICA  INT          NOT NULL DEFAULT 0,
-    ITIPOPAGO                  INT          NOT NULL DEFAULT 0,
-    IIMPRESORAFISCAL           INT          NOT NULL DEFAULT 0,
-    BEDITABLE                  BOOLEAN      NOT NULL DEFAULT 1
-);
-
--- The payment forms each register takes (written by 003_DatoSDS, USP_ACT_TIPOPAGOCAJASXML and
--- USP_MODCAJAFORMAPAGO).
-CREATE TABLE IF NOT EXISTS CAJAFORMAPAGO (
-    ICAJA                 INT           NOT NULL,
-    IFORMAPAGO            INT           NOT NULL,
-    NTASA                 DECIMAL(18,4) NOT NULL DEFAULT 0,
-    BPUNTOVENTA           BOOLEAN       NOT NULL DEFAULT 0,
-    BPTOVTAPREDETERMINADO BOOLEAN       NOT NULL DEFAULT 0,
-    BACTIVO               BOOLEAN       NOT NULL DEFAULT 1,
-    PRIMARY KEY (ICAJA, IFORMAPAGO)
-);
-
--- Register openings and their totals per payment form (written by 003_DatoSDS,
--- USP_INCCAJABITACORA, USP_MODCAJABITACORA and the sales procedures); the treasury pass of 001
--- (USP_MODFLUJOCAJACAB) updates the counted and passed amounts of CAJABITACORADET.
-CREATE TABLE IF NOT EXISTS CAJABITACORA (
-    ICAJABITACORA INT           NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    IUSUARIO      INT           NOT NULL DEFAULT 0,
-    ICAJA         INT           NOT NULL DEFAULT 0,
-    NMONTO        DECIMAL(18,4) NOT NULL DEFAULT 0,
-    DFECHAINI     DATETIME      NOT NULL DEFAULT CURRENT_TIMESTAMP,
-    DFECHAFIN     DATETIME      NULL,
-    CESTATUS      VARCHAR(2)    NOT NULL DEFAULT 'AB',
-    BACTIVO       BOOLEAN       NOT NULL DEFAULT 1
-);
-
-CREATE TABLE IF NOT EXISTS CAJABITACORADET (
-    ICAJABITACORADET INT           NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    ICAJABITACORA    INT           NOT NULL,
-    IFORMAPAGO       INT           NOT NULL,
-    ICANTIDAD        INT           NOT NULL DEFAULT 0,
-    NMONTO           DECIMAL(18,4) NOT NULL DEFAULT 0,
-    NFISICO          DECIMAL(18,4) NOT NULL DEFAULT 0,
-    NTESORERIA       DECIMAL(18,4) NOT NULL DEFAULT 0,
-    NAPERTURA        DECIMAL(18,4) NOT NULL DEFAULT 0,
-    NTASA            DECIMAL(18,4) NOT NULL DEFAULT 0,
-    VOBSERVACION     VARCHAR(300)  NOT NULL DEFAULT '',
-    KEY IX_CAJABITACORADET_ICAJABITACORA (ICAJABITACORA)
 );

@@ -13,10 +13,10 @@ Friend Module Apoyo
 
     ''' <summary>
     ''' Runs accion while a watcher answers Yes to every message box it opens, as a user
-    ''' confirming the save would; returns the texts of the boxes answered.
+    ''' confirming the save would; returns the captions of the boxes answered.
     ''' </summary>
     Public Function ConfirmandoMensajes(ByVal accion As Action) As List(Of String)
-        Dim textos As New List(Of String)
+        Dim titulos As New List(Of String)
         Dim terminado As Boolean = False
         Dim vigilante As New Thread(
             Sub()
@@ -29,7 +29,7 @@ Friend Module Apoyo
                     For Each caja As Form In abiertos.Where(Function(f) f.GetType().Name.Contains("MessageBox") AndAlso f.Visible)
                         Try
                             caja.Invoke(Sub()
-                                            textos.Add(String.Join(" ", caja.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & caja.Text)
+                                            titulos.Add(caja.Text)
                                             caja.DialogResult = DialogResult.Yes
                                         End Sub)
                         Catch ex As Exception
@@ -46,7 +46,7 @@ Friend Module Apoyo
             Volatile.Write(terminado, True)
             vigilante.Join()
         End Try
-        Return textos
+        Return titulos
     End Function
 
     ''' <summary>

@@ -1,0 +1,110 @@
+''' <summary>
+''' A MenuMaestro bar on a master form, wired as the master screens wire it (frmUsuario): the
+''' function keys reach the bar through TeclaPresionada, Nuevo opens a record, Guardar saves it
+''' through 010 and the bar follows each step with ControlBotonesMenu.
+''' </summary>
+Public Class MenuMaestroTests
+
+    ''' <summary>
+    ''' A user master screen reduced to the login and name of the record.
+    ''' </summary>
+    Private Class FrmMaestroUsuario
+        Inherits FrmPlantilla
+
+        Friend WithEvents MenuMaestro1 As New MenuMaestro
+        Friend ReadOnly txtLogin As New TextBox With {.Name = "txtLogin", .Enabled = False}
+        Friend ReadOnly txtNombre As New TextBox With {.Name = "txtNombre", .Enabled = False}
+        Private ReadOnly _usuario As New CtrlUsuario
+
+        Public Sub New()
+            MenuMaestro1.Name = "MenuMaestro1"
+            MenuMaestro1.Dock = DockStyle.Top
+            txtLogin.Top = 40
+            txtNombre.Top = 70
+            Controls.AddRange(New Control() {MenuMaestro1, txtLogin, txtNombre})
+            MenuMaestro1.ControlBotonesMenu(MenuMaestro.AccionMenu.Inicializar)
+        End Sub
+
+        Private Sub FrmMaestroUsuario_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+            MenuMaestro1.TeclaPresionada(e.KeyCode)
+        End Sub
+
+        Private Sub MenuMaestro1_MenuNuevo(ByVal sender As Object, ByVal e As EventArgs) Handles MenuMaestro1.MenuNuevo
+            UtilidadPlantilla.LimpiarControles(Me)
+            txtLogin.Enabled = True
+            txtNombre.Enabled = True
+            MenuMaestro1.ControlBotonesMenu(MenuMaestro.AccionMenu.Nuevo)
+        End Sub
+
+        Private Sub MenuMaestro1_MenuGuardar(ByVal sender As Object, ByVal e As EventArgs) Handles MenuMaestro1.MenuGuardar
+            _usuario.UsuarioActivo = New Usuario With {.Login = txtLogin.Text, .Nombre = txtNombre.Text,
+                .Password = New Encriptacion().Encrypt("clave1234"), .Status = EnumEstatus.Registro.Activo, .CedulaRif = txtLogin.Text, .Email = ""}
+            If _usuario.Actualizar() Then
+                txtLogin.Enabled = False
+                txtNombre.Enabled = False
+                MenuMaestro1.ControlBotonesMenu(MenuMaestro.AccionMenu.Guardar)
+            End If
+        End Sub
+    End Class
+
+    Private Shared Function Boton(ByVal menu As MenuMaestro, ByVal nombre As String) As ToolStripItem
+        Return CType(menu.Controls(0), MenuStrip).Items(nombre)
+    End Function
+
+    Private Shared Sub Pulsar(ByVal f As Form, ByVal codigo As Keys)
+        Tecla(f, codigo)
+    End Sub
+
+    <Fact>
+    Public Sub MenuMaestro_NuevoYGuardar_GuardanElRegistroDeLaFicha()
+        Dim login As String = "M" & Guid.NewGuid().ToString("N").Substring(0, 10).ToUpper
+        Dim ctrl As New CtrlUsuario
+        Dim f As New FrmMaestroUsuario
+
+        MostrarDialogo(f,
+            Sub()
+                Dim menu As MenuMaestro = f.MenuMaestro1
+                ' Idle: only Nuevo and Buscar, so F10 saves nothing yet.
+                Assert.True(Boton(menu, "mstpItemNuevo").Enabled)
+                Assert.False(Boton(menu, "mstpItemGuardar").Enabled)
+                Pulsar(f, Keys.F10)
+                Assert.False(f.txtLogin.Enabled)
+
+                Pulsar(f, Keys.F7)
+                Assert.True(f.txtLogin.Enabled)
+                Assert.False(Boton(menu, "mstpItemNuevo").Enabled)
+                Assert.True(Boton(menu, "mstpItemGuardar").Enabled)
+                Assert.True(Boton(menu, "mstpItemCancelar").Enabled)
+
+                f.txtLogin.Text = login
+                f.txtNombre.Text = "MAESTRO " & login
+                Boton(menu, "mstpItemGuardar").PerformClick()
+                Assert.False(Boton(menu, "mstpItemGuardar").Enabled)
+                Assert.True(Boton(menu, "mstpItemNuevo").Enabled)
+                f.Close()
+            End Sub)
+
+        Dim id As Integer = ctrl.ObtenerIdUsuarioPorLogin(login)
+        Assert.NotEqual(0, id)
+        Assert.Equal("MAESTRO " & login, ctrl.ObtenerSegUsuario(id).Nombre)
+    End Sub
+
+    <Fact>
+    Public Sub MenuMaestro_BotonBloqueadoPorPermiso_NoSeReactiva()
+        Dim menu As New MenuMaestro
+        ' Tag "N" is how FrmPlantilla marks an action the user's permissions deny.
+        For Each nombre As String In {"mstpItemNuevo", "mstpItemEliminar"}
+            Boton(menu, nombre).Tag = "N"
+            Boton(menu, nombre).Enabled = False
+        Next
+
+        menu.ControlBotonesMenu(MenuMaestro.AccionMenu.Cancelar)
+        Assert.False(Boton(menu, "mstpItemNuevo").Enabled)
+        Assert.True(Boton(menu, "mstpItemBuscar").Enabled)
+
+        menu.ControlBotonesMenu(MenuMaestro.AccionMenu.Buscar)
+        Assert.True(Boton(menu, "mstpItemModificar").Enabled)
+        Assert.False(Boton(menu, "mstpItemEliminar").Enabled)
+    End Sub
+
+End Class
