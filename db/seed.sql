@@ -281,3 +281,26 @@ INSERT INTO TIPOLISTA (VREFERENCIA, VDESCRIPCION, VTIPODATO, ITIPO_F) VALUES
     ('N_2', 'Dcto. Producto',                 'N', 4),
     ('I_1', 'Unidades por Empaque',           'I', 4),
     ('V_1', 'Imagen',                         'V', 4);
+
+-- ---------------------------------------------------------------------------------------------
+-- DatoSDS
+-- ---------------------------------------------------------------------------------------------
+-- The fiscal printer models a register can be given, by brand; ILIBRERIA is the library that
+-- drives the model (EnumImpresoras.Impresoras: 3 HKA, 4 EPSON), BIGTF whether it prints the IGTF.
+INSERT INTO MARCAIMPRESORA (IMARCA, VMARCA) VALUES (1, 'NO DEFINIDO'), (2, 'THE FACTORY HKA'), (3, 'EPSON');
+INSERT INTO IMPRESORA (IIMPRESORA, IMARCA, VMODELO, ILIBRERIA, BIGTF) VALUES
+    (1, 1, 'NO DEFINIDO', 1, 0),
+    (2, 2, 'HKA80',       3, 1),
+    (3, 2, 'SRP-812',     3, 1),
+    (4, 3, 'TM-U220AFII', 4, 1);
+
+-- The pole displays (brand 1: none; models below 3 are serial and take a port, port 1: none).
+INSERT INTO MARCADISPLAY (IMARCA, VDESCRIPCION) VALUES (1, 'NO DISPONIBLE'), (2, 'BEMATECH'), (3, 'BIXOLON');
+INSERT INTO MODELODISPLAY (IDISPLAY, IMARCA, VMODELO, VDESCRIPCION) VALUES
+    (1, 2, 'PDX-3000', 'BEMATECH PDX-3000'),
+    (2, 3, 'BCD-1100', 'BIXOLON BCD-1100'),
+    (3, 3, 'BCD-2000', 'BIXOLON BCD-2000 USB');
+INSERT INTO PUERTODISPLAY (IPUERTO, VDESCRIPCION) VALUES (1, 'NINGUNO'), (2, 'COM1'), (3, 'COM2'), (4, 'COM3'), (5, 'COM4');
+
+-- The statuses of a web order.
+INSERT INTO ESTATUSPEDIDOWEB (IESTATUS, VESTATUS) VALUES (1, 'PENDIENTE'), (2, 'EN PROCESO'), (3, 'FACTURADO'), (4, 'ANULADO');

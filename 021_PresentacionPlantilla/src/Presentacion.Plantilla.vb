@@ -16,7 +16,7 @@ Partial Public Class frmCatalagoPlus
     ''' </summary>
     Private Sub EstablecerColumnasProductoDetallado()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.ProductoDetallado))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.ProductoDetallado))
             ' Compared as Int32 against the enum values, so a hidden id of 3 hides whichever
             ' member of this enum has value 3.
             If Not _idColumnasInvisibles.Contains(col) Then
@@ -24,11 +24,11 @@ Partial Public Class frmCatalagoPlus
                 ' Name, HeaderText and DataPropertyName all use the enum member name. Renaming a
                 ' member therefore changes the header and breaks binding unless the bound property
                 ' is renamed too.
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.ProductoDetallado), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.ProductoDetallado), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.ProductoDetallado), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.ProductoDetallado), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.ProductoDetallado), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.ProductoDetallado), col)
                 ' Only the data columns are read-only; the "sel" checkbox column stays editable so
                 ' rows can still be ticked.
                 verColumna.ReadOnly = True
@@ -38,14 +38,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasProveedor()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.Proveedor))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.Proveedor))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.Proveedor), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.Proveedor), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Proveedor), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Proveedor), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.Proveedor), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Proveedor), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -53,14 +53,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasCliente()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.Cliente))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.Cliente))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.Cliente), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.Cliente), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Cliente), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Cliente), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.Cliente), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Cliente), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -68,14 +68,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasCategoria()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.Categoria))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.Categoria))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.Categoria), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.Categoria), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Categoria), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Categoria), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.Categoria), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Categoria), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -84,14 +84,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasFabricante()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.Fabricante))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.Fabricante))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.Fabricante), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.Fabricante), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Fabricante), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Fabricante), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.Fabricante), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Fabricante), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -99,14 +99,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasTipoProducto()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.TipoProducto))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.TipoProducto))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.TipoProducto), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.TipoProducto), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.TipoProducto), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.TipoProducto), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.TipoProducto), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.TipoProducto), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -114,14 +114,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasFacturaCab()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.Factura))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.Factura))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.Factura), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.Factura), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Factura), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Factura), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.Factura), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Factura), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -129,14 +129,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasDevolucionCab()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.DevolucionVenta))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.DevolucionVenta))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.DevolucionVenta), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.DevolucionVenta), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.DevolucionVenta), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.DevolucionVenta), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.DevolucionVenta), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.DevolucionVenta), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -144,14 +144,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasOrdenCompra()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.OrdenCompraCab))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.OrdenCompraCab))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.OrdenCompraCab), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.OrdenCompraCab), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.OrdenCompraCab), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.OrdenCompraCab), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.OrdenCompraCab), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.OrdenCompraCab), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -159,14 +159,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasCompraCab()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.Compra))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.Compra))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.Compra), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.Compra), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Compra), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Compra), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.Compra), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Compra), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -174,14 +174,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasDevCompraCab()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.DevolucionCompra))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.DevolucionCompra))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.DevolucionCompra), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.DevolucionCompra), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.DevolucionCompra), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.DevolucionCompra), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.DevolucionCompra), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.DevolucionCompra), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -189,14 +189,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasCompraDet()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.DetalleCompra))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.DetalleCompra))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.DetalleCompra), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.DetalleCompra), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.DetalleCompra), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.DetalleCompra), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.DetalleCompra), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.DetalleCompra), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If
@@ -204,14 +204,14 @@ Partial Public Class frmCatalagoPlus
     End Sub
     Private Sub EstablecerColumnasSociedad()
         Dim verColumna As DataGridViewTextBoxColumn
-        For Each col As Int32 In [Enum].GetValues(GetType(EnumBuscarPor.Sociedad))
+        For Each col As Int32 In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.Sociedad))
             If Not _idColumnasInvisibles.Contains(col) Then
                 verColumna = New DataGridViewTextBoxColumn()
-                verColumna.Name = [Enum].GetName(GetType(EnumBuscarPor.Sociedad), col)
-                verColumna.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.Sociedad), col)
+                verColumna.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Sociedad), col)
+                verColumna.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Sociedad), col)
                 verColumna.Width = 100
                 verColumna.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
-                verColumna.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.Sociedad), col)
+                verColumna.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Sociedad), col)
                 verColumna.ReadOnly = True
                 dgCatalago.Columns.Add(verColumna)
             End If

@@ -583,6 +583,23 @@ Public Class UtilidadPlantilla
     End Sub
 
     ''' <summary>
+    ''' The values of an enum type, each once and in ascending order. The enums give some values
+    ''' several names, which Enum.GetValues would list once per name.
+    ''' </summary>
+    Public Shared Function ValoresEnumerado(ByVal tipo As Type) As List(Of Integer)
+        Return tipo.GetFields(System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.Static).Select(Function(f) CInt(f.GetValue(Nothing))).Distinct().OrderBy(Function(v) v).ToList()
+    End Function
+
+    ''' <summary>
+    ''' The name declared first for a value of an enum type, or Nothing when no member has it.
+    ''' Enum.GetName may answer with any of the names a value has.
+    ''' </summary>
+    Public Shared Function NombreEnumerado(ByVal tipo As Type, ByVal valor As Integer) As String
+        Dim campo = tipo.GetFields(System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.Static).FirstOrDefault(Function(f) CInt(f.GetValue(Nothing)) = valor)
+        Return If(campo Is Nothing, Nothing, campo.Name)
+    End Function
+
+    ''' <summary>
     ''' Convierte un Enumerado en un diccionario para llenarlo al conbobox
     ''' </summary>
     ''' <param name="_enumerado">Nombre del enumerado a convertir en DIccionario</param>
@@ -593,12 +610,10 @@ Public Class UtilidadPlantilla
         'El resultado del método puede ser usado en una combo
         Dim _resultado As New Dictionary(Of String, Integer)
         Try
-            ' _enumerado is a value of the enum, not its type. If two members share a number,
-            ' GetName returns one name for both, the second Add throws a duplicate key, and the
-            ' dictionary returned holds only the entries added so far. Nothing yields an empty
-            ' dictionary.
-            For Each i As Integer In System.Enum.GetValues(_enumerado.GetType)
-                _resultado.Add(System.Enum.GetName(_enumerado.GetType, i), i)
+            ' _enumerado is a value of the enum, not its type. A number with several names is
+            ' listed once, under the name declared first. Nothing yields an empty dictionary.
+            For Each i As Integer In ValoresEnumerado(_enumerado.GetType)
+                _resultado.Add(NombreEnumerado(_enumerado.GetType, i), i)
             Next
         Catch ex As Exception
 
@@ -614,7 +629,7 @@ Public Class UtilidadPlantilla
             ' A number with no member gives a Nothing name, so Add throws. The loop stops there
             ' and returns what was added up to that point.
             For Each i As Integer In _lista
-                _resultado.Add(System.Enum.GetName(_enumerado.GetType, i), i)
+                _resultado.Add(NombreEnumerado(_enumerado.GetType, i), i)
             Next
         Catch ex As Exception
 
@@ -628,7 +643,7 @@ Public Class UtilidadPlantilla
         Dim _resultado As New Dictionary(Of String, Integer)
         Dim invisible As Boolean = False
         Try
-            For Each i As Integer In System.Enum.GetValues(_enumerado.GetType)
+            For Each i As Integer In ValoresEnumerado(_enumerado.GetType)
                 invisible = False
                 If idColumnasInvisibles IsNot Nothing Then
                     ' Values listed in idColumnasInvisibles are left out of the dictionary.
@@ -641,7 +656,7 @@ Public Class UtilidadPlantilla
                     Next
                 End If
                 If Not invisible Then
-                    _resultado.Add(System.Enum.GetName(_enumerado.GetType, i), i)
+                    _resultado.Add(NombreEnumerado(_enumerado.GetType, i), i)
                 End If
             Next
         Catch ex As Exception

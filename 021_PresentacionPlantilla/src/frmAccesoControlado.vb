@@ -165,7 +165,7 @@ Public Class frmAccesoControlado
         ' A failed group check shows no message. It only leaves AccionAutorizada False, and the
         ' dialog still ends.
         Me.AccionAutorizada = autenticacion.ValidarGrupoUsuario(_usuario.Codigo, Me.GrupoUsuario)
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub GuardarEstacion(ByVal _estacion As String)

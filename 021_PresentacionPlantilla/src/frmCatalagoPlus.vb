@@ -476,24 +476,24 @@ Partial Public Class frmCatalagoPlus
 
     Private Sub EstablecerColumnasProducto()
         Dim columnaId As DataGridViewTextBoxColumn
-        ' Columns are added in the order Enum.GetValues returns, which is sorted by value, not
+        ' Columns are added in the order ValoresEnumerado returns, which is sorted by value, not
         ' declaration order. Each value is converted to Integer so it can be compared with the
         ' hidden-column ids.
-        For Each columna As Integer In System.[Enum].GetValues(GetType(EnumBuscarPor.Producto))
+        For Each columna As Integer In UtilidadPlantilla.ValoresEnumerado(GetType(EnumBuscarPor.Producto))
 
             If Not Me._idColumnasInvisibles.Contains(columna) Then
                 columnaId = New DataGridViewTextBoxColumn
                 ' Name, HeaderText and DataPropertyName all come from the same member name, so the
                 ' three stay in step.
-                columnaId.Name = [Enum].GetName(GetType(EnumBuscarPor.Producto), columna)
-                columnaId.HeaderText = [Enum].GetName(GetType(EnumBuscarPor.Producto), columna)
+                columnaId.Name = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Producto), columna)
+                columnaId.HeaderText = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Producto), columna)
                 columnaId.Width = 100
                 ' AllCells sizing overrides the fixed width of 100 set above. That width only
                 ' applies if the auto-size mode is changed.
                 columnaId.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
                 ' Binding matches the enum member name to a Producto property of that name.
                 ' Renaming either side leaves the column empty without an error.
-                columnaId.DataPropertyName = [Enum].GetName(GetType(EnumBuscarPor.Producto), columna)
+                columnaId.DataPropertyName = UtilidadPlantilla.NombreEnumerado(GetType(EnumBuscarPor.Producto), columna)
                 ' Cells are read-only because the grid only picks entries and never edits the
                 ' catalogue.
                 columnaId.ReadOnly = True

@@ -351,15 +351,15 @@ Public Class frmObjetosControlados
         End Try
     End Sub
 
-    Private Sub cmbsistema_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub cmbsistema_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbsistema.KeyPress
         e.Handled = True
     End Sub
 
-    Private Sub txtnombre_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtnombre_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtnombre.KeyPress
         e.KeyChar = Char.ToUpper(e.KeyChar)
     End Sub
 
-    Private Sub chkTodas_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub chkTodas_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkTodas.Click
         If chkTodas.Checked Then
             chkejecutar.Checked = True
             chkincluir.Checked = True

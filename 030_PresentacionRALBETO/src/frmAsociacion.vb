@@ -1,5 +1,5 @@
 #Region "Imports"
-Imports EntidadNegocio = EntidadNegocio.RALBETO
+Imports EntidadRALBETO = EntidadNegocio.RALBETO
 Imports ControlNegocio = LogicaNegocio.RALBETO
 #End Region
 
@@ -16,7 +16,7 @@ Public Class frmAsociacion
     ''' Constructor
     ''' </summary>
     ''' <param name="_Grupo"></param>
-    Public Sub New(ByRef _Grupo As ControlNegocio.CtrlGrupo, ByVal _asociacion As EntidadNegocio.Asociacion)
+    Public Sub New(ByRef _Grupo As ControlNegocio.CtrlGrupo, ByVal _asociacion As EntidadRALBETO.Asociacion)
         InitializeComponent()
         _tipoAsociacion = _asociacion
         Me.Grupo = _Grupo
@@ -25,7 +25,7 @@ Public Class frmAsociacion
             EsUsuarioAdministrador = True
         End If
     End Sub
-    Public Sub New(ByRef _usuario As EntidadNegocio.Usuario, ByVal _asociacion As EntidadNegocio.Asociacion)
+    Public Sub New(ByRef _usuario As EntidadRALBETO.Usuario, ByVal _asociacion As EntidadRALBETO.Asociacion)
         InitializeComponent()
         _tipoAsociacion = _asociacion
         _usuarioConsultado = _usuario
@@ -35,7 +35,7 @@ Public Class frmAsociacion
         End If
     End Sub
 
-    Public Sub New(ByRef _perfil As EntidadNegocio.Perfil, ByVal _asociacion As EntidadNegocio.Asociacion)
+    Public Sub New(ByRef _perfil As EntidadRALBETO.Perfil, ByVal _asociacion As EntidadRALBETO.Asociacion)
         InitializeComponent()
         _tipoAsociacion = _asociacion
         _perfilActivo = _perfil
@@ -50,7 +50,7 @@ Public Class frmAsociacion
     ''' </summary>
     ''' <param name="grpNameLDAP">Grupo en LDAP</param>
     ''' <param name="_asociacion">Tipo de asociación</param>
-    Public Sub New(ByVal grpNameLDAP As String, ByVal _asociacion As EntidadNegocio.Asociacion)
+    Public Sub New(ByVal grpNameLDAP As String, ByVal _asociacion As EntidadRALBETO.Asociacion)
         InitializeComponent()
         ' Stores the directory group name for UsuarioGrupoLDAP mode.
         _grpNameLDAP = grpNameLDAP
@@ -60,7 +60,7 @@ Public Class frmAsociacion
             EsUsuarioAdministrador = True
         End If
     End Sub
-    Public Sub New(ByRef _formulario As EntidadNegocio.Formulario, ByVal _asociacion As EntidadNegocio.Asociacion)
+    Public Sub New(ByRef _formulario As EntidadRALBETO.Formulario, ByVal _asociacion As EntidadRALBETO.Asociacion)
         InitializeComponent()
         _tipoAsociacion = _asociacion
         _formularioActivo = _formulario
@@ -82,7 +82,7 @@ Public Class frmAsociacion
     ''' Field initializers run before the constructor body, so these controllers exist when the
     ''' constructors call EsUsuarioAdministrador.
     ''' </summary>
-    Private _tipoAsociacion As EntidadNegocio.Asociacion
+    Private _tipoAsociacion As EntidadRALBETO.Asociacion
     Private _ctrlGrupo As New ControlNegocio.CtrlGrupo
     Private _ctrlUsuario As New ControlNegocio.CtrlUsuario
     Private _ctrlAccesos As New ControlNegocio.CtrlAcceso
@@ -92,29 +92,29 @@ Public Class frmAsociacion
     ''' Created here so that modes which never receive a user, profile or form still have a non-null
     ''' object.
     ''' </summary>
-    Private _usuarioConsultado As New EntidadNegocio.Usuario
-    Private _perfilActivo As New EntidadNegocio.Perfil
-    Private _formularioActivo As New EntidadNegocio.ObjetoControlado
+    Private _usuarioConsultado As New EntidadRALBETO.Usuario
+    Private _perfilActivo As New EntidadRALBETO.Perfil
+    Private _formularioActivo As New EntidadRALBETO.ObjetoControlado
 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     ' Listas de objetos de negocio. 
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-    Private _usuariosAsociados As New List(Of EntidadNegocio.Usuario)
+    Private _usuariosAsociados As New List(Of EntidadRALBETO.Usuario)
     ''' <summary>
     ''' Holds the users removed with Quitar. Aceptar sends these with False.
     ''' </summary>
-    Private _usuariosNoAsociados As New List(Of EntidadNegocio.Usuario)
-    Private _rolesAsociados As New List(Of EntidadNegocio.Grupo)
-    Private _rolesNoAsociados As New List(Of EntidadNegocio.Grupo)
-    Private _accesosAsociados As New List(Of EntidadNegocio.ObjetoControlado)
-    Private _accesosNoAsociados As New List(Of EntidadNegocio.ObjetoControlado)
+    Private _usuariosNoAsociados As New List(Of EntidadRALBETO.Usuario)
+    Private _rolesAsociados As New List(Of EntidadRALBETO.Grupo)
+    Private _rolesNoAsociados As New List(Of EntidadRALBETO.Grupo)
+    Private _accesosAsociados As New List(Of EntidadRALBETO.ObjetoControlado)
+    Private _accesosNoAsociados As New List(Of EntidadRALBETO.ObjetoControlado)
     ''' <summary>
     ''' Candidate lists from the business layer. Agregar and Quitar never add to or remove from
     ''' them.
     ''' </summary>
-    Private _rolesDisponibles As New List(Of EntidadNegocio.Grupo)
-    Private _usuariosDisponibles As New List(Of EntidadNegocio.Usuario)
-    Private _accesosDisponibles As New List(Of EntidadNegocio.ObjetoControlado)
+    Private _rolesDisponibles As New List(Of EntidadRALBETO.Grupo)
+    Private _usuariosDisponibles As New List(Of EntidadRALBETO.Usuario)
+    Private _accesosDisponibles As New List(Of EntidadRALBETO.ObjetoControlado)
 
 #End Region
 
@@ -155,12 +155,12 @@ Public Class frmAsociacion
     ''' Usurario Consultado
     ''' </summary>
     ''' <returns>Usuario consultado</returns>
-    Public Property UsuarioConsultado As EntidadNegocio.Usuario
+    Public Property UsuarioConsultado As EntidadRALBETO.Usuario
         Get
             Return _usuarioConsultado
         End Get
 
-        Set(ByVal value As EntidadNegocio.Usuario)
+        Set(ByVal value As EntidadRALBETO.Usuario)
             _usuarioConsultado = value
         End Set
 
@@ -170,12 +170,12 @@ Public Class frmAsociacion
     ''' Perfil activo
     ''' </summary>
     ''' <returns>Perfil activo</returns>
-    Public Property PerfilActivo As EntidadNegocio.Perfil
+    Public Property PerfilActivo As EntidadRALBETO.Perfil
         Get
             Return _perfilActivo
         End Get
 
-        Set(ByVal value As EntidadNegocio.Perfil)
+        Set(ByVal value As EntidadRALBETO.Perfil)
             _perfilActivo = value
         End Set
 
@@ -185,13 +185,13 @@ Public Class frmAsociacion
     ''' Lista de usuarios del grupo
     ''' </summary>
     ''' <returns>Lista de usuarios del grupo</returns>
-    Public Property UsuariosAsociados As List(Of EntidadNegocio.Usuario)
+    Public Property UsuariosAsociados As List(Of EntidadRALBETO.Usuario)
         Get
             ' Returns the live list that Agregar and Quitar edit.
             Return _usuariosAsociados
         End Get
 
-        Set(ByVal value As List(Of EntidadNegocio.Usuario))
+        Set(ByVal value As List(Of EntidadRALBETO.Usuario))
             _usuariosAsociados = value
         End Set
 
@@ -201,12 +201,12 @@ Public Class frmAsociacion
     ''' Lista de roles del usuario
     ''' </summary>
     ''' <returns></returns>
-    Public Property RolesAsociados As List(Of EntidadNegocio.Grupo)
+    Public Property RolesAsociados As List(Of EntidadRALBETO.Grupo)
         Get
             Return _rolesAsociados
         End Get
 
-        Set(ByVal value As List(Of EntidadNegocio.Grupo))
+        Set(ByVal value As List(Of EntidadRALBETO.Grupo))
             ' In GrupoUsuario mode, Load overwrites any value set here.
             _rolesAsociados = value
         End Set
@@ -217,12 +217,12 @@ Public Class frmAsociacion
     ''' Lista de accesos del grupo
     ''' </summary>
     ''' <returns>Lista de accesos del grupo</returns>
-    Public Property AccesosAsociados As List(Of EntidadNegocio.ObjetoControlado)
+    Public Property AccesosAsociados As List(Of EntidadRALBETO.ObjetoControlado)
         Get
             Return _accesosAsociados
         End Get
 
-        Set(ByVal value As List(Of EntidadNegocio.ObjetoControlado))
+        Set(ByVal value As List(Of EntidadRALBETO.ObjetoControlado))
             _accesosAsociados = value
         End Set
 
@@ -249,17 +249,17 @@ Public Class frmAsociacion
 
             'visibilidad de los menús contextuales según el tipo de asociación
             Select Case _tipoAsociacion
-                Case EntidadNegocio.Asociacion.GrupoUsuario
+                Case EntidadRALBETO.Asociacion.GrupoUsuario
                     Me.DetalleRolToolStripMenuItem.Visible = True
                     Me.DetalleRolToolStripMenuItem1.Visible = True
                     Me.VerFichaToolStripMenuItem1.Visible = False
                     Me.VerFichaToolStripMenuItem.Visible = False
-                Case EntidadNegocio.Asociacion.UsuarioGrupoLDAP
+                Case EntidadRALBETO.Asociacion.UsuarioGrupoLDAP
                     Me.DetalleRolToolStripMenuItem.Visible = False
                     Me.DetalleRolToolStripMenuItem1.Visible = False
                     Me.VerFichaToolStripMenuItem1.Visible = True
                     Me.VerFichaToolStripMenuItem.Visible = True
-                Case EntidadNegocio.Asociacion.UsuarioGrupo
+                Case EntidadRALBETO.Asociacion.UsuarioGrupo
                     Me.DetalleRolToolStripMenuItem.Visible = False
                     Me.DetalleRolToolStripMenuItem1.Visible = False
                     Me.VerFichaToolStripMenuItem1.Visible = True
@@ -285,11 +285,11 @@ Public Class frmAsociacion
     ''' Cargar Clase Grupo en el combo.
     ''' </summary>
     Private Sub CargarClaseGrupo()
-        Dim listaClases As New List(Of EntidadNegocio.ClaseGrupo)
+        Dim listaClases As New List(Of EntidadRALBETO.ClaseGrupo)
         cmbbusqueda.ValueMember = "Codigo"
         cmbbusqueda.DisplayMember = "Descripcion"
         listaClases = _ctrlPerfiles.ObtenerListaClaseGrupo(False, idUsuarioLogueado)
-        Dim clase As New EntidadNegocio.ClaseGrupo
+        Dim clase As New EntidadRALBETO.ClaseGrupo
         clase.Codigo = "Todos"
         clase.Descripcion = "Todos"
         listaClases.Add(clase)
@@ -305,7 +305,7 @@ Public Class frmAsociacion
     ''' Cargar Clase de Usuarios en el combo
     ''' </summary>
     Private Sub CargarClaseUsuario()
-        Dim listaClases As New List(Of EntidadNegocio.ClaseUsuario)
+        Dim listaClases As New List(Of EntidadRALBETO.ClaseUsuario)
         listaClases = _ctrlPerfiles.ObtenerListaClaseUsuario(idUsuarioLogueado)
 
         cmbbusqueda.DataSource = listaClases
@@ -319,10 +319,10 @@ Public Class frmAsociacion
     ''' </summary>
     Private Sub CargarSistemas()
         Dim _ctrlObjControlado As New ControlNegocio.CtrlObjetoControlado
-        Dim listaSistemas As New List(Of EntidadNegocio.Sistema)
+        Dim listaSistemas As New List(Of EntidadRALBETO.Sistema)
 
         listaSistemas = _ctrlObjControlado.ObtenerSistemas()
-        Dim sistema As New EntidadNegocio.Sistema
+        Dim sistema As New EntidadRALBETO.Sistema
         sistema.Descripcion = "Todos"
         listaSistemas.Add(sistema)
 
@@ -570,7 +570,7 @@ Public Class frmAsociacion
 
             Select Case _tipoAsociacion
 
-                Case EntidadNegocio.Asociacion.GrupoUsuario
+                Case EntidadRALBETO.Asociacion.GrupoUsuario
                     DefinirColumnasRoles()
                     CargarClaseGrupo()
                     cmbbusqueda.Visible = True
@@ -590,7 +590,7 @@ Public Class frmAsociacion
                     _rolesDisponibles = _ctrlGrupo.ObtenerRolesPorClaseRol(String.Empty, idUsuarioLogueado)
 
 
-                Case EntidadNegocio.Asociacion.UsuarioGrupo
+                Case EntidadRALBETO.Asociacion.UsuarioGrupo
                     DefinirColumnasUsuarios()
                     CargarClaseUsuario()
                     cmbbusqueda.Visible = True
@@ -605,7 +605,7 @@ Public Class frmAsociacion
                     cmbbusqueda.SelectedValue = "EMP"
                     _usuariosDisponibles = _ctrlUsuario.ObtenerUsuariosPorClaseUsuario(CStr(cmbbusqueda.SelectedValue), idUsuarioLogueado)
 
-                Case EntidadNegocio.Asociacion.GrupoAcceso
+                Case EntidadRALBETO.Asociacion.GrupoAcceso
                     DefinirColumnasAccesos()
                     CargarSistemas()
                     cmbbusqueda.Visible = True
@@ -643,7 +643,7 @@ Public Class frmAsociacion
             ' Grupo, which only GrupoUsuario guarantees.
             If dgObjetosRelacionados.CurrentRow IsNot Nothing Then
                 Dim ctrlRolDetalle As New LogicaNegocio.RALBETO.CtrlGrupo()
-                ctrlRolDetalle.GrupoActivo = CType(dgObjetosRelacionados.CurrentRow.DataBoundItem, EntidadNegocio.Grupo)
+                ctrlRolDetalle.GrupoActivo = CType(dgObjetosRelacionados.CurrentRow.DataBoundItem, EntidadRALBETO.Grupo)
                 Dim frmDetalleRol = New frmRol()
                 frmDetalleRol.RolActivo = ctrlRolDetalle.GrupoActivo
                 frmDetalleRol.ShowDialog()
@@ -662,7 +662,7 @@ Public Class frmAsociacion
             ' Does the same for the selected candidate role.
             If dgObjetosDisponibles.CurrentRow IsNot Nothing Then
                 Dim ctrlRolDetalle As New LogicaNegocio.RALBETO.CtrlGrupo()
-                ctrlRolDetalle.GrupoActivo = CType(dgObjetosDisponibles.CurrentRow.DataBoundItem, EntidadNegocio.Grupo)
+                ctrlRolDetalle.GrupoActivo = CType(dgObjetosDisponibles.CurrentRow.DataBoundItem, EntidadRALBETO.Grupo)
                 Dim frmDetalleRol = New frmRol()
                 frmDetalleRol.RolActivo = ctrlRolDetalle.GrupoActivo
                 frmDetalleRol.ShowDialog()
@@ -685,23 +685,23 @@ Public Class frmAsociacion
             For Each _rowSeleccionado As DataGridViewRow In dgObjetosDisponibles.SelectedRows()
                 If _rowSeleccionado IsNot Nothing Then
                     Select Case _tipoAsociacion
-                        Case EntidadNegocio.Asociacion.GrupoUsuario
+                        Case EntidadRALBETO.Asociacion.GrupoUsuario
                             Dim _yaEstaAsociado As Boolean = False
-                            For Each _grupoAsociado As EntidadNegocio.Grupo In _rolesAsociados
-                                If _grupoAsociado.NombreGrupo = CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Grupo).NombreGrupo Then
+                            For Each _grupoAsociado As EntidadRALBETO.Grupo In _rolesAsociados
+                                If _grupoAsociado.NombreGrupo = CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Grupo).NombreGrupo Then
                                     _yaEstaAsociado = True
                                 End If
                             Next
 
                             If _yaEstaAsociado = False Then
-                                CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Grupo).Pertenece = True
-                                CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Grupo).Actualizado = True
-                                _rolesAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Grupo))
+                                CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Grupo).Pertenece = True
+                                CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Grupo).Actualizado = True
+                                _rolesAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Grupo))
                             End If
-                        Case EntidadNegocio.Asociacion.UsuarioGrupo
+                        Case EntidadRALBETO.Asociacion.UsuarioGrupo
                             Dim _yaEstaAsociado As Boolean = False
-                            For Each _usuarioAsociado As EntidadNegocio.Usuario In _usuariosAsociados
-                                If _usuarioAsociado.Login = CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario).Login Then
+                            For Each _usuarioAsociado As EntidadRALBETO.Usuario In _usuariosAsociados
+                                If _usuarioAsociado.Login = CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario).Login Then
                                     _yaEstaAsociado = True
                                 End If
                             Next
@@ -709,35 +709,35 @@ Public Class frmAsociacion
                             If _yaEstaAsociado = False Then
                                 ' Actualizado is not set for users because UsuarioGrupo saves
                                 ' every associated user regardless of it.
-                                CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario).Pertenece = True
-                                _usuariosAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario))
+                                CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario).Pertenece = True
+                                _usuariosAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario))
                             End If
 
-                        Case EntidadNegocio.Asociacion.GrupoAcceso
+                        Case EntidadRALBETO.Asociacion.GrupoAcceso
                             Dim _yaEstaAsociado As Boolean = False
-                            For Each _accesoAsociado As EntidadNegocio.ObjetoControlado In _accesosAsociados
-                                If _accesoAsociado.IdAcceso = CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.ObjetoControlado).IdAcceso Then
+                            For Each _accesoAsociado As EntidadRALBETO.ObjetoControlado In _accesosAsociados
+                                If _accesoAsociado.IdAcceso = CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.ObjetoControlado).IdAcceso Then
                                     _yaEstaAsociado = True
                                 End If
                             Next
 
                             If _yaEstaAsociado = False Then
-                                CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.ObjetoControlado).Pertenece = True
-                                CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.ObjetoControlado).Actualizado = True
-                                _accesosAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.ObjetoControlado))
+                                CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.ObjetoControlado).Pertenece = True
+                                CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.ObjetoControlado).Actualizado = True
+                                _accesosAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.ObjetoControlado))
                             End If
-                        Case EntidadNegocio.Asociacion.UsuarioGrupoLDAP
+                        Case EntidadRALBETO.Asociacion.UsuarioGrupoLDAP
 
                             Dim _yaEstaAsociado As Boolean = False
-                            For Each _usuarioAsociado As EntidadNegocio.Usuario In _usuariosAsociados
-                                If _usuarioAsociado.Login = CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario).Login Then
+                            For Each _usuarioAsociado As EntidadRALBETO.Usuario In _usuariosAsociados
+                                If _usuarioAsociado.Login = CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario).Login Then
                                     _yaEstaAsociado = True
                                 End If
                             Next
 
                             If _yaEstaAsociado = False Then
-                                CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario).Pertenece = True
-                                _usuariosAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario))
+                                CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario).Pertenece = True
+                                _usuariosAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario))
                             End If
                         Case Else
                             'Do Nothing
@@ -763,23 +763,23 @@ Public Class frmAsociacion
         ' grid show the changed list, because List(Of T) raises no change notifications. An empty
         ' list leaves the grid unbound with zero rows. Rebinding also discards any text filter.
         Select Case _tipoAsociacion
-            Case EntidadNegocio.Asociacion.GrupoUsuario
+            Case EntidadRALBETO.Asociacion.GrupoUsuario
                 If _rolesAsociados.Count > 0 Then
                     dgObjetosRelacionados.DataSource = _rolesAsociados
                     dgObjetosRelacionados.Refresh()
                 End If
-            Case EntidadNegocio.Asociacion.UsuarioGrupo
+            Case EntidadRALBETO.Asociacion.UsuarioGrupo
                 If _usuariosAsociados.Count > 0 Then
                     dgObjetosRelacionados.DataSource = _usuariosAsociados
                     dgObjetosRelacionados.Refresh()
                 End If
 
-            Case EntidadNegocio.Asociacion.GrupoAcceso
+            Case EntidadRALBETO.Asociacion.GrupoAcceso
                 If _accesosAsociados.Count > 0 Then
                     dgObjetosRelacionados.DataSource = _accesosAsociados
                     dgObjetosRelacionados.Refresh()
                 End If
-            Case EntidadNegocio.Asociacion.UsuarioGrupoLDAP
+            Case EntidadRALBETO.Asociacion.UsuarioGrupoLDAP
                 If _usuariosAsociados.Count > 0 Then
                     dgObjetosRelacionados.DataSource = _usuariosAsociados
                     dgObjetosRelacionados.Refresh()
@@ -801,22 +801,22 @@ Public Class frmAsociacion
         dgObjetosDisponibles.DataSource = Nothing
 
         Select Case _tipoAsociacion
-            Case EntidadNegocio.Asociacion.GrupoUsuario
+            Case EntidadRALBETO.Asociacion.GrupoUsuario
                 If _rolesDisponibles.Count > 0 Then
                     dgObjetosDisponibles.DataSource = _rolesDisponibles
                     dgObjetosDisponibles.Refresh()
                 End If
-            Case EntidadNegocio.Asociacion.UsuarioGrupo
+            Case EntidadRALBETO.Asociacion.UsuarioGrupo
                 If _usuariosDisponibles.Count > 0 Then
                     dgObjetosDisponibles.DataSource = _usuariosDisponibles
                     dgObjetosDisponibles.Refresh()
                 End If
-            Case EntidadNegocio.Asociacion.GrupoAcceso
+            Case EntidadRALBETO.Asociacion.GrupoAcceso
                 If _accesosDisponibles.Count > 0 Then
                     dgObjetosDisponibles.DataSource = _accesosDisponibles
                     dgObjetosDisponibles.Refresh()
                 End If
-            Case EntidadNegocio.Asociacion.UsuarioGrupoLDAP
+            Case EntidadRALBETO.Asociacion.UsuarioGrupoLDAP
                 If _usuariosDisponibles.Count > 0 Then
                     dgObjetosDisponibles.DataSource = _usuariosDisponibles
                     dgObjetosDisponibles.Refresh()
@@ -829,7 +829,7 @@ Public Class frmAsociacion
     ''' Remover roles del grupo actualizado.
     ''' </summary>
     ''' <param name="_usuario">Usuario</param>
-    Private Function removeUsuariosNoPertenecen(ByVal _usuario As EntidadNegocio.Usuario) As Boolean
+    Private Function removeUsuariosNoPertenecen(ByVal _usuario As EntidadRALBETO.Usuario) As Boolean
         ' Predicate for RemoveAll that is True once Quitar has cleared Pertenece.
         If _usuario.Pertenece = False Then
             Return True
@@ -842,7 +842,7 @@ Public Class frmAsociacion
     ''' Remover roles del usuario actualizado.
     ''' </summary>
     ''' <param name="_grupo">Rol del Usuario</param>
-    Private Function removeRolesNoPertenecen(ByVal _grupo As EntidadNegocio.Grupo) As Boolean
+    Private Function removeRolesNoPertenecen(ByVal _grupo As EntidadRALBETO.Grupo) As Boolean
         ' Predicate for RemoveAll on roles that is True once Quitar has cleared Pertenece.
         If _grupo.Pertenece = False Then
             Return True
@@ -855,7 +855,7 @@ Public Class frmAsociacion
     ''' Remover accesos del grupo actualizado.
     ''' </summary>
     ''' <param name="_acceso">Acceso</param>
-    Private Function removeAccesosNoPertenecen(ByVal _acceso As EntidadNegocio.ObjetoControlado) As Boolean
+    Private Function removeAccesosNoPertenecen(ByVal _acceso As EntidadRALBETO.ObjetoControlado) As Boolean
         ' Predicate for RemoveAll on accesses that is True once Quitar has cleared Pertenece.
         If _acceso.Pertenece = False Then
             Return True
@@ -875,22 +875,22 @@ Public Class frmAsociacion
             For Each _rowSeleccionado As DataGridViewRow In dgObjetosRelacionados.SelectedRows()
                 If _rowSeleccionado IsNot Nothing Then
                     Select Case _tipoAsociacion
-                        Case EntidadNegocio.Asociacion.GrupoUsuario
-                            CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Grupo).Actualizado = True
-                            CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Grupo).Pertenece = False
+                        Case EntidadRALBETO.Asociacion.GrupoUsuario
+                            CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Grupo).Actualizado = True
+                            CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Grupo).Pertenece = False
                             ' Actualizado is set so that Aceptar sends the removal. Aceptar skips
                             ' removed roles and accesses that lack this flag.
-                            _rolesNoAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Grupo))
-                        Case EntidadNegocio.Asociacion.UsuarioGrupo
-                            CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario).Pertenece = False
-                            _usuariosNoAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario))
-                        Case EntidadNegocio.Asociacion.GrupoAcceso
-                            CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.ObjetoControlado).Actualizado = True
-                            CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.ObjetoControlado).Pertenece = False
-                            _accesosNoAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.ObjetoControlado))
-                        Case EntidadNegocio.Asociacion.UsuarioGrupoLDAP
-                            CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario).Pertenece = False
-                            _usuariosNoAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadNegocio.Usuario))
+                            _rolesNoAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Grupo))
+                        Case EntidadRALBETO.Asociacion.UsuarioGrupo
+                            CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario).Pertenece = False
+                            _usuariosNoAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario))
+                        Case EntidadRALBETO.Asociacion.GrupoAcceso
+                            CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.ObjetoControlado).Actualizado = True
+                            CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.ObjetoControlado).Pertenece = False
+                            _accesosNoAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.ObjetoControlado))
+                        Case EntidadRALBETO.Asociacion.UsuarioGrupoLDAP
+                            CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario).Pertenece = False
+                            _usuariosNoAsociados.Add(CType(_rowSeleccionado.DataBoundItem, EntidadRALBETO.Usuario))
                         Case Else
                             'no hace nada. Default
                     End Select
@@ -901,13 +901,13 @@ Public Class frmAsociacion
             ' Drops every entry whose Pertenece is False, which means exactly the rows flagged
             ' above.
             Select Case _tipoAsociacion
-                Case EntidadNegocio.Asociacion.GrupoUsuario
+                Case EntidadRALBETO.Asociacion.GrupoUsuario
                     _rolesAsociados.RemoveAll(AddressOf removeRolesNoPertenecen)
-                Case EntidadNegocio.Asociacion.UsuarioGrupo
+                Case EntidadRALBETO.Asociacion.UsuarioGrupo
                     _usuariosAsociados.RemoveAll(AddressOf removeUsuariosNoPertenecen)
-                Case EntidadNegocio.Asociacion.GrupoAcceso
+                Case EntidadRALBETO.Asociacion.GrupoAcceso
                     _accesosAsociados.RemoveAll(AddressOf removeAccesosNoPertenecen)
-                Case EntidadNegocio.Asociacion.UsuarioGrupoLDAP
+                Case EntidadRALBETO.Asociacion.UsuarioGrupoLDAP
                     _usuariosAsociados.RemoveAll(AddressOf removeUsuariosNoPertenecen)
             End Select
 
@@ -921,7 +921,7 @@ Public Class frmAsociacion
     ''' </summary>
     ''' <param name="_rol"></param>
     ''' <returns></returns>
-    Private Function BuscarEnRoles(_rol As EntidadNegocio.Grupo) As Boolean
+    Private Function BuscarEnRoles(_rol As EntidadRALBETO.Grupo) As Boolean
         If cmbbusqueda.SelectedValue.ToString = "Todos" Then
             If Me._findword = String.Empty Then
                 Return True
@@ -954,7 +954,7 @@ Public Class frmAsociacion
     ''' </summary>
     ''' <param name="_usuario">usuario indivdual</param>
     ''' <returns></returns>
-    Private Function BuscarEnUsuarios(_usuario As EntidadNegocio.Usuario) As Boolean
+    Private Function BuscarEnUsuarios(_usuario As EntidadRALBETO.Usuario) As Boolean
         ' Matches on Login only, as a case-insensitive substring, and ignores the combo.
         If _usuario.Login.ToUpper.Contains(Me._findword.ToUpper) Then
             Return True
@@ -968,7 +968,7 @@ Public Class frmAsociacion
     ''' </summary>
     ''' <param name="_acceso"></param>
     ''' <returns></returns>
-    Private Function BuscarEnAccesos(_acceso As EntidadNegocio.ObjetoControlado) As Boolean
+    Private Function BuscarEnAccesos(_acceso As EntidadRALBETO.ObjetoControlado) As Boolean
         ' An empty selected value means all systems; VB's = treats an unset value like "" here.
         ' Otherwise CodSistema must equal the selected value. The text test is a case-insensitive
         ' substring on Objeto.
@@ -1008,7 +1008,7 @@ Public Class frmAsociacion
             If e.KeyChar = Chr(Keys.Enter) Or e.KeyChar = Chr(Keys.Enter) Then
 
                 Select Case _tipoAsociacion
-                    Case EntidadNegocio.Asociacion.GrupoUsuario
+                    Case EntidadRALBETO.Asociacion.GrupoUsuario
                         If txtfiltrarobjrelacionados.Text <> String.Empty Then
                             Me._findword = txtfiltrarobjrelacionados.Text
                             cmbbusqueda.SelectedValue = "Todos"
@@ -1016,14 +1016,14 @@ Public Class frmAsociacion
                         Else
                             dgObjetosRelacionados.DataSource = _rolesAsociados
                         End If
-                    Case EntidadNegocio.Asociacion.UsuarioGrupo
+                    Case EntidadRALBETO.Asociacion.UsuarioGrupo
                         If txtfiltrarobjrelacionados.Text <> String.Empty Then
                             Me._findword = txtfiltrarobjrelacionados.Text
                             dgObjetosRelacionados.DataSource = _usuariosAsociados.FindAll(AddressOf Me.BuscarEnUsuarios)
                         Else
                             dgObjetosRelacionados.DataSource = _usuariosAsociados
                         End If
-                    Case EntidadNegocio.Asociacion.GrupoAcceso
+                    Case EntidadRALBETO.Asociacion.GrupoAcceso
                         If txtfiltrarobjrelacionados.Text <> String.Empty Then
                             Me._findword = txtfiltrarobjrelacionados.Text
                             cmbbusqueda.SelectedValue = "Todos"
@@ -1031,7 +1031,7 @@ Public Class frmAsociacion
                         Else
                             dgObjetosRelacionados.DataSource = _accesosAsociados
                         End If
-                    Case EntidadNegocio.Asociacion.UsuarioGrupoLDAP
+                    Case EntidadRALBETO.Asociacion.UsuarioGrupoLDAP
                         If txtfiltrarobjrelacionados.Text <> String.Empty Then
                             Me._findword = txtfiltrarobjrelacionados.Text
                             dgObjetosRelacionados.DataSource = _usuariosAsociados.FindAll(AddressOf Me.BuscarEnUsuarios)
@@ -1058,26 +1058,26 @@ Public Class frmAsociacion
             ' the same objects, so Agregar still adds the original instances.
             If e.KeyChar = Chr(Keys.Enter) Or e.KeyChar = Chr(Keys.Enter) Then
                 Select Case _tipoAsociacion
-                    Case EntidadNegocio.Asociacion.GrupoUsuario
+                    Case EntidadRALBETO.Asociacion.GrupoUsuario
                         If txtfiltrarobjdisponibles.Text <> String.Empty Then
                             Me._findword = txtfiltrarobjdisponibles.Text
                             dgObjetosDisponibles.DataSource = _rolesDisponibles.FindAll(AddressOf Me.BuscarEnRoles)
                         Else
                             dgObjetosDisponibles.DataSource = _rolesDisponibles
                         End If
-                    Case EntidadNegocio.Asociacion.UsuarioGrupo
+                    Case EntidadRALBETO.Asociacion.UsuarioGrupo
                         If txtfiltrarobjdisponibles.Text <> String.Empty Then
                             Me._findword = txtfiltrarobjdisponibles.Text
                             dgObjetosDisponibles.DataSource = _usuariosDisponibles.FindAll(AddressOf Me.BuscarEnUsuarios)
                         Else
                             dgObjetosDisponibles.DataSource = _usuariosDisponibles
                         End If
-                    Case EntidadNegocio.Asociacion.GrupoAcceso
+                    Case EntidadRALBETO.Asociacion.GrupoAcceso
                         Me._findword = txtfiltrarobjdisponibles.Text
                         ' Accesses are filtered even when the text is empty, because
                         ' BuscarEnAccesos also applies the system chosen in the combo.
                         dgObjetosDisponibles.DataSource = _accesosDisponibles.FindAll(AddressOf Me.BuscarEnAccesos)
-                    Case EntidadNegocio.Asociacion.UsuarioGrupoLDAP
+                    Case EntidadRALBETO.Asociacion.UsuarioGrupoLDAP
                         If txtfiltrarobjdisponibles.Text <> String.Empty Then
                             Me._findword = txtfiltrarobjdisponibles.Text
                             dgObjetosDisponibles.DataSource = _usuariosDisponibles.FindAll(AddressOf Me.BuscarEnUsuarios)
@@ -1106,14 +1106,14 @@ Public Class frmAsociacion
             If comboBloqueado = False Then
                 Me._findword = String.Empty
                 Select Case _tipoAsociacion
-                    Case EntidadNegocio.Asociacion.GrupoUsuario
+                    Case EntidadRALBETO.Asociacion.GrupoUsuario
                         dgObjetosDisponibles.DataSource = _rolesDisponibles.FindAll(AddressOf Me.BuscarEnRoles)
-                    Case EntidadNegocio.Asociacion.UsuarioGrupo
+                    Case EntidadRALBETO.Asociacion.UsuarioGrupo
                         _usuariosDisponibles = _ctrlUsuario.ObtenerUsuariosPorClaseUsuario(CStr(cmbbusqueda.SelectedValue), idUsuarioLogueado)
                         dgObjetosDisponibles.DataSource = _usuariosDisponibles
-                    Case EntidadNegocio.Asociacion.GrupoAcceso
+                    Case EntidadRALBETO.Asociacion.GrupoAcceso
                         dgObjetosDisponibles.DataSource = _accesosDisponibles.FindAll(AddressOf Me.BuscarEnAccesos)
-                    Case EntidadNegocio.Asociacion.UsuarioGrupoLDAP
+                    Case EntidadRALBETO.Asociacion.UsuarioGrupoLDAP
                         _usuariosDisponibles = _ctrlUsuario.ObtenerUsuariosPorClaseUsuario(CStr(cmbbusqueda.SelectedValue), 0)
                         dgObjetosDisponibles.DataSource = _usuariosDisponibles
                     Case Else
@@ -1137,9 +1137,9 @@ Public Class frmAsociacion
             ' With no rows nothing opens. If CurrentRow is Nothing, the Codigo of a new Usuario is
             ' passed instead.
             If dgObjetosRelacionados.Rows.Count > 0 Then
-                Dim obj As New EntidadNegocio.Usuario
+                Dim obj As New EntidadRALBETO.Usuario
                 If dgObjetosRelacionados.CurrentRow IsNot Nothing Then
-                    obj = CType(dgObjetosRelacionados.CurrentRow.DataBoundItem(), EntidadNegocio.Usuario)
+                    obj = CType(dgObjetosRelacionados.CurrentRow.DataBoundItem(), EntidadRALBETO.Usuario)
                 End If
 
                 Dim frmVerFicha As New frmUsuario
@@ -1164,9 +1164,9 @@ Public Class frmAsociacion
         Try
             ' Does the same for the candidate grid.
             If dgObjetosDisponibles.Rows.Count > 0 Then
-                Dim obj As New EntidadNegocio.Usuario
+                Dim obj As New EntidadRALBETO.Usuario
                 If dgObjetosDisponibles.CurrentRow IsNot Nothing Then
-                    obj = CType(dgObjetosDisponibles.CurrentRow.DataBoundItem(), EntidadNegocio.Usuario)
+                    obj = CType(dgObjetosDisponibles.CurrentRow.DataBoundItem(), EntidadRALBETO.Usuario)
                 End If
 
                 Dim frmVerFicha As New frmUsuario
@@ -1230,36 +1230,36 @@ Public Class frmAsociacion
         ' stays unset, so the dialog stays open.
         Try
             Select Case _tipoAsociacion
-                Case EntidadNegocio.Asociacion.GrupoUsuario
+                Case EntidadRALBETO.Asociacion.GrupoUsuario
                     'Agrega o desvincula al usuario del grupo.
-                    For Each _rolAsociado As EntidadNegocio.Grupo In _rolesAsociados
+                    For Each _rolAsociado As EntidadRALBETO.Grupo In _rolesAsociados
                         If _rolAsociado.Actualizado Then
                             _ctrlGrupo.ActualizarGrupoUsuarios(_rolAsociado.IdGrupo, _usuarioConsultado.Codigo, True)
                         End If
                     Next
 
-                    For Each _rolNoAsociado As EntidadNegocio.Grupo In _rolesNoAsociados
+                    For Each _rolNoAsociado As EntidadRALBETO.Grupo In _rolesNoAsociados
                         If _rolNoAsociado.Actualizado Then
                             _ctrlGrupo.ActualizarGrupoUsuarios(_rolNoAsociado.IdGrupo, _usuarioConsultado.Codigo, False)
                         End If
                     Next
-                Case EntidadNegocio.Asociacion.UsuarioGrupo
-                    For Each _usuarioAsociado As EntidadNegocio.Usuario In _usuariosAsociados
+                Case EntidadRALBETO.Asociacion.UsuarioGrupo
+                    For Each _usuarioAsociado As EntidadRALBETO.Usuario In _usuariosAsociados
                         _ctrlGrupo.ActualizarGrupoUsuarios(_ctrlGrupo.GrupoActivo.IdGrupo, _usuarioAsociado.Codigo, True)
                     Next
 
-                    For Each _usuarioNoAsociado As EntidadNegocio.Usuario In _usuariosNoAsociados
+                    For Each _usuarioNoAsociado As EntidadRALBETO.Usuario In _usuariosNoAsociados
                         _ctrlGrupo.ActualizarGrupoUsuarios(_ctrlGrupo.GrupoActivo.IdGrupo, _usuarioNoAsociado.Codigo, False)
                     Next
 
-                Case EntidadNegocio.Asociacion.GrupoAcceso
-                    For Each _accesoAsociado As EntidadNegocio.ObjetoControlado In _accesosAsociados
+                Case EntidadRALBETO.Asociacion.GrupoAcceso
+                    For Each _accesoAsociado As EntidadRALBETO.ObjetoControlado In _accesosAsociados
                         If _accesoAsociado.Actualizado Then
                             _ctrlGrupo.ActualizarGrupoAccesos(_ctrlGrupo.GrupoActivo.IdGrupo, _accesoAsociado.IdAcceso, True)
                         End If
                     Next
 
-                    For Each _accesoNoAsociado As EntidadNegocio.ObjetoControlado In _accesosNoAsociados
+                    For Each _accesoNoAsociado As EntidadRALBETO.ObjetoControlado In _accesosNoAsociados
                         If _accesoNoAsociado.Actualizado Then
                             _ctrlGrupo.ActualizarGrupoAccesos(_ctrlGrupo.GrupoActivo.IdGrupo, _accesoNoAsociado.IdAcceso, False)
                         End If

@@ -450,23 +450,25 @@ Public Class frmUsuario
         End Try
     End Sub
 
-    Private Sub chkActivo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub chkActivo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles chkActivo.KeyPress
         If e.KeyChar = Chr(13) Or e.KeyChar = Chr(Keys.Enter) Then
             txtEmail.Focus()
         End If
     End Sub
 
-    Private Sub txtEmail_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        txtPregunta.Focus()
+    Private Sub txtEmail_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtEmail.KeyPress
+        If e.KeyChar = Chr(13) Or e.KeyChar = Chr(Keys.Enter) Then
+            txtPregunta.Focus()
+        End If
     End Sub
 
-    Private Sub txtPregunta_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtPregunta_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPregunta.KeyPress
         If e.KeyChar = Chr(13) Or e.KeyChar = Chr(Keys.Enter) Then
             txtRespuesta.Focus()
         End If
     End Sub
 
-    Private Sub txtRespuesta_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtRespuesta_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtRespuesta.KeyPress
         If e.KeyChar = Chr(13) Or e.KeyChar = Chr(Keys.Enter) Then
         End If
         If e.KeyChar = Chr(8) Then

@@ -43,6 +43,14 @@ BEGIN
     RETURN ROUND(COALESCE(p_valor, 0));
 END$$
 
+-- A flag as BOOLEAN, so the column reaches the program as bit.
+DROP FUNCTION IF EXISTS UFN_COM_BIT$$
+CREATE FUNCTION UFN_COM_BIT(p_valor INT) RETURNS BOOLEAN
+    DETERMINISTIC
+BEGIN
+    RETURN COALESCE(p_valor, 0) <> 0;
+END$$
+
 -- A date written by the VB code or typed in the forms: yyyy-mm-dd[Thh:mm:ss...], dd/mm/yyyy,
 -- dd-mm-yyyy or mm/yyyy (the last day of that month); '' is NULL.
 DROP FUNCTION IF EXISTS UFN_COM_FECHA$$
@@ -130,8 +138,9 @@ END$$
 
 -- What each product needs, as the suggestions of the three generations compute it: units sold
 -- in the last p_DIASPROMEDIO days (sales less their returns) give the daily sale; the need is
--- that sale over p_DIAS days (for a failure order at least the maximum stock), less the stock.
--- A product is in failure when its stock is at or under its minimum. Into TMP_COM_SUGERIDO.
+-- that sale over p_DIAS days (for a failure order at least the maximum stock, and a product in
+-- failure at least its handling unit), less the stock. A product is in failure when its stock is
+-- at or under its minimum. Into TMP_COM_SUGERIDO.
 DROP PROCEDURE IF EXISTS USP_COM_SUGERIDO$$
 CREATE PROCEDURE USP_COM_SUGERIDO(IN p_TIPO INT, IN p_DIAS INT, IN p_DIASPROMEDIO INT)
 BEGIN
@@ -149,7 +158,8 @@ BEGIN
         BFALLA BOOLEAN NOT NULL)
     SELECT p.IPRODUCTO, COALESCE(e.IEXISTENCIA, 0) AS IEXISTENCIA,
            GREATEST(
-               IF(p_TIPO = 1, GREATEST(p.ISTOCKMAX, CEIL(GREATEST(COALESCE(v.NVENTA, 0), 0) / GREATEST(COALESCE(p_DIASPROMEDIO, 0), 1) * COALESCE(p_DIAS, 0))),
+               IF(p_TIPO = 1, GREATEST(p.ISTOCKMAX, IF(COALESCE(e.IEXISTENCIA, 0) <= p.ISTOCKMIN, p.IUNIDADMANEJO, 0),
+                                       CEIL(GREATEST(COALESCE(v.NVENTA, 0), 0) / GREATEST(COALESCE(p_DIASPROMEDIO, 0), 1) * COALESCE(p_DIAS, 0))),
                   CEIL(GREATEST(COALESCE(v.NVENTA, 0), 0) / GREATEST(COALESCE(p_DIASPROMEDIO, 0), 1) * COALESCE(p_DIAS, 0)))
                - COALESCE(e.IEXISTENCIA, 0), 0) AS ISUGERIDO,
            COALESCE(e.IEXISTENCIA, 0) <= p.ISTOCKMIN AS BFALLA
@@ -1399,8 +1409,8 @@ CREATE PROCEDURE USP_USP_CONORDENCOMPRAPROV(IN p_IORDEN INT)
 BEGIN
     DECLARE v_elegidos BOOLEAN DEFAULT EXISTS (SELECT 1 FROM ORDENCOMPRAPROVEEDOR WHERE IORDENCOMPRA = p_IORDEN);
     SELECT p.IPROVEEDOR, p.VDESCRIPCION AS PROVEEDOR,
-           IF(v_elegidos, COALESCE(o.BSELECCIONADO, 0),
-              EXISTS (SELECT 1 FROM INVENTARIOPROVEEDOR i WHERE i.IPROVEEDOR = p.IPROVEEDOR)) = 1 AS SELECCIONADO
+           UFN_COM_BIT(IF(v_elegidos, COALESCE(o.BSELECCIONADO, 0),
+                          EXISTS (SELECT 1 FROM INVENTARIOPROVEEDOR i WHERE i.IPROVEEDOR = p.IPROVEEDOR))) AS SELECCIONADO
       FROM PROVEEDOR p
       LEFT JOIN ORDENCOMPRAPROVEEDOR o ON o.IORDENCOMPRA = p_IORDEN AND o.IPROVEEDOR = p.IPROVEEDOR
      WHERE p.BACTIVO = 1
@@ -2381,6 +2391,14 @@ BEGIN
         IF NOT EXISTS (SELECT 1 FROM TMP_COM_DEVDET) THEN
             SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'NO HAY PRODUCTOS A DEVOLVER';
         END IF;
+        START TRANSACTION;
+        INSERT INTO DEVOLUCIONCOMPRACAB (ICOMPRA, VNOTA, DFECHANOTA, TESTATUS, NMONTOTOTAL, NMONTOGRAVADO, NMONTOEXENTO,
+                                         NMONTOALICUOTA, IORIGENAJUSTE, IUSUARIO)
+        SELECT ICOMPRA, VNOTA, DFECHANOTA, TESTATUS, NMONTOTOTAL, NMONTOGRAVADO, NMONTOEXENTO, NMONTOALICUOTA,
+               IORIGENAJUSTE, COALESCE(p_IUSUARIO, 0)
+          FROM TMP_COM_DEVCAB;
+        SET v_id = LAST_INSERT_ID();
+        CALL USP_COM_ESCRIBIRDEVOLUCION(v_id);
         SET v_msg = (SELECT CONCAT('EXISTENCIA INSUFICIENTE DEL LOTE ', l.VLOTE)
                        FROM TMP_COM_DEVINV t
                        JOIN LOTE l ON l.ILOTE = t.ILOTE
@@ -2390,14 +2408,6 @@ BEGIN
         IF v_msg IS NOT NULL THEN
             SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = v_msg;
         END IF;
-        START TRANSACTION;
-        INSERT INTO DEVOLUCIONCOMPRACAB (ICOMPRA, VNOTA, DFECHANOTA, TESTATUS, NMONTOTOTAL, NMONTOGRAVADO, NMONTOEXENTO,
-                                         NMONTOALICUOTA, IORIGENAJUSTE, IUSUARIO)
-        SELECT ICOMPRA, VNOTA, DFECHANOTA, TESTATUS, NMONTOTOTAL, NMONTOGRAVADO, NMONTOEXENTO, NMONTOALICUOTA,
-               IORIGENAJUSTE, COALESCE(p_IUSUARIO, 0)
-          FROM TMP_COM_DEVCAB;
-        SET v_id = LAST_INSERT_ID();
-        CALL USP_COM_ESCRIBIRDEVOLUCION(v_id);
         OPEN c_inv;
         lectura: LOOP
             FETCH c_inv INTO v_producto, v_origen, v_lote, v_cantidad, v_destino;

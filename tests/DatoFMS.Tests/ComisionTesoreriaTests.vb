@@ -83,7 +83,7 @@ Public Class ComisionTesoreriaTests
     End Sub
 
     <Fact>
-    Public Sub PaseTesoreria_GuardaLasLineasPorFormaDePagoYSusDenominaciones()
+    Public Sub Tesoreria_GuardaLasLineasPorFormaDePagoYSusDenominaciones()
         Dim ctrl As New CtrlTesoreria()
         Dim apertura As Integer = New Random().Next(100000, 900000)
         Dim formas As New CtrlTipoPago()
@@ -107,23 +107,54 @@ Public Class ComisionTesoreriaTests
         Assert.Equal(descripcion, linea.tipoPago.Descripcion)
         Assert.Equal(100, linea.Monto)
         Assert.Equal(10, CInt(Fila("SELECT ICANTIDAD FROM FLUJOCAJADENOMINACION WHERE IFLUJOCAJA = @p0 AND ICALCULADORA = 5", linea.IdTesoreria)("ICANTIDAD")))
+    End Sub
 
-        ' A later pass of the same opening goes on the movement already there, as frmCuadreCaja2 sends it.
-        Dim movimiento As TesoreriaCab = ctrl.ObtenerItems(apertura).Single()
+    <Fact>
+    Public Sub CuadreCaja_MuestraLoPasadoATesoreriaDeCadaFormaDeLaApertura()
+        Dim formas As New CtrlTipoPago()
+        formas.ObtenerItems()
+        Dim descripcion As String = Unico("DEBITO ")
+        ConfirmandoMensajes(Sub() formas.Guardar(New List(Of TipoPago) From {
+            New TipoPago With {.Descripcion = descripcion, .Status = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.NuevoRegistro}}))
+        Dim forma As TipoPago = formas.ObtenerItem(descripcion)
+        Dim numeroCaja As Integer = New Random().Next(1000, 900000)
+        Dim cajero As New EntidadNegocio.RALBETO.Usuario With {.Codigo = 1}
+        ' The register is configured and opened through 003/025, as the register screens do.
+        Dim cajas As New LogicaNegocio.SDS.CtrlCaja()
+        ConfirmandoMensajes(Sub() cajas.GuardarTipoPago(New EntidadNegocio.SDS.Caja With {.NumeroCaja = numeroCaja,
+            .ListaTipoPagos = New List(Of TipoPago) From {New TipoPago With {.IdTipoPago = forma.IdTipoPago, .Seleccionado = True}}}))
+        ConfirmandoMensajes(Sub() cajas.GuardarApertura(New EntidadNegocio.SDS.Caja With {.NumeroCaja = numeroCaja, .EstatusCaja = "AB",
+                                                                                          .Usuario = cajero, .MontoApertura = 50},
+                                                      New List(Of TipoPago)))
+        Dim apertura As Integer = cajas.ObtenerUltimaApertura(numeroCaja).NumeroApertura
+        Dim cuadre As New CtrlCuadreCaja()
+        Dim linea As CuadreCaja = cuadre.ObtenerItems(apertura).Single()
+        Assert.Equal(forma.IdTipoPago, linea.TipoPago.IdTipoPago)
+        Assert.Equal(0.0, linea.MontoTesoreria)
+
+        Dim tesoreria As New CtrlTesoreria()
+        ConfirmandoMensajes(Sub() tesoreria.Guardar(New TesoreriaCab With {.Tipo = New Atributo With {.Id = 39}, .IdCajaBitacora = apertura,
+                                                                           .Observacion = "APERTURA", .Edicion = EnumEstatus.Edicion.Crear}))
+        Dim movimiento As TesoreriaCab = tesoreria.ObtenerItems(apertura).Single()
         movimiento.IdCajaBitacora = apertura
         movimiento.Monto = 40
-        movimiento.Observacion = "PASE TESORERIA"
-        movimiento.Estatus = EnumEstatus.EstadoPaseTesoreria.RegistradoEnTesoreria
         movimiento.TesoreriaDetalle = New List(Of TesoreriaDet) From {New TesoreriaDet With {.TipoPago = forma, .Monto = 40}}
-        Dim tipos As New List(Of TipoPago) From {
-            New TipoPago With {.IdTipoPago = forma.IdTipoPago, .Usuario = New EntidadNegocio.RALBETO.Usuario With {.Codigo = 1}, .Pase = 40}}
-        ConfirmandoMensajes(Sub() resultado = ctrl.GuardarPaseTesoreria(movimiento, tipos))
+        Dim pase As New TipoPago With {.NumeroApertura = apertura, .NumeroAperturaDet = linea.IdCajaBitacoraDet, .Usuario = cajero,
+                                       .NumeroCaja = numeroCaja, .IdTipoPago = forma.IdTipoPago, .CantidadTipoPago = 3,
+                                       .Fisico = 60, .Pase = 40, .Observacion = "CUADRADA"}
+        Dim resultado As Boolean
+        ConfirmandoMensajes(Sub() resultado = tesoreria.GuardarPaseTesoreria(movimiento, New List(Of TipoPago) From {pase}))
 
         Assert.True(resultado)
-        Assert.Equal({100.0, 40.0}, ctrl.ObtenerPases(apertura).Select(Function(p) p.Monto).ToArray())
-        Dim guardado As TesoreriaCab = ctrl.ObtenerItem(movimiento.IdTesoreria)
-        Assert.Equal(EnumEstatus.EstadoPaseTesoreria.RegistradoEnTesoreria, guardado.Estatus)
-        Assert.Equal("PASE TESORERIA", guardado.Observacion)
+        Dim cuadrada As CuadreCaja = cuadre.ObtenerItems(apertura).Single()
+        Assert.Equal(40.0, cuadrada.MontoTesoreria)
+        Assert.Equal(60.0, cuadrada.MontoFisico)
+        Assert.Equal(3, cuadrada.Cantidad)
+        ' Nothing was sold, so what is left to pass is what was taken (0) less the 40 passed.
+        Dim porPasar As CuadreCaja = cuadre.ObtenerItemsPorPasar(apertura).Single()
+        Assert.Equal(descripcion, porPasar.TipoPago.Descripcion)
+        Assert.Equal(-40.0, porPasar.Monto)
+        Assert.Equal(40, tesoreria.ObtenerPases(apertura).Single().Monto)
     End Sub
 
 End Class

@@ -92,6 +92,31 @@ Public Class TipoPagoTests
     End Sub
 
     <Fact>
+    Public Sub ConfiguracionPorCajaYPorImpresora_SeLeeConLasFormasDePago()
+        Dim descripcion As String = Unico("TARJETA ")
+        Dim forma As TipoPago = CrearForma(descripcion)
+        Dim caja As Integer = New Random().Next(1000, 900000)
+        Dim impresora As Integer = caja + 1
+        ' The register and printer screens of 003/025 write this configuration.
+        Dim cajas As New LogicaNegocio.SDS.CtrlCaja()
+        Dim configurada As New EntidadNegocio.SDS.Caja With {.NumeroCaja = caja, .ListaTipoPagos = New List(Of TipoPago) From {
+            New TipoPago With {.IdTipoPago = forma.IdTipoPago, .Seleccionado = True, .PtoVenta = True}}}
+        ConfirmandoMensajes(Sub() cajas.GuardarTipoPago(configurada))
+        cajas.GuardarTipoPagoImpresora2(New List(Of TipoPagoImpresora) From {
+            New TipoPagoImpresora With {.IImpresoraFiscal = impresora, .Descripcion = "TARJETA 03", .TipoPagoImpresora = 3}})
+
+        Dim deLaCaja As TipoPago = _ctrl.ObtenerItems(caja).Single()
+        Assert.Equal(forma.IdTipoPago, deLaCaja.IdTipoPago)
+        Assert.Equal(descripcion, deLaCaja.Descripcion)
+        Assert.Equal(EnumEstatus.Registro.Activo, deLaCaja.Status)
+        Assert.True(deLaCaja.PtoVenta)
+        Assert.False(deLaCaja.ImpuestoIGTF)
+        Dim deLaImpresora As TipoPagoImpresora = _ctrl.ObtenerItemsTipoPagoImpresora().Single(Function(t) t.NroImpresoraFiscal = impresora)
+        Assert.Equal("TARJETA 03", deLaImpresora.Descripcion)
+        Assert.Equal(3, deLaImpresora.TipoPagoImpresora)
+    End Sub
+
+    <Fact>
     Public Sub Guardar_AgregaYModificaUnaDenominacion()
         Dim ctrl As New CtrlDenominaciones()
         ctrl.ObtenerItems()

@@ -11,7 +11,8 @@ Public Class AccesoControladoTests
     End Sub
 
     ''' <summary>
-    ''' Opens the dialog as the callers do, types the login and password and accepts with F10.
+    ''' Opens the dialog as the callers do, types the login and password and accepts with F10;
+    ''' revisar sees a dialog that stays open and then closes it.
     ''' </summary>
     Private Function Autorizar(ByVal login As String, ByVal clave As String, Optional ByVal revisar As Action(Of frmAccesoControlado) = Nothing) As frmAccesoControlado
         Dim f As New frmAccesoControlado(Grupo, "", "")
@@ -21,8 +22,11 @@ Public Class AccesoControladoTests
                 Control(Of TextBox)(f, "txtPassword").Text = clave
                 Control(Of MenuAceptarCancelar)(f, "MenuAceptarCancelar1").TeclaPresionada(Keys.F10)
                 If revisar IsNot Nothing Then
+                    Assert.True(f.Visible)
                     revisar(f)
                     f.Close()
+                Else
+                    Assert.False(f.Visible, Control(Of Label)(f, "lblMensaje").Text)
                 End If
             End Sub)
         Return f
@@ -42,7 +46,6 @@ Public Class AccesoControladoTests
         ' A wrong password leaves the dialog open with its message, and nothing authorised.
         Dim rechazado As frmAccesoControlado = Autorizar(supervisor.Login, "clave9999",
             Sub(f)
-                Assert.False(f.IsDisposed)
                 Assert.Equal("Autenticación Incorrecta.!", Control(Of Label)(f, "lblMensaje").Text)
             End Sub)
         Assert.False(rechazado.AccionAutorizada)
@@ -53,11 +56,10 @@ Public Class AccesoControladoTests
     Public Sub AccesoControlado_UsuarioFueraDelGrupo_NoQuedaAutorizado()
         Dim cajero As Usuario = CrearUsuario("CAJERO", "clave1234")
 
+        ' The login was right, so the dialog ends by itself, but without authorisation and without
+        ' Salir: the caller shows "Usuario no autorizado".
         Dim f As frmAccesoControlado = Autorizar(cajero.Login, "clave1234")
 
-        ' The login was right, so the dialog ends, but without authorisation and without Salir:
-        ' the caller shows "Usuario no autorizado".
-        Assert.True(f.IsDisposed)
         Assert.False(f.AccionAutorizada)
         Assert.False(f.AccionSalir)
     End Sub

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -14,11 +12,13 @@ Friend Module Apoyo
     ''' </summary>
     Public Function MostrarDialogo(ByVal forma As Form, ByVal accion As Action) As DialogResult
         Dim fallo As Exception = Nothing
+        Dim mensajes As New List(Of String)
         AddHandler forma.Shown,
             Sub()
                 Try
                     Application.DoEvents()
-                    accion()
+                    mensajes.AddRange(Responder(DialogResult.OK, accion))
+                    If mensajes.Count > 0 Then Throw New Exception("Mensajes: " & String.Join(" | ", mensajes))
                 Catch ex As Exception
                     fallo = ex
                 End Try
@@ -27,6 +27,26 @@ Friend Module Apoyo
         Dim resultado As DialogResult = forma.ShowDialog()
         If fallo IsNot Nothing Then Throw New Exception("Fallo dentro del dialogo", fallo)
         Return resultado
+    End Function
+
+    ''' <summary>
+    ''' Runs accion while every message box it opens is answered with respuesta; returns the text
+    ''' of each box, caption first.
+    ''' </summary>
+    Public Function Responder(ByVal respuesta As DialogResult, ByVal accion As Action) As List(Of String)
+        Dim mensajes As New List(Of String)
+        Using reloj As New Timer With {.Interval = 50}
+            AddHandler reloj.Tick,
+                Sub()
+                    For Each caja As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+                        mensajes.Add(caja.Text & ": " & String.Join(" ", caja.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                        caja.DialogResult = respuesta
+                    Next
+                End Sub
+            reloj.Start()
+            accion()
+        End Using
+        Return mensajes
     End Function
 
     ''' <summary>
@@ -42,6 +62,14 @@ Friend Module Apoyo
     Public Sub Tecla(ByVal destino As Control, ByVal tecla As Keys)
         destino.GetType().GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic) _
             .Invoke(destino, New Object() {New KeyEventArgs(tecla)})
+    End Sub
+
+    ''' <summary>
+    ''' Types a character on a control, as the keyboard does.
+    ''' </summary>
+    Public Sub Caracter(ByVal destino As Control, ByVal caracter As Char)
+        destino.GetType().GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(destino, New Object() {New KeyPressEventArgs(caracter)})
     End Sub
 
     ''' <summary>

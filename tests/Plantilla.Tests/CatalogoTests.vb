@@ -88,7 +88,7 @@ Public Class CatalogoTests
 
                 Control(Of Button)(f, "btnMarcarTodo").PerformClick()
                 Control(Of Button)(f, "btnEliTodo").PerformClick()
-                grid.Rows(1).Cells("sel").Value = True
+                grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("nomusuario").Value) = segundo.Login).Cells("sel").Value = True
                 Control(Of Button)(f, "btnAceptar").PerformClick()
             End Sub)
 

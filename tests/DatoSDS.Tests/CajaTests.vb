@@ -1,0 +1,69 @@
+Imports EntidadNegocio.FMS
+Imports EntidadNegocio.RALBETO
+
+''' <summary>
+''' A register's day through CtrlCaja and CtrlAperturaCaja: configured for a station, opened,
+''' topped up, counted and closed.
+''' </summary>
+Public Class CajaTests
+
+    Public Sub New()
+        IniciarSesion()
+    End Sub
+
+    <Fact>
+    Public Sub Caja_SeConfiguraSeAbreSeMueveSeCuentaYSeCierra()
+        Dim efectivo As TipoPago = FormaDePago(Unico("EFECTIVO "))
+        Dim estacion As String = Unico("ESTACION")
+        Dim ctrl As New CtrlCaja()
+
+        Dim caja As Caja = ConfigurarCaja(estacion, "Z1B8000999", {efectivo})
+        Assert.Equal(estacion, caja.NombreEstacion)
+        Assert.Equal("Z1B8000999", caja.Serie)
+        Assert.Equal(EnumImpresoras.Impresoras.HKA, caja.TipoImpresoraFiscal)
+        Assert.True(caja.EsPullFiscal)
+        Assert.Equal({efectivo.IdTipoPago}, ctrl.ObtenerFormaPagoApertura(caja.NumeroCaja).Select(Function(f) f.IdTipoPago).ToArray())
+
+        Dim apertura As AperturaCaja = AbrirCaja(caja, 100D)
+        Assert.Equal("AB", apertura.Status)
+        Assert.Equal(Usuario, apertura.UsuarioCajero.Codigo)
+        Assert.Equal(Date.Today, apertura.FechaApertura.Date)
+        Assert.Equal("AB", ctrl.ObtenerUltimaApertura(caja.NumeroCaja).EstatusCaja)
+
+        ' A second opening while the register is open is refused.
+        Dim rechazo As ApplicationException = Assert.Throws(Of ApplicationException)(
+            Sub() ConfirmandoMensajes(Sub() ctrl.GuardarApertura(Apertura(caja, 10D), LineasApertura(caja, 10D))))
+        Assert.Contains("abierta", rechazo.Message)
+        Assert.Single(New CtrlAperturaCaja().ObtenerAperturasPorFecha(caja.NumeroCaja, Date.Today))
+
+        ' Cash in: 50 more in the same form.
+        Dim resultado As Boolean
+        ConfirmandoMensajes(Sub() resultado = ctrl.GuardarFlujoCaja(Apertura(caja, 50D), LineasApertura(caja, 50D)))
+        Assert.True(resultado)
+        Dim movimientos As List(Of TipoPago) = ctrl.ObtenerMovimientosTipoPagos(apertura.NumeroApertura)
+        Dim movimiento As TipoPago = movimientos.Single(Function(m) m.IdTipoPago = efectivo.IdTipoPago)
+        Assert.Equal(150.0, movimiento.Apertura)
+        Assert.Equal(0D, movimiento.Sistema)
+
+        ' Counted: 148 in the drawer.
+        movimiento.Fisico = 148
+        movimiento.Observacion = "FALTAN 2"
+        Dim cajero As New Caja With {.NumeroCaja = caja.NumeroCaja, .Usuario = New Usuario With {.Codigo = Usuario}}
+        Assert.True(ctrl.GuardarMovimientos(cajero, movimientos))
+        Dim contado As TipoPago = ctrl.ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = efectivo.IdTipoPago)
+        Assert.Equal(148.0, contado.Fisico)
+        Assert.Equal("FALTAN 2", contado.Observacion)
+
+        ' Closed: the register can be opened again.
+        Dim cierre As New Caja With {.NumeroCaja = caja.NumeroCaja, .NumeroApertura = apertura.NumeroApertura, .EstatusCaja = "CE",
+                                     .FechaCierre = Date.Now, .Usuario = New Usuario With {.Codigo = Usuario}}
+        Assert.True(ctrl.GuardarCierre(cierre, ctrl.ObtenerMovimientosTipoPagos(apertura.NumeroApertura)))
+        Dim cerrada As AperturaCaja = New CtrlAperturaCaja().ObtenerUltimaApertura(caja.NumeroCaja)
+        Assert.Equal(apertura.NumeroApertura, cerrada.NumeroApertura)
+        Assert.Equal("CE", cerrada.Status)
+        Assert.Equal("CE", New CtrlAperturaCaja().ObtenerAperturasPorFecha(caja.NumeroCaja, Date.Today).Single().Status)
+        Assert.True(ctrl.ObtenerCierreDiarioValido(caja.NumeroCaja, 1))
+        Assert.True(ctrl.ObtenerCierreDiarioValido(caja.NumeroCaja, 2))
+    End Sub
+
+End Class
