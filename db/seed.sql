@@ -304,3 +304,15 @@ INSERT INTO PUERTODISPLAY (IPUERTO, VDESCRIPCION) VALUES (1, 'NINGUNO'), (2, 'CO
 
 -- The statuses of a web order.
 INSERT INTO ESTATUSPEDIDOWEB (IESTATUS, VESTATUS) VALUES (1, 'PENDIENTE'), (2, 'EN PROCESO'), (3, 'FACTURADO'), (4, 'ANULADO');
+
+-- ---------------------------------------------------------------------------------------------
+-- DatoMMS.Compras
+-- ---------------------------------------------------------------------------------------------
+-- The kinds of supplier and the withholdings the supplier screen offers; a new supplier takes
+-- the first of each.
+INSERT INTO TIPOPROVEEDOR (ITIPOPROVEEDOR, VDESCRIPCION) VALUES (1, 'BIENES'), (2, 'SERVICIOS');
+INSERT INTO RETENCIONIVA (IRETENCION, VDESCRIPCION, NBASEIMPONIBLE, NTASA) VALUES
+    (1, 'RETENCION DEL 75%', 100, 75),
+    (2, 'RETENCION DEL 100%', 100, 100);
+INSERT INTO RETENCIONISLR (IRETENCION, VDESCRIPCION, NBASEIMPONIBLE, NTASA) VALUES
+    (1, 'SIN RETENCION', 100, 0);

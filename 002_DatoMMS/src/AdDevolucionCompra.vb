@@ -104,7 +104,7 @@ Public Class AdDevolucionCompra
 
             Dim _AdCompra As New AdCompra
 
-            Dim _ListadoProductosCompra As New List(Of CompraDet)
+            Dim _ListadoProductosCompra As List(Of CompraDet) = _AdCompra.ObtenerDetalleCompra(_idCompra)
 
             Dim _NewDevolucionDet As DevolucionCompraDet
             Dim _ListadoProductosDevolucion As New List(Of DevolucionCompraDet)
@@ -120,6 +120,7 @@ Public Class AdDevolucionCompra
                 _NewDevolucionDet.Producto.Precio = NewDetCompra.Producto.Precio
                 ' Inventarios and Descuentos are assigned by reference. The return line and the
                 ' purchase line share the same list instances.
+                NewDetCompra.Inventarios = ObtenerUbicacionesProductosDevolucion(0, NewDetCompra.Producto.Id)
                 _NewDevolucionDet.Inventarios = NewDetCompra.Inventarios
                 _NewDevolucionDet.CantidadRecibida = NewDetCompra.CantidadRecibida
                 _NewDevolucionDet.CantidadDevuelta = NewDetCompra.CantidadDevuelta

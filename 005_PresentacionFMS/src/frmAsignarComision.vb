@@ -116,7 +116,7 @@ Public Class frmAsignarComision
                     ac.IdComision = CType(nodoUsu.Parent.Name.ToString(), Integer)
                     ac.Usuario = New Usuario
                     ac.IdUsuario = CType(nodoUsu.Name, Integer)
-                    ac.Estatus = EnumEstatus.Registro
+                    ac.Estatus = EnumEstatus.Registro.Activo
                     lista.Add(ac)
                     ac = Nothing
                 Next

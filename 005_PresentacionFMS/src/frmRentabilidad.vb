@@ -155,7 +155,7 @@ Public Class frmRentabilidad
 
             ' Keeps only products with Registro status and orders them by description. A combo
             ' with nothing selected passes 0 for its filter.
-            Me._lstProductos = Me._ctrlProducto.ObtenerRentabilidadProductos(_idTipoP, _idFabricante, _idCategoria, _idSubcategoria).FindAll(Function(f) f.Producto.Estatus = EnumEstatus.Registro).OrderBy(Function(f) f.Producto.Descripcion).ToList
+            Me._lstProductos = Me._ctrlProducto.ObtenerRentabilidadProductos(_idTipoP, _idFabricante, _idCategoria, _idSubcategoria).FindAll(Function(f) f.Producto.Estatus = EnumEstatus.Registro.Activo).OrderBy(Function(f) f.Producto.Descripcion).ToList
 
 
             'Verifico si el Producto es Regulado
@@ -190,7 +190,7 @@ Public Class frmRentabilidad
     Public Sub CargarFabricantes()
 
         Dim _ctrlFabricante As New CtrlFabricante
-        Me._fabricantes = _ctrlFabricante.ObtenerItems.FindAll(Function(f) f.Estatus = EnumEstatus.Registro).OrderBy(Function(f) f.Descripcion).ToList
+        Me._fabricantes = _ctrlFabricante.ObtenerItems.FindAll(Function(f) f.Estatus = EnumEstatus.Registro.Activo).OrderBy(Function(f) f.Descripcion).ToList
         Call MostrarFabricantes()
     End Sub
     Public Sub MostrarFabricantes()
@@ -204,7 +204,7 @@ Public Class frmRentabilidad
 
     Public Sub CargarTipos()
         Dim _ctrlTipo As New CtrlTipoProducto
-        Me._tipos = _ctrlTipo.ObtenerItems.FindAll(Function(f) f.Estatus = EnumEstatus.Registro).OrderBy(Function(f) f.Descripcion).ToList
+        Me._tipos = _ctrlTipo.ObtenerItems.FindAll(Function(f) f.Estatus = EnumEstatus.Registro.Activo).OrderBy(Function(f) f.Descripcion).ToList
         Call MostrarTipos()
     End Sub
     Public Sub MostrarTipos()
@@ -216,7 +216,7 @@ Public Class frmRentabilidad
 
     Public Sub CargarCategorias()
         Dim _ctrlCategoria As New CtrlCategoria
-        Me._categorias = _ctrlCategoria.ObtenerItems.FindAll(Function(f) f.Estatus = EnumEstatus.Registro).OrderBy(Function(f) f.Descripcion).ToList
+        Me._categorias = _ctrlCategoria.ObtenerItems.FindAll(Function(f) f.Estatus = EnumEstatus.Registro.Activo).OrderBy(Function(f) f.Descripcion).ToList
         Call MostrarCategorias()
     End Sub
     Public Sub MostrarCategorias()

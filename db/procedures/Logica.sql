@@ -181,14 +181,16 @@ END$$
 
 -- ---------------------------------------------------------------- purchase orders
 
--- The supplier's orders to transmit: sent (TESTATUS 2) and not yet gone out (DFECHAENVIO).
+-- The supplier's orders to transmit: sent (TESTATUS 2, as the order screens leave them) and not
+-- yet transmitted, which USP_ACT_ESTADO_ORDENCOMPRA records in the order's audit.
 DROP PROCEDURE IF EXISTS USP_CONORDENCOMPRACORREO$$
 CREATE PROCEDURE USP_CONORDENCOMPRACORREO(IN p_IProveedor INT)
 BEGIN
-    SELECT IORDENCOMPRA AS NROPEDIDO, IPROVEEDOR
-    FROM ORDENCOMPRACAB
-    WHERE IPROVEEDOR = p_IProveedor AND TESTATUS = 2 AND DFECHAENVIO IS NULL
-    ORDER BY IORDENCOMPRA;
+    SELECT c.IORDENCOMPRA AS NROPEDIDO, c.IPROVEEDOR
+    FROM ORDENCOMPRACAB c
+    WHERE c.IPROVEEDOR = p_IProveedor AND c.TESTATUS = 2
+      AND NOT EXISTS (SELECT 1 FROM ORDENCOMPRAAUDITORIA a WHERE a.IORDENCOMPRA = c.IORDENCOMPRA AND a.ESTATUS = 'TRANSMITIDA')
+    ORDER BY c.IORDENCOMPRA;
 END$$
 
 -- The lines of an order as the supplier takes them: our client code at the supplier, the product's
@@ -209,10 +211,13 @@ BEGIN
     ORDER BY d.IDETALLE;
 END$$
 
+-- The order has gone out to the supplier: it stays sent and its audit says so.
 DROP PROCEDURE IF EXISTS USP_ACT_ESTADO_ORDENCOMPRA$$
 CREATE PROCEDURE USP_ACT_ESTADO_ORDENCOMPRA(IN p_IORDENCOMPRA INT)
 BEGIN
-    UPDATE ORDENCOMPRACAB SET TESTATUS = 2, DFECHAENVIO = NOW() WHERE IORDENCOMPRA = p_IORDENCOMPRA;
+    UPDATE ORDENCOMPRACAB SET TESTATUS = 2, DFECHAENVIO = IFNULL(DFECHAENVIO, NOW()) WHERE IORDENCOMPRA = p_IORDENCOMPRA;
+    INSERT INTO ORDENCOMPRAAUDITORIA (IORDENCOMPRA, ESTATUS, NROPEDIDO, OBSERVACIONES)
+    VALUES (p_IORDENCOMPRA, 'TRANSMITIDA', p_IORDENCOMPRA, 'PEDIDO TRANSMITIDO AL PROVEEDOR');
 END$$
 
 -- ---------------------------------------------------------------- invoices

@@ -1,6 +1,7 @@
 Imports Dato.CMS
 Imports EntidadNegocio.CMS
 Imports EntidadNegocio.General
+Imports EntidadNegocio.MMS
 Imports EntidadNegocio.RALBETO
 Imports LogicaNegocio.CMS
 Imports Xunit
@@ -198,6 +199,43 @@ Public Class CmsTests
         Dim ex As Exception = Assert.Throws(Of Exception)(Function() ctrl.GuardarValores(repetido))
         Assert.Equal("Existen registros con datos repetidos", ex.Message)
         Assert.Equal(1L, CLng(Fila("SELECT COUNT(*) AS N FROM VALORPARAMETRO WHERE IPARAMETRO = @p0", idParametro)("N")))
+    End Sub
+
+    <Fact>
+    Public Sub ImportarInventario_GuardaElProductoYSuExistencia_YUnoSinCodigoDeBarrasSeRechaza()
+        Configuracion.Usuario = New Usuario With {.Codigo = 1}
+        Dim codigo As String = "I" & Sufijo()
+        ' A product as frmImportarInventario's Inicializador and LlenarGrid make it.
+        Dim producto As New Producto With {.Edicion = EnumEstatus.Edicion.Nuevo, .Codigo = codigo, .CodigoBarras = "B" & codigo,
+            .Descripcion = "IMPORTADO " & codigo, .Tipo = New TipoProducto, .Presentacion = New Presentacion,
+            .Inventario = New Inventario, .ProductoDet = New ProductoDet, .Equivalentes = New List(Of Producto),
+            .Detalle = New List(Of ProductoDet), .Categoria = New Categoria, .Fabricante = New Fabricante,
+            .Proveedores = New List(Of EntidadNegocio.MMS.Proveedor), .Atributos = New List(Of Atributo), .Iva = New Iva,
+            .Genericos = New List(Of Producto)}
+        producto.Inventario.UbicacionId = 1
+        producto.Inventario.LoteCodigo = "L" & codigo
+        producto.Inventario.LoteFechaExpiracion = "31/01/2030"
+        producto.Cantidad = 12
+        producto.CostoBruto = 4D
+        producto.CostoNeto = 3.5D
+        Dim ctrl As New CtrlImportarInventario
+        Dim avance As New List(Of Integer)
+        AddHandler ctrl.Progreso, Sub(maximo, valor) avance.Add(valor)
+
+        Assert.True(ctrl.Guardar(New List(Of Producto) From {producto}))
+
+        Assert.Equal({1}, avance)
+        Assert.NotEqual(0, producto.Id)
+        Dim existencia As Dictionary(Of String, Object) = Fila(
+            "SELECT L.VLOTE, L.DFECHAEXP, L.NCOSTO, I.ICANTIDAD FROM LOTE L JOIN INVENTARIO I ON I.ILOTE = L.ILOTE " &
+            "WHERE L.IPRODUCTO = @p0 AND I.IUBICACION = 1", producto.Id)
+        Assert.Equal("L" & codigo, existencia("VLOTE"))
+        Assert.Equal(New Date(2030, 1, 31), CDate(existencia("DFECHAEXP")))
+        Assert.Equal(3.5D, CDec(existencia("NCOSTO")))
+        Assert.Equal(12, CInt(existencia("ICANTIDAD")))
+
+        Dim sinCodigo As New Producto With {.Codigo = "X" & codigo, .Descripcion = "X", .CodigoBarras = " "}
+        Assert.Throws(Of Exception)(Function() ctrl.Guardar(New List(Of Producto) From {sinCodigo}))
     End Sub
 
     <Fact>

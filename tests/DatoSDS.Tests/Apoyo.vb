@@ -131,12 +131,12 @@ Friend Module Apoyo
     Public Function AbrirCaja(ByVal caja As Caja, ByVal monto As Decimal) As AperturaCaja
         Dim ctrl As New CtrlCaja()
         Dim resultado As Boolean
-        ConfirmandoMensajes(Sub() resultado = ctrl.GuardarApertura(Apertura(caja, monto), LineasApertura(caja, monto)))
+        ConfirmandoMensajes(Sub() resultado = ctrl.GuardarApertura(DatosApertura(caja, monto), LineasApertura(caja, monto)))
         Assert.True(resultado)
         Return New CtrlAperturaCaja().ObtenerUltimaApertura(caja.NumeroCaja)
     End Function
 
-    Public Function Apertura(ByVal caja As Caja, ByVal monto As Decimal) As Caja
+    Public Function DatosApertura(ByVal caja As Caja, ByVal monto As Decimal) As Caja
         Return New Caja With {.NumeroCaja = caja.NumeroCaja, .NombreEstacion = caja.NombreEstacion, .MontoApertura = monto,
                               .EstatusCaja = "AB", .Usuario = New Usuario With {.Codigo = Usuario}}
     End Function

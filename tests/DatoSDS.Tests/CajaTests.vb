@@ -32,13 +32,13 @@ Public Class CajaTests
 
         ' A second opening while the register is open is refused.
         Dim rechazo As ApplicationException = Assert.Throws(Of ApplicationException)(
-            Sub() ConfirmandoMensajes(Sub() ctrl.GuardarApertura(Apertura(caja, 10D), LineasApertura(caja, 10D))))
+            Sub() ConfirmandoMensajes(Sub() ctrl.GuardarApertura(DatosApertura(caja, 10D), LineasApertura(caja, 10D))))
         Assert.Contains("abierta", rechazo.Message)
         Assert.Single(New CtrlAperturaCaja().ObtenerAperturasPorFecha(caja.NumeroCaja, Date.Today))
 
         ' Cash in: 50 more in the same form.
         Dim resultado As Boolean
-        ConfirmandoMensajes(Sub() resultado = ctrl.GuardarFlujoCaja(Apertura(caja, 50D), LineasApertura(caja, 50D)))
+        ConfirmandoMensajes(Sub() resultado = ctrl.GuardarFlujoCaja(DatosApertura(caja, 50D), LineasApertura(caja, 50D)))
         Assert.True(resultado)
         Dim movimientos As List(Of TipoPago) = ctrl.ObtenerMovimientosTipoPagos(apertura.NumeroApertura)
         Dim movimiento As TipoPago = movimientos.Single(Function(m) m.IdTipoPago = efectivo.IdTipoPago)

@@ -93,11 +93,11 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
-    ''' An order to the supplier confirmed for sending (status Enviada, not yet gone out), with
-    ''' the given product and units on each line.
+    ''' An order to the supplier confirmed for sending (status Enviada, as the order screens leave
+    ''' it before they hand it to the service), with the given product and units on each line.
     ''' </summary>
     Public Function CrearOrden(ByVal idProveedor As Integer, ParamArray lineas() As Integer) As Integer
-        Ejecutar("INSERT INTO ORDENCOMPRACAB (IPROVEEDOR, TESTATUS) VALUES (@p0, 2)", idProveedor)
+        Ejecutar("INSERT INTO ORDENCOMPRACAB (IPROVEEDOR, TESTATUS, DFECHAENVIO) VALUES (@p0, 2, NOW())", idProveedor)
         Dim id As Integer = CInt(Valor("SELECT MAX(IORDENCOMPRA) FROM ORDENCOMPRACAB WHERE IPROVEEDOR = @p0", idProveedor))
         For i As Integer = 0 To lineas.Length - 1 Step 2
             Ejecutar("INSERT INTO ORDENCOMPRADET (IORDENCOMPRA, IPRODUCTO, IPROVEEDOR, ICANTIDAD) VALUES (@p0, @p1, @p2, @p3)",
@@ -106,8 +106,11 @@ Friend Module Apoyo
         Return id
     End Function
 
+    ''' <summary>
+    ''' Whether the order has gone out to the supplier: its audit holds the transmission.
+    ''' </summary>
     Public Function Enviada(ByVal idOrden As Integer) As Boolean
-        Return Valor("SELECT DFECHAENVIO FROM ORDENCOMPRACAB WHERE IORDENCOMPRA = @p0", idOrden) IsNot Nothing
+        Return "TRANSMITIDA".Equals(Valor("SELECT ESTATUS FROM ORDENCOMPRAAUDITORIA WHERE IORDENCOMPRA = @p0", idOrden))
     End Function
 
     ''' <summary>

@@ -223,10 +223,10 @@ Public Class ServicioProveedoresTests
         Dim rif As String = "J" & Sufijo()
         Dim id As Integer = CrearProveedor(rif)
         Ejecutar("UPDATE PROVEEDOR SET ENVIOCORREOEXCEL = 1 WHERE IPROVEEDOR = @p0", id)
-        If CLng(Valor("SELECT COUNT(*) FROM PARAMETROCORREO WHERE ITIPODOCUMENTO = 1")) = 0 Then
-            Ejecutar("INSERT INTO PARAMETROCORREO (ITIPODOCUMENTO, RUTA_DOCUMENTO, NOMBRE_REMITENTE, CORREO_REMITENTE, CLAVECORREO_REMITENTE, VBODY, VHOST, VSUBJECT, VNOMBREDOCUMENTO) " &
-                     "VALUES (1, 'ordenes', 'COMPRAS', 'compras@farmacia.test', 'clave', 'Orden adjunta', '127.0.0.1', 'ORDEN DE COMPRA', 'ORDEN')")
-        End If
+        ' The orders' mail settings name this machine's mail server.
+        Ejecutar("DELETE FROM PARAMETROCORREO WHERE ITIPODOCUMENTO = 1")
+        Ejecutar("INSERT INTO PARAMETROCORREO (ITIPODOCUMENTO, RUTA_DOCUMENTO, NOMBRE_REMITENTE, CORREO_REMITENTE, CLAVECORREO_REMITENTE, VBODY, VHOST, VSUBJECT, VNOMBREDOCUMENTO) " &
+                 "VALUES (1, 'ordenes', 'COMPRAS', 'compras@farmacia.test', 'clave', 'Orden adjunta', '127.0.0.1', 'ORDEN DE COMPRA', 'ORDEN')")
         Dim orden As Integer = CrearOrden(id, CrearProducto(id, "M-" & rif, "B" & rif), 2)
 
         Call New ServicioWeb().EnviarCorreoExel(Proveedor(rif))
