@@ -8,6 +8,8 @@ BuildRoot="${BuildRoot:-$PWD/build/}"
 export BuildRoot
 dotnet build PRD.sln -nologo -clp:ErrorsOnly
 if [ -x scripts/services.sh ]; then scripts/services.sh; fi
+if [ -x scripts/ftp.sh ]; then scripts/ftp.sh; fi
+if [ -x scripts/smtp.sh ]; then scripts/smtp.sh; fi
 if [ -x db/load.sh ]; then db/load.sh; fi
 packages="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')"
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"

@@ -74,47 +74,54 @@ Partial Class frmImpresoraFiscal
         '
         'ColId
         '
-        Me.ColId.DataPropertyName = "True"
+        Me.ColId.DataPropertyName = "IImpresoraFiscal"
         Me.ColId.HeaderText = "Id"
         Me.ColId.Name = "ColId"
-        Me.ColId.Width = IImpresoraFiscal
+        Me.ColId.ReadOnly = True
+        Me.ColId.Width = 50
         '
         'ColCaja
         '
+        Me.ColCaja.DataPropertyName = "ICaja"
         Me.ColCaja.HeaderText = "Caja"
         Me.ColCaja.Name = "ColCaja"
-        Me.ColCaja.Width = ICaja
+        Me.ColCaja.Width = 60
         '
         'ColModelo
         '
+        Me.ColModelo.DataPropertyName = "IImpresora"
         Me.ColModelo.HeaderText = "Modelo"
         Me.ColModelo.Name = "ColModelo"
-        Me.ColModelo.Width = IImpresora
+        Me.ColModelo.Width = 160
         '
         'ColPuerto
         '
+        Me.ColPuerto.DataPropertyName = "Puerto"
         Me.ColPuerto.HeaderText = "Puerto"
         Me.ColPuerto.Name = "ColPuerto"
-        Me.ColPuerto.Width = Puerto
+        Me.ColPuerto.Width = 80
         '
         'ColSerial
         '
+        Me.ColSerial.DataPropertyName = "Serial"
         Me.ColSerial.HeaderText = "Serial"
         Me.ColSerial.Name = "ColSerial"
-        Me.ColSerial.Width = Serial
+        Me.ColSerial.Width = 120
         '
         'ColIGTF
         '
+        Me.ColIGTF.DataPropertyName = "BIGTF"
         Me.ColIGTF.HeaderText = "IGTF"
         Me.ColIGTF.Name = "ColIGTF"
-        Me.ColIGTF.Width = BIGTF
+        Me.ColIGTF.Width = 50
         '
         'ColTipoPago
         '
         Me.ColTipoPago.HeaderText = ""
         Me.ColTipoPago.Name = "ColTipoPago"
-        Me.ColTipoPago.ReadOnly = True
-        Me.ColTipoPago.Width = None
+        Me.ColTipoPago.Text = "Tipos de Pago"
+        Me.ColTipoPago.UseColumnTextForButtonValue = True
+        Me.ColTipoPago.Width = 100
         '
         'frmImpresoraFiscal
         '
