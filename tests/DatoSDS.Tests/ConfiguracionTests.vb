@@ -21,7 +21,8 @@ Public Class ConfiguracionTests
         Assert.Equal(12D, actual.Precio)
         Assert.Equal(7D, actual.Costo)
         Assert.Equal(0.3D, actual.PrecioDolar)
-        Dim historico As ListaPrecio = ctrl.obtenerHistoricoListaPrecio(producto).Single()
+        ' The newest earlier price comes first.
+        Dim historico As ListaPrecio = ctrl.obtenerHistoricoListaPrecio(producto).First()
         Assert.Equal(10D, historico.PrecioHistorico)
         Assert.Equal(6D, historico.CostoHistorico)
         Assert.Equal(40D, historico.RentabilidadH)
