@@ -65,7 +65,7 @@ Public Class frmOrdenCompra3
         Try
             Dim proveedorCtrl As New CtrlProveedor
             ' The header supplier is loaded here only to compare its URL before sending.
-            _proveedor = proveedorCtrl.ObtenerItemLight(_ordenCompra.Proveedor.Id, EntidadNegocio.General.EnumBuscarPor.Proveedor)
+            _proveedor = proveedorCtrl.ObtenerItemLight(_ordenCompra.Proveedor.Id, EntidadNegocio.General.EnumBuscarPor.Proveedor.Codigo)
         Catch ex As Exception
             MessageBox.Show("Se produjo un error al cargar la información", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

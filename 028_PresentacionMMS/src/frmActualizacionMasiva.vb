@@ -123,7 +123,7 @@ Public Class frmActualizacionMasiva
 
             ' Only items with Estatus Registro are listed, sorted by description. The "TODAS"
             ' entry is added after sorting, so it sits last.
-            _tipos = (From f As EntidadNegocio.MMS.TipoProducto In ctrl.ObtenerItems().FindAll(Function(f) f.Estatus = EntidadNegocio.General.EnumEstatus.Registro)
+            _tipos = (From f As EntidadNegocio.MMS.TipoProducto In ctrl.ObtenerItems().FindAll(Function(f) f.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo)
                       Order By f.Descripcion).ToList()
 
             Dim fila As New EntidadNegocio.MMS.TipoProducto
@@ -153,7 +153,7 @@ Public Class frmActualizacionMasiva
         Try
             Dim ctrl As New LogicaNegocio.MMS.CtrlFabricante
 
-            _fabricantes = (From f As EntidadNegocio.MMS.Fabricante In ctrl.ObtenerItems().FindAll(Function(f) f.Estatus = EntidadNegocio.General.EnumEstatus.Registro)
+            _fabricantes = (From f As EntidadNegocio.MMS.Fabricante In ctrl.ObtenerItems().FindAll(Function(f) f.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo)
                             Order By f.Descripcion).ToList()
 
             Dim fila As New EntidadNegocio.MMS.Fabricante

@@ -103,7 +103,7 @@ Public Class frmAjusteInventario
     Private Sub MostrarAjusteInventario()
         Me.dgInventario.AutoGenerateColumns = False
         Me.dgInventario.DataSource = Nothing
-        Me.dgInventario.DataSource = Me._ajuste.Ajustes.FindAll(Function(b) b.Estatus = EnumEstatus.Registro)
+        Me.dgInventario.DataSource = Me._ajuste.Ajustes.FindAll(Function(b) b.Estatus = EnumEstatus.Registro.Activo)
     End Sub
 
     ''' <summary>
@@ -131,7 +131,7 @@ Public Class frmAjusteInventario
         _inventario.Cantidad = _inv.Cantidad
         _inventario.AjusteCantidad = _inv.AjusteCantidad
         _inventario.MotivoID = _inv.MotivoID
-        _inventario.Estatus = EnumEstatus.Registro
+        _inventario.Estatus = EnumEstatus.Registro.Activo
         _inventario.Bloqueado = Bloqueado
         _inventario.Observacion = _inv.Observacion
         _ajuste.Ajustes.Add(_inventario)
@@ -329,7 +329,7 @@ Public Class frmAjusteInventario
             If ValidarGrid() Then
                 ' Only Registro lines are sent. If Aceptar returns False, the lines stay in memory
                 ' so the save can be retried.
-                If _ctrlAjusteInventario.Aceptar(Me._ajuste.Ajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro).ToList(), _ajuste.Origen) Then
+                If _ctrlAjusteInventario.Aceptar(Me._ajuste.Ajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo).ToList(), _ajuste.Origen) Then
                     MessageBox.Show("Información guardada con exito", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     UtilidadPlantilla.LimpiarControles(Me.gbAjuste)
                     _ajuste.Ajustes.Clear()
@@ -509,7 +509,7 @@ Public Class frmAjusteInventario
                                               And x.UbicacionId = _invent.UbicacionId _
                                               And x.LoteCodigo = _invent.LoteCodigo _
                                               And x.LoteFechaExpiracion = _invent.LoteFechaExpiracion _
-                                              And x.Estatus = EnumEstatus.Registro) Then
+                                              And x.Estatus = EnumEstatus.Registro.Activo) Then
                     AsociarDatos(_invent, False)
                     MostrarAjusteInventario()
                 Else
@@ -529,7 +529,7 @@ Public Class frmAjusteInventario
         Try
             Me.dgInventario.EndEdit()
             If Me.dgInventario.RowCount > 0 Then
-                If Me._ajuste.Ajustes.Exists(Function(x) x.Seleccionado And x.Estatus = EnumEstatus.Registro) Then
+                If Me._ajuste.Ajustes.Exists(Function(x) x.Seleccionado And x.Estatus = EnumEstatus.Registro.Activo) Then
                     For Each i As AjusteInventarioDet In Me._ajuste.Ajustes.FindAll(Function(x) x.Seleccionado)
                         With i
 
@@ -584,7 +584,7 @@ Public Class frmAjusteInventario
             Me.dgInventario.DataSource = Nothing
             ' The search text is upper-cased and Contains is case-sensitive, so only upper-case
             ' descriptions match.
-            Me.dgInventario.DataSource = Me._ajuste.Ajustes.FindAll(Function(x) x.ProductoDescripcion.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And x.Estatus = EnumEstatus.Registro)
+            Me.dgInventario.DataSource = Me._ajuste.Ajustes.FindAll(Function(x) x.ProductoDescripcion.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And x.Estatus = EnumEstatus.Registro.Activo)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try

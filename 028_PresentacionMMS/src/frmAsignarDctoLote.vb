@@ -89,7 +89,7 @@ Public Class frmAsignarDctoLote
     Public Sub CargarTipos()
         Dim _ctrlTipos As New CtrlTipoProducto
         ' Only types with status Registro are offered, ordered by description.
-        _tipos = (From f In _ctrlTipos.ObtenerItems Where f.Estatus = EnumEstatus.Registro Order By f.Descripcion).ToList
+        _tipos = (From f In _ctrlTipos.ObtenerItems Where f.Estatus = EnumEstatus.Registro.Activo Order By f.Descripcion).ToList
     End Sub
     Public Sub MostrarTipos()
         ' The members are set before DataSource so the combo binds once, with Id as the value and

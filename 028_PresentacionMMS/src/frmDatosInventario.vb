@@ -57,15 +57,15 @@ Public Class frmDatosInventario
         Try
             If valorBuscado = String.Empty Then
                 'Búsqueda en BD
-                binding = _ctrlProducto.ObtenerProductos.FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro)
+                binding = _ctrlProducto.ObtenerProductos.FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo)
             Else
                 Select Case columnaBuscada
                     Case 0 ' Buscar por Código de producto caso 0
-                        binding = _ctrlProducto.ObtenerItemsLight(valorBuscado, EntidadNegocio.General.EnumBuscarPor.Producto.Codigo).FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro)
+                        binding = _ctrlProducto.ObtenerItemsLight(valorBuscado, EntidadNegocio.General.EnumBuscarPor.Producto.Codigo).FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo)
                     Case 1 'Buscar por Descripcion de producto caso 1
-                        binding = _ctrlProducto.ObtenerItemsLight(valorBuscado, EntidadNegocio.General.EnumBuscarPor.Producto.Descripcion).FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro)
+                        binding = _ctrlProducto.ObtenerItemsLight(valorBuscado, EntidadNegocio.General.EnumBuscarPor.Producto.Descripcion).FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo)
                     Case 2 'Buscar por Nombre Comercial caso 2
-                        binding = _ctrlProducto.ObtenerItemsLight(valorBuscado, EntidadNegocio.General.EnumBuscarPor.Producto.NombreComercial).FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro)
+                        binding = _ctrlProducto.ObtenerItemsLight(valorBuscado, EntidadNegocio.General.EnumBuscarPor.Producto.NombreComercial).FindAll(Function(x) x.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo)
                 End Select
             End If
         Catch ex As Exception
@@ -151,7 +151,7 @@ Public Class frmDatosInventario
 
             _listaUbicaciones = _ctrlUbicacion.ObtenerItems
             ' Only active and editable locations can be chosen.
-            cmbUbicacion.DataSource = _listaUbicaciones.Where(Function(a) a.Estatus = EntidadNegocio.General.EnumEstatus.Registro And a.Editable = True).Select(Function(a) a).ToList()
+            cmbUbicacion.DataSource = _listaUbicaciones.Where(Function(a) a.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo And a.Editable = True).Select(Function(a) a).ToList()
             cmbUbicacion.DisplayMember = "Descripcion"
             cmbUbicacion.ValueMember = "Id"
         Catch ex As Exception
@@ -299,7 +299,7 @@ Public Class frmDatosInventario
                                                     And a.UbicacionId = _ubicacionId _
                                                     And a.LoteCodigo = _loteCodigo _
                                                     And a.LoteFechaExpiracion = _loteFechaExpiracion _
-                                                    And a.Estatus = EntidadNegocio.General.EnumEstatus.Registro) Then
+                                                    And a.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo) Then
 
                         ' Setting DialogResult closes the modal dialog. The caller then reads the
                         ' filled Inventario.

@@ -62,7 +62,7 @@ Public Class frmMonitorOrdenCompra
             ' keeps its previous value.
             Dim _proveedorId As Integer = CType(dgMonitorOrdenCompra.CurrentRow.DataBoundItem, OrdenCompraCab2).ProveedorID
 
-            _proveedorUrl = ctrlProveedor.ObtenerItemLight(_proveedorId, EntidadNegocio.General.EnumBuscarPor.Proveedor)
+            _proveedorUrl = ctrlProveedor.ObtenerItemLight(_proveedorId, EntidadNegocio.General.EnumBuscarPor.Proveedor.Codigo)
 
         Catch ex As Exception
             MessageBox.Show("Se produjo un error al cargar la información", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

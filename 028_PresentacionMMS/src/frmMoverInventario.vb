@@ -34,7 +34,7 @@ Public Class frmMoverInventario
 
             _listaUbicaciones = ctrlUbicacion.ObtenerItems()
             ' Only locations in Registro status that are marked Editable can be destinations.
-            cmbUbicacion.DataSource = (From ubicacion In _listaUbicaciones Where ubicacion.Estatus = EntidadNegocio.General.EnumEstatus.Registro And ubicacion.Editable = True Select ubicacion).ToList
+            cmbUbicacion.DataSource = (From ubicacion In _listaUbicaciones Where ubicacion.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo And ubicacion.Editable = True Select ubicacion).ToList
             cmbUbicacion.DisplayMember = "Descripcion"
             cmbUbicacion.ValueMember = "Id"
 
@@ -120,7 +120,7 @@ Public Class frmMoverInventario
         ' Both records take the first motive with a nonzero Id, so they share one reason.
         _inv.MotivoID = _listaMotivos.Find(Function(x) x.Id <> 0).Id
         _mover.MotivoID = _listaMotivos.Find(Function(x) x.Id <> 0).Id
-        _mover.Estatus = EntidadNegocio.General.EnumEstatus.Registro
+        _mover.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
     End Sub
 
     Private Sub MenuAceptarCancelar1_MenuAceptar(sender As Object, e As EventArgs) Handles MenuAceptarCancelar1.MenuAceptar

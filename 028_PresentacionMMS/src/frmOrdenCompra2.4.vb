@@ -133,7 +133,7 @@ Partial Public Class frmOrdenCompra2
             For Each prov In _listaProveedores
                 ' First throws if a listed supplier has no matching Id in _ctrlOrden.Proveedores.
                 ' The outer Catch shows the message and nothing is added.
-                _ctrlOrden.Proveedores.Where(Function(a) a.Id = prov.Proveedor).First.Seleccionado = prov.Seleccionado
+                _ctrlOrden.Proveedores.Where(Function(a) a.Id = prov.ProveedorId).First.Seleccionado = prov.Seleccionado
             Next
 
             'Buscar proveedor seleccionado
@@ -298,7 +298,7 @@ Partial Public Class frmOrdenCompra2
                 Me.dgProveedores.EndEdit()
 
                 For Each prov In _listaProveedores
-                    _ctrlOrden.Proveedores.Where(Function(a) a.Id = prov.Proveedor).First.Seleccionado = prov.Seleccionado
+                    _ctrlOrden.Proveedores.Where(Function(a) a.Id = prov.ProveedorId).First.Seleccionado = prov.Seleccionado
                 Next
 
 

@@ -196,7 +196,7 @@ Partial Public Class frmOrdenCompra2
     Private Sub MostrarVentanaFichaProveedor(_proveedorMostrar)
         Try
             'Generar ficha
-            Dim frm As New RALBETO.frmProveedor(_proveedorMostrar)
+            Dim frm As New frmProveedor(_proveedorMostrar)
             frm.ShowDialog()
             ' The catalogue is reloaded after the supplier form closes so later reassignments see
             ' any changes made there.
@@ -319,7 +319,7 @@ Partial Public Class frmOrdenCompra2
     End Sub
 
     Private Sub ImprimirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImprimirToolStripMenuItem.Click
-        Dim fr As New Plantilla.Reporte.frmReporte
+        Dim fr As New frmReporte
         With fr
             ' The report file is read from the folder held in the parameter's Valor. @ORDEN
             ' receives the order id.

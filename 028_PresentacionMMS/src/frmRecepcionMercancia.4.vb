@@ -83,7 +83,7 @@ Partial Public Class frmRecepcionMercancia
                 Me.cmbSede.DisplayMember = "Descripcion"
                 Me.cmbSede.ValueMember = "Id"
                 ' Only locations whose Estatus is Registro can be chosen.
-                Me.cmbSede.DataSource = _listaSedes.FindAll(Function(p) p.Estatus = EnumEstatus.Registro)
+                Me.cmbSede.DataSource = _listaSedes.FindAll(Function(p) p.Estatus = EnumEstatus.Registro.Activo)
 
             End If
         Catch ex As Exception

@@ -84,7 +84,7 @@ Partial Public Class frmRecepcionMercancia2
                 frmBusqueda.ShowDialog()
 
                 If frmBusqueda.DialogResult = DialogResult.OK Then
-                    ordenCompraID = CType(frmBusqueda.OrdenesCompra.Item(0), OrdenCompraCab).Id
+                    ordenCompraID = CType(frmBusqueda.OrdenesCompra.Item(0), OrdenCompraCab2).Id
 
                     ' The order lines are created in the store, then header, detail and totals are
                     ' all reloaded from it.
@@ -156,7 +156,7 @@ Partial Public Class frmRecepcionMercancia2
                 frmBusquedaProducto.ShowDialog()
 
                 If frmBusquedaProducto.DialogResult = DialogResult.OK Then
-                    productoID = CType(frmBusquedaProducto.Productos.Item(0), CatalogoProductosProveedor).Id
+                    productoID = CType(frmBusquedaProducto.Productos.Item(0), Producto).Id
 
 
                     ' Duplicates are checked only against the lines already loaded in

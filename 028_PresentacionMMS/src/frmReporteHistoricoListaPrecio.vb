@@ -30,7 +30,7 @@ Public Class frmReporteHistoricoListaPrecio
     Private Sub CargarProductos()
         Try
             ' Only products with status Registro are offered or matched.
-            _listaProductos = New LogicaNegocio.MMS.CtrlProducto().ObtenerProductosConDetalle.Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro).ToList()
+            _listaProductos = New LogicaNegocio.MMS.CtrlProducto().ObtenerProductosConDetalle.Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo).ToList()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

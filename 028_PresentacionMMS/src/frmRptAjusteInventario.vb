@@ -76,7 +76,7 @@ Public Class frmRptAjusteInventario
             Dim _ctrlProducto As New LogicaNegocio.MMS.CtrlProducto
             ' Only products with Registro status can be found, both for autocomplete and for the
             ' lookup at accept time.
-            _listaProductos = _ctrlProducto.ObtenerProductosConDetalle().Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro).ToList()
+            _listaProductos = _ctrlProducto.ObtenerProductosConDetalle().Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo).ToList()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -104,7 +104,7 @@ Public Class frmRptAjusteInventario
             Dim _ctrlAjuste As New LogicaNegocio.General.CtrlOrigenAjuste
             ' The two return origins are excluded, and binding replaces the designer items so
             ' SelectedValue yields the Id.
-            _listaOrigenAjustes = _ctrlAjuste.ObtenerItems().Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro And u.Descripcion <> "DEVOLUCION EN VENTAS" And u.Descripcion <> "DEVOLUCION EN COMPRAS").ToList()
+            _listaOrigenAjustes = _ctrlAjuste.ObtenerItems().Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo And u.Descripcion <> "DEVOLUCION EN VENTAS" And u.Descripcion <> "DEVOLUCION EN COMPRAS").ToList()
             cmbOrigen.DataSource = _listaOrigenAjustes
             cmbOrigen.DisplayMember = "Descripcion"
             cmbOrigen.ValueMember = "Id"
@@ -118,7 +118,7 @@ Public Class frmRptAjusteInventario
         Try
             Dim _ctrlPActivo As New LogicaNegocio.MMS.CtrlPrincipioActivo
 
-            _listaPrincipioActivo = _ctrlPActivo.ObtenerItems().Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro).ToList
+            _listaPrincipioActivo = _ctrlPActivo.ObtenerItems().Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo).ToList
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -51,7 +51,7 @@ Public Class frmRptComprasDetallado
         Try
             Dim _Producto As New LogicaNegocio.MMS.CtrlProducto
             ' Only products in Registro status can be suggested or matched by description.
-            _listaProductos = _Producto.ObtenerProductosConDetalle.Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro).ToList
+            _listaProductos = _Producto.ObtenerProductosConDetalle.Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo).ToList
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

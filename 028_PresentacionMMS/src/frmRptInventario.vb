@@ -40,7 +40,7 @@ Public Class frmRptInventario
     Private Sub CargarComboUbicacion()
         Try
             Dim _ctrlUbicacion As New CtrlUbicacion
-            _listaUbicaciones = _ctrlUbicacion.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro).ToList
+            _listaUbicaciones = _ctrlUbicacion.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro.Activo).ToList
             cmbUbicacion.DataSource = _listaUbicaciones
             cmbUbicacion.DisplayMember = "Descripcion"
             cmbUbicacion.ValueMember = "Id"
@@ -52,7 +52,7 @@ Public Class frmRptInventario
     Private Sub CargarComboAlmacen()
         Try
             Dim _ctrlAlmacen As New CtrlAlmacen
-            _listaAlmacen = _ctrlAlmacen.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro).ToList
+            _listaAlmacen = _ctrlAlmacen.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro.Activo).ToList
             cmbAlmacen.DataSource = _listaAlmacen
             cmbAlmacen.DisplayMember = "Descripcion"
             cmbAlmacen.ValueMember = "Id"
@@ -76,7 +76,7 @@ Public Class frmRptInventario
     Private Sub CargarProductos()
         Try
             Dim _ctrlProducto As New CtrlProducto
-            _listaProductos = _ctrlProducto.ObtenerProductosConDetalle.Where(Function(u) u.Estatus = EnumEstatus.Registro).ToList
+            _listaProductos = _ctrlProducto.ObtenerProductosConDetalle.Where(Function(u) u.Estatus = EnumEstatus.Registro.Activo).ToList
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -85,7 +85,7 @@ Public Class frmRptInventario
     Private Sub CargarPrincipioActivo()
         Try
             Dim _ctrlPrincipio As New CtrlPrincipioActivo
-            _listaPrincipioActivo = _ctrlPrincipio.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro).ToList
+            _listaPrincipioActivo = _ctrlPrincipio.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro.Activo).ToList
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

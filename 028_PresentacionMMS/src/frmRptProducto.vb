@@ -69,7 +69,7 @@ Public Class frmRptProducto
             Dim objCtrlFabricante As New LogicaNegocio.MMS.CtrlFabricante
 
             ' Only manufacturers with status Registro are offered.
-            _listaFabricante = objCtrlFabricante.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro).ToList
+            _listaFabricante = objCtrlFabricante.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro.Activo).ToList
         Catch ex As Exception
 
         End Try
@@ -88,7 +88,7 @@ Public Class frmRptProducto
         Try
             Dim ctrlTipo = New CtrlTipoProducto
 
-            _listaTipo = ctrlTipo.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro).ToList
+            _listaTipo = ctrlTipo.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro.Activo).ToList
         Catch ex As Exception
 
         End Try
@@ -108,7 +108,7 @@ Public Class frmRptProducto
             Dim objCtrlPrincipioActivo = New CtrlPrincipioActivo
 
 
-            _listaPrincipioActivo = objCtrlPrincipioActivo.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro).ToList
+            _listaPrincipioActivo = objCtrlPrincipioActivo.ObtenerItems.Where(Function(u) u.Estatus = EnumEstatus.Registro.Activo).ToList
 
         Catch ex As Exception
 

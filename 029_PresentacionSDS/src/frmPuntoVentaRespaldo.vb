@@ -72,8 +72,8 @@ Partial Public Class frmPuntoVentaRespaldo
     ''' Handlers must match these delegate signatures. The form raises the events, so subscribers
     ''' hold a reference to it until they unsubscribe.
     ''' </summary>
-    Public Event ComenzandoImpresion As ComenzandoImpresionEventHandler
-    Public Event FinalizandoImpresion As FinalizandoImpresionEventHandler
+    Public Event ComenzandoImpresion As frmPuntoVentaNew.ComenzandoImpresionEventHandler
+    Public Event FinalizandoImpresion As frmPuntoVentaNew.FinalizandoImpresionEventHandler
 #End Region
 #Region "Propiedades"
     ''' <summary>

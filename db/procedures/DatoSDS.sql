@@ -4,8 +4,11 @@
 -- Parameter @X arrives as p_X. Lists come as XML (the code's XElement text) and are read with
 -- ExtractValue; a flag in them is "true"/"false" or "1"/"0". A value the code reads with GetInt32,
 -- GetDecimal or GetBoolean goes through FN_SDS_INT, FN_SDS_DEC or FN_SDS_BIT when it is computed.
--- USP_CONTIPOPAGO, USP_CONCONFIGURACIONTIPOPAGO and USP_CONMOVIMIENTOSAPERTURA are in DatoFMS.sql,
--- USP_CONPARAMETRO, USP_CONPARAMETROVALOR and USP_CONIMPRESORAFISCAL in DatoRALBETO.sql.
+-- Procedures 003 shares with other parts stand in their files: USP_CONTIPOPAGO,
+-- USP_CONCONFIGURACIONTIPOPAGO and USP_CONMOVIMIENTOSAPERTURA in DatoFMS.sql; USP_CONPARAMETRO,
+-- USP_CONPARAMETROVALOR and USP_CONIMPRESORAFISCAL in DatoRALBETO.sql; USP_ACT_LISTAPRECIOXML,
+-- USP_CALCULARPRECIOLISTA and USP_CONPRECIODETALLADO in DatoMMS.sql. Stock moves through
+-- USP_MMS_MOVERINVENTARIO (DatoMMS.sql), which also records each move.
 
 DELIMITER $$
 
