@@ -91,13 +91,15 @@ Public Class frmSincronizacion
     End Sub
 
     ''' <summary>
-    ''' Returns False when ConfServidor.xml cannot be read. On success the values are written back
-    ''' through GuardarXMLConfServidor.
+    ''' Returns False when ConfServidor.xml cannot be read. On success the share paths name the
+    ''' server read instead of the one they held, and the values are written back through
+    ''' GuardarXMLConfServidor.
     ''' </summary>
     Private Function ConexionServ() As Boolean
+        Dim servidorAnterior As String = _servidor
         If LeerXMLServidor() Then
-            _direc = _direc.Replace(_servidor.ToString().Trim(), _servidor.ToString().Trim())
-            _direcBack = _direcBack.Replace(_servidor.ToString().Trim(), _servidor.ToString().Trim())
+            _direc = _direc.Replace(servidorAnterior.Trim(), _servidor.ToString().Trim())
+            _direcBack = _direcBack.Replace(servidorAnterior.Trim(), _servidor.ToString().Trim())
             GuardarXMLConfServidor(_servidor, _BD, _Autenicacion, _Usuario, _Password)
             Return True
         Else
@@ -111,15 +113,16 @@ Public Class frmSincronizacion
     ''' </summary>
     Private Function LeerXMLServidor() As Boolean
         Try
-            If System.IO.File.Exists(Application.StartupPath + "\ConfServidor.xml") Then
-                _xml = XElement.Load(Application.StartupPath + "\ConfServidor.xml")
+            If System.IO.File.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ConfServidor.xml")) Then
+                _xml = XElement.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ConfServidor.xml"))
                 _servidor = _xml.Element("SERVIDOR").Value.ToString
                 _BD = _xml.Element("BASEDATO").Value.ToString
                 ' Val reads the leading number and returns 0 when there is none: "12abc" gives 12
                 ' and "abc" gives 0. The result is stored back as text.
                 _Autenicacion = Val(_xml.Element("AUTENTICACION").Value.ToString())
                 _Usuario = _xml.Element("USUARIO").Value.ToString
-                _Password = _xml.Element("CLAVE").Value.ToString
+                ' CLAVE is stored encrypted; it is kept plain here so GuardarXMLConfServidor encrypts it once.
+                _Password = New EntidadNegocio.General.Encriptacion().Decrypt(_xml.Element("CLAVE").Value.ToString)
                 Return True
             End If
             Return False
@@ -201,11 +204,12 @@ Public Class frmSincronizacion
         End Try
     End Sub
     ''' <summary>
-    ''' Configuration is re-read on every run, so changes to items 14 and 24 take effect without
-    ''' reopening the form.
+    ''' Configuration is re-read on every run, so changes to items 14 and 24, and to the server in
+    ''' ConfServidor.xml that names the scripts' share, take effect without reopening the form.
     ''' </summary>
     Private Sub SincronizarDatos()
         Try
+            ConexionServ()
             InicializarVariables()
             SincronizacionCompleta(_iIdentificador, _iRegistros, _directorio)
         Catch ex As Exception
@@ -239,9 +243,9 @@ Public Class frmSincronizacion
         End Try
     End Sub
     ''' <summary>
-    ''' Overwrites ConfServidor.xml next to the executable. Only CLAVE goes through
-    ''' Encriptacion.Encrypt, and the other elements are written as plain text. Any error, such as a
-    ''' read-only folder, returns False.
+    ''' Overwrites ConfServidor.xml beside the program, the file AccesoDatos reads. Only CLAVE goes
+    ''' through Encriptacion.Encrypt, and the other elements are written as plain text. Any error, such
+    ''' as a read-only folder, returns False.
     ''' </summary>
     Private Function GuardarXMLConfServidor(ByVal servidor As String, ByVal bd As String, ByVal autenticacion As String, ByVal usuario As String, ByVal password As String) As Boolean
         Try
@@ -253,7 +257,7 @@ Public Class frmSincronizacion
                                     New XElement("USUARIO", usuario),
                                     New XElement("CLAVE", _encriptacion.Encrypt(password))
                                 )
-            xml.Save(Application.StartupPath + "\ConfServidor.xml")
+            xml.Save(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ConfServidor.xml"))
             _encriptacion = Nothing
             Return True
         Catch ex As Exception

@@ -296,7 +296,7 @@ Public Class frmAperturaCaja
 
         ' True only when the current user is in the register's user list with status Registro; an
         ' empty list gives False.
-        If _caja.ListaUsuarios.Where(Function(X) X.Codigo = Configuracion.Usuario.Codigo And X.Status = EntidadNegocio.General.EnumEstatus.Registro).Select(Function(X) X.Codigo).Count = 0 Then
+        If _caja.ListaUsuarios.Where(Function(X) X.Codigo = Configuracion.Usuario.Codigo And X.Status = EntidadNegocio.General.EnumEstatus.Registro.Activo).Select(Function(X) X.Codigo).Count = 0 Then
 
             Return False
         Else

@@ -241,7 +241,7 @@ Partial Public Class frmPagoVenta
             ' pointing to it.
             _listfacturapago.Clear()
             For i As Integer = 0 To _caja.ListaTipoPagos.Count - 1
-                If _caja.ListaTipoPagos.Item(i).Status = EnumEstatus.Registro Then
+                If _caja.ListaTipoPagos.Item(i).Status = EnumEstatus.Registro.Activo Then
                     _tpago = New TipoPago
                     _fp = New FacturaPago
                     _tpago = _caja.ListaTipoPagos.Item(i)

@@ -68,7 +68,7 @@ Partial Public Class frmPresupuesto
                 ' The open dispatch order for this till is fetched, and its detail line is matched
                 ' by product id and gross price, so one product at two prices gives two separate
                 ' lines.
-                ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho, True, True)
+                ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
                 ordendespachodet = ctrlorden.ObtenerItemDet(ordendespacho.NumeroOrdendespacho, True,
                                                             _FacturaCab.FacturaDet(dgProductos.CurrentRow.Index).Producto.Id,
                                                             CType(_FacturaCab.FacturaDet(dgProductos.CurrentRow.Index).PrecioBruto, Double))
@@ -129,9 +129,9 @@ Partial Public Class frmPresupuesto
 
             If Configuracion.UsaLectorBarra = True Then
                 'Cambié aquí: en lugar de pedir un item, pedimos una lista de items
-                _listcatalogoproductos = _ctrlproducto.ObtenerItemsLightPorPrecio(cellTextBox.Text, EnumBuscarPor.Producto, True)
+                _listcatalogoproductos = _ctrlproducto.ObtenerItemsLightPorPrecio(cellTextBox.Text, EnumBuscarPor.Producto.Codigo_Barras, True)
             Else
-                _listcatalogoproductos = _ctrlproducto.ObtenerItemsLightPorPrecio(cellTextBox.Text, EnumBuscarPor.OrdenDespacho, True)
+                _listcatalogoproductos = _ctrlproducto.ObtenerItemsLightPorPrecio(cellTextBox.Text, EnumBuscarPor.Producto.Nombre, True)
 
             End If
 
@@ -225,14 +225,14 @@ Partial Public Class frmPresupuesto
                 facturadet.PrecioBruto = CType(dgProductos.CurrentRow.Cells(3).Value, Decimal)
                 facturadet.DescuentoFicha = CType(dgProductos.CurrentRow.Cells(4).Value, Decimal)
                 facturadet.Alicuota = CType(dgProductos.CurrentRow.Cells(8).Value, Decimal)
-                facturadet.Estatus = EnumEstatus.Registro
+                facturadet.Estatus = EnumEstatus.Registro.Activo
                 _FacturaCab.FacturaDet.Add(facturadet)
 
                 Dim ctrlorden As New CtrlOrdenDespacho
                 Dim ordendespacho As FacturaCab
                 Dim numeroordendespacho As Integer
 
-                ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho, True, True)
+                ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
                 ' When the till has no open dispatch order, 0 is passed as the order number.
                 If IsNothing(ordendespacho) Then
                     numeroordendespacho = 0
@@ -294,7 +294,7 @@ Partial Public Class frmPresupuesto
             Dim ordendespacho As FacturaCab
 
             ctrlorden = New CtrlOrdenDespacho
-            ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho, True, True)
+            ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
 
             Dim producto As New Producto
             ' This indexes _listcatalogoproductos by the grid row, which relies on dgCatalogo
@@ -612,7 +612,7 @@ Partial Public Class frmPresupuesto
                     Dim ordendespachodet As FacturaDet
 
                     ctrlorden = New CtrlOrdenDespacho
-                    ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho, True, True)
+                    ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
                     ordendespachodet = ctrlorden.ObtenerItemDet(ordendespacho.NumeroOrdendespacho, True, _FacturaCab.FacturaDet(dgProductos.CurrentRow.Index).Producto.Id,
                                                             CType(_FacturaCab.FacturaDet(dgProductos.CurrentRow.Index).PrecioBruto, Double))
 

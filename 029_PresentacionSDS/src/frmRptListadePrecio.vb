@@ -48,7 +48,7 @@ Public Class frmRptListadePrecio
             Dim CtrlProd As New LogicaNegocio.MMS.CtrlProducto
             ' Only products whose Estatus is Registro are kept, so only those can be suggested or
             ' chosen.
-            _listaProductos = CtrlProd.ObtenerProductosConDetalle.Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro).ToList
+            _listaProductos = CtrlProd.ObtenerProductosConDetalle.Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo).ToList
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -90,7 +90,7 @@ Public Class frmRptListadePrecio
 
     Private Sub MenuAceptarCancelar1_MenuAceptar(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuAceptarCancelar1.MenuAceptar
         Try
-            Dim frmRptListaPrecio As New Presentacion.MMS.frmReporte
+            Dim frmRptListaPrecio As New Presentacion.FMS.frmReporte
             With frmRptListaPrecio
                 ' The report file sits in the RUTA_REPORTE folder, e.g. a folder "R" gives
                 ' "R\RptListaPrecio1.rpt".

@@ -290,7 +290,7 @@ Public Class CmsTests
     Public Sub Restore_Clientes_SeObtienenInicializanSincronizanYMarcan()
         Using central As New ServidorCentral
             UsarServidorCentral(central.Url, central.Url)
-            Dim id As Integer = 800000 + _azar.Next(1, 100000)
+            Dim id As Integer = 9000 + _azar.Next(1, 900)
             central.Responder("ObtenerCliente", 200,
                 "{""CLIENTE"":[" &
                 "{""IIDENTIFICADOR"":7,""ICLIENTE"":" & id & ",""VREFERENCIA"":""V" & id & """,""VDESCRIPCION"":""ANA PEREZ"",""NSALDO"":12.5,""IGRUPO"":1,""ILOCALIDAD"":3,""VDIRECCION"":""CALLE 2"",""TCONTRIBUYENTE"":1,""BACTIVO"":1}," &

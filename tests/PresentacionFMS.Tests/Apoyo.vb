@@ -1,0 +1,117 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the screen tests share: opening a screen as the program does, answering the message
+''' boxes it shows as a user would, editing grid cells as the keyboard does, reaching controls
+''' by their designer names and making names no other test uses.
+''' </summary>
+Friend Module Apoyo
+
+    ''' <summary>
+    ''' Shows the screen (the program shows these as windows of the main window) and lets it load.
+    ''' </summary>
+    Public Function Abrir(Of T As Form)(ByVal forma As T) As T
+        forma.Show()
+        Application.DoEvents()
+        Return forma
+    End Function
+
+    ''' <summary>
+    ''' Runs accion while every message box it opens is answered with respuesta; returns the text
+    ''' of each box, caption first.
+    ''' </summary>
+    Public Function Responder(ByVal respuesta As DialogResult, ByVal accion As Action) As List(Of String)
+        Dim mensajes As New List(Of String)
+        Using reloj As New Timer With {.Interval = 50}
+            AddHandler reloj.Tick,
+                Sub()
+                    For Each caja As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+                        mensajes.Add(caja.Text & ": " & TextoDe(caja))
+                        caja.DialogResult = respuesta
+                    Next
+                End Sub
+            reloj.Start()
+            accion()
+            Application.DoEvents()
+        End Using
+        Return mensajes
+    End Function
+
+    ''' <summary>
+    ''' Runs accion answering Yes to each message box, and fails on any box captioned Error.
+    ''' </summary>
+    Public Function Confirmando(ByVal accion As Action) As List(Of String)
+        Dim mensajes As List(Of String) = Responder(DialogResult.Yes, accion)
+        Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error"))
+        Return mensajes
+    End Function
+
+    ''' <summary>
+    ''' The message of a box: Mono's message box keeps it in a field of its own, not in a control.
+    ''' </summary>
+    Private Function TextoDe(ByVal caja As Form) As String
+        Return String.Join(" ", caja.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).
+                                Where(Function(f) f.FieldType Is GetType(String)).
+                                Select(Function(f) CStr(f.GetValue(caja))))
+    End Function
+
+    ''' <summary>
+    ''' The control of the form with that name, found as the designer named it.
+    ''' </summary>
+    Public Function Control(Of T As Control)(ByVal forma As Control, ByVal nombre As String) As T
+        Return CType(forma.Controls.Find(nombre, True).Single(), T)
+    End Function
+
+    ''' <summary>
+    ''' Types valor into a cell as the user does: the cell becomes current, its editor takes the
+    ''' value and the edit ends, so the grid raises CellEndEdit.
+    ''' </summary>
+    Public Sub Editar(ByVal dg As DataGridView, ByVal fila As Integer, ByVal columna As String, ByVal valor As Object)
+        dg.CurrentCell = dg.Rows(fila).Cells(columna)
+        dg.BeginEdit(True)
+        Select Case True
+            Case TypeOf dg.EditingControl Is ComboBox
+                CType(dg.EditingControl, ComboBox).SelectedValue = valor
+            Case TypeOf dg.EditingControl Is TextBox
+                dg.EditingControl.Text = CStr(valor)
+            Case TypeOf dg.CurrentCell Is IDataGridViewEditingCell
+                CType(dg.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = valor
+                dg.NotifyCurrentCellDirty(True)
+            Case Else
+                dg.CurrentCell.Value = valor
+        End Select
+        dg.EndEdit()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Presses a key on a control, as the keyboard does.
+    ''' </summary>
+    Public Sub Tecla(ByVal destino As Control, ByVal tecla As Keys)
+        destino.GetType().GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(destino, New Object() {New KeyEventArgs(tecla)})
+    End Sub
+
+    ''' <summary>
+    ''' A new item of list idLista (TIPOLISTA), saved through 023 as the list screens save one.
+    ''' </summary>
+    Public Function NuevoItemDeLista(ByVal idLista As Integer, ByVal referencia As String, ByVal descripcion As String) As Atributo
+        Dim ad As New Dato.General.AdAtributo()
+        ad.Guardar(New Atributo With {.Atributo = referencia, .Descripcion = descripcion, .IdPadre = idLista, .Edicion = EnumEstatus.Edicion.Modo})
+        Return ad.ObtenerAtributos(idLista, referencia, String.Empty).Single()
+    End Function
+
+    Public Function Unico(ByVal prefijo As String) As String
+        Return prefijo & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+    End Function
+
+    ''' <summary>
+    ''' Logs the first user in, as frmLogin leaves EntidadNegocio.CMS.Configuracion.Usuario.
+    ''' </summary>
+    Public Sub IniciarSesion()
+        Dim autenticacion As New LogicaNegocio.RALBETO.CtrlAutenticacion
+        Assert.True(autenticacion.Autenticar("admin", "admin123"))
+        EntidadNegocio.CMS.Configuracion.Usuario = autenticacion.UsuarioAutenticado
+    End Sub
+
+End Module
