@@ -316,3 +316,94 @@ INSERT INTO RETENCIONIVA (IRETENCION, VDESCRIPCION, NBASEIMPONIBLE, NTASA) VALUE
     (2, 'RETENCION DEL 100%', 100, 100);
 INSERT INTO RETENCIONISLR (IRETENCION, VDESCRIPCION, NBASEIMPONIBLE, NTASA) VALUES
     (1, 'SIN RETENCION', 100, 0);
+
+-- ---------------------------------------------------------------------------------------------
+-- Presentacion
+-- ---------------------------------------------------------------------------------------------
+-- The menu of the older shell frmVentanaPrincipal: a branch per part, holding each screen that no
+-- button of frmVentanaPrincipal2 opens (screens that take arguments are reached from the screens
+-- that open them).
+INSERT INTO MENUOPCION (IOPCION, IOPCION_F, VTEXTO, VNOMBREVENTANA, VENSAMBLADO, IORDEN) VALUES
+    (1, 0, 'FINANZAS', '', '', 1),
+    (2, 0, 'INVENTARIO Y COMPRAS', '', '', 2),
+    (3, 0, 'VENTAS Y CAJA', '', '', 3),
+    (4, 0, 'SEGURIDAD', '', '', 4),
+    (5, 0, 'CONFIGURACION', '', '', 5),
+    (101, 1, 'BANCOS', 'Presentacion.FMS.frmBanco', 'Presentacion.FMS.dll', 1),
+    (102, 1, 'CUENTAS BANCARIAS', 'Presentacion.FMS.frmCuentaBanco', 'Presentacion.FMS.dll', 2),
+    (103, 1, 'DEPOSITOS', 'Presentacion.FMS.frmDeposito', 'Presentacion.FMS.dll', 3),
+    (104, 1, 'DENOMINACIONES', 'Presentacion.FMS.frmDenominaciones', 'Presentacion.FMS.dll', 4),
+    (105, 1, 'TIPOS DE GASTO', 'Presentacion.FMS.frmTipoGasto', 'Presentacion.FMS.dll', 5),
+    (106, 1, 'TIPOS DE PAGO', 'Presentacion.FMS.frmTipoPago', 'Presentacion.FMS.dll', 6),
+    (107, 1, 'COMISIONES', 'Presentacion.FMS.frmComisiones', 'Presentacion.FMS.dll', 7),
+    (108, 1, 'ASIGNAR COMISION', 'Presentacion.FMS.frmAsignarComision', 'Presentacion.FMS.dll', 8),
+    (109, 1, 'RENTABILIDAD', 'Presentacion.FMS.frmRentabilidad', 'Presentacion.FMS.dll', 9),
+    (110, 1, 'PAGO A PROVEEDORES', 'Presentacion.FMS.frmPagoProveedor', 'Presentacion.FMS.dll', 10),
+    (111, 1, 'CUADRE DE CAJA', 'Presentacion.FMS.frmCuadreCaja', 'Presentacion.FMS.dll', 11),
+    (201, 2, 'MARCAS', 'Presentacion.MMS.frmMarca', 'Presentacion.MMS.dll', 1),
+    (202, 2, 'AJUSTE DE DETALLE DE PRODUCTO', 'Presentacion.MMS.frmAjusteDetalleProducto', 'Presentacion.MMS.dll', 2),
+    (203, 2, 'TOMA FISICA', 'Presentacion.MMS.frmConfigurarTomaFisica', 'Presentacion.MMS.dll', 3),
+    (204, 2, 'DEVOLUCION DE COMPRA', 'Presentacion.MMS.frmDevolucionCompra', 'Presentacion.MMS.dll', 4),
+    (205, 2, 'DESCUENTOS', 'Presentacion.MMS.frmDescuentos', 'Presentacion.MMS.dll', 5),
+    (206, 2, 'ORDEN DE COMPRA', 'Presentacion.MMS.frmOrdenCompra2', 'Presentacion.MMS.dll', 6),
+    (207, 2, 'REETIQUETADO', 'Presentacion.FrmReetiqueta', 'Presentacion.exe', 7),
+    (301, 3, 'ABRIR GAVETA', 'Presentacion.SDS.frmAbrirGaveta', 'Presentacion.SDS.dll', 1),
+    (302, 3, 'PRIORIZACION DE PRODUCTOS', 'Presentacion.SDS.frmPriorizacionProducto', 'Presentacion.SDS.dll', 2),
+    (303, 3, 'DESPACHO DE MERCANCIA', 'Presentacion.SDS.frmDespachoMercancia', 'Presentacion.SDS.dll', 3),
+    (304, 3, 'DEVOLUCION DE VENTA', 'Presentacion.SDS.frmDevolucionVenta', 'Presentacion.SDS.dll', 4),
+    (305, 3, 'PUNTO DE VENTA', 'Presentacion.SDS.frmPuntoVenta', 'Presentacion.SDS.dll', 5),
+    (306, 3, 'PRESUPUESTO', 'Presentacion.SDS.frmPresupuesto', 'Presentacion.SDS.dll', 6),
+    (307, 3, 'PUNTO DE VENTA (RESPALDO)', 'Presentacion.SDS.frmPuntoVentaRespaldo', 'Presentacion.SDS.dll', 7),
+    (308, 3, 'CLIENTE DE VENTA', 'Presentacion.SDS.frmClienteVenta', 'Presentacion.SDS.dll', 8),
+    (401, 4, 'OBJETOS CONTROLADOS', 'Presentacion.RALBETO.frmObjetosControlados', 'Presentacion.RALBETO.dll', 1),
+    (501, 5, 'EMPRESA', 'Presentacion.CMS.frmEmpresa', 'Presentacion.CMS.dll', 1),
+    (502, 5, 'SOCIEDADES', 'Presentacion.CMS.frmSociedad', 'Presentacion.CMS.dll', 2),
+    (503, 5, 'SUCURSALES', 'Presentacion.CMS.frmSucursal', 'Presentacion.CMS.dll', 3),
+    (504, 5, 'LOCALIDADES', 'Presentacion.CMS.frmLocalidad', 'Presentacion.CMS.dll', 4),
+    (505, 5, 'CONFIGURACION', 'Presentacion.CMS.frmConfiguracion', 'Presentacion.CMS.dll', 5),
+    (506, 5, 'SINCRONIZACION', 'Presentacion.CMS.frmSincronizacion', 'Presentacion.CMS.dll', 6),
+    (507, 5, 'RESPALDO DE BASE DE DATOS', 'Presentacion.CMS.frmRespaldoBD', 'Presentacion.CMS.dll', 7),
+    (508, 5, 'IMPORTAR INVENTARIO', 'Presentacion.CMS.frmImportarInventario', 'Presentacion.CMS.dll', 8);
+
+-- The permission keys of those screens ("<Assembly>" + "<Namespace.Form>", as the 024 rows above),
+-- one access to each with every operation, held by the administrator role.
+INSERT INTO FORMULARIO (IDSIST, NOMFORMULARIO, ENSAMBLADO, NOMREFLEXION, EJECUTAR, INCLUIR, EDITAR, ELIMINAR, CONSULTAR) VALUES
+    (2, 'frmBanco', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmBanco', 1, 1, 1, 1, 1),
+    (2, 'frmCuentaBanco', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmCuentaBanco', 1, 1, 1, 1, 1),
+    (2, 'frmDeposito', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmDeposito', 1, 1, 1, 1, 1),
+    (2, 'frmDenominaciones', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmDenominaciones', 1, 1, 1, 1, 1),
+    (2, 'frmTipoGasto', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmTipoGasto', 1, 1, 1, 1, 1),
+    (2, 'frmTipoPago', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmTipoPago', 1, 1, 1, 1, 1),
+    (2, 'frmComisiones', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmComisiones', 1, 1, 1, 1, 1),
+    (2, 'frmAsignarComision', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmAsignarComision', 1, 1, 1, 1, 1),
+    (2, 'frmRentabilidad', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmRentabilidad', 1, 1, 1, 1, 1),
+    (2, 'frmPagoProveedor', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmPagoProveedor', 1, 1, 1, 1, 1),
+    (2, 'frmCuadreCaja', 'Presentacion.FMS.dll', 'Presentacion.FMS.frmCuadreCaja', 1, 1, 1, 1, 1),
+    (1, 'frmMarca', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmMarca', 1, 1, 1, 1, 1),
+    (1, 'frmAjusteDetalleProducto', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmAjusteDetalleProducto', 1, 1, 1, 1, 1),
+    (1, 'frmConfigurarTomaFisica', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmConfigurarTomaFisica', 1, 1, 1, 1, 1),
+    (1, 'frmDevolucionCompra', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmDevolucionCompra', 1, 1, 1, 1, 1),
+    (1, 'frmDescuentos', 'Presentacion.MMS.dll', 'Presentacion.MMS.frmDescuentos', 1, 1, 1, 1, 1),
+    (1, 'FrmReetiqueta', 'Presentacion.exe', 'Presentacion.FrmReetiqueta', 1, 1, 1, 1, 1),
+    (3, 'frmAbrirGaveta', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmAbrirGaveta', 1, 1, 1, 1, 1),
+    (3, 'frmPriorizacionProducto', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmPriorizacionProducto', 1, 1, 1, 1, 1),
+    (3, 'frmDespachoMercancia', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmDespachoMercancia', 1, 1, 1, 1, 1),
+    (3, 'frmPuntoVenta', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmPuntoVenta', 1, 1, 1, 1, 1),
+    (3, 'frmPresupuesto', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmPresupuesto', 1, 1, 1, 1, 1),
+    (3, 'frmPuntoVentaRespaldo', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmPuntoVentaRespaldo', 1, 1, 1, 1, 1),
+    (3, 'frmClienteVenta', 'Presentacion.SDS.dll', 'Presentacion.SDS.frmClienteVenta', 1, 1, 1, 1, 1),
+    (4, 'frmObjetosControlados', 'Presentacion.RALBETO.dll', 'Presentacion.RALBETO.frmObjetosControlados', 1, 1, 1, 1, 1),
+    (4, 'frmEmpresa', 'Presentacion.CMS.dll', 'Presentacion.CMS.frmEmpresa', 1, 1, 1, 1, 1),
+    (4, 'frmSociedad', 'Presentacion.CMS.dll', 'Presentacion.CMS.frmSociedad', 1, 1, 1, 1, 1),
+    (4, 'frmSucursal', 'Presentacion.CMS.dll', 'Presentacion.CMS.frmSucursal', 1, 1, 1, 1, 1),
+    (4, 'frmLocalidad', 'Presentacion.CMS.dll', 'Presentacion.CMS.frmLocalidad', 1, 1, 1, 1, 1),
+    (4, 'frmConfiguracion', 'Presentacion.CMS.dll', 'Presentacion.CMS.frmConfiguracion', 1, 1, 1, 1, 1),
+    (4, 'frmSincronizacion', 'Presentacion.CMS.dll', 'Presentacion.CMS.frmSincronizacion', 1, 1, 1, 1, 1),
+    (4, 'frmRespaldoBD', 'Presentacion.CMS.dll', 'Presentacion.CMS.frmRespaldoBD', 1, 1, 1, 1, 1),
+    (4, 'frmImportarInventario', 'Presentacion.CMS.dll', 'Presentacion.CMS.frmImportarInventario', 1, 1, 1, 1, 1);
+INSERT INTO ACCESO (IDFORMULARIO, EJECUTAR, INCLUIR, EDITAR, ELIMINAR, CONSULTAR)
+    SELECT F.IDFORMULARIO, 1, 1, 1, 1, 1 FROM FORMULARIO F
+     WHERE NOT EXISTS (SELECT 1 FROM ACCESO A WHERE A.IDFORMULARIO = F.IDFORMULARIO) ORDER BY F.IDFORMULARIO;
+INSERT INTO GRUPOACCESO (IDGRUPO, IDACCESO)
+    SELECT 1, A.IDACCESO FROM ACCESO A
+     WHERE NOT EXISTS (SELECT 1 FROM GRUPOACCESO G WHERE G.IDGRUPO = 1 AND G.IDACCESO = A.IDACCESO);

@@ -192,6 +192,7 @@ Partial Class frmCuadreCaja2
         '
         'dgTotales
         '
+        Me.dgTotales.AllowUserToAddRows = False
         Me.dgTotales.AllowUserToOrderColumns = True
         Me.dgTotales.AllowUserToResizeRows = False
         Me.dgTotales.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(249, Byte), Integer))
@@ -206,6 +207,7 @@ Partial Class frmCuadreCaja2
         Me.dgTotales.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgTotales.ColumnHeadersVisible = False
         Me.dgTotales.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colTotalDescripcion, Me.colTotalApertura, Me.colTotalMonto, Me.colTotalCantidad, Me.colTotalFisico, Me.colTotalTesoreria, Me.colTotalPase, Me.colTotalDiferencia})
+        Me.dgTotales.Rows.Add()
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

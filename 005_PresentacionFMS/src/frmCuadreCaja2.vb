@@ -334,8 +334,7 @@ Public Class frmCuadreCaja2
 
     Private Sub Totales()
         Try
-            ' Rows(0) is the grid's new-row placeholder, since adding rows is left enabled.
-            ' Without it every assignment fails and the catch leaves the totals blank.
+            ' Rows(0) is the one row the designer adds to the totals grid.
             dgTotales.Rows(0).Cells("colTotalDescripcion").Value = "TOTALES"
             dgTotales.Rows(0).Cells("colTotalApertura").Value = Format(_listaTipoPagos.Select(Function(c) c.Apertura).Sum, "##,##0.00")
             dgTotales.Rows(0).Cells("colTotalMonto").Value = Format(_listaTipoPagos.Select(Function(c) c.Sistema).Sum, "##,##0.00")

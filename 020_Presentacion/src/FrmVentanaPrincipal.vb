@@ -579,7 +579,7 @@ Public Class frmVentanaPrincipal
         If IsNothing(Me._frmalert) Then
             'Creamos el control y verificamos por proveedores forameos actualizados
             Dim logica As New CtrlConfiguracion
-            Dim listaProv As List(Of Proveedor) = Nothing
+            Dim listaProv As List(Of Proveedor) = logica.ObtenerUltimaActualizacionInventarioForaneo(0)
 
             Dim FechaActToma As Date = Nothing
             Dim IntervaloDescarga As Integer = 0
@@ -602,6 +602,7 @@ Public Class frmVentanaPrincipal
             FechaActToma = Now()
             FechaActToma = FechaActToma.AddMilliseconds(IntervaloDescarga)
 
+            Me._frmalert = New frmAlert(Me.StatusStrip1, Me.lblInventarioForaneo, lista)
             Me._frmalert.Show(Me)
         End If
     End Sub

@@ -456,6 +456,39 @@ Partial Public Class frmVentanaPrincipal2
         End Try
     End Sub
 
+    Private Sub tsbtnVentaACredito_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnVentaACredito.Click
+        Try
+            ' Same shared guard as sale, quote and price-check.
+            If (Not FormularioEstaCargado("Presentacion.SDS.frmPuntoVentaNew")) Then
+                Dim frm As Presentacion.SDS.frmPuntoVentaNew
+                frm = New Presentacion.SDS.frmPuntoVentaNew(Me.StatusStrip1, Me.tsplblPoolImpresion, TipoModoPuntodeVenta.VentaACredito)
+                frm.MdiParent = Me
+                frm.Show()
+            Else
+                MessageBox.Show("Opción ya está cargada", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub tsbtnCuentasPorCobrar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnCuentasPorCobrar.Click
+        Try
+            ' "V" opens frmCuentas on the receivables (customers); payables take "C".
+            If (Not FormularioEstaCargado("Presentacion.FMS.frmCuentas")) Then
+                Dim frm As Presentacion.FMS.frmCuentas
+                Dim str As String = "V"
+                frm = New Presentacion.FMS.frmCuentas(str)
+                frm.MdiParent = Me
+                frm.Show()
+            Else
+                MessageBox.Show("Opción ya está cargada", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub tsbtnDevolucionVenta_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbtnDevolucionVenta.Click
         Try
             If (Not FormularioEstaCargado("Presentacion.SDS.frmDevolucionVenta2")) Then

@@ -34,7 +34,7 @@ Partial Public Class frmVentanaPrincipal2
 
     Private Sub tsbtnFallas_Click(sender As Object, e As EventArgs) Handles tsbtnFallas.Click
         Try
-            Dim frm As New Presentacion.SDS.frmReporte
+            Dim frm As New Presentacion.FMS.frmReporte
             frm.PathSource = _parametro.Valor & "\RptFalla.rpt"
             frm.Show()
         Catch ex As Exception
@@ -229,7 +229,7 @@ Partial Public Class frmVentanaPrincipal2
 
     Private Sub tsbtnReporteLibroVentasInterno_Click(sender As Object, e As EventArgs) Handles tsbtnReporteLibroVentasInterno.Click
         Try
-            If Not FormularioEstaCargado("Presentacion.SDS.frmRptLibroVentasInterno") Then
+            If Not FormularioEstaCargado("Presentacion.FMS.frmRptLibroVentasInterno") Then
                 Dim Frm As New Presentacion.FMS.frmRptLibroVentasInterno
                 Frm.MdiParent = Me
                 Frm.Show()
@@ -342,7 +342,7 @@ Partial Public Class frmVentanaPrincipal2
 
     Private Sub tsbtnReporteVentasPausadas_Click(sender As Object, e As EventArgs) Handles tsbtnReporteVentasPausadas.Click
         Try
-            Dim frm As New Presentacion.SDS.frmReporte
+            Dim frm As New Presentacion.FMS.frmReporte
             frm.PathSource = _parametro.Valor & "\RptVentasPausadas.rpt"
             frm.Show()
         Catch ex As Exception
@@ -352,7 +352,7 @@ Partial Public Class frmVentanaPrincipal2
 
     Private Sub tsbtnReporteOrdenCompra_Click(sender As Object, e As EventArgs) Handles tsbtnReporteOrdenCompra.Click
         Try
-            If Not FormularioEstaCargado("Presentacion.FMS.frmRptOrdenesCompra") Then
+            If Not FormularioEstaCargado("Presentacion.MMS.frmRptOrdenesCompra") Then
                 Dim FRM As New Presentacion.MMS.frmRptOrdenesCompra
                 FRM.MdiParent = Me
                 FRM.Show()
@@ -380,7 +380,7 @@ Partial Public Class frmVentanaPrincipal2
 
     Private Sub tsbtnReporteLibroComprasInterno_Click(sender As Object, e As EventArgs) Handles tsbtnReporteLibroComprasInterno.Click
         Try
-            If Not FormularioEstaCargado("Presentacion.SDS.frmRptLibroComprasInterno") Then
+            If Not FormularioEstaCargado("Presentacion.FMS.frmRptLibroComprasInterno") Then
                 Dim Frm As New Presentacion.FMS.frmRptLibroComprasInterno
                 Frm.MdiParent = Me
                 Frm.Show()
@@ -394,7 +394,7 @@ Partial Public Class frmVentanaPrincipal2
 
     Private Sub tsbtnReporteComprasDetallado_Click(sender As Object, e As EventArgs) Handles tsbtnReporteComprasDetallado.Click
         Try
-            If Not FormularioEstaCargado("Presentacion.MMS.frmRptResfrmRptComprasDetalladoumenLibros") Then
+            If Not FormularioEstaCargado("Presentacion.MMS.frmRptComprasDetallado") Then
                 Dim Frm As New Presentacion.MMS.frmRptComprasDetallado
                 Frm.MdiParent = Me
                 Frm.Show()

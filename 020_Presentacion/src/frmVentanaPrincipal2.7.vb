@@ -417,7 +417,7 @@ Partial Public Class frmVentanaPrincipal2
 
     Private Sub tsplblPoolImpresion_Click(sender As Object, e As EventArgs) Handles tsplblPoolImpresion.Click
         Try
-            MostrarServicios()
+            MostrarColaImpresion()
         Catch ex As Exception
 
         End Try
@@ -435,6 +435,27 @@ Partial Public Class frmVentanaPrincipal2
                 _frmColaImpresion.verificarimpresora()
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' frmColaImpresion raises Cerrar and then closes itself; clearing the field lets
+    ''' MostrarColaImpresion open a new queue window.
+    ''' </summary>
+    Private Sub _frmColaImpresion_Cerrar() Handles _frmColaImpresion.Cerrar
+        _frmColaImpresion = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' The rate label opens frmActualizarTasa as its popup, which writes the new rate back into the
+    ''' label.
+    ''' </summary>
+    Private Sub tsplbTasa_Click(sender As Object, e As EventArgs) Handles tsplbTasa.Click
+        Try
+            Dim frm As New Presentacion.SDS.frmActualizarTasa(StatusStrip1, tsplbTasa)
+            frm.ShowDialog(Me)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub ActualizarTasa()

@@ -434,13 +434,13 @@ Partial Public Class FrmFichaProducto
 #End Region
 #Region "EVENTOS"
 
-    Private Sub dgComportamiento_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub dgComportamiento_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgComportamiento.DataError
         ' Because the event is handled, the grid shows no default error dialog for cell values
         ' it cannot convert or commit.
         e.Cancel = True
     End Sub
 
-    Private Sub dgComportamiento_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgComportamiento_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgComportamiento.CellEndEdit
         ' The bound row is marked as modified every time an edit ends, whether or not the
         ' value changed. This needs a current row with a Comportamiento behind it.
         CType(dgComportamiento.CurrentRow.DataBoundItem, Comportamiento).Edicion = EnumEstatus.Edicion.Modificado

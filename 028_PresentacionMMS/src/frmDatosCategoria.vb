@@ -53,7 +53,7 @@ Public Class frmDatosCategoria
 #End Region
 
 #Region "Eventos del menu "
-    Private Sub mstpItemAceptar_Click(sender As Object, e As EventArgs) Handles mstpItemAceptar.Click
+    Private Sub mstpItemAceptar_Click(sender As Object, e As EventArgs) Handles mstpItemAceptar.Click, MenuAceptarCancelar1.MenuAceptar
         Try
             If txtCategoria.Text = "" Then
                 MessageBox.Show("Dato invalido", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -89,12 +89,12 @@ Public Class frmDatosCategoria
 
     End Sub
 
-    Private Sub mstpItemCancelar_Click(sender As Object, e As EventArgs) Handles mstpItemCancelar.Click
+    Private Sub mstpItemCancelar_Click(sender As Object, e As EventArgs) Handles mstpItemCancelar.Click, MenuAceptarCancelar1.MenuCancelar
         ' Restores the last accepted name, not necessarily the one the form opened with.
         txtCategoria.Text = _micategoria.Descripcion
     End Sub
 
-    Private Sub mstpItemSalir_Click(sender As Object, e As EventArgs) Handles mstpItemSalir.Click
+    Private Sub mstpItemSalir_Click(sender As Object, e As EventArgs) Handles mstpItemSalir.Click, MenuAceptarCancelar1.MenuSalir
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
 #End Region

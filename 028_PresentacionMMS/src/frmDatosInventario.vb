@@ -53,7 +53,7 @@ Public Class frmDatosInventario
         End Try
     End Sub
 
-    Public Sub ObtenerCatalogoProductos(ByVal valorBuscado As String, ByRef binding As Object, ByVal columnaBuscada As Integer)
+    Public Sub ObtenerCatalogoProductos(ByVal valorBuscado As String, ByRef binding As Object, ByVal columnaBuscada As Integer) Handles frmInventario.BuscarDato
         Try
             If valorBuscado = String.Empty Then
                 'Búsqueda en BD

@@ -161,7 +161,7 @@ Public Class frmDetallar
 
     End Sub
 
-    Private Sub cmbUbicacion_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub cmbUbicacion_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles cmbUbicacion.KeyPress
 
         e.Handled = True
 

@@ -118,7 +118,7 @@ Partial Public Class frmOrdenCompra
         e.Cancel = True
     End Sub
 
-    Private Sub btnDctoLote_Click(sender As Object, e As EventArgs)
+    Private Sub btnDctoLote_Click(sender As Object, e As EventArgs) Handles btnDctoLote.Click
 
         Dim _ctrlProveedor As New CtrlProveedor
         _lstDescuentosProv = _ctrlProveedor.ObtenerDescuentos(CType(Me.dgProveedores.CurrentRow.DataBoundItem, InventarioProveedor).Proveedor.Id)

@@ -312,7 +312,7 @@ Partial Public Class frmRecepcionMercancia
 
     End Sub
 
-    Private Sub dgInventario_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub dgInventario_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgInventario.DataError
         e.Cancel = True
     End Sub
 
@@ -393,7 +393,7 @@ Partial Public Class frmRecepcionMercancia
         End Try
     End Sub
 
-    Private Sub dgInventario_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgInventario_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgInventario.CellEndEdit
 
         Try
             Dim nomColumna As String = Me.dgInventario.Columns(Me.dgInventario.CurrentCell.ColumnIndex).Name

@@ -316,7 +316,7 @@ Partial Public Class frmRecepcionMercancia
         End Try
     End Sub
 
-    Private Sub dgInventario_Leave(sender As Object, e As System.EventArgs)
+    Private Sub dgInventario_Leave(sender As Object, e As System.EventArgs) Handles dgInventario.Leave
         Try
 
             dgDescuentos.ClearSelection()

@@ -24,6 +24,8 @@ Public Class frmAbrirGaveta
                     ' No drawer command is sent for the virtual printer type, or when the station
                     ' has no register.
                     If objCaja.TipoImpresoraFiscal <> EntidadNegocio.General.EnumImpresoras.Impresoras.ImpresoraVirtual Then
+                        Dim _impresora As EntidadNegocio.SDS.Impresora = New LogicaNegocio.SDS.CtrlImpresora().ObtenerImpresoraCaja(objCaja)
+                        Me._ctrlimpresorafiscal = New LogicaNegocio.SDS.CtrlImpresoraFiscal(objCaja.TipoImpresoraFiscal, _impresora.Puerto)
                         Me._ctrlimpresorafiscal.AbrirGavetaDinero(objCaja.TipoImpresoraFiscal)
                     End If
                 End If

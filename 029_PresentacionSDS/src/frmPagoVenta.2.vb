@@ -441,6 +441,46 @@ Partial Public Class frmPagoVenta
         Catch ex As Exception
         End Try
     End Sub
+    ''' <summary>
+    ''' Base of the IGTF: the part of the invoice paid in foreign currency (payments carrying the
+    ''' tax, here and before). What the Bs payments leave unpaid is the most it can be, and the
+    ''' foreign-currency payment must also cover the tax on it. Nothing paid in foreign currency
+    ''' gives no base.
+    ''' </summary>
+    Private Function ObtenerBaseIGTF(totalFactura As Decimal, divisas As Decimal, divisasAnterior As Decimal, bolivares As Decimal, bolivaresAnterior As Decimal, tasa As Decimal, baseActual As Decimal) As Decimal
+        Dim _divisas As Decimal = divisas + divisasAnterior
+        If _divisas <= 0D Then Return 0D
+        Dim _pendiente As Decimal = Math.Max(totalFactura - (bolivares + bolivaresAnterior), 0D)
+        Return Decimal.Round(Math.Min(_divisas / (1D + tasa), _pendiente), 2, MidpointRounding.AwayFromZero)
+    End Function
+
+    ''' <summary>
+    ''' Shows what is paid and the change on the register's customer display, when it has one.
+    ''' </summary>
+    Private Sub MostrarTotalDisplay(pagado As String, cambio As String)
+        If _caja Is Nothing OrElse Not _caja.UsaDisplay Then Exit Sub
+        Dim _ctrldisplay As New CtrlDisplay
+        _ctrldisplay.LimpiarDisplay(_caja.TipoDisplay)
+        _ctrldisplay.EnviarTextoDisplay(_caja.TipoDisplay, "PAGO: " & pagado, 1, 1)
+        _ctrldisplay.EnviarTextoDisplay(_caja.TipoDisplay, "CAMBIO: " & cambio, 2, 1)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the customer card on the typed cedula/RIF to complete the customer's data (F5).
+    ''' </summary>
+    Private Sub btnCompletarDatosCliente_Click(sender As Object, e As EventArgs) Handles btnCompletarDatosCliente.Click
+        _frmcliente = New frmCliente(txtCedulaRif.Text, True)
+        _frmcliente.ShowDialog(Me)
+        _frmcliente = Nothing
+    End Sub
+
+    Private Sub _frmcliente_Guardar(_clienteGuardado As Cliente) Handles _frmcliente.Guardar
+        _cliente = _clienteGuardado
+        _codigocliente = _cliente.Codigo
+        txtCedulaRif.Text = _cliente.Rif
+        txtNombre.Text = _cliente.Nombre
+        dgPagoPrincipal.Enabled = True
+    End Sub
 #End Region
 
 End Class

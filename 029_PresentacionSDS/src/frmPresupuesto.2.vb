@@ -181,6 +181,33 @@ Partial Public Class frmPresupuesto
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Writes one budget line to this register's open dispatch order (a new line when
+    ''' numeroordendespachodet is 0); the order is created when numeroordendespacho is 0.
+    ''' </summary>
+    Private Function ActualizarItemEnOrdenDespacho(facturadet As FacturaDet, numeroordendespacho As Integer, numeroordendespachodet As Integer) As Boolean
+        Try
+            Return New CtrlOrdenDespacho().ActualizarItem(facturadet, _aperturacaja, True, numeroordendespacho, numeroordendespachodet, _FacturaCab.Cliente.Codigo)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Recomputes the current line from its quantity: net unit price (price less the unit
+    ''' discount), line total and its tax at the line's rate.
+    ''' </summary>
+    Private Sub RecalcularPorCantidadEditada()
+        With dgProductos.CurrentRow
+            Dim cantidad As Double = Convert.ToDouble(.Cells(2).Value)
+            Dim neto As Double = Convert.ToDouble(.Cells(3).Value) - Convert.ToDouble(.Cells(9).Value)
+            .Cells(5).Value = Format(neto, "###,###0.00")
+            .Cells(7).Value = Format(neto * cantidad, "###,###0.00")
+            .Cells(6).Value = Format(Math.Round(neto * cantidad * Convert.ToDouble(.Cells(8).Value) / 100, 2), "###,###0.00")
+        End With
+    End Sub
+
     Private Sub CargarSeleccionCatalogoEnProductos()
         Try
             'Verificar si ya está cargado el producto.. Si están cargados, sólo se cambia la cantidad, se coloca en la última celda del datagrid

@@ -342,5 +342,119 @@ Partial Public Class frmPuntoVenta
         End If
     End Sub
 
+#Region "Pantalla y catálogo"
+
+    ''' <summary>
+    ''' Shows the equivalents, generics, active ingredient and flags of the catalogue row given.
+    ''' </summary>
+    Private Sub CargarDatosSeleccion(fila As Long)
+        Try
+            Dim _idproducto As Integer = CType(dgCatalogo.Rows(CInt(fila)).Cells(0).Value, Integer)
+            _listequivalencias = _ctrlproducto.ObtenerEquivalentesPorPrecio(_idproducto)
+            dgEquivalencias.DataSource = Nothing
+            dgEquivalencias.DataSource = _listequivalencias
+            _listgenericos = _ctrlproducto.ObtenerGenericosPorPrecio(_idproducto)
+            dgGenericos.DataSource = Nothing
+            dgGenericos.DataSource = _listgenericos
+            Dim producto As Producto = _ctrlproducto.ObtenerItemFull(_idproducto)
+            txtPrincipioActivo.Text = producto.PrincipioActivo.Descripcion
+            lblRecipe.Visible = producto.NecesitaRecipe
+            lblPsicotropico.Visible = producto.Controlado
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Ends a catalogue search and puts the typed text back in the entry cell.
+    ''' </summary>
+    Private Sub CancelarBusquedaCatalogo()
+        Try
+            dgCatalogo.DataSource = Nothing
+            cellTextBox.Text = strUltimoProducto
+            cellTextBox.SelectionStart = 0
+            cellTextBox.SelectionLength = cellTextBox.Text.Length
+            cellTextBox.Focus()
+            bolBuscar = False
+            tlpMensaje.Visible = False
+            sstRubros.Visible = True
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Clears the sale: lines, catalogue and a new empty document with its entry row.
+    ''' </summary>
+    Private Sub CancelarOperacion()
+        Try
+            dgProductos.Rows.Clear()
+            strUltimoProducto = ""
+            dgCatalogo.DataSource = Nothing
+            _FacturaCab = New FacturaCab
+            _FacturaCab.Cliente = New Cliente
+            _FacturaCab.FacturaDet = New List(Of FacturaDet)
+            dgProductos.Rows.Add("", "", "0", "0.00", "0.00", "0.00", "0.00", "0.00", "0.00", "0.00")
+            dgProductos.CurrentCell = dgProductos.Rows(0).Cells(1)
+            bolBuscar = False
+            TotalBixolon()
+            dgProductos.BeginEdit(True)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Brings back this register's open dispatch order (a sale not yet invoiced) with its lines.
+    ''' </summary>
+    Private Sub ValidarSiExisteOrdenDeDespacho()
+        Dim ctrlOrdenDespacho As New CtrlOrdenDespacho
+        Dim _orden As FacturaCab = ctrlOrdenDespacho.ObtenerItemCab(_caja.NumeroCaja, 1, EntidadNegocio.General.EnumBuscarPor.OrdenDespacho.Estatus, False, True)
+        If _orden Is Nothing Then Exit Sub
+        _orden.FacturaDet = ctrlOrdenDespacho.ObtenerItemsDet(CInt(_orden.NumeroOrdendespacho), True)
+        If _orden.FacturaDet Is Nothing OrElse _orden.FacturaDet.Count = 0 Then Exit Sub
+        CancelarOperacion()
+        _FacturaCab = _orden
+        If _FacturaCab.Cliente Is Nothing Then _FacturaCab.Cliente = New Cliente
+        dgProductos.Rows.Clear()
+        For Each _det As FacturaDet In _FacturaCab.FacturaDet
+            dgProductos.Rows.Add(_det.Producto.Id, _det.Producto.Descripcion, _det.Cantidad, _det.PrecioBruto, _det.DescuentoFicha, _det.PrecioNeto, _det.Impuesto, _det.MontoTotal, _det.Alicuota, _det.Descuento)
+        Next
+        dgProductos.Rows.Add("", "", "0", "0.00", "0.00", "0.00", "0.00", "0.00", "0.00", "0.00")
+        TotalBixolon()
+    End Sub
+
+    ''' <summary>
+    ''' A self-service station (Configuracion.PuntoDeVentaAutoServicio) shows only the sale: the
+    ''' product information is hidden and the entry cell takes the focus.
+    ''' </summary>
+    Private Sub MostrarAutoServicio()
+        GroupBox2.Visible = Not Configuracion.PuntoDeVentaAutoServicio
+        If dgProductos.RowCount > 0 Then
+            dgProductos.CurrentCell = dgProductos.Rows(dgProductos.RowCount - 1).Cells(1)
+            dgProductos.BeginEdit(True)
+        End If
+    End Sub
+
+    Private Sub AbrirPuertoSerialDisplay()
+        If _caja.UsaDisplay Then Call New CtrlDisplay().AbrirPuertoSerial(_caja.TipoDisplay, _caja.PuertoDisplay)
+    End Sub
+
+    Private Sub ConfigurarModeloDisplay()
+        If _caja.UsaDisplay Then Call New CtrlDisplay().ConfigurarModelo(_caja.TipoDisplay, CInt(Val(_caja.ModeloDisplay)))
+    End Sub
+
+    Private Sub MostrarMensajeInicialDisplay(linea1 As String, linea2 As String)
+        If Not _caja.UsaDisplay Then Exit Sub
+        Dim _ctrldisplay As New CtrlDisplay
+        _ctrldisplay.LimpiarDisplay(_caja.TipoDisplay)
+        _ctrldisplay.EnviarTextoDisplay(_caja.TipoDisplay, linea1, 1, 1)
+        _ctrldisplay.EnviarTextoDisplay(_caja.TipoDisplay, linea2, 2, 1)
+    End Sub
+
+    Private Sub MostrarClienteDisplay(cliente As String, cambio As Double)
+        MostrarMensajeInicialDisplay(cliente, "CAMBIO: " & Format(cambio, "###,###0.00"))
+    End Sub
+
+#End Region
 
 End Class

@@ -49,6 +49,15 @@ Public Class InventarioTests
                                              .Cantidad = cantidad, .AjusteCantidad = ajuste, .MotivoID = 2, .Observacion = "PRUEBA"}
     End Function
 
+    ''' <summary>
+    ''' Runs a controller call that asks for confirmation, confirming it.
+    ''' </summary>
+    Private Shared Function Confirmando(llamada As Func(Of Boolean)) As Boolean
+        Dim resultado As Boolean
+        Dialogos.Responder(DialogResult.Yes, Sub() resultado = llamada())
+        Return resultado
+    End Function
+
     Private Shared Function Aceptar(lineas As List(Of AjusteInventarioDet)) As Boolean
         Dim resultado As Boolean
         Dialogos.Responder(DialogResult.Yes, Sub() resultado = New CtrlAjusteInventario().Aceptar(lineas, EnumTipos.OrigenAjuste.AjusteInventario))
@@ -143,9 +152,7 @@ Public Class InventarioTests
                                                           .EstatusEdicion = EnumEstatus.Edicion.Nuevo}
         configuracion.Detalle = New List(Of ConfiguracionTFIDet) From {
             New ConfiguracionTFIDet With {.Ubicacion = ubicacion, .Usuario = New Usuario With {.Codigo = 1}}}
-        Dim guardado As Boolean
-        Dialogos.Responder(DialogResult.Yes, Sub() guardado = ctrl.Guardar(configuracion))
-        Assert.True(guardado)
+        Assert.True(Confirmando(Function() ctrl.Guardar(configuracion)))
         Dim abierta = ctrl.ObtenerItem(EnumEstatus.EstadoTFI.Abierta, EnumBuscarPor.ConfiguracionTFI.Estatus)
         Assert.Equal(configuracion.Referencia, abierta.Referencia)
         Assert.Equal(ubicacion.Id, Assert.Single(ctrl.ObtenerDetalleUbicacion(abierta.ITFI)).Ubicacion.Id)
@@ -154,12 +161,13 @@ Public Class InventarioTests
         Dim otra As New ConfiguracionTFICab With {.Referencia = Unico("TF"), .Descripcion = "OTRA", .FechaInicio = Date.Today,
                                                    .NumeroConteos = 1, .Detalle = New List(Of ConfiguracionTFIDet),
                                                    .EstatusEdicion = EnumEstatus.Edicion.Nuevo}
+        Dim guardado As Boolean = True
         Dim titulos = Dialogos.Responder(DialogResult.Yes, Sub() guardado = ctrl.Guardar(otra))
         Assert.False(guardado)
         Assert.Equal({"Guardar información", "Guardar información"}, titulos)
 
         ' Started, the count lists what the location holds; the user counts 7 of the 9.
-        Assert.True(ctrl.IniciarConteo(abierta.ITFI, 1))
+        Assert.True(Confirmando(Function() ctrl.IniciarConteo(abierta.ITFI, 1)))
         Assert.Equal(1, ctrl.ObtenerItem(abierta.ITFI, EnumBuscarPor.ConfiguracionTFI.CodigoTFI).EstadoConteo)
         Dim ubicacionConteo = Assert.Single(ctrl.ObtenerUbicacionUsuario(abierta.ITFI, 1, 1))
         Assert.Equal(ubicacion.Id, ubicacionConteo.Id)
@@ -168,13 +176,11 @@ Public Class InventarioTests
         Assert.Equal(0, contado.Cantidad)
         contado.Cantidad = 7
         abierta.ConteoActual = 1
-        Assert.True(ctrl.ActualizarItemConteoDet(abierta, contado, 1))
+        Assert.True(Confirmando(Function() ctrl.ActualizarItemConteoDet(abierta, contado, 1)))
         Assert.Equal(7, ctrl.ObtenerItemConteoDet(abierta.ITFI, 1, ubicacion.Id, id, idLote).Cantidad)
-        Assert.True(ctrl.FinalizarConteo(abierta.ITFI, 1))
+        Assert.True(Confirmando(Function() ctrl.FinalizarConteo(abierta.ITFI, 1)))
 
-        Dim finalizada As Boolean
-        Dialogos.Responder(DialogResult.Yes, Sub() finalizada = ctrl.FinalizarTomaFisica(abierta.ITFI, 1))
-        Assert.True(finalizada)
+        Assert.True(Confirmando(Function() ctrl.FinalizarTomaFisica(abierta.ITFI, 1)))
         Assert.Equal(EnumEstatus.EstadoTFI.Procesada, ctrl.ObtenerItem(abierta.ITFI, EnumBuscarPor.ConfiguracionTFI.CodigoTFI).Estatus)
         Assert.Equal(7, Assert.Single(New CtrlInventario().ObtenerInventario(id, 0, 0, ubicacion.Id)).Cantidad)
     End Sub

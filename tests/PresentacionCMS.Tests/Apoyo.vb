@@ -102,14 +102,30 @@ Friend Module Apoyo
     End Sub
 
     ''' <summary>
+    ''' Types a character on a control, as the keyboard does.
+    ''' </summary>
+    Public Sub Caracter(ByVal destino As Control, ByVal caracter As Char)
+        destino.GetType().GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(destino, New Object() {New KeyPressEventArgs(caracter)})
+    End Sub
+
+    ''' <summary>
     ''' Types valor into a cell of the grid as a user does: the cell becomes current, is edited and
-    ''' the edit is committed, which raises CellEndEdit.
+    ''' the edit is committed, which raises CellEndEdit. A combo cell takes the value of the item
+    ''' chosen directly: Mono's grid parses a combo's shown text as the value itself, so an item
+    ''' picked in the editing combo is refused there.
     ''' </summary>
     Public Sub Escribir(ByVal grid As DataGridView, ByVal fila As Integer, ByVal columna As String, ByVal valor As Object)
-        grid.CurrentCell = grid.Rows(fila).Cells(columna)
-        Assert.True(grid.BeginEdit(True))
-        grid.CurrentCell.Value = valor
-        Assert.True(grid.EndEdit())
+        Dim celda As DataGridViewCell = grid.Rows(fila).Cells(columna)
+        grid.CurrentCell = celda
+        If TypeOf celda Is DataGridViewComboBoxCell Then
+            celda.Value = valor
+            Return
+        End If
+        Assert.True(grid.BeginEdit(True), "No se pudo editar la celda " & columna)
+        grid.EditingControl.Text = CStr(valor)
+        grid.NotifyCurrentCellDirty(True)
+        Assert.True(grid.EndEdit(), "No se aceptó el valor de " & columna)
     End Sub
 
     ''' <summary>
@@ -134,6 +150,11 @@ Friend Module Apoyo
             End Using
         End Using
     End Function
+
+    ''' <summary>
+    ''' The numbers the tests draw their ids from; one generator, so ids drawn together differ.
+    ''' </summary>
+    Public ReadOnly Azar As New Random()
 
     ''' <summary>
     ''' A text no other run has used, for the codes and names a test saves.

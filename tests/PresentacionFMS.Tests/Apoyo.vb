@@ -17,31 +17,48 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
-    ''' Runs accion while every message box it opens is answered with respuesta; returns the text
-    ''' of each box, caption first.
+    ''' Runs accion while every message box it opens is answered with respuesta and every other
+    ''' dialog it opens is handed to dialogo; returns the text of each box, caption first.
     ''' </summary>
-    Public Function Responder(ByVal respuesta As DialogResult, ByVal accion As Action) As List(Of String)
+    Public Function Responder(ByVal respuesta As DialogResult, ByVal accion As Action, Optional ByVal dialogo As Action(Of Form) = Nothing) As List(Of String)
         Dim mensajes As New List(Of String)
+        Dim atendidos As New HashSet(Of Form)
+        Dim fallo As Exception = Nothing
         Using reloj As New Timer With {.Interval = 50}
             AddHandler reloj.Tick,
                 Sub()
-                    For Each caja As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
-                        mensajes.Add(caja.Text & ": " & TextoDe(caja))
-                        caja.DialogResult = respuesta
+                    For Each caja As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        If caja.GetType().Name.Contains("MessageBox") Then
+                            mensajes.Add(caja.Text & ": " & TextoDe(caja))
+                            caja.DialogResult = respuesta
+                        ElseIf dialogo IsNot Nothing AndAlso caja.Modal AndAlso caja.Visible AndAlso atendidos.Add(caja) Then
+                            ' Posted to the dialog's own loop, so a dialog it opens in turn is
+                            ' answered by a later tick.
+                            caja.BeginInvoke(
+                                Sub()
+                                    Try
+                                        dialogo(caja)
+                                    Catch ex As Exception
+                                        If fallo Is Nothing Then fallo = ex
+                                        If Not caja.IsDisposed Then caja.DialogResult = DialogResult.Abort
+                                    End Try
+                                End Sub)
+                        End If
                     Next
                 End Sub
             reloj.Start()
             accion()
             Application.DoEvents()
         End Using
+        If fallo IsNot Nothing Then Throw New Exception("Fallo dentro del dialogo", fallo)
         Return mensajes
     End Function
 
     ''' <summary>
     ''' Runs accion answering Yes to each message box, and fails on any box captioned Error.
     ''' </summary>
-    Public Function Confirmando(ByVal accion As Action) As List(Of String)
-        Dim mensajes As List(Of String) = Responder(DialogResult.Yes, accion)
+    Public Function Confirmando(ByVal accion As Action, Optional ByVal dialogo As Action(Of Form) = Nothing) As List(Of String)
+        Dim mensajes As List(Of String) = Responder(DialogResult.Yes, accion, dialogo)
         Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error"))
         Return mensajes
     End Function
@@ -63,6 +80,21 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
+    ''' Types a character on a control, as the keyboard does.
+    ''' </summary>
+    Public Sub Caracter(ByVal destino As Control, ByVal caracter As Char)
+        destino.GetType().GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(destino, New Object() {New KeyPressEventArgs(caracter)})
+    End Sub
+
+    ''' <summary>
+    ''' A member the designer declared that is not a control of the form (a tool strip item).
+    ''' </summary>
+    Public Function Campo(Of T)(ByVal forma As Object, ByVal nombre As String) As T
+        Return CType(forma.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(forma), T)
+    End Function
+
+    ''' <summary>
     ''' Types valor into a cell as the user does: the cell becomes current, its editor takes the
     ''' value and the edit ends, so the grid raises CellEndEdit.
     ''' </summary>
@@ -71,7 +103,15 @@ Friend Module Apoyo
         dg.BeginEdit(True)
         Select Case True
             Case TypeOf dg.EditingControl Is ComboBox
-                CType(dg.EditingControl, ComboBox).SelectedValue = valor
+                ' Mono's combo cell can't parse its editor's text back to the value, so the value
+                ' goes to the cell and the grid is told the edit ended, as it tells the form.
+                dg.CancelEdit()
+                dg.EndEdit()
+                dg.CurrentCell.Value = valor
+                dg.GetType().GetMethod("OnCellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic) _
+                    .Invoke(dg, New Object() {New DataGridViewCellEventArgs(dg.CurrentCell.ColumnIndex, fila)})
+                Application.DoEvents()
+                Exit Sub
             Case TypeOf dg.EditingControl Is TextBox
                 dg.EditingControl.Text = CStr(valor)
             Case TypeOf dg.CurrentCell Is IDataGridViewEditingCell
@@ -101,17 +141,33 @@ Friend Module Apoyo
         Return ad.ObtenerAtributos(idLista, referencia, String.Empty).Single()
     End Function
 
+    ''' <summary>
+    ''' Picks in an open frmCatalogo the first row found for texto in the search-by column named
+    ''' columna, as the user searches and accepts.
+    ''' </summary>
+    Public Sub Elegir(ByVal catalogo As Form, ByVal columna As String, ByVal texto As String)
+        Dim buscarPor As ComboBox = Control(Of ComboBox)(catalogo, "cboBuscarPor")
+        If columna IsNot Nothing Then buscarPor.SelectedIndex = buscarPor.FindStringExact(columna)
+        Control(Of TextBox)(catalogo, "txtBuscar").Text = texto
+        Control(Of Button)(catalogo, "btnBuscar").PerformClick()
+        Dim dg As DataGridView = Control(Of DataGridView)(catalogo, "dgCatalogo")
+        dg.CurrentCell = dg.Rows(0).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        Control(Of Button)(catalogo, "btnAceptar").PerformClick()
+    End Sub
+
     Public Function Unico(ByVal prefijo As String) As String
         Return prefijo & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
     End Function
 
     ''' <summary>
-    ''' Logs the first user in, as frmLogin leaves EntidadNegocio.CMS.Configuracion.Usuario.
+    ''' Logs the first user in, as frmLogin leaves EntidadNegocio.CMS.Configuracion.Usuario, and
+    ''' loads the system settings as the main window does when it starts.
     ''' </summary>
     Public Sub IniciarSesion()
         Dim autenticacion As New LogicaNegocio.RALBETO.CtrlAutenticacion
         Assert.True(autenticacion.Autenticar("admin", "admin123"))
         EntidadNegocio.CMS.Configuracion.Usuario = autenticacion.UsuarioAutenticado
+        EntidadNegocio.CMS.Configuracion.ListaConfiguracion = New LogicaNegocio.CMS.CtrlDetalleConfiguracion().ObtenerItems()
     End Sub
 
 End Module

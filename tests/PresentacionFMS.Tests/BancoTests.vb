@@ -26,7 +26,7 @@ Public Class BancoTests
     ''' </summary>
     Public Shared Function NuevaCuenta() As CuentaBanco
         Dim banco As Banco = NuevoBanco()
-        Dim tipo As Atributo = NuevoItemDeLista(EnumTipos.TipoLista.TipoCuenta, Unico("TC"), "CORRIENTE")
+        Dim tipo As Atributo = NuevoItemDeLista(EnumTipos.TipoLista.TipoCuenta, Unico("BCT"), "CORRIENTE")
         Dim numero As String = Unico("0102-")
         Using frm As frmCuentaBanco = Abrir(New frmCuentaBanco)
             Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgCuentas")

@@ -1,0 +1,154 @@
+''' <summary>
+''' Runs the program through its own start (the entry point of Presentacion.exe) in this process,
+''' which lives in the program's folder as the program does, and uses it as a user would: logs in
+''' on frmLogin, then clicks on the main window, one at a time, each item named in the arguments
+''' (its tab chosen first), reports the window it opens and closes it, and at the end closes the
+''' main window. Every message box is answered Yes and reported.
+''' Arguments: [--menu] [USUARIO=login] [CLAVE=clave] item...; --menu goes to the program; an item
+''' written ?item is only reported, not clicked.
+''' Output: SESION window user | ITEM name enabled available | ABIERTO name type | NADA name | NOITEM name |
+''' MENSAJE caption: text | RECHAZO message | FALLO error | FIN.
+''' </summary>
+Module Conductor
+
+    Private ReadOnly _acciones As New Queue(Of String)
+    Private _usuario As String = "ADMIN"
+    Private _clave As String = "admin123"
+    Private _intentoLogin As Boolean
+    Private _sesion As Boolean
+    Private _cerrando As Boolean
+    Private _ocupado As Boolean
+
+    <STAThread>
+    Function Main(ByVal args As String()) As Integer
+        Dim programa As New List(Of String)
+        For Each a As String In args
+            If a = "--menu" Then
+                programa.Add(a)
+            ElseIf a.StartsWith("USUARIO=") Then
+                _usuario = a.Substring(8)
+            ElseIf a.StartsWith("CLAVE=") Then
+                _clave = a.Substring(6)
+            Else
+                _acciones.Enqueue(a)
+            End If
+        Next
+        ' Two clocks: one only answers message boxes, so it still runs while a step waits on one.
+        Dim respondedor As New Timer With {.Interval = 100}
+        AddHandler respondedor.Tick, Sub() ResponderMensajes()
+        respondedor.Start()
+        Dim pasos As New Timer With {.Interval = 300}
+        AddHandler pasos.Tick, AddressOf Paso
+        pasos.Start()
+        GetType(Presentacion.frmVentanaPrincipal2).Assembly.EntryPoint.Invoke(Nothing, New Object() {programa.ToArray()})
+        Console.WriteLine("FIN")
+        Return 0
+    End Function
+
+    Private Sub ResponderMensajes()
+        For Each caja As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+            ' Mono's message box paints its text, which it keeps in msgbox_text.
+            Dim texto As Reflection.FieldInfo = caja.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Console.WriteLine("MENSAJE " & caja.Text & ": " & If(texto Is Nothing, "", CStr(texto.GetValue(caja))))
+            caja.DialogResult = DialogResult.Yes
+        Next
+    End Sub
+
+    Private Function Abierta(ByVal nombreTipo As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = nombreTipo AndAlso Not f.IsDisposed AndAlso f.Visible)
+    End Function
+
+    Private Function Control(Of T As Control)(ByVal forma As Control, ByVal nombre As String) As T
+        Return CType(forma.Controls.Find(nombre, True).Single(), T)
+    End Function
+
+    Private Sub Paso(ByVal sender As Object, ByVal e As EventArgs)
+        If _ocupado Then Return
+        _ocupado = True
+        Try
+            Dim login As Form = Abierta("frmLogin")
+            If login IsNot Nothing Then
+                If _intentoLogin Then
+                    Console.WriteLine("RECHAZO " & Control(Of Label)(login, "lblMensaje").Text)
+                    Control(Of Button)(login, "btnCerrar").PerformClick()
+                    Return
+                End If
+                _intentoLogin = True
+                Control(Of TextBox)(login, "txtLogin").Text = _usuario
+                Control(Of TextBox)(login, "txtPassword").Text = _clave
+                Control(Of Button)(login, "btnAceptar").PerformClick()
+                Return
+            End If
+            Dim principal As Form = If(Abierta("frmVentanaPrincipal2"), Abierta("frmVentanaPrincipal"))
+            If principal Is Nothing OrElse _cerrando Then Return
+            If Not _sesion Then
+                _sesion = True
+                Console.WriteLine("SESION " & principal.GetType().Name & " " & Item(principal, "lblNombreUsuario").Text)
+            End If
+            If _acciones.Count > 0 Then
+                Pulsar(principal, _acciones.Dequeue())
+            Else
+                _cerrando = True
+                For Each hija As Form In principal.MdiChildren
+                    hija.Close()
+                Next
+                principal.Close()
+            End If
+        Catch ex As Exception
+            Console.WriteLine("FALLO " & ex.ToString().Replace(Environment.NewLine, " | "))
+        Finally
+            _ocupado = False
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The item of that name in any tool strip, menu or status strip of the window, drop-downs
+    ''' included.
+    ''' </summary>
+    Private Function Item(ByVal principal As Form, ByVal nombre As String) As ToolStripItem
+        For Each barra As ToolStrip In Barras(principal)
+            Dim hallado As ToolStripItem() = barra.Items.Find(nombre, True)
+            If hallado.Length > 0 Then Return hallado(0)
+        Next
+        Return Nothing
+    End Function
+
+    Private Iterator Function Barras(ByVal padre As Control) As IEnumerable(Of ToolStrip)
+        For Each c As Control In padre.Controls
+            If TypeOf c Is ToolStrip Then Yield CType(c, ToolStrip)
+            For Each b In Barras(c)
+                Yield b
+            Next
+        Next
+    End Function
+
+    Private Sub Pulsar(ByVal principal As Form, ByVal nombre As String)
+        ' "?name" only reports the item.
+        Dim mirar As Boolean = nombre.StartsWith("?")
+        nombre = nombre.TrimStart("?"c)
+        Dim boton As ToolStripItem = Item(principal, nombre)
+        If boton Is Nothing Then
+            Console.WriteLine("NOITEM " & nombre)
+            Return
+        End If
+        Console.WriteLine("ITEM " & nombre & " " & boton.Enabled & " " & boton.Available)
+        If mirar Then Return
+        Dim raiz As ToolStripItem = boton
+        While raiz.OwnerItem IsNot Nothing
+            raiz = raiz.OwnerItem
+        End While
+        Dim pagina As TabPage = TryCast(raiz.Owner.Parent, TabPage)
+        If pagina IsNot Nothing Then CType(pagina.Parent, TabControl).SelectedTab = pagina
+        Dim antes As Form() = principal.MdiChildren
+        boton.PerformClick()
+        Application.DoEvents()
+        Dim nueva As Form = principal.MdiChildren.FirstOrDefault(Function(f) Not antes.Contains(f))
+        If nueva Is Nothing Then
+            Console.WriteLine("NADA " & nombre)
+        Else
+            Console.WriteLine("ABIERTO " & nombre & " " & nueva.GetType().FullName)
+            nueva.Close()
+        End If
+    End Sub
+
+End Module

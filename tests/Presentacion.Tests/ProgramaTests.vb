@@ -1,0 +1,89 @@
+Imports System.IO
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The program as it starts: through its own start (run by the Conductor helper in a process of
+''' the program's folder, as Application.StartupPath must be), the login of the first user, then
+''' frmVentanaPrincipal2's buttons, or with --menu the older shell's menu read from the database.
+''' </summary>
+Public Class ProgramaTests
+
+    ''' <summary>
+    ''' Runs the Conductor with those arguments on this display and returns its report, line by line.
+    ''' </summary>
+    Private Shared Function Conducir(ParamArray argumentos As String()) As List(Of String)
+        Dim carpeta As String = Path.GetDirectoryName(GetType(ProgramaTests).Assembly.Location)
+        Dim inicio As New ProcessStartInfo("mono", """" & Path.Combine(carpeta, "Presentacion.Tests.Conductor.exe") & """ " &
+                                           String.Join(" ", argumentos.Select(Function(a) """" & a & """"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = carpeta}
+        Dim lineas As New List(Of String)
+        Using proceso As Process = Process.Start(inicio)
+            AddHandler proceso.OutputDataReceived, Sub(s, e)
+                                                       If e.Data IsNot Nothing Then SyncLock lineas : lineas.Add(e.Data) : End SyncLock
+                                                   End Sub
+            proceso.BeginOutputReadLine()
+            If Not proceso.WaitForExit(180000) Then
+                proceso.Kill()
+                Throw New TimeoutException("El programa no terminó: " & String.Join(" / ", lineas))
+            End If
+            proceso.WaitForExit()
+        End Using
+        Return lineas
+    End Function
+
+    Private Shared Sub SinMensajes(ByVal salida As List(Of String))
+        Assert.Empty(salida.Where(Function(l) l.StartsWith("MENSAJE") OrElse l.StartsWith("FALLO") OrElse l.StartsWith("RECHAZO")))
+    End Sub
+
+    <Fact>
+    Public Sub Programa_PrimerUsuarioEntra_YCadaPestanaAbreSuForma()
+        Dim botones As New Dictionary(Of String, String) From {
+            {"tsbtnAlmacen", "Presentacion.MMS.frmAlmacen"},
+            {"tsbtnFlujoCaja", "Presentacion.SDS.frmFlujoCaja"},
+            {"tsbtnProveedor", "Presentacion.MMS.frmProveedor"},
+            {"tsbtnCliente", "Presentacion.FMS.frmCliente"},
+            {"tsbtnReporteInventario", "Presentacion.MMS.frmRptInventario"},
+            {"tsbtnParametro", "Presentacion.RALBETO.frmParametro"},
+            {"tsbtnUsuario", "Presentacion.RALBETO.frmUsuario"}}
+
+        Dim salida As List(Of String) = Conducir(botones.Keys.ToArray())
+
+        Assert.Contains("SESION frmVentanaPrincipal2 ADMIN", salida)
+        For Each b In botones
+            Assert.Contains("ITEM " & b.Key & " True True", salida)
+            Assert.Contains("ABIERTO " & b.Key & " " & b.Value, salida)
+        Next
+        SinMensajes(salida)
+        Assert.Equal("FIN", salida.Last())
+    End Sub
+
+    <Fact>
+    Public Sub VentanaAnterior_ConSuArgumento_AbreUnaFormaDesdeElMenuDeLaBaseDeDatos()
+        Dim salida As List(Of String) = Conducir("--menu", "Presentacion.MMS.frmMarca%201")
+
+        Assert.Contains("SESION frmVentanaPrincipal ADMINISTRADOR", salida)
+        Assert.Contains("ITEM Presentacion.MMS.frmMarca%201 True True", salida)
+        Assert.Contains("ABIERTO Presentacion.MMS.frmMarca%201 Presentacion.MMS.frmMarca", salida)
+        ' Leaving asks once, with every window closed.
+        Assert.Equal({"MENSAJE Salir: Desea Salir del Sistema.?"}, salida.Where(Function(l) l.StartsWith("MENSAJE")).ToArray())
+        Assert.Equal("FIN", salida.Last())
+    End Sub
+
+    <Fact>
+    Public Sub VentanaAnterior_UsuarioSinRol_NoVeLasOpcionesDelMenu()
+        Dim ctrl As New CtrlUsuario
+        Dim sufijo As String = Guid.NewGuid().ToString("N").Substring(0, 10).ToUpper
+        ctrl.UsuarioActivo = New Usuario With {.Login = "U" & sufijo, .Nombre = "SIN ROL", .Password = New Encriptacion().Encrypt("clave1234"),
+            .Status = EnumEstatus.Registro.Activo, .CedulaRif = sufijo, .Email = ""}
+        Assert.True(ctrl.Actualizar())
+
+        Dim salida As List(Of String) = Conducir("--menu", "USUARIO=" & ctrl.UsuarioActivo.Login, "CLAVE=clave1234", "?Presentacion.MMS.frmMarca%201")
+
+        Assert.Contains("SESION frmVentanaPrincipal SIN ROL", salida)
+        Assert.Contains("ITEM Presentacion.MMS.frmMarca%201 True False", salida)
+        Assert.Equal("FIN", salida.Last())
+    End Sub
+
+End Class

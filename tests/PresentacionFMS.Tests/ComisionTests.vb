@@ -1,0 +1,88 @@
+Imports Presentacion.Plantilla
+
+''' <summary>
+''' A commission plan saved through frmComisiones and assigned to a user through
+''' frmAsignarComision.
+''' </summary>
+Public Class ComisionTests
+
+    Public Sub New()
+        IniciarSesion()
+    End Sub
+
+    ''' <summary>
+    ''' A product type saved as the product type screen saves a new one.
+    ''' </summary>
+    Private Shared Function NuevoTipoDeProducto() As EntidadNegocio.MMS.TipoProducto
+        Dim ctrl As New LogicaNegocio.MMS.CtrlTipoProducto()
+        Dim codigo As String = Unico("T")
+        Confirmando(Sub() Assert.True(ctrl.GuardarTipos(New List(Of EntidadNegocio.MMS.TipoProducto) From {
+            New EntidadNegocio.MMS.TipoProducto With {.Codigo = codigo, .Descripcion = "TIPO " & codigo,
+                                                      .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Creado}})))
+        Dim tipo As EntidadNegocio.MMS.TipoProducto = ctrl.ObtenerItems(codigo, EnumBuscarPor.TipoProducto.Codigo).Single()
+        ' The list leaves Codigo empty; the catalogue is searched by the code the type was saved with.
+        tipo.Codigo = codigo
+        Return tipo
+    End Function
+
+    ''' <summary>
+    ''' A plan with a 5% commission for a new product type, typed in frmComisiones and the type
+    ''' picked in the catalogue it opens, searched by its code.
+    ''' </summary>
+    Public Shared Function NuevoPlan() As ComisionCab
+        Dim tipo As EntidadNegocio.MMS.TipoProducto = NuevoTipoDeProducto()
+        Dim descripcion As String = Unico("PLAN ")
+        Using frm As frmComisiones = Abrir(New frmComisiones)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+            menu.mstpItemNuevo.PerformClick()
+            Control(Of TextBox)(frm, "txtDescripcion").Text = descripcion
+            Control(Of DateTimePicker)(frm, "dtpDesde").Value = Date.Today
+            Control(Of DateTimePicker)(frm, "dtpHasta").Value = Date.Today.AddMonths(1)
+            Confirmando(
+                Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+                Sub(catalogo)
+                    Dim buscar As TextBox = Control(Of TextBox)(catalogo, "txtBuscar")
+                    buscar.Text = tipo.Codigo
+                    Caracter(buscar, ChrW(13))
+                    Dim fila As DataGridViewRow = Control(Of DataGridView)(catalogo, "dgCatalago").Rows.Cast(Of DataGridViewRow)().
+                        Single(Function(r) CType(r.DataBoundItem, EntidadNegocio.MMS.TipoProducto).Id = tipo.Id)
+                    CallByName(fila.DataBoundItem, "Seleccionado", CallType.Let, True)
+                    Control(Of Button)(catalogo, "btnAceptar").PerformClick()
+                End Sub)
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgTipoProducto")
+            Assert.Equal(1, dg.Rows.Count)
+            Editar(dg, 0, "Column3", "5")
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+        End Using
+        Dim plan As ComisionCab = New CtrlComision().ObtenerItems(descripcion, EnumBuscarPor.Comision.BuscarPorDescripcion).Single()
+        Dim detalle As ComisionDet = New CtrlComision().ObtenerItems(plan.Id.ToString(), EnumBuscarPor.Comision.BuscarPorId).Single().Detalle.Single()
+        Assert.Equal(CInt(EnumTipoComision.TipoProducto), detalle.IdTipo)
+        Assert.Equal(tipo.Id, detalle.Codigo)
+        Assert.Equal(5D, detalle.Valor)
+        Return plan
+    End Function
+
+    <Fact>
+    Public Sub frmComisiones_GuardaUnPlanConSuComisionPorTipoDeProducto()
+        Dim plan As ComisionCab = NuevoPlan()
+        Assert.Equal(EnumEstatus.Registro.Activo, plan.Estatus)
+        Assert.Equal(Date.Today.AddMonths(1), plan.FechaHasta.Date)
+    End Sub
+
+    <Fact>
+    Public Sub frmAsignarComision_AsignaElPlanAUnUsuario()
+        Dim plan As ComisionCab = NuevoPlan()
+        Using frm As frmAsignarComision = Abrir(New frmAsignarComision)
+            Dim arbol As TreeView = Control(Of TreeView)(frm, "tvComiUsr")
+            arbol.SelectedNode = arbol.Nodes(0).Nodes(plan.Id.ToString())
+            Dim usuarios As DataGridView = Control(Of DataGridView)(frm, "dgUsuarios")
+            usuarios.ClearSelection()
+            usuarios.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("colId").Value) = 1).Selected = True
+            Control(Of Button)(frm, "btnAsignar").PerformClick()
+            Assert.Single(arbol.SelectedNode.Nodes)
+            Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+        End Using
+        Assert.Contains(New CtrlAsignarComision().ObtenerItems(), Function(a) a.IdComision = plan.Id AndAlso a.IdUsuario = 1)
+    End Sub
+
+End Class

@@ -1,0 +1,123 @@
+Imports EntidadNegocio.SDS
+Imports EntidadNegocio.RALBETO
+Imports LogicaNegocio.SDS
+Imports LogicaNegocio.RALBETO
+Imports Presentacion.Plantilla
+
+''' <summary>
+''' The register count and close, frmCuadreCaja2, on this station's register opened by the
+''' logged-in user.
+''' </summary>
+Public Class CuadreCajaTests
+
+    Private ReadOnly _ctrlCaja As New CtrlCaja()
+
+    Public Sub New()
+        IniciarSesion()
+    End Sub
+
+    ''' <summary>
+    ''' The payment form named descripcion, made as frmTipoPago saves one the first time it is
+    ''' asked for.
+    ''' </summary>
+    Private Shared Function FormaDePago(ByVal descripcion As String) As TipoPago
+        Dim ctrl As New CtrlTipoPago()
+        If ctrl.ObtenerItem(descripcion).IdTipoPago = 0 Then
+            Dim forma As New TipoPago With {.Descripcion = descripcion, .Status = EnumEstatus.Registro.Activo,
+                                            .Edicion = EnumEstatus.Edicion.NuevoRegistro}
+            Confirmando(Sub() Assert.True(ctrl.Guardar(New List(Of TipoPago) From {forma})))
+        End If
+        Return ctrl.ObtenerItem(descripcion)
+    End Function
+
+    ''' <summary>
+    ''' This station's register, configured as the register screens do, taking the cash form, and
+    ''' opened now by the logged-in user with apertura in cash. An opening left open is closed
+    ''' first.
+    ''' </summary>
+    Private Function AbrirCajaDeEstaEstacion(ByVal efectivo As TipoPago, ByVal apertura As Decimal) As Caja
+        Dim estacion As String = Environment.MachineName
+        Dim usuario As Integer = EntidadNegocio.CMS.Configuracion.Usuario.Codigo
+        Dim existente As Caja = _ctrlCaja.ObtenerCajaPorEstacion(estacion)
+        Confirmando(Sub() Assert.True(_ctrlCaja.GuardarCaja(New List(Of Caja) From {
+            New Caja With {.NumeroCaja = If(existente Is Nothing, 0, existente.NumeroCaja), .NombreEstacion = estacion,
+                           .PullImpresion = True, .Estatus = True}})))
+        Dim caja As Caja = _ctrlCaja.ObtenerCajaPorEstacion(estacion)
+        caja.ListaTipoPagos = New List(Of TipoPago) From {New TipoPago With {.IdTipoPago = efectivo.IdTipoPago, .Seleccionado = True, .Tasa = 1D}}
+        Confirmando(Sub() Assert.True(_ctrlCaja.GuardarTipoPago(caja)))
+
+        Dim ultima As Caja = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja)
+        If ultima IsNot Nothing AndAlso ultima.EstatusCaja = "AB" Then
+            ultima.EstatusCaja = "CE"
+            ultima.FechaCierre = Date.Now
+            Assert.True(_ctrlCaja.GuardarCierre(ultima, _ctrlCaja.ObtenerMovimientosTipoPagos(ultima.NumeroApertura)))
+        End If
+
+        Dim lineas As List(Of TipoPago) = _ctrlCaja.ObtenerFormaPagoApertura(caja.NumeroCaja)
+        For Each linea As TipoPago In lineas
+            linea.NumeroCaja = caja.NumeroCaja
+            linea.Usuario.Codigo = usuario
+            If linea.IdTipoPago = efectivo.IdTipoPago Then linea.Apertura = apertura
+        Next
+        Confirmando(Sub() Assert.True(_ctrlCaja.GuardarApertura(
+            New Caja With {.NumeroCaja = caja.NumeroCaja, .NombreEstacion = estacion, .MontoApertura = apertura, .EstatusCaja = "AB",
+                           .Usuario = New Usuario With {.Codigo = usuario}}, lineas)))
+        Return caja
+    End Function
+
+    ''' <summary>
+    ''' An active user in the CERRARCAJA group, made as frmUsuario and the group screen do.
+    ''' </summary>
+    Private Shared Function NuevoSupervisor(ByVal clave As String) As Usuario
+        Dim ctrl As New CtrlUsuario
+        Dim sufijo As String = Unico("")
+        ctrl.UsuarioActivo = New Usuario With {.Login = "S" & sufijo, .Nombre = "SUPERVISOR " & sufijo,
+            .Password = New Encriptacion().Encrypt(clave), .Status = EnumEstatus.Registro.Activo, .CedulaRif = sufijo, .Email = ""}
+        Assert.True(ctrl.Actualizar())
+        ctrl.UsuarioActivo.Codigo = ctrl.ObtenerIdUsuarioPorLogin(ctrl.UsuarioActivo.Login)
+        Dim grupos As New CtrlGrupo
+        Dim grupo As Grupo = grupos.ObtenerRolesPorClaseRol("OPE").Single(Function(g) g.NombreGrupo = "CERRARCAJA")
+        Assert.True(grupos.ActualizarGrupoUsuarios(grupo.IdGrupo, ctrl.UsuarioActivo.Codigo, True))
+        Return ctrl.UsuarioActivo
+    End Function
+
+    <Fact>
+    Public Sub frmCuadreCaja2_CuentaYCierraLaCajaConAutorizacionDelSupervisor()
+        FormaDePago("DOLARES")
+        Dim efectivo As TipoPago = FormaDePago(Unico("EFECTIVO "))
+        Dim caja As Caja = AbrirCajaDeEstaEstacion(efectivo, 100D)
+        Dim apertura As Caja = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja)
+        Dim supervisor As Usuario = NuevoSupervisor("clave1234")
+        Dim autorizaciones As Integer = 0
+
+        Dim frm As New frmCuadreCaja2(New StatusStrip, New ToolStripLabel)
+        Abrir(frm)
+        Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgMovimientos")
+        Dim fila As Integer = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = efectivo.IdTipoPago).Index
+        Assert.Equal(100.0, CType(dg.Rows(fila).DataBoundItem, TipoPago).Apertura)
+        Editar(dg, fila, "colFisico", "90")
+        Editar(dg, fila, "colObservacion", "FALTAN 10")
+        Assert.Equal(10.0, CType(dg.Rows(fila).DataBoundItem, TipoPago).Diferencia)
+
+        Dim mensajes As List(Of String) = Confirmando(
+            Sub() Control(Of Button)(frm, "btnCierre").PerformClick(),
+            Sub(dialogo)
+                Dim acceso As frmAccesoControlado = CType(dialogo, frmAccesoControlado)
+                autorizaciones += 1
+                Control(Of TextBox)(acceso, "txtLogin").Text = supervisor.Login
+                Control(Of TextBox)(acceso, "txtPassword").Text = "clave1234"
+                Control(Of MenuAceptarCancelar)(acceso, "MenuAceptarCancelar1").TeclaPresionada(Keys.F10)
+            End Sub)
+        Assert.Equal(1, autorizaciones)
+        Assert.Contains(mensajes, Function(m) m.Contains("Cierre de Caja Realizado"))
+        Assert.True(frm.IsDisposed)
+
+        Dim cerrada As Caja = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja)
+        Assert.Equal(apertura.NumeroApertura, cerrada.NumeroApertura)
+        Assert.Equal("CE", cerrada.EstatusCaja)
+        Dim contado As TipoPago = _ctrlCaja.ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = efectivo.IdTipoPago)
+        Assert.Equal(90.0, contado.Fisico)
+        Assert.Equal("FALTAN 10", contado.Observacion)
+    End Sub
+
+End Class

@@ -1,0 +1,111 @@
+Imports EntidadNegocio.MMS
+Imports LogicaNegocio.MMS
+Imports Presentacion.Plantilla
+
+''' <summary>
+''' A supplier's accounts: a note added through frmNotas, as frmCuentas opens it for a document,
+''' and a document settled through frmCuentas, frmPagoProveedor2 and frmAgregarPago.
+''' </summary>
+Public Class CuentasTests
+
+    Private ReadOnly _ctrl As New CtrlCuentasPorPagar()
+
+    ''' <summary>
+    ''' A supplier saved as the supplier form saves a new one, read back by its RIF.
+    ''' </summary>
+    Private Shared Function NuevoProveedor() As Proveedor
+        Dim ctrl As New CtrlProveedor()
+        Dim proveedor As New Proveedor With {.Id = 0, .Rif = Unico("J-"), .Descripcion = Unico("DROGUERIA "),
+                                             .Direccion = "AV. PRINCIPAL", .descripcionCiudad = "CARACAS",
+                                             .Telefono = "02125550000", .CorreoElectronico = "compras@drogueria.test",
+                                             .Estatus = EnumEstatus.Registro.Activo}
+        proveedor.Retencion.IdIVA = 1
+        proveedor.TipoProveedor.ITipoProveedor = 1
+        Confirmando(Sub() ctrl.Guardar(proveedor, ctrl.ObtenerComportamiento(0), New List(Of Producto),
+                                       ctrl.ObtenerIntercambioElectronico(0), ctrl.ObtenerFormatoInventarioProveedor(0),
+                                       ctrl.ObtenerFTP(0)))
+        Return ctrl.ObtenerItemFull(proveedor.Rif, EnumBuscarPor.Proveedor.CodigoProveedor)
+    End Function
+
+    ''' <summary>
+    ''' A debit note of monto for the supplier's document referencia, typed in frmNotas opened as
+    ''' frmCuentas opens it; returns its number.
+    ''' </summary>
+    Private Shared Function AgregarNotaDeDebito(ByVal proveedor As Proveedor, ByVal referencia As String, ByVal monto As Decimal) As String
+        Dim numero As String = New Random().Next(100000, 999999).ToString()
+        Dim resultado As DialogResult
+        Using frm As New frmNotas(referencia, proveedor.Id, 10D, "C")
+            AddHandler frm.Shown,
+                Sub()
+                    Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgNota")
+                    Editar(dg, 0, "colTipo", "ND")
+                    Editar(dg, 0, "colFecha", Date.Today.ToString("dd-MM-yyyy"))
+                    Editar(dg, 0, "colFechaVenc", Date.Today.AddDays(30).ToString("dd-MM-yyyy"))
+                    Editar(dg, 0, "colNro", numero)
+                    Editar(dg, 0, "colExento", monto.ToString())
+                    Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+                End Sub
+            resultado = frm.ShowDialog()
+        End Using
+        Assert.Equal(DialogResult.OK, resultado)
+        Return numero
+    End Function
+
+    ''' <summary>
+    ''' The supplier payment form named EFECTIVO, which frmAgregarPago asks an amount for.
+    ''' </summary>
+    Private Shared Function FormaEfectivo() As FormaPagoProveedor
+        Dim ctrl As New CtrlTipoPago()
+        If ctrl.ObtenerItem("EFECTIVO").IdTipoPago = 0 Then
+            Dim forma As New TipoPago With {.Descripcion = "EFECTIVO", .Status = EnumEstatus.Registro.Activo,
+                                            .Edicion = EnumEstatus.Edicion.NuevoRegistro}
+            Confirmando(Sub() Assert.True(ctrl.Guardar(New List(Of TipoPago) From {forma})))
+        End If
+        Return New CtrlCuentasPorPagar().ObtenerFormaPagoProveedor().Single(Function(f) f.Nombre = "EFECTIVO")
+    End Function
+
+    <Fact>
+    Public Sub frmNotas_AgregaUnaNotaDeDebitoAlProveedor()
+        Dim proveedor As Proveedor = NuevoProveedor()
+        Dim numero As String = AgregarNotaDeDebito(proveedor, "F-100", 116D)
+        Dim documento As CuentasPorPagar = _ctrl.ObtenerCuentasPorPagar("C", "VES", proveedor.Id, "TODOS").Single()
+        Assert.Equal("ND", documento.TipoDocumento)
+        Assert.Equal(numero, documento.NroDocumento)
+        Assert.Equal("F-100", documento.Referencia)
+        Assert.Equal(116D, documento.Saldo)
+    End Sub
+
+    <Fact>
+    Public Sub frmCuentas_SaldaUnDocumentoConUnPagoEnEfectivo()
+        Dim proveedor As Proveedor = NuevoProveedor()
+        Dim efectivo As FormaPagoProveedor = FormaEfectivo()
+        Dim numero As String = AgregarNotaDeDebito(proveedor, "F-200", 250D)
+        Dim pasos As New List(Of String)
+
+        Using frm As frmCuentas = Abrir(New frmCuentas("C"))
+            Campo(Of ToolStripComboBox)(frm, "cmbLista").ComboBox.SelectedValue = proveedor.Id
+            Application.DoEvents()
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgCuentasPorPagar")
+            Dim fila As Integer = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, CuentasPorPagar).NroDocumento = numero).Index
+            Editar(dg, fila, "Column1", True)
+            Confirmando(
+                Sub() Campo(Of ToolStripButton)(frm, "btnPagarDocumento").PerformClick(),
+                Sub(dialogo)
+                    pasos.Add(dialogo.GetType().Name)
+                    If TypeOf dialogo Is frmPagoProveedor2 Then
+                        Control(Of MenuInsertarSuprimir)(dialogo, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
+                        Assert.Equal(0.0, CDbl(Control(Of TextBox)(dialogo, "txtPendienteBs").Text))
+                        Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                    ElseIf TypeOf dialogo Is frmAgregarPago Then
+                        Control(Of ComboBox)(dialogo, "cmbTipoPago").SelectedValue = efectivo.Formapago
+                        Control(Of TextBox)(dialogo, "txtReferencia").Text = "RECIBO 1"
+                        Control(Of TextBox)(dialogo, "txtMonto").Text = "250"
+                        Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                    End If
+                End Sub)
+        End Using
+        Assert.Equal({"frmPagoProveedor2", "frmAgregarPago"}, pasos.ToArray())
+        Assert.DoesNotContain(_ctrl.ObtenerCuentasPorPagar("C", "VES", proveedor.Id, "TODOS"), Function(d) d.NroDocumento = numero)
+    End Sub
+
+End Class

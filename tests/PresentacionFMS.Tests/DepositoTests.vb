@@ -1,0 +1,44 @@
+Imports Presentacion.Plantilla
+
+''' <summary>
+''' A deposit through frmDeposito: registered with its cash amount, then found, modified and
+''' processed with its slip number.
+''' </summary>
+Public Class DepositoTests
+
+    Private ReadOnly _ctrl As New CtrlDeposito()
+
+    <Fact>
+    Public Sub frmDeposito_RegistraYProcesaUnDeposito()
+        Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
+        Dim observacion As String = Unico("DEPOSITO ")
+        Dim numero As String = Unico("N")
+        Using frm As frmDeposito = Abrir(New frmDeposito)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+            menu.mstpItemNuevo.PerformClick()
+            Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
+            Control(Of TextBox)(frm, "txtEfectivo").Text = "150"
+            Control(Of TextBox)(frm, "txtObservaciones").Text = observacion
+            Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.NoProcesado)
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+
+            Dim registrado As Deposito = _ctrl.ObtenerItems(observacion, EnumBuscarPor.Deposito.Observacion).Single()
+            Assert.Equal(EnumEstatus.EstadoDeposito.NoProcesado, registrado.Estatus)
+            Assert.Equal(cuenta.Id, registrado.IdCuenta)
+            Assert.Equal(150D, New CtrlDetalleDeposito().VerDetDepositoEfectivo(registrado.Id, EnumTipos.TipoDeposito.Efectivo).Monto)
+
+            Confirmando(Sub() menu.mstpItemBuscar.PerformClick(),
+                        Sub(catalogo) Elegir(catalogo, "ID Deposito", CStr(registrado.Id)))
+            Assert.Equal(observacion, Control(Of TextBox)(frm, "txtObservaciones").Text)
+            menu.mstpItemModificar.PerformClick()
+            Control(Of TextBox)(frm, "txtDeposito").Text = numero
+            Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.Procesado)
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+        End Using
+        Dim procesado As Deposito = _ctrl.ObtenerItems(observacion, EnumBuscarPor.Deposito.Observacion).Single()
+        Assert.Equal(EnumEstatus.EstadoDeposito.Procesado, procesado.Estatus)
+        Assert.Equal(numero, procesado.NumeroDeposito)
+        Assert.Equal(150D, New CtrlDetalleDeposito().VerDetDepositoEfectivo(procesado.Id, EnumTipos.TipoDeposito.Efectivo).Monto)
+    End Sub
+
+End Class

@@ -1,0 +1,149 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the inventory screen tests share: opening a screen as the program does, answering the
+''' message boxes and dialogs it shows as a user would, editing grid cells as the keyboard does,
+''' reaching controls by their designer names and making names no other test uses.
+''' </summary>
+Friend Module Apoyo
+
+    ''' <summary>
+    ''' Shows the screen (the program shows these as windows of the main window) and lets it load.
+    ''' </summary>
+    Public Function Abrir(Of T As Form)(ByVal forma As T) As T
+        forma.Show()
+        Application.DoEvents()
+        Return forma
+    End Function
+
+    ''' <summary>
+    ''' Closes the screen as its Salir does, answering Yes to the confirmation it asks.
+    ''' </summary>
+    Public Sub Cerrar(ByVal forma As Form)
+        Responder(DialogResult.Yes, Sub() forma.Close())
+    End Sub
+
+    ''' <summary>
+    ''' Runs accion while every message box it opens is answered with respuesta and every other
+    ''' dialog it opens is handed to dialogo; returns the text of each box, caption first.
+    ''' </summary>
+    Public Function Responder(ByVal respuesta As DialogResult, ByVal accion As Action, Optional ByVal dialogo As Action(Of Form) = Nothing) As List(Of String)
+        Dim mensajes As New List(Of String)
+        Dim atendidos As New HashSet(Of Form)
+        Dim fallo As Exception = Nothing
+        Using reloj As New Timer With {.Interval = 50}
+            AddHandler reloj.Tick,
+                Sub()
+                    For Each caja As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        If caja.GetType().Name.Contains("MessageBox") Then
+                            mensajes.Add(caja.Text & ": " & TextoDe(caja))
+                            caja.DialogResult = respuesta
+                        ElseIf dialogo IsNot Nothing AndAlso caja.Modal AndAlso caja.Visible AndAlso atendidos.Add(caja) Then
+                            ' Posted to the dialog's own loop, so a box it opens in turn is
+                            ' answered by a later tick.
+                            caja.BeginInvoke(
+                                Sub()
+                                    Try
+                                        dialogo(caja)
+                                    Catch ex As Exception
+                                        If fallo Is Nothing Then fallo = ex
+                                        If Not caja.IsDisposed Then caja.DialogResult = DialogResult.Abort
+                                    End Try
+                                End Sub)
+                        End If
+                    Next
+                End Sub
+            reloj.Start()
+            accion()
+            Application.DoEvents()
+        End Using
+        If fallo IsNot Nothing Then Throw New Exception("Fallo dentro del dialogo", fallo)
+        Return mensajes
+    End Function
+
+    ''' <summary>
+    ''' Runs accion answering Yes to each message box, and fails on any box captioned Error.
+    ''' </summary>
+    Public Function Confirmando(ByVal accion As Action, Optional ByVal dialogo As Action(Of Form) = Nothing) As List(Of String)
+        Dim mensajes As List(Of String) = Responder(DialogResult.Yes, accion, dialogo)
+        Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error") OrElse m.StartsWith("Operación invalida"))
+        Return mensajes
+    End Function
+
+    ''' <summary>
+    ''' The message of a box: Mono's message box keeps it in a field of its own, not in a control.
+    ''' </summary>
+    Private Function TextoDe(ByVal caja As Form) As String
+        Return String.Join(" ", caja.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).
+                                Where(Function(f) f.FieldType Is GetType(String)).
+                                Select(Function(f) CStr(f.GetValue(caja))))
+    End Function
+
+    ''' <summary>
+    ''' The control of the form with that name, found as the designer named it.
+    ''' </summary>
+    Public Function Control(Of T As Control)(ByVal forma As Control, ByVal nombre As String) As T
+        Return CType(forma.Controls.Find(nombre, True).Single(), T)
+    End Function
+
+    ''' <summary>
+    ''' A member the designer declared that is not a control of the form (a tool strip item).
+    ''' </summary>
+    Public Function Campo(Of T)(ByVal forma As Object, ByVal nombre As String) As T
+        Return CType(forma.GetType().GetProperty(nombre, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(forma), T)
+    End Function
+
+    ''' <summary>
+    ''' Types valor into a cell as the user does: the cell becomes current, its editor takes the
+    ''' value and the edit ends, so the grid raises CellEndEdit.
+    ''' </summary>
+    Public Sub Editar(ByVal dg As DataGridView, ByVal fila As Integer, ByVal columna As String, ByVal valor As Object)
+        dg.CurrentCell = dg.Rows(fila).Cells(columna)
+        dg.BeginEdit(True)
+        Select Case True
+            Case TypeOf dg.EditingControl Is ComboBox
+                ' Mono's combo cell can't parse its editor's text back to the value, so the value
+                ' goes to the cell and the grid is told the edit ended, as it tells the form.
+                dg.CancelEdit()
+                dg.EndEdit()
+                dg.CurrentCell.Value = valor
+                dg.GetType().GetMethod("OnCellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic) _
+                    .Invoke(dg, New Object() {New DataGridViewCellEventArgs(dg.CurrentCell.ColumnIndex, fila)})
+                Application.DoEvents()
+                Exit Sub
+            Case TypeOf dg.EditingControl Is TextBox
+                dg.EditingControl.Text = CStr(valor)
+            Case TypeOf dg.CurrentCell Is IDataGridViewEditingCell
+                CType(dg.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = valor
+                dg.NotifyCurrentCellDirty(True)
+            Case Else
+                dg.CurrentCell.Value = valor
+        End Select
+        dg.EndEdit()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Types a character on a control, as the keyboard does.
+    ''' </summary>
+    Public Sub Caracter(ByVal destino As Control, ByVal caracter As Char)
+        destino.GetType().GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(destino, New Object() {New KeyPressEventArgs(caracter)})
+    End Sub
+
+    Public Function Unico(ByVal prefijo As String) As String
+        Return prefijo & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
+    End Function
+
+    ''' <summary>
+    ''' Logs the first user in, as frmLogin leaves EntidadNegocio.CMS.Configuracion.Usuario, and
+    ''' loads the system settings as the main window does when it starts.
+    ''' </summary>
+    Public Sub IniciarSesion()
+        Dim autenticacion As New LogicaNegocio.RALBETO.CtrlAutenticacion
+        Assert.True(autenticacion.Autenticar("admin", "admin123"))
+        EntidadNegocio.CMS.Configuracion.Usuario = autenticacion.UsuarioAutenticado
+        EntidadNegocio.CMS.Configuracion.ListaConfiguracion = New LogicaNegocio.CMS.CtrlDetalleConfiguracion().ObtenerItems()
+    End Sub
+
+End Module

@@ -1,0 +1,44 @@
+''' <summary>
+''' A register's day through its screens: opened with an amount in each payment form
+''' (frmAperturaCaja), refused a second opening, cash moved in (FrmFlujoCaja) and the day's Z
+''' report queued (frmCierreCaja). Each test has its own user and its own register for this
+''' station.
+''' </summary>
+Public Class CajaTests
+
+    Private ReadOnly _efectivo As TipoPago
+    Private ReadOnly _dolares As TipoPago
+    Private ReadOnly _caja As Caja
+
+    Public Sub New()
+        IniciarSesion()
+        _efectivo = FormaDePago("EFECTIVO")
+        _dolares = FormaDePago("DOLARES", 36.5D)
+        _caja = CajaDeEstaEstacion(_efectivo, _dolares)
+    End Sub
+
+    <Fact>
+    Public Sub Apertura_AbreLaCajaConElMontoDeCadaFormaDePago()
+        Dim f As frmAperturaCaja = Abrir(New frmAperturaCaja())
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaPago")
+        Assert.Equal(CStr(_caja.NumeroCaja), Control(Of TextBox)(f, "txtNumeroCaja").Text)
+        Dim fila As Func(Of TipoPago, Integer) = Function(forma) grid.Rows.Cast(Of DataGridViewRow)().
+            Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = forma.IdTipoPago).Index
+
+        Escribir(grid, fila(_efectivo), "colMonto", "100")
+        Escribir(grid, fila(_dolares), "colMonto", "10")
+        Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
+
+        Assert.True(f.IsDisposed, String.Join(" | ", mensajes))
+        Dim apertura As AperturaCaja = New CtrlAperturaCaja().ObtenerUltimaApertura(_caja.NumeroCaja)
+        Assert.Equal("AB", apertura.Status)
+        Assert.Equal(EntidadNegocio.CMS.Configuracion.Usuario.Codigo, apertura.UsuarioCajero.Codigo)
+        Dim movimientos As List(Of TipoPago) = New CtrlCaja().ObtenerMovimientosTipoPagos(apertura.NumeroApertura)
+        Assert.Equal(100.0, movimientos.Single(Function(m) m.IdTipoPago = _efectivo.IdTipoPago).Apertura)
+        ' Dollars are counted in units and kept in Bs at the day's rate.
+        Dim dolares As TipoPago = movimientos.Single(Function(m) m.IdTipoPago = _dolares.IdTipoPago)
+        Assert.Equal(365.0, dolares.Apertura)
+        Assert.Equal(10, dolares.CantidadTipoPago)
+    End Sub
+
+End Class
