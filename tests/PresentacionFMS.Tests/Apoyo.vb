@@ -155,6 +155,43 @@ Friend Module Apoyo
         Control(Of Button)(catalogo, "btnAceptar").PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' A product type saved as the product type screen saves a new one.
+    ''' </summary>
+    Public Function NuevoTipoDeProducto() As EntidadNegocio.MMS.TipoProducto
+        Dim ctrl As New LogicaNegocio.MMS.CtrlTipoProducto()
+        Dim codigo As String = Unico("T")
+        Confirmando(Sub() Assert.True(ctrl.GuardarTipos(New List(Of EntidadNegocio.MMS.TipoProducto) From {
+            New EntidadNegocio.MMS.TipoProducto With {.Codigo = codigo, .Descripcion = "TIPO " & codigo,
+                                                      .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Creado}})))
+        Dim tipo As EntidadNegocio.MMS.TipoProducto = ctrl.ObtenerItems(codigo, EnumBuscarPor.TipoProducto.Codigo).Single()
+        ' The list leaves Codigo empty; the catalogue is searched by the code the type was saved with.
+        tipo.Codigo = codigo
+        Return tipo
+    End Function
+
+    ''' <summary>
+    ''' A new active product of the given type, saved as the product sheet saves one (the other
+    ''' references are the ones every installation has).
+    ''' </summary>
+    Public Function NuevoProducto(ByVal tipo As EntidadNegocio.MMS.TipoProducto) As EntidadNegocio.MMS.Producto
+        Dim ctrl As New LogicaNegocio.MMS.CtrlProducto()
+        Dim descripcion As String = Unico("ACETAMINOFEN 500MG ")
+        Dim producto As New EntidadNegocio.MMS.Producto With {
+            .Id = 0, .Descripcion = descripcion, .CodigoBarras = Guid.NewGuid().ToString("N").Substring(0, 13),
+            .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo,
+            .Fabricante = New EntidadNegocio.MMS.Fabricante With {.Id = 1},
+            .Presentacion = New EntidadNegocio.MMS.Presentacion With {.IDPresentacion = 1},
+            .PrincipioActivo = New EntidadNegocio.MMS.PrincipioActivo With {.IdPrincipio = 1},
+            .Tipo = New EntidadNegocio.MMS.TipoProducto With {.Id = tipo.Id},
+            .Categoria = New EntidadNegocio.MMS.Categoria With {.Id = 1}, .Ubicacion = New EntidadNegocio.MMS.Ubicacion With {.Id = 1},
+            .Iva = New EntidadNegocio.MMS.Iva With {.Id = 2},
+            .Inventario = New EntidadNegocio.MMS.Inventario With {.StockMinimo = 1, .StockMaximo = 50, .UnidadManejo = 1},
+            .Prioridad = 5, .HastaDctoVenta = Date.Today}
+        Assert.True(ctrl.Guardar(producto, ctrl.ObtenerComportamientos(0), ctrl.ObtenerProveedoresAsociados(0)))
+        Return ctrl.ObtenerItemsLight(descripcion, EnumBuscarPor.Producto.Descripcion).Single()
+    End Function
+
     Public Function Unico(ByVal prefijo As String) As String
         Return prefijo & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpper()
     End Function

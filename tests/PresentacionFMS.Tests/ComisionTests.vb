@@ -11,21 +11,6 @@ Public Class ComisionTests
     End Sub
 
     ''' <summary>
-    ''' A product type saved as the product type screen saves a new one.
-    ''' </summary>
-    Private Shared Function NuevoTipoDeProducto() As EntidadNegocio.MMS.TipoProducto
-        Dim ctrl As New LogicaNegocio.MMS.CtrlTipoProducto()
-        Dim codigo As String = Unico("T")
-        Confirmando(Sub() Assert.True(ctrl.GuardarTipos(New List(Of EntidadNegocio.MMS.TipoProducto) From {
-            New EntidadNegocio.MMS.TipoProducto With {.Codigo = codigo, .Descripcion = "TIPO " & codigo,
-                                                      .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Creado}})))
-        Dim tipo As EntidadNegocio.MMS.TipoProducto = ctrl.ObtenerItems(codigo, EnumBuscarPor.TipoProducto.Codigo).Single()
-        ' The list leaves Codigo empty; the catalogue is searched by the code the type was saved with.
-        tipo.Codigo = codigo
-        Return tipo
-    End Function
-
-    ''' <summary>
     ''' A plan with a 5% commission for a new product type, typed in frmComisiones and the type
     ''' picked in the catalogue it opens, searched by its code.
     ''' </summary>
