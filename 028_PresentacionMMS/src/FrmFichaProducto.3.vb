@@ -500,6 +500,7 @@ Partial Public Class FrmFichaProducto
         cmbUbicacion.SelectedValue = _listaUbicaciones(0).Id
         _producto.Iva = New EntidadNegocio.MMS.Iva
         _producto.Fecha = DateTime.Now
+        _producto.HastaDctoVenta = DateTime.Now
         _producto.Inventario = New EntidadNegocio.MMS.Inventario
         ' Id 0 asks for the supplier and behaviour rows of a product that is not saved yet. A
         ' failure in either call only shows a message and leaves the list as the new Producto

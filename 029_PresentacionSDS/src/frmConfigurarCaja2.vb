@@ -40,14 +40,15 @@ Public Class frmConfigurarCaja2
     End Sub
 
     ''' <summary>
-    ''' The payment types of the selected register; a register not saved yet has none.
+    ''' Every payment type of the system, marked where the selected register takes it; a register
+    ''' not saved yet has none.
     ''' </summary>
     Private Sub ObtenerTipoPagos()
         Dim _caja As Caja = CajaSeleccionada()
         If _caja Is Nothing OrElse _caja.NumeroCaja = 0 Then
             _listaTipoPagos = New List(Of TipoPago)
         Else
-            _listaTipoPagos = _ctrlCaja.ObtenerFormaPago(_caja.NumeroCaja)
+            _listaTipoPagos = _ctrlCaja.ObtenerFormaPagoSistema(_caja.NumeroCaja)
         End If
         dgTipoPagos.DataSource = Nothing
         dgTipoPagos.DataSource = _listaTipoPagos

@@ -97,6 +97,8 @@ Partial Public Class frmPagoVenta
             ' The accept/cancel menu sees the key before the function-key handling below.
             MenuAceptarCancelar1.TeclaPresionada(e.KeyCode)
             Select Case e.KeyCode
+                Case Keys.F2
+                    CalculadoraF2ToolStripMenuItem_Click(CalculadoraF2ToolStripMenuItem, Nothing)
                 Case Keys.F5
                     If btnCompletarDatosCliente.Visible Then
                         btnCompletarDatosCliente_Click(btnCompletarDatosCliente, Nothing)

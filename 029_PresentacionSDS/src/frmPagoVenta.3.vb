@@ -210,6 +210,7 @@ Partial Public Class frmPagoVenta
         _listbanco = New List(Of Banco)
         _listcuentabanco = New List(Of CuentaBanco)
         _ctrlbanco = New CtrlBanco
+        _ctrlParametro = New ctrlParametro
 
         _delivery = Delivery
 

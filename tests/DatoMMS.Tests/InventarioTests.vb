@@ -185,4 +185,20 @@ Public Class InventarioTests
         Assert.Equal(7, Assert.Single(New CtrlInventario().ObtenerInventario(id, 0, 0, ubicacion.Id)).Cantidad)
     End Sub
 
+    <Fact>
+    Public Sub ReporteInventario_ElTableAdapterDe019LlenaLasFilasTipadas()
+        Dim idLote As Integer
+        Dim id = CrearProductoConLote(idLote)
+        Dim ubicacion = CrearUbicacion()
+        Assert.True(Aceptar(New List(Of AjusteInventarioDet) From {Linea(id, idLote, ubicacion.Id, 0, 7)}))
+
+        Dim adaptador As New Presentacion.Plantilla.Reporte.dsInventarioTableAdapters.USP_CONINVENTARIOTableAdapter
+        Dim tabla = adaptador.GetData(id, Nothing, Nothing, Nothing, True)
+
+        Dim fila = Assert.Single(tabla)
+        Assert.Equal(7, fila(tabla.ICANTIDADColumn))
+        Assert.Equal(ubicacion.Descripcion, fila(tabla.UBICACIONColumn))
+        Assert.Empty(adaptador.GetData(id, Nothing, Nothing, Nothing, False))
+    End Sub
+
 End Class

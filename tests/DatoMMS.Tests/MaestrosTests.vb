@@ -106,12 +106,12 @@ Public Class MaestrosTests
     Public Sub Presentacion_SeGuardaSeListaYSeRechazaRepetida()
         Dim ctrl As New CtrlPresentacion
         Dim nombre = Unico("CAJA X 10")
-        GuardarConfirmando(Function() ctrl.Guardar(New List(Of Presentacion) From {
-            New Presentacion With {.Descripcion = nombre, .Editable = True, .Estatus = EnumEstatus.Registro.Activo, .StatusEdicion = EnumEstatus.Edicion.Nuevo}}))
+        GuardarConfirmando(Function() ctrl.Guardar(New List(Of EntidadNegocio.MMS.Presentacion) From {
+            New EntidadNegocio.MMS.Presentacion With {.Descripcion = nombre, .Editable = True, .Estatus = EnumEstatus.Registro.Activo, .StatusEdicion = EnumEstatus.Edicion.Nuevo}}))
 
         Dim lista = ctrl.ObtenerItems()
         Assert.Contains(lista, Function(p) p.Descripcion = nombre)
-        lista.Add(New Presentacion With {.Descripcion = nombre, .Estatus = EnumEstatus.Registro.Activo})
+        lista.Add(New EntidadNegocio.MMS.Presentacion With {.Descripcion = nombre, .Estatus = EnumEstatus.Registro.Activo})
         Assert.True(ctrl.DatoDuplicado(lista, nombre))
     End Sub
 

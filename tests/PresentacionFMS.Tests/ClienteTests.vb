@@ -62,4 +62,25 @@ Public Class ClienteTests
         Assert.Equal("CLIENTE DE CAJA", entregado.Nombre)
     End Sub
 
+    <Fact>
+    Public Sub frmCliente_NoGuardaUnRifQueTieneOtroCliente()
+        Dim rif As String = NuevoRif()
+        Dim mensajes As List(Of String) = Nothing
+        Using frm As New frmCliente(rif, False)
+            AddHandler frm.Shown,
+                Sub()
+                    Control(Of TextBox)(frm, "txtNombre").Text = "PRIMERO"
+                    Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+                End Sub
+            frm.ShowDialog()
+        End Using
+        Using frm As frmCliente = Abrir(New frmCliente)
+            Control(Of TextBox)(frm, "txtRif").Text = rif
+            Control(Of TextBox)(frm, "txtNombre").Text = "SEGUNDO"
+            mensajes = Responder(DialogResult.Yes, Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+        End Using
+        Assert.Contains(mensajes, Function(m) m.StartsWith("Error") AndAlso m.Contains(rif))
+        Assert.Equal("PRIMERO", _ctrl.ObtenerItems(rif, EnumBuscarPor.Cliente.Rif).Single().Nombre)
+    End Sub
+
 End Class

@@ -66,41 +66,47 @@ Public Class CuadreCajaTests
     End Function
 
     ''' <summary>
-    ''' An active user in the CERRARCAJA group, made as frmUsuario and the group screen do.
+    ''' An active user, made as frmUsuario does, and put in the CERRARCAJA group as the group
+    ''' screen does when enGrupo.
     ''' </summary>
-    Private Shared Function NuevoSupervisor(ByVal clave As String) As Usuario
+    Private Shared Function NuevoSupervisor(ByVal clave As String, Optional ByVal enGrupo As Boolean = True) As Usuario
         Dim ctrl As New CtrlUsuario
         Dim sufijo As String = Unico("")
         ctrl.UsuarioActivo = New Usuario With {.Login = "S" & sufijo, .Nombre = "SUPERVISOR " & sufijo,
             .Password = New Encriptacion().Encrypt(clave), .Status = EnumEstatus.Registro.Activo, .CedulaRif = sufijo, .Email = ""}
         Assert.True(ctrl.Actualizar())
         ctrl.UsuarioActivo.Codigo = ctrl.ObtenerIdUsuarioPorLogin(ctrl.UsuarioActivo.Login)
+        If Not enGrupo Then Return ctrl.UsuarioActivo
         Dim grupos As New CtrlGrupo
         Dim grupo As Grupo = grupos.ObtenerRolesPorClaseRol("OPE").Single(Function(g) g.NombreGrupo = "CERRARCAJA")
         Assert.True(grupos.ActualizarGrupoUsuarios(grupo.IdGrupo, ctrl.UsuarioActivo.Codigo, True))
         Return ctrl.UsuarioActivo
     End Function
 
-    <Fact>
-    Public Sub frmCuadreCaja2_CuentaYCierraLaCajaConAutorizacionDelSupervisor()
+    ''' <summary>
+    ''' Opens this station's register with 100 in cash, counts 90 in frmCuadreCaja2 with its
+    ''' observation and presses Cierre, the authorisation asked typed by supervisor; returns the
+    ''' messages shown, the form and the opening.
+    ''' </summary>
+    Private Function ContarYCerrar(ByVal supervisor As Usuario, ByRef frm As frmCuadreCaja2, ByRef apertura As Caja, ByRef efectivo As TipoPago) As List(Of String)
         FormaDePago("DOLARES")
-        Dim efectivo As TipoPago = FormaDePago(Unico("EFECTIVO "))
+        efectivo = FormaDePago(Unico("EFECTIVO "))
         Dim caja As Caja = AbrirCajaDeEstaEstacion(efectivo, 100D)
-        Dim apertura As Caja = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja)
-        Dim supervisor As Usuario = NuevoSupervisor("clave1234")
+        apertura = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja)
+        Dim idEfectivo As Integer = efectivo.IdTipoPago
         Dim autorizaciones As Integer = 0
 
-        Dim frm As New frmCuadreCaja2(New StatusStrip, New ToolStripLabel)
-        Abrir(frm)
+        frm = Abrir(New frmCuadreCaja2(New StatusStrip, New ToolStripLabel))
         Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgMovimientos")
-        Dim fila As Integer = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = efectivo.IdTipoPago).Index
+        Dim fila As Integer = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = idEfectivo).Index
         Assert.Equal(100.0, CType(dg.Rows(fila).DataBoundItem, TipoPago).Apertura)
         Editar(dg, fila, "colFisico", "90")
         Editar(dg, fila, "colObservacion", "FALTAN 10")
         Assert.Equal(10.0, CType(dg.Rows(fila).DataBoundItem, TipoPago).Diferencia)
 
+        Dim cuadre As frmCuadreCaja2 = frm
         Dim mensajes As List(Of String) = Confirmando(
-            Sub() Control(Of Button)(frm, "btnCierre").PerformClick(),
+            Sub() Control(Of Button)(cuadre, "btnCierre").PerformClick(),
             Sub(dialogo)
                 Dim acceso As frmAccesoControlado = CType(dialogo, frmAccesoControlado)
                 autorizaciones += 1
@@ -109,15 +115,40 @@ Public Class CuadreCajaTests
                 Control(Of MenuAceptarCancelar)(acceso, "MenuAceptarCancelar1").TeclaPresionada(Keys.F10)
             End Sub)
         Assert.Equal(1, autorizaciones)
+        Return mensajes
+    End Function
+
+    <Fact>
+    Public Sub frmCuadreCaja2_CuentaYCierraLaCajaConAutorizacionDelSupervisor()
+        Dim frm As frmCuadreCaja2 = Nothing
+        Dim apertura As Caja = Nothing
+        Dim efectivo As TipoPago = Nothing
+        Dim mensajes As List(Of String) = ContarYCerrar(NuevoSupervisor("clave1234"), frm, apertura, efectivo)
         Assert.Contains(mensajes, Function(m) m.Contains("Cierre de Caja Realizado"))
         Assert.True(frm.IsDisposed)
 
-        Dim cerrada As Caja = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja)
+        Dim cerrada As Caja = _ctrlCaja.ObtenerUltimaApertura(apertura.NumeroCaja)
         Assert.Equal(apertura.NumeroApertura, cerrada.NumeroApertura)
         Assert.Equal("CE", cerrada.EstatusCaja)
         Dim contado As TipoPago = _ctrlCaja.ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = efectivo.IdTipoPago)
         Assert.Equal(90.0, contado.Fisico)
         Assert.Equal("FALTAN 10", contado.Observacion)
+    End Sub
+
+    <Fact>
+    Public Sub frmCuadreCaja2_ConDiferenciaNoCierraSinUnSupervisorDelGrupo()
+        Dim frm As frmCuadreCaja2 = Nothing
+        Dim apertura As Caja = Nothing
+        Dim efectivo As TipoPago = Nothing
+        Dim mensajes As List(Of String) = ContarYCerrar(NuevoSupervisor("clave1234", enGrupo:=False), frm, apertura, efectivo)
+        Try
+            Assert.Contains(mensajes, Function(m) m.Contains("Usuario no autorizado para cerrar la caja"))
+            Assert.DoesNotContain(mensajes, Function(m) m.Contains("Cierre de Caja Realizado"))
+            Assert.False(frm.IsDisposed)
+            Assert.Equal("AB", _ctrlCaja.ObtenerUltimaApertura(apertura.NumeroCaja).EstatusCaja)
+        Finally
+            frm.Dispose()
+        End Try
     End Sub
 
 End Class

@@ -75,37 +75,54 @@ Public Class CuentasTests
         Assert.Equal(116D, documento.Saldo)
     End Sub
 
-    <Fact>
-    Public Sub frmCuentas_SaldaUnDocumentoConUnPagoEnEfectivo()
-        Dim proveedor As Proveedor = NuevoProveedor()
+    ''' <summary>
+    ''' Ticks the document numero of the supplier in frmCuentas and pays it through
+    ''' frmPagoProveedor2 with one cash payment of monto added in frmAgregarPago; returns the
+    ''' messages shown and the dialogs opened, in order.
+    ''' </summary>
+    Private Shared Function Pagar(ByVal proveedor As Proveedor, ByVal numero As String, ByVal monto As String, ByVal pasos As List(Of String)) As List(Of String)
         Dim efectivo As FormaPagoProveedor = FormaEfectivo()
-        Dim numero As String = AgregarNotaDeDebito(proveedor, "F-200", 250D)
-        Dim pasos As New List(Of String)
-
         Using frm As frmCuentas = Abrir(New frmCuentas("C"))
             Campo(Of ToolStripComboBox)(frm, "cmbLista").ComboBox.SelectedValue = proveedor.Id
             Application.DoEvents()
             Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgCuentasPorPagar")
             Dim fila As Integer = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, CuentasPorPagar).NroDocumento = numero).Index
             Editar(dg, fila, "Column1", True)
-            Confirmando(
+            Return Confirmando(
                 Sub() Campo(Of ToolStripButton)(frm, "btnPagarDocumento").PerformClick(),
                 Sub(dialogo)
                     pasos.Add(dialogo.GetType().Name)
                     If TypeOf dialogo Is frmPagoProveedor2 Then
                         Control(Of MenuInsertarSuprimir)(dialogo, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
-                        Assert.Equal(0.0, CDbl(Control(Of TextBox)(dialogo, "txtPendienteBs").Text))
                         Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                        If Not dialogo.IsDisposed AndAlso dialogo.Visible Then dialogo.Close()
                     ElseIf TypeOf dialogo Is frmAgregarPago Then
                         Control(Of ComboBox)(dialogo, "cmbTipoPago").SelectedValue = efectivo.Formapago
                         Control(Of TextBox)(dialogo, "txtReferencia").Text = "RECIBO 1"
-                        Control(Of TextBox)(dialogo, "txtMonto").Text = "250"
+                        Control(Of TextBox)(dialogo, "txtMonto").Text = monto
                         Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
                     End If
                 End Sub)
         End Using
+    End Function
+
+    <Fact>
+    Public Sub frmCuentas_SaldaUnDocumentoConUnPagoEnEfectivo()
+        Dim proveedor As Proveedor = NuevoProveedor()
+        Dim numero As String = AgregarNotaDeDebito(proveedor, "F-200", 250D)
+        Dim pasos As New List(Of String)
+        Pagar(proveedor, numero, "250", pasos)
         Assert.Equal({"frmPagoProveedor2", "frmAgregarPago"}, pasos.ToArray())
         Assert.DoesNotContain(_ctrl.ObtenerCuentasPorPagar("C", "VES", proveedor.Id, "TODOS"), Function(d) d.NroDocumento = numero)
+    End Sub
+
+    <Fact>
+    Public Sub frmPagoProveedor2_NoGuardaUnPagoMenorQueElSaldo()
+        Dim proveedor As Proveedor = NuevoProveedor()
+        Dim numero As String = AgregarNotaDeDebito(proveedor, "F-300", 250D)
+        Dim mensajes As List(Of String) = Pagar(proveedor, numero, "100", New List(Of String))
+        Assert.Contains(mensajes, Function(m) m.Contains("Debe cancelar el monto total de las facturas"))
+        Assert.Equal(250D, _ctrl.ObtenerCuentasPorPagar("C", "VES", proveedor.Id, "TODOS").Single(Function(d) d.NroDocumento = numero).Saldo)
     End Sub
 
 End Class

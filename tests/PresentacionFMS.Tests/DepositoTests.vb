@@ -8,6 +8,13 @@ Public Class DepositoTests
 
     Private ReadOnly _ctrl As New CtrlDeposito()
 
+    ''' <summary>
+    ''' The deposits with that observation (the controller lists them all).
+    ''' </summary>
+    Private Function Depositos(ByVal observacion As String) As List(Of Deposito)
+        Return _ctrl.ObtenerDepositos().FindAll(Function(d) d.Observacion = observacion)
+    End Function
+
     <Fact>
     Public Sub frmDeposito_RegistraYProcesaUnDeposito()
         Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
@@ -22,7 +29,7 @@ Public Class DepositoTests
             Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.NoProcesado)
             Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
 
-            Dim registrado As Deposito = _ctrl.ObtenerItems(observacion, EnumBuscarPor.Deposito.Observacion).Single()
+            Dim registrado As Deposito = Depositos(observacion).Single()
             Assert.Equal(EnumEstatus.EstadoDeposito.NoProcesado, registrado.Estatus)
             Assert.Equal(cuenta.Id, registrado.IdCuenta)
             Assert.Equal(150D, New CtrlDetalleDeposito().VerDetDepositoEfectivo(registrado.Id, EnumTipos.TipoDeposito.Efectivo).Monto)
@@ -35,10 +42,28 @@ Public Class DepositoTests
             Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.Procesado)
             Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
         End Using
-        Dim procesado As Deposito = _ctrl.ObtenerItems(observacion, EnumBuscarPor.Deposito.Observacion).Single()
+        Dim procesado As Deposito = Depositos(observacion).Single()
         Assert.Equal(EnumEstatus.EstadoDeposito.Procesado, procesado.Estatus)
         Assert.Equal(numero, procesado.NumeroDeposito)
         Assert.Equal(150D, New CtrlDetalleDeposito().VerDetDepositoEfectivo(procesado.Id, EnumTipos.TipoDeposito.Efectivo).Monto)
+    End Sub
+
+    <Fact>
+    Public Sub frmDeposito_NoProcesaUnDepositoSinSuNumero()
+        Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
+        Dim observacion As String = Unico("SIN NUMERO ")
+        Dim mensajes As List(Of String)
+        Using frm As frmDeposito = Abrir(New frmDeposito)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+            menu.mstpItemNuevo.PerformClick()
+            Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
+            Control(Of TextBox)(frm, "txtEfectivo").Text = "80"
+            Control(Of TextBox)(frm, "txtObservaciones").Text = observacion
+            Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.Procesado)
+            mensajes = Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+        End Using
+        Assert.Contains(mensajes, Function(m) m.Contains("El N° de Deposito no puede ser vacio"))
+        Assert.Empty(Depositos(observacion))
     End Sub
 
 End Class

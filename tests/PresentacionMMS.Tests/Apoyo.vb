@@ -46,7 +46,7 @@ Friend Module Apoyo
                                     Try
                                         dialogo(caja)
                                     Catch ex As Exception
-                                        If fallo Is Nothing Then fallo = ex
+                                        If fallo Is Nothing Then fallo = New Exception(caja.GetType().Name & ": " & ex.Message, ex)
                                         If Not caja.IsDisposed Then caja.DialogResult = DialogResult.Abort
                                     End Try
                                 End Sub)

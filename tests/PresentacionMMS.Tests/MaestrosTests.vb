@@ -1,6 +1,6 @@
 ''' <summary>
-''' The inventory lists kept in a grid: each entry added, saved and listed again, and a second
-''' entry of the same name refused.
+''' The inventory lists kept in a grid: each entry added, saved and listed again through its
+''' controller, and a second entry of the same name refused while it is typed.
 ''' </summary>
 Public Class MaestrosTests
 
@@ -8,19 +8,107 @@ Public Class MaestrosTests
         IniciarSesion()
     End Sub
 
+    ''' <summary>
+    ''' Adds a row with Insertar, types the name in columna, saves with Guardar, finds the name in
+    ''' listado, then types it again (in lower case) in a new row and expects the refusal.
+    ''' </summary>
+    Private Sub GuardarYRepetir(ByVal frm As Form, ByVal grid As String, ByVal columna As String, ByVal prefijo As String,
+                                ByVal listado As Func(Of IEnumerable(Of String)), Optional ByVal completar As Action(Of DataGridView, Integer) = Nothing)
+        Dim descripcion As String = Unico(prefijo)
+        Dim dg As DataGridView = Control(Of DataGridView)(frm, grid)
+        Dim insertar As ToolStripMenuItem = Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert
+        insertar.PerformClick()
+        Editar(dg, dg.Rows.Count - 1, columna, descripcion)
+        If completar IsNot Nothing Then completar(dg, dg.Rows.Count - 1)
+        Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+        Assert.Single(listado().Where(Function(d) d = descripcion))
+
+        insertar.PerformClick()
+        Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Editar(dg, dg.Rows.Count - 1, columna, descripcion.ToLower))
+        Assert.Contains(mensajes, Function(m) m.Contains("Existen registros con datos repetidos"))
+        Assert.Single(listado().Where(Function(d) d = descripcion))
+        Cerrar(frm)
+    End Sub
+
     <Fact>
     Public Sub frmAlmacen_GuardaUnAlmacenYRechazaElRepetido()
-        Dim descripcion As String = Unico("ALMACEN ")
         Using frm As frmAlmacen = Abrir(New frmAlmacen)
-            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgAlmacenes")
-            Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
-            Editar(dg, dg.Rows.Count - 1, "colDescripcion", descripcion)
-            Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
-            Assert.Single(New CtrlAlmacen().ObtenerItems().Where(Function(a) a.Descripcion = descripcion))
+            GuardarYRepetir(frm, "dgAlmacenes", "colDescripcion", "ALMACEN ", Function() New CtrlAlmacen().ObtenerItems().Select(Function(a) a.Descripcion))
+        End Using
+    End Sub
 
-            Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
-            Dim mensajes = Responder(DialogResult.OK, Sub() Editar(dg, dg.Rows.Count - 1, "colDescripcion", descripcion.ToLower))
-            Assert.Contains("Error: Existen registros con datos repetidos", mensajes)
+    <Fact>
+    Public Sub frmUbicacion_GuardaUnaUbicacionDeSuAlmacenYRechazaLaRepetida()
+        Dim almacen As Almacen = New CtrlAlmacen().ObtenerItems().First(Function(a) a.Estatus = EnumEstatus.Registro.Activo)
+        Using frm As frmUbicacion = Abrir(New frmUbicacion)
+            GuardarYRepetir(frm, "dgUbicaciones", "colDescripcion", "PASILLO ",
+                            Function() New CtrlUbicacion().ObtenerItems().Where(Function(u) u.idAlmacen = almacen.Id).Select(Function(u) u.Descripcion),
+                            Sub(dg, fila) Editar(dg, fila, "colAlmacen", almacen.Id))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmFabricante_GuardaUnFabricanteYRechazaElRepetido()
+        Using frm As frmFabricante = Abrir(New frmFabricante)
+            GuardarYRepetir(frm, "dgFabricantes", "Column2", "LABORATORIO ", Function() New CtrlFabricante().ObtenerItems().Select(Function(f) f.Descripcion))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmPresentacion_GuardaUnaPresentacionYRechazaLaRepetida()
+        Using frm As frmPresentacion = Abrir(New frmPresentacion)
+            GuardarYRepetir(frm, "dgPresentacion", "ColDescripcion", "CAJA X ", Function() New CtrlPresentacion().ObtenerItems().Select(Function(p) p.Descripcion))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmPrincipioActivo_GuardaUnPrincipioYRechazaElRepetido()
+        Using frm As frmPrincipioActivo = Abrir(New frmPrincipioActivo)
+            GuardarYRepetir(frm, "dgPrincipioActivo", "Column2", "IBUPROFENO ", Function() New CtrlPrincipioActivo().ObtenerItems().Select(Function(p) p.Descripcion))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmTipoProducto_GuardaUnTipoYRechazaElRepetido()
+        Using frm As frmTipoProducto = Abrir(New frmTipoProducto)
+            GuardarYRepetir(frm, "dgTipos", "Column2", "GENERICO ", Function() New CtrlTipoProducto().ObtenerItems().Select(Function(t) t.Descripcion))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmMotivoAjuste_GuardaUnMotivoYRechazaElRepetido()
+        Using frm As frmMotivoAjuste = Abrir(New frmMotivoAjuste)
+            GuardarYRepetir(frm, "dgMotivoAjuste", "colDescripcion", "MERMA ", Function() New CtrlMotivoAjuste().ObtenerItems().Select(Function(m) m.Descripcion))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A category is added under the root through frmDatosCategoria, accepted from its own menu,
+    ''' and the same name typed again in that dialog is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub frmCategoria_GuardaUnaCategoriaDesdeSuDialogoYRechazaLaRepetida()
+        Dim descripcion As String = Unico("ANALGESICOS ")
+        Using frm As frmCategoria = Abrir(New frmCategoria)
+            Dim arbol As TreeView = Control(Of TreeView)(frm, "tvCategoria")
+            Dim insertar As ToolStripMenuItem = Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert
+            arbol.SelectedNode = arbol.Nodes(0)
+            Dim aceptar As Action(Of Form) =
+                Sub(datos)
+                    Control(Of TextBox)(datos, "txtCategoria").Text = descripcion
+                    Campo(Of ToolStripMenuItem)(datos, "mstpItemAceptar").PerformClick()
+                End Sub
+            Confirmando(Sub() insertar.PerformClick(), aceptar)
+            Assert.Single(New CtrlCategoria().ObtenerItems().Where(Function(c) c.Descripcion = descripcion AndAlso c.Estatus = EnumEstatus.Registro.Activo))
+
+            arbol.SelectedNode = arbol.Nodes(0)
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() insertar.PerformClick(),
+                Sub(datos)
+                    aceptar(datos)
+                    Campo(Of ToolStripMenuItem)(datos, "mstpItemSalir").PerformClick()
+                End Sub)
+            Assert.Contains(mensajes, Function(m) m.Contains("Existen registros con datos repetidos"))
+            Assert.Single(New CtrlCategoria().ObtenerItems().Where(Function(c) c.Descripcion = descripcion))
             Cerrar(frm)
         End Using
     End Sub

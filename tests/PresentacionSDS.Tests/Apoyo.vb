@@ -29,6 +29,7 @@ Friend Module Apoyo
         Assert.True(ctrl.Actualizar())
         ctrl.UsuarioActivo.Codigo = ctrl.ObtenerIdUsuarioPorLogin(ctrl.UsuarioActivo.Login)
         EntidadNegocio.CMS.Configuracion.Usuario = ctrl.UsuarioActivo
+        EntidadNegocio.CMS.Configuracion.ListaConfiguracion = New LogicaNegocio.CMS.CtrlDetalleConfiguracion().ObtenerItems()
         Return ctrl.UsuarioActivo
     End Function
 
@@ -92,6 +93,116 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
+    ''' Closes every register left open, as the cash count of each one does, so that settings
+    ''' refused while a register is open can be changed.
+    ''' </summary>
+    Public Sub CerrarCajasAbiertas()
+        Dim ctrl As New CtrlCaja()
+        For Each caja As Caja In ctrl.ObtenerItems()
+            Dim apertura As AperturaCaja = New CtrlAperturaCaja().ObtenerUltimaApertura(caja.NumeroCaja)
+            If apertura IsNot Nothing AndAlso apertura.Status <> "CE" Then CerrarCaja(caja, apertura)
+        Next
+        Assert.False(ctrl.ExistenCajasAbiertas())
+    End Sub
+
+    ''' <summary>
+    ''' Closes an opening with what its movements hold, as the cash count does.
+    ''' </summary>
+    Public Sub CerrarCaja(ByVal caja As Caja, ByVal apertura As AperturaCaja)
+        Dim ctrl As New CtrlCaja()
+        Dim cierre As New Caja With {.NumeroCaja = caja.NumeroCaja, .NumeroApertura = apertura.NumeroApertura, .EstatusCaja = "CE",
+                                     .FechaCierre = Date.Now, .Usuario = EntidadNegocio.CMS.Configuracion.Usuario}
+        Responder(Sub() Assert.True(ctrl.GuardarCierre(cierre, ctrl.ObtenerMovimientosTipoPagos(apertura.NumeroApertura))))
+    End Sub
+
+    Public Function NuevoCliente() As Cliente
+        Dim ctrl As New LogicaNegocio.FMS.CtrlCliente()
+        Dim rif As String = Unico("V-")
+        Responder(Sub() Assert.True(ctrl.Guardar(New Cliente With {
+            .Rif = rif, .Nombre = "CLIENTE " & rif, .Direccion = "AV. URDANETA", .Ciudades = "CARACAS",
+            .Contribuyente = EnumTipos.Contribuyente.Natural, .Status = EnumEstatus.Registro.Activo,
+            .Edicion = EnumEstatus.Edicion.Agregado, .Contactos = New List(Of Atributo)})))
+        Return ctrl.ObtenerItems(rif, EnumBuscarPor.Cliente.Rif).Single()
+    End Function
+
+    ''' <summary>
+    ''' A new product taxed at 16% (tax rate 2), as the product sheet saves one; with cantidad
+    ''' units of lot L1 in location 1 when cantidad is given, put there by an inventory adjustment.
+    ''' </summary>
+    Public Function NuevoProducto(Optional ByVal cantidad As Integer = 0) As EntidadNegocio.MMS.Producto
+        Dim ctrl As New LogicaNegocio.MMS.CtrlProducto()
+        Dim descripcion As String = Unico("ACETAMINOFEN 500MG ")
+        Dim producto As New EntidadNegocio.MMS.Producto With {
+            .Id = 0, .Descripcion = descripcion, .CodigoBarras = Guid.NewGuid().ToString("N").Substring(0, 13),
+            .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo,
+            .Fabricante = New EntidadNegocio.MMS.Fabricante With {.Id = 1}, .Presentacion = New EntidadNegocio.MMS.Presentacion With {.IDPresentacion = 1},
+            .PrincipioActivo = New EntidadNegocio.MMS.PrincipioActivo With {.IdPrincipio = 1}, .Tipo = New EntidadNegocio.MMS.TipoProducto With {.Id = 1},
+            .Categoria = New EntidadNegocio.MMS.Categoria With {.Id = 1}, .Ubicacion = New EntidadNegocio.MMS.Ubicacion With {.Id = 1},
+            .Iva = New EntidadNegocio.MMS.Iva With {.Id = 2},
+            .Inventario = New EntidadNegocio.MMS.Inventario With {.StockMinimo = 1, .StockMaximo = 50, .UnidadManejo = 1},
+            .Prioridad = 5, .HastaDctoVenta = Date.Today}
+        Assert.True(ctrl.Guardar(producto, ctrl.ObtenerComportamientos(0), ctrl.ObtenerProveedoresAsociados(0)))
+        producto = ctrl.ObtenerItemsLight(descripcion, EnumBuscarPor.Producto.Descripcion).Single()
+        If cantidad > 0 Then
+            Assert.True(New LogicaNegocio.MMS.CtrlLote().Guardar(New EntidadNegocio.MMS.Lote With {.Id = producto.Id, .Codigo = "L1", .FechaExpiracion = Date.Today.AddYears(1)}))
+            Dim idLote As Integer = ctrl.ObtenerProductoLote(producto.Id, "L1").Id
+            Dim linea As New EntidadNegocio.MMS.AjusteInventarioDet With {.ProductoId = producto.Id, .LoteId = idLote, .UbicacionId = 1, .Cantidad = 0,
+                                                                         .AjusteCantidad = cantidad, .MotivoID = 2, .Observacion = "INICIAL"}
+            Dim resultado As Boolean
+            Responder(Sub() resultado = New LogicaNegocio.MMS.CtrlAjusteInventario().Aceptar(
+                New List(Of EntidadNegocio.MMS.AjusteInventarioDet) From {linea}, EnumTipos.OrigenAjuste.AjusteInventario))
+            Assert.True(resultado)
+        End If
+        Return producto
+    End Function
+
+    Public Function Existencia(ByVal idProducto As Integer) As Integer
+        Return CInt(Fila("SELECT COALESCE(SUM(ICANTIDAD), 0) AS N FROM INVENTARIO WHERE IPRODUCTO = @p0", idProducto)("N"))
+    End Function
+
+    ''' <summary>
+    ''' A sale of the opening invoiced as the point of sale does: a dispatch order with one line
+    ''' (CtrlOrdenDespacho) paid in one payment form (CtrlFactura); returns the invoice id, and the
+    ''' order's number in orden.
+    ''' </summary>
+    Public Function Vender(ByVal apertura As AperturaCaja, ByVal cliente As Cliente, ByVal idProducto As Integer,
+                           ByVal cantidad As Integer, ByVal precio As Decimal, ByVal forma As TipoPago,
+                           Optional ByRef orden As Integer = 0) As Integer
+        Dim linea As New FacturaDet With {.PrecioBruto = precio, .Cantidad = cantidad}
+        linea.Producto.Id = idProducto
+        Dim numero As Integer = 0
+        Assert.True(New CtrlOrdenDespacho().ActualizarItem(linea, apertura, False, numero, 0, cliente.Codigo))
+        orden = numero
+        Dim ctrl As New CtrlFactura()
+        Dim pagos As New List(Of FacturaPago) From {New FacturaPago With {.IdTipoPago = forma.IdTipoPago, .Monto = CDbl(precio * cantidad * 1.16D),
+                                                                          .NumeroCajaBitacora = apertura.NumeroApertura}}
+        Responder(Sub() ctrl.Guardar(numero, apertura.NumeroApertura, 0, pagos, 0D, 0D))
+        Dim id As Integer = ctrl.ObtenerIDFactura(numero)
+        Assert.NotEqual(0, id)
+        Return id
+    End Function
+
+    ''' <summary>
+    ''' Prints the invoice through this register's print queue (CtrlColaImpresion) on the fiscal
+    ''' printer stand-in; returns its fiscal number.
+    ''' </summary>
+    Public Function Imprimir(ByVal caja As Caja, ByVal apertura As AperturaCaja, ByVal factura As Integer) As Integer
+        Assert.True(New CtrlImpresora().GuardarDocumentoColaImpresion(New ColaImpresion With {
+            .Caja = caja.NumeroCaja.ToString(), .Tipo = EnumTipos.EnumTipoColaImpresion.Factura, .Numero = factura,
+            .NumeroAperturaCaja = apertura.NumeroApertura}))
+        Dim cola As New CtrlColaImpresion()
+        cola.Iniciar()
+        Dim limite As Date = Date.Now.AddSeconds(90)
+        While New CtrlFactura().ObtenerItem(factura).NumeroFactura = 0 AndAlso Date.Now < limite
+            Threading.Thread.Sleep(500)
+        End While
+        cola.FinalizarHiloCola()
+        Dim numero As Integer = New CtrlFactura().ObtenerItem(factura).NumeroFactura
+        Assert.NotEqual(0, numero)
+        Return numero
+    End Function
+
+    ''' <summary>
     ''' Shows a screen as the main window does (not modal) and lets its Load and Shown run.
     ''' </summary>
     Public Function Abrir(Of T As Form)(ByVal forma As T) As T
@@ -147,6 +258,14 @@ Friend Module Apoyo
     Public Function Control(Of T As Control)(ByVal forma As Control, ByVal nombre As String) As T
         Return CType(forma.Controls.Find(nombre, True).Single(), T)
     End Function
+
+    ''' <summary>
+    ''' Types a character on a control, as the keyboard does.
+    ''' </summary>
+    Public Sub Caracter(ByVal destino As Control, ByVal caracter As Char)
+        destino.GetType().GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(destino, New Object() {New KeyPressEventArgs(caracter)})
+    End Sub
 
     Public Sub Aceptar(ByVal forma As Form)
         Control(Of MenuAceptarCancelar)(forma, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()

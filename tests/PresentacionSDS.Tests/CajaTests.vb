@@ -41,4 +41,51 @@ Public Class CajaTests
         Assert.Equal(10, dolares.CantidadTipoPago)
     End Sub
 
+    <Fact>
+    Public Sub Apertura_UnaCajaAbiertaNoSeAbreOtraVez()
+        Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
+        Dim f As frmAperturaCaja = Nothing
+        Dim mensajes As List(Of String) = Responder(Sub() f = Abrir(New frmAperturaCaja()))
+
+        Assert.True(f.IsDisposed)
+        Assert.Contains(mensajes, Function(m) m.Contains("La Caja Esta Abierta"))
+        Assert.Single(New CtrlAperturaCaja().ObtenerAperturasPorFecha(_caja.NumeroCaja, Date.Today))
+        Assert.Equal(apertura.NumeroApertura, New CtrlAperturaCaja().ObtenerUltimaApertura(_caja.NumeroCaja).NumeroApertura)
+    End Sub
+
+    <Fact>
+    Public Sub FlujoCaja_EntraEfectivoALaCajaAbierta()
+        Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
+        Dim f As frmFlujoCaja = Abrir(New frmFlujoCaja())
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaPago")
+        Dim fila As Integer = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = _efectivo.IdTipoPago).Index
+
+        Escribir(grid, fila, "colMonto", "50")
+        Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
+
+        Assert.True(f.IsDisposed, String.Join(" | ", mensajes))
+        Dim efectivo As TipoPago = New CtrlCaja().ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = _efectivo.IdTipoPago)
+        Assert.Equal(150.0, efectivo.Apertura)
+    End Sub
+
+    <Fact>
+    Public Sub CierreCaja_PoneElReporteZEnLaColaDeImpresion()
+        Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
+        CerrarCaja(_caja, apertura)
+        Dim f As frmCierreCaja = Abrir(New frmCierreCaja())
+        Assert.Equal(CStr(_caja.NumeroCaja), Control(Of TextBox)(f, "txtNumeroCaja").Text)
+
+        Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f), DialogResult.Yes,
+            New Dictionary(Of Type, Action(Of Form)) From {{GetType(Presentacion.Plantilla.frmMensaje), Sub(m) m.Close()}})
+
+        Assert.True(f.IsDisposed, String.Join(" | ", mensajes))
+        Dim cola As Dictionary(Of String, Object) = Fila("SELECT ITIPODOCUMENTO, INUMERODOCUMENTO, ICAJABITACORA, BPROCESADO FROM COLAIMPRESION WHERE ICAJA = @p0", _caja.NumeroCaja)
+        Assert.Equal(CInt(EnumTipos.EnumTipoColaImpresion.CierreZCaja), CInt(cola("ITIPODOCUMENTO")))
+        Assert.Equal(0, CInt(cola("INUMERODOCUMENTO")))
+        Assert.Equal(apertura.NumeroApertura, CInt(cola("ICAJABITACORA")))
+        Assert.False(CBool(cola("BPROCESADO")))
+        ' A second Z is refused while this one waits in the queue.
+        Assert.False(New CtrlCaja().ObtenerCierreDiarioValido(_caja.NumeroCaja, EnumTipos.ConsultaCierreDiario.ColaImpresion))
+    End Sub
+
 End Class

@@ -1,0 +1,101 @@
+''' <summary>
+''' The product card the main window's "Producto" button opens: a product created with its
+''' supplier, found again through the product catalogue, given a behaviour and a price, and
+''' deleted.
+''' </summary>
+Public Class FichaProductoTests
+
+    Public Sub New()
+        IniciarSesion()
+    End Sub
+
+    ''' <summary>
+    ''' A supplier saved as the supplier screen saves one.
+    ''' </summary>
+    Friend Shared Function NuevoProveedor() As Proveedor
+        Dim proveedor As New Proveedor With {.Rif = Unico("J"), .Descripcion = Unico("DROGUERIA "),
+            .Direccion = "AV. PRINCIPAL", .descripcionCiudad = "CARACAS", .Estatus = EnumEstatus.Registro.Activo}
+        Dim guardado As Boolean
+        Responder(DialogResult.Yes, Sub() guardado = New CtrlProveedor().Guardar(proveedor, New List(Of Comportamiento), New List(Of Producto),
+            New List(Of IntercambioElectronico), New List(Of FormatoExcelInventarioProveedor), New List(Of IntercambioFTP)))
+        Assert.True(guardado)
+        Return proveedor
+    End Function
+
+    ''' <summary>
+    ''' Picks in the open product catalogue the product of that description, as the user searches
+    ''' and accepts.
+    ''' </summary>
+    Friend Shared Sub ElegirProducto(ByVal catalogo As Form, ByVal descripcion As String)
+        Dim txtBuscar As TextBox = Control(Of TextBox)(catalogo, "txtBuscar")
+        Dim dg As DataGridView = Control(Of DataGridView)(catalogo, "dgCatalago")
+        txtBuscar.Text = descripcion
+        Caracter(txtBuscar, ChrW(13))
+        Dim fila As DataGridViewRow = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("Descripcion").Value) = descripcion)
+        dg.CurrentCell = fila.Cells("Descripcion")
+        fila.Selected = True
+        Control(Of Button)(catalogo, "btnAceptar").PerformClick()
+    End Sub
+
+    Private Shared Function Fila(ByVal dg As DataGridView, ByVal columna As String, ByVal valor As String) As Integer
+        Return dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(columna).Value) = valor).Index
+    End Function
+
+    <Fact>
+    Public Sub FrmFichaProducto_CreaElProductoConProveedorComportamientoYPrecio_LoEncuentraYLoElimina()
+        Dim proveedor As Proveedor = NuevoProveedor()
+        Dim descripcion As String = Unico("AMOXICILINA 500MG ")
+        Dim barras As String = Guid.NewGuid().ToString("N").Substring(0, 13).ToUpper()
+        Dim ctrl As New CtrlProducto
+        Using frm As FrmFichaProducto = Abrir(New FrmFichaProducto)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+            Dim tab As TabControl = Control(Of TabControl)(frm, "tabProducto")
+            Dim dgProveedores As DataGridView = Control(Of DataGridView)(frm, "dgProveedores")
+            Dim buscar As Action = Sub() Confirmando(Sub() menu.mstpItemBuscar.PerformClick(), Sub(c) ElegirProducto(c, descripcion))
+
+            ' New: the names typed, one supplier marked with its code for the product.
+            Confirmando(Sub() menu.mstpItemNuevo.PerformClick())
+            Control(Of TextBox)(frm, "txtCodbarras").Text = barras
+            Control(Of TextBox)(frm, "txtDescripcionl").Text = descripcion
+            tab.SelectedTab = tab.TabPages("tpProveedores")
+            Application.DoEvents()
+            Dim fProveedor As Integer = Fila(dgProveedores, "Column1", proveedor.Descripcion)
+            Editar(dgProveedores, fProveedor, "ColProveedorAsociado", True)
+            Editar(dgProveedores, fProveedor, "ColProductoAsociadoReferencia", "REF-77")
+            Assert.Contains("Guardar información: Información guardada con exito", Confirmando(Sub() menu.mstpItemGuardar.PerformClick()).Select(Function(m) m.Trim()))
+            Dim id As Integer = Assert.Single(ctrl.ObtenerItemsLight(descripcion, EnumBuscarPor.Producto.Descripcion)).Id
+
+            ' Found again through the catalogue, with its supplier.
+            buscar()
+            Assert.Equal(CStr(id), Control(Of TextBox)(frm, "txtCodigo").Text)
+            Assert.Equal(barras, Control(Of TextBox)(frm, "txtCodbarras").Text)
+            tab.SelectedTab = tab.TabPages("tpProveedores")
+            Application.DoEvents()
+            fProveedor = Fila(dgProveedores, "Column1", proveedor.Descripcion)
+            Assert.True(CBool(dgProveedores.Rows(fProveedor).Cells("ColProveedorAsociado").Value))
+            Assert.Equal("REF-77", dgProveedores.Rows(fProveedor).Cells("ColProductoAsociadoReferencia").Value)
+
+            ' Modified: a behaviour set, and the price typed in the local price list.
+            Confirmando(Sub() menu.mstpItemModificar.PerformClick())
+            tab.SelectedTab = tab.TabPages("tpGenerales")
+            Application.DoEvents()
+            Dim dgComportamiento As DataGridView = Control(Of DataGridView)(frm, "dgComportamiento")
+            Editar(dgComportamiento, Fila(dgComportamiento, "DataGridViewTextBoxColumn1", "SENSIBLE"), "DataGridViewCheckBoxColumn1", True)
+            Dim dgListaPrecio As DataGridView = Control(Of DataGridView)(frm, "dgListaPrecio")
+            Assert.Equal(1, dgListaPrecio.Rows.Count)
+            Editar(dgListaPrecio, 0, "ColPrecioF", "125")
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+            Assert.True(ctrl.ObtenerComportamientos(id).Single(Function(c) c.Descripcion = "SENSIBLE").Valor)
+            Assert.Equal(125D, New CtrlLote().ObtenerPrecioLista(id).Precio)
+            Assert.True(ctrl.ObtenerProveedoresAsociados(id).Single(Function(p) p.Descripcion = proveedor.Descripcion).ProveedorAsociado)
+
+            ' Deleted once confirmed: no longer found.
+            buscar()
+            Assert.Contains("Eliminar información: Información eliminada con exito", Confirmando(Sub() menu.mstpItemEliminar.PerformClick()).Select(Function(m) m.Trim()))
+            Assert.Equal(0, ctrl.ObtenerItemFull(id).Id)
+            Assert.Empty(ctrl.ObtenerItemsLight(descripcion, EnumBuscarPor.Producto.Descripcion))
+            Cerrar(frm)
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,83 @@
+''' <summary>
+''' The register settings screens: the register's pole display (frmDisplay), the registers and
+''' their payment forms (frmConfigurarCaja2) and the payment forms of each fiscal printer
+''' (frmFormaTipoPago).
+''' </summary>
+Public Class ConfiguracionTests
+
+    Private ReadOnly _efectivo As TipoPago
+
+    Public Sub New()
+        IniciarSesion()
+        _efectivo = FormaDePago("EFECTIVO")
+    End Sub
+
+    <Fact>
+    Public Sub Display_ConfiguraElDisplayDeLaCaja()
+        Dim caja As Caja = CajaDeEstaEstacion(_efectivo)
+        Dim f As frmDisplay = Abrir(New frmDisplay(caja))
+
+        Control(Of ComboBox)(f, "cmbTipoDisplay").SelectedValue = 2
+        Control(Of ComboBox)(f, "cmbModelo").SelectedValue = 1
+        Control(Of ComboBox)(f, "cmbPuerto").SelectedValue = 2
+        Control(Of TextBox)(f, "txtLinea1").Text = "BIENVENIDOS"
+        Control(Of TextBox)(f, "txtLinea2").Text = "FARMACIA"
+        Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
+
+        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Dim configurada As Caja = New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name)
+        Assert.True(configurada.UsaDisplay, String.Join(" | ", mensajes))
+        Assert.Equal(EnumDisplay.Displays.BEMATECH, configurada.TipoDisplay)
+        Assert.Equal("PDX-3000", configurada.ModeloDisplay)
+        Assert.Equal("COM1", configurada.PuertoDisplay)
+        Assert.Equal("BIENVENIDOS", configurada.MensajeInicialDisplay1)
+        Assert.Equal("FARMACIA", configurada.MensajeInicialDisplay2)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ConfigurarCaja_GuardaLaCajaYSusFormasDePago()
+        Dim caja As Caja = CajaDeEstaEstacion(_efectivo)
+        Dim dolares As TipoPago = FormaDePago("DOLARES", 36.5D)
+        Dim f As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
+        Dim cajas As DataGridView = Control(Of DataGridView)(f, "dgCajas")
+        Dim fila As Integer = cajas.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow AndAlso CType(r.DataBoundItem, Caja).NumeroCaja = caja.NumeroCaja).Index
+
+        Escribir(cajas, fila, "colImpresora", "EPSON-CAJA")
+        Dim mensajes As List(Of String) = Responder(Sub() Guardar(f))
+        Assert.Equal("EPSON-CAJA", New CtrlCaja().ObtenerItems().Single(Function(c) c.NumeroCaja = caja.NumeroCaja).NombreImpresora)
+
+        ' The register now also takes dollars.
+        cajas.CurrentCell = cajas.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow AndAlso CType(r.DataBoundItem, Caja).NumeroCaja = caja.NumeroCaja).Cells("colEstacion")
+        Dim formas As DataGridView = Control(Of DataGridView)(f, "dgTipoPagos")
+        Dim filaDolares As DataGridViewRow = formas.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = dolares.IdTipoPago)
+        Assert.False(CType(filaDolares.DataBoundItem, TipoPago).Seleccionado)
+        CType(filaDolares.DataBoundItem, TipoPago).Seleccionado = True
+        mensajes.AddRange(Responder(Sub() Control(Of Button)(f, "btnGuardarTipoPago").PerformClick()))
+
+        Assert.Contains(dolares.IdTipoPago, New CtrlCaja().ObtenerFormaPagoApertura(caja.NumeroCaja).Select(Function(t) t.IdTipoPago))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub FormaTipoPago_AsignaElTipoDePagoDeLaImpresora()
+        Dim ctrl As New LogicaNegocio.FMS.CtrlTipoPago()
+        ' The printer's own payment type 5, as the printer settings save it for fiscal printer 2.
+        Dim descripcion As String = Unico("TRANSF ")
+        Assert.True(New CtrlCaja().GuardarTipoPagoImpresora2(New List(Of TipoPagoImpresora) From {
+            New TipoPagoImpresora With {.IImpresoraFiscal = 2, .Descripcion = descripcion, .TipoPagoImpresora = 5}}))
+        Dim tipoImpresora As TipoPagoImpresora = ctrl.ObtenerItemsTipoPagoImpresora().Single(Function(t) t.Descripcion = descripcion)
+        Dim forma As TipoPago = FormaDePago(Unico("TRANSFERENCIA "))
+        Dim f As frmFormaTipoPago = Abrir(New frmFormaTipoPago())
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaTipoPago")
+        Dim fila As Integer = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow AndAlso CType(r.DataBoundItem, TipoPago).IdTipoPago = forma.IdTipoPago).Index
+
+        grid.Rows(fila).Cells("colImpresora" & tipoImpresora.NroImpresoraFiscal).Value = tipoImpresora.TipoPago
+        Dim mensajes As List(Of String) = Responder(Sub() Guardar(f))
+
+        Dim guardada As TipoPago = ctrl.ObtenerItemsFormaTipoPago().Single(Function(t) t.IdTipoPago = forma.IdTipoPago)
+        Assert.Equal(tipoImpresora.TipoPago, CInt(GetType(TipoPago).GetProperty("TipoPago" & tipoImpresora.NroImpresoraFiscal).GetValue(guardada)))
+        f.Dispose()
+    End Sub
+
+End Class

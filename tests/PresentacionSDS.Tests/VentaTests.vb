@@ -1,0 +1,80 @@
+''' <summary>
+''' What happens to a sale after the counter: its return with the credit note queued for the
+''' fiscal printer (frmDevolucionVenta2) and the goods dispatched from the warehouse
+''' (frmDespachoMercancia). Each test sells from its own register and opening.
+''' </summary>
+Public Class VentaTests
+
+    Private ReadOnly _efectivo As TipoPago
+    Private ReadOnly _caja As Caja
+    Private ReadOnly _apertura As AperturaCaja
+    Private ReadOnly _cliente As Cliente
+    Private ReadOnly _producto As EntidadNegocio.MMS.Producto
+
+    Public Sub New()
+        IniciarSesion()
+        _efectivo = FormaDePago("EFECTIVO")
+        _caja = CajaDeEstaEstacion(_efectivo)
+        _apertura = AbrirCaja(_caja, 100D)
+        _cliente = NuevoCliente()
+        _producto = NuevoProducto(10)
+    End Sub
+
+    <Fact>
+    Public Sub DevolucionVenta_DevuelveLaFacturaYPoneSuNotaDeCreditoEnCola()
+        Dim factura As Integer = Vender(_apertura, _cliente, _producto.Id, 3, 10D, _efectivo)
+        Dim numero As Integer = Imprimir(_caja, _apertura, factura)
+        Assert.Equal(7, Existencia(_producto.Id))
+        Dim f As frmDevolucionVenta2 = Abrir(New frmDevolucionVenta2(New StatusStrip, New ToolStripStatusLabel))
+
+        Dim numeroFactura As TextBox = Control(Of TextBox)(f, "txtNroFactura")
+        numeroFactura.Text = CStr(numero)
+        Caracter(numeroFactura, ChrW(13))
+        Assert.Equal(_cliente.Nombre, Control(Of TextBox)(f, "txtNombre").Text)
+        Control(Of RadioButton)(f, "RbnDevTotal").PerformClick()
+        Assert.Equal("34.80", Control(Of Label)(f, "lblTotalDev").Text)
+        ' The refund goes back in the register's default payment form, as the change dialog offers it.
+        Dim mensajes As List(Of String) = Responder(
+            Sub() Control(Of Presentacion.Plantilla.MenuDevoluciones)(f, "MenuDevoluciones1").mstpItemProcesar.PerformClick(), DialogResult.Yes,
+            New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmPagoVentaVuelto), Sub(d) Aceptar(d)},
+                {GetType(Presentacion.Plantilla.frmMensaje), Sub(m) m.Close()}})
+
+        Dim devolucion As New CtrlDevolucionVenta()
+        Dim idNota As Integer = devolucion.ObtenerIDNotaCredito(factura, _cliente.Codigo)
+        Assert.True(idNota > 0, String.Join(" | ", mensajes))
+        Dim nota As FacturaCab = devolucion.ObtenerItem(idNota)
+        Assert.Equal(3, nota.FacturaDet.Single().CantDevolver)
+        Assert.Equal(10, Existencia(_producto.Id))
+        Dim cola As Dictionary(Of String, Object) = Fila("SELECT ITIPODOCUMENTO, ICAJABITACORA FROM COLAIMPRESION WHERE INUMERODOCUMENTO = @p0 AND ITIPODOCUMENTO = @p1",
+                                                         idNota, CInt(EnumTipos.EnumTipoColaImpresion.ImpresionNotaCreditoFiscal))
+        Assert.Equal(_apertura.NumeroApertura, CInt(cola("ICAJABITACORA")))
+        Assert.Equal("", numeroFactura.Text)
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DespachoMercancia_DespachaLaFacturaPendiente()
+        Dim orden As Integer
+        Vender(_apertura, _cliente, _producto.Id, 2, 10D, _efectivo, orden)
+        Dim ctrl As New CtrlOrdenDespacho()
+        Assert.Contains(ctrl.ObtenerItemsDespacho(), Function(o) o.IdFactura = orden)
+        Dim f As frmDespachoMercancia = Abrir(New frmDespachoMercancia())
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "DataGridView1")
+
+        ' The screen shows the oldest pending order first; each one shown is dispatched whole
+        ' until this sale's order is gone.
+        For intento As Integer = 1 To 20
+            If Not ctrl.ObtenerItemsDespacho().Any(Function(o) o.IdFactura = orden) Then Exit For
+            For Each fila As DataGridViewRow In grid.Rows
+                fila.Cells(4).Value = CType(fila.DataBoundItem, frmDespachoMercancia.tipodetalleorden).Cant
+            Next
+            Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
+            Assert.Contains(mensajes, Function(m) m.Contains("Despacho Procesado"))
+        Next
+
+        Assert.DoesNotContain(ctrl.ObtenerItemsDespacho(), Function(o) o.IdFactura = orden)
+        f.Dispose()
+    End Sub
+
+End Class
