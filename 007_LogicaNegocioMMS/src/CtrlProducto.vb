@@ -351,6 +351,18 @@ Public Class CtrlProducto
         End Try
     End Function
 
+    ''' <summary>
+    ''' The bulk-load rows are sent as a single XML document in one call; the message returned is
+    ''' empty when every row was stored.
+    ''' </summary>
+    Public Function ActualizarCargaMasivaProducto(ByVal _listProducto As List(Of CargaMasivaProducto)) As String
+        Try
+            Return _adProducto.ActualizarCargaMasivaProducto(ObtenerXml_ListaProducto(_listProducto))
+        Catch ex As Exception
+            Throw ex
+        End Try
+    End Function
+
     Public Function LiberarProductoEnTransito(ByVal _productos As List(Of Producto)) As Boolean
         Try
             Return _adProducto.LiberarProductoEnTransito(<PRODUCTOS>
@@ -471,6 +483,29 @@ Public Class CtrlProducto
                                   <IINVPROV><%= p.InvProv %></IINVPROV>
                               </PRODUCTO> %>
                </PRODUCTOS>
+    End Function
+
+    ''' <summary>
+    ''' Same shape as the customer bulk load: one DETALLE per row, or one empty DETALLE for an
+    ''' empty list.
+    ''' </summary>
+    Private Function ObtenerXml_ListaProducto(ByVal _listProducto As List(Of CargaMasivaProducto)) As XElement
+        If _listProducto.Count > 0 Then
+            Return <MAESTRO><%= From p In _listProducto
+                                Select <DETALLE>
+                                           <CODIGO><%= p.Codigo %></CODIGO>
+                                           <DESCRIPCION><%= p.Descripcion %></DESCRIPCION>
+                                           <CODBARRA><%= p.CodigoBarras %></CODBARRA>
+                                       </DETALLE> %>
+                   </MAESTRO>
+        End If
+        Return <MAESTRO>
+                   <DETALLE>
+                       <CODIGO></CODIGO>
+                       <DESCRIPCION></DESCRIPCION>
+                       <CODBARRA></CODBARRA>
+                   </DETALLE>
+               </MAESTRO>
     End Function
 
     Private Function ObtenerXml_ProductoServicio(ByVal _productos As List(Of Producto)) As XElement

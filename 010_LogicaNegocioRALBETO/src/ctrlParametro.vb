@@ -183,7 +183,7 @@ Public Class ctrlParametro
             Dim col0 As New DataGridViewTextBoxColumn()
             col0.Name = "celId"
             col0.HeaderText = "Id"
-            col0.Width = 1
+            col0.Width = 5
             col0.ReadOnly = True
             col0.Visible = False
 

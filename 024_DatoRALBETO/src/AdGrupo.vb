@@ -310,6 +310,7 @@ ByVal idgrupo As Integer) As Boolean
             lector = ad.EjecutarProcedimiento("USP_CONROLESXUSUARIO")
 
             While lector.Read
+                If Not CBool(lector.GetValue(lector.GetOrdinal("BACCESO"))) Then Continue While
                 Dim grupo As New Grupo
                 grupo.IdGrupo = lector.GetInt32(lector.GetOrdinal("IDGRUPO"))
                 grupo.NombreGrupo = lector.GetString(lector.GetOrdinal("NOMGRUPO"))

@@ -545,6 +545,8 @@ Public Class frmConfigurarTomaFisica
     ''' </summary>
     Private Sub btnnuevotfi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnuevotfi.Click
         optUnidadTributaria.Checked = True
+        ' A blank header has no assignments yet; CargarUbicaciones reads them from Detalle.
+        _conftfi.Detalle = New List(Of ConfiguracionTFIDet)
         Me.CargarUsuarios()
         Me.CargarUbicaciones()
         txtCodigo.Enabled = True

@@ -185,15 +185,17 @@ Partial Class frmPuntoVentaNew
             _det.Alicuota = _item.Alicuota
             _det.PrecioDolares = _item.PrecioDolares
             _det.Estatus = EnumEstatus.Registro.Activo
+            _det.Cantidad = 1
+        Else
+            _det.Cantidad += 1
         End If
-        _det.Cantidad += 1
         If ActualizarItemEnOrdenDespacho(_det) Then
             If _nuevo Then _FacturaCab.FacturaDet.Add(_det)
             CancelarBusquedaCatalogo()
             MenuInsertarSuprimir1.txtBuscar.Text = ""
             MostrarDetalle()
             SeleccionarLinea(_FacturaCab.FacturaDet.IndexOf(_det))
-        Else
+        ElseIf Not _nuevo Then
             _det.Cantidad -= 1
         End If
     End Sub

@@ -1993,4 +1993,60 @@ BEGIN
      ORDER BY P.VDESCRIPCION;
 END$$
 
+-- The product bulk load (frmCargaMasiva): p_CARGAMASIVAPRODUCTO holds /MAESTRO/DETALLE rows (CODIGO,
+-- DESCRIPCION, CODBARRA). A product whose code (VREFERENCIA) is already there takes the row's name
+-- and, when the row has one, its barcode; any other is created as USP_INCPRODUCTO creates one, with
+-- the masters "NO DEFINIDO" and an empty list price. A row with a code and no name, or a name and no
+-- code, stops the load before anything is stored; a row with neither is skipped. MENSAJE is '' when
+-- the rows were stored, else the reason.
+DROP PROCEDURE IF EXISTS USP_ACTCARGAMASIVAPRODUCTOXML2$$
+CREATE PROCEDURE USP_ACTCARGAMASIVAPRODUCTOXML2(IN p_CARGAMASIVAPRODUCTO LONGTEXT)
+BEGIN
+    DECLARE v_i INT DEFAULT 1;
+    DECLARE v_n INT;
+    DECLARE v_id INT;
+    DECLARE v_codigo VARCHAR(30);
+    DECLARE v_nombre VARCHAR(200);
+    DECLARE v_barra VARCHAR(50);
+    DECLARE v_mensaje VARCHAR(300) DEFAULT '';
+    DECLARE EXIT HANDLER FOR SQLEXCEPTION BEGIN ROLLBACK; RESIGNAL; END;
+
+    SET v_n = ExtractValue(COALESCE(p_CARGAMASIVAPRODUCTO, ''), 'count(/MAESTRO/DETALLE)');
+    WHILE v_i <= v_n AND v_mensaje = '' DO
+        SET v_codigo = TRIM(COALESCE(FN_MMS_XML(p_CARGAMASIVAPRODUCTO, 'DETALLE', v_i, 'CODIGO'), ''));
+        SET v_nombre = TRIM(COALESCE(FN_MMS_XML(p_CARGAMASIVAPRODUCTO, 'DETALLE', v_i, 'DESCRIPCION'), ''));
+        IF (v_codigo = '') <> (v_nombre = '') THEN
+            SET v_mensaje = CONCAT('La fila ', v_i, ' no tiene ', IF(v_codigo = '', 'código', 'descripción del producto'),
+                                   '. No se guardó ningún producto.');
+        END IF;
+        SET v_i = v_i + 1;
+    END WHILE;
+
+    IF v_mensaje = '' THEN
+        START TRANSACTION;
+        SET v_i = 1;
+        WHILE v_i <= v_n DO
+            SET v_codigo = LEFT(TRIM(COALESCE(FN_MMS_XML(p_CARGAMASIVAPRODUCTO, 'DETALLE', v_i, 'CODIGO'), '')), 30);
+            SET v_nombre = LEFT(TRIM(COALESCE(FN_MMS_XML(p_CARGAMASIVAPRODUCTO, 'DETALLE', v_i, 'DESCRIPCION'), '')), 200);
+            SET v_barra = LEFT(TRIM(COALESCE(FN_MMS_XML(p_CARGAMASIVAPRODUCTO, 'DETALLE', v_i, 'CODBARRA'), '')), 50);
+            IF v_codigo <> '' THEN
+                SET v_id = (SELECT IPRODUCTO FROM PRODUCTO WHERE VREFERENCIA = v_codigo ORDER BY IPRODUCTO LIMIT 1);
+                IF v_id IS NULL THEN
+                    INSERT INTO PRODUCTO (IFABRICANTE, VREFERENCIA, VDESCRIPCION, VCODBARRA, ICLASE, ITIPO, IPRESENTACION,
+                                          IPRINCIPIOACTIVO, IALICUOTA)
+                    VALUES (1, v_codigo, v_nombre, v_barra, 1, 1, 1, 1, 1);
+                    INSERT INTO LISTAPRECIO (IPRODUCTO) VALUES (LAST_INSERT_ID());
+                ELSE
+                    UPDATE PRODUCTO
+                       SET VDESCRIPCION = v_nombre, VCODBARRA = IF(v_barra = '', VCODBARRA, v_barra), DACTREG = NOW()
+                     WHERE IPRODUCTO = v_id;
+                END IF;
+            END IF;
+            SET v_i = v_i + 1;
+        END WHILE;
+        COMMIT;
+    END IF;
+    SELECT v_mensaje AS MENSAJE;
+END$$
+
 DELIMITER ;

@@ -10,7 +10,7 @@ Public Class MenuTests
 
     <Fact>
     Public Sub Menu_CadaOpcionNombraUnaFormaQueElPrimerUsuarioPuedeAbrir()
-        Call New NodoMenu()
+        Dim nodo As New NodoMenu
         Dim ramas As List(Of OpcionMenu) = MenuPrincipal.Opciones.Items
         Assert.NotEmpty(ramas)
         ObjetosControlados.BorrarObjetoControlado()

@@ -66,7 +66,8 @@ Friend Module Apoyo
     ''' </summary>
     Public Function Confirmando(ByVal accion As Action, Optional ByVal dialogo As Action(Of Form) = Nothing) As List(Of String)
         Dim mensajes As List(Of String) = Responder(DialogResult.Yes, accion, dialogo)
-        Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error") OrElse m.StartsWith("Operación invalida"))
+        Dim errores = mensajes.Where(Function(m) m.StartsWith("Error") OrElse m.StartsWith("Operación invalida")).ToList()
+        Assert.True(errores.Count = 0, String.Join(" | ", errores))
         Return mensajes
     End Function
 

@@ -39,7 +39,7 @@ Public Class MaestrosTests
 
     <Fact>
     Public Sub frmUbicacion_GuardaUnaUbicacionDeSuAlmacenYRechazaLaRepetida()
-        Dim almacen As Almacen = New CtrlAlmacen().ObtenerItems().First(Function(a) a.Estatus = EnumEstatus.Registro.Activo)
+        Dim almacen As Almacen = CrearAlmacen()
         Using frm As frmUbicacion = Abrir(New frmUbicacion)
             GuardarYRepetir(frm, "dgUbicaciones", "colDescripcion", "PASILLO ",
                             Function() New CtrlUbicacion().ObtenerItems().Where(Function(u) u.idAlmacen = almacen.Id).Select(Function(u) u.Descripcion),

@@ -180,12 +180,17 @@ Friend Class Ventanas
                 _atendidas.Add(ventana)
                 Dim accion As Action(Of Form) = _acciones(ventana.GetType())
                 _acciones.Remove(ventana.GetType())
-                Try
-                    accion(ventana)
-                Catch ex As Exception
-                    _fallos.Add(ex)
-                    If Not ventana.IsDisposed Then ventana.DialogResult = DialogResult.Abort
-                End Try
+                ' Posted, so this tick ends first and the boxes the action opens are answered too.
+                Dim abierta As Form = ventana
+                abierta.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        Try
+                            accion(abierta)
+                        Catch ex As Exception
+                            _fallos.Add(ex)
+                            If Not abierta.IsDisposed Then abierta.DialogResult = DialogResult.Abort
+                        End Try
+                    End Sub))
             End If
         Next
     End Sub

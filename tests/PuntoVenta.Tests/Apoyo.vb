@@ -38,7 +38,7 @@ Friend Module Apoyo
             ctrl.ObtenerItems()
             Dim forma As New TipoPago With {.Descripcion = descripcion, .Status = EnumEstatus.Registro.Activo,
                                             .Edicion = EnumEstatus.Edicion.NuevoRegistro}
-            Responder(DialogResult.OK, Sub() Assert.True(ctrl.Guardar(New List(Of TipoPago) From {forma})))
+            Responder(DialogResult.Yes, Sub() Assert.True(ctrl.Guardar(New List(Of TipoPago) From {forma})))
         End If
         Return ctrl.ObtenerItem(descripcion)
     End Function
@@ -54,11 +54,11 @@ Friend Module Apoyo
         Dim existente As Caja = ctrl.ObtenerCajaPorEstacion(estacion)
         Dim nueva As New Caja With {.NumeroCaja = If(existente Is Nothing, 0, existente.NumeroCaja), .NombreEstacion = estacion,
                                     .PullImpresion = True, .Estatus = True}
-        Responder(DialogResult.OK, Sub() Assert.True(ctrl.GuardarCaja(New List(Of Caja) From {nueva})))
+        Responder(DialogResult.Yes, Sub() Assert.True(ctrl.GuardarCaja(New List(Of Caja) From {nueva})))
         Dim caja As Caja = ctrl.ObtenerCajaPorEstacion(estacion)
         Assert.True(New CtrlImpresora().GuardarImpresoraCaja(caja.NumeroCaja, 2, "COM1", ConfigurationManager.AppSettings("TfhkaNet.Serial"), True))
         caja.ListaTipoPagos = formas.Select(Function(f) New TipoPago With {.IdTipoPago = f.IdTipoPago, .Seleccionado = True, .Tasa = 1D}).ToList()
-        Responder(DialogResult.OK, Sub() Assert.True(ctrl.GuardarTipoPago(caja)))
+        Responder(DialogResult.Yes, Sub() Assert.True(ctrl.GuardarTipoPago(caja)))
 
         Dim apertura As AperturaCaja = New CtrlAperturaCaja().ObtenerUltimaApertura(caja.NumeroCaja)
         If apertura Is Nothing OrElse apertura.Status <> "AB" OrElse apertura.FechaApertura.Date <> Date.Today Then
@@ -70,7 +70,7 @@ Friend Module Apoyo
                 linea.NumeroCaja = caja.NumeroCaja
                 linea.Usuario.Codigo = EntidadNegocio.CMS.Configuracion.Usuario.Codigo
             Next
-            Responder(DialogResult.OK, Sub() Assert.True(ctrl.GuardarApertura(datos, lineas)))
+            Responder(DialogResult.Yes, Sub() Assert.True(ctrl.GuardarApertura(datos, lineas)))
             apertura = New CtrlAperturaCaja().ObtenerUltimaApertura(caja.NumeroCaja)
         End If
         ' A sale or budget another test left open on the register would come back in the window.
@@ -98,7 +98,7 @@ Friend Module Apoyo
     Public Function NuevoCliente() As Cliente
         Dim ctrl As New LogicaNegocio.FMS.CtrlCliente()
         Dim rif As String = Unico("V-")
-        Responder(DialogResult.OK, Sub() Assert.True(ctrl.Guardar(New Cliente With {
+        Responder(DialogResult.Yes, Sub() Assert.True(ctrl.Guardar(New Cliente With {
             .Rif = rif, .Nombre = "CLIENTE " & rif, .Direccion = "AV. URDANETA", .Ciudades = "CARACAS",
             .Contribuyente = EnumTipos.Contribuyente.Natural, .Status = EnumEstatus.Registro.Activo,
             .Edicion = EnumEstatus.Edicion.Agregado, .Contactos = New List(Of Atributo)})))
@@ -115,7 +115,7 @@ Friend Module Apoyo
         Dim producto As New Producto With {
             .Id = 0, .Descripcion = descripcion, .CodigoBarras = Guid.NewGuid().ToString("N").Substring(0, 13),
             .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo,
-            .Fabricante = New Fabricante With {.Id = 1}, .Presentacion = New Presentacion With {.IDPresentacion = 1},
+            .Fabricante = New Fabricante With {.Id = 1}, .Presentacion = New EntidadNegocio.MMS.Presentacion With {.IDPresentacion = 1},
             .PrincipioActivo = New PrincipioActivo With {.IdPrincipio = 1}, .Tipo = New TipoProducto With {.Id = 1},
             .Categoria = New Categoria With {.Id = 1}, .Ubicacion = New Ubicacion With {.Id = 1}, .Iva = New Iva With {.Id = 2},
             .Inventario = New Inventario With {.StockMinimo = 1, .StockMaximo = 50, .UnidadManejo = 1},
@@ -128,7 +128,7 @@ Friend Module Apoyo
         Dim linea As New AjusteInventarioDet With {.ProductoId = guardado.Id, .LoteId = ctrl.ObtenerProductoLote(guardado.Id, "L1").Id,
                                                    .UbicacionId = 1, .Cantidad = 0, .AjusteCantidad = cantidad, .MotivoID = 2, .Observacion = "INICIAL"}
         Dim resultado As Boolean
-        Responder(DialogResult.OK, Sub() resultado = New LogicaNegocio.MMS.CtrlAjusteInventario().Aceptar(
+        Responder(DialogResult.Yes, Sub() resultado = New LogicaNegocio.MMS.CtrlAjusteInventario().Aceptar(
             New List(Of AjusteInventarioDet) From {linea}, EnumTipos.OrigenAjuste.AjusteInventario))
         Assert.True(resultado)
         Return ctrl.ObtenerItemFull(guardado.Id)

@@ -1,0 +1,137 @@
+''' <summary>
+''' The stock adjustment screen and the dialogs it opens: a line made for a new lot and accepted, a
+''' line moved to another location, and a pack split into its retail units.
+''' </summary>
+Public Class InventarioTests
+
+    Public Sub New()
+        IniciarSesion()
+    End Sub
+
+    ''' <summary>
+    ''' Picks in the stock catalogue the row of that product at that location, as the user searches
+    ''' and accepts.
+    ''' </summary>
+    Private Shared Sub ElegirInventario(ByVal catalogo As Form, ByVal descripcion As String, ByVal ubicacion As String)
+        Control(Of TextBox)(catalogo, "txtBuscar").Text = descripcion
+        Control(Of Button)(catalogo, "btnBuscar").PerformClick()
+        Dim dg As DataGridView = Control(Of DataGridView)(catalogo, "dgCatalogo")
+        Dim fila As DataGridViewRow = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("Ubicacion").Value) = ubicacion)
+        dg.CurrentCell = fila.Cells("Producto")
+        Control(Of Button)(catalogo, "btnAceptar").PerformClick()
+    End Sub
+
+    Private Shared Sub Aceptar(ByVal dialogo As Form)
+        Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+    End Sub
+
+    Private Shared Function Nuevo() As frmAjusteInventario
+        Dim frm As frmAjusteInventario = Abrir(New frmAjusteInventario)
+        Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick()
+        Return frm
+    End Function
+
+    Private Shared Sub Guardar(ByVal frm As frmAjusteInventario)
+        Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick())
+        Assert.Contains(mensajes, Function(m) m.Contains("Información guardada con exito"))
+    End Sub
+
+    <Fact>
+    Public Sub frmAjusteInventario_LineaDeUnLoteNuevoSeAceptaYQuedaEnExistencia()
+        Dim descripcion As String = Unico("CLARITROMICINA 250MG ")
+        Dim id As Integer = CrearProducto(descripcion, 100D)
+        Dim ubicacion As Ubicacion = CrearUbicacion()
+        Dim lote As String = Unico("LT")
+        Using frm As frmAjusteInventario = Nuevo()
+            ' The stock dialog: the product from the catalogue, a new lot, the location and units.
+            Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "CrearInventarioToolStripMenuItem").PerformClick(),
+                Sub(dialogo)
+                    Select Case dialogo.GetType().Name
+                        Case "frmDatosInventario"
+                            Control(Of Button)(dialogo, "btnBuscar").PerformClick()
+                            Control(Of Button)(dialogo, "btnLote").PerformClick()
+                            Dim cmbLote As ComboBox = Control(Of ComboBox)(dialogo, "cmbLote")
+                            cmbLote.SelectedItem = cmbLote.Items.Cast(Of Lote)().Single(Function(l) l.Codigo = lote)
+                            Control(Of ComboBox)(dialogo, "cmbUbicacion").SelectedValue = ubicacion.Id
+                            Control(Of TextBox)(dialogo, "txtCantidad").Text = "10"
+                            Aceptar(dialogo)
+                        Case "frmCatalagoPlus"
+                            FichaProductoTests.ElegirProducto(dialogo, descripcion)
+                        Case "frmDatosLote"
+                            Control(Of TextBox)(dialogo, "txtLote").Text = lote
+                            Control(Of TextBox)(dialogo, "txtFechaExpiracion").Text = "12" & (Date.Today.Year + 2)
+                            Aceptar(dialogo)
+                    End Select
+                End Sub)
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
+            Dim fila As DataGridViewRow = Assert.Single(dg.Rows.Cast(Of DataGridViewRow)())
+            Assert.Equal(lote, fila.Cells("colLote").Value)
+            Assert.Equal(10, fila.Cells("celAjuste").Value)
+            Editar(dg, 0, "celMotivo", 2)
+            Guardar(frm)
+            Cerrar(frm)
+        End Using
+        Dim existencia As Inventario = Assert.Single(New CtrlInventario().ObtenerInventario(id, 0, 0, ubicacion.Id))
+        Assert.Equal(10, existencia.Cantidad)
+        Assert.Equal(lote, New CtrlProducto().ObtenerProductoLote(id, lote).Codigo)
+    End Sub
+
+    <Fact>
+    Public Sub frmAjusteInventario_LineaMovidaPasaSusUnidadesAOtraUbicacion()
+        Dim descripcion As String = Unico("LORATADINA 10MG ")
+        Dim id As Integer = CrearProducto(descripcion, 50D)
+        Dim origen As Ubicacion = CrearUbicacion()
+        Dim destino As Ubicacion = CrearUbicacion()
+        CrearExistencia(id, origen, 10)
+        Motivo("MOVILIZACION")
+        Using frm As frmAjusteInventario = Nuevo()
+            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+                        Sub(catalogo) ElegirInventario(catalogo, descripcion, origen.Descripcion))
+            Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "MoverAToolStripMenuItem").PerformClick(),
+                Sub(mover)
+                    Control(Of ComboBox)(mover, "cmbUbicacion").SelectedValue = destino.Id
+                    Control(Of TextBox)(mover, "txtCantidad").Text = "4"
+                    Aceptar(mover)
+                End Sub)
+            Assert.Equal(2, Control(Of DataGridView)(frm, "dgInventario").Rows.Count)
+            Guardar(frm)
+            Cerrar(frm)
+        End Using
+        Assert.Equal(6, Existencia(id, origen.Id))
+        Assert.Equal(4, Existencia(id, destino.Id))
+    End Sub
+
+    ''' <summary>
+    ''' A pack of 12 linked to its retail unit: splitting 2 of its 5 packs leaves 3 packs and 24
+    ''' units of the same lot.
+    ''' </summary>
+    <Fact>
+    Public Sub frmAjusteInventario_DetallarPasaLosEmpaquesASusUnidades()
+        Dim descripcion As String = Unico("ACETAMINOFEN CAJA X 12 ")
+        Dim idCaja As Integer = CrearProducto(descripcion, 120D)
+        Dim idUnidad As Integer = CrearProducto(Unico("ACETAMINOFEN TABLETA "), 0D, 12)
+        Assert.True(New Dato.MMS.AdProducto().GuardarProductoDetallado(New Producto With {.Id = idCaja,
+            .ProductoDetal = New Producto With {.Id = idUnidad, .Edicion = EnumEstatus.Edicion.Nuevo}}))
+        Dim ubicacion As Ubicacion = CrearUbicacion()
+        Dim idLote As Integer = CrearExistencia(idCaja, ubicacion, 5)
+        Motivo("DETALLADO")
+        Using frm As frmAjusteInventario = Nuevo()
+            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+                        Sub(catalogo) ElegirInventario(catalogo, descripcion, ubicacion.Descripcion))
+            Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "DetallarToolStripMenuItem").PerformClick(),
+                Sub(detallar)
+                    Control(Of ComboBox)(detallar, "cmbUbicacion").SelectedValue = ubicacion.Id
+                    Control(Of TextBox)(detallar, "txtCantidad").Text = "2"
+                    Aceptar(detallar)
+                End Sub)
+            Assert.Equal(2, Control(Of DataGridView)(frm, "dgInventario").Rows.Count)
+            Guardar(frm)
+            Cerrar(frm)
+        End Using
+        Assert.Equal(3, Existencia(idCaja, ubicacion.Id))
+        Dim unidades As Inventario = Assert.Single(New CtrlInventario().ObtenerInventario(idUnidad, 0, 0, ubicacion.Id))
+        Assert.Equal(24, unidades.Cantidad)
+        Assert.Equal(idLote, unidades.Lote.Id)
+    End Sub
+
+End Class

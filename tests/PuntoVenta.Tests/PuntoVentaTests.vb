@@ -1,0 +1,328 @@
+Imports System.Configuration
+Imports EntidadNegocio.MMS
+
+''' <summary>
+''' The point of sale (frmPuntoVentaNew) as the main window opens it, in its three modes, and its
+''' payment dialog (frmPagoVenta), on this station's register and the fiscal printer stand-in.
+''' </summary>
+Public Class PuntoVentaTests
+
+    Private ReadOnly _efectivo As TipoPago
+    Private ReadOnly _debito As TipoPago
+    Private ReadOnly _apertura As AperturaCaja
+    Private ReadOnly _cliente As Cliente
+    Private ReadOnly _producto As Producto
+
+    Public Sub New()
+        IniciarSesion()
+        _efectivo = FormaDePago("EFECTIVO")
+        _debito = FormaDePago("TARJETA DE DEBITO")
+        _apertura = CajaAbierta({_efectivo, _debito, FormaDePago("NOTA DE CREDITO")})
+        _cliente = NuevoCliente()
+        _producto = ProductoEnVenta(100D, 10)
+    End Sub
+
+    Private Function Venta(ByVal modo As EnumTipos.TipoModoPuntodeVenta) As frmPuntoVentaNew
+        Return Abrir(New frmPuntoVentaNew(New StatusStrip, New ToolStripStatusLabel, modo))
+    End Function
+
+    ''' <summary>
+    ''' Types texto in the search box and searches with tecla (Enter: the consolidated search).
+    ''' </summary>
+    Private Sub Buscar(ByVal forma As frmPuntoVentaNew, ByVal texto As String, ByVal tecla As Keys)
+        Dim buscar As TextBox = Control(Of TextBox)(forma, "txtBuscar")
+        buscar.Text = texto
+        If tecla = Keys.Enter Then
+            Caracter(buscar, ChrW(13))
+        Else
+            Apoyo.Tecla(forma, tecla)
+        End If
+    End Sub
+
+    Private Sub Agregar(ByVal forma As frmPuntoVentaNew, ByVal texto As String, ByVal tecla As Keys)
+        Buscar(forma, texto, tecla)
+        Dim catalogo As DataGridView = Control(Of DataGridView)(forma, "dgCatalogo")
+        Assert.Equal(_producto.Id, CType(Assert.Single(catalogo.Rows.Cast(Of DataGridViewRow)()).DataBoundItem, ProductoDet).Id)
+        Control(Of Presentacion.Plantilla.MenuInsertarSuprimir)(forma, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
+    End Sub
+
+    Private Function Menu(ByVal forma As frmPuntoVentaNew) As Presentacion.Plantilla.MenuPuntoVenta
+        Return Control(Of Presentacion.Plantilla.MenuPuntoVenta)(forma, "MenuPuntoVenta1")
+    End Function
+
+    Private Function OrdenAbierta(Optional ByVal presupuesto As Boolean = False) As FacturaCab
+        Return New CtrlOrdenDespacho().ObtenerItemCab(_apertura.NumeroCaja, EnumEstatus.EstadoOrdenDespacho.EnPedido, EnumBuscarPor.OrdenDespacho.Estatus, presupuesto, True)
+    End Function
+
+    ''' <summary>
+    ''' The payment dialog as the cashier fills it: the customer by RIF, then efectivo in cash and
+    ''' debito by debit card, then accept (leaving, when the dialog refuses the payment); the change
+    ''' goes back in cash.
+    ''' </summary>
+    Private Sub Pagar(ByVal dialogo As Form, ByVal efectivo As Decimal, ByVal debito As Decimal)
+        Select Case dialogo.Name
+            Case "frmPagoVenta"
+                Dim cedula As TextBox = Control(Of TextBox)(dialogo, "txtCedulaRif")
+                cedula.Text = _cliente.Rif
+                Apoyo.Tecla(cedula, Keys.Enter)
+                Assert.Equal(_cliente.Nombre, Control(Of TextBox)(dialogo, "txtNombre").Text)
+                Dim pagos As DataGridView = Control(Of DataGridView)(dialogo, "dgPagoPrincipal")
+                Dim fila As Func(Of TipoPago, Integer) = Function(f) pagos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, FacturaPago).IdTipoPago = f.IdTipoPago).Index
+                Editar(pagos, fila(_efectivo), "Monto", efectivo)
+                If debito > 0 Then Editar(pagos, fila(_debito), "Monto", debito)
+                Dim botonera As Presentacion.Plantilla.MenuAceptarCancelar = Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1")
+                botonera.mstpItemAceptar.PerformClick()
+                If dialogo.DialogResult = DialogResult.None Then Apoyo.Tecla(dialogo, Keys.Escape)
+            Case "frmPagoVentaVuelto"
+                Dim vuelto As DataGridView = Control(Of DataGridView)(dialogo, "dgVuelto")
+                For Each fila As DataGridViewRow In vuelto.Rows
+                    CType(fila.DataBoundItem, FacturaPago).Monto = 0
+                Next
+                Dim efectivoFila As Integer = vuelto.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, FacturaPago).IdTipoPago = _efectivo.IdTipoPago).Index
+                Editar(vuelto, efectivoFila, "colMonto", Control(Of Label)(dialogo, "lblCambio").Text)
+                Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+            Case "frmMensajeVenta"
+                Control(Of Button)(dialogo, "btnAceptar").PerformClick()
+        End Select
+    End Sub
+
+    <Fact>
+    Public Sub Venta_SeFacturaConDosPagosYVueltoSeDescargaYSeImprime()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            ' Found by its bar code (consolidated search) and again by description (F3): one line
+            ' of quantity 2, then 3 typed, then 10% off.
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            Agregar(forma, _producto.Descripcion, Keys.F3)
+            Dim linea As FacturaDet = CType(Assert.Single(detalle.Rows.Cast(Of DataGridViewRow)()).DataBoundItem, FacturaDet)
+            Assert.Equal(2, linea.Cantidad)
+            Editar(detalle, 0, "Cantidad", 3)
+            Responder(DialogResult.OK, Sub() Campo(Of ToolStripMenuItem)(forma, "CambiarDescuentoToolStripMenuItem").PerformClick(),
+                      Sub(prompt) Contestar(prompt, "10"))
+            Dim orden As Integer = CInt(OrdenAbierta().NumeroOrdendespacho)
+            Dim enOrden As FacturaDet = New CtrlOrdenDespacho().ObtenerItemsDet(orden, True).Single()
+            Assert.Equal(3, enOrden.Cantidad)
+            Assert.Equal(10D, enOrden.DescuentoFicha)
+            ' 3 x 100 less 10% is 270, plus 16% tax: 313.20.
+            Assert.Equal("313.20", Control(Of Label)(forma, "lblTotalAPagar").Text)
+
+            ' What other screens left in this register's fiscal queue counts as printed, so the
+            ' queue takes up this sale alone.
+            Dim ctrlImpresora As New CtrlImpresora()
+            For Each pendiente As ColaImpresion In ctrlImpresora.ObtenerItemsFiscal(New ColaImpresion With {
+                .Caja = "0", .NroCajaImpresora = _apertura.NumeroCaja, .TipoImpresora = EnumTipos.TipoImpresora.Fiscal})
+                ctrlImpresora.GuardarDocumentoProcesadoColaImpresion(pendiente)
+            Next
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick(),
+                                                        Sub(dialogo) Pagar(dialogo, 200D, 163.2D))
+            Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error"))
+
+            Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
+            Assert.NotEqual(0, idFactura)
+            Dim factura As FacturaCab = New CtrlFactura().ObtenerItem(idFactura)
+            Assert.Equal(_cliente.Rif, factura.Cliente.Rif)
+            Assert.Equal(313.2D, factura.MontoTotal)
+            Assert.Equal(313.2, factura.Facturapago.Sum(Function(p) p.Monto), 2)
+            Assert.Equal(-50.0, factura.Facturapago.Single(Function(p) p.Monto < 0).Monto, 2)
+            Assert.Equal(7, Existencia(_producto.Id))
+            Assert.Empty(detalle.Rows)
+            Assert.Null(OrdenAbierta())
+
+            ' Queued for this register's fiscal printer, which the queue numbers it on.
+            Dim cola As Dictionary(Of String, Object) = Fila("SELECT ICOLA, ITIPODOCUMENTO FROM COLAIMPRESION WHERE INUMERODOCUMENTO = @p0 ORDER BY ICOLA DESC", idFactura)
+            Assert.Equal(CInt(EnumTipos.EnumTipoColaImpresion.Factura), CInt(cola("ITIPODOCUMENTO")))
+            Dim caja As Caja = New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name)
+            Dim impresora As New CtrlImpresoraFiscal(caja.TipoImpresoraFiscal, "COM1")
+            ' A fiscal printer in use has printed invoices before; a new journal has not.
+            If impresora.ObtenerUltimaFactura(caja.TipoImpresoraFiscal) <= 0 Then
+                Assert.True(impresora.ImprimirFacturaFiscal(caja.TipoImpresoraFiscal, factura, factura.Facturapago, 0, False))
+            End If
+            Dim ultima As Integer = impresora.ObtenerUltimaFactura(caja.TipoImpresoraFiscal)
+            impresora.CerrarPuertoSerial()
+            Dim impresion As New CtrlColaImpresion()
+            impresion.Iniciar()
+            Dim limite As Date = Date.Now.AddSeconds(90)
+            While New CtrlFactura().ObtenerItem(idFactura).NumeroFactura = 0 AndAlso Date.Now < limite
+                Threading.Thread.Sleep(500)
+            End While
+            impresion.FinalizarHiloCola()
+            Dim impresa As FacturaCab = New CtrlFactura().ObtenerItem(idFactura)
+            Assert.Equal(CLng(ultima + 1), impresa.NumeroFactura)
+            Assert.Equal(ConfigurationManager.AppSettings("TfhkaNet.Serial"), impresa.SerieFactura)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Venta_SePausaYSeRetoma()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Dim orden As Integer = CInt(OrdenAbierta().NumeroOrdendespacho)
+
+            Responder(DialogResult.OK, Sub() Menu(forma).mstpItemPausar.PerformClick(), Sub(prompt) Contestar(prompt, "vuelve luego"))
+            Dim pausada As FacturaCab = New CtrlOrdenDespacho().ObtenerItemCab(_apertura.NumeroCaja, orden, EnumBuscarPor.OrdenDespacho.Numero, False, True)
+            Assert.Equal(EnumEstatus.EstadoOrdenDespacho.Pausada, pausada.EstadoOrdenDespacho)
+            Assert.Equal("VUELVE LUEGO", pausada.Observacion)
+            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            Assert.Empty(detalle.Rows)
+
+            Responder(DialogResult.OK, Sub() Menu(forma).mstpItemActivar.PerformClick(), Sub(catalogo) Elegir(catalogo, "Número", CStr(orden)))
+            Assert.Equal(orden, CInt(OrdenAbierta().NumeroOrdendespacho))
+            Assert.Equal(_producto.Id, CType(Assert.Single(detalle.Rows.Cast(Of DataGridViewRow)()).DataBoundItem, FacturaDet).Producto.Id)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Venta_SeCancelaYSeSale()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+        Dim orden As Integer = CInt(OrdenAbierta().NumeroOrdendespacho)
+
+        Dim mensajes As List(Of String) = Responder(DialogResult.Yes, Sub() Menu(forma).mstpItemCancelar.PerformClick())
+        Assert.Contains(mensajes, Function(m) m.Contains("Cancelar"))
+        Assert.Equal(EnumEstatus.EstadoOrdenDespacho.Anulada, New CtrlOrdenDespacho().ObtenerItemCab(_apertura.NumeroCaja, orden, EnumBuscarPor.OrdenDespacho.Numero, False, False).EstadoOrdenDespacho)
+        Assert.Empty(New CtrlOrdenDespacho().ObtenerItemsDet(orden, True))
+        Assert.Empty(Control(Of DataGridView)(forma, "dgProductos").Rows)
+
+        Menu(forma).mstpItemSalir.PerformClick()
+        Application.DoEvents()
+        Assert.True(forma.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Presupuesto_SeGuardaComoOrdenDeDespacho()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoPresupuesto)
+        Try
+            Agregar(forma, _producto.Descripcion, Keys.F3)
+            Dim orden As Integer = CInt(OrdenAbierta(True).NumeroOrdendespacho)
+
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick())
+            Assert.Contains(mensajes, Function(m) m.Contains("Presupuesto Nro. " & orden))
+            Dim presupuesto As FacturaCab = New CtrlOrdenDespacho().ObtenerItemsCabPresupuesto(orden, EnumBuscarPor.OrdenDespacho.Numero, True).Single()
+            Assert.Equal(_producto.Id, New CtrlOrdenDespacho().ObtenerItemsDet(orden, True).Single().Producto.Id)
+            Assert.Null(OrdenAbierta(True))
+            Assert.Equal(10, Existencia(_producto.Id))
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Presupuesto_SeCargaEnLaVentaAlPrecioDeHoy()
+        ' A budget made days ago at 90, today listed at 100.
+        Dim linea As New FacturaDet With {.PrecioBruto = 90D, .Cantidad = 2}
+        linea.Producto.Id = _producto.Id
+        Dim presupuesto As Integer = 0
+        Dim ordenes As New CtrlOrdenDespacho()
+        Assert.True(ordenes.ActualizarItem(linea, _apertura, True, presupuesto, 0, _cliente.Codigo))
+        Assert.True(ordenes.ActualizarCab(presupuesto, Nothing, EnumEstatus.EstadoOrdenDespacho.EnProceso, Nothing))
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Responder(DialogResult.OK, Sub() Menu(forma).mstpItemPresupuesto.PerformClick(),
+                      Sub(dialogo)
+                          If dialogo.Name = "frmCatalogo" Then
+                              Elegir(dialogo, "Número", CStr(presupuesto))
+                          Else
+                              Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                          End If
+                      End Sub)
+
+            Assert.Equal(presupuesto, CInt(OrdenAbierta().NumeroOrdendespacho))
+            Dim cargada As FacturaDet = CType(Assert.Single(Control(Of DataGridView)(forma, "dgProductos").Rows.Cast(Of DataGridViewRow)()).DataBoundItem, FacturaDet)
+            Assert.Equal(2, cargada.Cantidad)
+            Assert.Equal(100D, cargada.PrecioBruto)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Venta_CantidadCeroNoSeAcepta()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+
+            Editar(detalle, 0, "Cantidad", 0)
+            detalle.CancelEdit()
+
+            Assert.Equal(1, CType(detalle.Rows(0).DataBoundItem, FacturaDet).Cantidad)
+            Assert.Equal(1, New CtrlOrdenDespacho().ObtenerItemsDet(CInt(OrdenAbierta().NumeroOrdendespacho), True).Single().Cantidad)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Venta_PagoMenorAlTotalNoSeFactura()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Dim orden As Integer = CInt(OrdenAbierta().NumeroOrdendespacho)
+
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick(),
+                                                        Sub(dialogo) Pagar(dialogo, 100D, 0D))
+
+            Assert.Contains(mensajes, Function(m) m.Contains("Monto de Pago Igual o Mayor"))
+            Assert.Equal(0, New CtrlFactura().ObtenerIDFactura(orden))
+            Assert.Equal(orden, CInt(OrdenAbierta().NumeroOrdendespacho))
+            Assert.Single(Control(Of DataGridView)(forma, "dgProductos").Rows)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Venta_SinExistenciaSuficienteQuedaSinFacturar()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            Editar(detalle, 0, "Cantidad", 11)
+            Dim orden As Integer = CInt(OrdenAbierta().NumeroOrdendespacho)
+
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick(),
+                                                        Sub(dialogo) Pagar(dialogo, 1276D, 0D))
+
+            Assert.Contains(mensajes, Function(m) m.Contains("Existencia insuficiente"))
+            Assert.Equal(0, New CtrlFactura().ObtenerIDFactura(orden))
+            Assert.Equal(10, Existencia(_producto.Id))
+            Assert.Equal(orden, CInt(OrdenAbierta().NumeroOrdendespacho))
+            Assert.Equal(11, CType(Assert.Single(detalle.Rows.Cast(Of DataGridViewRow)()).DataBoundItem, FacturaDet).Cantidad)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConsultaDePrecio_MuestraElPrecioSinVender()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoConsultaPrecio)
+        Try
+            Buscar(forma, _producto.Descripcion, Keys.Enter)
+            Control(Of Presentacion.Plantilla.MenuInsertarSuprimir)(forma, "MenuInsertarSuprimir1").TeclaPresionada(Keys.Insert)
+            Application.DoEvents()
+
+            Assert.Contains("P.V.F. Bs 100.00", Control(Of Label)(forma, "lblMensaje").Text)
+            Assert.Empty(Control(Of DataGridView)(forma, "dgProductos").Rows)
+            Assert.Null(Fila("SELECT IORDENDESPACHO FROM ORDENDESPACHODET WHERE IPRODUCTO = @p0", _producto.Id))
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Venta_SeRechazaConLaCajaCerrada()
+        CerrarCaja(_apertura)
+        Dim forma As frmPuntoVentaNew = Nothing
+        Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() forma = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta))
+
+        Assert.Contains(mensajes, Function(m) m.Contains("No Existe Apertura de Caja"))
+        Assert.True(forma.IsDisposed)
+    End Sub
+
+End Class
