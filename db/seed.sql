@@ -258,7 +258,9 @@ INSERT INTO ALICUOTA (IALICUOTA, VREFERENCIA, VDESCRIPCION, NALICUOTA) VALUES
 -- The reason a move between locations is recorded under (the first one the move takes).
 INSERT INTO MOTIVOAJUSTE (IMOTIVO, VDESCRIPCION, BEDITABLE) VALUES
     (1, 'TRASLADO ENTRE UBICACIONES', 0),
-    (2, 'AJUSTE POR CONTEO',          0);
+    (2, 'AJUSTE POR CONTEO',          0),
+    (3, 'DETALLADO',                  0),
+    (10, 'MOVILIZACION',              0);
 
 -- The behaviours a product can have.
 INSERT INTO COMPORTAMIENTOPRODUCTO (IPOSICION, VDESCRIPCION) VALUES

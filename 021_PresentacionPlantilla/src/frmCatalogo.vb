@@ -59,7 +59,7 @@ Public Class frmCatalogo
 
         For i As Integer = 0 To Columnas.Length - 1
             dgCatalogo.Columns.Add(Columnas(i))
-            If CStr(Columnas(i).Tag).Replace(" ", "").ToUpper.Contains("/BUSCAR=S") _
+            If (CStr(Columnas(i).Tag) & "").Replace(" ", "").ToUpper.Contains("/BUSCAR=S") _
                 AndAlso Not buscarPor.ContainsKey(Columnas(i).HeaderText) Then
                 buscarPor.Add(Columnas(i).HeaderText, i)
             End If

@@ -105,7 +105,7 @@ Public Class PuntoVentaTests
             Assert.Equal(3, enOrden.Cantidad)
             Assert.Equal(10D, enOrden.DescuentoFicha)
             ' 3 x 100 less 10% is 270, plus 16% tax: 313.20.
-            Assert.Equal("313.20", Control(Of Label)(forma, "lblTotalAPagar").Text)
+            Assert.Equal(Format(313.2D, "###,###0.00"), Control(Of Label)(forma, "lblTotalAPagar").Text)
 
             ' What other screens left in this register's fiscal queue counts as printed, so the
             ' queue takes up this sale alone.

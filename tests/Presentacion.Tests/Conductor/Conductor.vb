@@ -84,6 +84,7 @@ Module Conductor
             If Not _sesion Then
                 _sesion = True
                 Console.WriteLine("SESION " & principal.GetType().Name & " " & Item(principal, "lblNombreUsuario").Text)
+                Console.WriteLine("DEBUG " & If(EntidadNegocio.RALBETO.ObjetosControlados.Items Is Nothing, -1, EntidadNegocio.RALBETO.ObjetosControlados.Items.Count) & " " & EntidadNegocio.RALBETO.ObjetosControlados.VerificarPermiso("PRESENTACION.MMS.DLLPRESENTACION.MMS.FRMALMACEN", EntidadNegocio.RALBETO.TipoAcceso.Lectura) & " " & String.Join(",", EntidadNegocio.RALBETO.ObjetosControlados.Items.Keys.Take(3)))
             End If
             If _acciones.Count > 0 Then
                 Pulsar(principal, _acciones.Dequeue())
