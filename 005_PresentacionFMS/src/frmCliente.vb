@@ -53,9 +53,9 @@ Public Class frmCliente
 #Region "Metodos"
     Private Sub Inicializar()
         Try
-            cmbContribuyente.DataSource = New List(Of KeyValuePair(Of String, Integer)) From {
-                New KeyValuePair(Of String, Integer)("Natural", EnumTipos.Contribuyente.Natural),
-                New KeyValuePair(Of String, Integer)("Juridico", EnumTipos.Contribuyente.Juridico)}
+            cmbContribuyente.DataSource = New List(Of KeyValuePair(Of String, EnumTipos.Contribuyente)) From {
+                New KeyValuePair(Of String, EnumTipos.Contribuyente)("Natural", EnumTipos.Contribuyente.Natural),
+                New KeyValuePair(Of String, EnumTipos.Contribuyente)("Juridico", EnumTipos.Contribuyente.Juridico)}
             cmbContribuyente.DisplayMember = "Key"
             cmbContribuyente.ValueMember = "Value"
 

@@ -357,7 +357,7 @@ Partial Public Class frmOrdenCompra2
 #Region "dgProveedores"
 #Region "Eventos"
 
-  Private Sub dgProveedores_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+  Private Sub dgProveedores_CellEndEdit(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgProveedores.CellEndEdit
     Try
       Dim row As Integer = e.RowIndex
       If dgProveedores.RowCount > 0 Then
@@ -390,7 +390,7 @@ Partial Public Class frmOrdenCompra2
     End Try
   End Sub
 
-  Private Sub dgProveedores_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+  Private Sub dgProveedores_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles dgProveedores.KeyDown
     Try
       If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Enter Then
 
@@ -424,7 +424,7 @@ Partial Public Class frmOrdenCompra2
     End Try
   End Sub
 
-  Private Sub dgProveedores_Leave(sender As Object, e As System.EventArgs)
+  Private Sub dgProveedores_Leave(sender As Object, e As System.EventArgs) Handles dgProveedores.Leave
     Try
       If dgProveedores.Rows.Count > 0 Then
         dgProveedores.ClearSelection()
@@ -438,7 +438,7 @@ Partial Public Class frmOrdenCompra2
   Private Sub dgProveedores_SelectionChanged(sender As Object, e As System.EventArgs)
   End Sub
 
-  Private Sub dgProveedores_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+  Private Sub dgProveedores_CellFormatting(sender As Object, e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgProveedores.CellFormatting
     Try
       EstablecerColorProveedores()
     Catch ex As Exception
@@ -450,7 +450,7 @@ Partial Public Class frmOrdenCompra2
     e.Cancel = True
   End Sub
 
-  Private Sub dgProveedores_EditingControlShowing(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
+  Private Sub dgProveedores_EditingControlShowing(sender As Object, e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dgProveedores.EditingControlShowing
     Try
     Catch ex As Exception
 

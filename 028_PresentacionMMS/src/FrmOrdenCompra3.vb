@@ -923,7 +923,7 @@ Public Class frmOrdenCompra3
 
 #Region "Ficha Proveedor"
 
-    Private Sub FichaProveedorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FichaProveedorToolStripMenuItem.Click
+    Private Sub FichaProveedorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FichaProveedorToolStripMenuItem.Click, FichaProveedorToolStripMenuItem1.Click
 
         Try
             If dgProductos.RowCount > 0 Then

@@ -579,6 +579,8 @@ Public Class frmColaImpresion
 
                             facturaImpresa = _ctrlimpresorafiscal.ImprimirNotaCreditoFiscal(_cajaimp.TipoImpresoraFiscal, _factura, _factura.Facturapago, False)
                         End If
+                    Else
+                        facturaImpresa = _ctrlimpresorafiscal.ImprimirFacturaFiscal(_cajaimp.TipoImpresoraFiscal, _factura, _factura.Facturapago, 0, False)
                     End If
 
                     If facturaImpresa = True Then

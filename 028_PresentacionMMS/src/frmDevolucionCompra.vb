@@ -736,7 +736,7 @@ Public Class frmDevolucionCompra
             Me.ProcessCmdKey(Nothing, Keys.Enter)
         End If
     End Sub
-    Private Sub MenuInsertarSuprimir1_MenuInsert(sender As Object, e As System.EventArgs)
+    Private Sub MenuInsertarSuprimir1_MenuInsert(sender As Object, e As System.EventArgs) Handles MenuInsertarSuprimir1.MenuInsert
         Try
             dgProductos.EndEdit()
             If Not IsNothing(Me.dgProductos.CurrentCell.Value) Then
@@ -753,7 +753,7 @@ Public Class frmDevolucionCompra
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub MenuInsertarSuprimir1_MenuSuprimir(sender As Object, e As System.EventArgs)
+    Private Sub MenuInsertarSuprimir1_MenuSuprimir(sender As Object, e As System.EventArgs) Handles MenuInsertarSuprimir1.MenuSuprimir
         dgProductos.EndEdit()
         If Not IsNothing(Me.dgProductos.CurrentCell.Value) Then
 

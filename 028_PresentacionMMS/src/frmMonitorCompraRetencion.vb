@@ -205,7 +205,13 @@ Public Class frmMonitorCompraRetencion
 
             ' The Timeout below is 600000 ms, which is 10 minutes. Any exception in this method is
             ' swallowed and does not touch _validarEnvio.
-            Dim smtpCliente As SmtpClient = New SmtpClient() With {.Host = "smtp." & _correo.Host, .Port = 587, .EnableSsl = True, .UseDefaultCredentials = False, .Credentials = New System.Net.NetworkCredential(_correo.CorreoRemitente, _correo.ClaveCorreo)}
+            Dim smtpCliente As SmtpClient = New SmtpClient() With {.UseDefaultCredentials = False, .Credentials = New System.Net.NetworkCredential(_correo.CorreoRemitente, _correo.ClaveCorreo)}
+            ' The server of the program's configuration (system.net/mailSettings) comes first.
+            If String.IsNullOrEmpty(smtpCliente.Host) Then
+                smtpCliente.Host = "smtp." & _correo.Host
+                smtpCliente.Port = 587
+                smtpCliente.EnableSsl = True
+            End If
 
             Dim adjunto As New Attachment(GetStreamFile(_correo.Ruta & "/" & _archivo), _archivo)
             adjunto.ContentType = New System.Net.Mime.ContentType("application/pdf")
@@ -388,15 +394,19 @@ Public Class frmMonitorCompraRetencion
             mensaje.Attachments.Add(adjunto)
 
             smtp.Credentials = New System.Net.NetworkCredential(_correo.CorreoRemitente, _correo.ClaveCorreo)
-            smtp.Host = "smtp." & _correo.Host
-            ' Port 587 is used only for smtp.live.com. Every other host uses 465.
-            If (smtp.Host = "smtp.live.com") Then
-                smtp.Port = 587
-            Else
-                smtp.Port = 465
+            ' The mail server named in the program's configuration (system.net/mailSettings), which
+            ' SmtpClient has already read, comes first; without one, the provider's server.
+            If String.IsNullOrEmpty(smtp.Host) Then
+                smtp.Host = "smtp." & _correo.Host
+                ' Port 587 is used only for smtp.live.com. Every other host uses 465.
+                If (smtp.Host = "smtp.live.com") Then
+                    smtp.Port = 587
+                Else
+                    smtp.Port = 465
+                End If
+                'Habilitar acceso SSL para SMTP
+                smtp.EnableSsl = True
             End If
-            'Habilitar acceso SSL para SMTP
-            smtp.EnableSsl = True
             'Tiempo de espera 10 min
             smtp.Timeout = 600000
             smtp.Send(mensaje)

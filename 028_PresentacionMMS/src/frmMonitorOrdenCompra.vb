@@ -502,16 +502,20 @@ Public Class frmMonitorOrdenCompra
             msg.Attachments.Add(ArchivoAdjunto)
 
             smtp.Credentials = New System.Net.NetworkCredential(_correo.CorreoRemitente, _correo.ClaveCorreo)
-            ' Host holds only the domain, so "example.com" becomes "smtp.example.com".
-            smtp.Host = "smtp." & _correo.Host
+            ' The mail server named in the program's configuration (system.net/mailSettings), which
+            ' SmtpClient has already read, comes first; without one, the provider's server.
+            If String.IsNullOrEmpty(smtp.Host) Then
+                ' Host holds only the domain, so "example.com" becomes "smtp.example.com".
+                smtp.Host = "smtp." & _correo.Host
 
-            ' Port 587 is used only for smtp.live.com. Every other host uses 465.
-            If smtp.Host = "smtp.live.com" Then
-                smtp.Port = 587 'Puerto 
-            Else
-                smtp.Port = 465 'Puerto 
+                ' Port 587 is used only for smtp.live.com. Every other host uses 465.
+                If smtp.Host = "smtp.live.com" Then
+                    smtp.Port = 587 'Puerto 
+                Else
+                    smtp.Port = 465 'Puerto 
+                End If
+                smtp.EnableSsl = True 'Conexión segura mediante SSL 
             End If
-            smtp.EnableSsl = True 'Conexión segura mediante SSL 
             ' 10 * 60 * 1000 = 600000 ms, which is ten minutes.
             smtp.Timeout = 10 * 60 * 1000
             smtp.Send(msg) 'Enviar mensaje 

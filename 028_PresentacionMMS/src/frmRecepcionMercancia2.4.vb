@@ -12,7 +12,7 @@ Partial Public Class frmRecepcionMercancia2
 
 #Region "EVENTOS MENU"
 
-    Private Sub MenuMaestro1_MenuBuscar(sender As Object, e As EventArgs) Handles MenuMaestro1.MenuBuscar
+    Private Sub MenuMaestro1_MenuBuscar(sender As Object, e As EventArgs) Handles MenuMaestro1.MenuBuscar, tsbAutomatico.Click
         Try
             Dim ordenCompraID As Integer
             Dim frmBusqueda As New Plantilla.frmCatalagoPlus(12, 2, False, {4}, "Recepcion", 0, Nothing)

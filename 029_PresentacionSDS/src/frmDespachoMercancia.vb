@@ -168,7 +168,7 @@ Public Class frmDespachoMercancia
     Private Sub Inicializar()
         Me.DataGridView1.AutoGenerateColumns = False
         ' The grid is unbound before the lists it shows are cleared.
-        Me.DataGridView1.DataSource = False
+        Me.DataGridView1.DataSource = Nothing
         Me.txtCliente.Text = ""
         Me.txtNroFactura.Text = ""
         Me.txtNroOrden.Text = ""

@@ -41,7 +41,7 @@ Public Class ProgramaTests
     Public Sub Programa_PrimerUsuarioEntra_YCadaPestanaAbreSuForma()
         Dim botones As New Dictionary(Of String, String) From {
             {"tsbtnAlmacen", "Presentacion.MMS.frmAlmacen"},
-            {"tsbtnFlujoCaja", "Presentacion.SDS.frmFlujoCaja"},
+            {"tsbtnApertura", "Presentacion.SDS.frmAperturaCaja"},
             {"tsbtnProveedor", "Presentacion.MMS.frmProveedor"},
             {"tsbtnCliente", "Presentacion.FMS.frmCliente"},
             {"tsbtnReporteInventario", "Presentacion.MMS.frmRptInventario"},

@@ -23,6 +23,7 @@ Public Class ClienteTests
             Control(Of TextBox)(frm, "txtDireccion").Text = "AV. PRINCIPAL"
             Control(Of TextBox)(frm, "txtCiudad").Text = "MARACAY"
             Control(Of TextBox)(frm, "txtTelefono").Text = "0243-5550000"
+            Control(Of ComboBox)(frm, "cmbContribuyente").SelectedValue = EnumTipos.Contribuyente.Juridico
             Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
             Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgContactos")
             Editar(dg, 0, "colTipo", medio.Id)
@@ -36,6 +37,7 @@ Public Class ClienteTests
         Assert.Equal("MARACAY", leido.Ciudades)
         Assert.Equal("0243-5550000", leido.Telefono)
         Assert.Equal(EnumEstatus.Registro.Activo, leido.Status)
+        Assert.Equal(EnumTipos.Contribuyente.Juridico, leido.Contribuyente)
         Dim contacto As ClienteContacto = _ctrl.ObtenerClienteContacto(creado.Codigo).Single()
         Assert.Equal(medio.Id, contacto.IContacto)
         Assert.Equal("cliente@correo.com", contacto.ValorContacto)

@@ -46,12 +46,7 @@ Public Class CuadreCajaTests
         caja.ListaTipoPagos = New List(Of TipoPago) From {New TipoPago With {.IdTipoPago = efectivo.IdTipoPago, .Seleccionado = True, .Tasa = 1D}}
         Confirmando(Sub() Assert.True(_ctrlCaja.GuardarTipoPago(caja)))
 
-        Dim ultima As Caja = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja)
-        If ultima IsNot Nothing AndAlso ultima.EstatusCaja = "AB" Then
-            ultima.EstatusCaja = "CE"
-            ultima.FechaCierre = Date.Now
-            Assert.True(_ctrlCaja.GuardarCierre(ultima, _ctrlCaja.ObtenerMovimientosTipoPagos(ultima.NumeroApertura)))
-        End If
+        CerrarSiEstaAbierta(caja.NumeroCaja)
 
         Dim lineas As List(Of TipoPago) = _ctrlCaja.ObtenerFormaPagoApertura(caja.NumeroCaja)
         For Each linea As TipoPago In lineas
@@ -64,6 +59,19 @@ Public Class CuadreCajaTests
                            .Usuario = New Usuario With {.Codigo = usuario}}, lineas)))
         Return caja
     End Function
+
+    ''' <summary>
+    ''' Closes the register's last opening through CtrlCaja when it is still open, so other tests
+    ''' on this station find it closed.
+    ''' </summary>
+    Private Sub CerrarSiEstaAbierta(ByVal numeroCaja As Integer)
+        Dim ultima As Caja = _ctrlCaja.ObtenerUltimaApertura(numeroCaja)
+        If ultima IsNot Nothing AndAlso ultima.EstatusCaja = "AB" Then
+            ultima.EstatusCaja = "CE"
+            ultima.FechaCierre = Date.Now
+            Assert.True(_ctrlCaja.GuardarCierre(ultima, _ctrlCaja.ObtenerMovimientosTipoPagos(ultima.NumeroApertura)))
+        End If
+    End Sub
 
     ''' <summary>
     ''' An active user, made as frmUsuario does, and put in the CERRARCAJA group as the group
@@ -148,6 +156,7 @@ Public Class CuadreCajaTests
             Assert.Equal("AB", _ctrlCaja.ObtenerUltimaApertura(apertura.NumeroCaja).EstatusCaja)
         Finally
             frm.Dispose()
+            CerrarSiEstaAbierta(apertura.NumeroCaja)
         End Try
     End Sub
 

@@ -101,6 +101,7 @@ Public Class CuentasTests
                         Control(Of TextBox)(dialogo, "txtReferencia").Text = "RECIBO 1"
                         Control(Of TextBox)(dialogo, "txtMonto").Text = monto
                         Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                        If Not dialogo.IsDisposed AndAlso dialogo.Visible Then dialogo.Close()
                     End If
                 End Sub)
         End Using

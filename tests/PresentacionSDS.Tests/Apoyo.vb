@@ -187,6 +187,13 @@ Friend Module Apoyo
     ''' printer stand-in; returns its fiscal number.
     ''' </summary>
     Public Function Imprimir(ByVal caja As Caja, ByVal apertura As AperturaCaja, ByVal factura As Integer) As Integer
+        ' A fiscal printer in use has printed invoices before; a new journal has not.
+        Dim impresora As New CtrlImpresoraFiscal(caja.TipoImpresoraFiscal, "COM1")
+        If impresora.ObtenerUltimaFactura(caja.TipoImpresoraFiscal) <= 0 Then
+            Dim anterior As FacturaCab = New CtrlFactura().ObtenerItem(factura)
+            Assert.True(impresora.ImprimirFacturaFiscal(caja.TipoImpresoraFiscal, anterior, anterior.Facturapago, 0, False))
+        End If
+        impresora.CerrarPuertoSerial()
         Assert.True(New CtrlImpresora().GuardarDocumentoColaImpresion(New ColaImpresion With {
             .Caja = caja.NumeroCaja.ToString(), .Tipo = EnumTipos.EnumTipoColaImpresion.Factura, .Numero = factura,
             .NumeroAperturaCaja = apertura.NumeroApertura}))

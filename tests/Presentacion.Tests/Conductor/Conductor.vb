@@ -84,7 +84,6 @@ Module Conductor
             If Not _sesion Then
                 _sesion = True
                 Console.WriteLine("SESION " & principal.GetType().Name & " " & Item(principal, "lblNombreUsuario").Text)
-                Console.WriteLine("DEBUG " & If(EntidadNegocio.RALBETO.ObjetosControlados.Items Is Nothing, -1, EntidadNegocio.RALBETO.ObjetosControlados.Items.Count) & " " & EntidadNegocio.RALBETO.ObjetosControlados.VerificarPermiso("PRESENTACION.MMS.DLLPRESENTACION.MMS.FRMALMACEN", EntidadNegocio.RALBETO.TipoAcceso.Lectura) & " " & String.Join(",", EntidadNegocio.RALBETO.ObjetosControlados.Items.Keys.Take(3)))
             End If
             If _acciones.Count > 0 Then
                 Pulsar(principal, _acciones.Dequeue())
@@ -108,8 +107,19 @@ Module Conductor
     ''' </summary>
     Private Function Item(ByVal principal As Form, ByVal nombre As String) As ToolStripItem
         For Each barra As ToolStrip In Barras(principal)
-            Dim hallado As ToolStripItem() = barra.Items.Find(nombre, True)
-            If hallado.Length > 0 Then Return hallado(0)
+            Dim hallado As ToolStripItem = Item(barra.Items, nombre)
+            If hallado IsNot Nothing Then Return hallado
+        Next
+        Return Nothing
+    End Function
+
+    Private Function Item(ByVal items As ToolStripItemCollection, ByVal nombre As String) As ToolStripItem
+        For Each i As ToolStripItem In items
+            If i.Name = nombre Then Return i
+            If TypeOf i Is ToolStripDropDownItem Then
+                Dim hallado As ToolStripItem = Item(CType(i, ToolStripDropDownItem).DropDownItems, nombre)
+                If hallado IsNot Nothing Then Return hallado
+            End If
         Next
         Return Nothing
     End Function
