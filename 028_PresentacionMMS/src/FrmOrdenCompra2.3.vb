@@ -483,6 +483,9 @@ Partial Public Class frmOrdenCompra2
       MostrarCabeceraOrden(True)
       _listaProveedores = Nothing
       _listaProveedores = _ctrlOrden.ObtenerProveedoresOrden(_orden.Id)
+      ' The controller suggests for its own supplier list and prices from its catalogue.
+      _ctrlOrden.Proveedores = _listaProveedores.Select(Function(p) p.Proveedor).ToList()
+      _ctrlOrden.CatalogoProveedores = _ctrlOrden.ObtenerCatalogoProveedor(0, 0, 0)
       dgProveedores.AutoGenerateColumns = False
       dgProveedores.DataSource = Nothing
       dgProveedores.DataSource = _listaProveedores
@@ -542,6 +545,9 @@ Partial Public Class frmOrdenCompra2
         TotalizarOrden()
         _listaProveedores = Nothing
         _listaProveedores = _ctrlOrden.ObtenerProveedoresOrden(_orden.Id)
+      ' The controller suggests for its own supplier list and prices from its catalogue.
+      _ctrlOrden.Proveedores = _listaProveedores.Select(Function(p) p.Proveedor).ToList()
+      _ctrlOrden.CatalogoProveedores = _ctrlOrden.ObtenerCatalogoProveedor(0, 0, 0)
         dgProveedores.AutoGenerateColumns = False
         dgProveedores.DataSource = Nothing
         dgProveedores.DataSource = _listaProveedores

@@ -557,7 +557,7 @@ Public Class frmOrdenCompra3
 
                 'Colocarse al final
                 If dgProductos.RowCount > 0 Then
-                    dgProductos.CurrentCell = dgProductos.Rows(dgProductos.RowCount - 1).Cells(10)
+                    dgProductos.CurrentCell = dgProductos.Rows(dgProductos.RowCount - 1).Cells(colCantidadOC.Index)
                 End If
 
                 RefrescarOrden()
@@ -687,11 +687,10 @@ Public Class frmOrdenCompra3
     Private Sub dgProductos_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgProductos.CellEndEdit
 
         Try
-            ' Column index 10 is the position in the Columns.AddRange list of the designer.
-            ' Reordering that list changes which column this, CellValidating,
+            ' The quantity column (colCantidadOC) is the one this, CellValidating,
             ' EditingControlShowing and the "Colocarse al final" steps act on.
-            If Not _eliminandoProducto AndAlso e.ColumnIndex = 10 Then
-                If dgProductos.CurrentRow.Cells(10).Value.ToString.Length = 0 Then
+            If Not _eliminandoProducto AndAlso e.ColumnIndex = colCantidadOC.Index Then
+                If dgProductos.CurrentRow.Cells(colCantidadOC.Index).Value.ToString.Length = 0 Then
                     CType(dgProductos.CurrentRow.DataBoundItem, OrdenCompraDet3).Cantidad = 0
                 End If
 
@@ -719,7 +718,7 @@ Public Class frmOrdenCompra3
     Private Sub dgProductos_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles dgProductos.CellValidating
 
         Try
-            If e.ColumnIndex = 10 Then
+            If e.ColumnIndex = colCantidadOC.Index Then
                 If e.FormattedValue.ToString.Length > 0 Then
                     Dim _cantidad As Integer
                     ' Text that is not a whole number, like "3.5" or "abc", is replaced by 0
@@ -744,7 +743,7 @@ Public Class frmOrdenCompra3
     Private Sub dgProductos_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles dgProductos.EditingControlShowing
 
         Try
-            If dgProductos.CurrentCell.ColumnIndex = 10 Then
+            If dgProductos.CurrentCell.ColumnIndex = colCantidadOC.Index Then
                 UtilidadPlantilla.FormatoCeldaGrid(dgProductos, e, dgProductos.CurrentCell.ColumnIndex, UtilidadPlantilla.TipoFormato.Entero)
             End If
         Catch ex As Exception
@@ -847,7 +846,7 @@ Public Class frmOrdenCompra3
 
                     'Colocarse al final
                     If dgProductos.RowCount > 0 Then
-                        dgProductos.CurrentCell = dgProductos.Rows(dgProductos.RowCount - 1).Cells(10)
+                        dgProductos.CurrentCell = dgProductos.Rows(dgProductos.RowCount - 1).Cells(colCantidadOC.Index)
                     End If
 
                     RefrescarOrden()
@@ -887,7 +886,7 @@ Public Class frmOrdenCompra3
 
                     'Colocarse al final
                     If dgProductos.RowCount > 0 Then
-                        dgProductos.CurrentCell = dgProductos.Rows(dgProductos.RowCount - 1).Cells(10)
+                        dgProductos.CurrentCell = dgProductos.Rows(dgProductos.RowCount - 1).Cells(colCantidadOC.Index)
                     End If
 
                     RefrescarOrden()

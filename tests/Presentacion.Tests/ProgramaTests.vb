@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -9,6 +8,8 @@ Imports System.Reflection
 ''' frmVentanaPrincipal2's buttons, or with --menu the older shell's menu read from the database.
 ''' </summary>
 Public Class ProgramaTests
+
+    Private Const PreguntaAlCerrar As String = "MENSAJE Salir: ¿Está Seguro de Cerrar la Ventana?"
 
     ''' <summary>
     ''' Runs the Conductor with those arguments on this display and returns its report, line by line.
@@ -33,12 +34,36 @@ Public Class ProgramaTests
         Return lineas
     End Function
 
-    Private Shared Sub SinMensajes(ByVal salida As List(Of String))
-        Assert.Empty(salida.Where(Function(l) l.StartsWith("MENSAJE") OrElse l.StartsWith("FALLO") OrElse l.StartsWith("RECHAZO")))
+    ''' <summary>
+    ''' The messages that came up, but the question each screen asks when it is closed.
+    ''' </summary>
+    Private Shared Function Mensajes(ByVal salida As List(Of String)) As String()
+        Return salida.Where(Function(l) (l.StartsWith("MENSAJE") AndAlso l <> PreguntaAlCerrar) OrElse
+                                l.StartsWith("FALLO") OrElse l.StartsWith("RECHAZO")).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Runs accion while each message box it opens is answered Yes.
+    ''' </summary>
+    Private Shared Sub Confirmando(ByVal accion As Action)
+        Using reloj As New Timer With {.Interval = 50}
+            AddHandler reloj.Tick, Sub()
+                                       For Each caja As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+                                           caja.DialogResult = DialogResult.Yes
+                                       Next
+                                   End Sub
+            reloj.Start()
+            accion()
+        End Using
     End Sub
 
     <Fact>
     Public Sub Programa_PrimerUsuarioEntra_YCadaPestanaAbreSuForma()
+        ' The cash screens need a register for this station, configured as the register screen does.
+        Dim cajas As New CtrlCaja
+        If cajas.ObtenerCajaPorEstacion(My.Computer.Name) Is Nothing Then
+            Confirmando(Sub() Assert.True(cajas.GuardarCaja(New List(Of Caja) From {New Caja With {.NombreEstacion = My.Computer.Name, .Estatus = True}})))
+        End If
         Dim botones As New Dictionary(Of String, String) From {
             {"tsbtnAlmacen", "Presentacion.MMS.frmAlmacen"},
             {"tsbtnApertura", "Presentacion.SDS.frmAperturaCaja"},
@@ -55,7 +80,7 @@ Public Class ProgramaTests
             Assert.Contains("ITEM " & b.Key & " True True", salida)
             Assert.Contains("ABIERTO " & b.Key & " " & b.Value, salida)
         Next
-        SinMensajes(salida)
+        Assert.Empty(Mensajes(salida))
         Assert.Equal("FIN", salida.Last())
     End Sub
 
@@ -67,7 +92,7 @@ Public Class ProgramaTests
         Assert.Contains("ITEM Presentacion.MMS.frmMarca%201 True True", salida)
         Assert.Contains("ABIERTO Presentacion.MMS.frmMarca%201 Presentacion.MMS.frmMarca", salida)
         ' Leaving asks once, with every window closed.
-        Assert.Equal({"MENSAJE Salir: Desea Salir del Sistema.?"}, salida.Where(Function(l) l.StartsWith("MENSAJE")).ToArray())
+        Assert.Equal({"MENSAJE Salir: Desea Salir del Sistema.?"}, Mensajes(salida))
         Assert.Equal("FIN", salida.Last())
     End Sub
 

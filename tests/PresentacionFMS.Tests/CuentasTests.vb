@@ -97,7 +97,12 @@ Public Class CuentasTests
                         Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
                         If Not dialogo.IsDisposed AndAlso dialogo.Visible Then dialogo.Close()
                     ElseIf TypeOf dialogo Is frmAgregarPago Then
-                        Control(Of ComboBox)(dialogo, "cmbTipoPago").SelectedValue = efectivo.Formapago
+                        ' Load leaves its prompt text over whatever item Mono keeps selected, so the
+                        ' pick starts from no selection, as a click on another item would.
+                        Dim tipoPago As ComboBox = Control(Of ComboBox)(dialogo, "cmbTipoPago")
+                        tipoPago.SelectedIndex = -1
+                        tipoPago.SelectedValue = efectivo.Formapago
+                        Assert.Equal("EFECTIVO", tipoPago.Text)
                         Control(Of TextBox)(dialogo, "txtReferencia").Text = "RECIBO 1"
                         Control(Of TextBox)(dialogo, "txtMonto").Text = monto
                         Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
@@ -112,8 +117,9 @@ Public Class CuentasTests
         Dim proveedor As Proveedor = NuevoProveedor()
         Dim numero As String = AgregarNotaDeDebito(proveedor, "F-200", 250D)
         Dim pasos As New List(Of String)
-        Pagar(proveedor, numero, "250", pasos)
+        Dim mensajes As List(Of String) = Pagar(proveedor, numero, "250", pasos)
         Assert.Equal({"frmPagoProveedor2", "frmAgregarPago"}, pasos.ToArray())
+        Assert.Equal({"Guardar información: Información guardada con exito"}, mensajes.Select(Function(m) m.Trim()).ToArray())
         Assert.DoesNotContain(_ctrl.ObtenerCuentasPorPagar("C", "VES", proveedor.Id, "TODOS"), Function(d) d.NroDocumento = numero)
     End Sub
 

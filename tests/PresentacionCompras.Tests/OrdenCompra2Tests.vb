@@ -1,0 +1,49 @@
+''' <summary>
+''' The purchase order screen of the second generation (frmOrdenCompra2): a new order among the
+''' suppliers ticked in its grid, filled from the suggestion, a line's units changed in the grid
+''' and the order sent, which leaves one order per supplier for the monitor.
+''' </summary>
+Public Class OrdenCompra2Tests
+
+    Public Sub New()
+        IniciarSesion()
+    End Sub
+
+    Private Shared Function FilaDe(ByVal dg As DataGridView, ByVal columna As String, ByVal texto As String) As Integer
+        Return dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(columna).Value) = texto).Index
+    End Function
+
+    <Fact>
+    Public Sub frmOrdenCompra2_SugeridaParaElProveedorTildadoSeEditaYSeEnvia()
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
+        Dim producto As String = Unico("CETIRIZINA ")
+        ProductosImportados(proveedor.Id, Fila(producto, 8D, 30))
+        Using frm As frmOrdenCompra2 = Abrir(New frmOrdenCompra2)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick())
+            ' Only this test's supplier stays ticked.
+            Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "DesmarcarTodosToolStripMenuProveedorItem").PerformClick())
+            Dim dgProveedores As DataGridView = Control(Of DataGridView)(frm, "dgProveedores")
+            ProveedorTests.Marcar(dgProveedores, FilaDe(dgProveedores, "colDesProd", proveedor.Descripcion), "conSeleccionado")
+            Confirmando(Sub() Campo(Of ToolStripButton)(frm, "TSBtnSugerir").PerformClick(),
+                Sub(sugerir)
+                    Control(Of RadioButton)(sugerir, "rbtnFallas").Checked = True
+                    Control(Of TextBox)(sugerir, "txtPromdioDias").Text = "30"
+                    Control(Of TextBox)(sugerir, "txtDiasSugerido").Text = "7"
+                    Control(Of MenuAceptarCancelar)(sugerir, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                End Sub)
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgProductos")
+            Dim fila As Integer = FilaDe(dg, "Column7", producto)
+            Assert.Equal(1, CInt(dg.Rows(fila).Cells("colCantidadOC").Value))
+            Editar(dg, fila, "colCantidadOC", 6)
+            Assert.Equal("48.00", Control(Of TextBox)(frm, "TxtMonto").Text)
+            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick())
+            Assert.Contains(mensajes, Function(m) m.Contains("Información guardada con exito"))
+            Cerrar(frm)
+        End Using
+
+        Dim hija As OrdenCompraCab2 = New CtrlOrdenCompra2().ObtenerMonitorOrdenCompra().Single(Function(o) o.Proveedor.Id = proveedor.Id)
+        Assert.Equal(EnumEstatus.EstadoOrdenCompra.ACTIVO, hija.Estatus)
+        Assert.Equal(6, Assert.Single(New CtrlOrdenCompra3().ObtenerDetalleMonitor(hija.Id)).Cantidad)
+    End Sub
+
+End Class
