@@ -437,10 +437,13 @@ Public Class frmDevolucionCompra
 
     End Sub
     Private Sub dgProductos_SelectionChanged(sender As Object, e As EventArgs) Handles dgProductos.SelectionChanged
-        ' Moving to another product reloads the discount and lot grids for that row.
-        LlenarGridDescuentos()
-        LlenarGridInventario()
-
+        ' Moving to another product reloads the discount and lot grids for that row. The grid's
+        ' empty new row, current before any purchase is loaded, has no product to show.
+        Try
+            LlenarGridDescuentos()
+            LlenarGridInventario()
+        Catch ex As Exception
+        End Try
     End Sub
 
     Private Sub dgInventario_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles dgInventario.EditingControlShowing

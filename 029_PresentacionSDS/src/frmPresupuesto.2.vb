@@ -448,6 +448,11 @@ Partial Public Class frmPresupuesto
         cellTextBox = TryCast(e.Control, DataGridViewTextBoxEditingControl)
 
         Dim textbox As TextBox = TryCast(e.Control, TextBox)
+        ' The grid hands the same editor to every cell, so the key filter of the last cell edited
+        ' is taken off before this cell's is put on.
+        RemoveHandler textbox.KeyPress, AddressOf TodosLosCaracteres
+        RemoveHandler textbox.KeyPress, AddressOf OnlyNumbers_KeyPress
+        RemoveHandler textbox.KeyPress, AddressOf OnlyDecimal_KeyPress
 
         Select Case dgProductos.CurrentCell.ColumnIndex
             Case 0

@@ -148,7 +148,7 @@ Partial Public Class frmPuntoVenta
     ''' Checks run in order and each failure disposes the form. Nothing reaches the customer display
     ''' until every check passes.
     ''' </summary>
-    Private Sub frmPuntoVenta_Shown(sender As Object, e As EventArgs)
+    Private Sub frmPuntoVenta_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
 
             If FormularioCuadreCajaEstaCargado() Then
@@ -393,10 +393,8 @@ Partial Public Class frmPuntoVenta
             _FacturaCab = New FacturaCab
             _FacturaCab.Cliente = New Cliente
             _FacturaCab.FacturaDet = New List(Of FacturaDet)
-            dgProductos.Rows.Add("", "", "0", "0.00", "0.00", "0.00", "0.00", "0.00", "0.00", "0.00")
-            dgProductos.CurrentCell = dgProductos.Rows(0).Cells(1)
             bolBuscar = False
-            TotalBixolon()
+            MostrarDetalle()
             dgProductos.BeginEdit(True)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -415,12 +413,8 @@ Partial Public Class frmPuntoVenta
         CancelarOperacion()
         _FacturaCab = _orden
         If _FacturaCab.Cliente Is Nothing Then _FacturaCab.Cliente = New Cliente
-        dgProductos.Rows.Clear()
-        For Each _det As FacturaDet In _FacturaCab.FacturaDet
-            dgProductos.Rows.Add(_det.Producto.Id, _det.Producto.Descripcion, _det.Cantidad, _det.PrecioBruto, _det.DescuentoFicha, _det.PrecioNeto, _det.Impuesto, _det.MontoTotal, _det.Alicuota, _det.Descuento)
-        Next
-        dgProductos.Rows.Add("", "", "0", "0.00", "0.00", "0.00", "0.00", "0.00", "0.00", "0.00")
-        TotalBixolon()
+        MostrarDetalle()
+        dgProductos.BeginEdit(True)
     End Sub
 
     ''' <summary>

@@ -63,4 +63,375 @@ Partial Class frmPuntoVenta
     Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents lblPsicotropicos As System.Windows.Forms.ToolStripStatusLabel
 
+    ''' <summary>
+    ''' Plain layout of the sale screen: the menu on top, the sale lines and their totals, and the
+    ''' catalogue, equivalents and branches tabs of the product chosen.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.MenuPuntoVenta1 = New Presentacion.Plantilla.MenuPuntoVenta()
+        Me.TableLayoutPanel1 = New TableLayoutPanel()
+        Me.GroupBox1 = New GroupBox()
+        Me.dgProductos = New DataGridView()
+        Me.Codigo = New DataGridViewTextBoxColumn()
+        Me.Descripcion = New DataGridViewTextBoxColumn()
+        Me.Cantidad = New DataGridViewTextBoxColumn()
+        Me.Precio = New DataGridViewTextBoxColumn()
+        Me.Descuento = New DataGridViewTextBoxColumn()
+        Me.TotalNeto = New DataGridViewTextBoxColumn()
+        Me.Impuesto = New DataGridViewTextBoxColumn()
+        Me.Total = New DataGridViewTextBoxColumn()
+        Me.Column17 = New DataGridViewTextBoxColumn()
+        Me.DescuentoUnitario = New DataGridViewTextBoxColumn()
+        Me.GroupBox2 = New GroupBox()
+        Me.tabInformacionProducto = New TabControl()
+        Me.TabPage1 = New TabPage()
+        Me.TableLayoutPanel7 = New TableLayoutPanel()
+        Me.GroupBox3 = New GroupBox()
+        Me.dgCatalogo = New DataGridView()
+        Me.Column1 = New DataGridViewTextBoxColumn()
+        Me.Column2 = New DataGridViewTextBoxColumn()
+        Me.Column3 = New DataGridViewTextBoxColumn()
+        Me.Column5 = New DataGridViewTextBoxColumn()
+        Me.CDescuento = New DataGridViewTextBoxColumn()
+        Me.Column4 = New DataGridViewTextBoxColumn()
+        Me.Column6 = New DataGridViewTextBoxColumn()
+        Me.Column16 = New DataGridViewTextBoxColumn()
+        Me.TableLayoutPanel6 = New TableLayoutPanel()
+        Me.GroupBox12 = New GroupBox()
+        Me.txtPrincipioActivo = New TextBox()
+        Me.TableLayoutPanel3 = New TableLayoutPanel()
+        Me.picImagen = New PictureBox()
+        Me.picDefault = New PictureBox()
+        Me.lblRecipe = New Label()
+        Me.lblPsicotropico = New Label()
+        Me.dgUbicacion = New DataGridView()
+        Me.Column13 = New DataGridViewTextBoxColumn()
+        Me.Column14 = New DataGridViewTextBoxColumn()
+        Me.Column15 = New DataGridViewTextBoxColumn()
+        Me.TabPage2 = New TabPage()
+        Me.TableLayoutPanel4 = New TableLayoutPanel()
+        Me.GroupBox10 = New GroupBox()
+        Me.dgEquivalencias = New DataGridView()
+        Me.DataGridViewTextBoxColumn1 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn2 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn3 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn4 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn5 = New DataGridViewTextBoxColumn()
+        Me.GroupBox11 = New GroupBox()
+        Me.dgGenericos = New DataGridView()
+        Me.DataGridViewTextBoxColumn11 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn12 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn13 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn14 = New DataGridViewTextBoxColumn()
+        Me.DataGridViewTextBoxColumn15 = New DataGridViewTextBoxColumn()
+        Me.TabPage3 = New TabPage()
+        Me.dgSucursales = New DataGridView()
+        Me.Column7 = New DataGridViewTextBoxColumn()
+        Me.Column8 = New DataGridViewTextBoxColumn()
+        Me.Column10 = New DataGridViewTextBoxColumn()
+        Me.Column9 = New DataGridViewTextBoxColumn()
+        Me.TableLayoutPanel2 = New TableLayoutPanel()
+        Me.Label1 = New Label()
+        Me.lblNumeroArticulos = New Label()
+        Me.Label3 = New Label()
+        Me.lblSubTotal = New Label()
+        Me.Label4 = New Label()
+        Me.lblDescuento = New Label()
+        Me.Label5 = New Label()
+        Me.lblImpuesto = New Label()
+        Me.Label6 = New Label()
+        Me.lblTotalAPagar = New Label()
+        Me.tlpMensaje = New TableLayoutPanel()
+        Me.lblMensaje = New Label()
+        Me.sstRubros = New StatusStrip()
+        Me.ToolStripStatusLabel1 = New ToolStripStatusLabel()
+        Me.lblMedicinas = New ToolStripStatusLabel()
+        Me.ToolStripStatusLabel3 = New ToolStripStatusLabel()
+        Me.lblMiscelaneos = New ToolStripStatusLabel()
+        Me.ToolStripStatusLabel5 = New ToolStripStatusLabel()
+        Me.lblPsicotropicos = New ToolStripStatusLabel()
+        Me.ToolStripStatusLabel7 = New ToolStripStatusLabel()
+        Me.lblNaturales = New ToolStripStatusLabel()
+        Me.ToolStripStatusLabel9 = New ToolStripStatusLabel()
+        Me.lblControlados = New ToolStripStatusLabel()
+        Me.tmrMensaje = New Timer(Me.components)
+        Me.SuspendLayout()
+        '
+        'MenuPuntoVenta1
+        '
+        Me.MenuPuntoVenta1.Dock = DockStyle.Top
+        Me.MenuPuntoVenta1.Name = "MenuPuntoVenta1"
+        '
+        'TableLayoutPanel1: lines on the left, product information on the right
+        '
+        Me.TableLayoutPanel1.Dock = DockStyle.Fill
+        Me.TableLayoutPanel1.ColumnCount = 2
+        Me.TableLayoutPanel1.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 60.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New ColumnStyle(SizeType.Percent, 40.0!))
+        Me.TableLayoutPanel1.RowCount = 2
+        Me.TableLayoutPanel1.RowStyles.Add(New RowStyle(SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New RowStyle(SizeType.Absolute, 60.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.GroupBox1, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.GroupBox2, 1, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.TableLayoutPanel2, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.tlpMensaje, 1, 1)
+        Me.GroupBox1.Text = "Productos"
+        Me.GroupBox1.Dock = DockStyle.Fill
+        Me.GroupBox1.Controls.Add(Me.dgProductos)
+        '
+        'dgProductos: the sale lines, then the entry row where a product is looked for
+        '
+        Me.dgProductos.Name = "dgProductos"
+        Me.dgProductos.Dock = DockStyle.Fill
+        Me.dgProductos.AllowUserToAddRows = False
+        Me.dgProductos.AllowUserToDeleteRows = False
+        Me.dgProductos.RowHeadersVisible = False
+        Me.dgProductos.Columns.AddRange(New DataGridViewColumn() {Me.Codigo, Me.Descripcion, Me.Cantidad, Me.Precio, Me.Descuento, Me.TotalNeto, Me.Impuesto, Me.Total, Me.Column17, Me.DescuentoUnitario})
+        Me.Codigo.Name = "Codigo"
+        Me.Codigo.HeaderText = "Código"
+        Me.Codigo.ReadOnly = True
+        Me.Descripcion.Name = "Descripcion"
+        Me.Descripcion.HeaderText = "Descripción"
+        Me.Descripcion.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        Me.Cantidad.Name = "Cantidad"
+        Me.Cantidad.HeaderText = "Cantidad"
+        Me.Precio.Name = "Precio"
+        Me.Precio.HeaderText = "Precio"
+        Me.Precio.ReadOnly = True
+        Me.Descuento.Name = "Descuento"
+        Me.Descuento.HeaderText = "% Dcto"
+        Me.Descuento.ReadOnly = True
+        Me.TotalNeto.Name = "TotalNeto"
+        Me.TotalNeto.HeaderText = "Neto"
+        Me.TotalNeto.ReadOnly = True
+        Me.Impuesto.Name = "Impuesto"
+        Me.Impuesto.HeaderText = "Impuesto"
+        Me.Impuesto.ReadOnly = True
+        Me.Total.Name = "Total"
+        Me.Total.HeaderText = "Total"
+        Me.Total.ReadOnly = True
+        Me.Column17.Name = "Alicuota"
+        Me.Column17.HeaderText = "Alícuota"
+        Me.Column17.Visible = False
+        Me.DescuentoUnitario.Name = "DescuentoUnitario"
+        Me.DescuentoUnitario.Visible = False
+        '
+        'GroupBox2: product information tabs
+        '
+        Me.GroupBox2.Dock = DockStyle.Fill
+        Me.GroupBox2.Controls.Add(Me.tabInformacionProducto)
+        Me.tabInformacionProducto.Dock = DockStyle.Fill
+        Me.tabInformacionProducto.Controls.Add(Me.TabPage1)
+        Me.tabInformacionProducto.Controls.Add(Me.TabPage2)
+        Me.tabInformacionProducto.Controls.Add(Me.TabPage3)
+        Me.TabPage1.Text = "Catálogo"
+        Me.TabPage1.Controls.Add(Me.TableLayoutPanel7)
+        Me.TableLayoutPanel7.Dock = DockStyle.Fill
+        Me.TableLayoutPanel7.RowCount = 3
+        Me.TableLayoutPanel7.RowStyles.Add(New RowStyle(SizeType.Percent, 60.0!))
+        Me.TableLayoutPanel7.RowStyles.Add(New RowStyle(SizeType.Percent, 25.0!))
+        Me.TableLayoutPanel7.RowStyles.Add(New RowStyle(SizeType.Percent, 15.0!))
+        Me.TableLayoutPanel7.Controls.Add(Me.GroupBox3, 0, 0)
+        Me.TableLayoutPanel7.Controls.Add(Me.TableLayoutPanel6, 0, 1)
+        Me.TableLayoutPanel7.Controls.Add(Me.dgUbicacion, 0, 2)
+        Me.GroupBox3.Text = "Catálogo"
+        Me.GroupBox3.Dock = DockStyle.Fill
+        Me.GroupBox3.Controls.Add(Me.dgCatalogo)
+        '
+        'dgCatalogo: what a search finds
+        '
+        Me.dgCatalogo.Name = "dgCatalogo"
+        Me.dgCatalogo.Dock = DockStyle.Fill
+        Me.dgCatalogo.AutoGenerateColumns = False
+        Me.dgCatalogo.AllowUserToAddRows = False
+        Me.dgCatalogo.ReadOnly = True
+        Me.dgCatalogo.RowHeadersVisible = False
+        Me.dgCatalogo.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.dgCatalogo.Columns.AddRange(New DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column5, Me.CDescuento, Me.Column4, Me.Column6, Me.Column16})
+        Me.Column1.DataPropertyName = "Id"
+        Me.Column1.HeaderText = "Código"
+        Me.Column2.DataPropertyName = "Descripcion"
+        Me.Column2.HeaderText = "Descripción"
+        Me.Column2.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        Me.Column3.DataPropertyName = "Cantidad"
+        Me.Column3.HeaderText = "Existencia"
+        Me.Column5.DataPropertyName = "PVP"
+        Me.Column5.HeaderText = "PVP"
+        Me.CDescuento.DataPropertyName = "Dcto"
+        Me.CDescuento.HeaderText = "% Dcto"
+        Me.Column4.DataPropertyName = "PVF"
+        Me.Column4.HeaderText = "PVF"
+        Me.Column6.DataPropertyName = "PrecioDolares"
+        Me.Column6.HeaderText = "Precio $"
+        Me.Column16.DataPropertyName = "Alicuota"
+        Me.Column16.HeaderText = "Alícuota"
+        '
+        'TableLayoutPanel6: active ingredient, picture and flags
+        '
+        Me.TableLayoutPanel6.Dock = DockStyle.Fill
+        Me.TableLayoutPanel6.ColumnCount = 2
+        Me.TableLayoutPanel6.Controls.Add(Me.GroupBox12, 0, 0)
+        Me.TableLayoutPanel6.Controls.Add(Me.TableLayoutPanel3, 1, 0)
+        Me.GroupBox12.Text = "Principio Activo"
+        Me.GroupBox12.Dock = DockStyle.Fill
+        Me.GroupBox12.Controls.Add(Me.txtPrincipioActivo)
+        Me.txtPrincipioActivo.Dock = DockStyle.Fill
+        Me.txtPrincipioActivo.Multiline = True
+        Me.txtPrincipioActivo.ReadOnly = True
+        Me.TableLayoutPanel3.Dock = DockStyle.Fill
+        Me.TableLayoutPanel3.RowCount = 3
+        Me.TableLayoutPanel3.Controls.Add(Me.picImagen, 0, 0)
+        Me.TableLayoutPanel3.Controls.Add(Me.lblRecipe, 0, 1)
+        Me.TableLayoutPanel3.Controls.Add(Me.lblPsicotropico, 0, 2)
+        Me.picImagen.Dock = DockStyle.Fill
+        Me.picImagen.SizeMode = PictureBoxSizeMode.Zoom
+        Me.picDefault.Visible = False
+        Me.lblRecipe.Text = "RÉCIPE"
+        Me.lblRecipe.BackColor = Color.Lime
+        Me.lblRecipe.Visible = False
+        Me.lblPsicotropico.Text = "CONTROLADO"
+        Me.lblPsicotropico.BackColor = Color.Lime
+        Me.lblPsicotropico.Visible = False
+        '
+        'dgUbicacion: where the line's product is kept
+        '
+        Me.dgUbicacion.Dock = DockStyle.Fill
+        Me.dgUbicacion.ReadOnly = True
+        Me.dgUbicacion.AllowUserToAddRows = False
+        Me.dgUbicacion.RowHeadersVisible = False
+        Me.dgUbicacion.Columns.AddRange(New DataGridViewColumn() {Me.Column13, Me.Column14, Me.Column15})
+        Me.Column13.HeaderText = "Ubicación"
+        Me.Column14.HeaderText = "Lote"
+        Me.Column15.HeaderText = "Cantidad"
+        '
+        'TabPage2: equivalents and generics
+        '
+        Me.TabPage2.Text = "Equivalencias"
+        Me.TabPage2.Controls.Add(Me.TableLayoutPanel4)
+        Me.TableLayoutPanel4.Dock = DockStyle.Fill
+        Me.TableLayoutPanel4.RowCount = 2
+        Me.TableLayoutPanel4.RowStyles.Add(New RowStyle(SizeType.Percent, 50.0!))
+        Me.TableLayoutPanel4.RowStyles.Add(New RowStyle(SizeType.Percent, 50.0!))
+        Me.TableLayoutPanel4.Controls.Add(Me.GroupBox10, 0, 0)
+        Me.TableLayoutPanel4.Controls.Add(Me.GroupBox11, 0, 1)
+        Me.GroupBox10.Text = "Equivalencias"
+        Me.GroupBox10.Dock = DockStyle.Fill
+        Me.GroupBox10.Controls.Add(Me.dgEquivalencias)
+        Me.GroupBox11.Text = "Genéricos"
+        Me.GroupBox11.Dock = DockStyle.Fill
+        Me.GroupBox11.Controls.Add(Me.dgGenericos)
+        Me.dgEquivalencias.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
+        Me.dgGenericos.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15})
+        For Each _grid As DataGridView In {Me.dgEquivalencias, Me.dgGenericos}
+            _grid.Dock = DockStyle.Fill
+            _grid.AutoGenerateColumns = False
+            _grid.ReadOnly = True
+            _grid.AllowUserToAddRows = False
+            _grid.RowHeadersVisible = False
+            _grid.Columns(0).DataPropertyName = "Id"
+            _grid.Columns(0).HeaderText = "Código"
+            _grid.Columns(1).DataPropertyName = "Descripcion"
+            _grid.Columns(1).HeaderText = "Descripción"
+            _grid.Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+            _grid.Columns(2).DataPropertyName = "Cantidad"
+            _grid.Columns(2).HeaderText = "Existencia"
+            _grid.Columns(3).DataPropertyName = "PVP"
+            _grid.Columns(3).HeaderText = "PVP"
+            _grid.Columns(4).DataPropertyName = "Dcto"
+            _grid.Columns(4).HeaderText = "% Dcto"
+        Next
+        '
+        'TabPage3: branches
+        '
+        Me.TabPage3.Text = "Sucursales"
+        Me.TabPage3.Controls.Add(Me.dgSucursales)
+        Me.dgSucursales.Dock = DockStyle.Fill
+        Me.dgSucursales.ReadOnly = True
+        Me.dgSucursales.AllowUserToAddRows = False
+        Me.dgSucursales.RowHeadersVisible = False
+        Me.dgSucursales.Columns.AddRange(New DataGridViewColumn() {Me.Column7, Me.Column8, Me.Column10, Me.Column9})
+        Me.Column7.HeaderText = "Sucursal"
+        Me.Column8.HeaderText = "Existencia"
+        Me.Column10.HeaderText = "PVP"
+        Me.Column9.HeaderText = "% Dcto"
+        '
+        'TableLayoutPanel2: totals
+        '
+        Me.TableLayoutPanel2.Dock = DockStyle.Fill
+        Me.TableLayoutPanel2.ColumnCount = 10
+        Me.TableLayoutPanel2.Controls.Add(Me.Label1, 0, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.lblNumeroArticulos, 1, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label3, 2, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.lblSubTotal, 3, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label4, 4, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.lblDescuento, 5, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label5, 6, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.lblImpuesto, 7, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.Label6, 8, 0)
+        Me.TableLayoutPanel2.Controls.Add(Me.lblTotalAPagar, 9, 0)
+        Me.Label1.Text = "Artículos:"
+        Me.lblNumeroArticulos.Name = "lblNumeroArticulos"
+        Me.lblNumeroArticulos.Text = "0"
+        Me.Label3.Text = "Subtotal:"
+        Me.lblSubTotal.Name = "lblSubTotal"
+        Me.lblSubTotal.Text = "0.00"
+        Me.Label4.Text = "Descuento:"
+        Me.lblDescuento.Name = "lblDescuento"
+        Me.lblDescuento.Text = "0.00"
+        Me.Label5.Text = "Impuesto:"
+        Me.lblImpuesto.Name = "lblImpuesto"
+        Me.lblImpuesto.Text = "0.00"
+        Me.Label6.Text = "Total:"
+        Me.lblTotalAPagar.Name = "lblTotalAPagar"
+        Me.lblTotalAPagar.Text = "0.00"
+        Me.lblTotalAPagar.Font = New Font("Microsoft Sans Serif", 12.0!, FontStyle.Bold)
+        For Each _label As Label In {Me.Label1, Me.lblNumeroArticulos, Me.Label3, Me.lblSubTotal, Me.Label4, Me.lblDescuento, Me.Label5, Me.lblImpuesto, Me.Label6, Me.lblTotalAPagar}
+            _label.AutoSize = True
+        Next
+        '
+        'tlpMensaje
+        '
+        Me.tlpMensaje.Name = "tlpMensaje"
+        Me.tlpMensaje.Dock = DockStyle.Fill
+        Me.tlpMensaje.Visible = False
+        Me.tlpMensaje.Controls.Add(Me.lblMensaje, 0, 0)
+        Me.lblMensaje.Name = "lblMensaje"
+        Me.lblMensaje.Dock = DockStyle.Fill
+        Me.lblMensaje.ForeColor = Color.Red
+        '
+        'sstRubros: units sold by kind
+        '
+        Me.sstRubros.Items.AddRange(New ToolStripItem() {Me.ToolStripStatusLabel1, Me.lblMedicinas, Me.ToolStripStatusLabel3, Me.lblMiscelaneos, Me.ToolStripStatusLabel5, Me.lblPsicotropicos, Me.ToolStripStatusLabel7, Me.lblNaturales, Me.ToolStripStatusLabel9, Me.lblControlados})
+        Me.ToolStripStatusLabel1.Text = "Medicinas:"
+        Me.lblMedicinas.Text = "0"
+        Me.ToolStripStatusLabel3.Text = "Misceláneos:"
+        Me.lblMiscelaneos.Text = "0"
+        Me.ToolStripStatusLabel5.Text = "Psicotrópicos:"
+        Me.lblPsicotropicos.Text = "0"
+        Me.ToolStripStatusLabel7.Text = "Naturales:"
+        Me.lblNaturales.Text = "0"
+        Me.ToolStripStatusLabel9.Text = "Controlados:"
+        Me.lblControlados.Text = "0"
+        '
+        'tmrMensaje
+        '
+        Me.tmrMensaje.Interval = 3000
+        '
+        'frmPuntoVenta
+        '
+        Me.AutoScaleDimensions = New SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = AutoScaleMode.Font
+        Me.ClientSize = New Size(1000, 600)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.Controls.Add(Me.MenuPuntoVenta1)
+        Me.Controls.Add(Me.sstRubros)
+        Me.KeyPreview = True
+        Me.Name = "frmPuntoVenta"
+        Me.Text = "Punto de Venta"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
 End Class

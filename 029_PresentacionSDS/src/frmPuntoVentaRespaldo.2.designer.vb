@@ -1,58 +1,9 @@
 Partial Class frmPuntoVentaRespaldo
-    Inherits Presentacion.Plantilla.FrmPlantilla
+    Inherits frmPuntoVentaNew
 
-    Friend WithEvents ColDescripcion As DataGridViewTextBoxColumn
-    Friend WithEvents ColCantidad As DataGridViewTextBoxColumn
-    Friend WithEvents ColPrecio As DataGridViewTextBoxColumn
-    Friend WithEvents GCColCodigo As DataGridViewTextBoxColumn
-    Friend WithEvents DN As DataGridViewTextBoxColumn
-    Friend WithEvents DA As DataGridViewTextBoxColumn
-    Friend WithEvents DP As DataGridViewTextBoxColumn
-    Friend WithEvents Neto As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn3 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn4 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn5 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn6 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn7 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn9 As DataGridViewTextBoxColumn
-    Friend WithEvents DataGridViewTextBoxColumn10 As DataGridViewTextBoxColumn
-    Friend WithEvents MenuPuntoVenta1 As Presentacion.Plantilla.MenuPuntoVenta
-    Friend WithEvents FichaClienteToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents FichaProductoToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents InventarioToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
-    Friend WithEvents GroupBox1 As GroupBox
-    Friend WithEvents dgProductos As DataGridView
-    Friend WithEvents TableLayoutPanel2 As TableLayoutPanel
-    Friend WithEvents Label6 As Label
     Friend WithEvents lblNumeroArticulos As Label
     Friend WithEvents Label1 As Label
-    Friend WithEvents lblSubTotal As Label
-    Friend WithEvents Label3 As Label
-    Friend WithEvents lblTotalAPagar As Label
-    Friend WithEvents Label4 As Label
-    Friend WithEvents lblDescuento As Label
-    Friend WithEvents Label5 As Label
-    Friend WithEvents lblImpuesto As Label
-    Friend WithEvents grbCatalogo As GroupBox
-    Friend WithEvents dgCatalogo As DataGridView
     Friend WithEvents TableLayoutPanel3 As TableLayoutPanel
-    Friend WithEvents tlpMensaje As TableLayoutPanel
-    Friend WithEvents lblMensaje As Label
-    Friend WithEvents tmrMensaje As Timer
-    Friend WithEvents lblSubTotalDolares As Label
-    Friend WithEvents lblDescuentoDolares As Label
-    Friend WithEvents lblImpuestoDolares As Label
-    Friend WithEvents lblTotalAPagarDolares As Label
-    Friend WithEvents Label2 As Label
-    Friend WithEvents cstpMenu As ContextMenuStrip
-    Friend WithEvents CambiarDescuentoToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents Label7 As Label
-    Friend WithEvents cstpMenuCatalogo As ContextMenuStrip
-    Friend WithEvents UbicacionToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents FichaDelProductoToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Label8 As Label
 End Class

@@ -1,5 +1,5 @@
 Partial Class frmPuntoVentaRespaldo
-    Inherits Plantilla.FrmPlantilla
+    Inherits frmPuntoVentaNew
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  

@@ -52,7 +52,7 @@ BEGIN
 END$$
 
 -- A date written by the VB code or typed in the forms: yyyy-mm-dd[Thh:mm:ss...], dd/mm/yyyy,
--- dd-mm-yyyy or mm/yyyy (the last day of that month); '' is NULL.
+-- dd-mm-yyyy, mm/yyyy or mmyyyy (the last day of that month); '' is NULL.
 DROP FUNCTION IF EXISTS UFN_COM_FECHA$$
 CREATE FUNCTION UFN_COM_FECHA(p_valor VARCHAR(100)) RETURNS DATETIME
     DETERMINISTIC
@@ -61,6 +61,7 @@ BEGIN
     IF p_valor = '' THEN RETURN NULL; END IF;
     IF p_valor REGEXP '^[0-9]{4}-' THEN RETURN CAST(LEFT(REPLACE(p_valor, 'T', ' '), 19) AS DATETIME); END IF;
     SET p_valor = REPLACE(p_valor, '-', '/');
+    IF p_valor REGEXP '^[0-9]{6}$' THEN SET p_valor = CONCAT(LEFT(p_valor, 2), '/', RIGHT(p_valor, 4)); END IF;
     IF p_valor REGEXP '^[0-9]{1,2}/[0-9]{4}$' THEN
         RETURN LAST_DAY(STR_TO_DATE(CONCAT('01/', p_valor), '%d/%m/%Y'));
     END IF;
@@ -1754,8 +1755,9 @@ END$$
 -- locations; entering the invoice puts the units in stock
 -- ---------------------------------------------------------------------------------------------
 
--- Purchases by id, invoice, supplier (id or name), status (number or name), invoice date and
--- whether they came from an electronic invoice; a NULL filter takes every row.
+-- Purchases by id, invoice, supplier (id or name; the returns screen sends the invoice number it
+-- was typed under this filter), status (number or name), invoice date and whether they came from
+-- an electronic invoice; a NULL filter takes every row.
 DROP PROCEDURE IF EXISTS USP_CONCOMPRACAB$$
 CREATE PROCEDURE USP_CONCOMPRACAB(IN p_ICOMPRA VARCHAR(20), IN p_VFACTURA VARCHAR(30),
     IN p_IPROVEEDOR VARCHAR(150), IN p_TESTATUS VARCHAR(30), IN p_DFECHAFAC VARCHAR(30),
@@ -1770,7 +1772,8 @@ BEGIN
       LEFT JOIN PROVEEDOR p ON p.IPROVEEDOR = c.IPROVEEDOR
      WHERE (p_ICOMPRA IS NULL OR c.ICOMPRA = p_ICOMPRA)
        AND (p_VFACTURA IS NULL OR c.VFACTURA LIKE CONCAT('%', p_VFACTURA, '%'))
-       AND (p_IPROVEEDOR IS NULL OR c.IPROVEEDOR = p_IPROVEEDOR OR p.VDESCRIPCION LIKE CONCAT('%', p_IPROVEEDOR, '%'))
+       AND (p_IPROVEEDOR IS NULL OR c.IPROVEEDOR = p_IPROVEEDOR OR p.VDESCRIPCION LIKE CONCAT('%', p_IPROVEEDOR, '%')
+            OR c.VFACTURA = p_IPROVEEDOR)
        AND (p_TESTATUS IS NULL OR c.TESTATUS = p_TESTATUS OR UFN_COM_ESTATUSCOMPRA(c.TESTATUS) = p_TESTATUS)
        AND (p_DFECHAFAC IS NULL OR DATE(c.DFECHAFAC) = DATE(UFN_COM_FECHA(p_DFECHAFAC)))
        AND (p_PROVEEDOR IS NULL OR p.VDESCRIPCION LIKE CONCAT('%', p_PROVEEDOR, '%'))
@@ -1793,12 +1796,13 @@ BEGIN
      ORDER BY d.ICOMPRADET;
 END$$
 
--- The lots of a purchase, of a product of it or of one of its lines.
+-- The lots of a purchase, of a product of it or of one of its lines; the expiry as the reception
+-- screen types it (mmyyyy, '' for a lot not filled in yet).
 DROP PROCEDURE IF EXISTS USP_CONCOMPRALOTE$$
 CREATE PROCEDURE USP_CONCOMPRALOTE(IN p_ICOMPRA INT, IN p_IPRODUCTO INT, IN p_ICOMPRADET INT)
 BEGIN
     SELECT l.IUBICACION, d.IPRODUCTO, l.ICOMPRALOTE, l.ICOMPRADET, l.VLOTE,
-           DATE_FORMAT(l.DFECHAEXP, '%d/%m/%Y') AS VFECHAEXP, l.ICANTIDAD
+           COALESCE(DATE_FORMAT(l.DFECHAEXP, '%m%Y'), '') AS VFECHAEXP, l.ICANTIDAD
       FROM COMPRALOTE l
       JOIN COMPRADET d ON d.ICOMPRADET = l.ICOMPRADET
      WHERE (p_ICOMPRA IS NULL OR d.ICOMPRA = p_ICOMPRA)
@@ -1842,11 +1846,13 @@ BEGIN
 END$$
 
 -- A line for a product: the units still to receive of it in the order given (0: none), its cost
--- there or else its list cost, its tax and list price. A product already in the purchase is left
+-- there or else its list cost, its tax and list price, and a blank lot at the first location for
+-- the reception screen to fill in (a service has none). A product already in the purchase is left
 -- as it is.
 DROP PROCEDURE IF EXISTS USP_INCCOMPRADETSEGUNPRODUCTO$$
 CREATE PROCEDURE USP_INCCOMPRADETSEGUNPRODUCTO(IN p_ICOMPRA INT, IN p_IPRODUCTO INT, IN p_IORDENCOMPRA INT)
 BEGIN
+    DECLARE v_linea INT;
     IF NOT EXISTS (SELECT 1 FROM COMPRADET WHERE ICOMPRA = p_ICOMPRA AND IPRODUCTO = p_IPRODUCTO) THEN
         INSERT INTO COMPRADET (ICOMPRA, IPRODUCTO, ICANTIDADFAC, ICANTIDADREC, ICANTIDADOC, NCOSTOBRUTO, NMONTODCTO,
                                NALICUOTA, NPRECIO)
@@ -1862,7 +1868,10 @@ BEGIN
         IF ROW_COUNT() = 0 THEN
             SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'EL PRODUCTO NO EXISTE';
         END IF;
-        CALL USP_COM_CALCULARCOMPRADET(NULL, LAST_INSERT_ID());
+        SET v_linea = LAST_INSERT_ID();
+        CALL USP_COM_CALCULARCOMPRADET(NULL, v_linea);
+        INSERT INTO COMPRALOTE (ICOMPRADET, IUBICACION, VLOTE, DFECHAEXP, ICANTIDAD)
+        SELECT v_linea, 1, '', NULL, 0 FROM PRODUCTO WHERE IPRODUCTO = p_IPRODUCTO AND BSERVICIO = 0;
     END IF;
 END$$
 
@@ -1912,17 +1921,15 @@ BEGIN
     CALL USP_COM_CALCULARCOMPRADET(p_ICOMPRA, NULL);
 END$$
 
--- A lot of a line (id 0: a new one): its code, expiry date, location and units.
+-- A lot of a line (id 0: a new one): its code, expiry date, location and units. The reception
+-- screen saves a new lot blank (no code, no date) for the user to fill in.
 DROP PROCEDURE IF EXISTS USP_ACTCOMPRALOTE$$
 CREATE PROCEDURE USP_ACTCOMPRALOTE(IN p_ICOMPRALOTE INT, IN p_ICOMPRADET INT, IN p_IUBICACION INT,
     IN p_VLOTE VARCHAR(50), IN p_VFECHAEXP VARCHAR(30), IN p_ICANTIDAD INT)
 BEGIN
     DECLARE v_fecha DATETIME DEFAULT UFN_COM_FECHA(p_VFECHAEXP);
-    IF v_fecha IS NULL THEN
+    IF v_fecha IS NULL AND TRIM(COALESCE(p_VFECHAEXP, '')) <> '' THEN
         SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'FECHA DE VENCIMIENTO INVALIDA';
-    END IF;
-    IF COALESCE(TRIM(p_VLOTE), '') = '' THEN
-        SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'DEBE INDICAR EL LOTE';
     END IF;
     IF COALESCE(p_ICOMPRALOTE, 0) = 0 THEN
         INSERT INTO COMPRALOTE (ICOMPRADET, IUBICACION, VLOTE, DFECHAEXP, ICANTIDAD)
@@ -2135,7 +2142,7 @@ BEGIN
 END$$
 
 -- The withholdings of the purchases between two dates, of a supplier (0: all), of a kind (IVA,
--- ISLR; '' all), only those not sent yet with p_PENDIENTES.
+-- ISLR; '' or TODAS all), only those not sent yet with p_PENDIENTES.
 DROP PROCEDURE IF EXISTS USP_CONMONITORCOMPRARETENCION$$
 CREATE PROCEDURE USP_CONMONITORCOMPRARETENCION(IN p_FECHAI DATETIME, IN p_FECHAF DATETIME, IN p_IPROVEEDOR INT,
     IN p_PENDIENTES BOOLEAN, IN p_TIPO VARCHAR(10))
@@ -2150,7 +2157,7 @@ BEGIN
      WHERE DATE(r.DFECHA) BETWEEN DATE(COALESCE(p_FECHAI, '1900-01-01')) AND DATE(COALESCE(p_FECHAF, '9999-12-31'))
        AND (COALESCE(p_IPROVEEDOR, 0) = 0 OR c.IPROVEEDOR = p_IPROVEEDOR)
        AND (NOT COALESCE(p_PENDIENTES, 0) OR r.DFECHAENVIO IS NULL)
-       AND (COALESCE(p_TIPO, '') = '' OR r.VTIPORET = p_TIPO)
+       AND (COALESCE(p_TIPO, '') IN ('', 'TODAS') OR r.VTIPORET = p_TIPO)
      ORDER BY r.NRORETENCION;
 END$$
 

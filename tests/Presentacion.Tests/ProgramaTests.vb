@@ -25,7 +25,7 @@ Public Class ProgramaTests
                                                        If e.Data IsNot Nothing Then SyncLock lineas : lineas.Add(e.Data) : End SyncLock
                                                    End Sub
             proceso.BeginOutputReadLine()
-            If Not proceso.WaitForExit(180000) Then
+            If Not proceso.WaitForExit(90000) Then
                 proceso.Kill()
                 Throw New TimeoutException("El programa no terminó: " & String.Join(" / ", lineas))
             End If

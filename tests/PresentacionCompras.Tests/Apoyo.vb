@@ -107,6 +107,16 @@ Friend Module Apoyo
         dg.CurrentCell = dg.Rows(fila).Cells(columna)
         dg.BeginEdit(True)
         Select Case True
+            Case TypeOf dg.EditingControl Is ComboBox
+                ' Mono's combo cell can't parse its editor's text back to the value, so the value
+                ' goes to the cell and the grid is told the edit ended, as it tells the form.
+                dg.CancelEdit()
+                dg.EndEdit()
+                dg.CurrentCell.Value = valor
+                dg.GetType().GetMethod("OnCellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic) _
+                    .Invoke(dg, New Object() {New DataGridViewCellEventArgs(dg.CurrentCell.ColumnIndex, fila)})
+                Application.DoEvents()
+                Exit Sub
             Case TypeOf dg.EditingControl Is TextBox
                 dg.EditingControl.Text = CStr(valor)
             Case TypeOf dg.CurrentCell Is IDataGridViewEditingCell
@@ -140,6 +150,20 @@ Friend Module Apoyo
         dg.CurrentCell = fila.Cells(columna)
         fila.Selected = True
         Control(Of Button)(catalogo, "btnAceptar").PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Types valor in a grid cell and presses Enter, as the screens that check a value on Enter
+    ''' (in their ProcessCmdKey) expect it typed.
+    ''' </summary>
+    Public Sub EscribirYEnter(ByVal forma As Form, ByVal dg As DataGridView, ByVal fila As Integer, ByVal columna As String, ByVal valor As Object)
+        dg.CurrentCell = dg.Rows(fila).Cells(columna)
+        dg.BeginEdit(True)
+        dg.EditingControl.Text = CStr(valor)
+        dg.NotifyCurrentCellDirty(True)
+        forma.GetType().GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(forma, New Object() {New Message(), Keys.Enter})
+        Application.DoEvents()
     End Sub
 
     Public Function Unico(ByVal prefijo As String) As String

@@ -20,16 +20,18 @@ Friend Module Datos
     Public ReadOnly UrlServicioWeb As String = "http://127.0.0.1:" & ConfigurationManager.AppSettings("PuertoServicioWeb") & "/"
 
     ''' <summary>
-    ''' A supplier saved as the supplier card saves a new one: the given behaviours ticked and the
-    ''' given electronic exchange and FTP settings filled in; read back by its RIF.
+    ''' A supplier saved as the supplier card saves a new one: the given behaviours ticked, the
+    ''' given electronic exchange and FTP settings filled in, its mail and the part of the VAT it
+    ''' withholds; read back by its RIF.
     ''' </summary>
     Public Function NuevoProveedor(ByVal comportamientos() As String, Optional ByVal intercambio As Dictionary(Of String, String) = Nothing,
-                                   Optional ByVal ftp As Dictionary(Of String, String) = Nothing, Optional ByVal correo As String = "compras@drogueria.test") As Proveedor
+                                   Optional ByVal ftp As Dictionary(Of String, String) = Nothing, Optional ByVal correo As String = "compras@drogueria.test",
+                                   Optional ByVal retencionIva As Decimal = 0) As Proveedor
         Dim ctrl As New CtrlProveedor()
         Dim proveedor As New Proveedor With {.Id = 0, .Rif = ProveedorTests.RifNuevo(), .Descripcion = Unico("DROGUERIA "),
                                              .Direccion = "AV. PRINCIPAL", .descripcionCiudad = "CARACAS",
                                              .Telefono = "02125550000", .CorreoElectronico = correo,
-                                             .Estatus = EnumEstatus.Registro.Activo}
+                                             .Estatus = EnumEstatus.Registro.Activo, .Rent = retencionIva}
         proveedor.Retencion.IdIVA = 1
         proveedor.TipoProveedor.ITipoProveedor = 1
         Dim lista As List(Of Comportamiento) = ctrl.ObtenerComportamiento(0)

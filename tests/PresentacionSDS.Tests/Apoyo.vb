@@ -213,12 +213,20 @@ Friend Module Apoyo
     ''' Shows a screen as the main window does (not modal) and lets its Load and Shown run.
     ''' </summary>
     Public Function Abrir(Of T As Form)(ByVal forma As T) As T
-        forma.Show()
-        For i As Integer = 1 To 5
-            Application.DoEvents()
-        Next
+        MensajesAlAbrir = Responder(
+            Sub()
+                forma.Show()
+                For i As Integer = 1 To 5
+                    Application.DoEvents()
+                Next
+            End Sub)
         Return forma
     End Function
+
+    ''' <summary>
+    ''' The message boxes the last screen opened showed (answered Yes) while opening.
+    ''' </summary>
+    Public MensajesAlAbrir As New List(Of String)
 
     ''' <summary>
     ''' Runs accion while every message box it opens is answered with respuesta and every dialog

@@ -44,11 +44,10 @@ Public Class CajaTests
     <Fact>
     Public Sub Apertura_UnaCajaAbiertaNoSeAbreOtraVez()
         Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
-        Dim f As frmAperturaCaja = Nothing
-        Dim mensajes As List(Of String) = Responder(Sub() f = Abrir(New frmAperturaCaja()))
+        Dim f As frmAperturaCaja = Abrir(New frmAperturaCaja())
 
         Assert.True(f.IsDisposed)
-        Assert.Contains(mensajes, Function(m) m.Contains("La Caja Esta Abierta"))
+        Assert.Contains(MensajesAlAbrir, Function(m) m.Contains("La Caja Esta Abierta"))
         Assert.Single(New CtrlAperturaCaja().ObtenerAperturasPorFecha(_caja.NumeroCaja, Date.Today))
         Assert.Equal(apertura.NumeroApertura, New CtrlAperturaCaja().ObtenerUltimaApertura(_caja.NumeroCaja).NumeroApertura)
     End Sub

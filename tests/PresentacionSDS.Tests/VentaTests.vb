@@ -18,6 +18,12 @@ Public Class VentaTests
         _apertura = AbrirCaja(_caja, 100D)
         _cliente = NuevoCliente()
         _producto = NuevoProducto(10)
+        ' The return screen offers the return reasons of list 49 named DEN_; the first one made
+        ' through the list's own data class when there is none.
+        If New CtrlDevolucionVenta().ObtenerConceptos(EnumTipos.TipoLista.Devoluciones, "DEN_", String.Empty).Count = 0 Then
+            Assert.True(New Dato.General.AdAtributo().Guardar(New Atributo With {.Atributo = "DEN_VENCIDO", .Descripcion = "PRODUCTO VENCIDO",
+                                                                                 .IdPadre = EnumTipos.TipoLista.Devoluciones, .Edicion = EnumEstatus.Edicion.Modo}))
+        End If
     End Sub
 
     <Fact>
@@ -26,6 +32,7 @@ Public Class VentaTests
         Dim numero As Integer = Imprimir(_caja, _apertura, factura)
         Assert.Equal(7, Existencia(_producto.Id))
         Dim f As frmDevolucionVenta2 = Abrir(New frmDevolucionVenta2(New StatusStrip, New ToolStripStatusLabel))
+        Assert.Empty(MensajesAlAbrir)
 
         Dim numeroFactura As TextBox = Control(Of TextBox)(f, "txtNroFactura")
         numeroFactura.Text = CStr(numero)
@@ -60,6 +67,7 @@ Public Class VentaTests
         Dim ctrl As New CtrlOrdenDespacho()
         Assert.Contains(ctrl.ObtenerItemsDespacho(), Function(o) o.IdFactura = orden)
         Dim f As frmDespachoMercancia = Abrir(New frmDespachoMercancia())
+        Assert.Empty(MensajesAlAbrir)
         Dim grid As DataGridView = Control(Of DataGridView)(f, "DataGridView1")
 
         ' The screen shows the oldest pending order first; each one shown is dispatched whole

@@ -1,0 +1,104 @@
+''' <summary>
+''' The goods reception screen (frmRecepcionMercancia2): a purchase of a supplier at the invoice's
+''' rate, its lines taken from a sent order, the units received entered in a lot at a location,
+''' the invoice's numbers, dates and totals confirmed and the invoice entered, which puts the units
+''' in stock and closes the order.
+''' </summary>
+Public Class RecepcionMercanciaTests
+
+    ''' <summary>
+    ''' The location every installation has (warehouse and location "NO DEFINIDO").
+    ''' </summary>
+    Friend Const UbicacionInicial As Integer = 1
+
+    Public Sub New()
+        IniciarSesion()
+    End Sub
+
+    ''' <summary>
+    ''' An order of the supplier for the product, sent, as FrmOrdenCompra3 leaves it.
+    ''' </summary>
+    Friend Shared Function OrdenEnviada(ByVal proveedor As Proveedor, ByVal producto As InventarioProveedor2, ByVal unidades As Integer) As Integer
+        Dim ctrl As New CtrlOrdenCompra3
+        Dim orden As New OrdenCompraCab3
+        orden.Proveedor.Id = proveedor.Id
+        orden.Id = ctrl.CrearOrden(orden)
+        producto.Pedido = unidades
+        ctrl.AgregarProductos(orden.Id, New List(Of InventarioProveedor2) From {producto})
+        ctrl.GrabarOrden(orden.Id, EnumEstatus.EstadoOrdenCompra.Enviada)
+        Return orden.Id
+    End Function
+
+    Private Shared Sub DobleClic(ByVal destino As Control)
+        destino.GetType().GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(destino, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' The invoice's totals dialog: the rate, and the amounts the screen worked out from the lines
+    ''' typed in as the invoice states them.
+    ''' </summary>
+    Private Shared Sub Totales(ByVal dialogo As Form, ByVal frm As Form)
+        Control(Of TextBox)(dialogo, "txtTasaFacturada").Text = "1.00"
+        Dim dg As DataGridView = Control(Of DataGridView)(dialogo, "dgTotales")
+        Editar(dg, 0, "Column2", Control(Of TextBox)(frm, "txtExento").Text)
+        Editar(dg, 1, "Column2", Control(Of TextBox)(frm, "txtGravable").Text)
+        Editar(dg, 2, "Column2", Control(Of TextBox)(frm, "txtImpuesto").Text)
+        Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Receives the order in frmRecepcionMercancia2 with the units in one lot at the location (and
+    ''' the line's tax rate when one is given), and enters the invoice; returns the purchase's id.
+    ''' </summary>
+    Friend Shared Function Recibir(ByVal proveedor As Proveedor, ByVal orden As Integer, ByVal lote As String, ByVal unidades As Integer,
+                                   ByVal ubicacion As Integer, Optional ByVal iva As Decimal = 0) As Integer
+        Dim compra As Integer
+        Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick(),
+                Sub(dialogo)
+                    If TypeOf dialogo Is frmCatalagoPlus Then Elegir(dialogo, proveedor.Rif, "Rif") Else Totales(dialogo, frm)
+                End Sub)
+            compra = CInt(Control(Of TextBox)(frm, "txtId").Text)
+            Confirmando(Sub() Campo(Of ToolStripButton)(frm, "tsbOrdenCompra").PerformClick(), Sub(catalogo) Elegir(catalogo, orden.ToString(), "Id"))
+            Dim dgDetalle As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+            Assert.Equal(unidades, CInt(Assert.Single(dgDetalle.Rows.Cast(Of DataGridViewRow)()).Cells("ColCantidadRecibida").Value))
+            If iva > 0 Then Editar(dgDetalle, 0, "ColumIVA", iva)
+            dgDetalle.CurrentCell = dgDetalle.Rows(0).Cells("ColProductoDescripcion")
+            ' The line's blank lot is filled in.
+            Dim dgInventario As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
+            Assert.Equal(1, dgInventario.Rows.Count)
+            Editar(dgInventario, 0, "ColUbicacion", ubicacion)
+            Editar(dgInventario, 0, "ColLote", lote)
+            Editar(dgInventario, 0, "ColFechaExpira", "12" & (Date.Today.Year + 2))
+            Editar(dgInventario, 0, "ColCantidad", unidades)
+            Control(Of TextBox)(frm, "txtFactura").Text = Unico("F")
+            Control(Of TextBox)(frm, "txtControl").Text = Unico("C")
+            Confirmando(Sub() DobleClic(Control(Of TextBox)(frm, "txtFecha")),
+                        Sub(d) Control(Of MenuAceptarCancelar)(d, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+            Confirmando(Sub() DobleClic(Control(Of TextBox)(frm, "txtFechaVenc")),
+                        Sub(d) Control(Of MenuAceptarCancelar)(d, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick(),
+                                                          Sub(dialogo) Totales(dialogo, frm))
+            Assert.Contains(mensajes, Function(m) m.Contains("Informacion Guardada con Exito"))
+            frm.Close()
+        End Using
+        Return compra
+    End Function
+
+    <Fact>
+    Public Sub frmRecepcionMercancia2_RecibeUnaOrdenEnUnLoteYEntraAlInventario()
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
+        Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("ATORVASTATINA "), 10D, 100)).Single()
+        Dim orden As Integer = OrdenEnviada(proveedor, producto, 6)
+        Dim lote As String = Unico("L")
+
+        Dim compra As Integer = Recibir(proveedor, orden, lote, 6, UbicacionInicial)
+
+        Assert.Equal(6, Existencia(producto.ProductoID, UbicacionInicial))
+        Assert.Equal(lote, New CtrlProducto().ObtenerProductoLote(producto.ProductoID, lote).Codigo)
+        Assert.Equal(EnumEstatus.EstadoCompra.Cerrada, New CtrlCompra().ObtenerCompra(compra).EstatusCompra)
+        Assert.Equal(EnumEstatus.EstadoOrdenCompra.IngresadaTotal, New CtrlOrdenCompra3().ObtenerOrden(orden).Estatus)
+    End Sub
+
+End Class

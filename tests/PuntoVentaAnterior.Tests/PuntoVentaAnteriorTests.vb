@@ -1,0 +1,233 @@
+Imports EntidadNegocio.MMS
+Imports Presentacion.Plantilla
+
+''' <summary>
+''' The older point-of-sale screens, opened as the old shell opens them (by type name, with no
+''' arguments): a sale in frmPuntoVenta and frmPuntoVentaRespaldo, a budget in frmPresupuesto, and
+''' cancelling and leaving each, on this station's register.
+''' </summary>
+Public Class PuntoVentaAnteriorTests
+
+    Private ReadOnly _efectivo As TipoPago
+    Private ReadOnly _apertura As AperturaCaja
+    Private ReadOnly _cliente As Cliente
+    Private ReadOnly _producto As Producto
+
+    Public Sub New()
+        IniciarSesion()
+        _efectivo = FormaDePago("EFECTIVO")
+        _apertura = CajaAbierta({_efectivo})
+        _cliente = NuevoCliente()
+        _producto = ProductoEnVenta(100D, 10)
+    End Sub
+
+    ''' <summary>
+    ''' The screen as the old shell's menu creates and shows it.
+    ''' </summary>
+    Private Function Pantalla(Of T As FrmPlantilla)() As T
+        Return Abrir(CType(GetType(T).Assembly.CreateInstance(GetType(T).FullName), T))
+    End Function
+
+    Private Function OrdenAbierta(ByVal presupuesto As Boolean) As FacturaCab
+        Return New CtrlOrdenDespacho().ObtenerItemCab(_apertura.NumeroCaja, EnumEstatus.EstadoOrdenDespacho.EnPedido, EnumBuscarPor.OrdenDespacho.Estatus, presupuesto, True)
+    End Function
+
+    Private Function Estado(ByVal orden As Integer, Optional ByVal presupuesto As Boolean = False) As EnumEstatus.EstadoOrdenDespacho
+        Return New CtrlOrdenDespacho().ObtenerItemCab(_apertura.NumeroCaja, orden, EnumBuscarPor.OrdenDespacho.Numero, presupuesto, False).EstadoOrdenDespacho
+    End Function
+
+    Private Function MenuVenta(ByVal forma As Form) As MenuPuntoVenta
+        Return Control(Of MenuPuntoVenta)(forma, "MenuPuntoVenta1")
+    End Function
+
+    Private Function MenuPresupuesto(ByVal forma As Form) As MenuGuardarCancelar
+        Return Control(Of MenuGuardarCancelar)(forma, "MenuGuardarCancelar1")
+    End Function
+
+    ''' <summary>
+    ''' The product looked up by description in the entry row and taken from the catalogue.
+    ''' </summary>
+    Private Sub Agregar(ByVal forma As Form)
+        Buscar(forma, Control(Of DataGridView)(forma, "dgProductos"), _producto.Descripcion)
+        Dim catalogo As DataGridView = Control(Of DataGridView)(forma, "dgCatalogo")
+        Assert.Equal(_producto.Id, CType(Assert.Single(catalogo.Rows.Cast(Of DataGridViewRow)()).DataBoundItem, ProductoDet).Id)
+        Comando(forma, Keys.Enter)
+    End Sub
+
+    ''' <summary>
+    ''' frmPuntoVentaRespaldo searches as frmPuntoVentaNew does: the search box, then Insert.
+    ''' </summary>
+    Private Sub AgregarEnRespaldo(ByVal forma As frmPuntoVentaRespaldo)
+        Dim buscar As TextBox = Control(Of TextBox)(forma, "txtBuscar")
+        buscar.Text = _producto.Descripcion
+        Caracter(buscar, ChrW(13))
+        Control(Of MenuInsertarSuprimir)(forma, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub PuntoVenta_SeFacturaYSeDescargaElInventario()
+        Dim forma As frmPuntoVenta = Pantalla(Of frmPuntoVenta)()
+        Try
+            Agregar(forma)
+            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            Editar(detalle, 0, "Cantidad", 2)
+            Dim orden As Integer = CInt(OrdenAbierta(False).NumeroOrdendespacho)
+            Assert.Equal(2, New CtrlOrdenDespacho().ObtenerItemsDet(orden, True).Single().Cantidad)
+            ' 2 x 100 plus 16% tax.
+            Assert.Equal(Format(232D, "###,###0.00"), Control(Of Label)(forma, "lblTotalAPagar").Text)
+
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() MenuVenta(forma).mstpItemFacturar.PerformClick(),
+                                                        Sub(dialogo) Pagar(dialogo, _cliente, _efectivo, 250D))
+
+            Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error"))
+            Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
+            Assert.NotEqual(0, idFactura)
+            Dim factura As FacturaCab = New CtrlFactura().ObtenerItem(idFactura)
+            Assert.Equal(_cliente.Rif, factura.Cliente.Rif)
+            Assert.Equal(232D, factura.MontoTotal)
+            Assert.Equal(8, Existencia(_producto.Id))
+            Assert.Null(OrdenAbierta(False))
+            ' Only the entry row of the next sale is left.
+            Assert.Equal("", CStr(Assert.Single(detalle.Rows.Cast(Of DataGridViewRow)()).Cells("Codigo").Value))
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PuntoVenta_LaVentaDejadaVuelveAlAbrirYSeCancela()
+        Dim forma As frmPuntoVenta = Pantalla(Of frmPuntoVenta)()
+        Agregar(forma)
+        Dim orden As Integer = CInt(OrdenAbierta(False).NumeroOrdendespacho)
+        MenuVenta(forma).mstpItemSalir.PerformClick()
+        Application.DoEvents()
+        Assert.True(forma.IsDisposed)
+
+        forma = Pantalla(Of frmPuntoVenta)()
+        Try
+            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            Assert.Equal(2, detalle.Rows.Count)
+            Assert.Equal(_producto.Id, CInt(detalle.Rows(0).Cells("Codigo").Value))
+
+            Dim mensajes As List(Of String) = Responder(DialogResult.Yes, Sub() MenuVenta(forma).mstpItemCancelar.PerformClick())
+
+            Assert.Contains(mensajes, Function(m) m.Contains("Cancelar"))
+            Assert.Equal(EnumEstatus.EstadoOrdenDespacho.Anulada, Estado(orden))
+            Assert.Empty(New CtrlOrdenDespacho().ObtenerItemsDet(orden, True))
+            Assert.Single(detalle.Rows)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PuntoVenta_SeRechazaConLaCajaCerrada()
+        CerrarCaja(_apertura)
+        Dim forma As frmPuntoVenta = Nothing
+        Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() forma = Pantalla(Of frmPuntoVenta)())
+
+        Assert.Contains(mensajes, Function(m) m.Contains("No Existe Apertura de Caja"))
+        Assert.True(forma.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Presupuesto_SeGuardaConSuClienteComoOrdenDeDespacho()
+        Dim forma As frmPresupuesto = Pantalla(Of frmPresupuesto)()
+        Try
+            Dim cedula As TextBox = Control(Of TextBox)(forma, "txtCedulaRif")
+            cedula.Text = _cliente.Rif
+            Tecla(cedula, Keys.Enter)
+            Assert.Equal(_cliente.Nombre, Control(Of TextBox)(forma, "txtNombre").Text)
+            Agregar(forma)
+            Editar(Control(Of DataGridView)(forma, "dgProductos"), 0, "Cantidad", 3)
+            Dim orden As Integer = CInt(OrdenAbierta(True).NumeroOrdendespacho)
+
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() MenuPresupuesto(forma).mstpItemGuardar.PerformClick())
+
+            Assert.Contains(mensajes, Function(m) m.Contains("Presupuesto Nro. " & orden))
+            Dim presupuesto As FacturaCab = New CtrlOrdenDespacho().ObtenerItemsCabPresupuesto(orden, EnumBuscarPor.OrdenDespacho.Numero, True).Single()
+            Assert.Equal(_cliente.Codigo, presupuesto.Cliente.Codigo)
+            Dim linea As FacturaDet = New CtrlOrdenDespacho().ObtenerItemsDet(orden, True).Single()
+            Assert.Equal(_producto.Id, linea.Producto.Id)
+            Assert.Equal(3, linea.Cantidad)
+            Assert.Null(OrdenAbierta(True))
+            Assert.Equal(10, Existencia(_producto.Id))
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Presupuesto_SeCancelaYSeSale()
+        Dim forma As frmPresupuesto = Pantalla(Of frmPresupuesto)()
+        Agregar(forma)
+        Dim orden As Integer = CInt(OrdenAbierta(True).NumeroOrdendespacho)
+
+        Dim mensajes As List(Of String) = Responder(DialogResult.Yes, Sub() MenuPresupuesto(forma).mstpItemCancelar.PerformClick())
+
+        Assert.Contains(mensajes, Function(m) m.Contains("Cancelar el Presupuesto"))
+        Assert.Equal(EnumEstatus.EstadoOrdenDespacho.Anulada, Estado(orden, True))
+        Assert.Single(Control(Of DataGridView)(forma, "dgProductos").Rows)
+        MenuPresupuesto(forma).mstpItemSalir.PerformClick()
+        Application.DoEvents()
+        Assert.True(forma.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Presupuesto_SalirSinGuardarPreguntaYLoAnula()
+        Dim forma As frmPresupuesto = Pantalla(Of frmPresupuesto)()
+        Agregar(forma)
+        Dim orden As Integer = CInt(OrdenAbierta(True).NumeroOrdendespacho)
+
+        Responder(DialogResult.No, Sub() MenuPresupuesto(forma).mstpItemSalir.PerformClick())
+        Assert.False(forma.IsDisposed)
+        Assert.Equal(orden, CInt(OrdenAbierta(True).NumeroOrdendespacho))
+
+        Dim mensajes As List(Of String) = Responder(DialogResult.Yes, Sub() MenuPresupuesto(forma).mstpItemSalir.PerformClick())
+        Assert.Contains(mensajes, Function(m) m.Contains("sin Guardar"))
+        Assert.True(forma.IsDisposed)
+        Assert.Equal(EnumEstatus.EstadoOrdenDespacho.Anulada, Estado(orden, True))
+    End Sub
+
+    <Fact>
+    Public Sub PuntoVentaRespaldo_SeFacturaComoFrmPuntoVentaNew()
+        Dim forma As frmPuntoVentaRespaldo = Pantalla(Of frmPuntoVentaRespaldo)()
+        Try
+            ' Its own layout, once: the tax rate and the register's total are its own labels.
+            Assert.NotNull(Control(Of Label)(forma, "lblTasaCambio"))
+            AgregarEnRespaldo(forma)
+            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            Assert.Equal(_producto.Id, CType(Assert.Single(detalle.Rows.Cast(Of DataGridViewRow)()).DataBoundItem, FacturaDet).Producto.Id)
+            Dim orden As Integer = CInt(OrdenAbierta(False).NumeroOrdendespacho)
+
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() MenuVenta(forma).mstpItemFacturar.PerformClick(),
+                                                        Sub(dialogo) Pagar(dialogo, _cliente, _efectivo, 120D))
+
+            Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error"))
+            Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
+            Assert.NotEqual(0, idFactura)
+            Assert.Equal(116D, New CtrlFactura().ObtenerItem(idFactura).MontoTotal)
+            Assert.Equal(9, Existencia(_producto.Id))
+            Assert.Empty(detalle.Rows)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PuntoVentaRespaldo_SeCancelaYSeSale()
+        Dim forma As frmPuntoVentaRespaldo = Pantalla(Of frmPuntoVentaRespaldo)()
+        AgregarEnRespaldo(forma)
+        Dim orden As Integer = CInt(OrdenAbierta(False).NumeroOrdendespacho)
+
+        Dim mensajes As List(Of String) = Responder(DialogResult.Yes, Sub() MenuVenta(forma).mstpItemCancelar.PerformClick())
+
+        Assert.Contains(mensajes, Function(m) m.Contains("Cancelar"))
+        Assert.Equal(EnumEstatus.EstadoOrdenDespacho.Anulada, Estado(orden))
+        Assert.Empty(Control(Of DataGridView)(forma, "dgProductos").Rows)
+        MenuVenta(forma).mstpItemSalir.PerformClick()
+        Application.DoEvents()
+        Assert.True(forma.IsDisposed)
+    End Sub
+
+End Class
