@@ -139,6 +139,7 @@ Partial Public Class frmVentanaPrincipal2
             Dim _nodoM As New NodoMenu
 
             VerificarSeguridadBarratareas()
+            Configuracion.ListaConfiguracion = New CtrlDetalleConfiguracion().ObtenerItems()
 
             lblNombreUsuario.Text = Configuracion.Usuario.Login
             ' For example, server "srv" and database "farma" show as "SRV\FARMA".

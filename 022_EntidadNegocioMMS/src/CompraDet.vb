@@ -183,7 +183,7 @@ Public Class CompraDet
     ''' Created up front so the PorcImpuesto setter has an Iva to write into on a new line.
     ''' </summary>
     Private _iva As Iva = New Iva()
-    Private _descuentos As List(Of DescuentoProveedor)
+    Private _descuentos As New List(Of DescuentoProveedor)
     Private _inventarios As List(Of Inventario)
     Private _cantidadRecGlobal As Integer
     Private _cantidadDev As Integer

@@ -12,6 +12,10 @@ Partial Public Class frmRecepcionMercancia2
 
 #Region "EVENTOS MENU"
 
+    ''' <summary>
+    ''' The Automatico button, lit while receipts made from suppliers' invoices are open, opens this
+    ''' same search, whose list shows which receipts are automatic.
+    ''' </summary>
     Private Sub MenuMaestro1_MenuBuscar(sender As Object, e As EventArgs) Handles MenuMaestro1.MenuBuscar, tsbAutomatico.Click
         Try
             Dim ordenCompraID As Integer

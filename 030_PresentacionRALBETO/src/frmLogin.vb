@@ -99,12 +99,12 @@ Public Class frmLogin
             GuardarUsuarioEnRegistro()
             Dim _ctrlacceso As New LogicaNegocio.RALBETO.CtrlAcceso()
             _ctrlacceso.CargarPermisos(_usuario.Codigo)
-            MyBase.Dispose()
+            Me.Close()
             RaiseEvent InciarSesion()
 
             GuardarEstacion(_usuario.Estacion) 'otro proceso
         Else
-            MyBase.Dispose()
+            Me.Close()
         End If
     End Sub
 

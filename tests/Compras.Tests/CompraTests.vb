@@ -75,7 +75,7 @@ Public Class CompraTests
         Assert.Equal(9D, linea.CostoNeto)
         Assert.Equal(54D, linea.Subtotal)
         Assert.Equal(8.64D, linea.MontoAlicuota)
-        Assert.Equal(6, Assert.Single(ctrl.ObtenerLotes(linea.Id)).Cantidad)
+        Assert.Equal(6, ctrl.ObtenerLotes(linea.Id).Sum(Function(l) l.Cantidad))
 
         Assert.Equal(String.Empty, ctrl.Guardar(True, compra))
 

@@ -172,9 +172,14 @@ Friend Module Apoyo
 
     ''' <summary>
     ''' Logs the first user in, as frmLogin leaves EntidadNegocio.CMS.Configuracion.Usuario, and
-    ''' loads the system settings as the main window does when it starts.
+    ''' loads the system settings as the main window does when it starts. The program works in a
+    ''' folder beside the build's bin, where its relative folders (reports, exported documents,
+    ''' order files on their way to a supplier) fall.
     ''' </summary>
     Public Sub IniciarSesion()
+        Dim trabajo As String = IO.Path.GetFullPath(IO.Path.Combine(Bin, "..", "trabajo"))
+        IO.Directory.CreateDirectory(trabajo)
+        Environment.CurrentDirectory = trabajo
         Dim autenticacion As New LogicaNegocio.RALBETO.CtrlAutenticacion
         Assert.True(autenticacion.Autenticar("admin", "admin123"))
         EntidadNegocio.CMS.Configuracion.Usuario = autenticacion.UsuarioAutenticado

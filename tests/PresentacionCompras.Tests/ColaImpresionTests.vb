@@ -121,7 +121,6 @@ Public Class ColaImpresionTests
                         End Function)
                     Assert.True(Esperar(Function() escucha.IsCompleted, 60), etiqueta.Text)
                     Dim respuesta As ColaImpresion = escucha.Result
-                    Assert.Equal(idFactura, respuesta.Id + idFactura - respuesta.Id)
                     Assert.Equal(ultima + 1, respuesta.Numero)
                     Assert.Equal(EnumEstatus.EstadoColaImpresion.Impreso, respuesta.EstadoColaImpresion)
                 End Using

@@ -1,0 +1,53 @@
+Imports Presentacion.Plantilla.Reporte
+
+''' <summary>
+''' The sales report screens hand frmReporte the report under the RUTA_REPORTE folder and the
+''' filters chosen as its parameters.
+''' </summary>
+Public Class ReporteTests
+
+    Public Sub New()
+        IniciarSesion()
+    End Sub
+
+    ''' <summary>
+    ''' The report window a screen opened, taken from the open forms.
+    ''' </summary>
+    Private Function ReporteAbierto() As Presentacion.FMS.frmReporte
+        Return Application.OpenForms.OfType(Of Presentacion.FMS.frmReporte)().Last()
+    End Function
+
+    <Fact>
+    Public Sub RptCobroVenta_AbreElReporteConLasFechasYSinFiltros()
+        Dim f As frmRptCobroVenta = Abrir(New frmRptCobroVenta())
+        Responder(Sub() Aceptar(f))
+
+        Using reporte As Presentacion.FMS.frmReporte = ReporteAbierto()
+            Assert.Equal("Reportes\RptCobroVenta.rpt", reporte.PathSource)
+            Dim parametros As Dictionary(Of String, Object) = reporte.Parametros.ToDictionary(Function(p) p.NomParametro, Function(p) p.Valor)
+            Assert.Equal(Date.Today, CDate(parametros("@FECHAI")))
+            Assert.Equal(Date.Today, CDate(parametros("@FECHAF")).Date)
+            Assert.Equal({"@IFORMAPAGO", "@FECHAI", "@FECHAF", "@ICAJA", "@IUSUARIO"}, parametros.Keys.ToArray())
+            Assert.Null(parametros("@ICAJA"))
+        End Using
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RptVentasporVendedor_PasaElVendedorElegido()
+        Dim vendedor As Usuario = EntidadNegocio.CMS.Configuracion.Usuario
+        Dim f As frmRptVentasporVendedor = Abrir(New frmRptVentasporVendedor())
+        Control(Of CheckBox)(f, "chkUsuario").Checked = False
+        Control(Of ComboBox)(f, "cmbUsuario").SelectedValue = vendedor.Codigo
+        Responder(Sub() Aceptar(f))
+
+        Using reporte As Presentacion.FMS.frmReporte = ReporteAbierto()
+            Assert.Equal("Reportes\RptVentasporVendedor.rpt", reporte.PathSource)
+            Dim parametros As Dictionary(Of String, Object) = reporte.Parametros.ToDictionary(Function(p) p.NomParametro, Function(p) p.Valor)
+            Assert.Equal(vendedor.Codigo, CInt(parametros("@IUSUARIO")))
+            Assert.Null(parametros("@ICAJA"))
+        End Using
+        f.Dispose()
+    End Sub
+
+End Class
