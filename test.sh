@@ -15,16 +15,21 @@ packages="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 # every test project listed in the solution, each in its own Mono process
 tests=$(grep -o 'tests\\[^\\]*\\[^"]*\.vbproj' PRD.sln | sed 's/.*\\//; s/\.vbproj$//')
-# one X display for the form tests
-n=90; while [ -e /tmp/.X11-unix/X$n ] || [ -e /tmp/.X$n-lock ]; do n=$((n+1)); done
-Xvfb :$n -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 &
-xvfb=$!
+# one X display for the form tests, started again if it has gone
+xvfb=
+pantalla() {
+  if [ -n "$xvfb" ] && kill -0 "$xvfb" 2>/dev/null; then return; fi
+  n=90; while [ -e /tmp/.X11-unix/X$n ] || [ -e /tmp/.X$n-lock ]; do n=$((n+1)); done
+  Xvfb :$n -screen 0 1280x1024x24 -nolisten tcp >/dev/null 2>&1 &
+  xvfb=$!
+  for i in $(seq 50); do [ -e /tmp/.X11-unix/X$n ] && break; sleep 0.1; done
+  export DISPLAY=:$n
+}
 trap 'kill $xvfb 2>/dev/null' EXIT
-for i in $(seq 50); do [ -e /tmp/.X11-unix/X$n ] && break; sleep 0.1; done
-export DISPLAY=:$n
 status=0
 rm -f "$BuildRoot"results-*.xml
 for t in $tests; do
+  pantalla
   mono "$runner" "$BuildRoot"bin/$t.dll -noshadow -parallel none \
     -xml "$BuildRoot"results-$t.xml || { echo "$t: failed (exit $?)"; status=1; }
 done

@@ -307,6 +307,9 @@ INSERT INTO PUERTODISPLAY (IPUERTO, VDESCRIPCION) VALUES (1, 'NINGUNO'), (2, 'CO
 -- The statuses of a web order.
 INSERT INTO ESTATUSPEDIDOWEB (IESTATUS, VESTATUS) VALUES (1, 'PENDIENTE'), (2, 'EN PROCESO'), (3, 'FACTURADO'), (4, 'ANULADO');
 
+-- A return reason (list 49, DEN_): the sales return screen needs one to open.
+INSERT INTO TIPOLISTA (VREFERENCIA, VDESCRIPCION, ITIPO_F) VALUES ('DEN_VENCIDO', 'PRODUCTO VENCIDO', 49);
+
 -- ---------------------------------------------------------------------------------------------
 -- DatoMMS.Compras
 -- ---------------------------------------------------------------------------------------------

@@ -387,6 +387,27 @@ Partial Class frmPuntoVentaNew
         End Try
     End Sub
 
+    Private Sub FichaDelProductoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FichaDelProductoToolStripMenuItem.Click
+        Try
+            If dgCatalogo.CurrentRow Is Nothing Then Exit Sub
+            Using frm As New Global.Presentacion.MMS.FrmFichaProducto(CType(dgCatalogo.CurrentRow.DataBoundItem, ProductoDet).Id)
+                frm.ShowDialog(Me)
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub ParametrosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ParametrosToolStripMenuItem.Click
+        Try
+            Using frm As New Global.Presentacion.RALBETO.frmParametro("", "PUNTOVENTA")
+                frm.ShowDialog(Me)
+            End Using
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
 #End Region
 
 End Class

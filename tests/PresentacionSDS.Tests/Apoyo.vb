@@ -54,10 +54,15 @@ Friend Module Apoyo
 
     ''' <summary>
     ''' A new register for this station, as the register screens configure it: the one it had
-    ''' moves to another station name, the new one prints its own documents on an HKA printer and
-    ''' takes the given payment forms, the first of them by default.
+    ''' moves to another station name, the new one prints its own documents on a fiscal printer of
+    ''' model impresora (2: HKA80, 4: EPSON TM-U220AFII) and takes the given payment forms, the
+    ''' first of them by default.
     ''' </summary>
     Public Function CajaDeEstaEstacion(ByVal ParamArray formas() As TipoPago) As Caja
+        Return CajaDeEstaEstacion(2, formas)
+    End Function
+
+    Public Function CajaDeEstaEstacion(ByVal impresora As Integer, ByVal ParamArray formas() As TipoPago) As Caja
         Dim ctrl As New CtrlCaja()
         Dim cajas As New List(Of Caja)
         Dim anterior As Caja = ctrl.ObtenerCajaPorEstacion(My.Computer.Name)
@@ -68,7 +73,7 @@ Friend Module Apoyo
         cajas.Add(New Caja With {.NumeroCaja = 0, .NombreEstacion = My.Computer.Name, .PullImpresion = True, .Estatus = True})
         Responder(Sub() Assert.True(ctrl.GuardarCaja(cajas)))
         Dim caja As Caja = ctrl.ObtenerCajaPorEstacion(My.Computer.Name)
-        Assert.True(New CtrlImpresora().GuardarImpresoraCaja(caja.NumeroCaja, 2, "COM1", Serial, True))
+        Assert.True(New CtrlImpresora().GuardarImpresoraCaja(caja.NumeroCaja, impresora, "COM1", Serial, True))
         caja.ListaTipoPagos = formas.Select(Function(f, i) New TipoPago With {.IdTipoPago = f.IdTipoPago, .Seleccionado = True,
                                                                                .Tasa = If(f.FactorValor > 0D, f.FactorValor, 1D), .PtoVtaPredeterminado = (i = 0)}).ToList()
         Responder(Sub() Assert.True(ctrl.GuardarTipoPago(caja)))

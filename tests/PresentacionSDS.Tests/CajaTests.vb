@@ -5,6 +5,7 @@
 ''' station.
 ''' </summary>
 Public Class CajaTests
+    Implements IDisposable
 
     Private ReadOnly _efectivo As TipoPago
     Private ReadOnly _dolares As TipoPago
@@ -85,6 +86,14 @@ Public Class CajaTests
         Assert.False(CBool(cola("BPROCESADO")))
         ' A second Z is refused while this one waits in the queue.
         Assert.False(New CtrlCaja().ObtenerCierreDiarioValido(_caja.NumeroCaja, EnumTipos.ConsultaCierreDiario.ColaImpresion))
+    End Sub
+
+    ''' <summary>
+    ''' The register is left closed, so that later settings are not refused for it.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim apertura As AperturaCaja = New CtrlAperturaCaja().ObtenerUltimaApertura(_caja.NumeroCaja)
+        If apertura IsNot Nothing AndAlso apertura.Status <> "CE" Then CerrarCaja(_caja, apertura)
     End Sub
 
 End Class

@@ -80,4 +80,23 @@ Public Class ConfiguracionTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub AbrirGaveta_AbreLaGavetaPorLaImpresoraFiscalDeLaCaja()
+        Dim caja As Caja = CajaDeEstaEstacion(4, _efectivo)
+        Assert.Equal(EnumImpresoras.Impresoras.EPSON, caja.TipoImpresoraFiscal)
+        ' This installation prints on fiscal printers.
+        Dim configuracion As List(Of EntidadNegocio.CMS.DetalleConfiguracion) = New LogicaNegocio.CMS.CtrlDetalleConfiguracion().ObtenerItems()
+        configuracion.Single(Function(c) c.IdConfSist = 17).Valor = "SI"
+        EntidadNegocio.CMS.Configuracion.ListaConfiguracion = configuracion
+        Dim diario As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PrinterEPSON.diario.txt")
+        Dim aperturas As Func(Of Integer) = Function() If(IO.File.Exists(diario), IO.File.ReadAllLines(diario).Count(Function(l) l.Contains("AbrirGaveta")), 0)
+        Dim antes As Integer = aperturas()
+
+        Dim f As frmAbrirGaveta = Abrir(New frmAbrirGaveta())
+
+        Assert.Empty(MensajesAlAbrir)
+        Assert.True(f.IsDisposed)
+        Assert.Equal(antes + 1, aperturas())
+    End Sub
+
 End Class

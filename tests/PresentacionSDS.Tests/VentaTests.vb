@@ -4,6 +4,7 @@
 ''' (frmDespachoMercancia). Each test sells from its own register and opening.
 ''' </summary>
 Public Class VentaTests
+    Implements IDisposable
 
     Private ReadOnly _efectivo As TipoPago
     Private ReadOnly _caja As Caja
@@ -83,6 +84,14 @@ Public Class VentaTests
 
         Assert.DoesNotContain(ctrl.ObtenerItemsDespacho(), Function(o) o.IdFactura = orden)
         f.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The register is left closed, so that later settings are not refused for it.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim apertura As AperturaCaja = New CtrlAperturaCaja().ObtenerUltimaApertura(_caja.NumeroCaja)
+        If apertura IsNot Nothing AndAlso apertura.Status <> "CE" Then CerrarCaja(_caja, apertura)
     End Sub
 
 End Class
