@@ -10,7 +10,6 @@ dotnet build PRD.sln -nologo -clp:ErrorsOnly
 if [ -x scripts/services.sh ]; then scripts/services.sh; fi
 if [ -x scripts/ftp.sh ]; then scripts/ftp.sh; fi
 if [ -x scripts/smtp.sh ]; then scripts/smtp.sh; fi
-if [ -x db/load.sh ]; then db/load.sh; fi
 packages="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')"
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 # every test project listed in the solution, each in its own Mono process
@@ -30,6 +29,8 @@ status=0
 rm -f "$BuildRoot"results-*.xml
 for t in $tests; do
   pantalla
+  # each test assembly starts on PRD as db/ creates it
+  if [ -x db/load.sh ]; then db/load.sh >/dev/null; fi
   mono "$runner" "$BuildRoot"bin/$t.dll -noshadow -parallel none \
     -xml "$BuildRoot"results-$t.xml || { echo "$t: failed (exit $?)"; status=1; }
 done
