@@ -2,22 +2,16 @@
 -- system configuration, the FLP configuration, general parameters and their values, systems, the
 -- server's data and the backups, the inventory import, and the restore from the central server
 -- (USP_INI_*: the keys of a page are made present; USP_SINC_*: each record of the page is
--- written). Parameter @X arrives as p_X; a NULL filter takes every row.
+-- written). Parameter @X arrives as p_X; a NULL filter takes every row. XML entities are turned
+-- back by FN_RALBETO_TEXTOXML (DatoRALBETO.sql).
 
 DELIMITER $$
-
--- ExtractValue gives a node's text with its entities still escaped: this turns them back.
-DROP FUNCTION IF EXISTS FN_CMS_TEXTOXML$$
-CREATE FUNCTION FN_CMS_TEXTOXML(p_TEXTO TEXT) RETURNS TEXT DETERMINISTIC
-BEGIN
-    RETURN REPLACE(REPLACE(REPLACE(REPLACE(REPLACE(p_TEXTO, '&lt;', '<'), '&gt;', '>'), '&quot;', '"'), '&apos;', ''''), '&amp;', '&');
-END$$
 
 -- The attribute p_CAMPO of the p_I-th node p_NODO (a path) of p_XML, NULL when absent or empty.
 DROP FUNCTION IF EXISTS FN_CMS_ATRIBUTO$$
 CREATE FUNCTION FN_CMS_ATRIBUTO(p_XML MEDIUMTEXT, p_NODO VARCHAR(200), p_I INT, p_CAMPO VARCHAR(60)) RETURNS TEXT DETERMINISTIC
 BEGIN
-    RETURN NULLIF(FN_CMS_TEXTOXML(ExtractValue(p_XML, CONCAT(p_NODO, '[', p_I, ']/@', p_CAMPO))), '');
+    RETURN NULLIF(FN_RALBETO_TEXTOXML(ExtractValue(p_XML, CONCAT(p_NODO, '[', p_I, ']/@', p_CAMPO))), '');
 END$$
 
 -- ---------------------------------------------------------------- companies
@@ -227,7 +221,7 @@ BEGIN
     DECLARE v_valor TEXT;
     WHILE i <= n DO
         SET v_det = NULLIF(ExtractValue(p_DETCONFIGURACION, CONCAT('/DETCONFIGURACION/CONFIGURACION[', i, ']/ICONFIGURACIONSISTEMADET')), '');
-        SET v_valor = FN_CMS_TEXTOXML(ExtractValue(p_DETCONFIGURACION, CONCAT('/DETCONFIGURACION/CONFIGURACION[', i, ']/VVALOR')));
+        SET v_valor = FN_RALBETO_TEXTOXML(ExtractValue(p_DETCONFIGURACION, CONCAT('/DETCONFIGURACION/CONFIGURACION[', i, ']/VVALOR')));
         IF EXISTS (SELECT 1 FROM CONFIGURACIONSISTEMADET WHERE ICONFIGURACIONSISTEMADET = v_det AND ICONFIGURACIONSISTEMA = p_ID) THEN
             UPDATE CONFIGURACIONSISTEMADET SET VVALOR = v_valor WHERE ICONFIGURACIONSISTEMADET = v_det;
         ELSE
@@ -302,7 +296,7 @@ BEGIN
      WHERE ICONFIGURACION = p_ICONFIGURACION;
     WHILE i <= n DO
         UPDATE FLPCONFIGURACIONDET
-           SET VVALOR = FN_CMS_TEXTOXML(ExtractValue(p_DETCONFIGURACION, CONCAT('/DETCONFIGURACION/CONFIGURACION[', i, ']/VVALOR')))
+           SET VVALOR = FN_RALBETO_TEXTOXML(ExtractValue(p_DETCONFIGURACION, CONCAT('/DETCONFIGURACION/CONFIGURACION[', i, ']/VVALOR')))
          WHERE ICONFIGURACION = p_ICONFIGURACION
            AND ICONFIGURACIONDET = ExtractValue(p_DETCONFIGURACION, CONCAT('/DETCONFIGURACION/CONFIGURACION[', i, ']/ICONFIGURACIONDET'));
         SET i = i + 1;
@@ -424,7 +418,7 @@ BEGIN
     WHILE i <= n DO
         SET v_nodo = CONCAT('/IMPORTARINV/INVENTARIO[', i, ']/');
         SET v_producto = ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'IPRODUCTO'));
-        SET v_vlote = FN_CMS_TEXTOXML(ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'VLOTE')));
+        SET v_vlote = FN_RALBETO_TEXTOXML(ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'VLOTE')));
         SET v_fecha = LEFT(ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'DFECHAEXP')), 10);
         INSERT INTO LOTE (IPRODUCTO, VLOTE, DFECHAEXP, NCOSTO, BTROQUELADO)
         VALUES (v_producto, v_vlote, COALESCE(STR_TO_DATE(v_fecha, '%d/%m/%Y'), STR_TO_DATE(v_fecha, '%Y-%m-%d')),
@@ -893,7 +887,7 @@ BEGIN
     WHILE i <= n DO
         INSERT INTO CONFIGURACIONSISTEMADET (ICONFIGURACIONSISTEMADET, ICONFIGURACIONSISTEMA, VVALOR, BACTIVO)
         VALUES (ExtractValue(p_XML, CONCAT('/DETALLES/DETALLE[', i, ']/@ICONFIGURACIONSISTEMADET')), p_ICONFIGURACIONSISTEMA,
-                FN_CMS_TEXTOXML(ExtractValue(p_XML, CONCAT('/DETALLES/DETALLE[', i, ']/@VVALOR'))),
+                FN_RALBETO_TEXTOXML(ExtractValue(p_XML, CONCAT('/DETALLES/DETALLE[', i, ']/@VVALOR'))),
                 COALESCE(NULLIF(ExtractValue(p_XML, CONCAT('/DETALLES/DETALLE[', i, ']/@BACTIVO_DET')), ''), 1))
         ON DUPLICATE KEY UPDATE ICONFIGURACIONSISTEMA = VALUES(ICONFIGURACIONSISTEMA), VVALOR = VALUES(VVALOR),
             BACTIVO = VALUES(BACTIVO);

@@ -1,24 +1,18 @@
 -- Stored procedures called by 002_DatoMMS (Dato.MMS) for products and inventory: the product
 -- masters, products, prices, lots, stock, adjustments and physical counts. The purchasing
 -- procedures of the same part (suppliers, orders, receptions, returns) are in DatoMMS.Compras.sql.
--- Parameter @X arrives as p_X. Lists come as XML and are read with ExtractValue; a flag in them is
--- "1"/"0" or "true"/"false". The masters hold one row with id 1, "NO DEFINIDO", that is not
--- editable: it is listed only when asked for by id, since the forms add it to their lists.
+-- Parameter @X arrives as p_X. Lists come as XML and are read with ExtractValue (entities turned
+-- back by FN_RALBETO_TEXTOXML, DatoRALBETO.sql); a flag in them is "1"/"0" or "true"/"false". The
+-- masters hold one row with id 1, "NO DEFINIDO", that is not editable: it is listed only when
+-- asked for by id, since the forms add it to their lists.
 
 DELIMITER $$
-
--- ExtractValue gives a node's text with its entities still escaped: this turns them back.
-DROP FUNCTION IF EXISTS FN_MMS_TEXTOXML$$
-CREATE FUNCTION FN_MMS_TEXTOXML(p_TEXTO TEXT) RETURNS TEXT DETERMINISTIC
-BEGIN
-    RETURN REPLACE(REPLACE(REPLACE(REPLACE(REPLACE(p_TEXTO, '&lt;', '<'), '&gt;', '>'), '&quot;', '"'), '&apos;', ''''), '&amp;', '&');
-END$$
 
 -- The text of field p_CAMPO of the p_I-th element p_NODO of an XML list (NULL when empty).
 DROP FUNCTION IF EXISTS FN_MMS_XML$$
 CREATE FUNCTION FN_MMS_XML(p_XML LONGTEXT, p_NODO VARCHAR(50), p_I INT, p_CAMPO VARCHAR(50)) RETURNS TEXT DETERMINISTIC
 BEGIN
-    RETURN NULLIF(FN_MMS_TEXTOXML(ExtractValue(p_XML, CONCAT('//', p_NODO, '[', p_I, ']/', p_CAMPO))), '');
+    RETURN NULLIF(FN_RALBETO_TEXTOXML(ExtractValue(p_XML, CONCAT('//', p_NODO, '[', p_I, ']/', p_CAMPO))), '');
 END$$
 
 -- A flag written by the code: 1 or true (any case) is set.
