@@ -14,7 +14,7 @@ packages="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 # every test project listed in the solution, each in its own Mono process
 tests=$(grep -o 'tests\\[^\\]*\\[^"]*\.vbproj' PRD.sln | sed 's/.*\\//; s/\.vbproj$//')
-# one X display for the form tests, started again if it has gone
+# one X display for the form tests, with its window manager, started again if it has gone
 xvfb=
 pantalla() {
   if [ -n "$xvfb" ] && kill -0 "$xvfb" 2>/dev/null; then return; fi
@@ -23,6 +23,8 @@ pantalla() {
   xvfb=$!
   for i in $(seq 50); do [ -e /tmp/.X11-unix/X$n ] && break; sleep 0.1; done
   export DISPLAY=:$n
+  # a window manager, as a user's desktop has: it maximizes the main windows
+  openbox >/dev/null 2>&1 &
 }
 trap 'kill $xvfb 2>/dev/null' EXIT
 status=0

@@ -327,6 +327,7 @@ Partial Class frmVentanaPrincipal
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.tstpMenuPrincipal)
         Me.DoubleBuffered = True
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Sizable
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.IsMdiContainer = True
         Me.Name = "frmVentanaPrincipal"

@@ -76,9 +76,11 @@ Public Class ProgramaTests
         Dim salida As List(Of String) = Conducir(botones.Keys.ToArray())
 
         Assert.Contains("SESION frmVentanaPrincipal2 ADMIN", salida)
+        Assert.Contains("PANTALLA frmVentanaPrincipal2 True", salida)
         For Each b In botones
             Assert.Contains("ITEM " & b.Key & " True True", salida)
             Assert.Contains("ABIERTO " & b.Key & " " & b.Value, salida)
+            Assert.Contains("VISIBLE " & b.Key & " True", salida)
         Next
         Assert.Empty(Mensajes(salida))
         Assert.Equal("FIN", salida.Last())
@@ -91,6 +93,8 @@ Public Class ProgramaTests
         Assert.Contains("SESION frmVentanaPrincipal ADMINISTRADOR", salida)
         Assert.Contains("ITEM Presentacion.MMS.frmMarca%201 True True", salida)
         Assert.Contains("ABIERTO Presentacion.MMS.frmMarca%201 Presentacion.MMS.frmMarca", salida)
+        Assert.Contains("PANTALLA frmVentanaPrincipal True", salida)
+        Assert.Contains("VISIBLE Presentacion.MMS.frmMarca%201 True", salida)
         ' Leaving asks once, with every window closed.
         Assert.Equal({"MENSAJE Salir: Desea Salir del Sistema.?"}, Mensajes(salida))
         Assert.Equal("FIN", salida.Last())

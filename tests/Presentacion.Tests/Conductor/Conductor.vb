@@ -6,8 +6,8 @@
 ''' main window. Every message box is answered Yes and reported.
 ''' Arguments: [--menu] [USUARIO=login] [CLAVE=clave] item...; --menu goes to the program; an item
 ''' written ?item is only reported, not clicked.
-''' Output: SESION window user | ITEM name enabled available | ABIERTO name type | NADA name | NOITEM name |
-''' MENSAJE caption: text | RECHAZO message | FALLO error | FIN.
+''' Output: SESION window user | PANTALLA window on-screen | ITEM name enabled available | ABIERTO name type |
+''' VISIBLE name shown | NADA name | NOITEM name | MENSAJE caption: text | RECHAZO message | FALLO error | FIN.
 ''' </summary>
 Module Conductor
 
@@ -84,6 +84,10 @@ Module Conductor
             If Not _sesion Then
                 _sesion = True
                 Console.WriteLine("SESION " & principal.GetType().Name & " " & Item(principal, "lblNombreUsuario").Text)
+                ' The window lies on the screen, frame aside, so each of its items can be reached.
+                Dim pantalla As Rectangle = Screen.FromControl(principal).Bounds
+                pantalla.Inflate(16, 16)
+                Console.WriteLine("PANTALLA " & principal.GetType().Name & " " & pantalla.Contains(principal.Bounds))
             End If
             If _acciones.Count > 0 Then
                 Pulsar(principal, _acciones.Dequeue())
@@ -158,6 +162,11 @@ Module Conductor
             Console.WriteLine("NADA " & nombre)
         Else
             Console.WriteLine("ABIERTO " & nombre & " " & nueva.GetType().FullName)
+            ' Shown: the window's MDI area fills most of the window and the screen lies in it
+            ' (a screen larger than the area scrolls in it).
+            Dim area As MdiClient = principal.Controls.OfType(Of MdiClient)().Single()
+            Console.WriteLine("VISIBLE " & nombre & " " & (nueva.Visible AndAlso area.Width * 2 > principal.ClientSize.Width AndAlso
+                              area.Height * 2 > principal.ClientSize.Height AndAlso area.ClientRectangle.IntersectsWith(nueva.Bounds)))
             nueva.Close()
         End If
     End Sub
