@@ -44,6 +44,8 @@ Public Class AdTFI
                 _ConteoDet.Producto.Id = _Dr.GetInt32(_Dr.GetOrdinal("IPRODUCTO"))
                 _ConteoDet.Producto.CodigoBarras = _Dr.GetString(_Dr.GetOrdinal("VCODBARRA"))
                 _ConteoDet.Producto.Descripcion = _Dr.GetString(_Dr.GetOrdinal("VDESCRIPCIONPRODUCTO"))
+                ' The count grids show the product through ProductoDescripcion.
+                _ConteoDet.ProductoDescripcion = _ConteoDet.Producto.Descripcion
                 _ConteoDet.Producto.Regulado = _Dr.GetBoolean(_Dr.GetOrdinal("BREGULADO"))
 
                 _ConteoDet.Producto.Detalle = New List(Of EntidadNegocio.MMS.ProductoDet)
@@ -117,6 +119,8 @@ Public Class AdTFI
                 _ConteoDet.Producto.Id = _Dr.GetInt32(_Dr.GetOrdinal("IPRODUCTO"))
                 _ConteoDet.Producto.CodigoBarras = _Dr.GetString(_Dr.GetOrdinal("VCODBARRA"))
                 _ConteoDet.Producto.Descripcion = _Dr.GetString(_Dr.GetOrdinal("VDESCRIPCIONPRODUCTO"))
+                ' The count grids show the product through ProductoDescripcion.
+                _ConteoDet.ProductoDescripcion = _ConteoDet.Producto.Descripcion
                 _ConteoDet.Producto.Regulado = _Dr.GetBoolean(_Dr.GetOrdinal("BREGULADO"))
                 
                 _ConteoDet.Producto.Detalle = New List(Of EntidadNegocio.MMS.ProductoDet)

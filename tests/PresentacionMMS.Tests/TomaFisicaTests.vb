@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The physical count screen: a count configured over every location, with a user assigned to
-''' each, saved and its first count started.
+''' each, saved, its first count started, counted and closed.
 ''' </summary>
 Public Class TomaFisicaTests
 
@@ -24,9 +24,19 @@ Public Class TomaFisicaTests
         End If
     End Sub
 
+    ''' <summary>
+    ''' The location holds 9 units kept without a lot (lot 0); the count lists them, 7 are counted
+    ''' and closing the count leaves 7.
+    ''' </summary>
     <Fact>
-    Public Sub frmConfigurarTomaFisica_ConfiguraLaTomaYIniciaSuPrimerConteo()
+    Public Sub frmConfigurarTomaFisica_ConfiguraLaTomaIniciaSuPrimerConteoYLoCierraConLoContado()
         Dim ubicacion As Ubicacion = CrearUbicacion()
+        Dim producto As String = Unico("DICLOFENACO 50MG ")
+        Dim idProducto As Integer = CrearProducto(producto, 40D)
+        Dim sinLote As New AjusteInventarioDet With {.ProductoId = idProducto, .LoteId = 0, .UbicacionId = ubicacion.Id,
+                                                    .Cantidad = 0, .AjusteCantidad = 9, .MotivoID = 2, .Observacion = "SIN LOTE"}
+        Responder(DialogResult.Yes, Sub() Call New CtrlAjusteInventario().Aceptar(New List(Of AjusteInventarioDet) From {sinLote}, EnumTipos.OrigenAjuste.AjusteInventario))
+        Assert.Equal(9, New CtrlInventario().CantidadProductoDetallado(idProducto, 0, ubicacion.Id))
         Dim descripcion As String = Unico("TOMA FISICA ")
         Dim ctrl As New CtrlTFI
         Try
@@ -58,6 +68,20 @@ Public Class TomaFisicaTests
                 Assert.Equal(1, iniciada.ConteoActual)
                 Assert.Equal(1, iniciada.EstadoConteo)
                 Assert.Contains(ctrl.ObtenerUbicacionUsuario(abierta.ITFI, 1, 1), Function(u) u.Id = ubicacion.Id)
+
+                ' The location's line in the count's grid; its units counted entered as the code enters them.
+                Dim arbol1 As TreeView = Control(Of TreeView)(frm, "tvAlmUbicConteo1")
+                arbol1.SelectedNode = arbol1.Nodes.Find(CStr(ubicacion.Id), True).Single()
+                Application.DoEvents()
+                Dim contada As Inventario = Assert.Single(Control(Of DataGridView)(frm, "dgConteo1").Rows.Cast(Of DataGridViewRow)()).DataBoundItem
+                Assert.Equal(producto, contada.ProductoDescripcion)
+                contada.Cantidad = 7
+                Assert.True(ctrl.ActualizarItemConteoDet(iniciada, contada, 1))
+                Assert.Contains(Confirmando(Sub() Control(Of Button)(frm, "btnFinalizarConteo1").PerformClick()), Function(m) m.Contains("Conteo Finalizado"))
+                tab.SelectedTab = tab.TabPages("tpcierre")
+                Application.DoEvents()
+                Assert.Contains(Confirmando(Sub() Control(Of Button)(frm, "btnFinalizarTomaFisica").PerformClick()), Function(m) m.Contains("Toma Fisica Finalizada"))
+                Assert.Equal(7, New CtrlInventario().CantidadProductoDetallado(idProducto, 0, ubicacion.Id))
                 Cerrar(frm)
             End Using
         Finally
