@@ -1100,13 +1100,15 @@ BEGIN
         ON DUPLICATE KEY UPDATE DFECHAEXP = VALUES(DFECHAEXP), BACTIVO = 1;
 END$$
 
--- Adds or updates a lot with its cost, price and expiry (dd/mm/yyyy or yyyy-mm-dd).
+-- Adds or updates a lot with its cost, price and expiry (dd/mm/yyyy or yyyy-mm-dd); an empty expiry,
+-- as the stock dialog sends for a lot it makes without one, is stored as SQL Server's zero date.
 DROP PROCEDURE IF EXISTS USP_ACTPRODUCTOLOTE$$
 CREATE PROCEDURE USP_ACTPRODUCTOLOTE(IN p_IPRODUCTO INT, IN p_VLOTE VARCHAR(50), IN p_VFECHAEXP VARCHAR(30),
                                      IN p_NCOSTO DECIMAL(18,4), IN p_NPRECIO DECIMAL(18,4), IN p_BTROQUELADO BOOLEAN)
 BEGIN
     INSERT INTO LOTE (IPRODUCTO, VLOTE, DFECHAEXP, NCOSTO, NPRECIO, BTROQUELADO)
-    VALUES (p_IPRODUCTO, p_VLOTE, FN_MMS_FECHA(p_VFECHAEXP), COALESCE(p_NCOSTO, 0), COALESCE(p_NPRECIO, 0), COALESCE(p_BTROQUELADO, 0))
+    VALUES (p_IPRODUCTO, p_VLOTE, COALESCE(FN_MMS_FECHA(p_VFECHAEXP), '1900-01-01'), COALESCE(p_NCOSTO, 0), COALESCE(p_NPRECIO, 0),
+            COALESCE(p_BTROQUELADO, 0))
         ON DUPLICATE KEY UPDATE DFECHAEXP = VALUES(DFECHAEXP), NCOSTO = VALUES(NCOSTO), NPRECIO = VALUES(NPRECIO),
                                 BTROQUELADO = VALUES(BTROQUELADO), BACTIVO = 1;
 END$$

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The stock adjustment screen and the dialogs it opens: a line made for a new lot and accepted, a
-''' line moved to another location, and a pack split into its retail units.
+''' line made without a lot, a line moved to another location, and a pack split into its retail
+''' units.
 ''' </summary>
 Public Class InventarioTests
 
@@ -74,6 +75,37 @@ Public Class InventarioTests
         Dim existencia As Inventario = Assert.Single(New CtrlInventario().ObtenerInventario(id, 0, 0, ubicacion.Id))
         Assert.Equal(10, existencia.Cantidad)
         Assert.Equal(lote, New CtrlProducto().ObtenerProductoLote(id, lote).Codigo)
+    End Sub
+
+    ''' <summary>
+    ''' A product without lots: the line accepted with no lot chosen gets a lot of its own, with no
+    ''' expiry, and its units are stored under it.
+    ''' </summary>
+    <Fact>
+    Public Sub frmAjusteInventario_LineaSinLoteQuedaEnUnLoteSinVencimiento()
+        Dim descripcion As String = Unico("IBUPROFENO 400MG ")
+        Dim id As Integer = CrearProducto(descripcion, 80D)
+        Dim ubicacion As Ubicacion = CrearUbicacion()
+        Using frm As frmAjusteInventario = Nuevo()
+            Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "CrearInventarioToolStripMenuItem").PerformClick(),
+                Sub(dialogo)
+                    Select Case dialogo.GetType().Name
+                        Case "frmDatosInventario"
+                            Control(Of Button)(dialogo, "btnBuscar").PerformClick()
+                            Control(Of ComboBox)(dialogo, "cmbUbicacion").SelectedValue = ubicacion.Id
+                            Control(Of TextBox)(dialogo, "txtCantidad").Text = "7"
+                            Aceptar(dialogo)
+                        Case "frmCatalagoPlus"
+                            FichaProductoTests.ElegirProducto(dialogo, descripcion)
+                    End Select
+                End Sub)
+            Editar(Control(Of DataGridView)(frm, "dgInventario"), 0, "celMotivo", 2)
+            Guardar(frm)
+            Cerrar(frm)
+        End Using
+        Dim existencia As Inventario = Assert.Single(New CtrlInventario().ObtenerInventario(id, 0, 0, ubicacion.Id))
+        Assert.Equal(7, existencia.Cantidad)
+        Assert.Equal(New CtrlProducto().ObtenerProductoLote(id, "").Id, existencia.Lote.Id)
     End Sub
 
     <Fact>
