@@ -306,14 +306,55 @@ Public Class CtrlProducto
 
     ''' <summary>
     ''' Saves the product with its behaviours and its suppliers in one call. An Id of 0 creates
-    ''' the product.
+    ''' the product. A product saved with a retail detail (description and units) is then linked
+    ''' to its unit product, made when no product has that description.
     ''' </summary>
     Public Function Guardar(ByVal _producto As Producto, ByVal _comportamientos As List(Of Comportamiento), ByVal _proveedores As List(Of Proveedor)) As Boolean
         Try
-            Return _adProducto.GuardarProducto(_producto, ObtenerXml_Comportamiento(_comportamientos), ObtenerXml_Proveedores(_proveedores))
+            Dim _guardado As Boolean = _adProducto.GuardarProducto(_producto, ObtenerXml_Comportamiento(_comportamientos), ObtenerXml_Proveedores(_proveedores))
+            If _guardado AndAlso Not String.IsNullOrEmpty(_producto.DescripcionDetalle) AndAlso _producto.IUnidadDetallado > 0 Then
+                GuardarProductoDetallado(_producto)
+            End If
+            Return _guardado
         Catch ex As Exception
             Throw ex
         End Try
+    End Function
+
+    ''' <summary>
+    ''' Links a pack to the product it is sold as by the unit, unless it is linked already. A new
+    ''' unit product takes the pack's masters, DescripcionDetalle as its description and the pack's
+    ''' units as its own units and handling unit (what frmDetallar and frmAjusteDetalleProducto
+    ''' multiply the packs by).
+    ''' </summary>
+    Private Sub GuardarProductoDetallado(ByVal _producto As Producto)
+        Dim _idPack As Integer = _producto.Id
+        If _idPack = 0 Then _idPack = BuscarIdPorDescripcion(_producto.Descripcion)
+        If _idPack = 0 OrElse _adProducto.ObtenerItemsProductoDetallado(_idPack, EnumBuscarPor.ProductoDetallado.Producto).Count > 0 Then Exit Sub
+        Dim _idUnidad As Integer = BuscarIdPorDescripcion(_producto.DescripcionDetalle)
+        If _idUnidad = 0 Then
+            Dim _unidad As New Producto With {.Id = 0, .Descripcion = _producto.DescripcionDetalle, .CodigoBarras = String.Empty,
+                .Fabricante = _producto.Fabricante, .Categoria = _producto.Categoria, .Tipo = _producto.Tipo,
+                .Presentacion = _producto.Presentacion, .PrincipioActivo = _producto.PrincipioActivo,
+                .Ubicacion = _producto.Ubicacion, .Iva = _producto.Iva, .Estatus = EnumEstatus.Registro.Activo,
+                .Inventario = New Inventario With {.StockMinimo = _producto.Inventario.StockMinimo, .StockMaximo = _producto.Inventario.StockMaximo,
+                                                   .TipoFalla = _producto.Inventario.TipoFalla, .UnidadManejo = _producto.IUnidadDetallado},
+                .DescripcionDetalle = String.Empty, .IUnidadDetallado = _producto.IUnidadDetallado,
+                .RentabilidadDetallado = _producto.RentabilidadDetallado, .Prioridad = _producto.Prioridad,
+                .HastaDctoVenta = _producto.HastaDctoVenta}
+            _adProducto.GuardarProducto(_unidad, ObtenerXml_Comportamiento(Nothing), ObtenerXml_Proveedores(Nothing))
+            _idUnidad = BuscarIdPorDescripcion(_producto.DescripcionDetalle)
+        End If
+        _adProducto.GuardarProductoDetallado(New Producto With {.Id = _idPack,
+            .ProductoDetal = New Producto With {.Id = _idUnidad, .Edicion = EnumEstatus.Edicion.Nuevo}})
+    End Sub
+
+    ''' <summary>
+    ''' The newest product of exactly that description, 0 when there is none.
+    ''' </summary>
+    Private Function BuscarIdPorDescripcion(ByVal descripcion As String) As Integer
+        Return _adProducto.ObtenerItemsLight(descripcion, EnumBuscarPor.Producto.Descripcion) _
+            .Where(Function(p) p.Descripcion = descripcion).Select(Function(p) p.Id).DefaultIfEmpty(0).Max()
     End Function
 
     ''' <summary>

@@ -63,11 +63,12 @@ Partial Public Class frmCatalagoPlus
 
         If _miCatalago = EnumCatalago.Catalogo.Producto Or
            _miCatalago = EnumCatalago.Catalogo.ProductoProveedores Or
-           _miCatalago = EnumCatalago.Catalogo.Devolucion Then
+           _miCatalago = EnumCatalago.Catalogo.Devolucion Or
+           _miCatalago = EnumCatalago.Catalogo.ProductoDetallado Then
             'Productos
             _productos = New List(Of Producto)
-            ' Producto, ProductoProveedores and Devolucion share the same product list and
-            ' controller.
+            ' Producto, ProductoProveedores, Devolucion and ProductoDetallado share the same
+            ' product list and controller.
             _ctrlProducto = New CtrlProducto()
         End If
 

@@ -30,8 +30,9 @@ Partial Public Class frmCatalagoPlus
         ' type.
         dgCatalago.DataSource = Nothing
 
-        ' The movements listing reuses the product list and its display.
-        If _miCatalago = EnumCatalago.Catalogo.Catalogoproducto Or _miCatalago = EnumCatalago.Catalogo.ListadoInfMovimientos Then
+        ' The movements listing and the packs sold by the unit reuse the product list and its display.
+        If _miCatalago = EnumCatalago.Catalogo.Catalogoproducto Or _miCatalago = EnumCatalago.Catalogo.ListadoInfMovimientos _
+            Or _miCatalago = EnumCatalago.Catalogo.ProductoDetallado Then
             MostrarItemsProducto()
         End If
         If _miCatalago = EnumCatalago.Catalogo.Catalogoproveedor Then

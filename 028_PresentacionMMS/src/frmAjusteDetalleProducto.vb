@@ -270,8 +270,9 @@ Public Class frmAjusteDetalleProducto
             ' not exceed it.
             If Val(cellTextBox.Text) <= dgInventario.CurrentRow.Cells(4).Value Then
                 ' Column 8 (CantidadDetallado) = amount to break down (column 6) × handling unit
-                ' (column 7). For example, 3 × 12 gives 36 retail units.
-                dgInventario.CurrentRow.Cells(8).Value = Val(cellTextBox.Text) * dgInventario.CurrentRow.Cells(7).Value
+                ' (column 7). For example, 3 × 12 gives 36 retail units. The product is made a whole
+                ' number, the type of the bound CantidadDetallado (Mono's grid does not convert it).
+                dgInventario.CurrentRow.Cells(8).Value = CInt(Val(cellTextBox.Text) * dgInventario.CurrentRow.Cells(7).Value)
                 Me.dgInventario.EndEdit()
 
                 dgInventario.Refresh()

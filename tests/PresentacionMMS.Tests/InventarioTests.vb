@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The stock adjustment screen and the dialogs it opens: a line made for a new lot and accepted, a
 ''' line made without a lot, a line moved to another location, and a pack split into its retail
-''' units.
+''' units, here and on the retail split screen.
 ''' </summary>
 Public Class InventarioTests
 
@@ -164,6 +164,51 @@ Public Class InventarioTests
         Dim unidades As Inventario = Assert.Single(New CtrlInventario().ObtenerInventario(idUnidad, 0, 0, ubicacion.Id))
         Assert.Equal(24, unidades.Cantidad)
         Assert.Equal(idLote, unidades.Lote.Id)
+    End Sub
+
+    ''' <summary>
+    ''' A pack saved on the product card with a retail detail of 12 units is offered by the retail
+    ''' split screen; splitting one of its 5 packs leaves 4 packs and 12 units.
+    ''' </summary>
+    <Fact>
+    Public Sub frmAjusteDetalleProducto_EmpaqueDeLaFichaSeDetallaEnSusUnidades()
+        Dim descripcion As String = Unico("IBUPROFENO CAJA X 12 ")
+        Dim unidad As String = Unico("IBUPROFENO TABLETA ")
+        Using ficha As FrmFichaProducto = Abrir(New FrmFichaProducto)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(ficha, "MenuMaestro1")
+            Confirmando(Sub() menu.mstpItemNuevo.PerformClick())
+            Control(Of TextBox)(ficha, "txtDescripcionl").Text = descripcion
+            Control(Of TextBox)(ficha, "txtDescProdDetallado").Text = unidad
+            Control(Of NumericUpDown)(ficha, "nudUnidadDetallado").Value = 12
+            Assert.Contains(Confirmando(Sub() menu.mstpItemGuardar.PerformClick()), Function(m) m.Contains("Información guardada con exito"))
+            Cerrar(ficha)
+        End Using
+        Dim ctrl As New CtrlProducto
+        Dim idCaja As Integer = Assert.Single(ctrl.ObtenerItemsLight(descripcion, EnumBuscarPor.Producto.Descripcion)).Id
+        Dim idUnidad As Integer = Assert.Single(ctrl.ObtenerItemsLight(unidad, EnumBuscarPor.Producto.Descripcion)).Id
+        Dim ubicacion As Ubicacion = CrearUbicacion()
+        CrearExistencia(idCaja, ubicacion, 5)
+        Dim idMotivo As Integer = Motivo("DETALLADO")
+        Using frm As frmAjusteDetalleProducto = Abrir(New frmAjusteDetalleProducto)
+            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+                        Sub(catalogo) FichaProductoTests.ElegirProducto(catalogo, descripcion))
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
+            Dim fila As DataGridViewRow = Assert.Single(dg.Rows.Cast(Of DataGridViewRow)())
+            Assert.Equal(unidad, fila.Cells("Column2").Value)
+            ' One pack typed in "Cantidad a Detallar" and Enter, as the form reads it.
+            dg.Focus()
+            dg.CurrentCell = fila.Cells("Column3")
+            dg.BeginEdit(True)
+            dg.EditingControl.Text = "1"
+            frm.GetType().GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {New Message, Keys.Enter})
+            Assert.Equal(12, fila.Cells("Column7").Value)
+            Editar(dg, 0, "celUbicacionD", ubicacion.Id)
+            Editar(dg, 0, "celMotivo", idMotivo)
+            Confirmando(Sub() Control(Of MenuAceptarCancelar)(frm, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+            Cerrar(frm)
+        End Using
+        Assert.Equal(4, Existencia(idCaja, ubicacion.Id))
+        Assert.Equal(12, Existencia(idUnidad, ubicacion.Id))
     End Sub
 
 End Class
