@@ -660,7 +660,7 @@ BEGIN
 END$$
 
 -- More money into the open opening of a register (<MAESTROS><DETALLE> per payment form, the
--- amount added in NAPERTURA).
+-- amount added in NAPERTURA); NMONTO is the opening's new total as the screen shows it.
 DROP PROCEDURE IF EXISTS USP_ACTMONTOAPERTURACAJA$$
 CREATE PROCEDURE USP_ACTMONTOAPERTURACAJA(IN p_ICAJA INT, IN p_NMONTO DECIMAL(18,4), IN p_DATOS LONGTEXT)
 BEGIN
@@ -676,7 +676,7 @@ BEGIN
         SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'La caja no esta abierta';
     END IF;
     START TRANSACTION;
-    UPDATE CAJABITACORA SET NMONTO = NMONTO + COALESCE(p_NMONTO, 0) WHERE ICAJABITACORA = v_id;
+    UPDATE CAJABITACORA SET NMONTO = COALESCE(p_NMONTO, NMONTO) WHERE ICAJABITACORA = v_id;
     SET v_n = ExtractValue(COALESCE(p_DATOS, ''), 'count(//DETALLE)');
     WHILE v_i <= v_n DO
         SET v_forma = FN_SDS_NUM(FN_SDS_XML(p_DATOS, 'DETALLE', v_i, 'IFORMAPAGO'));

@@ -66,6 +66,8 @@ Public Class CajaTests
         Assert.True(f.IsDisposed, String.Join(" | ", mensajes))
         Dim efectivo As TipoPago = New CtrlCaja().ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = _efectivo.IdTipoPago)
         Assert.Equal(150.0, efectivo.Apertura)
+        ' The opening's amount is the total the screen showed, not that total added again.
+        Assert.Equal(150.0, New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name).MontoApertura)
     End Sub
 
     <Fact>
