@@ -1369,7 +1369,7 @@ END$$
 -- ================================================================ sales returns
 
 -- Saves a return of invoice IFACTURA (<DEVOLUCIONCAB><DEVOLUCION>, <DEVOLUCIONDET><PRODUCTO> per
--- lot returned, <PAGOS><PAGO> refunded): the units come back to the location they were sold from
+-- lot returned, <PAGOS><PAGO> refunded, as negative amounts): the units come back to the location they were sold from
 -- (origin 84), the invoice lines count them as returned, refunds leave the opening, and what is
 -- not refunded is the credit note's balance. More than was invoiced can't be returned.
 DROP PROCEDURE IF EXISTS USP_INCDEVOLUCIONVENTA$$
@@ -1461,9 +1461,9 @@ BEGIN
                     FN_SDS_XML(p_PAGOS, 'PAGO', v_i, 'VNUMEROIDENTIFICADOR'),
                     FN_SDS_XML(p_PAGOS, 'PAGO', v_i, 'VNUMEROTRANSACCION'));
             IF v_apertura > 0 THEN
-                CALL USP_SDS_SUMARPAGOAPERTURA(v_apertura, v_forma, -v_monto);
+                CALL USP_SDS_SUMARPAGOAPERTURA(v_apertura, v_forma, v_monto);
             END IF;
-            SET v_reembolso = v_reembolso + v_monto;
+            SET v_reembolso = v_reembolso - v_monto;
         END IF;
         SET v_i = v_i + 1;
     END WHILE;

@@ -54,6 +54,9 @@ Public Class VentaTests
         Dim nota As FacturaCab = devolucion.ObtenerItem(idNota)
         Assert.Equal(3, nota.FacturaDet.Single().CantDevolver)
         Assert.Equal(10, Existencia(_producto.Id))
+        ' The cash refunded leaves the register and the note keeps no balance.
+        Assert.Equal(0.0, New CtrlCaja().ObtenerMovimientosTipoPagos(_apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = _efectivo.IdTipoPago).Sistema)
+        Assert.Equal(0D, New CtrlCaja().ObtenerSaldoNotaCreditoCliente(_cliente.Rif))
         Dim cola As Dictionary(Of String, Object) = Fila("SELECT ITIPODOCUMENTO, ICAJABITACORA FROM COLAIMPRESION WHERE INUMERODOCUMENTO = @p0 AND ITIPODOCUMENTO = @p1",
                                                          idNota, CInt(EnumTipos.EnumTipoColaImpresion.ImpresionNotaCreditoFiscal))
         Assert.Equal(_apertura.NumeroApertura, CInt(cola("ICAJABITACORA")))
