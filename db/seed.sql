@@ -236,6 +236,10 @@ INSERT INTO CONFIGURACIONTIPOPAGO (ITIPO, VDESCRIPCION) VALUES
     (4, 'PUNTO DE VENTA'),
     (5, 'OTROS');
 
+-- The payment forms the code names: cash is id 1 (EFECTIVO), the dollar rate is the DOLARES
+-- form's (cash count, point-of-sale payment), and NOTA DE CREDITO spends a customer's credit notes.
+INSERT INTO FORMAPAGO (IFORMAPAGO, VREFERENCIA) VALUES (1, 'EFECTIVO'), (2, 'DOLARES'), (3, 'NOTA DE CREDITO');
+
 -- ---------------------------------------------------------------------------------------------
 -- DatoMMS
 -- ---------------------------------------------------------------------------------------------

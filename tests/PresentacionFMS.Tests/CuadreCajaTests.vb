@@ -97,7 +97,7 @@ Public Class CuadreCajaTests
     ''' messages shown, the form and the opening.
     ''' </summary>
     Private Function ContarYCerrar(ByVal supervisor As Usuario, ByRef frm As frmCuadreCaja2, ByRef apertura As Caja, ByRef efectivo As TipoPago) As List(Of String)
-        FormaDePago("DOLARES")
+        ' The DOLARES form whose rate the count shows is the one a new installation has.
         efectivo = FormaDePago(Unico("EFECTIVO "))
         Dim caja As Caja = AbrirCajaDeEstaEstacion(efectivo, 100D)
         apertura = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja)
