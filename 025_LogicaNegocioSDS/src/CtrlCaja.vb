@@ -413,10 +413,9 @@ Public Class CtrlCaja
     ''' </summary>
     Public Function DatoDuplicado(_listaCajas As List(Of EntidadNegocio.SDS.Caja), _estacion As String) As Boolean
         ' The limit is greater than 1, not greater than 0, so one occurrence, such as the row
-        ' being edited, counts as not duplicated. Only the list side is upper-cased, so _estacion
-        ' must already be upper case to match. A register whose NombreEstacion is Nothing makes
-        ' ToUpper throw.
-        If _listaCajas.FindAll(Function(f) f.NombreEstacion.ToUpper = _estacion).Count > 1 Then
+        ' being edited, counts as not duplicated. Both sides are upper-cased, so case does not
+        ' matter. A register whose NombreEstacion is Nothing makes ToUpper throw.
+        If _listaCajas.FindAll(Function(f) f.NombreEstacion.ToUpper = _estacion.ToUpper).Count > 1 Then
             Return True
         Else
             Return False

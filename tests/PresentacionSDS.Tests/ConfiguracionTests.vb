@@ -60,6 +60,21 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub ConfigurarCaja_RechazaLaMismaEstacionEnDosCajas()
+        Dim estacion As String = Unico("estacion")
+        Dim f As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
+        Dim cajas As System.ComponentModel.BindingList(Of Caja) = CType(Control(Of DataGridView)(f, "dgCajas").DataSource, System.ComponentModel.BindingList(Of Caja))
+        cajas.Add(New Caja With {.NombreEstacion = estacion, .Estatus = True})
+        cajas.Add(New Caja With {.NombreEstacion = estacion, .Estatus = True})
+
+        Dim mensajes As List(Of String) = Responder(Sub() Guardar(f))
+
+        Assert.Contains(mensajes, Function(m) m.Contains("más de una caja"))
+        Assert.Null(New CtrlCaja().ObtenerCajaPorEstacion(estacion))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub FormaTipoPago_AsignaElTipoDePagoDeLaImpresora()
         Dim ctrl As New LogicaNegocio.FMS.CtrlTipoPago()
         ' The printer's own payment type 5, as the printer settings save it for fiscal printer 2.
