@@ -185,24 +185,41 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
-    Public Sub TipoPagoImpresora_GuardaElNombreEditado()
+    Public Sub TipoPagoImpresora_NombraLasFormasDePagoDeLaImpresora()
         Dim impresora As Integer = New Random().Next(1000, 900000)
         Dim cajas As New CtrlCaja
-        Assert.True(cajas.GuardarTipoPagoImpresora2(New List(Of TipoPagoImpresora) From {
-            New TipoPagoImpresora With {.IImpresoraFiscal = impresora, .Descripcion = "EFECTIVO", .TipoPagoImpresora = 1}}))
         Using v As New Ventanas
             Dim f As New frmTipoPagoImpresora(impresora, False)
             Usar(f, Sub()
                         Dim grid As DataGridView = Control(Of DataGridView)(f, "dgTipoPagoImpresora")
-                        Assert.Equal(1, grid.Rows.Count)
-                        Editar(grid, 0, "ColDescripcion", "EFECTIVO BS")
+                        ' Each of the printer's payment slots, 1 to 16, to be named.
+                        Assert.Equal(16, grid.Rows.Count)
+                        Editar(grid, 2, "ColDescripcion", "EFECTIVO BS")
                         Aceptar(f).PerformClick()
                     End Sub)
             Assert.True(v.Mostro("Información guardada con exito"))
         End Using
-        Dim guardado As TipoPagoImpresora = cajas.ObtenerTipoPagoImpresora2(impresora, False).Single()
+        Dim guardado As TipoPagoImpresora = cajas.ObtenerTipoPagoImpresora2(impresora, False).Single(Function(t) t.Descripcion <> "")
         Assert.Equal("EFECTIVO BS", guardado.Descripcion)
-        Assert.Equal(1, guardado.TipoPagoImpresora)
+        Assert.Equal(3, guardado.TipoPagoImpresora)
+    End Sub
+
+    <Fact>
+    Public Sub ImpresoraTiquera_DaSuImpresoraAUnaCajaNueva()
+        Dim caja As Integer = New Random().Next(1000, 900000)
+        CrearCaja(caja)
+        Dim nombre As String = "TIQUERA " & Unico()
+        Using v As New Ventanas
+            Dim f As New frmImpresoraTiquera
+            Usar(f, Sub()
+                        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgImpresoraTikera")
+                        Dim fila As Integer = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("ColCaja").Value) = caja).Index
+                        Editar(grid, fila, "ColTikera", nombre)
+                        Aceptar(f).PerformClick()
+                    End Sub)
+            Assert.True(v.Mostro("Información guardada con exito"))
+        End Using
+        Assert.Equal(caja, New CtrlImpresoraTiquera().ObtenerImpresoraTiquera().Single(Function(t) t.Descripcion = nombre).Caja)
     End Sub
 
     <Fact>
