@@ -145,6 +145,12 @@ Partial Public Class frmCuadreCaja
 
 
     Private Sub ObtenerMovimientos()
+        'MOVIMIENTOS DE LA APERTURA
+        Try
+            _lstMovimientos = _ctrlCuadreCaja.ObtenerItems(_aperturacaja.NumeroApertura)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub CargarMovimientos()

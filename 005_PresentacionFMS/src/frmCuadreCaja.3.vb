@@ -126,10 +126,15 @@ Partial Public Class frmCuadreCaja
                 End If
             End If
             If Continuar = True Then
-                ' The status and closing date are set on the opening in memory before the pending
+                ' The opening is closed (status and closing date saved) before the pending
                 ' dispatch order and quote are cancelled.
                 _aperturacaja.Status = "CE"
                 _aperturacaja.FechaCierre = Date.Now
+                _caja.NumeroApertura = _aperturacaja.NumeroApertura
+                _caja.EstatusCaja = _aperturacaja.Status
+                _caja.FechaCierre = _aperturacaja.FechaCierre
+                _caja.Usuario.Codigo = Configuracion.Usuario.Codigo
+                _ctrlcaja.GuardarCierre(_caja, New List(Of EntidadNegocio.FMS.TipoPago))
                 ' Both cancel routines show their own errors and do not rethrow, so the success
                 ' message below appears even if a cancellation failed.
                 AnularOrdenDespacho()

@@ -144,6 +144,24 @@ Public Class CuadreCajaTests
     End Sub
 
     <Fact>
+    Public Sub frmCuadreCaja_ListaLosMovimientosYCierraLaCaja()
+        Dim caja As Caja = AbrirCajaDeEstaEstacion(FormaDePago(Unico("EFECTIVO ")), 100D)
+        Dim frm As frmCuadreCaja = Nothing
+        Confirmando(Sub() frm = Abrir(New frmCuadreCaja()))
+        Try
+            Assert.NotEmpty(Control(Of DataGridView)(frm, "dgMovimientos").Rows)
+
+            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of Button)(frm, "btnCierre").PerformClick())
+
+            Assert.Contains(mensajes, Function(m) m.Contains("Cierre de Caja Realizado"))
+            Assert.Equal("CE", _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja).EstatusCaja)
+        Finally
+            frm.Dispose()
+            CerrarSiEstaAbierta(caja.NumeroCaja)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub frmCuadreCaja2_ConDiferenciaNoCierraSinUnSupervisorDelGrupo()
         Dim frm As frmCuadreCaja2 = Nothing
         Dim apertura As Caja = Nothing
