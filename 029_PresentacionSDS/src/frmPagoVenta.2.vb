@@ -187,6 +187,11 @@ Partial Public Class frmPagoVenta
             ColCombo.DataSource = _listtipospagos
             ColCombo.DisplayMember = "Descripcion"
             ColCombo.ValueMember = "IdTipoPago"
+            _listbanco = _ctrlbanco.ObtenerItems()
+            ColCombo = CType(dgPagoPrincipal.Columns("Banco"), DataGridViewComboBoxColumn)
+            ColCombo.DataSource = _listbanco
+            ColCombo.DisplayMember = "Descripcion"
+            ColCombo.ValueMember = "Id"
             ' This list must be filled before InicializarListaDePagos runs, because
             ' ActivarYDesactivarCeldas looks up each row's payment type in it.
             _listatipopagos = _ctrltipopago.ObtenerItems(_caja.NumeroCaja)

@@ -300,6 +300,54 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub Venta_SePagaConTarjetaYSuBancoConLosMontosEnDolares()
+        Dim codigo As String = Unico("B")
+        Responder(DialogResult.Yes, Sub() Assert.True(New LogicaNegocio.FMS.CtrlBanco().GuardarBancos(New List(Of Banco) From {
+            New Banco With {.Codigo = codigo, .Descripcion = "BANCO " & codigo, .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo}})))
+        Dim banco As Banco = New LogicaNegocio.FMS.CtrlBanco().ObtenerItems().Single(Function(b) b.Codigo = codigo)
+        ' The register also takes a card and the dollars a new installation has (rate 1).
+        Dim tarjeta As New TipoPago With {.Descripcion = Unico("TARJETA "), .Banco = True, .Status = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.NuevoRegistro}
+        Dim formas As New LogicaNegocio.FMS.CtrlTipoPago()
+        formas.ObtenerItems()
+        Responder(DialogResult.Yes, Sub() Assert.True(formas.Guardar(New List(Of TipoPago) From {tarjeta})))
+        tarjeta = FormaDePago(tarjeta.Descripcion)
+        CajaAbierta({_efectivo, tarjeta, New LogicaNegocio.FMS.CtrlTipoPago().ObtenerItem("DOLARES"), FormaDePago("NOTA DE CREDITO")})
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Dim orden As Integer = CInt(OrdenAbierta().NumeroOrdendespacho)
+
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick(),
+                Sub(dialogo)
+                    If dialogo.Name <> "frmPagoVenta" Then
+                        Pagar(dialogo, 0D, 0D)
+                        Return
+                    End If
+                    Dim cedula As TextBox = Control(Of TextBox)(dialogo, "txtCedulaRif")
+                    cedula.Text = _cliente.Rif
+                    Apoyo.Tecla(cedula, Keys.Enter)
+                    Assert.Equal(Campo(Of Label)(dialogo, "lblTotalFactura").Text, Campo(Of Label)(dialogo, "lblTotalFacturaDolares").Text)
+                    Dim pagos As DataGridView = Control(Of DataGridView)(dialogo, "dgPagoPrincipal")
+                    Dim fila As DataGridViewRow = pagos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, FacturaPago).IdTipoPago = tarjeta.IdTipoPago)
+                    For Each otra As DataGridViewRow In pagos.Rows
+                        If otra IsNot fila Then CType(otra.DataBoundItem, FacturaPago).Monto = 0
+                    Next
+                    Editar(pagos, fila.Index, "Monto", 116)
+                    Assert.Contains(banco.Id, CType(CType(pagos.Columns("Banco"), DataGridViewComboBoxColumn).DataSource, List(Of Banco)).Select(Function(b) b.Id))
+                    fila.Cells("Banco").Value = banco.Id
+                    Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                    If dialogo.DialogResult = DialogResult.None Then Apoyo.Tecla(dialogo, Keys.Escape)
+                End Sub)
+
+            Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
+            Assert.True(idFactura > 0, String.Join(" | ", mensajes))
+            Assert.Equal(banco.Id, CInt(Fila("SELECT ICUENTAENTIDAD FROM FACTURAPAGO WHERE IFACTURA = @p0 AND IFORMAPAGO = @p1", idFactura, tarjeta.IdTipoPago)("ICUENTAENTIDAD")))
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ConsultaDePrecio_MuestraElPrecioSinVender()
         Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoConsultaPrecio)
         Try
