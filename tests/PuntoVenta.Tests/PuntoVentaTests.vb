@@ -348,6 +348,31 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub Catalogo_MuestraLaExistenciaDeLosAlmacenesDeVenta()
+        ' Five more units in a warehouse that does not sell.
+        Dim nombre As String = Unico("DEPOSITO ")
+        Responder(DialogResult.Yes, Sub() Call New LogicaNegocio.MMS.CtrlAlmacen().GuardarListaAlmacenes(New List(Of Almacen) From {
+            New Almacen With {.Descripcion = nombre, .Ventas = False, .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo}}))
+        Dim ubicacion As New Ubicacion With {.Descripcion = nombre, .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo}
+        ubicacion.IdAlmacen = New LogicaNegocio.MMS.CtrlAlmacen().ObtenerItems().Single(Function(a) a.Descripcion = nombre).Id
+        Responder(DialogResult.Yes, Sub() Call New LogicaNegocio.MMS.CtrlUbicacion().GuardarListaUbicaciones(New List(Of Ubicacion) From {ubicacion}))
+        Dim linea As New AjusteInventarioDet With {.ProductoId = _producto.Id, .LoteId = New LogicaNegocio.MMS.CtrlProducto().ObtenerProductoLote(_producto.Id, "L1").Id,
+            .UbicacionId = New LogicaNegocio.MMS.CtrlUbicacion().ObtenerItems().Single(Function(u) u.Descripcion = nombre).Id,
+            .Cantidad = 0, .AjusteCantidad = 5, .MotivoID = 2, .Observacion = "DEPOSITO"}
+        Responder(DialogResult.Yes, Sub() Assert.True(New LogicaNegocio.MMS.CtrlAjusteInventario().Aceptar(New List(Of AjusteInventarioDet) From {linea}, EnumTipos.OrigenAjuste.AjusteInventario)))
+        Assert.Equal(15, Existencia(_producto.Id))
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Buscar(forma, _producto.Descripcion, Keys.F3)
+
+            Dim catalogo As DataGridView = Control(Of DataGridView)(forma, "dgCatalogo")
+            Assert.Equal(10, CType(Assert.Single(catalogo.Rows.Cast(Of DataGridViewRow)()).DataBoundItem, ProductoDet).Cantidad)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ConsultaDePrecio_MuestraElPrecioSinVender()
         Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoConsultaPrecio)
         Try
