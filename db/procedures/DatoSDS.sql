@@ -290,17 +290,31 @@ BEGIN
 END$$
 
 -- The payment forms of a fiscal printer: ITIPOPAGOIMPRESORA is the printer's own slot number.
+-- For one printer, every slot its model has (IMEDIOSPAGO), with the description stored for it
+-- or an empty one, so the screen can name each.
 DROP PROCEDURE IF EXISTS USP_CONTIPOPAGOIMPRESORA$$
 CREATE PROCEDURE USP_CONTIPOPAGOIMPRESORA(IN p_IIMPRESORAFISCAL INT, IN p_BIGTF BOOLEAN)
 BEGIN
-    SELECT ITIPOPAGO, VDESCRIPCION, IFORMAPAGOIMPRESORAFISICA AS ITIPOPAGOIMPRESORA, IIMPRESORAFISCAL
-      FROM FORMAPAGOIMPRESORA
-     WHERE p_IIMPRESORAFISCAL IS NULL OR IIMPRESORAFISCAL = p_IIMPRESORAFISCAL
-     ORDER BY IFORMAPAGOIMPRESORAFISICA;
+    IF p_IIMPRESORAFISCAL IS NULL THEN
+        SELECT ITIPOPAGO, VDESCRIPCION, IFORMAPAGOIMPRESORAFISICA AS ITIPOPAGOIMPRESORA, IIMPRESORAFISCAL
+          FROM FORMAPAGOIMPRESORA
+         ORDER BY IFORMAPAGOIMPRESORAFISICA;
+    ELSE
+        WITH RECURSIVE SLOTS (N) AS (
+            SELECT 1 UNION ALL SELECT N + 1 FROM SLOTS
+             WHERE N < (SELECT COALESCE(MAX(I.IMEDIOSPAGO), 16) FROM IMPRESORAFISCAL F
+                          JOIN IMPRESORA I ON I.IIMPRESORA = F.IIMPRESORA
+                         WHERE F.IIMPRESORAFISCAL = p_IIMPRESORAFISCAL))
+        SELECT FN_MMS_INT(COALESCE(P.ITIPOPAGO, 0)) AS ITIPOPAGO, COALESCE(P.VDESCRIPCION, '') AS VDESCRIPCION,
+               FN_MMS_INT(S.N) AS ITIPOPAGOIMPRESORA, FN_MMS_INT(p_IIMPRESORAFISCAL) AS IIMPRESORAFISCAL
+          FROM SLOTS S
+          LEFT JOIN FORMAPAGOIMPRESORA P ON P.IIMPRESORAFISCAL = p_IIMPRESORAFISCAL AND P.IFORMAPAGOIMPRESORAFISICA = S.N
+         ORDER BY S.N;
+    END IF;
 END$$
 
 -- Saves a printer's payment forms (<MAESTRO><DETALLE> IIMPRESORAFISCAL, VDESCRIPCION,
--- ITIPOPAGOIMPRESORA), one per printer slot.
+-- ITIPOPAGOIMPRESORA), one per printer slot; a slot left unnamed is not added.
 DROP PROCEDURE IF EXISTS USP_ACT_TIPOPAGOIMPRESORAXML$$
 CREATE PROCEDURE USP_ACT_TIPOPAGOIMPRESORAXML(IN p_DATOS LONGTEXT)
 BEGIN
@@ -318,7 +332,7 @@ BEGIN
             IF EXISTS (SELECT 1 FROM FORMAPAGOIMPRESORA WHERE IIMPRESORAFISCAL = v_imp AND IFORMAPAGOIMPRESORAFISICA = v_slot) THEN
                 UPDATE FORMAPAGOIMPRESORA SET VDESCRIPCION = v_desc
                  WHERE IIMPRESORAFISCAL = v_imp AND IFORMAPAGOIMPRESORAFISICA = v_slot;
-            ELSE
+            ELSEIF COALESCE(v_desc, '') <> '' THEN
                 INSERT INTO FORMAPAGOIMPRESORA (VDESCRIPCION, IFORMAPAGOIMPRESORAFISICA, IIMPRESORAFISCAL)
                 VALUES (v_desc, v_slot, v_imp);
             END IF;
@@ -660,7 +674,7 @@ BEGIN
 END$$
 
 -- More money into the open opening of a register (<MAESTROS><DETALLE> per payment form, the
--- amount added in NAPERTURA).
+-- amount added in NAPERTURA); NMONTO is the opening's new total as the screen shows it.
 DROP PROCEDURE IF EXISTS USP_ACTMONTOAPERTURACAJA$$
 CREATE PROCEDURE USP_ACTMONTOAPERTURACAJA(IN p_ICAJA INT, IN p_NMONTO DECIMAL(18,4), IN p_DATOS LONGTEXT)
 BEGIN
@@ -676,7 +690,7 @@ BEGIN
         SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'La caja no esta abierta';
     END IF;
     START TRANSACTION;
-    UPDATE CAJABITACORA SET NMONTO = NMONTO + COALESCE(p_NMONTO, 0) WHERE ICAJABITACORA = v_id;
+    UPDATE CAJABITACORA SET NMONTO = COALESCE(p_NMONTO, NMONTO) WHERE ICAJABITACORA = v_id;
     SET v_n = ExtractValue(COALESCE(p_DATOS, ''), 'count(//DETALLE)');
     WHILE v_i <= v_n DO
         SET v_forma = FN_SDS_NUM(FN_SDS_XML(p_DATOS, 'DETALLE', v_i, 'IFORMAPAGO'));
@@ -1369,7 +1383,7 @@ END$$
 -- ================================================================ sales returns
 
 -- Saves a return of invoice IFACTURA (<DEVOLUCIONCAB><DEVOLUCION>, <DEVOLUCIONDET><PRODUCTO> per
--- lot returned, <PAGOS><PAGO> refunded): the units come back to the location they were sold from
+-- lot returned, <PAGOS><PAGO> refunded, as negative amounts): the units come back to the location they were sold from
 -- (origin 84), the invoice lines count them as returned, refunds leave the opening, and what is
 -- not refunded is the credit note's balance. More than was invoiced can't be returned.
 DROP PROCEDURE IF EXISTS USP_INCDEVOLUCIONVENTA$$
@@ -1461,9 +1475,9 @@ BEGIN
                     FN_SDS_XML(p_PAGOS, 'PAGO', v_i, 'VNUMEROIDENTIFICADOR'),
                     FN_SDS_XML(p_PAGOS, 'PAGO', v_i, 'VNUMEROTRANSACCION'));
             IF v_apertura > 0 THEN
-                CALL USP_SDS_SUMARPAGOAPERTURA(v_apertura, v_forma, -v_monto);
+                CALL USP_SDS_SUMARPAGOAPERTURA(v_apertura, v_forma, v_monto);
             END IF;
-            SET v_reembolso = v_reembolso + v_monto;
+            SET v_reembolso = v_reembolso - v_monto;
         END IF;
         SET v_i = v_i + 1;
     END WHILE;

@@ -97,7 +97,7 @@ Public Class CuadreCajaTests
     ''' messages shown, the form and the opening.
     ''' </summary>
     Private Function ContarYCerrar(ByVal supervisor As Usuario, ByRef frm As frmCuadreCaja2, ByRef apertura As Caja, ByRef efectivo As TipoPago) As List(Of String)
-        FormaDePago("DOLARES")
+        ' The DOLARES form whose rate the count shows is the one a new installation has.
         efectivo = FormaDePago(Unico("EFECTIVO "))
         Dim caja As Caja = AbrirCajaDeEstaEstacion(efectivo, 100D)
         apertura = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja)
@@ -141,6 +141,24 @@ Public Class CuadreCajaTests
         Dim contado As TipoPago = _ctrlCaja.ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = efectivo.IdTipoPago)
         Assert.Equal(90.0, contado.Fisico)
         Assert.Equal("FALTAN 10", contado.Observacion)
+    End Sub
+
+    <Fact>
+    Public Sub frmCuadreCaja_ListaLosMovimientosYCierraLaCaja()
+        Dim caja As Caja = AbrirCajaDeEstaEstacion(FormaDePago(Unico("EFECTIVO ")), 100D)
+        Dim frm As frmCuadreCaja = Nothing
+        Confirmando(Sub() frm = Abrir(New frmCuadreCaja()))
+        Try
+            Assert.NotEmpty(Control(Of DataGridView)(frm, "dgMovimientos").Rows)
+
+            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of Button)(frm, "btnCierre").PerformClick())
+
+            Assert.Contains(mensajes, Function(m) m.Contains("Cierre de Caja Realizado"))
+            Assert.Equal("CE", _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja).EstatusCaja)
+        Finally
+            frm.Dispose()
+            CerrarSiEstaAbierta(caja.NumeroCaja)
+        End Try
     End Sub
 
     <Fact>
