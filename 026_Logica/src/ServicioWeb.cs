@@ -339,16 +339,17 @@ namespace Logica
         private static void EnviarCorreo(Correo correo, string destino, string archivo)
         {
             using (MailMessage mensaje = new MailMessage())
+            using (Attachment adjunto = new Attachment(archivo))
             using (SmtpClient smtp = new SmtpClient(correo.VHOST))
             {
                 mensaje.From = new MailAddress(correo.CORREO_REMITENTE, correo.NOMBRE_REMITENTE, Encoding.UTF8);
                 mensaje.To.Add(destino);
                 mensaje.SubjectEncoding = Encoding.UTF8;
                 mensaje.Subject = correo.VSUBJECT;
-                mensaje.BodyEncoding = Encoding.UTF8;
+                mensaje.BodyEncoding = new UTF8Encoding(false);
                 mensaje.Body = correo.VBODY;
                 mensaje.IsBodyHtml = true;
-                mensaje.Attachments.Add(new Attachment(archivo));
+                mensaje.Attachments.Add(adjunto);
                 smtp.Credentials = new NetworkCredential(correo.CORREO_REMITENTE, correo.CLAVECORREO_REMITENTE);
                 smtp.Send(mensaje);
             }

@@ -218,27 +218,38 @@ Public Class ServicioProveedoresTests
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM COMPRACAB WHERE IPROVEEDOR = @p0", id)))
     End Sub
 
+    ''' <summary>
+    ''' The content of the mail's part whose headers hold the text, base64 decoded as UTF-8.
+    ''' </summary>
+    Private Shared Function Parte(ByVal correo As String, ByVal cabecera As String) As String
+        Dim texto As String = correo.Substring(correo.IndexOf(cabecera))
+        texto = texto.Substring(texto.IndexOf(vbLf & vbLf) + 2)
+        Return Encoding.UTF8.GetString(Convert.FromBase64String(texto.Substring(0, texto.IndexOf(vbLf & vbLf)).Replace(vbLf, "")))
+    End Function
+
     <Fact>
-    Public Sub EnviarCorreoExel_EnviaElPedidoAlServidorDeCorreoYLoMarcaEnviado()
+    Public Sub EnviarCorreoExel_UnPedidoQueFallaConElCorreoCaidoSeEnviaEnLaPasadaSiguienteYQuedaEnviado()
         Dim rif As String = "J" & Sufijo()
         Dim id As Integer = CrearProveedor(rif)
         Ejecutar("UPDATE PROVEEDOR SET ENVIOCORREOEXCEL = 1 WHERE IPROVEEDOR = @p0", id)
-        ' The orders' mail settings name this machine's mail server.
+        ' The orders' mail settings name a mail server that is down (nothing listens there).
         Ejecutar("DELETE FROM PARAMETROCORREO WHERE ITIPODOCUMENTO = 1")
         Ejecutar("INSERT INTO PARAMETROCORREO (ITIPODOCUMENTO, RUTA_DOCUMENTO, NOMBRE_REMITENTE, CORREO_REMITENTE, CLAVECORREO_REMITENTE, VBODY, VHOST, VSUBJECT, VNOMBREDOCUMENTO) " &
-                 "VALUES (1, 'ordenes', 'COMPRAS', 'compras@farmacia.test', 'clave', 'Orden adjunta', '127.0.0.1', 'ORDEN DE COMPRA', 'ORDEN')")
+                 "VALUES (1, 'ordenes', 'COMPRAS', 'compras@farmacia.test', 'clave', 'Orden adjunta', '127.0.0.2', 'ORDEN DE COMPRA', 'ORDEN')")
         Dim orden As Integer = CrearOrden(id, CrearProducto(id, "M-" & rif, "B" & rif), 2)
+        Assert.ThrowsAny(Of Exception)(Sub() Call New ServicioWeb().EnviarCorreoExel(Proveedor(rif)))
+        Assert.False(Enviada(orden))
 
+        ' The next pass, with this machine's mail server up, writes the order's file again and sends it.
+        Ejecutar("UPDATE PARAMETROCORREO SET VHOST = '127.0.0.1' WHERE ITIPODOCUMENTO = 1")
         Call New ServicioWeb().EnviarCorreoExel(Proveedor(rif))
 
         Dim correo As String = Directory.GetFiles(Path.Combine(CarpetaCorreo, "new")).Select(Function(f) File.ReadAllText(f).Replace(vbCrLf, vbLf)).Single(Function(t) t.Contains("To: " & rif.ToLower & "@proveedor.test"))
         Assert.Contains("Subject: ORDEN DE COMPRA", correo)
-        ' The attachment, in base64 after its headers: the order's lines as a spreadsheet.
-        Dim adjunto As String = correo.Substring(correo.IndexOf("filename=ORDEN-" & orden & ".csv"))
-        adjunto = adjunto.Substring(adjunto.IndexOf(vbLf & vbLf) + 2)
-        adjunto = adjunto.Substring(0, adjunto.IndexOf(vbLf & vbLf)).Replace(vbLf, "")
+        Assert.Equal("Orden adjunta", Parte(correo, "text/html"))
+        ' The attachment: the order's lines as a spreadsheet.
         Assert.Equal({"Codigo;Descripcion;Cantidad", "M-" & rif & ";PRODUCTO B" & rif & ";2"},
-                     Encoding.UTF8.GetString(Convert.FromBase64String(adjunto)).TrimStart(ChrW(&HFEFF)).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries))
+                     Parte(correo, "filename=ORDEN-" & orden & ".csv").TrimStart(ChrW(&HFEFF)).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries))
         Assert.True(Enviada(orden))
     End Sub
 
