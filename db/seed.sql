@@ -268,21 +268,24 @@ INSERT INTO COMPORTAMIENTOPRODUCTO (IPOSICION, VDESCRIPCION) VALUES
     (2, 'BLOQVENTAS'),
     (3, 'SENSIBLE');
 
--- The product attributes (items of list 4) whose names the product entity reads.
+-- The product attributes (items of list 4) whose names the product entity reads; the inventory
+-- import (027) finds Regulado, Gravado, the discount, the margin and the flag it sets on each new
+-- product (inventory activation) by their references.
 INSERT INTO TIPOLISTA (VREFERENCIA, VDESCRIPCION, VTIPODATO, ITIPO_F) VALUES
-    ('B_1', 'Regulado',                       'B', 4),
-    ('B_2', 'Gravado',                        'B', 4),
-    ('B_3', 'Descontinuado',                  'B', 4),
+    ('B_7', 'Regulado',                       'B', 4),
+    ('B_8', 'Gravado',                        'B', 4),
+    ('B_10', 'Descontinuado',                 'B', 4),
     ('B_4', 'Controlado',                     'B', 4),
     ('B_5', 'Psicotropico',                   'B', 4),
     ('B_6', 'Sugerir Compra',                 'B', 4),
-    ('B_7', 'Necesita Recipe',                'B', 4),
-    ('B_8', 'Troquelado',                     'B', 4),
+    ('B_1', 'Necesita Recipe',                'B', 4),
+    ('B_2', 'Troquelado',                     'B', 4),
     ('B_9', 'Disponible en Farcacia Virtual', 'B', 4),
-    ('N_1', 'Ganancia',                       'N', 4),
-    ('N_2', 'Dcto. Producto',                 'N', 4),
+    ('D_2', 'Ganancia',                       'N', 4),
+    ('D_1', 'Dcto. Producto',                 'N', 4),
     ('I_1', 'Unidades por Empaque',           'I', 4),
-    ('V_1', 'Imagen',                         'V', 4);
+    ('V_1', 'Imagen',                         'V', 4),
+    ('B_3', 'Activacion de Inventario',       'B', 4);
 
 -- ---------------------------------------------------------------------------------------------
 -- DatoSDS

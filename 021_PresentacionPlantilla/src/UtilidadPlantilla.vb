@@ -938,7 +938,7 @@ Public Class UtilidadPlantilla
 
         'Primeramente definimos las variables con las que trabajaremos
         Dim ruta As String = ""
-        ' Only a sheet named Hoja1 is read. HDR=YES takes its first row as the column names.
+        ' Only a sheet named Hoja1 is read, its first row as the column names.
         Dim nomHoja As String = "Hoja1"
 
         'creamos el objeto opendialog nos servira para elegir el fichero de origen
@@ -947,7 +947,6 @@ Public Class UtilidadPlantilla
         Dim dataTa As New DataTable
         Dim dtbtemp As New DataTable
         Dim strComando As New OdbcDataAdapter
-        Dim _cmd As String = String.Format("SELECT * FROM [" & nomHoja & "$]")
 
         Try
 
@@ -968,22 +967,9 @@ Public Class UtilidadPlantilla
 
                         If Not IsFileOpen(ruta) Then
 
-                            Dim _dts As New DataTable("TestTable") : Dim tipo As String = Path.GetExtension(ruta).ToLowerInvariant() : Dim conn As String = ""
-                            If tipo = ".xls" Then
-                                ' Only .xls and .xlsx get a connection string. Any other extension
-                                ' leaves it empty, and Fill fails into the error message.
-                                conn = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source =" & ruta & "; Extended Properties = 'Excel 8.0;HDR=YES'"
-                            ElseIf tipo = ".xlsx" Then
-                                conn = "Provider=Microsoft.ACE.OLEDB.12.0; Data Source =" & ruta & "; Extended Properties = 'Excel 12.0;HDR=YES'"
-                            End If
-                            Using cn As New OleDbConnection(conn)
-                                Dim cmd As OleDbCommand = cn.CreateCommand
-                                cmd.CommandText = _cmd
-
-                                Dim da As New OleDbDataAdapter(cmd)
-
-                                da.Fill(_dts)
-                            End Using
+                            Dim _dts As New DataTable("TestTable")
+                            ' A file that is not an .xls or .xlsx book fails into the error message.
+                            LlenarDesdeExcel(ruta, nomHoja, _dts)
 
                             'despues de obtener el datatable se procede a validarlo o trabajarlo
                             _dtb = _dts.Clone
@@ -1034,6 +1020,27 @@ Public Class UtilidadPlantilla
         ' the Nothing returned on cancel.
         Return dtbtemp
     End Function
+
+    ''' <summary>
+    ''' Fills tabla with the sheet named hoja of an .xls or .xlsx file, its first row as the column
+    ''' names (as HDR=YES did) and its empty cells as DBNull. A file without that sheet raises an
+    ''' error.
+    ''' </summary>
+    Public Shared Sub LlenarDesdeExcel(ByVal ruta As String, ByVal hoja As String, ByVal tabla As DataTable)
+        Using archivo As FileStream = File.OpenRead(ruta), libro As ExcelDataReader.IExcelDataReader = ExcelDataReader.ExcelReaderFactory.CreateReader(archivo)
+            While libro.Name <> hoja
+                If Not libro.NextResult() Then Throw New ApplicationException("El archivo no tiene la hoja " & hoja)
+            End While
+            If libro.Read() Then
+                For c As Integer = 0 To libro.FieldCount - 1
+                    tabla.Columns.Add(Convert.ToString(libro.GetValue(c)), GetType(Object))
+                Next
+            End If
+            While libro.Read()
+                tabla.Rows.Add(Enumerable.Range(0, libro.FieldCount).Select(Function(c) libro.GetValue(c)).ToArray())
+            End While
+        End Using
+    End Sub
 
     Private Shared Function IsFileOpen(ByVal filePath As String) As Boolean
         ' Returns True only when the file cannot be opened for writing with an IOException, such

@@ -361,12 +361,9 @@ Public Class Proveedor
             Return IIf(String.IsNullOrEmpty(_producto.Referencia.Descripcion), String.Empty, _producto.Referencia.Descripcion)
         End Get
         Set(ByVal value As String)
-            ' A new Referencia is created only when the whole Producto is missing. An assigned
-            ' Producto whose Referencia is Nothing makes the next assignment fail.
-            If IsNothing(_producto) Then
-                _producto = New Producto
-                _producto.Referencia = New General.Referencia
-            End If
+            ' A missing Producto or Referencia is created first.
+            If IsNothing(_producto) Then _producto = New Producto
+            If IsNothing(_producto.Referencia) Then _producto.Referencia = New General.Referencia
             _producto.Referencia.Descripcion = value
         End Set
     End Property

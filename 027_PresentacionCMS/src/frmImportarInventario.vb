@@ -58,13 +58,11 @@ Public Class frmImportarInventario
 
     Private Function ImportarPlantillaExcel() As DataTable
         Dim ruta As String = ""
-        ' The sheet must be named Hoja1; any other name makes the query fail and surfaces as the
+        ' The sheet must be named Hoja1; any other name makes the read fail and surfaces as the
         ' ApplicationException below.
         Dim hoja As String = "Hoja1" ' OJO CON NOMBRE DE HOJA DEL EXCEL.
         Dim open As OpenFileDialog = New OpenFileDialog()
         Dim myTable As DataTable = New DataTable
-        Dim sql As String = "select * from [" + hoja + "$]"
-        Dim cnn As System.Data.Odbc.OdbcConnection
 
         Try
             open.InitialDirectory = "c:\"
@@ -81,12 +79,7 @@ Public Class frmImportarInventario
                     ruta = open.FileName
 
                     If IO.File.Exists(ruta) Then
-                        'la del excel 2010 (*.xlsx)
-                        Dim connection As String = "Driver={Microsoft Excel Driver (*.xls, *.xlsx, *.xlsm, *.xlsb)};DBQ=" + ruta
-                        cnn = New System.Data.Odbc.OdbcConnection(connection)
-                        Dim da As System.Data.Odbc.OdbcDataAdapter = New System.Data.Odbc.OdbcDataAdapter(sql, cnn)
-                        da.Fill(myTable)
-                        cnn.Close()
+                        Presentacion.Plantilla.UtilidadPlantilla.LlenarDesdeExcel(ruta, hoja, myTable)
                     Else
                         MsgBox("No se ha encontrado el archivo: " & ruta, MsgBoxStyle.Exclamation)
                     End If
@@ -100,7 +93,12 @@ Public Class frmImportarInventario
     End Function
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        _tabla = ImportarPlantillaExcel()
+        Try
+            _tabla = ImportarPlantillaExcel()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End Try
         If _tabla.Rows.Count > 0 Then
             ' Columns are read by position, so the sheet must have exactly 18 columns in the fixed
             ' order LlenarGrid indexes; header text is not checked. An empty table (dialog

@@ -79,6 +79,20 @@ Friend Module Apoyo
     End Sub
 
     ''' <summary>
+    ''' Picks the file in the next file dialog that opens while a dialog is shown by MostrarDialogo,
+    ''' as the user types its name and presses Abrir (Mono draws the dialog as a form of its own).
+    ''' </summary>
+    Public Sub ElegirArchivo(ByVal ruta As String)
+        _alAbrirse.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic),
+            Sub(f)
+                Dim dialogo As Object = f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+                Dim campo = Function(nombre As String) GetType(FileDialog).GetField(nombre, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialogo)
+                CType(campo("fileNameComboBox"), ComboBox).Text = ruta
+                CType(campo("openSaveButton"), Button).PerformClick()
+            End Sub))
+    End Sub
+
+    ''' <summary>
     ''' A message box as "caption: text"; Mono draws the text itself and keeps it in a field.
     ''' </summary>
     Private Function TextoDe(ByVal caja As Form) As String

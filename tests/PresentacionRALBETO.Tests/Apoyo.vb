@@ -159,6 +159,20 @@ Friend Class Ventanas
     End Sub
 
     ''' <summary>
+    ''' Picks the file in the next file dialog that opens, as the user types its name and presses
+    ''' Abrir (Mono draws the dialog as a form of its own).
+    ''' </summary>
+    Public Sub Archivo(ByVal ruta As String)
+        _acciones(GetType(CommonDialog).GetNestedType("DialogForm", BindingFlags.NonPublic)) =
+            Sub(f)
+                Dim dialogo As Object = f.GetType().GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+                Dim campo = Function(nombre As String) GetType(FileDialog).GetField(nombre, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialogo)
+                CType(campo("fileNameComboBox"), ComboBox).Text = ruta
+                CType(campo("openSaveButton"), Button).PerformClick()
+            End Sub
+    End Sub
+
+    ''' <summary>
     ''' The text of a message box: its caption and every text field it holds.
     ''' </summary>
     Private Shared Function TextoDe(ByVal caja As Form) As String

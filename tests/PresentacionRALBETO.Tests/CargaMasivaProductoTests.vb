@@ -3,8 +3,8 @@ Imports LogicaNegocio.MMS
 Imports Presentacion.Plantilla
 
 ''' <summary>
-''' The product bulk load: the sheet's rows come in through frmImportar's CargarDatos, as in
-''' CargaMasivaTests, and Procesar stores them through CtrlProducto.
+''' The product bulk load: the sheet Hoja1 of Hojas/Productos.xlsx comes in through frmImportar,
+''' as in CargaMasivaTests, and Procesar stores its rows through CtrlProducto.
 ''' </summary>
 Public Class CargaMasivaProductoTests
 
@@ -13,34 +13,26 @@ Public Class CargaMasivaProductoTests
     End Sub
 
     <Fact>
-    Public Sub CargaMasivaProducto_CreaYActualizaPorCodigo()
-        Dim codigo As String = Unico()
-        Dim barra As String = "759" & Unico()
-        For Each nombre As String In {"ACETAMINOFEN " & codigo, "ACETAMINOFEN 500MG " & codigo}
-            Using v As New Ventanas
-                Dim f As New frmCargaMasiva
-                Usar(f, Sub()
-                            v.Al(Of frmImportar)(Sub(i)
-                                                     Dim hoja As New DataTable
-                                                     For Each columna As String In {"Codigo", "Producto", "Codigo Barras"}
-                                                         hoja.Columns.Add(columna, GetType(String))
-                                                     Next
-                                                     hoja.Rows.Add(codigo, nombre, barra)
-                                                     i.CargarDatos(hoja)
-                                                     i.MostrarDatos()
-                                                     Control(Of Button)(i, "btnAceptar").PerformClick()
-                                                 End Sub)
-                            Control(Of Button)(f, "btnImportar").PerformClick()
-                            Assert.Equal(1, Control(Of DataGridView)(f, "dgCargaMasivaProducto").Rows.Count)
-                            Control(Of Button)(f, "btnProcesar").PerformClick()
-                        End Sub)
-                v.Verificar()
-                Assert.True(v.Mostro("Datos actualizados con éxito"))
-            End Using
-        Next
-        Dim producto As Producto = New CtrlProducto().ObtenerItemsLight(barra, EnumBuscarPor.Producto.Referencia).Single()
-        Assert.Equal(codigo, producto.Codigo)
-        Assert.Equal("ACETAMINOFEN 500MG " & codigo, producto.Descripcion)
+    Public Sub CargaMasivaProducto_CreaYActualizaPorCodigoLosProductosDelLibro()
+        ' One product of the book is already there under another name.
+        Assert.Equal("", New CtrlProducto().ActualizarCargaMasivaProducto(New List(Of CargaMasivaProducto) From {
+            New CargaMasivaProducto With {.Codigo = "CM-002", .Descripcion = "IBUPROFENO", .CodigoBarras = "7590000000028"}}))
+        Using v As New Ventanas
+            Dim f As New frmCargaMasiva
+            Usar(f, Sub()
+                        CargaMasivaTests.Importar(v, "Productos.xlsx")
+                        Control(Of Button)(f, "btnImportar").PerformClick()
+                        Assert.Equal(2, Control(Of DataGridView)(f, "dgCargaMasivaProducto").Rows.Count)
+                        Control(Of Button)(f, "btnProcesar").PerformClick()
+                    End Sub)
+            v.Verificar()
+            Assert.True(v.Mostro("Datos actualizados con éxito"))
+        End Using
+        Dim ctrl As New CtrlProducto
+        Assert.Equal("ACETAMINOFEN 500MG CARGA", ctrl.ObtenerItemsLight("7590000000011", EnumBuscarPor.Producto.Referencia).Single().Descripcion)
+        Dim actualizado As Producto = ctrl.ObtenerItemsLight("7590000000028", EnumBuscarPor.Producto.Referencia).Single()
+        Assert.Equal("CM-002", actualizado.Codigo)
+        Assert.Equal("IBUPROFENO 400MG CARGA", actualizado.Descripcion)
     End Sub
 
 End Class

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports EntidadNegocio.FMS
 Imports EntidadNegocio.MMS
 Imports LogicaNegocio.FMS
@@ -5,9 +6,8 @@ Imports LogicaNegocio.MMS
 Imports Presentacion.Plantilla
 
 ''' <summary>
-''' The bulk loads: Importar opens frmImportar, the sheet's rows come in through its CargarDatos
-''' (what its Excel reader feeds; the OLE DB Excel providers are not on this machine) and Procesar
-''' stores them through the controllers.
+''' The bulk loads: Importar opens frmImportar, Cargar Archivo reads the sheet Hoja1 of a small
+''' book under Hojas/ and Procesar stores its rows through the controllers.
 ''' </summary>
 Public Class CargaMasivaTests
 
@@ -16,59 +16,54 @@ Public Class CargaMasivaTests
     End Sub
 
     ''' <summary>
-    ''' Answers frmImportar with the sheet's rows, as read from a file, and accepts them.
+    ''' Answers frmImportar by loading each book in turn, as the user picks them, and accepts the
+    ''' rows of the last one.
     ''' </summary>
-    Private Shared Sub Importar(ByVal v As Ventanas, ByVal columnas() As String, ParamArray filas()() As String)
+    Friend Shared Sub Importar(ByVal v As Ventanas, ParamArray libros() As String)
         v.Al(Of frmImportar)(Sub(i)
-                                 Dim hoja As New DataTable
-                                 For Each columna As String In columnas
-                                     hoja.Columns.Add(columna, GetType(String))
+                                 For Each libro As String In libros
+                                     v.Archivo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Hojas", libro))
+                                     Control(Of Button)(i, "btnImportar").PerformClick()
                                  Next
-                                 For Each fila() As String In filas
-                                     hoja.Rows.Add(fila)
-                                 Next
-                                 i.CargarDatos(hoja)
-                                 i.MostrarDatos()
                                  Control(Of Button)(i, "btnAceptar").PerformClick()
                              End Sub)
     End Sub
 
     <Fact>
-    Public Sub CargaMasivaCliente_GuardaLosClientesImportados()
-        Dim rif As String = "V" & New Random().Next(10000000, 99999999)
+    Public Sub CargaMasivaCliente_GuardaLosClientesDelLibroXls_YUnLibroSinHoja1DaElMensajeDeError()
         Using v As New Ventanas
             Dim f As New frmCargaMasivaCliente
             Usar(f, Sub()
-                        Importar(v, {"Rif/Cedula", "Cliente", "Direccion", "Ciudad"}, {rif, "CLIENTE " & rif, "AV. BOLIVAR", "VALENCIA"})
+                        Importar(v, "SinHoja1.xlsx", "Clientes.xls")
                         Control(Of Button)(f, "btnImportar").PerformClick()
-                        Assert.Equal(1, Control(Of DataGridView)(f, "dgCargaMasivaCliente").Rows.Count)
+                        Assert.Equal(2, Control(Of DataGridView)(f, "dgCargaMasivaCliente").Rows.Count)
+                        Control(Of Button)(f, "btnProcesar").PerformClick()
+                    End Sub)
+            v.Verificar()
+            Assert.True(v.Mostro("Imposible completar la operacion de importar datos desde excel. Detalle: El archivo no tiene la hoja Hoja1"))
+            Assert.True(v.Mostro("Datos actualizados con éxito"))
+        End Using
+        Assert.Equal("JOSÉ MUÑOZ", New CtrlCliente().ObtenerItems("V00000011", EnumBuscarPor.Cliente.Rif).Single().Nombre)
+        Assert.Equal("MARÍA PÉREZ", New CtrlCliente().ObtenerItems("V00000022", EnumBuscarPor.Cliente.Rif).Single().Nombre)
+    End Sub
+
+    <Fact>
+    Public Sub CargaMasivaProveedor_CreaYActualizaPorRifLosProveedoresDelLibro()
+        ' One supplier of the book is already there under another name.
+        Assert.Equal("", New CtrlProveedor().ActualizarCargaMasivaProveedor(New List(Of CargaMasivaProveedor) From {
+            New CargaMasivaProveedor With {.Rif = "J000000022", .Descripcion = "DROGUERIA VIEJA", .Direccion = "", .Ciudad = "", .Telefono = "", .Correo = ""}}))
+        Using v As New Ventanas
+            Dim f As New frmCargaMasivaProveedor
+            Usar(f, Sub()
+                        Importar(v, "Proveedores.xlsx")
+                        Control(Of Button)(f, "btnImportar").PerformClick()
                         Control(Of Button)(f, "btnProcesar").PerformClick()
                     End Sub)
             v.Verificar()
             Assert.True(v.Mostro("Datos actualizados con éxito"))
         End Using
-        Dim cliente As Cliente = New CtrlCliente().ObtenerItems(rif, EnumBuscarPor.Cliente.Rif).Single()
-        Assert.Equal("CLIENTE " & rif, cliente.Nombre)
-    End Sub
-
-    <Fact>
-    Public Sub CargaMasivaProveedor_CreaYActualizaPorRif()
-        Dim rif As String = "J" & New Random().Next(10000000, 99999999)
-        Dim columnas() As String = {"Rif", "Proveedor", "Direccion", "Ciudad", "Telefono", "Correo"}
-        For Each nombre As String In {"DROGUERIA " & rif, "DROGUERIA NUEVA " & rif}
-            Using v As New Ventanas
-                Dim f As New frmCargaMasivaProveedor
-                Usar(f, Sub()
-                            Importar(v, columnas, {rif, nombre, "ZONA INDUSTRIAL", "MARACAY", "0243-5550000", "ventas@drogueria.test"})
-                            Control(Of Button)(f, "btnImportar").PerformClick()
-                            Control(Of Button)(f, "btnProcesar").PerformClick()
-                        End Sub)
-                v.Verificar()
-                Assert.True(v.Mostro("Datos actualizados con éxito"))
-            End Using
-        Next
-        Dim proveedor As Proveedor = New CtrlProveedor().ObtenerItemsLight(rif, EnumBuscarPor.Proveedor.Rif).Single()
-        Assert.Equal("DROGUERIA NUEVA " & rif, proveedor.Descripcion)
+        Assert.Equal("DROGUERIA NORTE", New CtrlProveedor().ObtenerItemsLight("J000000011", EnumBuscarPor.Proveedor.Rif).Single().Descripcion)
+        Assert.Equal("DROGUERIA SUR", New CtrlProveedor().ObtenerItemsLight("J000000022", EnumBuscarPor.Proveedor.Rif).Single().Descripcion)
     End Sub
 
 End Class
