@@ -77,6 +77,9 @@ Partial Public Class frmVentanaPrincipal2
             'Cargar los parametros
             ObtenerParametros()
 
+            'Iniciar la cola de impresion de la caja de esta estacion
+            IniciarColaImpresion()
+
         Catch ex As Exception
             ' Any failure while starting up shows the message and closes the application.
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -105,7 +108,22 @@ Partial Public Class frmVentanaPrincipal2
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A register that prints its own queue (BPULLIMPRESION) gets the queue worker for this
+    ''' station; Iniciar waits for the register's printer, so it runs on a background thread.
+    ''' </summary>
+    Private Sub IniciarColaImpresion()
+        verificarPullImpresion()
+        If _esPullImpresion AndAlso _ctrlColaImpresion Is Nothing Then
+            _ctrlColaImpresion = New CtrlColaImpresion
+            Dim _hilo As New Thread(AddressOf _ctrlColaImpresion.Iniciar)
+            _hilo.IsBackground = True
+            _hilo.Start()
+        End If
+    End Sub
+
     Private Sub frmVentanaPrincipal2_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        If Not _ctrlColaImpresion Is Nothing Then _ctrlColaImpresion.FinalizarHiloCola()
     End Sub
 
 #End Region

@@ -475,6 +475,7 @@ Partial Public Class frmVentanaPrincipal2
         Try
             Dim ctrlCaja As New LogicaNegocio.SDS.CtrlCaja()
             _caja = ctrlCaja.ObtenerCajaPorEstacion(My.Computer.Name)
+            _aperturaCaja = ctrlCaja.ObtenerUltimaApertura(_caja.NumeroCaja)
             EnviarAColaImpresion()
             _ComenzandoImpresion("Imprimiendo Cierre X", "Cierre X enviado a la impresora fiscal")
         Catch ex As Exception

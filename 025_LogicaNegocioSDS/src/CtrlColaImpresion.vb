@@ -291,10 +291,10 @@ VerificarResultado:
 
             If Not _pausarImpresion Then
                 If Not _imprimiendofiscal Then
-                    ' Only a list of exactly one item is processed. The Finally removes it whether
+                    ' The first item of the list is processed. The Finally removes it whether
                     ' or not printing threw. A document not marked as processed in the database is
                     ' fetched again on the next poll.
-                    If _listaColaImpresionFiscal.Count = 1 Then
+                    If _listaColaImpresionFiscal.Count > 0 Then
                         salirrefrescarEstadoImpresora = True
                         _imprimiendofiscal = True
                         _finImpresionfiscal = False
@@ -431,7 +431,7 @@ VerificarResultado:
                 If _hiloFiscalActivo Then
                     If _listaColaImpresionFiscal.Count = 0 Then
                         ObtenerDocumentosPendientesFiscal(EnumTipos.TipoImpresora.Fiscal, _listaColaImpresionFiscal)
-                    ElseIf _listaColaImpresionFiscal.Count = 1 Then
+                    ElseIf _listaColaImpresionFiscal.Count > 0 Then
                         refrescarlistafiscal(Nothing)
                     End If
                     System.Threading.Thread.Sleep(_tiempodeEspera)
@@ -467,7 +467,7 @@ VerificarResultado:
                 If _hiloTickeraActivo Then
                     If _listaColaImpresionTicket.Count = 0 Then
                         ObtenerDocumentosPendientesTicket(EnumTipos.TipoImpresora.Ticket, _listaColaImpresionTicket)
-                    ElseIf _listaColaImpresionTicket.Count = 1 Then
+                    ElseIf _listaColaImpresionTicket.Count > 0 Then
                         refrescarlistaticket(Nothing)
                     End If
                     System.Threading.Thread.Sleep(_tiempodeEspera)

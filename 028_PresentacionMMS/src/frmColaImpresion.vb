@@ -587,8 +587,10 @@ Public Class frmColaImpresion
                         _label.BackColor = Color.LightGreen
                         If _documentoImprimir.Tipo = EnumTipos.EnumTipoColaImpresion.Factura Then
                             _label.Text = " Factura número " + _ultimafactura.ToString + " impresa"
+                            r.GuardarNumeroFactura(0, _documentoImprimir.Numero, _ultimafactura, _cajaimp.Serie)
                         ElseIf _documentoImprimir.Tipo = EnumTipos.EnumTipoColaImpresion.Devolucion Then
                             _label.Text = " Nota número " + _ultimafactura.ToString + " impresa"
+                            dv.GuardarNumeroNotaCredito(0, _documentoImprimir.Numero, _ultimafactura, _cajaimp.Serie)
                         End If
                         If Not _documentoImprimir.PuntoConectado Is Nothing Then
                             _documentoImprimir.Numero = _ultimafactura

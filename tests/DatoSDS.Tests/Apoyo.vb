@@ -170,7 +170,7 @@ Friend Module Apoyo
         Dim producto As New Producto With {
             .Id = 0, .Descripcion = descripcion, .CodigoBarras = Guid.NewGuid().ToString("N").Substring(0, 13),
             .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo,
-            .Fabricante = New Fabricante With {.Id = 1}, .Presentacion = New Presentacion With {.IDPresentacion = 1},
+            .Fabricante = New Fabricante With {.Id = 1}, .Presentacion = New EntidadNegocio.MMS.Presentacion With {.IDPresentacion = 1},
             .PrincipioActivo = New PrincipioActivo With {.IdPrincipio = 1}, .Tipo = New TipoProducto With {.Id = 1},
             .Categoria = New Categoria With {.Id = 1}, .Ubicacion = New Ubicacion With {.Id = 1}, .Iva = New Iva With {.Id = 2},
             .Inventario = New Inventario With {.StockMinimo = 1, .StockMaximo = 50, .UnidadManejo = 1},

@@ -33,6 +33,8 @@ Public Class ColaImpresionTests
             .Caja = caja.NumeroCaja.ToString(), .Tipo = EnumTipos.EnumTipoColaImpresion.Factura, .Numero = factura,
             .NumeroAperturaCaja = apertura.NumeroApertura}))
         Dim icola As Integer = CInt(Fila("SELECT MAX(ICOLA) AS ICOLA FROM COLAIMPRESION WHERE INUMERODOCUMENTO = @p0", factura)("ICOLA"))
+        ' The queue screen's restart leaves a queued invoice to the queue: one path prints it.
+        Assert.DoesNotContain(New CtrlFactura().ObtenerItems(), Function(c) c.Numero = factura)
 
         Dim cola As New CtrlColaImpresion()
         cola.Iniciar()

@@ -1,7 +1,5 @@
 Imports System.IO
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' The program as it starts: through its own start (run by the Conductor helper in a process of
 ''' the program's folder, as Application.StartupPath must be), the login of the first user, then
@@ -14,7 +12,7 @@ Public Class ProgramaTests
     ''' <summary>
     ''' Runs the Conductor with those arguments on this display and returns its report, line by line.
     ''' </summary>
-    Private Shared Function Conducir(ParamArray argumentos As String()) As List(Of String)
+    Friend Shared Function Conducir(ParamArray argumentos As String()) As List(Of String)
         Dim carpeta As String = Path.GetDirectoryName(GetType(ProgramaTests).Assembly.Location)
         Dim inicio As New ProcessStartInfo("mono", """" & Path.Combine(carpeta, "Presentacion.Tests.Conductor.exe") & """ " &
                                            String.Join(" ", argumentos.Select(Function(a) """" & a & """"))) With {
@@ -37,7 +35,7 @@ Public Class ProgramaTests
     ''' <summary>
     ''' The messages that came up, but the question each screen asks when it is closed.
     ''' </summary>
-    Private Shared Function Mensajes(ByVal salida As List(Of String)) As String()
+    Friend Shared Function Mensajes(ByVal salida As List(Of String)) As String()
         Return salida.Where(Function(l) (l.StartsWith("MENSAJE") AndAlso l <> PreguntaAlCerrar) OrElse
                                 l.StartsWith("FALLO") OrElse l.StartsWith("RECHAZO")).ToArray()
     End Function
@@ -81,7 +79,8 @@ Public Class ProgramaTests
             Assert.Contains("ABIERTO " & b.Key & " " & b.Value, salida)
         Next
         Assert.Empty(Mensajes(salida))
-        Assert.Equal("FIN", salida.Last())
+        ' The print queue's threads may note their stop after the program's end.
+        Assert.Contains("FIN", salida)
     End Sub
 
     <Fact>

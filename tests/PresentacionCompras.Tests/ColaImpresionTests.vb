@@ -130,6 +130,8 @@ Public Class ColaImpresionTests
         Dim nueva As New CtrlImpresoraFiscal(caja.TipoImpresoraFiscal, "COM1")
         Assert.Equal(ultima + 1, nueva.ObtenerUltimaFactura(caja.TipoImpresoraFiscal))
         nueva.CerrarPuertoSerial()
+        ' The invoice keeps the number it printed with, so it is not printed again.
+        Assert.Equal(ultima + 1, New CtrlFactura().ObtenerItem(idFactura).NumeroFactura)
     End Sub
 
 End Class

@@ -88,6 +88,35 @@ Public Class CajaTests
         Assert.False(New CtrlCaja().ObtenerCierreDiarioValido(_caja.NumeroCaja, EnumTipos.ConsultaCierreDiario.ColaImpresion))
     End Sub
 
+    <Fact>
+    Public Sub CierreCaja_LaColaImprimeElZ_LoGuarda_YLaAperturaYaNoLoEspera()
+        Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
+        CerrarCaja(_caja, apertura)
+        ' A fiscal printer in use has printed a Z before; a new journal has not.
+        Dim impresora As New CtrlImpresoraFiscal(_caja.TipoImpresoraFiscal, "COM1")
+        If impresora.ObtenerUltimoZ(_caja.TipoImpresoraFiscal, "") <= 0 Then Assert.True(impresora.ImprimirZ(_caja.TipoImpresoraFiscal))
+        Dim ultimoZ As Integer = impresora.ObtenerUltimoZ(_caja.TipoImpresoraFiscal, "")
+        impresora.CerrarPuertoSerial()
+        Dim f As frmCierreCaja = Abrir(New frmCierreCaja())
+        Responder(Sub() Aceptar(f), DialogResult.Yes,
+            New Dictionary(Of Type, Action(Of Form)) From {{GetType(Presentacion.Plantilla.frmMensaje), Sub(m) m.Close()}})
+
+        Dim cola As New CtrlColaImpresion()
+        cola.Iniciar()
+        Dim limite As Date = Date.Now.AddSeconds(60)
+        While Not New CtrlCaja().ObtenerCierreDiarioValido(_caja.NumeroCaja, EnumTipos.ConsultaCierreDiario.ColaImpresion) AndAlso Date.Now < limite
+            Threading.Thread.Sleep(500)
+        End While
+        cola.FinalizarHiloCola()
+
+        Dim cierre As Dictionary(Of String, Object) = Fila("SELECT INUMEROZ, VSERIEFISCAL FROM CAJACIERREZ WHERE ICAJA = @p0", _caja.NumeroCaja)
+        Assert.Equal(ultimoZ + 1, CInt(cierre("INUMEROZ")))
+        Assert.Equal(Serial, CStr(cierre("VSERIEFISCAL")))
+        ' Nothing waits for a Z any more: neither its printing nor an earlier day's opening.
+        Assert.True(New CtrlCaja().ObtenerCierreDiarioValido(_caja.NumeroCaja, EnumTipos.ConsultaCierreDiario.ColaImpresion))
+        Assert.True(New CtrlCaja().ObtenerCierreDiarioValido(_caja.NumeroCaja, 4))
+    End Sub
+
     ''' <summary>
     ''' The register is left closed, so that later settings are not refused for it.
     ''' </summary>

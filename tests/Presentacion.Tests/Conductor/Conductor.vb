@@ -5,7 +5,7 @@
 ''' (its tab chosen first), reports the window it opens and closes it, and at the end closes the
 ''' main window. Every message box is answered Yes and reported.
 ''' Arguments: [--menu] [USUARIO=login] [CLAVE=clave] item...; --menu goes to the program; an item
-''' written ?item is only reported, not clicked.
+''' written ?item is only reported, not clicked; ESPERA=n leaves the program running n seconds.
 ''' Output: SESION window user | ITEM name enabled available | ABIERTO name type | NADA name | NOITEM name |
 ''' MENSAJE caption: text | RECHAZO message | FALLO error | FIN.
 ''' </summary>
@@ -18,6 +18,7 @@ Module Conductor
     Private _sesion As Boolean
     Private _cerrando As Boolean
     Private _ocupado As Boolean
+    Private _esperarHasta As Date
 
     <STAThread>
     Function Main(ByVal args As String()) As Integer
@@ -85,7 +86,10 @@ Module Conductor
                 _sesion = True
                 Console.WriteLine("SESION " & principal.GetType().Name & " " & Item(principal, "lblNombreUsuario").Text)
             End If
-            If _acciones.Count > 0 Then
+            If Date.Now < _esperarHasta Then Return
+            If _acciones.Count > 0 AndAlso _acciones.Peek().StartsWith("ESPERA=") Then
+                _esperarHasta = Date.Now.AddSeconds(CInt(_acciones.Dequeue().Substring(7)))
+            ElseIf _acciones.Count > 0 Then
                 Pulsar(principal, _acciones.Dequeue())
             Else
                 _cerrando = True

@@ -1,0 +1,104 @@
+Imports System.Configuration
+Imports System.IO
+Imports EntidadNegocio.FMS
+
+''' <summary>
+''' The print queue of this station's register as the program's start runs it: the main window
+''' starts the queue worker after the login and ends it when it closes; the register prints on the
+''' HKA fiscal printer stand-in whose serial the program's configuration gives.
+''' </summary>
+Public Class ColaImpresionTests
+    Implements IDisposable
+
+    Private ReadOnly _efectivo As TipoPago
+    Private ReadOnly _caja As Caja
+    Private ReadOnly _apertura As AperturaCaja
+
+    ''' <summary>
+    ''' This station's register, printing its own queue on the fiscal printer, open.
+    ''' </summary>
+    Public Sub New()
+        IniciarSesion()
+        Dim programa As String = Path.Combine(Path.GetDirectoryName(GetType(ColaImpresionTests).Assembly.Location), "Presentacion.exe")
+        Dim serial As String = ConfigurationManager.OpenExeConfiguration(programa).AppSettings.Settings("TfhkaNet.Serial").Value
+        _efectivo = FormaDePago(Unico("EFECTIVO "))
+        _caja = ConfigurarCaja(My.Computer.Name, serial, {_efectivo})
+        _apertura = New CtrlAperturaCaja().ObtenerUltimaApertura(_caja.NumeroCaja)
+        If _apertura Is Nothing OrElse _apertura.Status <> "AB" Then _apertura = AbrirCaja(_caja, 0D)
+    End Sub
+
+    ''' <summary>
+    ''' A sale of the opening, invoiced and put in the register's print queue as the point of sale
+    ''' does; returns the invoice id.
+    ''' </summary>
+    Private Function VentaEnCola() As Integer
+        Dim factura As Integer = Venta()
+        Assert.True(New CtrlImpresora().GuardarDocumentoColaImpresion(New ColaImpresion With {
+            .Caja = _caja.NumeroCaja.ToString(), .Tipo = EnumTipos.EnumTipoColaImpresion.Factura, .Numero = factura,
+            .NumeroAperturaCaja = _apertura.NumeroApertura}))
+        Return factura
+    End Function
+
+    Private Function Venta() As Integer
+        Dim lote As Integer
+        Dim orden As Integer = Vender(_apertura, NuevoCliente().Codigo, ProductoConExistencia(5, lote), 2, 10D)
+        Return Facturar(orden, _apertura, New List(Of FacturaPago) From {Pago(_efectivo, 23.2, _apertura)})
+    End Function
+
+    Private Function UltimaFacturaImpresa() As Integer
+        Dim impresora As New CtrlImpresoraFiscal(_caja.TipoImpresoraFiscal, "COM1")
+        Dim ultima As Integer = impresora.ObtenerUltimaFactura(_caja.TipoImpresoraFiscal)
+        impresora.CerrarPuertoSerial()
+        Return ultima
+    End Function
+
+    <Fact>
+    Public Sub Programa_ImprimeCadaVentaDeLaColaUnaVez_YSuNumeroQuedaTrasReiniciar()
+        ' A fiscal printer in use has printed invoices before; a new journal has not.
+        If UltimaFacturaImpresa() <= 0 Then
+            Dim anterior As FacturaCab = New CtrlFactura().ObtenerItem(Venta())
+            Dim impresora As New CtrlImpresoraFiscal(_caja.TipoImpresoraFiscal, "COM1")
+            Assert.True(impresora.ImprimirFacturaFiscal(_caja.TipoImpresoraFiscal, anterior, anterior.Facturapago, 0, False))
+            impresora.CerrarPuertoSerial()
+        End If
+        Dim ultima As Integer = UltimaFacturaImpresa()
+        Dim facturas As Integer() = {VentaEnCola(), VentaEnCola()}
+
+        Dim salida As List(Of String) = ProgramaTests.Conducir("ESPERA=15")
+
+        Assert.Empty(ProgramaTests.Mensajes(salida))
+        Assert.Equal({ultima + 1, ultima + 2}, facturas.Select(Function(f) New CtrlFactura().ObtenerItem(f).NumeroFactura).ToArray())
+        Assert.Equal(ultima + 2, UltimaFacturaImpresa())
+
+        ' Started again, the program prints neither again and the numbers stay.
+        ProgramaTests.Conducir("ESPERA=6")
+
+        Assert.Equal(ultima + 2, UltimaFacturaImpresa())
+        Assert.Equal({ultima + 1, ultima + 2}, facturas.Select(Function(f) New CtrlFactura().ObtenerItem(f).NumeroFactura).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Programa_ReporteX_SeImprimeParaLaAperturaAbierta()
+        Dim anterior As Integer = CInt(Fila("SELECT COALESCE(MAX(ICOLA), 0) AS ICOLA FROM COLAIMPRESION")("ICOLA"))
+
+        Dim salida As List(Of String) = ProgramaTests.Conducir("tsbtnReporteX", "ESPERA=8")
+
+        Assert.Empty(ProgramaTests.Mensajes(salida))
+        Dim cola As Dictionary(Of String, Object) = Fila("SELECT ITIPODOCUMENTO, ICAJABITACORA, BPROCESADO FROM COLAIMPRESION WHERE ICOLA > @p0", anterior)
+        Assert.Equal(CInt(EnumTipos.EnumTipoColaImpresion.CierreX), CInt(cola("ITIPODOCUMENTO")))
+        Assert.Equal(_apertura.NumeroApertura, CInt(cola("ICAJABITACORA")))
+        Assert.True(CBool(cola("BPROCESADO")))
+    End Sub
+
+    ''' <summary>
+    ''' The opening is closed as the cash count closes it, so that the other program tests find the
+    ''' register closed.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim ctrl As New CtrlCaja()
+        Dim cierre As New Caja With {.NumeroCaja = _caja.NumeroCaja, .NumeroApertura = _apertura.NumeroApertura, .EstatusCaja = "CE",
+                                     .FechaCierre = Date.Now, .Usuario = EntidadNegocio.CMS.Configuracion.Usuario}
+        ConfirmandoMensajes(Sub() Assert.True(ctrl.GuardarCierre(cierre, ctrl.ObtenerMovimientosTipoPagos(_apertura.NumeroApertura))))
+    End Sub
+
+End Class
