@@ -3,7 +3,8 @@
 ''' which lives in the program's folder as the program does, and uses it as a user would: logs in
 ''' on frmLogin, then clicks on the main window, one at a time, each item named in the arguments
 ''' (its tab chosen first), reports the window it opens and closes it, and at the end closes the
-''' main window. Every message box is answered Yes and reported.
+''' main window. Every message box is answered Yes and reported; a notice (frmMensaje), which
+''' closes itself a few seconds after it is activated, is closed.
 ''' Arguments: [--menu] [USUARIO=login] [CLAVE=clave] item...; --menu goes to the program; an item
 ''' written ?item is only reported, not clicked; ESPERA=n leaves the program running n seconds.
 ''' Output: SESION window user | ITEM name enabled available | ABIERTO name type | NADA name | NOITEM name |
@@ -52,6 +53,9 @@ Module Conductor
             Dim texto As Reflection.FieldInfo = caja.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Console.WriteLine("MENSAJE " & caja.Text & ": " & If(texto Is Nothing, "", CStr(texto.GetValue(caja))))
             caja.DialogResult = DialogResult.Yes
+        Next
+        For Each aviso As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "frmMensaje" AndAlso f.Visible).ToList()
+            aviso.Close()
         Next
     End Sub
 
