@@ -3,9 +3,10 @@
 ''' which lives in the program's folder as the program does, and uses it as a user would: logs in
 ''' on frmLogin, then clicks on the main window, one at a time, each item named in the arguments
 ''' (its tab chosen first), reports the window it opens and closes it, and at the end closes the
-''' main window. Every message box is answered Yes and reported.
+''' main window. Every message box is answered Yes and reported; a notice (frmMensaje), which
+''' closes itself a few seconds after it is activated, is closed.
 ''' Arguments: [--menu] [USUARIO=login] [CLAVE=clave] item...; --menu goes to the program; an item
-''' written ?item is only reported, not clicked.
+''' written ?item is only reported, not clicked; ESPERA=n leaves the program running n seconds.
 ''' Output: SESION window user | PANTALLA window on-screen | ITEM name enabled available | ABIERTO name type |
 ''' VISIBLE name shown | NADA name | NOITEM name | MENSAJE caption: text | RECHAZO message | FALLO error | FIN.
 ''' </summary>
@@ -18,6 +19,7 @@ Module Conductor
     Private _sesion As Boolean
     Private _cerrando As Boolean
     Private _ocupado As Boolean
+    Private _esperarHasta As Date
 
     <STAThread>
     Function Main(ByVal args As String()) As Integer
@@ -51,6 +53,9 @@ Module Conductor
             Dim texto As Reflection.FieldInfo = caja.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
             Console.WriteLine("MENSAJE " & caja.Text & ": " & If(texto Is Nothing, "", CStr(texto.GetValue(caja))))
             caja.DialogResult = DialogResult.Yes
+        Next
+        For Each aviso As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "frmMensaje" AndAlso f.Visible).ToList()
+            aviso.Close()
         Next
     End Sub
 
@@ -89,7 +94,10 @@ Module Conductor
                 pantalla.Inflate(16, 16)
                 Console.WriteLine("PANTALLA " & principal.GetType().Name & " " & pantalla.Contains(principal.Bounds))
             End If
-            If _acciones.Count > 0 Then
+            If Date.Now < _esperarHasta Then Return
+            If _acciones.Count > 0 AndAlso _acciones.Peek().StartsWith("ESPERA=") Then
+                _esperarHasta = Date.Now.AddSeconds(CInt(_acciones.Dequeue().Substring(7)))
+            ElseIf _acciones.Count > 0 Then
                 Pulsar(principal, _acciones.Dequeue())
             Else
                 _cerrando = True
