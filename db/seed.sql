@@ -158,6 +158,14 @@ INSERT INTO PARAMETRO (CODIGO, DESCRIPCION, TIPODATO, LONGITUDDATO, VALOR, REQUE
     ('RUTA_REPORTES_COLA_IMPRESION', 'CARPETA DE LOS REPORTES DE LA COLA DE IMPRESION', 'T', 255, 'Reportes',   1, 1, 'COLAIMPRESION', 'OBVARIA'),
     ('CONSULTAR_FORMAPAGO_EN_CERO',  'EL CUADRE MUESTRA LAS FORMAS DE PAGO EN CERO',    'B', 1,   '0',          1, 1, 'CUADRECAJA',    'OBVARIA');
 
+-- The mail settings of the documents the program mails (ctrlParametro.ObtenerParametroCorreo):
+-- 1 purchase orders, 2 withholding vouchers. The documents are taken from the folder they are
+-- exported to (RUTA_DOCUMENTO_PDF above); the mail goes through the server of the program's
+-- configuration (system.net/mailSettings), VHOST where none is set.
+INSERT INTO PARAMETROCORREO (ITIPODOCUMENTO, RUTA_DOCUMENTO, NOMBRE_REMITENTE, CORREO_REMITENTE, CLAVECORREO_REMITENTE, VBODY, VHOST, VSUBJECT, VNOMBREDOCUMENTO) VALUES
+    (1, 'Documentos', 'FARMACIA', 'compras@farmacia.local', '', 'Orden de compra adjunta', '127.0.0.1', 'ORDEN DE COMPRA', 'ORDEN'),
+    (2, 'Documentos', 'FARMACIA', 'compras@farmacia.local', '', 'Comprobante de retencion adjunto', '127.0.0.1', 'COMPROBANTE DE RETENCION', 'RETENCION');
+
 -- The correlatives the correlatives form edits.
 INSERT INTO CORRELATIVO (VREFERENCIA, INUMERO) VALUES ('RETENCIONISLR', 0), ('RETENCIONIVA', 0);
 
@@ -249,11 +257,12 @@ INSERT INTO PRESENTACION (IPRESENTACION, VDESCRIPCION, BEDITABLE) VALUES (1, 'NO
 INSERT INTO PRINCIPIOACTIVO (IPRINCIPIOACTIVO, VDESCRIPCION, BEDITABLE) VALUES (1, 'NO DEFINIDO', 0);
 INSERT INTO TIPOPRODUCTO (ITIPO, VREFERENCIA, VDESCRIPCION, BEDITABLE) VALUES (1, 'ND', 'NO DEFINIDO', 0);
 
--- Tax rates; a new product takes id 1.
+-- Tax rates; a new product takes id 1, a new service item (frmProductoServicio) the rate 'N/A'.
 INSERT INTO ALICUOTA (IALICUOTA, VREFERENCIA, VDESCRIPCION, NALICUOTA) VALUES
     (1, 'E', 'EXENTO',   0),
     (2, 'G', 'GENERAL',  16),
-    (3, 'R', 'REDUCIDA', 8);
+    (3, 'R', 'REDUCIDA', 8),
+    (4, 'N/A', 'NO APLICA', 0);
 
 -- The reason a move between locations is recorded under (the first one the move takes).
 INSERT INTO MOTIVOAJUSTE (IMOTIVO, VDESCRIPCION, BEDITABLE) VALUES
@@ -343,7 +352,6 @@ INSERT INTO MENUOPCION (IOPCION, IOPCION_F, VTEXTO, VNOMBREVENTANA, VENSAMBLADO,
     (107, 1, 'COMISIONES', 'Presentacion.FMS.frmComisiones', 'Presentacion.FMS.dll', 7),
     (108, 1, 'ASIGNAR COMISION', 'Presentacion.FMS.frmAsignarComision', 'Presentacion.FMS.dll', 8),
     (109, 1, 'RENTABILIDAD', 'Presentacion.FMS.frmRentabilidad', 'Presentacion.FMS.dll', 9),
-    (110, 1, 'PAGO A PROVEEDORES', 'Presentacion.FMS.frmPagoProveedor', 'Presentacion.FMS.dll', 10),
     (111, 1, 'CUADRE DE CAJA', 'Presentacion.FMS.frmCuadreCaja', 'Presentacion.FMS.dll', 11),
     (201, 2, 'MARCAS', 'Presentacion.MMS.frmMarca', 'Presentacion.MMS.dll', 1),
     (202, 2, 'AJUSTE DE DETALLE DE PRODUCTO', 'Presentacion.MMS.frmAjusteDetalleProducto', 'Presentacion.MMS.dll', 2),
@@ -371,6 +379,12 @@ INSERT INTO MENUOPCION (IOPCION, IOPCION_F, VTEXTO, VNOMBREVENTANA, VENSAMBLADO,
     (506, 5, 'SINCRONIZACION', 'Presentacion.CMS.frmSincronizacion', 'Presentacion.CMS.dll', 6),
     (507, 5, 'RESPALDO DE BASE DE DATOS', 'Presentacion.CMS.frmRespaldoBD', 'Presentacion.CMS.dll', 7),
     (508, 5, 'IMPORTAR INVENTARIO', 'Presentacion.CMS.frmImportarInventario', 'Presentacion.CMS.dll', 8);
+
+-- The payables and receivables screen, opened with the argument frmVentanaPrincipal2 gives it; the
+-- payment of supplier invoices (frmPagoProveedor) is reached from the payables.
+INSERT INTO MENUOPCION (IOPCION, IOPCION_F, VTEXTO, VNOMBREVENTANA, VENSAMBLADO, IORDEN, VARGUMENTO) VALUES
+    (110, 1, 'CUENTAS POR PAGAR', 'Presentacion.FMS.frmCuentas', 'Presentacion.FMS.dll', 10, 'C'),
+    (112, 1, 'CUENTAS POR COBRAR', 'Presentacion.FMS.frmCuentas', 'Presentacion.FMS.dll', 12, 'V');
 
 -- The permission keys of those screens ("<Assembly>" + "<Namespace.Form>", as the 024 rows above),
 -- one access to each with every operation, held by the administrator role.

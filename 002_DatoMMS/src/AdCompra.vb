@@ -106,6 +106,7 @@ Public Class AdCompra
                 ' whole-number columns.
                 _CompraDet.CantidadFacturada = _DataReader.GetInt32(_DataReader.GetOrdinal("ICANTIDADFAC"))
                 _CompraDet.CantidadRecibida = _DataReader.GetInt32(_DataReader.GetOrdinal("ICANTIDADREC"))
+                _CompraDet.CantidadDevuelta = _DataReader.GetInt32(_DataReader.GetOrdinal("ICANTIDADDEV"))
                 _CompraDet.CantidadOrden = _DataReader.GetInt32(_DataReader.GetOrdinal("ICANTIDADOC"))
                 _CompraDet.CostoBruto = _DataReader.GetDecimal(_DataReader.GetOrdinal("NCOSTOBRUTO"))
                 _CompraDet.CostoNeto = _DataReader.GetDecimal(_DataReader.GetOrdinal("NCOSTONETO"))

@@ -89,7 +89,10 @@ Public Class EnumEstatus
         Nuevo = Abierta
         ACTIVO = Grabada
         Creada = Grabada
-        Creado = Grabada
+        ''' <summary>
+        ''' The state frmOrdenCompra2 opens for editing: an order just begun (TEMPORAL).
+        ''' </summary>
+        Creado = Abierta
         Generada = Grabada
         EMITIDA = Enviada
         Enviado = Enviada
@@ -117,11 +120,15 @@ Public Class EnumEstatus
         BORRADOR = Abierta
         Recepcion = Abierta
         Procesando = Abierta
-        INGRESADO = Grabada
-        Entrada_Inventario = Grabada
-        Procesada = Grabada
-        COMPLETADA = Ingresada
-        Cerrada = Ingresada
+        INGRESADO = Ingresada
+        Entrada_Inventario = Ingresada
+        Procesada = Ingresada
+        ''' <summary>
+        ''' A purchase whose goods were received into stock is recorded (Grabada): the returns
+        ''' catalogue lists purchases of this status.
+        ''' </summary>
+        COMPLETADA = Grabada
+        Cerrada = Grabada
         ANULADA = Eliminada
     End Enum
 

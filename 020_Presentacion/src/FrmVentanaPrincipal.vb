@@ -79,6 +79,8 @@ Public Class frmVentanaPrincipal
                     ' not appear inside NombreVentana.
                     nodo.Name = opcion.NombreVentana & "%" & opcion.Opcion
                     nodo.Tag = opcion.Ensamblado
+                    ' The argument the form's constructor takes, if any (see tstpMenuPrincipal_Click).
+                    nodo.AccessibleDescription = opcion.Argumento
                     nodo.Visible = False
                     ' The permission key is the assembly file name followed by the form's type
                     ' name, with no separator. For example, "Presentacion.FMS.dll" &
@@ -288,7 +290,10 @@ Public Class frmVentanaPrincipal
                         ' The name must be the form's full type name, including its namespace. If
                         ' the type is not found, CreateInstance returns Nothing and the next line
                         ' throws.
-                        Dim frm As FrmPlantilla = CType(ensambladoReflejado.CreateInstance(NombreFormulario), FrmPlantilla)
+                        ' An option with an argument hands it to the form's constructor, as
+                        ' frmVentanaPrincipal2 opens frmCuentas with "C" or "V".
+                        Dim argumentos As Object() = If(String.IsNullOrEmpty(nodo.AccessibleDescription), Nothing, New Object() {nodo.AccessibleDescription})
+                        Dim frm As FrmPlantilla = CType(ensambladoReflejado.CreateInstance(NombreFormulario, False, BindingFlags.Default, Nothing, argumentos, Nothing, Nothing), FrmPlantilla)
                         frm.MdiParent = Me
                         frm.Show()
                     Else

@@ -3,8 +3,8 @@ Imports Utilidad.Excepcion
 
 ''' <summary>
 ''' One option of the older shell's menu: a branch (Items holds its options) or a form, opened by
-''' its full type name (NombreVentana) from its assembly file (Ensamblado). Opcion is the option's
-''' code in the menu table.
+''' its full type name (NombreVentana) from its assembly file (Ensamblado), handed Argumento when
+''' its constructor takes one. Opcion is the option's code in the menu table.
 ''' </summary>
 Public Class OpcionMenu
 
@@ -14,6 +14,7 @@ Public Class OpcionMenu
     Public Property NombreVentana As String = ""
     Public Property Ensamblado As String = ""
     Public Property Opcion As Integer
+    Public Property Argumento As String = ""
 #End Region
 
 End Class
@@ -46,6 +47,7 @@ Public Class NodoMenu
                 opcion.Texto = dr.GetString(dr.GetOrdinal("VTEXTO"))
                 opcion.NombreVentana = dr.GetString(dr.GetOrdinal("VNOMBREVENTANA"))
                 opcion.Ensamblado = dr.GetString(dr.GetOrdinal("VENSAMBLADO"))
+                opcion.Argumento = dr.GetString(dr.GetOrdinal("VARGUMENTO"))
                 opciones.Add(opcion.Opcion, opcion)
                 padres.Add(New KeyValuePair(Of OpcionMenu, Integer)(opcion, dr.GetInt32(dr.GetOrdinal("IOPCION_F"))))
             End While

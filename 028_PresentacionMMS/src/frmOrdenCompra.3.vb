@@ -463,6 +463,8 @@ Partial Public Class frmOrdenCompra
         Plantilla.UtilidadPlantilla.LimpiarControles(gpSugerir)
         TbxProveedor.Text = ""
         btnDias.Enabled = True
+        ' The supplier grid was emptied above; adding a product reads its current row.
+        MostrarProveedores()
     End Sub
 
     Private Sub BloquearPantalla()

@@ -216,7 +216,8 @@ Partial Public Class frmRecepcionMercancia
         lblTotal.Text = "0.00"
     End Sub
     Private Sub MenuMaestro1_MenuNuevo(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuMaestro1.MenuNuevo
-
+        InicializarControles(Accion.Nuevo)
+        MenuMaestro1.ControlBotonesMenu(MenuMaestro.AccionMenu.Nuevo)
     End Sub
     Private Sub CargarOrdenCompra()
         _ordenSeleccionada = Nothing

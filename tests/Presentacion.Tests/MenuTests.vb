@@ -3,7 +3,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The older shell's menu as NodoMenu reads it from the database: every option must name a screen
-''' the shell can open (a FrmPlantilla with a constructor without arguments, in the assembly file
+''' the shell can open (a FrmPlantilla with a constructor taking the option's argument, if any, in the assembly file
 ''' named beside the program) under a permission key the first user holds, inside a branch.
 ''' </summary>
 Public Class MenuTests
@@ -24,7 +24,7 @@ Public Class MenuTests
                 Dim tipo As Type = Assembly.LoadFrom(Path.Combine(carpeta, opcion.Ensamblado)).GetType(opcion.NombreVentana)
                 Assert.True(tipo IsNot Nothing, opcion.NombreVentana)
                 Assert.True(tipo.IsSubclassOf(GetType(FrmPlantilla)), opcion.NombreVentana)
-                Assert.True(tipo.GetConstructor(Type.EmptyTypes) IsNot Nothing, opcion.NombreVentana)
+                Assert.True(tipo.GetConstructors().Any(Function(c) c.GetParameters().Length = If(opcion.Argumento = "", 0, 1)), opcion.NombreVentana)
                 Assert.True(ObjetosControlados.VerificarPermiso((opcion.Ensamblado & opcion.NombreVentana).ToUpper, TipoAcceso.Habilitado) = 1, opcion.NombreVentana)
             Next
         Next

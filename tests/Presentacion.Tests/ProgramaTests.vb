@@ -97,6 +97,14 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub VentanaAnterior_CuentasPorPagar_AbreLasCuentasConSuArgumento()
+        Dim salida As List(Of String) = Conducir("--menu", "Presentacion.FMS.frmCuentas%110")
+
+        Assert.Contains("ABIERTO Presentacion.FMS.frmCuentas%110 Presentacion.FMS.frmCuentas", salida)
+        Assert.Equal({"MENSAJE Salir: Desea Salir del Sistema.?"}, Mensajes(salida))
+    End Sub
+
+    <Fact>
     Public Sub VentanaAnterior_UsuarioSinRol_NoVeLasOpcionesDelMenu()
         Dim ctrl As New CtrlUsuario
         Dim sufijo As String = Guid.NewGuid().ToString("N").Substring(0, 10).ToUpper

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The purchase return screen (frmDevolucionCompra): an entered invoice found by its number, part
+''' The purchase return screen (frmDevolucionCompra): an entered invoice chosen from its catalogue, part
 ''' of a line returned from its lot to a location of a returns warehouse and processed, which moves
 ''' those units out of the stock they were received in.
 ''' </summary>
@@ -30,14 +30,12 @@ Public Class DevolucionCompraTests
         Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("LOSARTAN "), 10D, 50)).Single()
         Dim compra As Integer = RecepcionMercanciaTests.Recibir(proveedor, RecepcionMercanciaTests.OrdenEnviada(proveedor, producto, 6),
                                                                Unico("L"), 6, RecepcionMercanciaTests.UbicacionInicial)
-        Dim factura As String = New CtrlCompra().ObtenerCompra(compra).NumeroFactura
         Dim almacen As Integer
         Dim destino As Integer = UbicacionDeDevoluciones(almacen)
 
         Using frm As frmDevolucionCompra = Abrir(New frmDevolucionCompra)
-            Dim txtNroFactura As TextBox = Control(Of TextBox)(frm, "txtNroFactura")
-            txtNroFactura.Text = factura
-            Confirmando(Sub() Caracter(txtNroFactura, ChrW(13)), Sub(catalogo) Elegir(catalogo, compra.ToString(), "Id"))
+            ' The catalogue of the invoices that can be returned lists the received one.
+            Confirmando(Sub() Control(Of Button)(frm, "btnCatalogoFact").PerformClick(), Sub(catalogo) Elegir(catalogo, compra.ToString(), "Id"))
             Dim dgProductos As DataGridView = Control(Of DataGridView)(frm, "dgProductos")
             Assert.Equal(6, CInt(Assert.Single(dgProductos.Rows.Cast(Of DataGridViewRow)()).Cells("Column5").Value))
             EscribirYEnter(frm, dgProductos, 0, "Column6", 2)
@@ -57,6 +55,8 @@ Public Class DevolucionCompraTests
         Dim ctrl As New CtrlDevolucionCompra
         Dim devolucion As DevolucionCompraCab = Assert.Single(ctrl.ObtenerItems(proveedor.Descripcion, EnumBuscarPor.DevolucionCompra.Proveedor))
         Assert.Equal(2, Assert.Single(ctrl.ObtenerProductosDev(devolucion.NumeroDevolucion, compra)).CantidadDevolucion)
+        ' The invoice's line shows the units returned.
+        Assert.Equal(2, Assert.Single(ctrl.ObtenerProductosCompra(compra)).CantidadDevuelta)
     End Sub
 
 End Class

@@ -3,7 +3,8 @@ Imports System.IO
 ''' <summary>
 ''' The withholding monitor (frmMonitorCompraRetencion): the VAT withholding of an entered invoice,
 ''' ticked and generated, is exported as its voucher, mailed to the supplier through the mail
-''' server of the configuration with the mail settings of vouchers, and no longer pending.
+''' server of the configuration with the mail settings of vouchers a new installation holds, and no
+''' longer pending.
 ''' </summary>
 Public Class MonitorCompraRetencionTests
 
@@ -11,21 +12,8 @@ Public Class MonitorCompraRetencionTests
         IniciarSesion()
     End Sub
 
-    ''' <summary>
-    ''' The mail settings of withholding vouchers (document type 2): the sender, and the folder the
-    ''' vouchers are exported to (the RUTA_DOCUMENTO_PDF parameter), where the mail takes them from.
-    ''' No screen of the program writes them.
-    ''' </summary>
-    Private Shared Sub ParametrosCorreo()
-        Dim carpeta As String = New LogicaNegocio.RALBETO.ctrlParametro().ObtenerParametros("").Find(Function(x) x.Codigo = "RUTA_DOCUMENTO_PDF").Valor
-        Ejecutar("DELETE FROM PARAMETROCORREO WHERE ITIPODOCUMENTO = 2")
-        Ejecutar("INSERT INTO PARAMETROCORREO (ITIPODOCUMENTO, RUTA_DOCUMENTO, NOMBRE_REMITENTE, CORREO_REMITENTE, CLAVECORREO_REMITENTE, VBODY, VHOST, VSUBJECT, VNOMBREDOCUMENTO) " &
-                 "VALUES (2, @p0, 'FARMACIA', 'compras@farmacia.test', 'clave', 'Comprobante de retencion adjunto', 'farmacia.test', 'Comprobante de retencion', 'RETENCION')", carpeta)
-    End Sub
-
     <Fact>
     Public Sub frmMonitorCompraRetencion_ExportaYEnviaPorCorreoElComprobanteDeIVA()
-        ParametrosCorreo()
         Dim correo As String = Unico("ventas").ToLower() & "@drogueria.test"
         Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"}, correo:=correo, retencionIva:=75)
         Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("ENALAPRIL "), 10D, 40)).Single()
