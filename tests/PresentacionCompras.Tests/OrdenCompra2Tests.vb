@@ -21,7 +21,8 @@ Public Class OrdenCompra2Tests
         Using frm As frmOrdenCompra2 = Abrir(New frmOrdenCompra2)
             Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick())
             ' A new order opens its suppliers, Insert/Supr and its tool strip.
-            Assert.True(Control(Of ToolStrip)(frm, "ToolStrip1").Enabled)
+            Assert.True(Control(Of DataGridView)(frm, "dgProveedores").Enabled)
+            Assert.True(Campo(Of ToolStripButton)(frm, "TSBtnSugerir").Enabled)
             ' Only this test's supplier stays ticked.
             Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "DesmarcarTodosToolStripMenuProveedorItem").PerformClick())
             Dim dgProveedores As DataGridView = Control(Of DataGridView)(frm, "dgProveedores")
