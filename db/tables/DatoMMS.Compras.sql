@@ -241,9 +241,9 @@ CREATE TABLE IF NOT EXISTS ORDENCOMPRAAUDITORIA (
 );
 
 -- Purchases (goods received with their invoice). TESTATUS holds EnumEstatus.EstadoCompra (1 in
--- reception, 2 closed: received into stock, 3 entered, 4 annulled, 5 partly closed). Amounts are in bolivars and, with
--- the invoice's rate NTASAFACTURA, in dollars. BAUTOMATICO marks a purchase made from a supplier's
--- electronic invoice.
+-- reception, 2 closed with its goods in stock, 3 in inventory entry, 4 annulled, 5 partly closed).
+-- Amounts are in bolivars and, with the invoice's rate NTASAFACTURA, in dollars. BAUTOMATICO marks
+-- a purchase made from a supplier's electronic invoice.
 CREATE TABLE IF NOT EXISTS COMPRACAB (
     ICOMPRA             INT           NOT NULL AUTO_INCREMENT PRIMARY KEY,
     IORDENCOMPRA        INT           NOT NULL DEFAULT 0,
