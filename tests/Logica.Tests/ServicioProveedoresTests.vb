@@ -18,6 +18,8 @@ Public Class Entorno
     Private ReadOnly _servidor As ServicioWebProveedor.Servidor
 
     Public Sub New()
+        ' Each run's web service starts empty, as the database does: order ids start again.
+        If Directory.Exists(CarpetaServicioWeb) Then Directory.Delete(CarpetaServicioWeb, True)
         Directory.CreateDirectory(CarpetaServicioWeb)
         Directory.CreateDirectory(Trabajo)
         Environment.CurrentDirectory = Trabajo
