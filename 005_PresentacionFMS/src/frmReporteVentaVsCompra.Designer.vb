@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmReporteVentaVsCompra
-    Inherits System.Windows.Forms.Form
+    Inherits Presentacion.Plantilla.FrmPlantilla
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmReciboPago
-    Inherits System.Windows.Forms.Form
+    Inherits Presentacion.Plantilla.FrmPlantilla
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -2173,10 +2173,17 @@ BEGIN
     END WHILE;
 END$$
 
+-- The payment receipts: one per payment to a supplier (CUENTASPAGO of a payable document of
+-- CUENTAS, as frmPagoProveedor saves it), numbered by the payment, with the supplier and the
+-- document paid.
 DROP PROCEDURE IF EXISTS USP_CONREPORTERECIBOPAGO$$
 CREATE PROCEDURE USP_CONREPORTERECIBOPAGO()
 BEGIN
-    SELECT NRORECIBO, PROPIETARIO, NROCASA FROM RECIBOPAGO ORDER BY NRORECIBO;
+    SELECT g.IPAGO AS NRORECIBO, COALESCE(p.VDESCRIPCION, '') AS PROPIETARIO, c.VNRODOC AS NROCASA
+      FROM CUENTASPAGO g
+      JOIN CUENTAS c ON c.ICUENTA = g.ICUENTA AND c.VTIPO = 'C'
+      LEFT JOIN PROVEEDOR p ON p.IPROVEEDOR = c.IPROVEEDOR
+     ORDER BY g.IPAGO;
 END$$
 
 -- ---------------------------------------------------------------------------------------------

@@ -327,13 +327,6 @@ CREATE TABLE IF NOT EXISTS COMPRARETENCION (
     KEY IX_COMPRARETENCION_ICOMPRA (ICOMPRA)
 );
 
--- Payment receipts of the receipts report.
-CREATE TABLE IF NOT EXISTS RECIBOPAGO (
-    NRORECIBO   INT          NOT NULL AUTO_INCREMENT PRIMARY KEY,
-    PROPIETARIO VARCHAR(150) NOT NULL,
-    NROCASA     VARCHAR(20)  NOT NULL DEFAULT ''
-);
-
 -- Purchase returns: the header (TESTATUS: EnumEstatus.EstadoDevolucion; VNOTA the supplier's
 -- credit note), the lines returned of the purchase's lines (ITIPO: the reason, an item of TIPOLISTA
 -- list 51) and the stock each line takes out: from a lot in a location to a location of a

@@ -97,6 +97,15 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub VentanaAnterior_AbreLosRecibosDePagoYElReporteVentaVsCompra()
+        Dim salida As List(Of String) = Conducir("--menu", "Presentacion.MMS.frmReciboPago%210", "Presentacion.FMS.frmReporteVentaVsCompra%112")
+
+        Assert.Contains("ABIERTO Presentacion.MMS.frmReciboPago%210 Presentacion.MMS.frmReciboPago", salida)
+        Assert.Contains("ABIERTO Presentacion.FMS.frmReporteVentaVsCompra%112 Presentacion.FMS.frmReporteVentaVsCompra", salida)
+        Assert.Equal({"MENSAJE Salir: Desea Salir del Sistema.?"}, Mensajes(salida))
+    End Sub
+
+    <Fact>
     Public Sub VentanaAnterior_UsuarioSinRol_NoVeLasOpcionesDelMenu()
         Dim ctrl As New CtrlUsuario
         Dim sufijo As String = Guid.NewGuid().ToString("N").Substring(0, 10).ToUpper

@@ -1,7 +1,7 @@
 Imports Presentacion.Plantilla
 
 ''' <summary>
-''' A report filter screen handing frmReporte the report's path and the dates chosen.
+''' The report filter screens handing frmReporte the report's path and the dates chosen.
 ''' </summary>
 Public Class ReporteTests
 
@@ -21,6 +21,22 @@ Public Class ReporteTests
             Dim visor As Control = reporte.Controls.Cast(Of Control)().Single(Function(c) c.GetType().Name = "CrystalReportViewer")
             Assert.Contains("RptCuadreCaja.rpt", visor.Controls(0).Text)
             Assert.Contains("@FECHAF", visor.Controls(0).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmReporteVentaVsCompra_AbreElReporteConSuRutaYSusFechas()
+        Dim desde As Date = Date.Today.AddDays(-30)
+        Dim hasta As Date = Date.Today.AddDays(-2)
+        Using frm As frmReporteVentaVsCompra = Abrir(New frmReporteVentaVsCompra)
+            Control(Of DateTimePicker)(frm, "DateFechaInicio").Value = desde
+            Control(Of DateTimePicker)(frm, "DateFechaFin").Value = hasta
+            Confirmando(Sub() Control(Of MenuAceptarCancelar)(frm, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+        End Using
+        Using reporte As frmReporte = Application.OpenForms.OfType(Of frmReporte)().Single()
+            Assert.Equal("Reportes\RptVentaVsCompra.rpt", reporte.PathSource)
+            Assert.Equal({"@FECHAI", "@FECHAF"}, reporte.Parametros.Select(Function(p) p.NomParametro).ToArray())
+            Assert.Equal({CObj(desde), CObj(hasta)}, reporte.Parametros.Select(Function(p) p.Valor).ToArray())
         End Using
     End Sub
 
