@@ -37,6 +37,7 @@ Partial Class frmConfigurarCaja2
         Me.colPtoVenta = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.colPredeterminado = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.btnGuardarTipoPago = New System.Windows.Forms.Button()
+        Me.btnDisplay = New System.Windows.Forms.Button()
         Me.tlpTasa = New System.Windows.Forms.TableLayoutPanel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtTasa = New System.Windows.Forms.TextBox()
@@ -57,6 +58,7 @@ Partial Class frmConfigurarCaja2
         'GroupBox1: registers
         '
         Me.GroupBox1.Controls.Add(Me.dgCajas)
+        Me.GroupBox1.Controls.Add(Me.btnDisplay)
         Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.TabIndex = 0
@@ -134,6 +136,9 @@ Partial Class frmConfigurarCaja2
         Me.btnGuardarTipoPago.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.btnGuardarTipoPago.Name = "btnGuardarTipoPago"
         Me.btnGuardarTipoPago.Text = "Guardar Formas de Pago"
+        Me.btnDisplay.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.btnDisplay.Name = "btnDisplay"
+        Me.btnDisplay.Text = "Display de la Caja"
         '
         'tlpTasa
         '
@@ -197,6 +202,7 @@ Partial Class frmConfigurarCaja2
     Friend WithEvents colPtoVenta As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents colPredeterminado As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents btnGuardarTipoPago As System.Windows.Forms.Button
+    Friend WithEvents btnDisplay As System.Windows.Forms.Button
     Friend WithEvents tlpTasa As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtTasa As System.Windows.Forms.TextBox

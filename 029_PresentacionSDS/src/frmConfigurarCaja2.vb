@@ -113,6 +113,18 @@ Public Class frmConfigurarCaja2
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The pole display of the selected register (frmDisplay); a register not saved yet has none.
+    ''' The registers are read again after a save, so saving the grid keeps the new display.
+    ''' </summary>
+    Private Sub btnDisplay_Click(sender As Object, e As EventArgs) Handles btnDisplay.Click
+        Dim _caja As Caja = CajaSeleccionada()
+        If _caja Is Nothing OrElse _caja.NumeroCaja = 0 Then Exit Sub
+        Using _frmDisplay As New frmDisplay(_caja)
+            If _frmDisplay.ShowDialog(Me) = DialogResult.OK Then ObtenerCajas()
+        End Using
+    End Sub
+
     Private Sub btnActualizarTasa_Click(sender As Object, e As EventArgs) Handles btnActualizarTasa.Click
         Try
             Dim _tasa As Decimal

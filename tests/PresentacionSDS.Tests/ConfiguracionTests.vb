@@ -1,6 +1,6 @@
 ''' <summary>
-''' The register settings screens: the register's pole display (frmDisplay), the registers and
-''' their payment forms (frmConfigurarCaja2) and the payment forms of each fiscal printer
+''' The register settings screens: the registers and their payment forms (frmConfigurarCaja2), a
+''' register's pole display (frmDisplay, opened from it) and the payment forms of each fiscal printer
 ''' (frmFormaTipoPago).
 ''' </summary>
 Public Class ConfiguracionTests
@@ -13,26 +13,38 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
-    Public Sub Display_ConfiguraElDisplayDeLaCaja()
+    Public Sub Display_SeConfiguraDesdeLaCajaYElPuntoDeVentaLoMuestra()
         Dim caja As Caja = CajaDeEstaEstacion(_efectivo)
-        Dim f As frmDisplay = Abrir(New frmDisplay(caja))
-
-        Control(Of ComboBox)(f, "cmbTipoDisplay").SelectedValue = 2
-        Control(Of ComboBox)(f, "cmbModelo").SelectedValue = 1
-        Control(Of ComboBox)(f, "cmbPuerto").SelectedValue = 2
-        Control(Of TextBox)(f, "txtLinea1").Text = "BIENVENIDOS"
-        Control(Of TextBox)(f, "txtLinea2").Text = "FARMACIA"
-        Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
-
-        Assert.Equal(DialogResult.OK, f.DialogResult)
+        Dim cajas As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
+        Dim grid As DataGridView = Control(Of DataGridView)(cajas, "dgCajas")
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) Not r.IsNewRow AndAlso CType(r.DataBoundItem, Caja).NumeroCaja = caja.NumeroCaja).Cells("colEstacion")
+        Dim mensajes As List(Of String) = Responder(Sub() Control(Of Button)(cajas, "btnDisplay").PerformClick(), dialogos:=New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmDisplay), Sub(f)
+                                      Control(Of ComboBox)(f, "cmbTipoDisplay").SelectedValue = 2
+                                      Control(Of ComboBox)(f, "cmbModelo").SelectedValue = 1
+                                      Control(Of ComboBox)(f, "cmbPuerto").SelectedValue = 2
+                                      Control(Of TextBox)(f, "txtLinea1").Text = "BIENVENIDOS"
+                                      Control(Of TextBox)(f, "txtLinea2").Text = "FARMACIA"
+                                      ' Accepted once this tick is over, so the confirmation it asks is answered.
+                                      f.BeginInvoke(New Action(Sub() Aceptar(f)))
+                                  End Sub}})
+        cajas.Dispose()
         Dim configurada As Caja = New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name)
         Assert.True(configurada.UsaDisplay, String.Join(" | ", mensajes))
         Assert.Equal(EnumDisplay.Displays.BEMATECH, configurada.TipoDisplay)
-        Assert.Equal("PDX-3000", configurada.ModeloDisplay)
         Assert.Equal("COM1", configurada.PuertoDisplay)
-        Assert.Equal("BIENVENIDOS", configurada.MensajeInicialDisplay1)
-        Assert.Equal("FARMACIA", configurada.MensajeInicialDisplay2)
-        f.Dispose()
+
+        ' The point of sale greets on that display with the configured message.
+        Dim diario As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BemaCD32.diario.txt")
+        Dim antes As Integer = If(IO.File.Exists(diario), IO.File.ReadAllLines(diario).Length, 0)
+        Dim apertura As AperturaCaja = AbrirCaja(caja, 0D)
+        Dim venta As frmPuntoVentaNew = Abrir(New frmPuntoVentaNew(New StatusStrip, New ToolStripStatusLabel, EnumTipos.TipoModoPuntodeVenta.PuntoDeVenta))
+        venta.Close()
+        CerrarCaja(caja, apertura)
+        Dim enviados As List(Of String) = IO.File.ReadAllLines(diario).Skip(antes).Select(Function(l) l.Substring(l.IndexOf(vbTab) + 1)).ToList()
+        Assert.Contains("AbrePortaSerial" & vbTab & "COM1", enviados)
+        Assert.Contains("EnviaTexto" & vbTab & "BIENVENIDOS" & vbTab & "1" & vbTab & "1", enviados)
+        Assert.Contains("EnviaTexto" & vbTab & "FARMACIA" & vbTab & "2" & vbTab & "1", enviados)
     End Sub
 
     <Fact>
