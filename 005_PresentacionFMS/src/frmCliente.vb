@@ -157,6 +157,7 @@ Public Class frmCliente
 
 #Region "Eventos"
     Private Sub frmCliente_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgContactos)
         Inicializar()
         If _rifInicial <> String.Empty AndAlso _buscar Then
             BuscarCliente(_rifInicial)

@@ -172,6 +172,7 @@ Public Class frmCuentaBanco
     End Sub
 
     Private Sub frmCuentaBanco_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgCuentas)
         ' Order matters here. The bank list must be loaded before the bank combo binds to it, and
         ' all three combos are filled before the rows are bound so the stored ids have matching
         ' items.

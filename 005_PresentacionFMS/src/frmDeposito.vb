@@ -523,6 +523,7 @@ Public Class frmDeposito
 #Region "Eventos"
 
     Private Sub frmDeposito_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgDetalle)
         Try
             CargarComboCuenta()
             CargarComboBancos()

@@ -28,6 +28,7 @@ Public Class frmPagoProveedor
     ''' MostrarListaPagos runs first because the totals and cell locks need the grids bound.
     ''' </summary>
     Private Sub frmPagoProveedor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgFormaPagoProveedor)
         Try
             MostrarListaPagos()
 

@@ -51,6 +51,7 @@ Public Class frmImportarInventario
     End Sub
 
     Private Sub frmImportarInventario_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgProductos)
         lblVerde.BackColor = Color.LightGreen
         lblAmarillo.BackColor = Color.Yellow
         Me.HelpTopicID = 80

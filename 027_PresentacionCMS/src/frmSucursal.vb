@@ -159,6 +159,7 @@ Public Class frmSucursal
   End Sub
 
   Private Sub frmSucursal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Presentacion.Plantilla.CeldaComboValor.Aplicar(dgSucursales)
     Try
 
       ' Localities and companies must load before the combo columns are filled. The combo lists

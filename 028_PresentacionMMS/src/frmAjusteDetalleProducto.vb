@@ -86,6 +86,7 @@ Public Class frmAjusteDetalleProducto
     End Sub
 
     Private Sub frmAjusteDetalleProducto_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgInventario)
 
         If Me._desdeCompra Then
             ' The form is centred within the screen's working area, which excludes the taskbar.

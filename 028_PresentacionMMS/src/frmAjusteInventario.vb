@@ -60,6 +60,7 @@ Public Class frmAjusteInventario
     ''' run once for each.
     ''' </summary>
     Private Sub frmAjusteInventario_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load, MenuInsertarSuprimir1.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgInventario)
         Try
             ObtenerMotivoAjuste()
             ' The grid group stays disabled until Nuevo or Buscar enables it.

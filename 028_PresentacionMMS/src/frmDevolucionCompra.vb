@@ -43,6 +43,7 @@ Public Class frmDevolucionCompra
 
     End Sub
     Private Sub frmDevolucionCompra_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgInventario, dgProductos)
         Me.StartPosition = FormStartPosition.CenterParent
         Me.WindowState = FormWindowState.Maximized
 

@@ -30,6 +30,7 @@ Public Class frmProductoServicio
 #Region "Metodos"
 
     Private Sub frmProductoServicio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgProductoServicios)
         CargarComboIva()
         ObtenerTipoProveedor()
         MostrarTipoProveedor()

@@ -143,6 +143,7 @@ Partial Public Class frmRecepcionMercancia
     End Sub
 
     Private Sub frmRecepcionMercancia_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgInventario)
 
         Try
             Me.WindowState = Windows.Forms.FormWindowState.Maximized

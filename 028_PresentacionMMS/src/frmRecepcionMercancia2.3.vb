@@ -271,6 +271,7 @@ Partial Public Class frmRecepcionMercancia2
     ''' LimpiarPantalla must run before any purchase is shown because it creates _listMontoManual.
     ''' </summary>
     Private Sub frmRecepcionMercancia2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgInventario)
         Try
             CargarUbicacionesEngridInventario()
             BloquearPantalla()

@@ -361,6 +361,7 @@ Public Class frmUbicacion
     End Sub
 
     Private Sub frmUbicacion_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgUbicaciones)
         Try
             ' The warehouse combo is filled before the rows are bound, so each idAlmacen can be
             ' shown by its description.

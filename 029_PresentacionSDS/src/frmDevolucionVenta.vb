@@ -115,6 +115,7 @@ Public Class frmDevolucionVenta
     End Sub
 
     Private Sub frmDevolucionVenta_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgDetalle)
         ' The form is reset from the maximized state set in the designer to a normal window.
         MyBase.WindowState = FormWindowState.Normal
         LlenarComboDevolucion()

@@ -130,6 +130,7 @@ Public Class frmDevolucionVenta2
         _label = _contrllbl
     End Sub
     Private Sub frmDevolucionVenta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgDetalle)
         Control.CheckForIllegalCrossThreadCalls = False
         ' This overrides the Maximized state set in the designer.
         Me.WindowState = FormWindowState.Normal

@@ -60,6 +60,7 @@ Public Class frmFormaTipoPago
 
 #Region "Eventos"
     Private Sub frmFormaTipoPago_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgFormaTipoPago)
         Try
             CargarColumnas()
             ObtenerFormas()

@@ -170,6 +170,7 @@ Partial Public Class frmPagoVenta
     End Sub
 
     Private Sub frmPagoVenta_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgPagoPrincipal)
         Try
             _listParametro = New List(Of Parametro)
             _listParametro = _ctrlParametro.ObtenerParametros("")

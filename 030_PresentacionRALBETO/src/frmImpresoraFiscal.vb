@@ -16,6 +16,7 @@ Public Class frmImpresoraFiscal
     Private _listaModelos As New List(Of Impresora)
 
     Private Sub frmImpresoraFiscal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgImpresoraFiscal)
         Try
             dgImpresoraFiscal.AutoGenerateColumns = False
             _listaCajas = New CtrlCaja().ObtenerItems()

@@ -111,19 +111,20 @@ Friend Module Apoyo
 
     ''' <summary>
     ''' Types valor into a cell of the grid as a user does: the cell becomes current, is edited and
-    ''' the edit is committed, which raises CellEndEdit. A combo cell takes the value of the item
-    ''' chosen directly: Mono's grid parses a combo's shown text as the value itself, so an item
-    ''' picked in the editing combo is refused there.
+    ''' the edit is committed, which raises CellEndEdit. In a combo cell the item of that value is
+    ''' picked in the editing combo.
     ''' </summary>
     Public Sub Escribir(ByVal grid As DataGridView, ByVal fila As Integer, ByVal columna As String, ByVal valor As Object)
-        Dim celda As DataGridViewCell = grid.Rows(fila).Cells(columna)
-        grid.CurrentCell = celda
-        If TypeOf celda Is DataGridViewComboBoxCell Then
-            celda.Value = valor
-            Return
-        End If
+        grid.CurrentCell = grid.Rows(fila).Cells(columna)
         Assert.True(grid.BeginEdit(True), "No se pudo editar la celda " & columna)
-        grid.EditingControl.Text = CStr(valor)
+        Dim combo As ComboBox = TryCast(grid.EditingControl, ComboBox)
+        If combo Is Nothing Then
+            grid.EditingControl.Text = CStr(valor)
+        ElseIf combo.DataSource Is Nothing Then
+            combo.SelectedItem = valor
+        Else
+            combo.SelectedValue = valor
+        End If
         grid.NotifyCurrentCellDirty(True)
         Assert.True(grid.EndEdit(), "No se aceptó el valor de " & columna)
     End Sub

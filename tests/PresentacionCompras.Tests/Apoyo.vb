@@ -108,8 +108,9 @@ Friend Module Apoyo
         dg.BeginEdit(True)
         Select Case True
             Case TypeOf dg.EditingControl Is ComboBox
-                ' Mono's combo cell can't parse its editor's text back to the value, so the value
-                ' goes to the cell and the grid is told the edit ended, as it tells the form.
+                ' The value goes to the cell itself, as the receptions go to the seeded location,
+                ' which the lot grid's combo does not list; the grid is told the edit ended, as it
+                ' tells the form.
                 dg.CancelEdit()
                 dg.EndEdit()
                 dg.CurrentCell.Value = valor

@@ -103,15 +103,9 @@ Friend Module Apoyo
         dg.BeginEdit(True)
         Select Case True
             Case TypeOf dg.EditingControl Is ComboBox
-                ' Mono's combo cell can't parse its editor's text back to the value, so the value
-                ' goes to the cell and the grid is told the edit ended, as it tells the form.
-                dg.CancelEdit()
-                dg.EndEdit()
-                dg.CurrentCell.Value = valor
-                dg.GetType().GetMethod("OnCellEndEdit", BindingFlags.Instance Or BindingFlags.NonPublic) _
-                    .Invoke(dg, New Object() {New DataGridViewCellEventArgs(dg.CurrentCell.ColumnIndex, fila)})
-                Application.DoEvents()
-                Exit Sub
+                ' The item of that value is picked in the cell's editing combo.
+                Dim combo As ComboBox = CType(dg.EditingControl, ComboBox)
+                If combo.DataSource Is Nothing Then combo.SelectedItem = valor Else combo.SelectedValue = valor
             Case TypeOf dg.EditingControl Is TextBox
                 dg.EditingControl.Text = CStr(valor)
             Case TypeOf dg.CurrentCell Is IDataGridViewEditingCell
