@@ -23,6 +23,11 @@ INSERT INTO TIPOLISTA (ITIPO, VREFERENCIA, VDESCRIPCION, ITIPO_F) VALUES
     (69, 'MEDIOSCONTACTO',          'MEDIOS DE CONTACTO',              NULL),
     (88, 'MOTIVOSAJUSTEINVENTARIO', 'MOTIVOS DE AJUSTE DE INVENTARIO', NULL);
 
+-- The adjustment motive (a child of list 88) that the retail split, frmAjusteDetalleProducto,
+-- gives each of its lines (MotivoID 90) and lists in its Motivo column.
+INSERT INTO TIPOLISTA (ITIPO, VREFERENCIA, VDESCRIPCION, ITIPO_F) VALUES
+    (90, 'DETALLADO', 'DETALLADO DE PRODUCTO', 88);
+
 -- The origins of EnumTipos.OrigenAjuste.
 INSERT INTO ORIGENAJUSTE (IORIGEN, VDESCRIPCION) VALUES
     (83, 'VENTAS'),

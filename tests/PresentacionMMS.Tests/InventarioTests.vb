@@ -188,7 +188,8 @@ Public Class InventarioTests
         Dim idUnidad As Integer = Assert.Single(ctrl.ObtenerItemsLight(unidad, EnumBuscarPor.Producto.Descripcion)).Id
         Dim ubicacion As Ubicacion = CrearUbicacion()
         CrearExistencia(idCaja, ubicacion, 5)
-        Dim idMotivo As Integer = Motivo("DETALLADO")
+        ' A motive of the screen's own list (the adjustment motives among the attributes).
+        Dim idMotivo As Integer = New CtrlAjusteInventario().ObtenerMotivos().First().Id
         Using frm As frmAjusteDetalleProducto = Abrir(New frmAjusteDetalleProducto)
             Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
                         Sub(catalogo) FichaProductoTests.ElegirProducto(catalogo, descripcion))
