@@ -54,7 +54,7 @@ Public Class frmCalculadora
     Private Sub MenuAceptarCancelar1_MenuAceptar(sender As Object, e As EventArgs) Handles MenuAceptarCancelar1.MenuAceptar
         If txtResultado.Text = String.Empty Then Exit Sub
         RaiseEvent Resultado(CDbl(txtResultado.Text))
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub MenuAceptarCancelar1_MenuCancelar(sender As Object, e As EventArgs) Handles MenuAceptarCancelar1.MenuCancelar
@@ -63,7 +63,7 @@ Public Class frmCalculadora
     End Sub
 
     Private Sub MenuAceptarCancelar1_MenuSalir(sender As Object, e As EventArgs) Handles MenuAceptarCancelar1.MenuSalir
-        Me.Dispose()
+        Me.Close()
     End Sub
 #End Region
 

@@ -115,7 +115,7 @@ Public Class frmCalculadoraCTicket
         ' CDbl parses the formatted text back with the current culture.
         RaiseEvent Resultado(CDbl(txtResultado.Text))
 
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub MenuAceptarCancelar1_MenuCancelar(sender As Object, e As EventArgs) Handles MenuAceptarCancelar1.MenuCancelar
@@ -127,7 +127,7 @@ Public Class frmCalculadoraCTicket
     End Sub
 
     Private Sub MenuAceptarCancelar1_MenuSalir(sender As Object, e As EventArgs) Handles MenuAceptarCancelar1.MenuSalir
-        Me.Dispose()
+        Me.Close()
     End Sub
 #End Region
 

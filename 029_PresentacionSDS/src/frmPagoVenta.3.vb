@@ -176,8 +176,8 @@ Partial Public Class frmPagoVenta
     End Sub
 
     Private Sub MenuAceptarCancelar1_MenuSalir(sender As System.Object, e As System.EventArgs) Handles MenuAceptarCancelar1.MenuSalir
-        ' Dispose closes the form without setting DialogResult OK, so no payments are returned.
-        Me.Dispose()
+        ' Close ends the dialog without setting DialogResult OK, so no payments are returned.
+        Me.Close()
     End Sub
 
     Public Sub New(ByVal TotalFactura As Double, ByVal CodigoCliente As Integer, Optional ByVal Delivery As Boolean = False)
@@ -301,8 +301,9 @@ Partial Public Class frmPagoVenta
                     dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value = dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value / dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value
                 End If
 
-                ' A zero amount clears Cantidad instead of dividing.
-                If dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value = 0 And dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value > 0 Then
+                ' A zero amount clears Cantidad instead of dividing; a Cantidad already 0 is left as
+                ' it is, so the two columns do not set each other again.
+                If dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value = 0 And dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value > 0 AndAlso dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value <> 0 Then
                     dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value = 0
                 End If
 

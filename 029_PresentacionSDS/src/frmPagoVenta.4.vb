@@ -192,19 +192,21 @@ Partial Public Class frmPagoVenta
     End Sub
 
     Private Sub _frmcalculadora_Resultado(Resultado As Object) Handles _frmcalculadora.Resultado
-        AsignarMontoFilaActual(Resultado)
+        BeginInvoke(New Action(Of Object)(AddressOf AsignarMontoFilaActual), Resultado)
     End Sub
 
     Private Sub _frmcalculadoraticket_Resultado(Resultado As Object) Handles _frmcalculadoraticket.Resultado
-        AsignarMontoFilaActual(Resultado)
+        BeginInvoke(New Action(Of Object)(AddressOf AsignarMontoFilaActual), Resultado)
     End Sub
 
     Private Sub _frmcalculadoradenominacion_Resultado(Resultado As Object) Handles _frmcalculadoradenominacion.Resultado
-        AsignarMontoFilaActual(Resultado)
+        BeginInvoke(New Action(Of Object)(AddressOf AsignarMontoFilaActual), Resultado)
     End Sub
 
     ''' <summary>
-    ''' A calculator's result is the amount of the payment row chosen, when it may be edited.
+    ''' A calculator's result is the amount of the payment row chosen, when it may be edited. It is
+    ''' posted from the calculator's events, so it lands once the calculator has closed and this
+    ''' window is enabled again.
     ''' </summary>
     Private Sub AsignarMontoFilaActual(ByVal _monto As Object)
         If dgPagoPrincipal.CurrentRow Is Nothing OrElse Not dgPagoPrincipal.Enabled Then Exit Sub

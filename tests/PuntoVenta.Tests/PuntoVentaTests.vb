@@ -278,6 +278,70 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub Venta_UnPagoEnCeroYLuegoElMontoSeFactura()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Dim orden As Integer = CInt(OrdenAbierta().NumeroOrdendespacho)
+
+            ' The cash row takes 0 first, then the whole 116.00.
+            Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick(),
+                      Sub(dialogo)
+                          If dialogo.Name = "frmPagoVenta" Then
+                              Dim cedula As TextBox = Control(Of TextBox)(dialogo, "txtCedulaRif")
+                              cedula.Text = _cliente.Rif
+                              Apoyo.Tecla(cedula, Keys.Enter)
+                              Dim pagos As DataGridView = Control(Of DataGridView)(dialogo, "dgPagoPrincipal")
+                              Editar(pagos, pagos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, FacturaPago).IdTipoPago = _efectivo.IdTipoPago).Index, "Monto", 0)
+                          End If
+                          Pagar(dialogo, 116D, 0D)
+                      End Sub)
+
+            Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
+            Assert.NotEqual(0, idFactura)
+            Assert.Equal(116.0, New CtrlFactura().ObtenerItem(idFactura).Facturapago.Sum(Function(p) p.Monto), 2)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Venta_LaCalculadoraLlenaElPagoYEscDejaLaVentaUsable()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Dim monto As Double = 0
+            Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick(),
+                      Sub(dialogo)
+                          Select Case dialogo.Name
+                              Case "frmPagoVenta"
+                                  Dim cedula As TextBox = Control(Of TextBox)(dialogo, "txtCedulaRif")
+                                  cedula.Text = _cliente.Rif
+                                  Apoyo.Tecla(cedula, Keys.Enter)
+                                  Dim pagos As DataGridView = Control(Of DataGridView)(dialogo, "dgPagoPrincipal")
+                                  Dim fila As DataGridViewRow = pagos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, FacturaPago).IdTipoPago = _efectivo.IdTipoPago)
+                                  pagos.CurrentCell = fila.Cells("Monto")
+                                  ' F2 opens the calculator, answered below; Esc then leaves.
+                                  Apoyo.Tecla(dialogo, Keys.F2)
+                                  Application.DoEvents()
+                                  monto = CType(fila.DataBoundItem, FacturaPago).Monto
+                                  Apoyo.Tecla(dialogo, Keys.Escape)
+                              Case "frmCalculadora"
+                                  Control(Of TextBox)(dialogo, "txtOperacion").Text = "50+66"
+                                  Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                          End Select
+                      End Sub)
+
+            Assert.Equal(116.0, monto, 2)
+            ' Mono keeps a window it disabled for a dialog disabled until that dialog closes.
+            Dim habilitada As MethodInfo = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("IsEnabled", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public)
+            Assert.True(CBool(habilitada.Invoke(Nothing, New Object() {forma.Handle})))
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Venta_SinExistenciaSuficienteQuedaSinFacturar()
         Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
         Try
