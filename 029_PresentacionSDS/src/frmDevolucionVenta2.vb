@@ -30,6 +30,7 @@ Public Class frmDevolucionVenta2
     Private _IGTF As Decimal
     Private _status As StatusStrip
     Private _label As ToolStripLabel
+    Private _totalizando As Boolean
 #End Region
     Public Event ComenzandoImpresion(ByVal Titulo As String, ByVal Mensaje As String)
     Public Event FinalizandoImpresion()
@@ -531,9 +532,12 @@ Public Class frmDevolucionVenta2
     End Sub
     Private Sub dgDetalle_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgDetalle.CellValueChanged
         dgDetalle.Refresh()
-        If Not IsNothing(_facturaCab) Then
+        ' The EndEdit in cargarTotales commits the same cell again; that change is not totalled twice.
+        If Not IsNothing(_facturaCab) AndAlso Not _totalizando Then
             If dgDetalle.Rows.Count > 0 Then
+                _totalizando = True
                 cargarTotales()
+                _totalizando = False
             End If
         End If
     End Sub
