@@ -96,8 +96,9 @@ Public Class frmRptCobroNotas
                 cmbCaja.Text = "Todos"
             Else
                 cmbCaja.Enabled = True
-                ' The text is cleared so a value must be picked. Empty text matches no item.
+                ' The text and the choice are cleared so a value must be picked. Empty text matches no item.
                 cmbCaja.Text = ""
+                cmbCaja.SelectedIndex = -1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -112,6 +113,7 @@ Public Class frmRptCobroNotas
             Else
                 cmbFormaPago.Enabled = True
                 cmbFormaPago.Text = ""
+                cmbFormaPago.SelectedIndex = -1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -126,6 +128,7 @@ Public Class frmRptCobroNotas
             Else
                 cmbUsuario.Enabled = True
                 cmbUsuario.Text = ""
+                cmbUsuario.SelectedIndex = -1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

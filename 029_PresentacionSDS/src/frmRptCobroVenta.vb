@@ -103,6 +103,7 @@ Public Class frmRptCobroVenta
             Else
                 cmbCaja.Enabled = True
                 cmbCaja.Text = ""
+                cmbCaja.SelectedIndex = -1
             End If
         Catch ex As Exception
 
@@ -117,6 +118,7 @@ Public Class frmRptCobroVenta
             Else
                 cmbUsuario.Enabled = True
                 cmbUsuario.Text = ""
+                cmbUsuario.SelectedIndex = -1
             End If
 
         Catch ex As Exception

@@ -84,6 +84,7 @@ Public Class frmRptNotadeEntregaporVendedor
       Else
         cmbCaja.Enabled = True
         cmbCaja.Text = ""
+        cmbCaja.SelectedIndex = -1
       End If
     Catch ex As Exception
       MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -98,6 +99,7 @@ Public Class frmRptNotadeEntregaporVendedor
       Else
         cmbUsuario.Enabled = True
         cmbUsuario.Text = ""
+        cmbUsuario.SelectedIndex = -1
       End If
     Catch ex As Exception
       MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

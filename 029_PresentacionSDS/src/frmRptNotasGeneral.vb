@@ -165,6 +165,7 @@ Public Class frmRptNotasGeneral
             Else
                 cmbCaja.Enabled = True
                 cmbCaja.Text = ""
+                cmbCaja.SelectedIndex = -1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -180,6 +181,7 @@ Public Class frmRptNotasGeneral
             Else
                 cmbUsuario.Enabled = True
                 cmbUsuario.Text = ""
+                cmbUsuario.SelectedIndex = -1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -204,6 +206,7 @@ Public Class frmRptNotasGeneral
             Else
                 cmbFormaPago.Enabled = True
                 cmbFormaPago.Text = ""
+                cmbFormaPago.SelectedIndex = -1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

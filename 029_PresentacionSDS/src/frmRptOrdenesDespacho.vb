@@ -113,6 +113,7 @@ Public Class frmRptOrdenesDespacho
             Else
                 cmbCaja.Enabled = True
                 cmbCaja.Text = ""
+                cmbCaja.SelectedIndex = -1
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

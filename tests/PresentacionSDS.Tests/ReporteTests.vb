@@ -50,4 +50,29 @@ Public Class ReporteTests
         f.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub Reportes_FiltranPorLaPrimeraEntradaDeSuLista()
+        CajaDeEstaEstacion(FormaDePago("EFECTIVO"))
+        Dim pantallas As New Dictionary(Of Func(Of Form), String()) From {
+            {Function() New frmRptCobroNotas(), {"Caja", "FormaPago", "Usuario"}},
+            {Function() New frmRptNotasGeneral(), {"Caja", "FormaPago", "Usuario"}},
+            {Function() New frmRptCobroVenta(), {"Caja", "Usuario"}},
+            {Function() New frmRptNotadeEntregaporVendedor(), {"Caja", "Usuario"}},
+            {Function() New frmRptOrdenesDespacho(True), {"Caja"}}}
+        For Each pantalla As KeyValuePair(Of Func(Of Form), String()) In pantallas
+            For Each filtro As String In pantalla.Value
+                Dim f As Form = Abrir(pantalla.Key()())
+                ' Todos unticked, then the list's first entry picked.
+                Control(Of CheckBox)(f, "chk" & filtro).Checked = False
+                Control(Of ComboBox)(f, "cmb" & filtro).SelectedIndex = 0
+                Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
+
+                Dim reporte As Presentacion.FMS.frmReporte = Application.OpenForms.OfType(Of Presentacion.FMS.frmReporte)().SingleOrDefault()
+                Assert.True(reporte IsNot Nothing, f.Name & " " & filtro & ": " & String.Join(" | ", mensajes))
+                reporte.Dispose()
+                f.Dispose()
+            Next
+        Next
+    End Sub
+
 End Class
