@@ -758,6 +758,9 @@ Public Class frmAsociacion
 
         'limpiar la lista
         dgObjetosRelacionados.DataSource = Nothing
+        ' A fresh binding context, so the list bound again does not keep the position of a row
+        ' Quitar removed.
+        dgObjetosRelacionados.BindingContext = New BindingContext
 
         ' DataSource is set to Nothing above and then bound again. That rebind is what makes the
         ' grid show the changed list, because List(Of T) raises no change notifications. An empty

@@ -39,7 +39,7 @@ Public Class RolesTests
     ''' Opens frmRol, chooses the role and opens frmAsociacion with the given button; accion drives
     ''' frmAsociacion.
     ''' </summary>
-    Private Shared Sub DesdeElRol(ByVal idGrupo As Integer, ByVal boton As String, ByVal accion As Action(Of frmAsociacion))
+    Private Shared Function DesdeElRol(ByVal idGrupo As Integer, ByVal boton As String, ByVal accion As Action(Of frmAsociacion)) As List(Of String)
         Using v As New Ventanas
             Dim f As New frmRol
             Usar(f, Sub()
@@ -49,8 +49,9 @@ Public Class RolesTests
                         Control(Of Button)(f, boton).PerformClick()
                     End Sub)
             v.Verificar()
+            Return v.Mensajes
         End Using
-    End Sub
+    End Function
 
     <Fact>
     Public Sub RolUsuario_MarcarUnRolYGuardar_DaElRolAlUsuario()
@@ -125,6 +126,30 @@ Public Class RolesTests
         Dim grupo As New CtrlGrupo With {.GrupoActivo = New Grupo(2)}
         Assert.DoesNotContain(grupo.ObtenerAccesosGrupo(), Function(o) o.IdAcceso = acceso.IdAcceso)
         IniciarSesion()
+    End Sub
+
+    <Fact>
+    Public Sub Rol_QuitarElUltimoAccesoDeLaLista()
+        Dim grupo As New CtrlGrupo With {.GrupoActivo = New Grupo(2)}
+        Dim dados As Integer() = {AccesoDe("frmCorrelativo").IdAcceso, AccesoDe("frmParametro").IdAcceso}
+        For Each id As Integer In dados
+            Assert.True(grupo.ActualizarGrupoAccesos(2, id, True))
+        Next
+        Dim acceso As ObjetoControlado = Nothing
+        Dim mensajes As List(Of String) = DesdeElRol(2, "btnAccesos",
+            Sub(a)
+                Dim relacionados As DataGridView = Control(Of DataGridView)(a, "dgObjetosRelacionados")
+                acceso = CType(relacionados.Rows(relacionados.Rows.Count - 1).DataBoundItem, ObjetoControlado)
+                Seleccionar(Of ObjetoControlado)(relacionados, Function(o) o Is acceso)
+                Control(Of Button)(a, "btnQuitar").PerformClick()
+                Control(Of Button)(a, "btnAceptar").PerformClick()
+            End Sub)
+
+        Assert.Empty(mensajes.Where(Function(m) m.Contains("Parameter")))
+        Assert.Equal(dados.Where(Function(id) id <> acceso.IdAcceso), grupo.ObtenerAccesosGrupo().Select(Function(o) o.IdAcceso))
+        For Each id As Integer In dados
+            grupo.ActualizarGrupoAccesos(2, id, False)
+        Next
     End Sub
 
     <Fact>
