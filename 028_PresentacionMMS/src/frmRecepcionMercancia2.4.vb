@@ -336,6 +336,12 @@ Partial Public Class frmRecepcionMercancia2
 #Region "INVENTARIO"
 
     Private Sub dgInventario_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgInventario.CellEndEdit
+        ' Posted, so the grid finishes the key that ended the edit (Tab, Enter) and holds the
+        ' typed value before the lot is saved and the lots are bound again.
+        BeginInvoke(New Action(Of DataGridViewCellEventArgs)(AddressOf GuardarLoteEditado), e)
+    End Sub
+
+    Private Sub GuardarLoteEditado(ByVal e As DataGridViewCellEventArgs)
         Try
             Dim ctrlCompra As New CtrlCompra()
             Dim loteActual As Lote

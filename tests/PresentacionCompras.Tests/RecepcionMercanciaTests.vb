@@ -101,4 +101,34 @@ Public Class RecepcionMercanciaTests
         Assert.Equal(EnumEstatus.EstadoOrdenCompra.IngresadaTotal, New CtrlOrdenCompra3().ObtenerOrden(orden).Estatus)
     End Sub
 
+    <Fact>
+    Public Sub frmRecepcionMercancia2_ElLoteTecleadoConEnterYTabSeGuardaComoSeTeclea()
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
+        Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("ATORVASTATINA "), 10D, 100)).Single()
+        Dim orden As Integer = OrdenEnviada(proveedor, producto, 6)
+        Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick(),
+                Sub(dialogo)
+                    If TypeOf dialogo Is frmCatalagoPlus Then Elegir(dialogo, proveedor.Rif, "Rif") Else Totales(dialogo, frm)
+                End Sub)
+            Confirmando(Sub() Campo(Of ToolStripButton)(frm, "tsbOrdenCompra").PerformClick(), Sub(catalogo) Elegir(catalogo, orden.ToString(), "Id"))
+            Dim dgDetalle As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+            dgDetalle.CurrentCell = dgDetalle.Rows(0).Cells("ColProductoDescripcion")
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
+            Dim lote As String = Unico("L")
+            ' Each value typed in its cell and left with the key, as the grid gets it from its editor.
+            For Each paso As Object() In {New Object() {"ColLote", lote, Keys.Enter}, New Object() {"ColFechaExpira", "122030", Keys.Tab}, New Object() {"ColCantidad", "6", Keys.Tab}}
+                dg.CurrentCell = dg.Rows(0).Cells(CStr(paso(0)))
+                dg.BeginEdit(True)
+                dg.EditingControl.Text = CStr(paso(1))
+                dg.NotifyCurrentCellDirty(True)
+                GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dg, New Object() {paso(2)})
+                Application.DoEvents()
+            Next
+
+            Dim guardado As Lote = New CtrlCompra().ObtenerLotes(CType(dg.Rows(0).DataBoundItem, Lote).IdcompraDet).Single()
+            Assert.Equal({lote, "122030", "6"}, {guardado.Codigo, guardado.FechaExpira, CStr(guardado.Cantidad)})
+        End Using
+    End Sub
+
 End Class
