@@ -64,6 +64,7 @@ Partial Class frmConfigurarCaja2
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.Text = "Cajas"
         Me.dgCajas.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colNumeroCaja, Me.colEstacion, Me.colImpresora, Me.colCajaImpresora, Me.colTiquera, Me.colPullImpresion, Me.colCajaDelivery, Me.colFacturaDelivery, Me.colConsolidaDelivery, Me.colActivo})
+        Me.dgCajas.AllowUserToAddRows = False
         Me.dgCajas.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgCajas.Name = "dgCajas"
         Me.dgCajas.RowHeadersVisible = False
@@ -72,6 +73,7 @@ Partial Class frmConfigurarCaja2
         Me.colNumeroCaja.Name = "colNumeroCaja"
         Me.colNumeroCaja.ReadOnly = True
         Me.colEstacion.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+        Me.colEstacion.MinimumWidth = 120
         Me.colEstacion.DataPropertyName = "NombreEstacion"
         Me.colEstacion.HeaderText = "Estación"
         Me.colEstacion.Name = "colEstacion"

@@ -31,6 +31,7 @@ Public Class frmConfigurarCaja2
     Public Sub ObtenerCajas()
         Try
             _listaCajas = New System.ComponentModel.BindingList(Of Caja)(_ctrlCaja.ObtenerItems())
+            _listaCajas.Add(New Caja)
             dgCajas.DataSource = Nothing
             dgCajas.DataSource = _listaCajas
             ObtenerTipoPagos()
@@ -72,6 +73,14 @@ Public Class frmConfigurarCaja2
 
     Private Sub dgCajas_SelectionChanged(sender As Object, e As EventArgs) Handles dgCajas.SelectionChanged
         ObtenerTipoPagos()
+    End Sub
+
+    ''' <summary>
+    ''' The blank last line takes a new register: once a station is typed on it, another blank line
+    ''' follows (the grid's own new row is off, Mono's grid drops it when Tab leaves its first cell).
+    ''' </summary>
+    Private Sub dgCajas_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgCajas.CellEndEdit
+        If e.RowIndex = _listaCajas.Count - 1 AndAlso Trim(_listaCajas(e.RowIndex).NombreEstacion) <> "" Then _listaCajas.Add(New Caja)
     End Sub
 
     Private Sub dgCajas_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgCajas.DataError, dgTipoPagos.DataError

@@ -87,6 +87,31 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub ConfigurarCaja_DosCajasNuevasTecleadasConTabSeGuardan()
+        Dim estaciones As String() = {Unico("ESTACION"), Unico("ESTACION")}
+        Dim f As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgCajas")
+        Dim tab As Action = Sub()
+                                GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {Keys.Tab})
+                                Application.DoEvents()
+                            End Sub
+        ' Each register as the keyboard does it: the last (new) line's first cell clicked, Tab to the station, typed, Tab on.
+        For Each estacion As String In estaciones
+            grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells("colNumeroCaja")
+            tab()
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = estacion
+            grid.NotifyCurrentCellDirty(True)
+            tab()
+        Next
+
+        Responder(Sub() Guardar(f))
+
+        Assert.All(estaciones, Sub(e) Assert.NotNull(New CtrlCaja().ObtenerCajaPorEstacion(e)))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub FormaTipoPago_AsignaElTipoDePagoDeLaImpresora()
         Dim ctrl As New LogicaNegocio.FMS.CtrlTipoPago()
         ' The printer's own payment type 5, as the printer settings save it for fiscal printer 2.
