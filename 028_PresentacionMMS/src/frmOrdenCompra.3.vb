@@ -244,6 +244,12 @@ Partial Public Class frmOrdenCompra
     End Sub
 
     Private Sub dgProveedores_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgProveedores.CellEndEdit
+        ' Posted, so the grid finishes the key that ended the edit (Enter moves down a row) before
+        ' the prices and totals are worked out and the supplier grid is bound again.
+        BeginInvoke(New Action(Of DataGridViewCellEventArgs)(AddressOf ActualizarCompraProveedorEditada), e)
+    End Sub
+
+    Private Sub ActualizarCompraProveedorEditada(ByVal e As DataGridViewCellEventArgs)
         Try
 
             Dim ii As Integer = e.RowIndex

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The older purchase order and reception screens (frmOrdenCompra, frmRecepcionMercancia): a new
 ''' document (F7) leaves the screen ready to be filled; a new older order takes two products of a
-''' supplier and is saved.
+''' supplier and is saved; a supplier quantity typed then Enter is taken and saved.
 ''' </summary>
 Public Class ComprasAnterioresTests
 
@@ -30,6 +30,39 @@ Public Class ComprasAnterioresTests
         End Using
 
         Assert.Equal(6, CInt(Valor("SELECT SUM(d.ICANTIDAD) FROM ORDENCOMPRADET d JOIN ORDENCOMPRACAB c ON c.IORDENCOMPRA = d.IORDENCOMPRA WHERE c.IPROVEEDOR = @p0", proveedor.Id)))
+    End Sub
+
+    <Fact>
+    Public Sub frmOrdenCompra_CantidadDeProveedorConEnterSeTomaYSeGuarda()
+        Dim linea As ImportarInventarioProveedor = Fila(Unico("CEFALEXINA "), 4D, 20)
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
+        Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, linea).Single()
+        ' A second supplier offers the same product (same barcode), so Enter has a row to move down to.
+        Dim otra As ImportarInventarioProveedor = Fila(linea.Producto, 6D, 20)
+        otra.CodigoBarra = linea.CodigoBarra
+        ProductosImportados(NuevoProveedor({"I.E Orden Compra"}).Id, otra)
+        Using frm As frmOrdenCompra = Abrir(New frmOrdenCompra)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick())
+            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+                        Sub(catalogo) Elegir(catalogo, producto.ProductoDescripcion))
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgProveedores")
+            Dim idPrimero As Integer = CType(dg.Rows(0).DataBoundItem, InventarioProveedor).Proveedor.Id
+            ' Each supplier row's quantity typed and Enter pressed, as the grid gets it from its
+            ' editor: on the first row Enter moves down to the second. The save asks one for each.
+            For renglon As Integer = 0 To 1
+                dg.CurrentCell = dg.Rows(renglon).Cells("colCantidadp")
+                dg.BeginEdit(True)
+                dg.EditingControl.Text = CStr(3 - renglon)
+                dg.NotifyCurrentCellDirty(True)
+                GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dg, New Object() {Keys.Enter})
+                Application.DoEvents()
+            Next
+            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick(),
+                                                          Sub(lista) lista.Close())
+            Assert.Contains(mensajes, Function(m) m.Contains("Información guardada con exito"))
+            Cerrar(frm)
+            Assert.Equal(3, CInt(Valor("SELECT SUM(d.ICANTIDAD) FROM ORDENCOMPRADET d JOIN ORDENCOMPRACAB c ON c.IORDENCOMPRA = d.IORDENCOMPRA WHERE c.IPROVEEDOR = @p0", idPrimero)))
+        End Using
     End Sub
 
     <Fact>
