@@ -251,6 +251,12 @@ Partial Public Class frmRecepcionMercancia2
 #Region "DETALLE RECEPCION"
 
     Private Sub dgDetalle_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetalle.CellEndEdit
+        ' Posted, as the lot grid's edits are, so the grid finishes the key that ended the edit
+        ' (Enter) before the line is saved and the lines are bound again.
+        BeginInvoke(New Action(Of DataGridViewCellEventArgs)(AddressOf GuardarDetalleEditado), e)
+    End Sub
+
+    Private Sub GuardarDetalleEditado(ByVal e As DataGridViewCellEventArgs)
         Try
             Dim ctrlCompra As New CtrlCompra()
             Dim compraDetalle As CompraDet
@@ -264,13 +270,13 @@ Partial Public Class frmRecepcionMercancia2
                 ' returns focus to the same cell. It exits before ActualizarDetalleCompra, so the
                 ' rejected value is never stored.
                 If e.ColumnIndex = 8 Then
-                    compraDetalle = CType(dgDetalle.CurrentRow.DataBoundItem, CompraDet)
+                    compraDetalle = CType(dgDetalle.Rows(e.RowIndex).DataBoundItem, CompraDet)
                     If compraDetalle.Descuento > 100 Then
                         _celdadcto = True
 
                         MessageBox.Show("Dato Invalido", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
-                        CType(dgDetalle.CurrentRow.DataBoundItem, CompraDet).Descuento = _dctoant
+                        CType(dgDetalle.Rows(e.RowIndex).DataBoundItem, CompraDet).Descuento = _dctoant
                         dgDetalle.Refresh()
 
                         _regresarAFilaActual = True
@@ -286,7 +292,7 @@ Partial Public Class frmRecepcionMercancia2
                 ' Editing column 6 flags the cost as entered by hand and clears the dollar flag,
                 ' so the value in CostoBruto is used as typed.
                 If e.ColumnIndex = 6 Then
-                    compraDetalle = CType(dgDetalle.CurrentRow.DataBoundItem, CompraDet)
+                    compraDetalle = CType(dgDetalle.Rows(e.RowIndex).DataBoundItem, CompraDet)
                     compraDetalle.CostoEditado = True
                     compraDetalle.CostoDolar = False
                 End If
@@ -294,14 +300,14 @@ Partial Public Class frmRecepcionMercancia2
                 ' Editing column 7 makes that value the line's cost: CostoBruto is overwritten
                 ' with CostoBrutoD and the line is flagged as a dollar cost.
                 If e.ColumnIndex = 7 Then
-                    compraDetalle = CType(dgDetalle.CurrentRow.DataBoundItem, CompraDet)
+                    compraDetalle = CType(dgDetalle.Rows(e.RowIndex).DataBoundItem, CompraDet)
                     compraDetalle.CostoEditado = True
                     compraDetalle.CostoBruto = 0
                     compraDetalle.CostoBruto = compraDetalle.CostoBrutoD
                     compraDetalle.CostoDolar = True
                 End If
 
-                compraDetalle = CType(dgDetalle.CurrentRow.DataBoundItem, CompraDet)
+                compraDetalle = CType(dgDetalle.Rows(e.RowIndex).DataBoundItem, CompraDet)
 
                 If ctrlCompra.ActualizarDetalleCompra(compraDetalle) Then
                     dgDetalle.Refresh()
@@ -349,7 +355,7 @@ Partial Public Class frmRecepcionMercancia2
             ' Columns 0 to 2 save the batch and advance one cell right. Column 3 is the last
             ' editable column, so after saving, focus stays on it.
             If e.ColumnIndex = 0 Or e.ColumnIndex = 1 Or e.ColumnIndex = 2 Then
-                loteActual = CType(dgInventario.CurrentRow.DataBoundItem, Lote)
+                loteActual = CType(dgInventario.Rows(e.RowIndex).DataBoundItem, Lote)
                 If ctrlCompra.ActualizarLote(loteActual) Then
                     dgInventario.Refresh()
 
@@ -363,7 +369,7 @@ Partial Public Class frmRecepcionMercancia2
 
                 End If
             ElseIf e.ColumnIndex = 3 Then
-                loteActual = CType(dgInventario.CurrentRow.DataBoundItem, Lote)
+                loteActual = CType(dgInventario.Rows(e.RowIndex).DataBoundItem, Lote)
                 If ctrlCompra.ActualizarLote(loteActual) Then
                     dgInventario.Refresh()
 
@@ -654,10 +660,10 @@ Partial Public Class frmRecepcionMercancia2
             _filaAtualLote = dgInventario.CurrentRow.Index
             _celdaAtualLote = dgInventario.CurrentCell.ColumnIndex
 
-            ' Any pending batch edit is committed before the key is handled, so CellEndEdit saves
-            ' it before focus leaves the grid.
-            dgInventario.EndEdit()
+            ' Enter commits the pending batch edit, so CellEndEdit saves it before focus leaves
+            ' the grid; any other key is left to the grid, which starts an edit with it.
             If e.KeyCode = Keys.Enter Then
+                dgInventario.EndEdit()
                 e.SuppressKeyPress = True
                 dgDetalle.Focus()
                 dgDetalle.CurrentCell = dgDetalle.Rows(_filaAtual).Cells(_celdaAtual)

@@ -16,18 +16,44 @@ Public Class RecepcionMercanciaTests
     End Sub
 
     ''' <summary>
-    ''' An order of the supplier for the product, sent, as FrmOrdenCompra3 leaves it.
+    ''' An order of the supplier for the products, the same units each, sent, as FrmOrdenCompra3
+    ''' leaves it.
     ''' </summary>
-    Friend Shared Function OrdenEnviada(ByVal proveedor As Proveedor, ByVal producto As InventarioProveedor2, ByVal unidades As Integer) As Integer
+    Friend Shared Function OrdenEnviada(ByVal proveedor As Proveedor, ByVal producto As InventarioProveedor2, ByVal unidades As Integer,
+                                        ParamArray otros() As InventarioProveedor2) As Integer
         Dim ctrl As New CtrlOrdenCompra3
         Dim orden As New OrdenCompraCab3
         orden.Proveedor.Id = proveedor.Id
         orden.Id = ctrl.CrearOrden(orden)
-        producto.Pedido = unidades
-        ctrl.AgregarProductos(orden.Id, New List(Of InventarioProveedor2) From {producto})
+        Dim lineas As New List(Of InventarioProveedor2)(otros)
+        lineas.Insert(0, producto)
+        lineas.ForEach(Sub(p) p.Pedido = unidades)
+        ctrl.AgregarProductos(orden.Id, lineas)
         ctrl.GrabarOrden(orden.Id, EnumEstatus.EstadoOrdenCompra.Enviada)
         Return orden.Id
     End Function
+
+    ''' <summary>
+    ''' Types texto on the grid as the keyboard sends it: each key's key-down and character go to
+    ''' the control that has the keys, the grid or, once an edit has started, its editor.
+    ''' </summary>
+    Private Shared Sub Teclear(ByVal dg As DataGridView, ByVal texto As String)
+        Dim procesar As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each c As Char In texto
+            Dim destino As Control = If(dg.EditingControl, CType(dg, Control))
+            procesar.Invoke(destino, New Object() {Message.Create(destino.Handle, &H100, New IntPtr(AscW(Char.ToUpper(c))), IntPtr.Zero)})
+            procesar.Invoke(destino, New Object() {Message.Create(destino.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+            Application.DoEvents()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A key the grid takes from its editor itself (Tab, Enter).
+    ''' </summary>
+    Private Shared Sub Pulsar(ByVal dg As DataGridView, ByVal tecla As Keys)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dg, New Object() {tecla})
+        Application.DoEvents()
+    End Sub
 
     Private Shared Sub DobleClic(ByVal destino As Control)
         destino.GetType().GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic) _
@@ -116,18 +142,40 @@ Public Class RecepcionMercanciaTests
             dgDetalle.CurrentCell = dgDetalle.Rows(0).Cells("ColProductoDescripcion")
             Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
             Dim lote As String = Unico("L")
-            ' Each value typed in its cell and left with the key, as the grid gets it from its editor.
-            For Each paso As Object() In {New Object() {"ColLote", lote, Keys.Enter}, New Object() {"ColFechaExpira", "122030", Keys.Tab}, New Object() {"ColCantidad", "6", Keys.Tab}}
-                dg.CurrentCell = dg.Rows(0).Cells(CStr(paso(0)))
-                dg.BeginEdit(True)
-                dg.EditingControl.Text = CStr(paso(1))
-                dg.NotifyCurrentCellDirty(True)
-                GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dg, New Object() {paso(2)})
-                Application.DoEvents()
+            ' The lot cell clicked once, then each value typed on the cell the grid moves to and
+            ' left with the key.
+            dg.CurrentCell = dg.Rows(0).Cells("ColLote")
+            For Each paso As Object() In {New Object() {lote, Keys.Enter}, New Object() {"122030", Keys.Tab}, New Object() {"6", Keys.Tab}}
+                Teclear(dg, CStr(paso(0)))
+                Pulsar(dg, CType(paso(1), Keys))
             Next
 
             Dim guardado As Lote = New CtrlCompra().ObtenerLotes(CType(dg.Rows(0).DataBoundItem, Lote).IdcompraDet).Single()
             Assert.Equal({lote, "122030", "6"}, {guardado.Codigo, guardado.FechaExpira, CStr(guardado.Cantidad)})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmRecepcionMercancia2_LaCantidadRecibidaTecleadaConEnterSeGuardaEnSuLinea()
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
+        Dim productos As List(Of InventarioProveedor2) = ProductosImportados(proveedor.Id, Fila(Unico("ATORVASTATINA "), 10D, 100), Fila(Unico("LOSARTAN "), 5D, 100))
+        Dim orden As Integer = OrdenEnviada(proveedor, productos(0), 6, productos(1))
+        Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick(),
+                Sub(dialogo)
+                    If TypeOf dialogo Is frmCatalagoPlus Then Elegir(dialogo, proveedor.Rif, "Rif") Else Totales(dialogo, frm)
+                End Sub)
+            Confirmando(Sub() Campo(Of ToolStripButton)(frm, "tsbOrdenCompra").PerformClick(), Sub(catalogo) Elegir(catalogo, orden.ToString(), "Id"))
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+            Dim linea As CompraDet = CType(dg.Rows(0).DataBoundItem, CompraDet)
+
+            ' Enter moves the grid to the next line as it ends the edit.
+            dg.CurrentCell = dg.Rows(0).Cells("ColCantidadRecibida")
+            Teclear(dg, "4")
+            Pulsar(dg, Keys.Enter)
+
+            Dim guardadas As List(Of CompraDet) = New CtrlCompra().ObtenerDetalleCompra(CInt(Control(Of TextBox)(frm, "txtId").Text))
+            Assert.Equal({4, 6}, guardadas.OrderBy(Function(d) d.ProductoID <> linea.ProductoID).Select(Function(d) d.CantidadRecibida))
         End Using
     End Sub
 
