@@ -2122,12 +2122,13 @@ proc: BEGIN
     SELECT '' AS MENSAJE;
 END$$
 
--- The purchases made from a supplier's electronic invoice still in reception.
+-- The purchases made from a supplier's electronic invoice still in reception, each 'Abierta', the
+-- status the reception screen lights its Automatico button for.
 DROP PROCEDURE IF EXISTS USP_CONCOMPRACABAUTOMATICO$$
 CREATE PROCEDURE USP_CONCOMPRACABAUTOMATICO()
 BEGIN
     SELECT ICOMPRA, IORDENCOMPRA, VFACTURA, VCONTROL, IPROVEEDOR, BAUTOMATICO AS AUTOMATICO,
-           UFN_COM_ESTATUSCOMPRA(TESTATUS) AS VESTATUS
+           'Abierta' AS VESTATUS
       FROM COMPRACAB
      WHERE BAUTOMATICO = 1 AND TESTATUS IN (1, 3)
      ORDER BY ICOMPRA;

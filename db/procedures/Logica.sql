@@ -245,8 +245,9 @@ BEGIN
 END$$
 
 -- Makes each recorded invoice a purchase in reception (COMPRACAB with BAUTOMATICO) with a line
--- per invoice line (Tipo D) whose product is known by barcode or by the supplier's code; the
--- totals come from the summary line (Tipo S).
+-- per invoice line (Tipo D) whose product is known by barcode or by the supplier's code, its tax
+-- amount, and a blank lot for the reception screen to fill in (a service has none); the totals
+-- come from the summary line (Tipo S).
 DROP PROCEDURE IF EXISTS USP_INC_DETFACTURASPROVEEDOR$$
 CREATE PROCEDURE USP_INC_DETFACTURASPROVEEDOR()
 BEGIN
@@ -300,10 +301,13 @@ BEGIN
                 SET v_iva = IFNULL(FN_LOGICA_NUMERO(ExtractValue(v_xml, CONCAT(v_ruta, 'IVA'))), 0);
                 SET v_descuento = IFNULL(FN_LOGICA_NUMERO(ExtractValue(v_xml, CONCAT(v_ruta, 'PorcentajeDesc'))), 0);
                 INSERT INTO COMPRADET (ICOMPRA, IPRODUCTO, ICANTIDADFAC, NCOSTOBRUTO, NMONTODCTO, NCOSTONETO, NALICUOTA,
-                                       NPRECIOCOMPRA, NSUBTOTAL)
+                                       NPRECIOCOMPRA, NSUBTOTAL, NMONTOALICUOTA)
                 VALUES (v_compra, v_producto, ROUND(v_cantidad), v_precio, v_descuento,
                         IF(v_cantidad > 0, ROUND(v_neto / v_cantidad, 4), v_precio), v_iva,
-                        ROUND(IF(v_cantidad > 0, v_neto / v_cantidad, v_precio) * (1 + v_iva / 100), 4), v_neto);
+                        ROUND(IF(v_cantidad > 0, v_neto / v_cantidad, v_precio) * (1 + v_iva / 100), 4), v_neto,
+                        ROUND(v_neto * v_iva / 100, 4));
+                INSERT INTO COMPRALOTE (ICOMPRADET, IUBICACION, VLOTE, DFECHAEXP, ICANTIDAD)
+                SELECT LAST_INSERT_ID(), 1, '', NULL, 0 FROM PRODUCTO WHERE IPRODUCTO = v_producto AND BSERVICIO = 0;
             END IF;
             SET i = i + 1;
         END WHILE;

@@ -49,10 +49,10 @@ Friend Module Datos
 
     ''' <summary>
     ''' A supplier that takes its orders through the web service (the stand-in the tests start),
-    ''' with the login the stand-in accepts.
+    ''' with the login the stand-in accepts, and any other behaviours given.
     ''' </summary>
-    Public Function ProveedorServicioWeb() As Proveedor
-        Return NuevoProveedor({"I.E WebService", "I.E Orden Compra"}, New Dictionary(Of String, String) From {
+    Public Function ProveedorServicioWeb(ParamArray otros() As String) As Proveedor
+        Return NuevoProveedor({"I.E WebService", "I.E Orden Compra"}.Concat(otros).ToArray(), New Dictionary(Of String, String) From {
             {"VURL", UrlServicioWeb}, {"VURLWEBSERVICE", UrlServicioWeb}, {"VLOGIN", "farmacia"}, {"VPASSWORD", "clave2026"},
             {"VCONEXIONCLI", "CLIENTE-1"}, {"VCONEXIONPROV", "SEDE-1"}})
     End Function

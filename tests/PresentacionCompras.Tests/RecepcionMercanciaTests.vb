@@ -179,4 +179,49 @@ Public Class RecepcionMercanciaTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub frmRecepcionMercancia2_LaFacturaDescargadaDelProveedorSeMuestraEnAutomaticoConSuIvaYSeRecibe()
+        Dim proveedor As Proveedor = ProveedorServicioWeb("Factura")
+        Dim fila As ImportarInventarioProveedor = Datos.Fila(Unico("ATORVASTATINA "), 10D, 100)
+        Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, fila).Single()
+        Dim factura As String = Unico("W")
+        ' The supplier's web service has the invoice: 4 units at 10 with 12 % VAT.
+        Using servicioWeb As New ServicioWebLocal()
+            Dim archivo As String = IO.Path.Combine(servicioWeb.Carpeta, "Venta", "Factura.json")
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(archivo))
+            IO.File.WriteAllText(archivo, "[[{""Tipo"":""D"",""Codigo"":""" & factura & """,""Cantidad"":""4"",""CodigoBarra"":""" & fila.CodigoBarra &
+                                 """,""PrecioUnitario"":""10"",""IVA"":""12"",""TotalNetoPorRenglon"":""40"",""NumeroPedido"":""0""}," &
+                                 "{""Tipo"":""S"",""BaseImponible"":""40"",""TotalIVA"":""4.80"",""TotalFactura"":""44.80"",""Fecha"":""" & Date.Today.ToString("dd/MM/yyyy") & """}]]")
+            ' As the exchange service's download loop takes the supplier's invoices.
+            Dim cadena As String = Configuration.ConfigurationManager.ConnectionStrings("datos").ConnectionString
+            Dim servicio As New Logica.ServicioWeb(cadena, "Seguridad/Autenticacion", "Venta/Pedido")
+            servicio.IntercambioElectronicoWebService(New Logica.ServicioPrincipal(cadena, "Seguridad/Autenticacion", "Venta/Pedido").CargarProveedores() _
+                                                      .Single(Function(p) p.VRIF = proveedor.Rif), False, False, True)
+            IO.File.Delete(archivo)
+        End Using
+
+        Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
+            Dim automatico As ToolStripButton = Campo(Of ToolStripButton)(frm, "tsbAutomatico")
+            Assert.Equal(Color.LightGreen, automatico.BackColor)
+            Confirmando(Sub() automatico.PerformClick(), Sub(catalogo) Elegir(catalogo, factura, "NumeroFactura"))
+            Assert.Equal({"40.00", "4.80", "44.80"}, {"txtGravable", "txtImpuesto", "txtTotal"}.Select(Function(t) Control(Of TextBox)(frm, t).Text))
+            Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemModificar.PerformClick()
+            Dim dgDetalle As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+            Editar(dgDetalle, 0, "ColCantidadRecibida", 4)
+            dgDetalle.CurrentCell = dgDetalle.Rows(0).Cells("ColProductoDescripcion")
+            ' The line's blank lot is filled in.
+            Dim dgInventario As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
+            Assert.Equal(1, dgInventario.Rows.Count)
+            Editar(dgInventario, 0, "ColUbicacion", UbicacionInicial)
+            Editar(dgInventario, 0, "ColLote", Unico("L"))
+            Editar(dgInventario, 0, "ColFechaExpira", "12" & (Date.Today.Year + 2))
+            Editar(dgInventario, 0, "ColCantidad", 4)
+            Control(Of TextBox)(frm, "txtControl").Text = Unico("C")
+            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick(),
+                                                          Sub(dialogo) Totales(dialogo, frm))
+            Assert.Contains(mensajes, Function(m) m.Contains("Informacion Guardada con Exito"))
+        End Using
+        Assert.Equal(4, Existencia(producto.ProductoID, UbicacionInicial))
+    End Sub
+
 End Class
