@@ -201,9 +201,9 @@ Public Class RecepcionMercanciaTests
         End Using
 
         Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
-            Dim automatico As ToolStripButton = Campo(Of ToolStripButton)(frm, "tsbAutomatico")
-            Assert.Equal(Color.LightGreen, automatico.BackColor)
-            Confirmando(Sub() automatico.PerformClick(), Sub(catalogo) Elegir(catalogo, factura, "NumeroFactura"))
+            ' The Automatico button is lit; the search it opens is F8's, which the locked screen leaves usable.
+            Assert.Equal(Color.LightGreen, Campo(Of ToolStripButton)(frm, "tsbAutomatico").BackColor)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemBuscar.PerformClick(), Sub(catalogo) Elegir(catalogo, factura, "NumeroFactura"))
             Assert.Equal({"40.00", "4.80", "44.80"}, {"txtGravable", "txtImpuesto", "txtTotal"}.Select(Function(t) Control(Of TextBox)(frm, t).Text))
             Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemModificar.PerformClick()
             Dim dgDetalle As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
