@@ -157,15 +157,13 @@ Partial Public Class AdProducto
                 respuesta.CostoBruto = consulta.GetDecimal(consulta.GetOrdinal("NCOSTOBRUTO"))
 
                 respuesta.CostoNeto = consulta.GetDecimal(consulta.GetOrdinal("NCOSTONETO"))
-                ' PVP_ANT, PVP and PVF are all read from the same NPRECIO column, so every item
-                ' starts with the three prices equal. Later changes to one do not touch the
-                ' others.
+                ' PVP_ANT, PVP and PVF are all read from the same NPRECIO column; setting Dcto
+                ' then takes the discount off PVF and works out the margin (Rentabilidad).
                 respuesta.PVP_ANT = consulta.GetDecimal(consulta.GetOrdinal("NPRECIO"))
                 respuesta.PVP = consulta.GetDecimal(consulta.GetOrdinal("NPRECIO"))
                 respuesta.PVF = consulta.GetDecimal(consulta.GetOrdinal("NPRECIO"))
                 respuesta.Dcto = consulta.GetDecimal(consulta.GetOrdinal("DCTO"))
                 respuesta.Cantidad = consulta.GetInt32(consulta.GetOrdinal("ICANTIDAD"))
-                respuesta.Rentabilidad = consulta.GetDecimal(consulta.GetOrdinal("NRENTABILIDAD"))
                 respuesta.Costofarmacia = consulta.GetDecimal(consulta.GetOrdinal("NCOSTOFARMACIA"))
 
                 respuesta.Costoproveedor = consulta.GetDecimal(consulta.GetOrdinal("NCOSTOPROVEEDOR"))
@@ -316,7 +314,6 @@ Partial Public Class AdProducto
                 respuesta.PVF = consulta.GetDecimal(consulta.GetOrdinal("NPRECIO"))
                 respuesta.Dcto = consulta.GetDecimal(consulta.GetOrdinal("DCTO"))
                 respuesta.Cantidad = consulta.GetInt32(consulta.GetOrdinal("ICANTIDAD"))
-                respuesta.Rentabilidad = consulta.GetDecimal(consulta.GetOrdinal("NRENTABILIDAD"))
                 respuesta.Costofarmacia = consulta.GetDecimal(consulta.GetOrdinal("NCOSTOFARMACIA"))
 
                 respuesta.Costoproveedor = consulta.GetDecimal(consulta.GetOrdinal("NCOSTOPROVEEDOR"))

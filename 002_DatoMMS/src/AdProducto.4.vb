@@ -93,7 +93,7 @@ Partial Public Class AdProducto
                 Else
                     item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inactivo
                 End If
-                ' Ganancia and Rentabilidad both come from GANANCIA.
+                ' Rentabilidad is worked out from PVF and the cost when PVF and Dcto are set.
                 item.Ganancia = dataReader.GetDecimal(dataReader.GetOrdinal("GANANCIA"))
                 ' This procedure returns a single NCOSTO, so gross and net cost start out
                 ' equal.
@@ -107,7 +107,6 @@ Partial Public Class AdProducto
                 item.Dcto = dataReader.GetDecimal(dataReader.GetOrdinal("DCTO"))
                 item.Cantidad = dataReader.GetInt32(dataReader.GetOrdinal("ICANTIDAD"))
                 item.CantidadAlmacen = dataReader.GetInt32(dataReader.GetOrdinal("ICANTIDADALMACEN"))
-                item.Rentabilidad = dataReader.GetDecimal(dataReader.GetOrdinal("GANANCIA"))
                 item.Costofarmacia = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTOFARMACIA"))
                 item.Costoproveedor = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTOPROVEEDOR"))
                 ' True only when both supplier cost and pharmacy cost are strictly below PVF.

@@ -359,6 +359,7 @@ Partial Public Class AdProducto
                 oProd.CostoNeto = resultado.GetDecimal(resultado.GetOrdinal("NCOSTONETO"))
                 oProd.PVP_ANT = resultado.GetDecimal(resultado.GetOrdinal("NPRECIO_ANT"))
                 oProd.PVP_ACT = resultado.GetDecimal(resultado.GetOrdinal("NPRECIO"))
+                oProd.PVP = oProd.PVP_ACT
                 oProd.Ganancia = resultado.GetDecimal(resultado.GetOrdinal("GANANCIA"))
                 oProd.Dcto = resultado.GetDecimal(resultado.GetOrdinal("DCTO"))
                 oProd.Cantidad = resultado.GetInt32(resultado.GetOrdinal("ICANTIDAD"))

@@ -90,6 +90,7 @@ Partial Public Class AdProducto
                 oProducto.CostoNeto = dr.GetDecimal(dr.GetOrdinal("NCOSTONETO"))
                 oProducto.PVP_ANT = dr.GetDecimal(dr.GetOrdinal("NPRECIO_ANT"))
                 oProducto.PVP_ACT = dr.GetDecimal(dr.GetOrdinal("NPRECIO"))
+                oProducto.PVP = oProducto.PVP_ACT
                 oProducto.Ganancia = dr.GetDecimal(dr.GetOrdinal("GANANCIA"))
                 oProducto.Dcto = dr.GetDecimal(dr.GetOrdinal("DCTO"))
                 oProducto.Cantidad = dr.GetInt32(dr.GetOrdinal("ICANTIDAD"))
@@ -148,6 +149,7 @@ Partial Public Class AdProducto
                 oProducto.CostoNeto = dr.GetDecimal(dr.GetOrdinal("NCOSTONETO"))
                 oProducto.PVP_ANT = dr.GetDecimal(dr.GetOrdinal("NPRECIO_ANT"))
                 oProducto.PVP_ACT = dr.GetDecimal(dr.GetOrdinal("NPRECIO"))
+                oProducto.PVP = oProducto.PVP_ACT
                 oProducto.Ganancia = dr.GetDecimal(dr.GetOrdinal("GANANCIA"))
                 oProducto.Dcto = dr.GetDecimal(dr.GetOrdinal("DCTO"))
                 oProducto.Cantidad = dr.GetInt32(dr.GetOrdinal("ICANTIDAD"))

@@ -259,8 +259,10 @@ Public Class ProductoDet
         End Get
         Set(ByVal value As Decimal)
             ' Rounded on write, unlike PVP, PVP_ANT and PVP_ACT, which keep every decimal
-            ' given.
+            ' given. The discount off PVP and the margin follow from it.
             _pvf = Math.Round(value, 2)
+            _dcto = ObtenerDescuento(_pvf, _pvp)
+            _porcR = ObtenerRentabilidad(_pvf, _coston)
         End Set
     End Property
 
@@ -283,13 +285,18 @@ Public Class ProductoDet
             Return _porcR
         End Get
         Set(ByVal value As Decimal)
+            ' The margin sets PVF, and PVP becomes the price whose discount leaves that PVF
+            ' (the same share off a price as the margin).
             _porcR = Math.Round(value, 2)
+            _pvf = ObtenerPVFRent(_coston, _porcR)
+            _pvp = ObtenerPVFRent(_pvf, _dcto)
         End Set
     End Property
 
     Private _dcto As Decimal
     ''' <summary>
-    ''' Rounded on both write and read, so the stored field always holds two decimals.
+    ''' Rounded on both write and read, so the stored field always holds two decimals. PVF is
+    ''' PVP less this discount, and the margin follows.
     ''' </summary>
     Public Property Dcto() As Decimal
         Get
@@ -298,6 +305,8 @@ Public Class ProductoDet
         End Get
         Set(ByVal value As Decimal)
             _dcto = Math.Round(value, 2)
+            _pvf = ObtenerPVF(_pvp, _dcto)
+            _porcR = ObtenerRentabilidad(_pvf, _coston)
         End Set
     End Property
 
