@@ -226,16 +226,15 @@ Public Class frmDeposito
 #End Region
 
     ''' <summary>
-    ''' Sums every bound row's amount cell. An empty cell converts to 0. The lowercased name still
-    ''' finds "colMonto" because the column collection looks names up without regard to case. If a
-    ''' conversion fails, the error is shown and the function returns 0.
+    ''' Sums every bound row's amount cell. An empty cell converts to 0. The column is looked up
+    ''' by its name as given. If a conversion fails, the error is shown and the function returns 0.
     ''' </summary>
     Private Function SumarChequeDataGridView(ByVal nombre_Columna As String, ByVal Dgv As DataGridView) As Double
         Try
             Dim total As Double = 0.00
 
             For i As Integer = 0 To Dgv.RowCount - 1 Step 1
-                total += CDbl(Dgv(nombre_Columna.ToLower, i).Value)
+                total += CDbl(Dgv(nombre_Columna, i).Value)
             Next
             Return total
 

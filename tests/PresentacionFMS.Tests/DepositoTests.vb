@@ -66,4 +66,32 @@ Public Class DepositoTests
         Assert.Empty(Depositos(observacion))
     End Sub
 
+    <Fact>
+    Public Sub frmDeposito_GuardaUnDepositoConEfectivoYCheque()
+        Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
+        Dim observacion As String = Unico("CHEQUE ")
+        Using frm As frmDeposito = Abrir(New frmDeposito)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+            menu.mstpItemNuevo.PerformClick()
+            Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
+            Control(Of TextBox)(frm, "txtEfectivo").Text = "150"
+            Control(Of TextBox)(frm, "txtObservaciones").Text = observacion
+            Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.NoProcesado)
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+            Confirmando(Sub()
+                            Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
+                            Editar(dg, 0, "colBanco", cuenta.Banco.Id)
+                            Editar(dg, 0, "colCheque", "000123")
+                            Editar(dg, 0, "colMonto", "50")
+                        End Sub)
+            Assert.Equal(200D, CDec(Control(Of Label)(frm, "lblTotalDeposito").Text))
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+        End Using
+        Dim registrado As Deposito = Depositos(observacion).Single()
+        Assert.Equal(150D, New CtrlDetalleDeposito().VerDetDepositoEfectivo(registrado.Id, EnumTipos.TipoDeposito.Efectivo).Monto)
+        Dim cheque As DetalleDeposito = New CtrlDetalleDeposito().VerDetDepositoCheque(registrado.Id, EnumTipos.TipoDeposito.Cheque).Single()
+        Assert.Equal(50D, cheque.Monto)
+        Assert.Equal("000123", cheque.NumeroIdentificador)
+    End Sub
+
 End Class
