@@ -28,6 +28,14 @@ INSERT INTO TIPOLISTA (ITIPO, VREFERENCIA, VDESCRIPCION, ITIPO_F) VALUES
 INSERT INTO TIPOLISTA (ITIPO, VREFERENCIA, VDESCRIPCION, ITIPO_F) VALUES
     (90, 'DETALLADO', 'DETALLADO DE PRODUCTO', 88);
 
+-- The account kinds (list 1; frmCuentaBanco lists the items whose reference holds BCT) and the
+-- contact kinds of a customer (list 69, frmCliente), which no screen makes.
+INSERT INTO TIPOLISTA (VREFERENCIA, VDESCRIPCION, ITIPO_F) VALUES
+    ('BCT_CORRIENTE', 'CORRIENTE', 1),
+    ('BCT_AHORRO',    'AHORRO',    1),
+    ('MC_TELEFONO',   'TELEFONO',  69),
+    ('MC_CORREO',     'CORREO',    69);
+
 -- The origins of EnumTipos.OrigenAjuste.
 INSERT INTO ORIGENAJUSTE (IORIGEN, VDESCRIPCION) VALUES
     (83, 'VENTAS'),

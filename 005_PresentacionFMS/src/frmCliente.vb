@@ -118,6 +118,9 @@ Public Class frmCliente
     Private Sub MostrarContactos()
         dgContactos.AutoGenerateColumns = False
         dgContactos.DataSource = Nothing
+        ' A fresh binding context, so the list bound again does not keep the position of a
+        ' removed row.
+        dgContactos.BindingContext = New BindingContext
         dgContactos.DataSource = _contactos
     End Sub
 

@@ -22,11 +22,11 @@ Public Class BancoTests
     End Function
 
     ''' <summary>
-    ''' An account of a new bank saved through frmCuentaBanco.
+    ''' An account of a new bank saved through frmCuentaBanco, of a kind a new installation has.
     ''' </summary>
     Public Shared Function NuevaCuenta() As CuentaBanco
         Dim banco As Banco = NuevoBanco()
-        Dim tipo As Atributo = NuevoItemDeLista(EnumTipos.TipoLista.TipoCuenta, Unico("BCT"), "CORRIENTE")
+        Dim tipo As TipoCuenta = New CtrlCuentaBanco().ObtenerTiposDeCuentas().First()
         Dim numero As String = Unico("0102-")
         Using frm As frmCuentaBanco = Abrir(New frmCuentaBanco)
             Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgCuentas")

@@ -85,4 +85,33 @@ Public Class ClienteTests
         Assert.Equal("PRIMERO", _ctrl.ObtenerItems(rif, EnumBuscarPor.Cliente.Rif).Single().Nombre)
     End Sub
 
+    ''' <summary>
+    ''' Two contacts of the kinds a new installation has; Supr on the last one, the current row,
+    ''' leaves the first to be saved.
+    ''' </summary>
+    <Fact>
+    Public Sub frmCliente_QuitaConSuprElUltimoDeDosContactos()
+        Dim medios As List(Of Atributo) = _ctrl.ObtenerAtributos()
+        Dim rif As String = NuevoRif()
+        Using frm As frmCliente = Abrir(New frmCliente)
+            Control(Of TextBox)(frm, "txtRif").Text = rif
+            Tecla(Control(Of TextBox)(frm, "txtRif"), Keys.Enter)
+            Control(Of TextBox)(frm, "txtNombre").Text = "CLIENTE " & rif
+            Dim menu As MenuInsertarSuprimir = Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1")
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgContactos")
+            For i As Integer = 0 To 1
+                menu.mstpItemInsert.PerformClick()
+                Editar(dg, i, "colTipo", medios(i).Id)
+                Editar(dg, i, "colValor", "VALOR " & i)
+            Next
+            menu.mstpItemSupr.PerformClick()
+            Application.DoEvents()
+            Assert.Equal(1, dg.Rows.Count)
+            Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+        End Using
+        Dim contacto As ClienteContacto = _ctrl.ObtenerClienteContacto(_ctrl.ObtenerItems(rif, EnumBuscarPor.Cliente.Rif).Single().Codigo).Single()
+        Assert.Equal(medios(0).Id, contacto.IContacto)
+        Assert.Equal("VALOR 0", contacto.ValorContacto)
+    End Sub
+
 End Class
