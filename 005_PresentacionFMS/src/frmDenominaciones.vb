@@ -77,8 +77,10 @@ Public Class frmDenominaciones
     Private Sub LlenarGrid()
 
         ' Clearing the source first forces a rebind, because a List raises no change events and
-        ' rebinding the same list alone would not show added or removed items.
+        ' rebinding the same list alone would not show added or removed items. A fresh binding
+        ' context keeps the position of a removed row from outliving it.
         dgDenominaciones.DataSource = Nothing
+        dgDenominaciones.BindingContext = New BindingContext
         dgDenominaciones.AutoGenerateColumns = False
         dgDenominaciones.DataSource = _lstDenominaciones
 

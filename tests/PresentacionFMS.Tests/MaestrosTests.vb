@@ -25,6 +25,22 @@ Public Class MaestrosTests
     End Sub
 
     <Fact>
+    Public Sub frmDenominaciones_QuitaUnaFilaSinGuardarYMuestraLasDemas()
+        Dim descripcion As String = Unico("MONEDA ")
+        Using frm As frmDenominaciones = Abrir(New frmDenominaciones)
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgDenominaciones")
+            Dim menu As MenuInsertarSuprimir = Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1")
+            menu.mstpItemInsert.PerformClick()
+            Editar(dg, dg.Rows.Count - 1, "Column2", descripcion)
+            Dim filas As Integer = dg.Rows.Count
+            menu.mstpItemInsert.PerformClick()
+            Confirmando(Sub() menu.mstpItemSupr.PerformClick())
+            Assert.Equal(filas, dg.Rows.Count)
+            Assert.Equal(descripcion, dg.Rows(filas - 1).Cells("Column2").Value)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub frmTipoGasto_GuardaUnTipoDeGasto()
         Dim descripcion As String = Unico("PAPELERIA ")
         Using frm As frmTipoGasto = Abrir(New frmTipoGasto)
