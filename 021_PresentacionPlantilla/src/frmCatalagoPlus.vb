@@ -454,7 +454,7 @@ Partial Public Class frmCatalagoPlus
             Me._listaproveedores = value
         End Set
     End Property
-    Dim _ctrlOrdenCompra2 As CtrlOrdenCompra2
+    Dim _ctrlOrdenCompra2 As New CtrlOrdenCompra2
     Public Sub New(ByVal _catalodo As EnumCatalago.Catalogo, ByVal Optional idColumnaBuscarPorDefecto As Integer = 1, ByVal Optional multiSeleccion As Boolean = False, ByVal Optional idColumnasInvisibles() As Integer = Nothing, ByVal Optional filtro As Object = Nothing, ByVal Optional idProv As Integer = 0, ByVal Optional listaproveedoresp As List(Of CatalogoProductosProveedor) = Nothing)
         InitializeComponent()
         Me._miCatalago = _catalodo

@@ -148,7 +148,7 @@ Partial Public Class frmOrdenCompra2
                 listaCatalogoProductosProveedores.Add(New EntidadNegocio.MMS.CatalogoProductosProveedor(Lista.Producto, Lista.Proveedor, Lista.Provee, Lista.Fecha, Lista.Cantidad, Lista.Precio, Lista.PrecioEmpaque, False, CByte(EntidadNegocio.General.EnumEstatus.EstadoCatalogoProductoProveedor.ENPREPARACION)))
             Next
 
-            Dim catalogo As New Plantilla.frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.ORDENCOMPRA, 3, False, {6}, "Orden Compra", 0, listaCatalogoProductosProveedores)
+            Dim catalogo As New Plantilla.frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.Producto, 3, False, {6}, "Orden Compra", 0, listaCatalogoProductosProveedores)
             catalogo.ShowDialog()
 
             If catalogo.DialogResult = Windows.Forms.DialogResult.OK Then

@@ -49,4 +49,34 @@ Public Class OrdenCompra2Tests
         Assert.Equal(6, Assert.Single(New CtrlOrdenCompra3().ObtenerDetalleMonitor(hija.Id)).Cantidad)
     End Sub
 
+    <Fact>
+    Public Sub frmOrdenCompra2_InsertaDelCatalogoProductosDeLosProveedoresTildados()
+        Dim proveedores As Proveedor() = {NuevoProveedor({"I.E Orden Compra"}), NuevoProveedor({"I.E Orden Compra"})}
+        Dim productos As String() = {Unico("IBUPROFENO "), Unico("OMEPRAZOL ")}
+        ProductosImportados(proveedores(0).Id, Fila(productos(0), 5D, 30))
+        ProductosImportados(proveedores(1).Id, Fila(productos(1), 7D, 30))
+        Using frm As frmOrdenCompra2 = Abrir(New frmOrdenCompra2)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick())
+            Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "DesmarcarTodosToolStripMenuProveedorItem").PerformClick())
+            Dim dgProveedores As DataGridView = Control(Of DataGridView)(frm, "dgProveedores")
+            For Each proveedor As Proveedor In proveedores
+                ProveedorTests.Marcar(dgProveedores, FilaDe(dgProveedores, "colDesProd", proveedor.Descripcion), "conSeleccionado")
+            Next
+            ' Insert opens the catalogue of the ticked suppliers' products; each pick becomes a line.
+            For Each producto As String In productos
+                Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+                            Sub(catalogo) Elegir(catalogo, producto))
+            Next
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgProductos")
+            Assert.Equal(productos.OrderBy(Function(p) p), dg.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Column7").Value)).OrderBy(Function(p) p))
+            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick())
+            Assert.Contains(mensajes, Function(m) m.Contains("Información guardada con exito"))
+            Cerrar(frm)
+        End Using
+        Dim ordenes As List(Of OrdenCompraCab2) = New CtrlOrdenCompra2().ObtenerMonitorOrdenCompra()
+        For Each proveedor As Proveedor In proveedores
+            Assert.Single(New CtrlOrdenCompra3().ObtenerDetalleMonitor(ordenes.Single(Function(o) o.Proveedor.Id = proveedor.Id).Id))
+        Next
+    End Sub
+
 End Class
