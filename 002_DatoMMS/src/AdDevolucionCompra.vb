@@ -127,7 +127,7 @@ Public Class AdDevolucionCompra
                 _NewDevolucionDet.CostoBruto = NewDetCompra.CostoBruto
                 _NewDevolucionDet.CostoNeto = NewDetCompra.CostoNeto
                 _NewDevolucionDet.Iva = New Iva
-                _NewDevolucionDet.Iva.Valor = NewDetCompra.Iva.Valor
+                _NewDevolucionDet.Iva.Valor = NewDetCompra.porcentajeIVA
                 _NewDevolucionDet.Descuentos = NewDetCompra.Descuentos
 
                 _ListadoProductosDevolucion.Add(_NewDevolucionDet)

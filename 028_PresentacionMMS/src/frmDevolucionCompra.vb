@@ -354,6 +354,14 @@ Public Class frmDevolucionCompra
             Combo.DataSource = _ctrlUbicacion.ObtenerItems(CType(Me.cellComboBox.SelectedItem, EntidadNegocio.MMS.Almacen).Id, EntidadNegocio.General.EnumBuscarPor.Ubicacion.PorAlmacen)
             Combo.DisplayMember = "Descripcion"
             Combo.ValueMember = "Id"
+            ' .NET hands a column's list to the cells the grid already has; Mono only to new ones.
+            For Each fila As DataGridViewRow In dgInventario.Rows
+                With CType(fila.Cells(8), DataGridViewComboBoxCell)
+                    .DataSource = Combo.DataSource
+                    .DisplayMember = Combo.DisplayMember
+                    .ValueMember = Combo.ValueMember
+                End With
+            Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -460,9 +468,11 @@ Public Class frmDevolucionCompra
             Case 7
 
                 ' Only the destination-warehouse column captures the combo. The location list for
-                ' column 8 is then filtered by the warehouse picked.
+                ' column 8 is then filtered by the warehouse picked, and at once by the one the combo
+                ' opens on (Mono's combo may open on the only item, so picking it changes nothing).
                 Me.cellComboBox = TryCast(e.Control, ComboBox)
                 AddHandler cellComboBox.SelectedIndexChanged, AddressOf Me.ChangeComboBoxIndex
+                ChangeComboBoxIndex()
         End Select
     End Sub
     Private Sub ChangeComboBoxIndex()
