@@ -8,6 +8,10 @@ Public Class ReciboPagoTests
         IniciarSesion()
     End Sub
 
+    Private Shared Function SaldoDe(ByVal proveedor As Proveedor) As Decimal
+        Return New CtrlProveedor().ObtenerItemFull(proveedor.Rif, EnumBuscarPor.Proveedor.CodigoProveedor).Saldo
+    End Function
+
     <Fact>
     Public Sub frmReciboPago_ListaElReciboDeUnaCompraPagada()
         Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
@@ -17,8 +21,11 @@ Public Class ReciboPagoTests
         Dim factura As String = New CtrlCompra().ObtenerCompra(compra).NumeroFactura
         Dim cuentas As New LogicaNegocio.FMS.CtrlCuentasPorPagar
         Dim documento As EntidadNegocio.FMS.CuentasPorPagar = cuentas.ObtenerCuentasPorPagar("C", "VES", proveedor.Id, "TODOS").Single(Function(d) d.NroDocumento = factura)
+        Assert.Equal(documento.Saldo, SaldoDe(proveedor))
         Assert.True(cuentas.GuardarPagoProveedor2(New List(Of EntidadNegocio.FMS.CuentasPorPagar) From {documento},
             New List(Of EntidadNegocio.FMS.FormaPagoProveedor) From {New EntidadNegocio.FMS.FormaPagoProveedor With {.Formapago = 1, .Monto = documento.Saldo, .Tasa = 1D}}))
+        ' The payment takes the invoice off the supplier's balance.
+        Assert.Equal(0D, SaldoDe(proveedor))
 
         Using frm As frmReciboPago = Abrir(New frmReciboPago)
             Dim recibo As ReciboPago = Control(Of DataGridView)(frm, "dgRecibos").Rows.Cast(Of DataGridViewRow)().
