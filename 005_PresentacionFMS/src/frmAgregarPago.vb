@@ -140,7 +140,9 @@ Public Class frmAgregarPago
             ' Binding the DataSources above selects the first item of each list, which fires the
             ' TextChanged handlers and may enable or fill fields. That is why the disable and
             ' reset steps come after the bindings. This placeholder matches no branch in
-            ' cmbTipoPago_TextChanged, so no field is enabled.
+            ' cmbTipoPago_TextChanged, so no field is enabled. The selection is cleared first, as
+            ' .NET clears it for a text no item has (Mono keeps it), so any item picked is a change.
+            cmbTipoPago.SelectedIndex = -1
             cmbTipoPago.Text = "Seleccione un Pago"
 
             txtCodigo.Enabled = False
@@ -217,6 +219,7 @@ Public Class frmAgregarPago
 
             ' Returns the form to the state Load leaves it in without closing it. Keep these steps
             ' in step with Load.
+            cmbTipoPago.SelectedIndex = -1
             cmbTipoPago.Text = "Seleccione un Pago"
 
             txtCodigo.Enabled = False

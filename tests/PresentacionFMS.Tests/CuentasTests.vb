@@ -97,10 +97,8 @@ Public Class CuentasTests
                         Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
                         If Not dialogo.IsDisposed AndAlso dialogo.Visible Then dialogo.Close()
                     ElseIf TypeOf dialogo Is frmAgregarPago Then
-                        ' Load leaves its prompt text over whatever item Mono keeps selected, so the
-                        ' pick starts from no selection, as a click on another item would.
+                        ' EFECTIVO, the first item, picked directly under the prompt Load leaves.
                         Dim tipoPago As ComboBox = Control(Of ComboBox)(dialogo, "cmbTipoPago")
-                        tipoPago.SelectedIndex = -1
                         tipoPago.SelectedValue = efectivo.Formapago
                         Assert.Equal("EFECTIVO", tipoPago.Text)
                         Control(Of TextBox)(dialogo, "txtReferencia").Text = "RECIBO 1"
