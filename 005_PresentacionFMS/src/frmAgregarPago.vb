@@ -252,9 +252,11 @@ Public Class frmAgregarPago
         Me.Close()
     End Sub
 
-    Private Sub cmbTipoPago_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTipoPago.TextChanged
+    Private Sub cmbTipoPago_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTipoPago.TextChanged, cmbTipoPago.SelectedIndexChanged
         Try
 
+            ' Also run on SelectedIndexChanged: after Load's prompt, Mono raises no TextChanged when
+            ' the item picked is the one bound first.
             ' Names must match the Nombre values exactly, and any other text leaves the fields
             ' unchanged. Tasa is enabled for every method except EFECTIVO and NOTA DE CREDITO.
             ' Banco is enabled only for PUNTO, TRANSFERENCIA and PAGO MOVIL.

@@ -101,6 +101,7 @@ Public Class CuentasTests
                         Dim tipoPago As ComboBox = Control(Of ComboBox)(dialogo, "cmbTipoPago")
                         tipoPago.SelectedValue = efectivo.Formapago
                         Assert.Equal("EFECTIVO", tipoPago.Text)
+                        Assert.True(Control(Of TextBox)(dialogo, "txtMonto").Enabled)
                         Control(Of TextBox)(dialogo, "txtReferencia").Text = "RECIBO 1"
                         Control(Of TextBox)(dialogo, "txtMonto").Text = monto
                         Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
