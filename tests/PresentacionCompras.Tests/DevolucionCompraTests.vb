@@ -42,6 +42,8 @@ Public Class DevolucionCompraTests
             Dim dgProductos As DataGridView = Control(Of DataGridView)(frm, "dgProductos")
             Assert.Equal(6, CInt(Assert.Single(dgProductos.Rows.Cast(Of DataGridViewRow)()).Cells("Column5").Value))
             Assert.Equal(16D, CDec(dgProductos.Rows(0).Cells("Column16").Value))
+            ' The line starts with the purchase return reason every installation has.
+            Assert.Equal("PRODUCTO VENCIDO", CStr(dgProductos.Rows(0).Cells("Motivo").FormattedValue))
             EscribirYEnter(frm, dgProductos, 0, "Column6", 2)
             ' Two units at 10.00 with 16 % VAT.
             Assert.Equal("3.20", Control(Of Label)(frm, "lblImpuesto").Text)
