@@ -140,7 +140,9 @@ Public Class frmAgregarPago
             ' Binding the DataSources above selects the first item of each list, which fires the
             ' TextChanged handlers and may enable or fill fields. That is why the disable and
             ' reset steps come after the bindings. This placeholder matches no branch in
-            ' cmbTipoPago_TextChanged, so no field is enabled.
+            ' cmbTipoPago_TextChanged, so no field is enabled. The selection is cleared first, as
+            ' .NET clears it for a text no item has (Mono keeps it), so any item picked is a change.
+            cmbTipoPago.SelectedIndex = -1
             cmbTipoPago.Text = "Seleccione un Pago"
 
             txtCodigo.Enabled = False
@@ -217,6 +219,7 @@ Public Class frmAgregarPago
 
             ' Returns the form to the state Load leaves it in without closing it. Keep these steps
             ' in step with Load.
+            cmbTipoPago.SelectedIndex = -1
             cmbTipoPago.Text = "Seleccione un Pago"
 
             txtCodigo.Enabled = False
@@ -249,9 +252,11 @@ Public Class frmAgregarPago
         Me.Close()
     End Sub
 
-    Private Sub cmbTipoPago_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTipoPago.TextChanged
+    Private Sub cmbTipoPago_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTipoPago.TextChanged, cmbTipoPago.SelectedIndexChanged
         Try
 
+            ' Also run on SelectedIndexChanged: after Load's prompt, Mono raises no TextChanged when
+            ' the item picked is the one bound first.
             ' Names must match the Nombre values exactly, and any other text leaves the fields
             ' unchanged. Tasa is enabled for every method except EFECTIVO and NOTA DE CREDITO.
             ' Banco is enabled only for PUNTO, TRANSFERENCIA and PAGO MOVIL.
