@@ -2,6 +2,7 @@ Public Class MenuAceptarCancelar
     Public Event MenuAceptar(ByVal sender As Object, ByVal e As System.EventArgs)
     Public Event MenuCancelar(ByVal sender As Object, ByVal e As System.EventArgs)
     Public Event MenuSalir(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private _teclaEnCurso As Keys = Keys.None
 
     ''' <summary>
     ''' A click passes the item and its click arguments through unchanged.
@@ -21,9 +22,13 @@ Public Class MenuAceptarCancelar
 
     ''' <summary>
     ''' The host forwards its keys here; only F10, F12 and Escape act, and only while their item is
-    ''' enabled.
+    ''' enabled. A key acts once: under Mono an editable ComboBox hands its host the same key twice
+    ''' in one message, so the key is let go only once that message is done.
     ''' </summary>
     Public Sub TeclaPresionada(ByVal Tecla As Keys)
+        If Tecla = _teclaEnCurso Then Exit Sub
+        If IsHandleCreated Then _teclaEnCurso = Tecla
+        Try
         Select Case Tecla
             Case Keys.F10
                 ' From a key, e is Nothing, so handlers must not read it; sender is the menu item,
@@ -37,6 +42,9 @@ Public Class MenuAceptarCancelar
                 If mstpItemSalir.Enabled = True Then RaiseEvent MenuSalir(mstpItemSalir, Nothing)
                 Exit Sub
         End Select
+        Finally
+            If IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() _teclaEnCurso = Keys.None))
+        End Try
     End Sub
 
     Private Sub MenuAceptarCancelar_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown

@@ -75,4 +75,43 @@ Public Class ReporteTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Hands the control a key as the message loop does, through its window procedure.
+    ''' </summary>
+    Private Shared Sub Mensaje(ByVal destino As Control, ByVal mensaje As Integer, ByVal tecla As Keys)
+        Dim m As Message = Message.Create(destino.Handle, mensaje, New IntPtr(tecla), IntPtr.Zero)
+        destino.GetType().GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(destino, New Object() {m})
+    End Sub
+
+    <Fact>
+    Public Sub RptCobroVenta_F10EnUnaListaAbreUnSoloReporteConLoElegido()
+        CajaDeEstaEstacion(FormaDePago("EFECTIVO"))
+        Dim f As frmRptCobroVenta = Abrir(New frmRptCobroVenta())
+        Control(Of CheckBox)(f, "chkCaja").Checked = False
+        Dim lista As ComboBox = Control(Of ComboBox)(f, "cmbCaja")
+        lista.SelectedIndex = 0
+        lista.Focus()
+        Responder(Sub()
+                      Mensaje(lista, &H100, Keys.F10)
+                      Application.DoEvents()
+                  End Sub)
+
+        Dim reporte As Presentacion.FMS.frmReporte = Assert.Single(Application.OpenForms.OfType(Of Presentacion.FMS.frmReporte)())
+        Assert.NotNull(reporte.Parametros.Single(Function(p) p.NomParametro = "@ICAJA").Valor)
+        reporte.Dispose()
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RptNotasYOrdenes_ArribaEnLaFechaFinalDeHoy_LaDejaEnHoy()
+        For Each f As Form In {Abrir(New frmRptNotadeEntregaporVendedor()), Abrir(New frmRptOrdenesDespacho(True))}
+            Dim fecha As DateTimePicker = Control(Of DateTimePicker)(f, "DateFechaFin")
+            fecha.Focus()
+            GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(fecha, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 8, 8, 0)})
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(fecha, New Object() {New KeyEventArgs(Keys.Up)})
+            Assert.Equal(Date.Today, fecha.Value)
+            f.Dispose()
+        Next
+    End Sub
+
 End Class
