@@ -9,11 +9,16 @@ Public Class frmReporteVentaVsCompra
     Dim _ctrlParametro As New LogicaNegocio.RALBETO.ctrlParametro
     Dim _parametro As New Plantilla.Reporte.Parametro
 #Region "Formularios"
+    ''' <summary>
+    ''' No future date can be picked: a later date goes back to today, as Mono's picker throws on a
+    ''' step past MaxDate where the Windows one refuses it.
+    ''' </summary>
+    Private Sub DateFecha_ValueChanged(sender As Object, e As EventArgs) Handles DateFechaInicio.ValueChanged, DateFechaFin.ValueChanged
+        If CType(sender, DateTimePicker).Value > Now Then CType(sender, DateTimePicker).Value = Today
+    End Sub
+
     Private Sub frmReporteVentaVsCompra_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         inicializar()
-        ' Caps are set once at load and do not advance while the form stays open.
-        DateFechaInicio.MaxDate = Now
-        DateFechaFin.MaxDate = Now
         ObtenerParametros()
     End Sub
 #End Region

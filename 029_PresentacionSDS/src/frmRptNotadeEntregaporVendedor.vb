@@ -13,10 +13,15 @@ Public Class frmRptNotadeEntregaporVendedor
   Private _listaUsuarios As New List(Of Usuario)
 
 #Region "Formulario"
+  ''' <summary>
+  ''' No future date can be picked: a later date goes back to today, as Mono's picker throws on a
+  ''' step past MaxDate where the Windows one refuses it.
+  ''' </summary>
+  Private Sub DateFecha_ValueChanged(sender As Object, e As EventArgs) Handles DateFechaInicio.ValueChanged, DateFechaFin.ValueChanged
+    If CType(sender, DateTimePicker).Value > Now Then CType(sender, DateTimePicker).Value = Today
+  End Sub
+
   Private Sub frmRptNotadeEntregaporVendedor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-    ' No future dates can be picked, which the date branches below rely on.
-    DateFechaInicio.MaxDate = Now
-    DateFechaFin.MaxDate = Now
     ObtenerParametros()
     ObtenerCajas()
     ObtenerUsuarios()

@@ -17,11 +17,15 @@ Public Class frmRptOrdenesDespacho
         _valorcombo = _valor
     End Sub
 
-    Private Sub frmRptVentasGeneral_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' No future date can be picked: a later date goes back to today, as Mono's picker throws on a
+    ''' step past MaxDate where the Windows one refuses it.
+    ''' </summary>
+    Private Sub DateFecha_ValueChanged(sender As Object, e As EventArgs) Handles DateFechaInicio.ValueChanged, DateFechaFin.ValueChanged
+        If CType(sender, DateTimePicker).Value > Now Then CType(sender, DateTimePicker).Value = Today
+    End Sub
 
-        ' Dates after the moment of loading cannot be chosen.
-        DateFechaInicio.MaxDate = Now
-        DateFechaFin.MaxDate = Now
+    Private Sub frmRptVentasGeneral_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ObtenerParametros()
         ObtenerCajas()
