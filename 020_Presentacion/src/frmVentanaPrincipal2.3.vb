@@ -164,6 +164,8 @@ Partial Public Class frmVentanaPrincipal2
             lblNombreServidor.Text = UCase(Configuracion.NombreServidor & "\" & Configuracion.NombreBaseDato)
             lblNombreEquipo.Text = My.Computer.Name
             Me.Visible = True
+            ' Shown again after a new login, the window comes back maximized as it started.
+            Me.WindowState = FormWindowState.Maximized
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

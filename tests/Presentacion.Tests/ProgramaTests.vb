@@ -86,6 +86,15 @@ Public Class ProgramaTests
     End Sub
 
     <Fact>
+    Public Sub Sesion_ConUnNuevoInicio_LaVentanaVuelveMaximizada()
+        Dim salida As List(Of String) = Conducir("tsbtnSesion1")
+
+        Assert.Contains("MENSAJE Sesión de Usuario: ¿Desea Cerrar la Sesión?", salida)
+        Assert.Equal(2, salida.Where(Function(l) l = "SESION frmVentanaPrincipal2 ADMIN").Count())
+        Assert.Equal({"PANTALLA frmVentanaPrincipal2 True", "PANTALLA frmVentanaPrincipal2 True"}, salida.Where(Function(l) l.StartsWith("PANTALLA")).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub VentanaAnterior_ConSuArgumento_AbreUnaFormaDesdeElMenuDeLaBaseDeDatos()
         Dim salida As List(Of String) = Conducir("--menu", "Presentacion.MMS.frmMarca%201")
 

@@ -57,7 +57,33 @@ Module Conductor
         For Each aviso As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "frmMensaje" AndAlso f.Visible).ToList()
             aviso.Close()
         Next
+        ' A login opened while a step waits on it (the one Sesión opens) is answered here.
+        Try
+            If _ocupado AndAlso Not _intentoLogin Then Entrar()
+        Catch ex As Exception
+            Console.WriteLine("FALLO " & ex.ToString().Replace(Environment.NewLine, " | "))
+        End Try
     End Sub
+
+    ''' <summary>
+    ''' Logs in on the login that is open, if one is; a second try on the same login reports the
+    ''' refusal and closes it.
+    ''' </summary>
+    Private Function Entrar() As Boolean
+        Dim login As Form = Abierta("frmLogin")
+        If login Is Nothing Then Return False
+        If _intentoLogin Then
+            Console.WriteLine("RECHAZO " & Control(Of Label)(login, "lblMensaje").Text)
+            Control(Of Button)(login, "btnCerrar").PerformClick()
+            Return True
+        End If
+        _intentoLogin = True
+        _sesion = False
+        Control(Of TextBox)(login, "txtLogin").Text = _usuario
+        Control(Of TextBox)(login, "txtPassword").Text = _clave
+        Control(Of Button)(login, "btnAceptar").PerformClick()
+        Return True
+    End Function
 
     Private Function Abierta(ByVal nombreTipo As String) As Form
         Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = nombreTipo AndAlso Not f.IsDisposed AndAlso f.Visible)
@@ -71,23 +97,12 @@ Module Conductor
         If _ocupado Then Return
         _ocupado = True
         Try
-            Dim login As Form = Abierta("frmLogin")
-            If login IsNot Nothing Then
-                If _intentoLogin Then
-                    Console.WriteLine("RECHAZO " & Control(Of Label)(login, "lblMensaje").Text)
-                    Control(Of Button)(login, "btnCerrar").PerformClick()
-                    Return
-                End If
-                _intentoLogin = True
-                Control(Of TextBox)(login, "txtLogin").Text = _usuario
-                Control(Of TextBox)(login, "txtPassword").Text = _clave
-                Control(Of Button)(login, "btnAceptar").PerformClick()
-                Return
-            End If
+            If Entrar() Then Return
             Dim principal As Form = If(Abierta("frmVentanaPrincipal2"), Abierta("frmVentanaPrincipal"))
             If principal Is Nothing OrElse _cerrando Then Return
             If Not _sesion Then
                 _sesion = True
+                _intentoLogin = False
                 Console.WriteLine("SESION " & principal.GetType().Name & " " & Item(principal, "lblNombreUsuario").Text)
                 ' The window lies on the screen, frame aside, so each of its items can be reached.
                 Dim pantalla As Rectangle = Screen.FromControl(principal).Bounds
