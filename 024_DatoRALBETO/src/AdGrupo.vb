@@ -216,6 +216,7 @@ ByVal idgrupo As Integer) As Boolean
                 usuario.Status = CType(IIf(CBool(lector.GetValue(lector.GetOrdinal("ESTATUS"))), EntidadNegocio.General.EnumEstatus.Registro.Activo, EntidadNegocio.General.EnumEstatus.Registro.Desactivo), Integer)
                 usuario.CedulaRif = lector.GetString(lector.GetOrdinal("CEDULA")).ToString
                 usuario.Email = lector.GetString(lector.GetOrdinal("EMAIL")).ToString
+                usuario.Pertenece = True
 
                 ' Takes element (0). A user with no class makes the index throw, and that surfaces
                 ' as ApplicationException.

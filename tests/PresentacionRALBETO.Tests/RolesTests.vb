@@ -102,6 +102,31 @@ Public Class RolesTests
     End Sub
 
     <Fact>
+    Public Sub Rol_UsuariosDelRol_QuitarUnoDejaLosDemasListados()
+        Dim quitado As Usuario = CrearUsuario("clave12345")
+        Dim otro As Usuario = CrearUsuario("clave12345")
+        For Each u As Usuario In {quitado, otro}
+            Assert.True(New CtrlGrupo().ActualizarGrupoUsuarios(3, u.Codigo, True))
+        Next
+        Dim antes As Integer = 0
+        Dim listados As List(Of Integer) = Nothing
+        DesdeElRol(3, "btnUsuarios",
+            Sub(a)
+                Dim relacionados As DataGridView = Control(Of DataGridView)(a, "dgObjetosRelacionados")
+                antes = relacionados.Rows.Count
+                Seleccionar(Of Usuario)(relacionados, Function(u) u.Codigo = quitado.Codigo)
+                Control(Of Button)(a, "btnQuitar").PerformClick()
+                listados = relacionados.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, Usuario).Codigo).ToList()
+                Control(Of Button)(a, "btnAceptar").PerformClick()
+            End Sub)
+        Assert.Equal(antes - 1, listados.Count)
+        Assert.Contains(otro.Codigo, listados)
+        Assert.DoesNotContain(quitado.Codigo, listados)
+        Assert.Empty(RolesDe(quitado.Codigo))
+        Assert.Equal(New List(Of String) From {"ENVIAROCDESDEOTRABASEDEDATOS"}, RolesDe(otro.Codigo))
+    End Sub
+
+    <Fact>
     Public Sub Rol_AccesosDelRol_DaYQuitaElPermisoDeUnFormulario()
         Dim usuario As Usuario = CrearUsuario("clave12345")
         Assert.True(New CtrlGrupo().ActualizarGrupoUsuarios(2, usuario.Codigo, True))
