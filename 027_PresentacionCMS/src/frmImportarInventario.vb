@@ -200,9 +200,9 @@ Public Class frmImportarInventario
 
                     p.Atributos = _ctrlProducto.ObtenerAtributos(p.Id)
                     ' This needs the product's attribute list to contain B_7 and B_8.
-                    ' FindAll(...)(0) throws if either is missing.
-                    p.Regulado = CBool(p.Atributos.FindAll(Function(b) b.Atributo.Contains("B_7"))(0).Valor)
-                    p.Gravado = CBool(p.Atributos.FindAll(Function(b) b.Atributo.Contains("B_8"))(0).Valor)
+                    ' FindAll(...)(0) throws if either is missing; one never stored reads False.
+                    p.Regulado = CBool(p.Atributos.FindAll(Function(b) b.Atributo.Contains("B_7"))(0).ValorConvertido)
+                    p.Gravado = CBool(p.Atributos.FindAll(Function(b) b.Atributo.Contains("B_8"))(0).ValorConvertido)
                     If (p.Gravado = True) Then
                         p.Iva.Id = 1
                     End If
@@ -213,9 +213,12 @@ Public Class frmImportarInventario
                     Dim l As New List(Of EntidadNegocio.MMS.Proveedor)
                     l = _ctrlProducto.ObtenerProveedoresAsociados(p.Id)
 
-                    ' This needs at least one associated provider, and only the first is kept.
-                    p.Proveedor.Id = l(0).Id
-                    p.Proveedor.Edicion = EnumEstatus.Edicion.Activo
+                    ' Only the first associated provider is kept; a product without one keeps the
+                    ' default above.
+                    If l.Count > 0 Then
+                        p.Proveedor.Id = l(0).Id
+                        p.Proveedor.Edicion = EnumEstatus.Edicion.Activo
+                    End If
                 Else
                     If (IsDBNull(dr(2))) Then
                         MessageBox.Show("Formato de Archivo Inválido. Existen Productos Sin Descripción", "Error", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -38,4 +38,24 @@ Public Class ImportarInventarioTests
                          "WHERE p.VCODBARRA = @p0 AND t.VDESCRIPCION = 'Descontinuado' AND a.VVALOR = '1'", "7590000000035"))
     End Sub
 
+    <Fact>
+    Public Sub ImportarInventario_UnProductoDeLaCargaMasivaSinAtributosNiProveedorSeImportaYGuarda()
+        Configuracion.Usuario = New EntidadNegocio.RALBETO.Usuario With {.Codigo = 1, .Login = "ADMIN"}
+        Configuracion.ListaConfiguracion = New CtrlDetalleConfiguracion().ObtenerItems()
+        Assert.Equal("", New LogicaNegocio.MMS.CtrlProducto().ActualizarCargaMasivaProducto(New List(Of EntidadNegocio.MMS.CargaMasivaProducto) From {
+            New EntidadNegocio.MMS.CargaMasivaProducto With {.Codigo = "CMI-001", .Descripcion = "DESLORATADINA 5MG CARGA", .CodigoBarras = "7590000000066"}}))
+        Dim principal As New Form With {.IsMdiContainer = True}
+        Dim f As New frmImportarInventario With {.MdiParent = principal}
+        Dim mensajes As List(Of String) = MostrarDialogo(principal,
+            Sub()
+                f.Show()
+                ElegirArchivo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Hojas", "CargaMasiva.xlsx"))
+                Control(Of Button)(f, "Button1").PerformClick()
+                Assert.Equal(1, Control(Of DataGridView)(f, "dgProductos").Rows.Count)
+                Tecla(f, Keys.F10)
+            End Sub)
+        Assert.Contains("Guardar información: Información guardada con exito", mensajes)
+        Assert.Equal(7, CInt(Fila("SELECT i.ICANTIDAD FROM PRODUCTO p JOIN INVENTARIO i ON i.IPRODUCTO = p.IPRODUCTO WHERE p.VCODBARRA = @p0", "7590000000066")("ICANTIDAD")))
+    End Sub
+
 End Class
