@@ -173,6 +173,7 @@ namespace Logica
                 try
                 {                                                                          
                     List<Proveedor> _ListProveedores = this.CargarProveedores();
+                    _sweb._fallodescargarCatalogo = false;
 
                     foreach (var proveedor in _ListProveedores)
                     {
@@ -196,8 +197,8 @@ namespace Logica
                     Console.WriteLine("FECHA: " + DateTime.Now);
                     Console.WriteLine("================================================");
 
-                    // The failure flags live on the shared _sweb instance and are read only after
-                    // the whole pass. One failing supplier shortens the wait for every supplier to
+                    // The failure flags live on the shared _sweb instance, cleared as the pass
+                    // starts and read only after the whole pass. One failing supplier shortens the wait for every supplier to
                     // 15 seconds. An empty list, which CargarProveedores also returns after a
                     // database error, gets the same 15-second retry.
                     if (_sweb._fallodescargarCatalogo || _ListProveedores.Count == 0)
@@ -221,6 +222,7 @@ namespace Logica
                 try
                 {
                     List<Proveedor> _ListProveedores = this.CargarProveedores();
+                    _sweb._fallodescargarInventario = _sweb._fallodescargarFactura = false;
 
                     foreach (var proveedor in _ListProveedores)
                     {

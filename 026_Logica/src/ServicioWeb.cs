@@ -26,8 +26,8 @@ namespace Logica
     public class ServicioWeb : BaseRepository
     {
         /// <summary>
-        /// Set to true when a download of that kind fails for any supplier and never reset here,
-        /// like the flags of ServicioFTP. ServicioPrincipal reads them after each pass.
+        /// Set to true when a download of that kind fails for any supplier. ServicioPrincipal
+        /// clears them as each pass starts and reads them after it, so they tell of that pass only.
         /// </summary>
         public bool _fallodescargarCatalogo = false;
         public bool _fallodescargarInventario = false;

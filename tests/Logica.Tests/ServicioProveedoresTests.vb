@@ -284,4 +284,50 @@ Public Class ServicioProveedoresTests
         Assert.True(File.Exists(Path.Combine(_entorno.CarpetaServicioWeb, "Venta", "Pedido", ordenWeb & ".json")))
     End Sub
 
+    <Fact>
+    Public Sub Servicio_TrasUnaDescargaWebFallidaYCorregida_SusProcesosVuelvenALaPausaLarga()
+        Dim rif As String = "J" & Sufijo()
+        Dim id As Integer = ProveedorWeb(rif, "clave2026")
+        Ejecutar("UPDATE PROVEEDOR SET WEBSERVICE = 0 WHERE IPROVEEDOR <> @p0", id)
+        CrearProducto(id, "C1-" & rif, "B1" & rif)
+        Dim carpeta As String = Path.Combine(_entorno.CarpetaServicioWeb, "Inventario")
+        Directory.CreateDirectory(carpeta)
+        File.Delete(Path.Combine(carpeta, "Catalogo.json"))
+        File.Delete(Path.Combine(carpeta, "Existencia.json"))
+        Dim lineas As New List(Of String)
+        Dim pasadas As Func(Of String, Integer) = Function(proceso)
+                                                      SyncLock lineas
+                                                          Return lineas.Where(Function(l) l = proceso).Count()
+                                                      End SyncLock
+                                                  End Function
+        Const Catalogo As String = "IniciarProcesoWebServiceCatalogo", Inventario As String = "IniciarProcesoWebServiceInventarioFacturas"
+
+        Dim inicio As New ProcessStartInfo("mono", """" & Path.Combine(Bin, "Logica.Servicio.exe") & """") With {
+            .WorkingDirectory = _entorno.Trabajo, .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using servicio As Process = Process.Start(inicio)
+            AddHandler servicio.OutputDataReceived, Sub(s, e)
+                                                        If e.Data IsNot Nothing Then SyncLock lineas : lineas.Add(e.Data.Trim()) : End SyncLock
+                                                    End Sub
+            Try
+                servicio.BeginOutputReadLine()
+                ' The first pass of both web loops fails: the service has neither file yet.
+                Assert.True(Esperar(Function() pasadas(Catalogo) = 1 AndAlso pasadas(Inventario) = 1, 60))
+                Threading.Thread.Sleep(7000)
+                File.WriteAllText(Path.Combine(carpeta, "Catalogo.json"), New JArray(
+                    New JObject(New JProperty("Codigo", "C1-" & rif), New JProperty("Descripcion", "CONOCIDO"), New JProperty("CodigoBarra", "B1" & rif), New JProperty("PrecioRef", "20"), New JProperty("Existencia", "5"))).ToString)
+                File.WriteAllText(Path.Combine(carpeta, "Existencia.json"), New JArray(
+                    New JObject(New JProperty("Codigo", "C1-" & rif), New JProperty("PrecioRef", "20"), New JProperty("Existencia", "5"))).ToString)
+                ' The retry 15 seconds later downloads both; after it each loop waits its 15 minutes.
+                Assert.True(Esperar(Function() pasadas(Catalogo) = 2 AndAlso pasadas(Inventario) = 2, 30))
+                Threading.Thread.Sleep(22000)
+                Assert.Equal(2, pasadas(Catalogo))
+                Assert.Equal(2, pasadas(Inventario))
+            Finally
+                servicio.Kill()
+            End Try
+        End Using
+        Assert.NotNull(Valor("SELECT DULTSINCATALOGO FROM PROVEEDOR WHERE IPROVEEDOR = @p0", id))
+        Assert.Equal(5, CInt(Valor("SELECT ICANTIDAD FROM INVENTARIOPROVEEDOR WHERE IPROVEEDOR = @p0 AND VCODIGO = @p1", id, "C1-" & rif)))
+    End Sub
+
 End Class
