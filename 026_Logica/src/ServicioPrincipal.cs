@@ -198,9 +198,10 @@ namespace Logica
                     Console.WriteLine("================================================");
 
                     // The failure flags live on the shared _sweb instance, cleared as the pass
-                    // starts and read only after the whole pass. One failing supplier shortens the wait for every supplier to
-                    // 15 seconds. An empty list, which CargarProveedores also returns after a
-                    // database error, gets the same 15-second retry.
+                    // starts and read only after the whole pass. One failing supplier shortens
+                    // the wait for every supplier to 15 seconds. An empty list, which
+                    // CargarProveedores also returns after a database error, gets the same
+                    // 15-second retry.
                     if (_sweb._fallodescargarCatalogo || _ListProveedores.Count == 0)
                         Thread.Sleep(_QuinceSegundos);
                     else
