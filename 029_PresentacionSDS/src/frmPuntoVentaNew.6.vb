@@ -155,6 +155,18 @@ Partial Class frmPuntoVentaNew
     End Sub
 
     ''' <summary>
+    ''' Mono's open drop-down takes Enter as a click of the box and closes, so the box only sees
+    ''' the key come up: that Enter sends the number as the typed one does.
+    ''' </summary>
+    Private Sub TSTxtReimprimirFactura_KeyUp(sender As Object, e As KeyEventArgs) Handles TSTxtReimprimirFactura.KeyUp
+        If e.KeyCode = Keys.Enter Then Reimprimir(TSTxtReimprimirFactura, New KeyPressEventArgs(ChrW(Keys.Enter)), EnumTipos.EnumTipoColaImpresion.ReimprimirFactura)
+    End Sub
+
+    Private Sub TSTxtReimprimirNota_KeyUp(sender As Object, e As KeyEventArgs) Handles TSTxtReimprimirNota.KeyUp
+        If e.KeyCode = Keys.Enter Then Reimprimir(TSTxtReimprimirNota, New KeyPressEventArgs(ChrW(Keys.Enter)), EnumTipos.EnumTipoColaImpresion.ReimprimirNotaEntrega)
+    End Sub
+
+    ''' <summary>
     ''' Digits only; Enter sends the document of that number to the print queue again.
     ''' </summary>
     Private Sub Reimprimir(ByVal _texto As ToolStripTextBox, ByVal e As KeyPressEventArgs, ByVal _tipo As EnumTipos.EnumTipoColaImpresion)

@@ -453,6 +453,37 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub ReimprimirFactura_ElNumeroYEnterLaPonenEnLaColaDeLaCaja()
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Dim numero As ToolStripTextBox = Campo(Of ToolStripTextBox)(forma, "TSTxtReimprimirFactura")
+        Try
+            ' Opciones › Reimprimir Factura opened and 1111 typed in its box.
+            Campo(Of ToolStripDropDownButton)(forma, "ToolStripDropDownButton1").ShowDropDown()
+            Dim opcion As ToolStripMenuItem = Campo(Of ToolStripMenuItem)(forma, "ReimprimirFacturaToolStripMenuItem")
+            opcion.ShowDropDown()
+            numero.Focus()
+            numero.Text = "1111"
+
+            ' Enter as Mono delivers it: the open drop-down takes the key, then the box sees it come up.
+            GetType(ToolStrip).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(opcion.DropDown, New Object() {Keys.Enter})
+            numero.TextBox.GetType().GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(numero.TextBox, New Object() {New KeyEventArgs(Keys.Enter)})
+            Application.DoEvents()
+
+            Dim cola As Dictionary(Of String, Object) = Fila("SELECT ICAJA, ITIPODOCUMENTO FROM COLAIMPRESION WHERE INUMERODOCUMENTO = 1111 ORDER BY ICOLA DESC")
+            Assert.NotNull(cola)
+            Assert.Equal(CInt(EnumTipos.EnumTipoColaImpresion.ReimprimirFactura), CInt(cola("ITIPODOCUMENTO")))
+            Assert.Equal(_apertura.NumeroCaja, CInt(cola("ICAJA")))
+            Assert.Equal("", numero.Text)
+        Finally
+            ' The drop-down closed and the box it showed disposed here: Mono's form leaves that box to
+            ' the finalizer, which can't lay it out.
+            Campo(Of ToolStripDropDownButton)(forma, "ToolStripDropDownButton1").HideDropDown()
+            numero.Dispose()
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Venta_SeRechazaConLaCajaCerrada()
         CerrarCaja(_apertura)
         Dim forma As frmPuntoVentaNew = Nothing
