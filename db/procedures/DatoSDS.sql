@@ -1157,7 +1157,8 @@ END$$
 -- Invoices dispatch order p_IORDENDESPACHO in open opening p_ICAJABITACORA: the order's lines
 -- leave the stock (USP_SDS_DESCARGARPRODUCTO), the payments (<PAGOS><PAGO>) are recorded and added
 -- to the opening, a payment with the NOTA DE CREDITO form spends the customer's credit notes,
--- and the order is closed. IFACTURACLI is the fiscal number, 0 until the printer gives it.
+-- and the order is closed. IFACTURACLI is the fiscal number, 0 until the printer gives it; an
+-- invoice numbered without the printer is not filed under the register printer's serial.
 DROP PROCEDURE IF EXISTS USP_INCFACTURA$$
 CREATE PROCEDURE USP_INCFACTURA(IN p_IORDENDESPACHO INT, IN p_ICAJABITACORA INT, IN p_IFACTURACLI INT,
     IN p_PAGOS LONGTEXT, IN p_NBASEIGTF DECIMAL(18,4), IN p_NMONTOIGTF DECIMAL(18,4))
@@ -1201,7 +1202,7 @@ BEGIN
     INSERT INTO FACTURACAB (IORDENDESPACHO, ICAJABITACORA, ICAJA, IUSUARIO, IFACTURACLI, VSERIEFISCAL, ICODCLI,
         VREFERENCIA, VDESCRIPCION, ILOCALIDAD, VDIRECCION, NBASEIGTF, NMONTOIGTF)
     SELECT p_IORDENDESPACHO, p_ICAJABITACORA, v_caja, v_usuario, COALESCE(p_IFACTURACLI, 0),
-           COALESCE((SELECT VSERIEFISCAL FROM VW_SDS_CAJA WHERE ICAJA = v_caja), ''), v_cliente,
+           IF(COALESCE(p_IFACTURACLI, 0) = 0, COALESCE((SELECT VSERIEFISCAL FROM VW_SDS_CAJA WHERE ICAJA = v_caja), ''), ''), v_cliente,
            COALESCE(C.VREFERENCIA, ''), COALESCE(C.VDESCRIPCION, ''), COALESCE(C.ILOCALIDAD, 0),
            COALESCE(C.VDIRECCION, ''), COALESCE(p_NBASEIGTF, 0), COALESCE(p_NMONTOIGTF, 0)
       FROM (SELECT 1) X LEFT JOIN CLIENTE C ON C.ICLIENTE = v_cliente;
@@ -1387,7 +1388,8 @@ END$$
 -- Saves a return of invoice IFACTURA (<DEVOLUCIONCAB><DEVOLUCION>, <DEVOLUCIONDET><PRODUCTO> per
 -- lot returned, <PAGOS><PAGO> refunded, as negative amounts): the units come back to the location they were sold from
 -- (origin 84), the invoice lines count them as returned, refunds leave the opening, and what is
--- not refunded is the credit note's balance. More than was invoiced can't be returned.
+-- not paid out (a refund in NOTA DE CREDITO stays on the note) is the credit note's balance.
+-- More than was invoiced can't be returned.
 DROP PROCEDURE IF EXISTS USP_INCDEVOLUCIONVENTA$$
 CREATE PROCEDURE USP_INCDEVOLUCIONVENTA(IN p_CABECERA LONGTEXT, IN p_DETALLE LONGTEXT, IN p_IUSUARIO INT,
     IN p_PAGOS LONGTEXT, IN p_NBASEIGTF DECIMAL(18,4), IN p_NMONTOIGTF DECIMAL(18,4))
@@ -1479,7 +1481,7 @@ BEGIN
             IF v_apertura > 0 THEN
                 CALL USP_SDS_SUMARPAGOAPERTURA(v_apertura, v_forma, v_monto);
             END IF;
-            SET v_reembolso = v_reembolso - v_monto;
+            SET v_reembolso = v_reembolso - IF(v_forma = FN_SDS_FORMAPAGO('NOTA DE CREDITO'), 0, v_monto);
         END IF;
         SET v_i = v_i + 1;
     END WHILE;
@@ -1487,11 +1489,11 @@ BEGIN
     COMMIT;
 END$$
 
--- A credit note's header, with the fiscal number of its invoice.
+-- A credit note's header, with the fiscal number and serial of its invoice.
 DROP PROCEDURE IF EXISTS USP_CONDEVOLUCIONVENTACAB$$
 CREATE PROCEDURE USP_CONDEVOLUCIONVENTACAB(IN p_IDEVOLUCION INT)
 BEGIN
-    SELECT D.IFACTURA, D.IDEVOLUCION, D.IDEVOLUCIONCLI, D.VSERIEFISCAL, COALESCE(F.IFACTURACLI, 0) AS IFACTURACLI,
+    SELECT D.IFACTURA, D.IDEVOLUCION, D.IDEVOLUCIONCLI, COALESCE(F.VSERIEFISCAL, '') AS VSERIEFISCAL, COALESCE(F.IFACTURACLI, 0) AS IFACTURACLI,
            D.ICODCLI, D.VREFERENCIA, D.VDESCRIPCION, D.ILOCALIDAD, D.VDIRECCION, D.DFECHA, D.NMONTOEXENTO,
            D.NMONTOGRAVADO, D.NMONTOALICUOTA, D.NMONTOTOTAL, D.NBASEIGTF, D.NMONTOIGTF
       FROM DEVOLUCIONVENTACAB D LEFT JOIN FACTURACAB F ON F.IFACTURA = D.IFACTURA

@@ -112,13 +112,34 @@ Public Class VentaTests
         Assert.Equal(11.6D, New CtrlCaja().ObtenerSaldoNotaCreditoCliente(_cliente.Rif))
     End Sub
 
-    Private Function Devolver(ByVal ctrl As CtrlDevolucionVenta, ByVal factura As FacturaCab, ByVal total As Decimal) As Boolean
+    <Fact>
+    Public Sub DevolucionVenta_ReembolsadaEnParteComoNotaDeCredito_LlevaLaSerieDeSuFacturaYEseSaldo()
+        Dim id As Integer = Facturar(Vender(_apertura, _cliente.Codigo, _producto, 10, 10D), _apertura,
+                                     New List(Of FacturaPago) From {Pago(_efectivo, 116, _apertura)})
+        Dim factura As FacturaCab = New CtrlFactura().ObtenerItem(id)
+        Dim ctrl As New CtrlDevolucionVenta()
+        factura.FacturaDet.Single().CantDevolver = 10
+
+        ' 116 returned: 16 paid back in cash, 100 given as a credit note (refunds go negative).
+        Assert.True(Devolver(ctrl, factura, 116D, New List(Of FacturaPago) From {Pago(_efectivo, -16, _apertura), Pago(_notaCredito, -100, _apertura)}))
+
+        ' The printer opens the note with its invoice's serial.
+        Assert.Equal("Z1B8000999", factura.SerieFactura)
+        Assert.Equal(factura.SerieFactura, ctrl.ObtenerItem(ctrl.ObtenerIDNotaCredito(id, _cliente.Codigo)).SerieFactura)
+        Assert.Equal(100D, New CtrlCaja().ObtenerSaldoNotaCreditoCliente(_cliente.Rif))
+        Assert.NotEqual(0, Facturar(Vender(_apertura, _cliente.Codigo, _producto, 5, 10D), _apertura,
+                                    New List(Of FacturaPago) From {Pago(_notaCredito, 58, _apertura)}))
+        Assert.Equal(42D, New CtrlCaja().ObtenerSaldoNotaCreditoCliente(_cliente.Rif))
+    End Sub
+
+    Private Function Devolver(ByVal ctrl As CtrlDevolucionVenta, ByVal factura As FacturaCab, ByVal total As Decimal,
+                              Optional ByVal reembolsos As List(Of FacturaPago) = Nothing) As Boolean
         factura.IdCajaBitacora = _apertura
         factura.MontoTotal = total
         factura.Observacion = "PRODUCTO DEFECTUOSO"
         factura.OrigenAjuste = EnumTipos.OrigenAjuste.DevolucionVentas
         Dim resultado As Boolean
-        ConfirmandoMensajes(Sub() resultado = ctrl.Guardar(factura, factura.FacturaDet, New List(Of FacturaPago)))
+        ConfirmandoMensajes(Sub() resultado = ctrl.Guardar(factura, factura.FacturaDet, If(reembolsos, New List(Of FacturaPago))))
         Return resultado
     End Function
 

@@ -95,6 +95,51 @@ Public Class PuntoVentaAnteriorTests
     End Sub
 
     <Fact>
+    Public Sub PuntoVenta_SinImpresoraFiscal_NoDetieneLaSiguienteFacturaDeLaCola()
+        Dim forma As frmPuntoVenta = Pantalla(Of frmPuntoVenta)()
+        Dim orden As Integer
+        Try
+            Agregar(forma)
+            orden = CInt(OrdenAbierta(False).NumeroOrdendespacho)
+            Responder(DialogResult.OK, Sub() MenuVenta(forma).mstpItemFacturar.PerformClick(), Sub(dialogo) Pagar(dialogo, _cliente, _efectivo, 120D))
+        Finally
+            forma.Dispose()
+        End Try
+        ' IMPRESORAFISCAL is NO: the sale takes the number the clock makes.
+        Dim anterior As FacturaCab = New CtrlFactura().ObtenerItem(New CtrlFactura().ObtenerIDFactura(orden))
+        Assert.NotEqual(0L, anterior.NumeroFactura)
+        Dim caja As Caja = New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name)
+        Dim impresora As New CtrlImpresoraFiscal(caja.TipoImpresoraFiscal, "COM1")
+        ' A fiscal printer in use has printed invoices before; a new journal has not.
+        If impresora.ObtenerUltimaFactura(caja.TipoImpresoraFiscal) <= 0 Then
+            Assert.True(impresora.ImprimirFacturaFiscal(caja.TipoImpresoraFiscal, anterior, anterior.Facturapago, 0, False))
+        End If
+        impresora.CerrarPuertoSerial()
+
+        ' The register's next sale, invoiced and queued for its printer as frmPuntoVentaNew does.
+        Dim linea As New FacturaDet With {.PrecioBruto = 100D, .Cantidad = 1}
+        linea.Producto.Id = _producto.Id
+        Dim siguiente As Integer = 0
+        Assert.True(New CtrlOrdenDespacho().ActualizarItem(linea, _apertura, False, siguiente, 0, _cliente.Codigo))
+        Responder(DialogResult.OK, Sub() Assert.True(New CtrlFactura().Guardar(siguiente, _apertura.NumeroApertura, 0, New List(Of FacturaPago) From {
+            New FacturaPago With {.IdTipoPago = _efectivo.IdTipoPago, .Monto = 116, .NumeroCajaBitacora = _apertura.NumeroApertura}}, 0, 0)))
+        Dim factura As Integer = New CtrlFactura().ObtenerIDFactura(siguiente)
+        Assert.True(New CtrlImpresora().GuardarDocumentoColaImpresion(New ColaImpresion With {
+            .Caja = caja.NumeroCaja.ToString(), .Tipo = EnumTipos.EnumTipoColaImpresion.Factura, .Numero = factura,
+            .NumeroAperturaCaja = _apertura.NumeroApertura}))
+
+        Dim cola As New CtrlColaImpresion()
+        cola.Iniciar()
+        Dim limite As Date = Date.Now.AddSeconds(90)
+        While New CtrlFactura().ObtenerItem(factura).NumeroFactura = 0 AndAlso Date.Now < limite
+            Threading.Thread.Sleep(500)
+        End While
+        cola.FinalizarHiloCola()
+
+        Assert.NotEqual(0L, New CtrlFactura().ObtenerItem(factura).NumeroFactura)
+    End Sub
+
+    <Fact>
     Public Sub PuntoVenta_LaVentaDejadaVuelveAlAbrirYSeCancela()
         Dim forma As frmPuntoVenta = Pantalla(Of frmPuntoVenta)()
         Agregar(forma)
