@@ -44,6 +44,7 @@ Partial Class frmFormaTipoPago
         'dgFormaTipoPago
         '
         Me.dgFormaTipoPago.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colId, Me.colDescripcion, Me.colImpresora1, Me.colImpresora2, Me.colImpresora3, Me.colImpresora4, Me.colImpresora5, Me.colImpresora6, Me.colImpresora7, Me.colImpresora8, Me.colImpresora9, Me.colImpresora10, Me.colConfiguracion, Me.colEditable})
+        Me.dgFormaTipoPago.AllowUserToAddRows = False
         Me.dgFormaTipoPago.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgFormaTipoPago.Name = "dgFormaTipoPago"
         Me.dgFormaTipoPago.RowHeadersVisible = False

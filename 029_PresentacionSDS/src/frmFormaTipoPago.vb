@@ -5,7 +5,8 @@ Imports LogicaNegocio.FMS
 ''' <summary>
 ''' The system's payment forms and, for each fiscal printer (1 to 10), the printer's payment type
 ''' each one is printed as, with its configuration type (CtrlTipoPago: USP_CONFORMAPAGOSISTEMA,
-''' USP_CONFORMAPAGOIMPRESORA, USP_CONCONFIGURACIONTIPOPAGO). A new row adds a payment form;
+''' USP_CONFORMAPAGOIMPRESORA, USP_CONCONFIGURACIONTIPOPAGO). The blank last line adds a payment
+''' form (the grid's own new row is off: Mono's grid drops it when the cell is left, and crashes);
 ''' Guardar sends the rows edited (USP_ACTFORMATIPOPAGOXML). The main window opens it only while
 ''' no register is open.
 ''' </summary>
@@ -50,6 +51,7 @@ Public Class frmFormaTipoPago
     Public Sub ObtenerFormas()
         Try
             _listaFormas = New System.ComponentModel.BindingList(Of TipoPago)(_ctrlTipoPago.ObtenerItemsFormaTipoPago())
+            _listaFormas.Add(New TipoPago)
             dgFormaTipoPago.DataSource = Nothing
             dgFormaTipoPago.DataSource = _listaFormas
         Catch ex As Exception
@@ -74,13 +76,15 @@ Public Class frmFormaTipoPago
     End Sub
 
     ''' <summary>
-    ''' A changed row is marked for saving: new when it has no id yet, edited otherwise.
+    ''' A changed row is marked for saving: new when it has no id yet, edited otherwise. Once a
+    ''' description is typed on the blank last line, another blank line follows.
     ''' </summary>
     Private Sub dgFormaTipoPago_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgFormaTipoPago.CellValueChanged
         If e.RowIndex < 0 OrElse dgFormaTipoPago.Rows(e.RowIndex).IsNewRow Then Exit Sub
         Dim _forma As TipoPago = CType(dgFormaTipoPago.Rows(e.RowIndex).DataBoundItem, TipoPago)
         If _forma Is Nothing Then Exit Sub
         _forma.Edicion = If(_forma.IdTipoPago = 0, EnumEstatus.Edicion.Nuevo, EnumEstatus.Edicion.Editado)
+        If e.RowIndex = _listaFormas.Count - 1 AndAlso Trim(_forma.Descripcion) <> "" Then _listaFormas.Add(New TipoPago)
     End Sub
 
     Private Sub dgFormaTipoPago_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgFormaTipoPago.DataError
@@ -90,7 +94,7 @@ Public Class frmFormaTipoPago
     Private Sub MenuGuardarCancelar1_MenuGuardar(sender As Object, e As EventArgs) Handles MenuGuardarCancelar1.MenuGuardar
         Try
             dgFormaTipoPago.EndEdit()
-            Dim _lista As List(Of TipoPago) = _listaFormas.ToList()
+            Dim _lista As List(Of TipoPago) = _listaFormas.Where(Function(f) f.IdTipoPago <> 0 OrElse Trim(f.Descripcion) <> "").ToList()
             For Each _forma As TipoPago In _lista.Where(Function(f) f.Edicion <> EnumEstatus.Edicion.Normal)
                 If _ctrlTipoPago.DatoDuplicado(_lista, If(_forma.Descripcion, "")) Then
                     MessageBox.Show("La forma de pago " & _forma.Descripcion & " ya existe", "Formas de Pago", MessageBoxButtons.OK, MessageBoxIcon.Warning)

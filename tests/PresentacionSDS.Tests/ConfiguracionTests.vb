@@ -133,6 +133,27 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub FormaTipoPago_DosFormasNuevasTecleadasConTabSeGuardan()
+        Dim descripciones As String() = {Unico("PAGO MOVIL "), Unico("ZELLE ")}
+        Dim f As frmFormaTipoPago = Abrir(New frmFormaTipoPago())
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaTipoPago")
+        ' Each on the last line: its description clicked, typed and left with Tab, as the keyboard does.
+        For Each descripcion As String In descripciones
+            grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells("colDescripcion")
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = descripcion
+            grid.NotifyCurrentCellDirty(True)
+            GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {Keys.Tab})
+            Application.DoEvents()
+        Next
+
+        Responder(Sub() Guardar(f))
+
+        Assert.All(descripciones, Sub(d) Assert.NotEqual(0, New LogicaNegocio.FMS.CtrlTipoPago().ObtenerItem(d).IdTipoPago))
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub AbrirGaveta_AbreLaGavetaPorLaImpresoraFiscalDeLaCaja()
         Dim caja As Caja = CajaDeEstaEstacion(4, _efectivo)
         Assert.Equal(EnumImpresoras.Impresoras.EPSON, caja.TipoImpresoraFiscal)
