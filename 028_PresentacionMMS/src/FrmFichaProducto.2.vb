@@ -117,12 +117,18 @@ Partial Public Class FrmFichaProducto
         End Try
     End Sub
     Private Sub dgListaPrecio_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgListaPrecio.CellEndEdit
+        ' Posted, so the grid finishes the key that ended the edit (Tab, Enter) before the list is
+        ' recalculated and bound again.
+        BeginInvoke(New Action(Of DataGridViewCellEventArgs)(AddressOf CalcularFilaEditada), e)
+    End Sub
+
+    Private Sub CalcularFilaEditada(ByVal e As DataGridViewCellEventArgs)
         Try
             ' Commits the typed value into the bound ListaPrecio before the recalculation reads
             ' it.
             dgListaPrecio.EndEdit()
             Dim _fila As New ListaPrecio
-            _fila = dgListaPrecio.CurrentRow.DataBoundItem
+            _fila = dgListaPrecio.Rows(e.RowIndex).DataBoundItem
             ' Any edit in this grid clears the dollarized flag of the row.
             _fila.ProductoDolarizado = False
             ' Columns 2, 3 and 4 are cost, price and margin. The letter tells CalcularPrecioLista

@@ -98,4 +98,27 @@ Public Class FichaProductoTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FrmFichaProducto_ElPrecioTecleadoConTabSeGuarda()
+        Dim descripcion As String = Unico("IBUPROFENO 400MG ")
+        Dim id As Integer = CrearProducto(descripcion, 50D)
+        Using frm As FrmFichaProducto = Abrir(New FrmFichaProducto)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+            Confirmando(Sub() menu.mstpItemBuscar.PerformClick(), Sub(c) ElegirProducto(c, descripcion))
+            Confirmando(Sub() menu.mstpItemModificar.PerformClick())
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgListaPrecio")
+            ' The price typed in its cell and left with Tab, as the grid gets it from its editor.
+            dg.CurrentCell = dg.Rows(0).Cells("ColPrecioF")
+            dg.BeginEdit(True)
+            dg.EditingControl.Text = "80"
+            dg.NotifyCurrentCellDirty(True)
+            GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dg, New Object() {Keys.Tab})
+            Application.DoEvents()
+
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+            Assert.Equal(80D, New CtrlLote().ObtenerPrecioLista(id).Precio)
+            Cerrar(frm)
+        End Using
+    End Sub
+
 End Class
