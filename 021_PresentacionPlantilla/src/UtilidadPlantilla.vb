@@ -446,6 +446,16 @@ Public Class UtilidadPlantilla
         End Try
     End Sub
 
+
+    ''' <summary>
+    ''' Writes a grid cell only when its value changes, as .NET's grid raises CellValueChanged only
+    ''' then: Mono's grid raises it for an unchanged value too, so cells whose CellValueChanged
+    ''' write each other would answer each other for ever.
+    ''' </summary>
+    Public Shared Sub AsignarCelda(ByVal celda As DataGridViewCell, ByVal valor As Object)
+        If Not Object.Equals(celda.Value, valor) Then celda.Value = valor
+    End Sub
+
 #End Region
 
 #Region "Metodos Controles"

@@ -53,14 +53,15 @@ Public Class frmCalculadoraCTicket
                 Case 0
                     'Cuando se introduce una Cantidad
                     If dgCalculadoraCT.CurrentRow.Cells(1).Value > 0 Then
-                        ' Writing a cell raises CellValueChanged again for the written column.
-                        dgCalculadoraCT.Rows(e.RowIndex).Cells(2).Value = dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value * dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value
+                        ' Writing a cell raises CellValueChanged again for the written column, when its
+                        ' value changes (AsignarCelda).
+                        AsignarCelda(dgCalculadoraCT.Rows(e.RowIndex).Cells(2), dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value * dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value)
                         Mostrartotales()
                     End If
                 Case 1
                     'Cuando se introduce una Denominación
                     If dgCalculadoraCT.CurrentRow.Cells(0).Value > 0 Then
-                        dgCalculadoraCT.Rows(e.RowIndex).Cells(2).Value = dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value * dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value
+                        AsignarCelda(dgCalculadoraCT.Rows(e.RowIndex).Cells(2), dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value * dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value)
                         Mostrartotales()
                     End If
 
@@ -68,16 +69,16 @@ Public Class frmCalculadoraCTicket
                     If dgCalculadoraCT.CurrentRow.Cells(2).Value > 0 Then
                         ' CInt rounds half to even, so the subtotal snaps to a whole number of
                         ' vouchers, e.g. 105 / 10 = 10.5 becomes 10 and the subtotal becomes 100.
-                        dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value = CInt(dgCalculadoraCT.Rows(e.RowIndex).Cells(2).Value / dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value)
-                        dgCalculadoraCT.Rows(e.RowIndex).Cells(2).Value = dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value * dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value
+                        AsignarCelda(dgCalculadoraCT.Rows(e.RowIndex).Cells(0), CInt(dgCalculadoraCT.Rows(e.RowIndex).Cells(2).Value / dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value))
+                        AsignarCelda(dgCalculadoraCT.Rows(e.RowIndex).Cells(2), dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value * dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value)
                         Mostrartotales()
                     End If
 
                 Case 2
                     'Cuando se introduce un subtotal
                     If dgCalculadoraCT.CurrentRow.Cells(1).Value > 0 Then
-                        dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value = CInt(dgCalculadoraCT.Rows(e.RowIndex).Cells(2).Value / dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value)
-                        dgCalculadoraCT.Rows(e.RowIndex).Cells(2).Value = dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value * dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value
+                        AsignarCelda(dgCalculadoraCT.Rows(e.RowIndex).Cells(0), CInt(dgCalculadoraCT.Rows(e.RowIndex).Cells(2).Value / dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value))
+                        AsignarCelda(dgCalculadoraCT.Rows(e.RowIndex).Cells(2), dgCalculadoraCT.Rows(e.RowIndex).Cells(0).Value * dgCalculadoraCT.Rows(e.RowIndex).Cells(1).Value)
                         Mostrartotales()
                     End If
             End Select

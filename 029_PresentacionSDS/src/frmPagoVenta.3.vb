@@ -274,7 +274,7 @@ Partial Public Class frmPagoVenta
                 ' Monto = Cantidad × Factor; for example, 20 × 36.5 = 730. A zero Cantidad is
                 ' accepted here so the amount can be cleared.
                 If dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value >= 0 And dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value > 0 Then
-                    dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value = dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value * dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value
+                    Presentacion.Plantilla.UtilidadPlantilla.AsignarCelda(dgPagoPrincipal.Rows(RowIndex).Cells("Monto"), dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value * dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value)
                     Mostrartotales()
                 End If
 
@@ -286,7 +286,7 @@ Partial Public Class frmPagoVenta
                 ' This is the same calculation for column 4, but only for a positive Cantidad.
                 If dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value > 0 And dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value > 0 Then
 
-                    dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value = dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value * dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value
+                    Presentacion.Plantilla.UtilidadPlantilla.AsignarCelda(dgPagoPrincipal.Rows(RowIndex).Cells("Monto"), dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value * dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value)
                     Mostrartotales()
                 End If
 
@@ -297,8 +297,9 @@ Partial Public Class frmPagoVenta
 
                 If dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value > 0 And dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value > 0 Then
                     ' This is the reverse calculation; for example, 730 / 36.5 = 20. The Factor >
-                    ' 0 test avoids dividing by zero.
-                    dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value = dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value / dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value
+                    ' 0 test avoids dividing by zero. Cantidad is whole: the quotient is rounded as
+                    ' the grid converts it on .NET (Mono's grid would refuse the Double).
+                    Presentacion.Plantilla.UtilidadPlantilla.AsignarCelda(dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad"), CInt(dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value / dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value))
                 End If
 
                 ' A zero amount clears Cantidad instead of dividing; a Cantidad already 0 is left as

@@ -195,12 +195,16 @@ Partial Public Class frmPagoVenta
         BeginInvoke(New Action(Of Object)(AddressOf AsignarMontoFilaActual), Resultado)
     End Sub
 
+    ''' <summary>
+    ''' These two calculators ask before closing, and that question's loop would run the posted
+    ''' result while this window is still disabled: their result is posted once they have closed.
+    ''' </summary>
     Private Sub _frmcalculadoraticket_Resultado(Resultado As Object) Handles _frmcalculadoraticket.Resultado
-        BeginInvoke(New Action(Of Object)(AddressOf AsignarMontoFilaActual), Resultado)
+        AddHandler _frmcalculadoraticket.FormClosed, Sub() BeginInvoke(New Action(Of Object)(AddressOf AsignarMontoFilaActual), Resultado)
     End Sub
 
     Private Sub _frmcalculadoradenominacion_Resultado(Resultado As Object) Handles _frmcalculadoradenominacion.Resultado
-        BeginInvoke(New Action(Of Object)(AddressOf AsignarMontoFilaActual), Resultado)
+        AddHandler _frmcalculadoradenominacion.FormClosed, Sub() BeginInvoke(New Action(Of Object)(AddressOf AsignarMontoFilaActual), Resultado)
     End Sub
 
     ''' <summary>

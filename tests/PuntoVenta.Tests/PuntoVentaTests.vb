@@ -115,7 +115,7 @@ Public Class PuntoVentaTests
                 ctrlImpresora.GuardarDocumentoProcesadoColaImpresion(pendiente)
             Next
             Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick(),
-                                                        Sub(dialogo) Pagar(dialogo, 200D, 163.2D))
+                                                        Sub(dialogo) Pagar(dialogo, 200D, 164D))
             Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error"))
 
             Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
@@ -124,7 +124,7 @@ Public Class PuntoVentaTests
             Assert.Equal(_cliente.Rif, factura.Cliente.Rif)
             Assert.Equal(313.2D, factura.MontoTotal)
             Assert.Equal(313.2, factura.Facturapago.Sum(Function(p) p.Monto), 2)
-            Assert.Equal(-50.0, factura.Facturapago.Single(Function(p) p.Monto < 0).Monto, 2)
+            Assert.Equal(-50.8, factura.Facturapago.Single(Function(p) p.Monto < 0).Monto, 2)
             Assert.Equal(7, Existencia(_producto.Id))
             Assert.Empty(detalle.Rows)
             Assert.Null(OrdenAbierta())
@@ -339,6 +339,112 @@ Public Class PuntoVentaTests
         Finally
             forma.Dispose()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The payment window of a sale of the product, with the customer found by RIF, every row at 0
+    ''' and the cash row's Monto current; enPagos runs on it (calculadora on a dialog it opens),
+    ''' then Esc leaves it.
+    ''' </summary>
+    Private Sub EnElPago(ByVal enPagos As Action(Of Form, DataGridView, DataGridViewRow), Optional ByVal calculadora As Action(Of Form) = Nothing)
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Responder(DialogResult.Yes, Sub() Menu(forma).mstpItemFacturar.PerformClick(),
+                      Sub(dialogo)
+                          If dialogo.Name <> "frmPagoVenta" Then
+                              calculadora(dialogo)
+                              Return
+                          End If
+                          Dim cedula As TextBox = Control(Of TextBox)(dialogo, "txtCedulaRif")
+                          cedula.Text = _cliente.Rif
+                          Apoyo.Tecla(cedula, Keys.Enter)
+                          Dim pagos As DataGridView = Control(Of DataGridView)(dialogo, "dgPagoPrincipal")
+                          Dim fila As DataGridViewRow = pagos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, FacturaPago).IdTipoPago = _efectivo.IdTipoPago)
+                          For Each otra As DataGridViewRow In pagos.Rows
+                              CType(otra.DataBoundItem, FacturaPago).Monto = 0
+                          Next
+                          pagos.CurrentCell = fila.Cells("Monto")
+                          enPagos(dialogo, pagos, fila)
+                          Apoyo.Tecla(dialogo, Keys.Escape)
+                      End Sub)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Types texto in the grid's current cell and leaves it with tecla, as the keyboard does.
+    ''' </summary>
+    Private Shared Sub Teclear(ByVal grid As DataGridView, ByVal texto As String, ByVal tecla As Keys)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = texto
+        grid.NotifyCurrentCellDirty(True)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {tecla})
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub Venta_ElMontoTecleadoActualizaElTotalPagadoYElCambio()
+        Dim vistos As String() = Nothing
+        EnElPago(Sub(dialogo, pagos, fila)
+                     Teclear(pagos, "150", Keys.Tab)
+                     vistos = {Campo(Of Label)(dialogo, "lblTotalPago").Text, Campo(Of Label)(dialogo, "lblCambio").Text, CStr(fila.Cells("Cantidad").Value)}
+                 End Sub)
+
+        Assert.Equal({"150.00", "34.00", "150"}, vistos)
+    End Sub
+
+    <Fact>
+    Public Sub Venta_LaCalculadoraTicketLlenaElPago()
+        Dim monto As Double = -1
+        Dim cambios As Integer = 0
+        EnElPago(Sub(dialogo, pagos, fila)
+                     Campo(Of ToolStripMenuItem)(dialogo, "CalculadoraTicketToolStripMenuItem").PerformClick()
+                     Application.DoEvents()
+                     monto = CType(fila.DataBoundItem, FacturaPago).Monto
+                 End Sub,
+                 Sub(calculadora)
+                     ' Denominación 10 (the invoice total gives its count), then Cantidad 5.
+                     Dim grid As DataGridView = Control(Of DataGridView)(calculadora, "dgCalculadoraCT")
+                     ' Cells that answer each other without end are cut short here, so the test ends.
+                     AddHandler grid.CellValueChanged, Sub()
+                                                           cambios += 1
+                                                           If cambios > 50 Then Throw New InvalidOperationException("CellValueChanged sin fin")
+                                                       End Sub
+                     Teclear(grid, "10", Keys.Tab)
+                     grid.CurrentCell = grid.Rows(0).Cells(0)
+                     Teclear(grid, "5", Keys.Tab)
+                     Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(calculadora, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                 End Sub)
+
+        Assert.InRange(cambios, 1, 50)
+        Assert.Equal(50.0, monto, 2)
+    End Sub
+
+    <Fact>
+    Public Sub Venta_LaCalculadoraDeDenominacionesLlenaElPago()
+        Dim descripcion As String = Unico("BILLETE ")
+        Dim lista As New List(Of Denominaciones) From {New Denominaciones With {.Orden = 1, .Factor = 100D, .Descripcion = descripcion,
+                                                                             .Status = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo}}
+        Dim denominaciones As New LogicaNegocio.FMS.CtrlDenominaciones()
+        denominaciones.ObtenerItems()
+        Responder(DialogResult.Yes, Sub() Assert.True(denominaciones.Guardar(lista)))
+        Dim monto As Double = -1
+        EnElPago(Sub(dialogo, pagos, fila)
+                     Campo(Of ToolStripMenuItem)(dialogo, "CalculadoraDenominaciones").PerformClick()
+                     Application.DoEvents()
+                     monto = CType(fila.DataBoundItem, FacturaPago).Monto
+                 End Sub,
+                 Sub(calculadora)
+                     Dim grid As DataGridView = Control(Of DataGridView)(calculadora, "dgEfectivo")
+                     grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, Denominaciones).Descripcion = descripcion).Cells(3)
+                     Teclear(grid, "2", Keys.Enter)
+                     ' F10 accepts; the closing prompt is answered Yes.
+                     Apoyo.Tecla(calculadora, Keys.F10)
+                 End Sub)
+
+        Assert.Equal(200.0, monto, 2)
     End Sub
 
     <Fact>
