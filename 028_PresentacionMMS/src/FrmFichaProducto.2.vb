@@ -117,31 +117,26 @@ Partial Public Class FrmFichaProducto
         End Try
     End Sub
     Private Sub dgListaPrecio_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgListaPrecio.CellEndEdit
-        ' Posted, so the grid finishes the key that ended the edit (Tab, Enter) before the list is
-        ' recalculated and bound again.
-        BeginInvoke(New Action(Of DataGridViewCellEventArgs)(AddressOf CalcularFilaEditada), e)
-    End Sub
-
-    Private Sub CalcularFilaEditada(ByVal e As DataGridViewCellEventArgs)
         Try
             ' Commits the typed value into the bound ListaPrecio before the recalculation reads
             ' it.
             dgListaPrecio.EndEdit()
             Dim _fila As New ListaPrecio
-            _fila = dgListaPrecio.Rows(e.RowIndex).DataBoundItem
+            _fila = dgListaPrecio.CurrentRow.DataBoundItem
             ' Any edit in this grid clears the dollarized flag of the row.
             _fila.ProductoDolarizado = False
             ' Columns 2, 3 and 4 are cost, price and margin. The letter tells CalcularPrecioLista
-            ' which of them drove the edit.
+            ' which of them drove the edit. The list is bound again once the grid has finished the
+            ' key that ended the edit (Tab, Enter), which Mono's grid does not survive in between.
             If e.ColumnIndex = 2 Then 'Cambiar en el costo
                 _campoEditado = "C"
                 _producto.ListaPrecio = _ctrlProducto.CalcularPrecioLista(_campoEditado, _producto.ListaPrecio)
-                MostrarListadeprecios()
+                BeginInvoke(New Action(AddressOf MostrarListadeprecios))
             End If
             If e.ColumnIndex = 3 Then 'Cambio en el precio
                 _campoEditado = "P"
                 _producto.ListaPrecio = _ctrlProducto.CalcularPrecioLista(_campoEditado, _producto.ListaPrecio)
-                MostrarListadeprecios()
+                BeginInvoke(New Action(AddressOf MostrarListadeprecios))
             End If
             If e.ColumnIndex = 4 Then 'Cambio en la rentabilidad
                 ' A margin above 99 is clamped to 99 before the list is recalculated.
@@ -150,7 +145,7 @@ Partial Public Class FrmFichaProducto
                 End If
                 _campoEditado = "R"
                 _producto.ListaPrecio = _ctrlProducto.CalcularPrecioLista(_campoEditado, _producto.ListaPrecio)
-                MostrarListadeprecios()
+                BeginInvoke(New Action(AddressOf MostrarListadeprecios))
             End If
             _regresarAFilaActual = True
             _filaAtual = e.RowIndex
