@@ -126,8 +126,9 @@ Partial Public Class FrmFichaProducto
             ' Any edit in this grid clears the dollarized flag of the row.
             _fila.ProductoDolarizado = False
             ' Columns 2, 3 and 4 are cost, price and margin. The letter tells CalcularPrecioLista
-            ' which of them drove the edit. The list is bound again once the grid has finished the
-            ' key that ended the edit (Tab, Enter), which Mono's grid does not survive in between.
+            ' which of them drove the edit. The list is bound again, and the focus moved, once the
+            ' grid has finished the key that ended the edit (Tab, Enter): Mono's grid does not
+            ' survive a new binding in between.
             If e.ColumnIndex = 2 Then 'Cambiar en el costo
                 _campoEditado = "C"
                 _producto.ListaPrecio = _ctrlProducto.CalcularPrecioLista(_campoEditado, _producto.ListaPrecio)
@@ -150,9 +151,18 @@ Partial Public Class FrmFichaProducto
             _regresarAFilaActual = True
             _filaAtual = e.RowIndex
             _celdaAtual = e.ColumnIndex
-            ' Focus moves one column to the right of the edited cell; if the edited column is the
-            ' last one, the index is out of range and the empty Catch leaves the focus where it
-            ' is.
+            BeginInvoke(New Action(AddressOf MoverACeldaSiguiente))
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Focus moves one column to the right of the edited cell, once the list is bound again; if
+    ''' the edited column is the last one, the index is out of range and the empty Catch leaves the
+    ''' focus where it is.
+    ''' </summary>
+    Private Sub MoverACeldaSiguiente()
+        Try
             dgListaPrecio.CurrentCell = dgListaPrecio.Rows(_filaAtual).Cells(_celdaAtual + 1)
         Catch ex As Exception
         End Try
