@@ -303,9 +303,9 @@ Partial Public Class frmPagoVenta
                 End If
 
                 ' A zero amount clears Cantidad instead of dividing; a Cantidad already 0 is left as
-                ' it is, so the two columns do not set each other again.
-                If dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value = 0 And dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value > 0 AndAlso dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value <> 0 Then
-                    dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad").Value = 0
+                ' it is (AsignarCelda), so the two columns do not set each other again.
+                If dgPagoPrincipal.Rows(RowIndex).Cells("Monto").Value = 0 And dgPagoPrincipal.Rows(RowIndex).Cells("Factor").Value > 0 Then
+                    Presentacion.Plantilla.UtilidadPlantilla.AsignarCelda(dgPagoPrincipal.Rows(RowIndex).Cells("Cantidad"), 0)
                 End If
 
                 With CType(dgPagoPrincipal.Rows(RowIndex).DataBoundItem, EntidadNegocio.SDS.FacturaPago)
