@@ -27,10 +27,16 @@ Public Class frmRptCuadreCaja
         End Try
     End Sub
 
+    ''' <summary>
+    ''' No future date can be picked: a later date goes back to today, as Mono's picker throws on a
+    ''' step past MaxDate where the Windows one refuses it.
+    ''' </summary>
+    Private Sub DateFecha_ValueChanged(sender As Object, e As EventArgs) Handles DateFechaInicio.ValueChanged, DateFechaFin.ValueChanged
+        If CType(sender, DateTimePicker).Value > Now Then CType(sender, DateTimePicker).Value = Today
+    End Sub
+
     Private Sub frmRptCuadreCaja_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         inicializar()
-        DateFechaInicio.MaxDate = Now
-        DateFechaFin.MaxDate = Now
         ObtenerParametros()
     End Sub
 

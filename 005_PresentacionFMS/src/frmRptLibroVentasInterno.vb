@@ -8,12 +8,16 @@ Public Class frmRptLibroVentasInterno
     Private _ctrlParametro As New ctrlParametro
     Private _parametro As New Plantilla.Reporte.Parametro
 
+    ''' <summary>
+    ''' No future date can be picked: a later date goes back to today, as Mono's picker throws on a
+    ''' step past MaxDate where the Windows one refuses it.
+    ''' </summary>
+    Private Sub DateFecha_ValueChanged(sender As Object, e As EventArgs) Handles DateFechaInicio.ValueChanged, DateFechaFin.ValueChanged
+        If CType(sender, DateTimePicker).Value > Now Then CType(sender, DateTimePicker).Value = Today
+    End Sub
+
     Private Sub frmRptLibroVentasInterno_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Inicializar()
-
-        ' No future date can be picked, so today is the latest possible end date.
-        DateFechaInicio.MaxDate = Now
-        DateFechaFin.MaxDate = Now
 
         ObtenerParametros()
 

@@ -25,14 +25,17 @@ Public Class ReporteTests
     End Sub
 
     <Fact>
-    Public Sub frmReporteVentaVsCompra_ArribaEnLaFechaFinalDeHoy_LaDejaEnHoy()
-        Using frm As frmReporteVentaVsCompra = Abrir(New frmReporteVentaVsCompra)
-            Dim fecha As DateTimePicker = Control(Of DateTimePicker)(frm, "DateFechaFin")
-            fecha.Focus()
-            GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(fecha, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 8, 8, 0)})
-            Tecla(fecha, Keys.Up)
-            Assert.Equal(Date.Today, fecha.Value)
-        End Using
+    Public Sub ReportesPorFecha_ArribaEnLaFechaFinalDeHoy_LaDejaEnHoy()
+        For Each forma As Form In {New frmReporteVentaVsCompra, New frmRptAnalisisRentabilidad, New frmRptAnalisisRotacion,
+                                   New frmRptLibroVentasInterno, New frmRptCuadreCaja, New frmRptLibroVentas}
+            Using frm As Form = Abrir(forma)
+                Dim fecha As DateTimePicker = Control(Of DateTimePicker)(frm, "DateFechaFin")
+                fecha.Focus()
+                GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(fecha, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 8, 8, 0)})
+                Tecla(fecha, Keys.Up)
+                Assert.Equal(Date.Today, fecha.Value)
+            End Using
+        Next
     End Sub
 
     <Fact>
