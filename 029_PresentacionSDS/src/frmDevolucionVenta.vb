@@ -18,6 +18,7 @@ Public Class frmDevolucionVenta
     Private WithEvents _frmmensajeimpresorafiscal As frmMensaje
     Private _ctrlParametro As LogicaNegocio.RALBETO.ctrlParametro = New LogicaNegocio.RALBETO.ctrlParametro
     Private _politicaReembolso As Boolean
+    Private _totalizando As Boolean
 
     Private Sub frmDevolucionVenta_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If MessageBox.Show("¿Está Seguro de Cerrar la Ventana?", "Salir", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
@@ -554,12 +555,15 @@ Public Class frmDevolucionVenta
 
     ''' <summary>
     ''' Any cell change recomputes the note totals, but only once an invoice and rows are loaded.
+    ''' The EndEdit in cargarTotales commits the same cell again; that change is not totalled twice.
     ''' </summary>
     Private Sub dgDetalle_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetalle.CellValueChanged
         dgDetalle.Refresh()
-        If Not IsNothing(_facturaCab) Then
+        If Not IsNothing(_facturaCab) AndAlso Not _totalizando Then
             If dgDetalle.Rows.Count > 0 Then
+                _totalizando = True
                 cargarTotales()
+                _totalizando = False
             End If
         End If
 

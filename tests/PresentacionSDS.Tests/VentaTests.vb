@@ -1,7 +1,8 @@
 ''' <summary>
 ''' What happens to a sale after the counter: its return with the credit note queued for the
-''' fiscal printer (frmDevolucionVenta2) and the goods dispatched from the warehouse
-''' (frmDespachoMercancia). Each test sells from its own register and opening.
+''' fiscal printer (frmDevolucionVenta2; the older frmDevolucionVenta prints it at once) and the
+''' goods dispatched from the warehouse (frmDespachoMercancia). Each test sells from its own
+''' register and opening.
 ''' </summary>
 Public Class VentaTests
     Implements IDisposable
@@ -73,6 +74,31 @@ Public Class VentaTests
         numeroFactura.Text = CStr(numero)
         Caracter(numeroFactura, ChrW(13))
         Control(Of RadioButton)(f, "RbnDevParcial").PerformClick()
+
+        Escribir(Control(Of DataGridView)(f, "dgDetalle"), 0, "Cantidad", "2")
+        Assert.Equal("23.20", Control(Of Label)(f, "lblTotalDev").Text)
+        Dim mensajes As List(Of String) = Responder(
+            Sub() Control(Of Presentacion.Plantilla.MenuDevoluciones)(f, "MenuDevoluciones1").mstpItemProcesar.PerformClick(), DialogResult.Yes,
+            New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmPagoVentaVuelto), Sub(d) Aceptar(d)},
+                {GetType(Presentacion.Plantilla.frmMensaje), Sub(m) m.Close()}})
+
+        Dim devolucion As New CtrlDevolucionVenta()
+        Dim idNota As Integer = devolucion.ObtenerIDNotaCredito(factura, _cliente.Codigo)
+        Assert.True(idNota > 0, String.Join(" | ", mensajes))
+        Assert.Equal(2, devolucion.ObtenerItem(idNota).FacturaDet.Single().CantDevolver)
+        Assert.Equal(9, Existencia(_producto.Id))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub DevolucionVentaAnterior_ParcialConLaCantidadTecleada()
+        Dim factura As Integer = Vender(_apertura, _cliente, _producto.Id, 3, 10D, _efectivo)
+        Dim numero As Integer = Imprimir(_caja, _apertura, factura)
+        Dim f As frmDevolucionVenta = Abrir(New frmDevolucionVenta())
+        Dim numeroFactura As TextBox = Control(Of TextBox)(f, "txtNroFactura")
+        numeroFactura.Text = CStr(numero)
+        Caracter(numeroFactura, ChrW(13))
 
         Escribir(Control(Of DataGridView)(f, "dgDetalle"), 0, "Cantidad", "2")
         Assert.Equal("23.20", Control(Of Label)(f, "lblTotalDev").Text)
