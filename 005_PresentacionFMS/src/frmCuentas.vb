@@ -181,7 +181,7 @@ Public Class frmCuentas
 
                 Dim frmNota As Form
                 frmNota = New frmNotas(_cuentasPorPagar.NroDocumento,
-                                       _cuentasPorPagar.IdProveedor,
+                                       If(_nombreModulo = "C", _cuentasPorPagar.IdProveedor, _cuentasPorPagar.IdCliente),
                                          _cuentasPorPagar.Tasa,
                                        _nombreModulo)
                 frmNota.ShowDialog()

@@ -1033,7 +1033,8 @@ END$$
 
 -- The notes of p_DATOS (MAESTROS/DETALLE as CtrlCuentasPorPagar.CrearXmlNotas writes them) for
 -- module p_VTIPO: ICUENTA 0 adds one, any other changes it. IPROVEEDOR is the customer in
--- module V. A note's balance is its total unless NSALDO gives one.
+-- module V. A note's balance is its total unless NSALDO gives one; a supplier's new note moves
+-- the supplier's balance by it, an NC down as a payment does, any other up.
 DROP PROCEDURE IF EXISTS USP_ACTNOTAXML$$
 CREATE PROCEDURE USP_ACTNOTAXML(IN p_DATOS LONGTEXT, IN p_VTIPO VARCHAR(1))
 BEGIN
@@ -1060,6 +1061,10 @@ BEGIN
             IF v_id = 0 THEN
                 INSERT INTO CUENTAS (VTIPO, VTIPODOC, VNRODOC, DFECHA) VALUES (p_VTIPO, '', v_nro, NOW());
                 SET v_id = LAST_INSERT_ID();
+                UPDATE PROVEEDOR
+                   SET NSALDO = NSALDO + IF(UFN_FMS_XML(p_DATOS, CONCAT(v_r, 'VTIPODOC')) = 'NC', -1, 1)
+                                       * IF(v_saldo > 0, v_saldo, v_total)
+                 WHERE IPROVEEDOR = v_parte AND p_VTIPO = 'C';
             END IF;
             UPDATE CUENTAS
                SET VTIPODOC = UFN_FMS_XML(p_DATOS, CONCAT(v_r, 'VTIPODOC')), VNRODOC = v_nro,

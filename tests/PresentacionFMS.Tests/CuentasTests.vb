@@ -4,7 +4,8 @@ Imports Presentacion.Plantilla
 
 ''' <summary>
 ''' A supplier's accounts: a note added through frmNotas, as frmCuentas opens it for a document,
-''' and a document settled through frmCuentas, frmPagoProveedor2 and frmAgregarPago.
+''' and a document settled through frmCuentas, frmPagoProveedor2 and frmAgregarPago; a note on a
+''' customer's invoice in the receivables.
 ''' </summary>
 Public Class CuentasTests
 
@@ -73,6 +74,61 @@ Public Class CuentasTests
         Assert.Equal(numero, documento.NroDocumento)
         Assert.Equal("F-100", documento.Referencia)
         Assert.Equal(116D, documento.Saldo)
+    End Sub
+
+    ''' <summary>
+    ''' An invoice of total for the party idParte of module modulo ("C" supplier, "V" customer),
+    ''' stored as the documents of frmNotas are; returns its number.
+    ''' </summary>
+    Private Function NuevaFactura(ByVal modulo As String, ByVal idParte As Integer, ByVal total As Decimal) As String
+        Dim factura As New Nota With {.Id = 0, .Tipo = "F", .Nro = Unico("F"), .Fecha = Date.Today.ToString("dd-MM-yyyy"),
+                                      .FechaVencimiento = Date.Today.AddDays(30).ToString("dd-MM-yyyy"), .Referencia = "C-1",
+                                      .MontoExento = total, .MontoTotal = total, .IdProveedor = idParte, .Tasa = 10D}
+        Confirmando(Sub() Assert.True(_ctrl.GuardarNotas(New List(Of Nota) From {factura}, modulo)))
+        Return factura.Nro
+    End Function
+
+    ''' <summary>
+    ''' Picks the party idParte in frmCuentas of module modulo, ticks its invoice numero, presses
+    ''' Notas and types a credit note of monto in the frmNotas that opens.
+    ''' </summary>
+    Private Shared Sub AgregarNotaDeCredito(ByVal modulo As String, ByVal idParte As Integer, ByVal numero As String, ByVal monto As Decimal)
+        Using frm As frmCuentas = Abrir(New frmCuentas(modulo))
+            Campo(Of ToolStripComboBox)(frm, "cmbLista").ComboBox.SelectedValue = idParte
+            Application.DoEvents()
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgCuentasPorPagar")
+            Editar(dg, dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, CuentasPorPagar).NroDocumento = numero).Index, "Column1", True)
+            Confirmando(
+                Sub() Campo(Of ToolStripButton)(frm, "btnAgregarNota").PerformClick(),
+                Sub(notas)
+                    Dim dgNota As DataGridView = Control(Of DataGridView)(notas, "dgNota")
+                    Editar(dgNota, 0, "colTipo", "NC")
+                    Editar(dgNota, 0, "colFecha", Date.Today.ToString("dd-MM-yyyy"))
+                    Editar(dgNota, 0, "colNro", New Random().Next(100000, 999999).ToString())
+                    Editar(dgNota, 0, "colExento", monto.ToString())
+                    Control(Of MenuGuardarCancelar)(notas, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick()
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub frmCuentas_UnaNotaQuedaConLaParteDeSuFacturaYMueveSuSaldo()
+        Dim clientes As New CtrlCliente()
+        Dim rif As String = Unico("V-")
+        Confirmando(Sub() Assert.True(clientes.Guardar(New EntidadNegocio.FMS.Cliente With {
+            .Rif = rif, .Nombre = "CLIENTE " & rif, .Direccion = "AV. URDANETA", .Ciudades = "CARACAS",
+            .Contribuyente = EnumTipos.Contribuyente.Natural, .Status = EnumEstatus.Registro.Activo,
+            .Edicion = EnumEstatus.Edicion.Agregado, .Contactos = New List(Of Atributo)})))
+        Dim cliente As Integer = clientes.ObtenerItems(rif, EnumBuscarPor.Cliente.Rif).Single().Codigo
+        AgregarNotaDeCredito("V", cliente, NuevaFactura("V", cliente, 300D), 58D)
+        Assert.Equal(242D, _ctrl.ObtenerCuentasPorPagar("V", "VES", cliente, "TODOS").Sum(Function(d) d.Saldo))
+
+        Dim proveedores As New CtrlProveedor()
+        Dim proveedor As Proveedor = NuevoProveedor()
+        Dim factura As String = NuevaFactura("C", proveedor.Id, 500D)
+        Dim saldo As Decimal = proveedores.ObtenerItemFull(proveedor.Rif, EnumBuscarPor.Proveedor.CodigoProveedor).Saldo
+        AgregarNotaDeCredito("C", proveedor.Id, factura, 58D)
+        Assert.Equal(saldo - 58D, proveedores.ObtenerItemFull(proveedor.Rif, EnumBuscarPor.Proveedor.CodigoProveedor).Saldo)
     End Sub
 
     ''' <summary>
