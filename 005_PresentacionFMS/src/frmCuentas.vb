@@ -26,6 +26,10 @@ Public Class frmCuentas
     End Sub
 
     Private Sub frmCuentasPorPagar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Mono sizes a tool strip text box to its text, so the Saldo box, still empty when the
+        ' strip is first laid out, was left 0 wide and never showed the total; it keeps its
+        ' designer width.
+        txtSaldo.TextBox.MinimumSize = New Size(150, 0)
         cmbTipoMoneda.Text = "VES"
         cmbEstatus.Text = "TODOS"
         ObtenerListasParaComboBox()

@@ -76,6 +76,19 @@ Public Class CuentasTests
         Assert.Equal(116D, documento.Saldo)
     End Sub
 
+    <Fact>
+    Public Sub frmCuentas_ElSaldoMuestraElTotalDeLaLista()
+        Dim proveedor As Proveedor = NuevoProveedor()
+        AgregarNotaDeDebito(proveedor, "F-400", 1234.5D)
+        Using frm As frmCuentas = Abrir(New frmCuentas("C"))
+            Campo(Of ToolStripComboBox)(frm, "cmbLista").ComboBox.SelectedValue = proveedor.Id
+            Application.DoEvents()
+            Dim saldo As ToolStripTextBox = Campo(Of ToolStripTextBox)(frm, "txtSaldo")
+            Assert.Equal(Format(1234.5D, "##,##0.00"), saldo.Text)
+            Assert.True(saldo.TextBox.Width >= TextRenderer.MeasureText(saldo.Text, saldo.Font).Width, "Saldo box " & saldo.TextBox.Width & " wide")
+        End Using
+    End Sub
+
     ''' <summary>
     ''' An invoice of total for the party idParte of module modulo ("C" supplier, "V" customer),
     ''' stored as the documents of frmNotas are; returns its number.
