@@ -26,8 +26,8 @@ Public Class UtilidadPlantilla
 
         ' Other names the screens give these formats.
         Entero = Numeros
-        Numero = Numeros
-        Numerico = Numeros
+        Numero = Decimales
+        Numerico = Decimales
         TipoEntero = Numeros
         FormatoEnteros = Numeros
         Cantidad = Numeros

@@ -88,6 +88,18 @@ Friend Module Apoyo
     End Sub
 
     ''' <summary>
+    ''' Types texto on a text box key by key, as the keyboard does: each key goes through the
+    ''' box's KeyPress handlers, and only a key they let through is written.
+    ''' </summary>
+    Public Sub Escribir(ByVal destino As TextBox, ByVal texto As String)
+        For Each tecla As Char In texto
+            Dim e As New KeyPressEventArgs(tecla)
+            destino.GetType().GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(destino, New Object() {e})
+            If Not e.Handled Then destino.SelectedText = tecla
+        Next
+    End Sub
+
+    ''' <summary>
     ''' A member the designer declared that is not a control of the form (a tool strip item).
     ''' </summary>
     Public Function Campo(Of T)(ByVal forma As Object, ByVal nombre As String) As T

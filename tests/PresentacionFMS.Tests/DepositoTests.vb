@@ -67,6 +67,22 @@ Public Class DepositoTests
     End Sub
 
     <Fact>
+    Public Sub frmDeposito_UnMontoDeChequeGuardaSusCentimos()
+        Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
+        Using frm As frmDeposito = Abrir(New frmDeposito)
+            Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick()
+            Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick())
+            dg.CurrentCell = dg.Rows(0).Cells("colMonto")
+            dg.BeginEdit(True)
+            Escribir(CType(dg.EditingControl, TextBox), "150.25")
+            Confirmando(Sub() dg.EndEdit())
+            Assert.Equal(150.25D, CType(dg.Rows(0).DataBoundItem, DetalleDeposito).Monto)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub frmDeposito_GuardaUnDepositoConEfectivoYCheque()
         Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
         Dim observacion As String = Unico("CHEQUE ")
