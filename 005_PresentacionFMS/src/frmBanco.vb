@@ -21,6 +21,9 @@ Public Class frmBanco
             ' Setting DataSource to the same list again does nothing, so it is cleared first to
             ' make the grid rebuild its rows from _bancos.
             dgBancos.DataSource = Nothing
+            ' A fresh binding context, so the list bound again does not keep the position of a
+            ' removed row.
+            dgBancos.BindingContext = New BindingContext
             dgBancos.DataSource = _bancos
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

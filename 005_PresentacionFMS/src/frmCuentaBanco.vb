@@ -158,6 +158,9 @@ Public Class frmCuentaBanco
             ' assigned again. Without this, rows added to or removed from the list would not
             ' appear.
             dgCuentas.DataSource = Nothing
+            ' A fresh binding context, so the list bound again does not keep the position of a
+            ' removed row.
+            dgCuentas.BindingContext = New BindingContext
             dgCuentas.DataSource = _cuentas
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

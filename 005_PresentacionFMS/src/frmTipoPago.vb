@@ -62,6 +62,9 @@ Public Class frmTipoPago
         ' Clearing first makes the grid rebind to the same list instance, which raises no change
         ' notifications of its own.
         dgTipoPago.DataSource = Nothing
+        ' A fresh binding context, so the list bound again does not keep the position of a
+        ' removed row.
+        dgTipoPago.BindingContext = New BindingContext
         dgTipoPago.DataSource = _lstTipoPagos
     End Sub
 

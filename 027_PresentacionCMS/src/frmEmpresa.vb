@@ -22,6 +22,9 @@ Public Class frmEmpresa
             ' Clearing the source first forces a real rebind; List(Of T) raises no change events,
             ' so rebinding the same instance would not show added or removed items.
             dgEmpresas.DataSource = Nothing
+            ' A fresh binding context, so the list bound again does not keep the position of a
+            ' removed row.
+            dgEmpresas.BindingContext = New BindingContext
             dgEmpresas.DataSource = _empresas
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -50,6 +50,9 @@ Public Class frmSucursal
       ' Clearing the binding first makes the grid re-read the list. Assigning the same list again
       ' would not show added or removed items, since a plain List raises no change events.
       dgSucursales.DataSource = Nothing
+      ' A fresh binding context, so the list bound again does not keep the position of a
+      ' removed row.
+      dgSucursales.BindingContext = New BindingContext
       dgSucursales.DataSource = _sucursales
     Catch ex As Exception
       MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -27,6 +27,9 @@ Public Class frmMarca
       ' DataSource is cleared first so the grid rebinds; assigning the same List instance again
       ' would not show added or removed items.
       dgMarcas.DataSource = Nothing
+      ' A fresh binding context, so the list bound again does not keep the position of a
+      ' removed row.
+      dgMarcas.BindingContext = New BindingContext
       dgMarcas.DataSource = _marcas
     Catch ex As Exception
       MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -57,4 +57,25 @@ Public Class BancoTests
         Assert.Equal("NOMINA", NuevaCuenta().Descripcion)
     End Sub
 
+    <Fact>
+    Public Sub frmCuentaBanco_SuprimeUnaFilaNuevaYGuardaLasDemas()
+        Dim banco As Banco = NuevoBanco()
+        Dim numero As String = Unico("0105-")
+        Using frm As frmCuentaBanco = Abrir(New frmCuentaBanco)
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgCuentas")
+            Dim menu As MenuInsertarSuprimir = Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1")
+            menu.mstpItemInsert.PerformClick()
+            Dim fila As Integer = dg.Rows.Count - 1
+            Editar(dg, fila, "colBanco", banco.Id)
+            Editar(dg, fila, "Column2", numero)
+            Editar(dg, fila, "Column5", "NOMINA")
+            Editar(dg, fila, "colTipoCuenta", New CtrlCuentaBanco().ObtenerTiposDeCuentas().First().Id)
+            menu.mstpItemInsert.PerformClick()
+            Confirmando(Sub() menu.mstpItemSupr.PerformClick())
+            Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+            Assert.Contains(dg.Rows.Cast(Of DataGridViewRow)(), Function(r) CType(r.DataBoundItem, CuentaBanco).Cuenta = numero)
+        End Using
+        Assert.Single(New CtrlCuentaBanco().ObtenerItems(), Function(c) c.Cuenta = numero)
+    End Sub
+
 End Class
