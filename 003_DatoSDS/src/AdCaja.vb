@@ -130,6 +130,7 @@ Public Class AdCaja
                 ' PullImpresion and EsPullFiscal below are both filled from BPULLIMPRESION.
                 Item.PullImpresion = IIf(rs.GetValue(rs.GetOrdinal("BPULLIMPRESION")), True, False)
                 Item.NroCajaImpresora = rs.GetInt32(rs.GetOrdinal("ICAJAIMPRESORA"))
+                Item.EsCajaDelivery = IIf(rs.GetValue(rs.GetOrdinal("BESCAJADELIVERY")), True, False)
                 Item.FacturaDelivery = IIf(rs.GetValue(rs.GetOrdinal("BFACTURADELIVERY")), True, False)
                 Item.ConsolidaDelivery = IIf(rs.GetValue(rs.GetOrdinal("BCONSOLIDADELIVERY")), True, False)
                 ' CESTATUS holds the status codes that GuardarCierre and GuardarApertura branch on

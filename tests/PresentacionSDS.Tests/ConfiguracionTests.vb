@@ -72,6 +72,24 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub ConfigurarCaja_LaCajaDeliverySeVeAlReabrirYQuedaTrasOtroGuardar()
+        Dim caja As Caja = CajaDeEstaEstacion(_efectivo)
+        Dim fila As Func(Of Form, DataGridViewRow) = Function(f) Control(Of DataGridView)(f, "dgCajas").Rows.Cast(Of DataGridViewRow)().
+            Single(Function(r) Not r.IsNewRow AndAlso CType(r.DataBoundItem, Caja).NumeroCaja = caja.NumeroCaja)
+        Dim primera As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
+        fila(primera).Cells("colCajaDelivery").Value = True
+        Responder(Sub() Guardar(primera))
+        primera.Dispose()
+
+        Dim segunda As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
+        Assert.True(CBool(fila(segunda).Cells("colCajaDelivery").Value))
+        Responder(Sub() Guardar(segunda))
+        segunda.Dispose()
+
+        Assert.True(New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name).EsCajaDelivery)
+    End Sub
+
+    <Fact>
     Public Sub ConfigurarCaja_RechazaLaMismaEstacionEnDosCajas()
         Dim estacion As String = Unico("estacion")
         Dim f As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
