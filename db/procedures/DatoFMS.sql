@@ -658,8 +658,8 @@ BEGIN
 END$$
 
 -- The rates of the payment forms: MAESTROS/DETALLE with IFORMAPAGOSISTEMA, VFORMAPAGOSISTEMA and
--- NTASA. The rate of the form DOLARES is also recorded as the rate of the day, as frmTasas
--- takes it for the prices.
+-- NTASA, the rate of each form on every register too. The rate of the form DOLARES is also
+-- recorded as the rate of the day, as frmTasas takes it for the prices.
 DROP PROCEDURE IF EXISTS USP_ACTFORMAPAGOTASASXML$$
 CREATE PROCEDURE USP_ACTFORMAPAGOTASASXML(IN p_DATOS LONGTEXT)
 BEGIN
@@ -674,8 +674,9 @@ BEGIN
     WHILE v_i <= v_n DO
         SET v_r = CONCAT('/MAESTROS/DETALLE[', v_i, ']/');
         SET v_tasa = UFN_FMS_NUMERO(UFN_FMS_XML(p_DATOS, CONCAT(v_r, 'NTASA')));
-        UPDATE FORMAPAGO SET NTASA = v_tasa, DULTSIN = NOW()
-         WHERE IFORMAPAGO = UFN_FMS_NUMERO(UFN_FMS_XML(p_DATOS, CONCAT(v_r, 'IFORMAPAGOSISTEMA')));
+        UPDATE FORMAPAGO F LEFT JOIN CAJAFORMAPAGO C ON C.IFORMAPAGO = F.IFORMAPAGO
+           SET F.NTASA = v_tasa, F.DULTSIN = NOW(), C.NTASA = v_tasa
+         WHERE F.IFORMAPAGO = UFN_FMS_NUMERO(UFN_FMS_XML(p_DATOS, CONCAT(v_r, 'IFORMAPAGOSISTEMA')));
         IF UPPER(UFN_FMS_XML(p_DATOS, CONCAT(v_r, 'VFORMAPAGOSISTEMA'))) = 'DOLARES' THEN
             INSERT INTO TASA (NTASA) VALUES (v_tasa);
         END IF;

@@ -567,7 +567,8 @@ END$$
 
 -- ================================================================ rates
 
--- A new dollar rate: the rate of the day from now on, and the rate of the DOLARES form.
+-- A new dollar rate: the rate of the day from now on, and the rate of the DOLARES form on every
+-- register that takes it.
 DROP PROCEDURE IF EXISTS USP_ACTTASA$$
 CREATE PROCEDURE USP_ACTTASA(IN p_NTASA DECIMAL(18,4))
 BEGIN
@@ -575,7 +576,8 @@ BEGIN
         SIGNAL SQLSTATE '45000' SET MESSAGE_TEXT = 'La tasa debe ser mayor que cero';
     END IF;
     INSERT INTO TASA (NTASA) VALUES (p_NTASA);
-    UPDATE FORMAPAGO SET NTASA = p_NTASA WHERE VREFERENCIA = 'DOLARES';
+    UPDATE FORMAPAGO F LEFT JOIN CAJAFORMAPAGO C ON C.IFORMAPAGO = F.IFORMAPAGO
+       SET F.NTASA = p_NTASA, C.NTASA = p_NTASA WHERE F.VREFERENCIA = 'DOLARES';
 END$$
 
 -- The bolivar prices and costs of the dollarized products follow rate p_NTASA; each price

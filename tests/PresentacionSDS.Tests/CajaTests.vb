@@ -71,6 +71,28 @@ Public Class CajaTests
     End Sub
 
     <Fact>
+    Public Sub FlujoCaja_LosDolaresEntranALaTasaDelDia()
+        CerrarCajasAbiertas()
+        Dim estado As New StatusStrip
+        Dim etiqueta As New ToolStripStatusLabel With {.Text = "36.50"}
+        estado.Items.Add(etiqueta)
+        Dim tasa As frmActualizarTasa = Abrir(New frmActualizarTasa(estado, etiqueta))
+        Control(Of TextBox)(tasa, "txtTasa").Text = "40"
+        Responder(Sub() Aceptar(tasa))
+        Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
+        Dim f As frmFlujoCaja = Abrir(New frmFlujoCaja())
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaPago")
+        Dim fila As Integer = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = _dolares.IdTipoPago).Index
+
+        Escribir(grid, fila, "colMonto", "2")
+        Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
+
+        Assert.True(f.IsDisposed, String.Join(" | ", mensajes))
+        Dim dolares As TipoPago = New CtrlCaja().ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = _dolares.IdTipoPago)
+        Assert.Equal(80.0, dolares.Apertura)
+    End Sub
+
+    <Fact>
     Public Sub CierreCaja_PoneElReporteZEnLaColaDeImpresion()
         Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
         CerrarCaja(_caja, apertura)
