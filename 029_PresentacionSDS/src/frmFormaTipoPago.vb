@@ -51,7 +51,7 @@ Public Class frmFormaTipoPago
     Public Sub ObtenerFormas()
         Try
             _listaFormas = New System.ComponentModel.BindingList(Of TipoPago)(_ctrlTipoPago.ObtenerItemsFormaTipoPago())
-            _listaFormas.Add(New TipoPago)
+            _listaFormas.Add(New TipoPago With {.Status = EnumEstatus.Registro.Activo})
             dgFormaTipoPago.DataSource = Nothing
             dgFormaTipoPago.DataSource = _listaFormas
         Catch ex As Exception
@@ -84,7 +84,7 @@ Public Class frmFormaTipoPago
         Dim _forma As TipoPago = CType(dgFormaTipoPago.Rows(e.RowIndex).DataBoundItem, TipoPago)
         If _forma Is Nothing Then Exit Sub
         _forma.Edicion = If(_forma.IdTipoPago = 0, EnumEstatus.Edicion.Nuevo, EnumEstatus.Edicion.Editado)
-        If e.RowIndex = _listaFormas.Count - 1 AndAlso Trim(_forma.Descripcion) <> "" Then _listaFormas.Add(New TipoPago)
+        If e.RowIndex = _listaFormas.Count - 1 AndAlso Trim(_forma.Descripcion) <> "" Then _listaFormas.Add(New TipoPago With {.Status = EnumEstatus.Registro.Activo})
     End Sub
 
     Private Sub dgFormaTipoPago_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgFormaTipoPago.DataError

@@ -172,6 +172,19 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub FormaTipoPago_UnaFormaNuevaConElNombreDeOtraYaExiste()
+        Dim f As frmFormaTipoPago = Abrir(New frmFormaTipoPago())
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaTipoPago")
+
+        Escribir(grid, grid.Rows.Count - 1, "colDescripcion", "efectivo")
+        Dim mensajes As List(Of String) = Responder(Sub() Guardar(f))
+
+        Assert.Contains(mensajes, Function(m) m.Contains("ya existe"))
+        Assert.Equal(1, New LogicaNegocio.FMS.CtrlTipoPago().ObtenerItemsFormaTipoPago().Where(Function(t) t.Descripcion.ToUpper() = "EFECTIVO").Count())
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub AbrirGaveta_AbreLaGavetaPorLaImpresoraFiscalDeLaCaja()
         Dim caja As Caja = CajaDeEstaEstacion(4, _efectivo)
         Assert.Equal(EnumImpresoras.Impresoras.EPSON, caja.TipoImpresoraFiscal)
