@@ -72,6 +72,24 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub ConfigurarCaja_LaCajaDeliverySeVeAlReabrirYQuedaTrasOtroGuardar()
+        Dim caja As Caja = CajaDeEstaEstacion(_efectivo)
+        Dim fila As Func(Of Form, DataGridViewRow) = Function(f) Control(Of DataGridView)(f, "dgCajas").Rows.Cast(Of DataGridViewRow)().
+            Single(Function(r) Not r.IsNewRow AndAlso CType(r.DataBoundItem, Caja).NumeroCaja = caja.NumeroCaja)
+        Dim primera As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
+        fila(primera).Cells("colCajaDelivery").Value = True
+        Responder(Sub() Guardar(primera))
+        primera.Dispose()
+
+        Dim segunda As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
+        Assert.True(CBool(fila(segunda).Cells("colCajaDelivery").Value))
+        Responder(Sub() Guardar(segunda))
+        segunda.Dispose()
+
+        Assert.True(New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name).EsCajaDelivery)
+    End Sub
+
+    <Fact>
     Public Sub ConfigurarCaja_RechazaLaMismaEstacionEnDosCajas()
         Dim estacion As String = Unico("estacion")
         Dim f As frmConfigurarCaja2 = Abrir(New frmConfigurarCaja2(New ToolStripStatusLabel With {.Text = "36.50"}))
@@ -150,6 +168,19 @@ Public Class ConfiguracionTests
         Responder(Sub() Guardar(f))
 
         Assert.All(descripciones, Sub(d) Assert.NotEqual(0, New LogicaNegocio.FMS.CtrlTipoPago().ObtenerItem(d).IdTipoPago))
+        f.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub FormaTipoPago_UnaFormaNuevaConElNombreDeOtraYaExiste()
+        Dim f As frmFormaTipoPago = Abrir(New frmFormaTipoPago())
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaTipoPago")
+
+        Escribir(grid, grid.Rows.Count - 1, "colDescripcion", "efectivo")
+        Dim mensajes As List(Of String) = Responder(Sub() Guardar(f))
+
+        Assert.Contains(mensajes, Function(m) m.Contains("ya existe"))
+        Assert.Equal(1, New LogicaNegocio.FMS.CtrlTipoPago().ObtenerItemsFormaTipoPago().Where(Function(t) t.Descripcion.ToUpper() = "EFECTIVO").Count())
         f.Dispose()
     End Sub
 
