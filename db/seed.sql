@@ -281,12 +281,14 @@ INSERT INTO UBICACION (IUBICACION, IALMACEN, VREFERENCIA, VDESCRIPCION) VALUES (
 -- The purchase return reason (list 51, DSA_) each new return line starts with (id 52).
 INSERT INTO TIPOLISTA (ITIPO, VREFERENCIA, VDESCRIPCION, ITIPO_F) VALUES (52, 'DSA_VENCIDO', 'PRODUCTO VENCIDO', 51);
 
--- Tax rates; a new product takes id 1, a new service item (frmProductoServicio) the rate 'N/A'.
+-- Tax rates, numbered as the code numbers them: 0 exempt, 1 the general rate (a taxed product, a
+-- new product card); a new service item (frmProductoServicio) takes the rate 'N/A'.
+SET SESSION sql_mode = CONCAT(@@sql_mode, ',NO_AUTO_VALUE_ON_ZERO');
 INSERT INTO ALICUOTA (IALICUOTA, VREFERENCIA, VDESCRIPCION, NALICUOTA) VALUES
-    (1, 'E', 'EXENTO',   0),
-    (2, 'G', 'GENERAL',  16),
-    (3, 'R', 'REDUCIDA', 8),
-    (4, 'N/A', 'NO APLICA', 0);
+    (0, 'E', 'EXENTO',   0),
+    (1, 'G', 'GENERAL',  16),
+    (2, 'R', 'REDUCIDA', 8),
+    (3, 'N/A', 'NO APLICA', 0);
 
 -- The reason a move between locations is recorded under (the first one the move takes).
 INSERT INTO MOTIVOAJUSTE (IMOTIVO, VDESCRIPCION, BEDITABLE) VALUES

@@ -58,4 +58,25 @@ Public Class ImportarInventarioTests
         Assert.Equal(7, CInt(Fila("SELECT i.ICANTIDAD FROM PRODUCTO p JOIN INVENTARIO i ON i.IPRODUCTO = p.IPRODUCTO WHERE p.VCODBARRA = @p0", "7590000000066")("ICANTIDAD")))
     End Sub
 
+    <Fact>
+    Public Sub ImportarInventario_ElGravadoTomaLaAlicuotaGeneralYElNoGravadoLaExenta_TambienAlImportarloDeNuevo()
+        Configuracion.Usuario = New EntidadNegocio.RALBETO.Usuario With {.Codigo = 1, .Login = "ADMIN"}
+        Configuracion.ListaConfiguracion = New CtrlDetalleConfiguracion().ObtenerItems()
+        ' The first pass adds both products, the second finds them by barcode and saves them again.
+        For vez As Integer = 1 To 2
+            Dim principal As New Form With {.IsMdiContainer = True}
+            Dim f As New frmImportarInventario With {.MdiParent = principal}
+            MostrarDialogo(principal,
+                Sub()
+                    f.Show()
+                    ElegirArchivo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Hojas", "Alicuotas.xlsx"))
+                    Control(Of Button)(f, "Button1").PerformClick()
+                    Tecla(f, Keys.F10)
+                End Sub)
+            ' The rate a sale line takes is the one of the product's IALICUOTA in VW_PRODUCTO.
+            Assert.Equal(16D, CDec(Fila("SELECT NALICUOTA FROM VW_PRODUCTO WHERE VCODBARRA = @p0", "7590000000073")("NALICUOTA")))
+            Assert.Equal("EXENTO", Fila("SELECT a.VDESCRIPCION FROM PRODUCTO p JOIN ALICUOTA a ON a.IALICUOTA = p.IALICUOTA WHERE p.VCODBARRA = @p0", "7590000000080")("VDESCRIPCION"))
+        Next
+    End Sub
+
 End Class

@@ -179,7 +179,7 @@ Friend Module Apoyo
             .PrincipioActivo = New EntidadNegocio.MMS.PrincipioActivo With {.IdPrincipio = 1},
             .Tipo = New EntidadNegocio.MMS.TipoProducto With {.Id = tipo.Id},
             .Categoria = New EntidadNegocio.MMS.Categoria With {.Id = 1}, .Ubicacion = New EntidadNegocio.MMS.Ubicacion With {.Id = 1},
-            .Iva = New EntidadNegocio.MMS.Iva With {.Id = 2},
+            .Iva = New EntidadNegocio.MMS.Iva With {.Id = 1},
             .Inventario = New EntidadNegocio.MMS.Inventario With {.StockMinimo = 1, .StockMaximo = 50, .UnidadManejo = 1},
             .Prioridad = 5, .HastaDctoVenta = Date.Today}
         Assert.True(ctrl.Guardar(producto, ctrl.ObtenerComportamientos(0), ctrl.ObtenerProveedoresAsociados(0)))
