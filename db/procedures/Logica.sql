@@ -247,7 +247,8 @@ END$$
 -- Makes each recorded invoice a purchase in reception (COMPRACAB with BAUTOMATICO) with a line
 -- per invoice line (Tipo D) whose product is known by barcode or by the supplier's code, its tax
 -- amount, and a blank lot for the reception screen to fill in (a service has none); the totals
--- come from the summary line (Tipo S).
+-- come from the summary line (Tipo S), and the dollar amounts from the day's rate, as a purchase
+-- made by hand takes it.
 DROP PROCEDURE IF EXISTS USP_INC_DETFACTURASPROVEEDOR$$
 CREATE PROCEDURE USP_INC_DETFACTURASPROVEEDOR()
 BEGIN
@@ -259,6 +260,7 @@ BEGIN
     DECLARE v_fecha DATETIME;
     DECLARE v_ruta VARCHAR(60);
     DECLARE v_cantidad, v_precio, v_neto, v_iva, v_descuento DECIMAL(18,4);
+    DECLARE v_tasa DECIMAL(18,4) DEFAULT FN_MMS_TASA();
     DECLARE v_fin INT DEFAULT 0;
     DECLARE c_facturas CURSOR FOR
         SELECT IFACTURA, IPROVEEDOR, VCODIGO, VFECHA, VNUMORDEN, VXML FROM FACTURAPROVEEDOR WHERE ICOMPRA = 0;
@@ -273,12 +275,12 @@ BEGIN
         SET v_fecha = COALESCE(FN_LOGICA_FECHA(v_texto, '%d/%m/%Y'), FN_LOGICA_FECHA(v_texto, '%d%m%Y'),
                                FN_LOGICA_FECHA(v_texto, '%Y-%m-%d'), FN_LOGICA_FECHA(v_texto, '%Y%m%d'), NOW());
         INSERT INTO COMPRACAB (IORDENCOMPRA, IPROVEEDOR, VFACTURA, DFECHAFAC, DFECHAVENC, NMONTOEXENTO, NMONTOGRAVADO,
-                               NMONTOALICUOTA, NMONTOTOTAL, BAUTOMATICO, TESTATUS)
+                               NMONTOALICUOTA, NMONTOTOTAL, BAUTOMATICO, TESTATUS, NTASAFACTURA)
         VALUES (IFNULL(ROUND(FN_LOGICA_NUMERO(v_orden)), 0), v_proveedor, v_codigo, v_fecha, v_fecha,
                 IFNULL(FN_LOGICA_NUMERO(ExtractValue(v_xml, '/Facturas/Factura[Tipo="S"]/BaseExentoIVA')), 0),
                 IFNULL(FN_LOGICA_NUMERO(ExtractValue(v_xml, '/Facturas/Factura[Tipo="S"]/BaseImponible')), 0),
                 IFNULL(FN_LOGICA_NUMERO(ExtractValue(v_xml, '/Facturas/Factura[Tipo="S"]/TotalIVA')), 0),
-                IFNULL(FN_LOGICA_NUMERO(ExtractValue(v_xml, '/Facturas/Factura[Tipo="S"]/TotalFactura')), 0), 1, 1);
+                IFNULL(FN_LOGICA_NUMERO(ExtractValue(v_xml, '/Facturas/Factura[Tipo="S"]/TotalFactura')), 0), 1, 1, v_tasa);
         SET v_compra = LAST_INSERT_ID();
 
         SET n = ExtractValue(v_xml, 'count(/Facturas/Factura[Tipo="D"])');
@@ -311,6 +313,9 @@ BEGIN
             END IF;
             SET i = i + 1;
         END WHILE;
+        UPDATE COMPRADET SET NCOSTOBRUTOD = ROUND(NCOSTOBRUTO / v_tasa, 4), NCOSTONETOD = ROUND(NCOSTONETO / v_tasa, 4),
+               NPRECIOCOMPRAD = ROUND(NPRECIOCOMPRA / v_tasa, 4), NSUBTOTALDOLAR = ROUND(NSUBTOTAL / v_tasa, 4)
+         WHERE ICOMPRA = v_compra AND v_tasa > 0;
         UPDATE FACTURAPROVEEDOR SET ICOMPRA = v_compra WHERE IFACTURA = v_factura;
     END LOOP;
     CLOSE c_facturas;

@@ -179,26 +179,33 @@ Public Class RecepcionMercanciaTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub frmRecepcionMercancia2_LaFacturaDescargadaDelProveedorSeMuestraEnAutomaticoConSuIvaYSeRecibe()
-        Dim proveedor As Proveedor = ProveedorServicioWeb("Factura")
-        Dim fila As ImportarInventarioProveedor = Datos.Fila(Unico("ATORVASTATINA "), 10D, 100)
-        Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, fila).Single()
+    ''' <summary>
+    ''' The supplier's web service has an invoice, 4 units of the product at 10 with 12 % VAT, and the
+    ''' exchange service's download loop takes it as a purchase in reception; returns its number.
+    ''' </summary>
+    Private Shared Function FacturaDescargada(ByVal proveedor As Proveedor, ByVal fila As ImportarInventarioProveedor) As String
         Dim factura As String = Unico("W")
-        ' The supplier's web service has the invoice: 4 units at 10 with 12 % VAT.
         Using servicioWeb As New ServicioWebLocal()
             Dim archivo As String = IO.Path.Combine(servicioWeb.Carpeta, "Venta", "Factura.json")
             IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(archivo))
             IO.File.WriteAllText(archivo, "[[{""Tipo"":""D"",""Codigo"":""" & factura & """,""Cantidad"":""4"",""CodigoBarra"":""" & fila.CodigoBarra &
                                  """,""PrecioUnitario"":""10"",""IVA"":""12"",""TotalNetoPorRenglon"":""40"",""NumeroPedido"":""0""}," &
                                  "{""Tipo"":""S"",""BaseImponible"":""40"",""TotalIVA"":""4.80"",""TotalFactura"":""44.80"",""Fecha"":""" & Date.Today.ToString("dd/MM/yyyy") & """}]]")
-            ' As the exchange service's download loop takes the supplier's invoices.
             Dim cadena As String = Configuration.ConfigurationManager.ConnectionStrings("datos").ConnectionString
             Dim servicio As New Logica.ServicioWeb(cadena, "Seguridad/Autenticacion", "Venta/Pedido")
             servicio.IntercambioElectronicoWebService(New Logica.ServicioPrincipal(cadena, "Seguridad/Autenticacion", "Venta/Pedido").CargarProveedores() _
                                                       .Single(Function(p) p.VRIF = proveedor.Rif), False, False, True)
             IO.File.Delete(archivo)
         End Using
+        Return factura
+    End Function
+
+    <Fact>
+    Public Sub frmRecepcionMercancia2_LaFacturaDescargadaDelProveedorSeMuestraEnAutomaticoConSuIvaYSeRecibe()
+        Dim proveedor As Proveedor = ProveedorServicioWeb("Factura")
+        Dim fila As ImportarInventarioProveedor = Datos.Fila(Unico("ATORVASTATINA "), 10D, 100)
+        Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, fila).Single()
+        Dim factura As String = FacturaDescargada(proveedor, fila)
 
         Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
             ' The Automatico button is lit; the search it opens is F8's, which the locked screen leaves usable.
@@ -222,6 +229,22 @@ Public Class RecepcionMercanciaTests
             Assert.Contains(mensajes, Function(m) m.Contains("Informacion Guardada con Exito"))
         End Using
         Assert.Equal(4, Existencia(producto.ProductoID, UbicacionInicial))
+    End Sub
+
+    <Fact>
+    Public Sub frmRecepcionMercancia2_LaFacturaDescargadaTomaLaTasaDelDiaYMuestraSusMontosEnDolares()
+        Dim proveedor As Proveedor = ProveedorServicioWeb("Factura")
+        Dim fila As ImportarInventarioProveedor = Datos.Fila(Unico("ATORVASTATINA "), 10D, 100)
+        ProductosImportados(proveedor.Id, fila)
+        ' The day's rate (1, the rate the other receptions here confirm) before the download.
+        Confirmando(Sub() Assert.True(New LogicaNegocio.SDS.CtrlCaja().ActualizarTasa(1D)))
+        Dim factura As String = FacturaDescargada(proveedor, fila)
+
+        Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemBuscar.PerformClick(), Sub(catalogo) Elegir(catalogo, factura, "NumeroFactura"))
+            Assert.Equal({"1.00", "40.00", "44.80"}, {"txtTasaFact", "txtGravableDolar", "txtTotalDolar"}.Select(Function(t) Control(Of TextBox)(frm, t).Text))
+            Assert.Equal(10D, CType(Control(Of DataGridView)(frm, "dgDetalle").Rows(0).DataBoundItem, CompraDet).CostoBrutoD)
+        End Using
     End Sub
 
 End Class
