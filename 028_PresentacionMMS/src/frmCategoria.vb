@@ -33,6 +33,8 @@ Public Class frmCategoria
 
         Try
             tvCategoria.Nodes.Clear()
+            ' A cleared tree has no selected node (Mono keeps the removed one otherwise).
+            tvCategoria.SelectedNode = Nothing
 
             categoriaRaiz = New Categoria
             ' The root is tagged with an empty Categoria, and its Id becomes IdPadre for

@@ -113,4 +113,39 @@ Public Class MaestrosTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A category deleted with Supr leaves the tree built again with no node selected, so Modificar
+    ''' right after it renames nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub frmCategoria_ModificarTrasSuprimirNoRenombraLaCategoriaEliminada()
+        Dim descripcion As String = Unico("ANTIACIDOS ")
+        Using frm As frmCategoria = Abrir(New frmCategoria)
+            Dim arbol As TreeView = Control(Of TreeView)(frm, "tvCategoria")
+            arbol.SelectedNode = arbol.Nodes(0)
+            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+                Sub(datos)
+                    Control(Of TextBox)(datos, "txtCategoria").Text = descripcion
+                    Campo(Of ToolStripMenuItem)(datos, "mstpItemAceptar").PerformClick()
+                End Sub)
+            Dim id As Integer = New CtrlCategoria().ObtenerItems().Single(Function(c) c.Descripcion = descripcion).Id
+            arbol.SelectedNode = arbol.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = descripcion)
+            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemSupr.PerformClick())
+
+            Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "ModificarCategoriaToolStripMenuItem").PerformClick(),
+                Sub(datos)
+                    Control(Of TextBox)(datos, "txtCategoria").Text = "RENOMBRADA " & descripcion
+                    Campo(Of ToolStripMenuItem)(datos, "mstpItemAceptar").PerformClick()
+                End Sub)
+            ' The listings leave out a deleted category, so its row is read as stored.
+            Using conexion As New SqlClient.SqlConnection(New Dato.Conexion.AccesoDatos().CadenaConexion),
+                  comando As New SqlClient.SqlCommand("SELECT VDESCRIPCION FROM CLASE WHERE ICLASE = @p0", conexion)
+                comando.Parameters.AddWithValue("@p0", id)
+                conexion.Open()
+                Assert.Equal(descripcion, CStr(comando.ExecuteScalar()))
+            End Using
+            Cerrar(frm)
+        End Using
+    End Sub
+
 End Class
