@@ -60,7 +60,7 @@ Public Class CeldaComboValor
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
         MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
         Dim combo As ComboBox = TryCast(DataGridView.EditingControl, ComboBox)
-        Dim item As Object = If(String.IsNullOrEmpty(ValueMember), Nothing, Buscar(ValueMember, GetValue(rowIndex)))
+        Dim item As Object = Buscar(ValueMember, GetValue(rowIndex))
         If combo IsNot Nothing AndAlso item IsNot Nothing Then combo.SelectedItem = item
     End Sub
 

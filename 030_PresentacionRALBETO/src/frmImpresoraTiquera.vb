@@ -104,14 +104,15 @@ Public Class frmImpresoraTiquera
     End Sub
 
     Private Sub frmImpresoraTikera_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Presentacion.Plantilla.CeldaComboValor.Aplicar(dgImpresoraTikera)
         Try
             ' The list must load before the printer combo, which adds the stored printer names
             ' from it.
             ObtenerImpresoraTikera()
-            MostrarImpresoraTikera()
             CargarComboCajaTikera()
             CargarComboImpresoras()
             CargarComboAncho()
+            MostrarImpresoraTikera()
         Catch ex As Exception
 
         End Try

@@ -205,7 +205,7 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
-    Public Sub ImpresoraTiquera_DaSuImpresoraAUnaCajaNueva()
+    Public Sub ImpresoraTiquera_DaSuImpresoraYSuAnchoAUnaCajaNueva()
         Dim caja As Integer = New Random().Next(1000, 900000)
         CrearCaja(caja)
         Dim nombre As String = "TIQUERA " & Unico()
@@ -215,11 +215,20 @@ Public Class ConfiguracionTests
                         Dim grid As DataGridView = Control(Of DataGridView)(f, "dgImpresoraTikera")
                         Dim fila As Integer = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("ColCaja").Value) = caja).Index
                         Editar(grid, fila, "ColTikera", nombre)
+                        ' Ancho picked in its drop-down: it opens on the row's 80, and 58 is chosen.
+                        grid.CurrentCell = grid.Rows(fila).Cells("ColAncho")
+                        grid.BeginEdit(True)
+                        Dim ancho As ComboBox = CType(grid.EditingControl, ComboBox)
+                        Assert.Equal("80", ancho.Text)
+                        ancho.SelectedIndex = ancho.FindStringExact("58")
+                        grid.EndEdit()
                         Aceptar(f).PerformClick()
                     End Sub)
             Assert.True(v.Mostro("Información guardada con exito"))
         End Using
-        Assert.Equal(caja, New CtrlImpresoraTiquera().ObtenerImpresoraTiquera().Single(Function(t) t.Descripcion = nombre).Caja)
+        Dim guardada As ImpresoraTiquera = New CtrlImpresoraTiquera().ObtenerImpresoraTiquera().Single(Function(t) t.Descripcion = nombre)
+        Assert.Equal(caja, guardada.Caja)
+        Assert.Equal(58, guardada.Ancho)
     End Sub
 
     <Fact>
