@@ -71,7 +71,8 @@ Partial Class frmPuntoVentaNew
 #Region "Facturar"
     ''' <summary>
     ''' In a sale: the payment dialog, then the invoice of the order, then its place in the print
-    ''' queue, which numbers and prints it. In a budget: the budget is saved.
+    ''' queue, which numbers and prints it (and the order's delivery note, on a register that prints
+    ''' tickets). In a budget: the budget is saved.
     ''' </summary>
     Private Sub MenuPuntoVenta1_MenuFacturar(sender As Object, e As EventArgs) Handles MenuPuntoVenta1.MenuFacturar
         Try
@@ -118,6 +119,7 @@ Partial Class frmPuntoVentaNew
         End If
         Dim _idfactura As Integer = ctrlfactura.ObtenerIDFactura(_numeroorden)
         EnviarAColaImpresion(EnumTipos.EnumTipoColaImpresion.Factura, _idfactura, _cliente.Nombre)
+        If _caja.EsPullTicket AndAlso _caja.DescripcionTik <> "" Then EnviarAColaImpresion(EnumTipos.EnumTipoColaImpresion.TicketNotaEntrega, _numeroorden, _cliente.Nombre)
         Me.Cursor = Cursors.Default
 
         Dim frmmensajeventa As New frmMensajeVenta(_cliente.Nombre, _idfactura, CDbl(_total), _supago, _sucambio, False)

@@ -156,6 +156,42 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub Venta_EnCajaQueImprimeTicketsPoneSuNotaDeEntregaEnColaYSeImprime()
+        ' The register takes a ticket printer, as frmImpresoraTiquera and the register screen save them.
+        Dim tiqueras As New LogicaNegocio.RALBETO.CtrlImpresoraTiquera()
+        Dim nombre As String = "TIQUERA " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim cajas As New CtrlCaja()
+        Dim caja As Caja = cajas.ObtenerCajaPorEstacion(My.Computer.Name)
+        Responder(DialogResult.Yes, Sub() Assert.True(tiqueras.GuardarImpresoraTiquera(New List(Of EntidadNegocio.RALBETO.ImpresoraTiquera) From {
+            New EntidadNegocio.RALBETO.ImpresoraTiquera With {.Descripcion = nombre, .Caja = caja.NumeroCaja, .Ancho = 80, .Edicion = EnumEstatus.Edicion.Actualizado}})))
+        Dim tiquera As Integer = tiqueras.ObtenerImpresoraTiquera().Single(Function(t) t.Descripcion = nombre).Id
+        Responder(DialogResult.Yes, Sub() Assert.True(cajas.GuardarCaja(New List(Of Caja) From {New Caja With {
+            .NumeroCaja = caja.NumeroCaja, .NombreEstacion = caja.NombreEstacion, .PullImpresion = True, .Estatus = True, .Tiquera = tiquera}})))
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Agregar(forma, _producto.CodigoBarras, Keys.Enter)
+            Dim orden As Integer = CInt(OrdenAbierta().NumeroOrdendespacho)
+            Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick(), Sub(dialogo) Pagar(dialogo, 116D, 0D))
+            Assert.NotEqual(0, New CtrlFactura().ObtenerIDFactura(orden))
+
+            Dim nota As Dictionary(Of String, Object) = Fila("SELECT ICOLA FROM COLAIMPRESION WHERE INUMERODOCUMENTO = @p0 AND ITIPODOCUMENTO = @p1",
+                                                             orden, CInt(EnumTipos.EnumTipoColaImpresion.TicketNotaEntrega))
+            Assert.NotNull(nota)
+            Dim impresa As Func(Of Boolean) = Function() CBool(Fila("SELECT BPROCESADO FROM COLAIMPRESION WHERE ICOLA = @p0", nota("ICOLA"))("BPROCESADO"))
+            Dim impresion As New CtrlColaImpresion()
+            impresion.Iniciar()
+            Dim limite As Date = Date.Now.AddSeconds(60)
+            While Not impresa() AndAlso Date.Now < limite
+                Threading.Thread.Sleep(500)
+            End While
+            impresion.FinalizarHiloCola()
+            Assert.True(impresa())
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Venta_SePausaYSeRetoma()
         Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
         Try
