@@ -117,11 +117,11 @@ Public Class frmDespachoMercancia
 
                 For Each fil As DataGridViewRow In DataGridView1.Rows
                     ' Grid rows and Detalleorden share one index because the grid is bound to that
-                    ' list. Cell 4 is "Cantidad a Despachar", the sixth column added to the grid.
+                    ' list. Cell 5 is "Cantidad a Despachar", the sixth column added to the grid.
                     If Detalleorden(indice).Codigo = det.Producto.Codigo Then
                         ' Adds up the quantity to dispatch for this product across all of its
                         ' locations.
-                        ultimoproducto = ultimoproducto + CInt(fil.Cells(4).Value)
+                        ultimoproducto = ultimoproducto + CInt(fil.Cells(5).Value)
                     End If
 
                     indice = indice + 1
@@ -213,7 +213,7 @@ Public Class frmDespachoMercancia
                 Me.Timer1.Enabled = False
                 If EntidadNegocio.CMS.Configuracion.UsaLectorBarra = True Then
                     For Each fila As DataGridViewRow In DataGridView1.Rows()
-                        fila.Cells(3).ReadOnly = True
+                        fila.Cells(5).ReadOnly = True
                     Next
                 End If
 
@@ -234,7 +234,7 @@ Public Class frmDespachoMercancia
         Dim ind As Integer = 0
         If factura.Count > 0 Then
             For ind = 0 To DataGridView1.RowCount - 1
-                If Detalleorden(ind).Cant < CInt(DataGridView1.Rows(ind).Cells(4).Value) Then
+                If Detalleorden(ind).Cant < CInt(DataGridView1.Rows(ind).Cells(5).Value) Then
                     Return False
                 End If
             Next
@@ -263,7 +263,7 @@ Public Class frmDespachoMercancia
         For Each det In Detalleorden
             If fila.Cells(0).Value = det.Codigo Then
                 If det.Producto.CodigoBarras = txtCodigoBarra.Text.ToString Then
-                    fila.Cells(4).Value += 1
+                    fila.Cells(5).Value += 1
                 End If
 
             End If

@@ -91,27 +91,30 @@ Public Class VentaTests
     End Sub
 
     <Fact>
-    Public Sub DespachoMercancia_DespachaLaFacturaPendiente()
+    Public Sub DespachoMercancia_GuardaLaCantidadTecleada_YRechazaLaQueExcede()
         Dim orden As Integer
         Vender(_apertura, _cliente, _producto.Id, 2, 10D, _efectivo, orden)
-        Dim ctrl As New CtrlOrdenDespacho()
-        Assert.Contains(ctrl.ObtenerItemsDespacho(), Function(o) o.IdFactura = orden)
         Dim f As frmDespachoMercancia = Abrir(New frmDespachoMercancia())
         Assert.Empty(MensajesAlAbrir)
         Dim grid As DataGridView = Control(Of DataGridView)(f, "DataGridView1")
+        Dim numeroOrden As TextBox = Control(Of TextBox)(f, "txtNroOrden")
 
-        ' The screen shows the oldest pending order first; each one shown is dispatched whole
-        ' until this sale's order is gone.
+        ' The screen shows the oldest pending order first; each earlier one is dispatched whole.
         For intento As Integer = 1 To 20
-            If Not ctrl.ObtenerItemsDespacho().Any(Function(o) o.IdFactura = orden) Then Exit For
+            If numeroOrden.Text = CStr(orden) Then Exit For
             For Each fila As DataGridViewRow In grid.Rows
-                fila.Cells(4).Value = CType(fila.DataBoundItem, frmDespachoMercancia.tipodetalleorden).Cant
+                Escribir(grid, fila.Index, "Column4", CStr(CType(fila.DataBoundItem, frmDespachoMercancia.tipodetalleorden).Cant))
             Next
-            Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
-            Assert.Contains(mensajes, Function(m) m.Contains("Despacho Procesado"))
+            Assert.Contains(Responder(Sub() Aceptar(f)), Function(m) m.Contains("Despacho Procesado"))
         Next
+        Assert.Equal(CStr(orden), numeroOrden.Text)
 
-        Assert.DoesNotContain(ctrl.ObtenerItemsDespacho(), Function(o) o.IdFactura = orden)
+        ' "Cantidad a Despachar": more than the 2 held is refused, 1 is stored.
+        Escribir(grid, 0, "Column4", "3")
+        Assert.Contains(Responder(Sub() Aceptar(f)), Function(m) m.Contains("Verifique las Cantidades"))
+        Escribir(grid, 0, "Column4", "1")
+        Assert.Contains(Responder(Sub() Aceptar(f)), Function(m) m.Contains("Despacho Procesado"))
+        Assert.Equal(1, CInt(Fila("SELECT ICANTIDADDESPACHADA FROM ORDENDESPACHODET WHERE IORDENDESPACHO = @p0", orden)("ICANTIDADDESPACHADA")))
         f.Dispose()
     End Sub
 
