@@ -3,7 +3,8 @@
 ' port is opened: every command the printer accepts is appended to a journal file,
 ' PrinterEPSON.diario.txt beside the program, which plays the printer's fiscal memory, and each
 ' command answers "OK". Status queries are answered by reading that journal back, so the last
-' invoice number is the count of invoices printed. The serial number is the setting
+' invoice number is the count of invoices printed, after the setting PrinterEPSON.UltimaFactura (the
+' last invoice of a printer in service before its journal began). The serial number is the setting
 ' PrinterEPSON.Serial of the program's configuration.
 Imports System.Configuration
 Imports System.IO
@@ -153,7 +154,7 @@ Public Class Impresora
     End Function
 
     Private Shared Function Leer() As Memoria
-        Dim m As New Memoria
+        Dim m As New Memoria With {.Facturas = CInt(Val(ConfigurationManager.AppSettings("PrinterEPSON.UltimaFactura")))}
         If Not File.Exists(Archivo) Then Return m
         For Each linea As String In File.ReadAllLines(Archivo)
             Dim campos As String() = linea.Split(CChar(vbTab))

@@ -3,8 +3,9 @@
 ' port is opened: every command the printer accepts is appended to a journal file,
 ' TfhkaNet.diario.txt beside the program, which plays the printer's fiscal memory. Status queries
 ' are answered by reading that journal back, so the last invoice number is the count of invoices
-' printed, whichever instance or run printed them. The registered machine number is the setting
-' TfhkaNet.Serial of the program's configuration.
+' printed, whichever instance or run printed them, after the setting TfhkaNet.UltimaFactura (the
+' last invoice of a printer in service before its journal began). The registered machine number
+' is the setting TfhkaNet.Serial of the program's configuration.
 Imports System.Configuration
 Imports System.Globalization
 Imports System.IO
@@ -212,7 +213,7 @@ Namespace [IF].VE
         ''' </summary>
         Private Function Leer() As Memoria
             If Not StatusPort Then Throw New IOException("Puerto cerrado: la impresora no responde")
-            Dim estado As New Memoria
+            Dim estado As New Memoria With {.Facturas = CInt(Val(ConfigurationManager.AppSettings("TfhkaNet.UltimaFactura")))}
             If Not File.Exists(Archivo) Then Return estado
             For Each linea As String In File.ReadAllLines(Archivo)
                 Dim campos As String() = linea.Split(CChar(vbTab))

@@ -54,26 +54,24 @@ Public Class ColaImpresionTests
 
     <Fact>
     Public Sub Programa_ImprimeCadaVentaDeLaColaUnaVez_YSuNumeroQuedaTrasReiniciar()
-        ' A fiscal printer in use has printed invoices before; a new journal has not.
-        If UltimaFacturaImpresa() <= 0 Then
-            Dim anterior As FacturaCab = New CtrlFactura().ObtenerItem(Venta())
-            Dim impresora As New CtrlImpresoraFiscal(_caja.TipoImpresoraFiscal, "COM1")
-            Assert.True(impresora.ImprimirFacturaFiscal(_caja.TipoImpresoraFiscal, anterior, anterior.Facturapago, 0, False))
-            impresora.CerrarPuertoSerial()
-        End If
-        Dim ultima As Integer = UltimaFacturaImpresa()
+        ' A new installation: no printer journal beside the program yet, on a printer in service
+        ' whose last invoice the program's configuration gives.
+        Dim carpeta As String = Path.GetDirectoryName(GetType(ColaImpresionTests).Assembly.Location)
+        File.Delete(Path.Combine(carpeta, "TfhkaNet.diario.txt"))
+        Dim ultima As Integer = CInt(ConfigurationManager.OpenExeConfiguration(Path.Combine(carpeta, "Presentacion.exe")).AppSettings.Settings("TfhkaNet.UltimaFactura").Value)
         Dim facturas As Integer() = {VentaEnCola(), VentaEnCola()}
 
         Dim salida As List(Of String) = ProgramaTests.Conducir("ESPERA=15")
 
         Assert.Empty(ProgramaTests.Mensajes(salida))
         Assert.Equal({ultima + 1, ultima + 2}, facturas.Select(Function(f) New CtrlFactura().ObtenerItem(f).NumeroFactura).ToArray())
-        Assert.Equal(ultima + 2, UltimaFacturaImpresa())
+        ' The journal holds the two (read here without the program's setting).
+        Assert.Equal(2, UltimaFacturaImpresa())
 
         ' Started again, the program prints neither again and the numbers stay.
         ProgramaTests.Conducir("ESPERA=6")
 
-        Assert.Equal(ultima + 2, UltimaFacturaImpresa())
+        Assert.Equal(2, UltimaFacturaImpresa())
         Assert.Equal({ultima + 1, ultima + 2}, facturas.Select(Function(f) New CtrlFactura().ObtenerItem(f).NumeroFactura).ToArray())
     End Sub
 
