@@ -80,12 +80,15 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
-    ''' Types a character on a control, as the keyboard does.
+    ''' Types a character on a control, as the keyboard does; true when its KeyPress handlers let
+    ''' it through.
     ''' </summary>
-    Public Sub Caracter(ByVal destino As Control, ByVal caracter As Char)
+    Public Function Caracter(ByVal destino As Control, ByVal tecla As Char) As Boolean
+        Dim e As New KeyPressEventArgs(tecla)
         destino.GetType().GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic) _
-            .Invoke(destino, New Object() {New KeyPressEventArgs(caracter)})
-    End Sub
+            .Invoke(destino, New Object() {e})
+        Return Not e.Handled
+    End Function
 
     ''' <summary>
     ''' Types texto on a text box key by key, as the keyboard does: each key goes through the
@@ -93,9 +96,7 @@ Friend Module Apoyo
     ''' </summary>
     Public Sub Escribir(ByVal destino As TextBox, ByVal texto As String)
         For Each tecla As Char In texto
-            Dim e As New KeyPressEventArgs(tecla)
-            destino.GetType().GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(destino, New Object() {e})
-            If Not e.Handled Then destino.SelectedText = tecla
+            If Caracter(destino, tecla) Then destino.SelectedText = tecla
         Next
     End Sub
 
