@@ -29,12 +29,31 @@ pantalla() {
 trap 'kill $xvfb 2>/dev/null' EXIT
 status=0
 rm -f "$BuildRoot"results-*.xml
-for t in $tests; do
-  pantalla
-  # each test assembly starts on PRD as db/ creates it
-  if [ -x db/load.sh ]; then db/load.sh >/dev/null; fi
+# Mono at times never ends after an assembly's "Finished:" line, while it unloads the tests' domain
+# (a thread abort caught in the sort of its timer thread); such a runner is ended and run once more
+correr() {
+  local log="$BuildRoot"runner-$t.log fin= rc=0
   mono "$runner" "$BuildRoot"bin/$t.dll -noshadow -parallel none \
-    -xml "$BuildRoot"results-$t.xml || { echo "$t: failed (exit $?)"; status=1; }
+    -xml "$BuildRoot"results-$t.xml > >(tee "$log") 2>&1 &
+  local pid=$!
+  while kill -0 $pid 2>/dev/null; do
+    if [ -z "$fin" ] && grep -qs "Finished: *$t\b" "$log"; then fin=$SECONDS; fi
+    if [ -n "$fin" ] && [ $((SECONDS - fin)) -gt 120 ]; then echo "$t: the runner did not end"; kill -9 $pid; return 124; fi
+    sleep 1
+  done
+  wait $pid || rc=$?
+  return $rc
+}
+for t in $tests; do
+  for vez in 1 2; do
+    pantalla
+    # each test assembly starts on PRD as db/ creates it
+    if [ -x db/load.sh ]; then db/load.sh >/dev/null; fi
+    rc=0; correr || rc=$?
+    [ $rc -eq 124 ] && [ ! -e "$BuildRoot"results-$t.xml ] && [ $vez -eq 1 ] && continue
+    [ $rc -eq 0 ] || { echo "$t: failed (exit $rc)"; status=1; }
+    break
+  done
 done
 python3 - "$BuildRoot" $tests <<'PY'
 import sys, os, xml.etree.ElementTree as ET
