@@ -56,16 +56,7 @@ Public Class CajaTests
     <Fact>
     Public Sub FlujoCaja_EntraEfectivoALaCajaAbierta()
         Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
-        Dim f As frmFlujoCaja = Abrir(New frmFlujoCaja())
-        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaPago")
-        Dim fila As Integer = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = _efectivo.IdTipoPago).Index
-
-        Escribir(grid, fila, "colMonto", "50")
-        Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
-
-        Assert.True(f.IsDisposed, String.Join(" | ", mensajes))
-        Dim efectivo As TipoPago = New CtrlCaja().ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = _efectivo.IdTipoPago)
-        Assert.Equal(150.0, efectivo.Apertura)
+        Assert.Equal(150.0, Flujo(apertura, _efectivo, "50").Apertura)
         ' The opening's amount is the total the screen showed, not that total added again.
         Assert.Equal(150.0, New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name).MontoApertura)
     End Sub
@@ -80,17 +71,24 @@ Public Class CajaTests
         Control(Of TextBox)(tasa, "txtTasa").Text = "40"
         Responder(Sub() Aceptar(tasa))
         Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
+        Assert.Equal(80.0, Flujo(apertura, _dolares, "2").Apertura)
+    End Sub
+
+    ''' <summary>
+    ''' Types monto in the row of the payment form tipo in Flujo de Caja and accepts it: the screen
+    ''' closes, and that form's movements on the opening are returned.
+    ''' </summary>
+    Private Function Flujo(ByVal apertura As AperturaCaja, ByVal tipo As TipoPago, ByVal monto As String) As TipoPago
         Dim f As frmFlujoCaja = Abrir(New frmFlujoCaja())
         Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaPago")
-        Dim fila As Integer = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = _dolares.IdTipoPago).Index
+        Dim fila As Integer = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = tipo.IdTipoPago).Index
 
-        Escribir(grid, fila, "colMonto", "2")
+        Escribir(grid, fila, "colMonto", monto)
         Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
 
         Assert.True(f.IsDisposed, String.Join(" | ", mensajes))
-        Dim dolares As TipoPago = New CtrlCaja().ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = _dolares.IdTipoPago)
-        Assert.Equal(80.0, dolares.Apertura)
-    End Sub
+        Return New CtrlCaja().ObtenerMovimientosTipoPagos(apertura.NumeroApertura).Single(Function(m) m.IdTipoPago = tipo.IdTipoPago)
+    End Function
 
     <Fact>
     Public Sub CierreCaja_PoneElReporteZEnLaColaDeImpresion()

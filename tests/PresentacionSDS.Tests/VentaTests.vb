@@ -67,38 +67,28 @@ Public Class VentaTests
 
     <Fact>
     Public Sub DevolucionVenta_ParcialConLaCantidadTecleada()
-        Dim factura As Integer = Vender(_apertura, _cliente, _producto.Id, 3, 10D, _efectivo)
-        Dim numero As Integer = Imprimir(_caja, _apertura, factura)
-        Dim f As frmDevolucionVenta2 = Abrir(New frmDevolucionVenta2(New StatusStrip, New ToolStripStatusLabel))
-        Dim numeroFactura As TextBox = Control(Of TextBox)(f, "txtNroFactura")
-        numeroFactura.Text = CStr(numero)
-        Caracter(numeroFactura, ChrW(13))
-        Control(Of RadioButton)(f, "RbnDevParcial").PerformClick()
-
-        Escribir(Control(Of DataGridView)(f, "dgDetalle"), 0, "Cantidad", "2")
-        Assert.Equal("23.20", Control(Of Label)(f, "lblTotalDev").Text)
-        Dim mensajes As List(Of String) = Responder(
-            Sub() Control(Of Presentacion.Plantilla.MenuDevoluciones)(f, "MenuDevoluciones1").mstpItemProcesar.PerformClick(), DialogResult.Yes,
-            New Dictionary(Of Type, Action(Of Form)) From {
-                {GetType(frmPagoVentaVuelto), Sub(d) Aceptar(d)},
-                {GetType(Presentacion.Plantilla.frmMensaje), Sub(m) m.Close()}})
-
-        Dim devolucion As New CtrlDevolucionVenta()
-        Dim idNota As Integer = devolucion.ObtenerIDNotaCredito(factura, _cliente.Codigo)
-        Assert.True(idNota > 0, String.Join(" | ", mensajes))
-        Assert.Equal(2, devolucion.ObtenerItem(idNota).FacturaDet.Single().CantDevolver)
-        Assert.Equal(9, Existencia(_producto.Id))
-        f.Dispose()
+        DevolverParcialConLaCantidadTecleada(Function() New frmDevolucionVenta2(New StatusStrip, New ToolStripStatusLabel),
+                                             Sub(f) Control(Of RadioButton)(f, "RbnDevParcial").PerformClick())
     End Sub
 
     <Fact>
     Public Sub DevolucionVentaAnterior_ParcialConLaCantidadTecleada()
+        DevolverParcialConLaCantidadTecleada(Function() New frmDevolucionVenta(), Sub(f) Return)
+    End Sub
+
+    ''' <summary>
+    ''' Sells 3 units, opens the return screen on that invoice, lets elegirParcial pick a partial
+    ''' return, types 2 in the line's Cantidad and saves: the credit note returns 2 and the stock
+    ''' gets them back.
+    ''' </summary>
+    Private Sub DevolverParcialConLaCantidadTecleada(ByVal abrirForma As Func(Of Form), ByVal elegirParcial As Action(Of Form))
         Dim factura As Integer = Vender(_apertura, _cliente, _producto.Id, 3, 10D, _efectivo)
         Dim numero As Integer = Imprimir(_caja, _apertura, factura)
-        Dim f As frmDevolucionVenta = Abrir(New frmDevolucionVenta())
+        Dim f As Form = Abrir(abrirForma())
         Dim numeroFactura As TextBox = Control(Of TextBox)(f, "txtNroFactura")
         numeroFactura.Text = CStr(numero)
         Caracter(numeroFactura, ChrW(13))
+        elegirParcial(f)
 
         Escribir(Control(Of DataGridView)(f, "dgDetalle"), 0, "Cantidad", "2")
         Assert.Equal("23.20", Control(Of Label)(f, "lblTotalDev").Text)
