@@ -498,7 +498,7 @@ Partial Public Class frmVentanaPrincipal2
             Dim listaProveedores As List(Of EntidadNegocio.MMS.Proveedor) = Nothing
             Dim codigo As Integer
             ' codigo is never assigned before this call, so it goes in with the Integer default of
-            ' 0.
+            ' 0, which asks for every supplier.
             listaProveedores = ctrlConfiguracion.ObtenerUltimaActualizacionInventarioForaneo(codigo)
 
             Dim fechaMin As DateTime = Nothing
