@@ -247,8 +247,8 @@ END$$
 -- Makes each recorded invoice a purchase in reception (COMPRACAB with BAUTOMATICO) with a line
 -- per invoice line (Tipo D) whose product is known by barcode or by the supplier's code, its tax
 -- amount, and a blank lot for the reception screen to fill in (a service has none); the totals
--- come from the summary line (Tipo S), and the dollar amounts from the day's rate, as a purchase
--- made by hand takes it.
+-- come from the summary line (Tipo S), and the dollar amounts of totals and lines from the day's
+-- rate, as a purchase made by hand takes it.
 DROP PROCEDURE IF EXISTS USP_INC_DETFACTURASPROVEEDOR$$
 CREATE PROCEDURE USP_INC_DETFACTURASPROVEEDOR()
 BEGIN
@@ -313,6 +313,9 @@ BEGIN
             END IF;
             SET i = i + 1;
         END WHILE;
+        UPDATE COMPRACAB SET NMONTOEXENTODOLAR = ROUND(NMONTOEXENTO / v_tasa, 4), NMONTOGRAVADODOLAR = ROUND(NMONTOGRAVADO / v_tasa, 4),
+               NMONTOALICUOTADOLAR = ROUND(NMONTOALICUOTA / v_tasa, 4), NMONTOTOTALDOLAR = ROUND(NMONTOTOTAL / v_tasa, 4)
+         WHERE ICOMPRA = v_compra AND v_tasa > 0;
         UPDATE COMPRADET SET NCOSTOBRUTOD = ROUND(NCOSTOBRUTO / v_tasa, 4), NCOSTONETOD = ROUND(NCOSTONETO / v_tasa, 4),
                NPRECIOCOMPRAD = ROUND(NPRECIOCOMPRA / v_tasa, 4), NSUBTOTALDOLAR = ROUND(NSUBTOTAL / v_tasa, 4)
          WHERE ICOMPRA = v_compra AND v_tasa > 0;

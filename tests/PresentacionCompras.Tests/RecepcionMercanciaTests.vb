@@ -212,23 +212,31 @@ Public Class RecepcionMercanciaTests
             Assert.Equal(Color.LightGreen, Campo(Of ToolStripButton)(frm, "tsbAutomatico").BackColor)
             Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemBuscar.PerformClick(), Sub(catalogo) Elegir(catalogo, factura, "NumeroFactura"))
             Assert.Equal({"40.00", "4.80", "44.80"}, {"txtGravable", "txtImpuesto", "txtTotal"}.Select(Function(t) Control(Of TextBox)(frm, t).Text))
-            Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemModificar.PerformClick()
-            Dim dgDetalle As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
-            Editar(dgDetalle, 0, "ColCantidadRecibida", 4)
-            dgDetalle.CurrentCell = dgDetalle.Rows(0).Cells("ColProductoDescripcion")
-            ' The line's blank lot is filled in.
-            Dim dgInventario As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
-            Assert.Equal(1, dgInventario.Rows.Count)
-            Editar(dgInventario, 0, "ColUbicacion", UbicacionInicial)
-            Editar(dgInventario, 0, "ColLote", Unico("L"))
-            Editar(dgInventario, 0, "ColFechaExpira", "12" & (Date.Today.Year + 2))
-            Editar(dgInventario, 0, "ColCantidad", 4)
-            Control(Of TextBox)(frm, "txtControl").Text = Unico("C")
-            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick(),
-                                                          Sub(dialogo) Totales(dialogo, frm))
-            Assert.Contains(mensajes, Function(m) m.Contains("Informacion Guardada con Exito"))
+            RecibirDescargada(frm)
         End Using
         Assert.Equal(4, Existencia(producto.ProductoID, UbicacionInicial))
+    End Sub
+
+    ''' <summary>
+    ''' Receives the downloaded purchase the screen shows: its 4 units in the line's blank lot at the
+    ''' first location, a control number, and the invoice entered.
+    ''' </summary>
+    Private Shared Sub RecibirDescargada(ByVal frm As frmRecepcionMercancia2)
+        Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemModificar.PerformClick()
+        Dim dgDetalle As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+        Editar(dgDetalle, 0, "ColCantidadRecibida", 4)
+        dgDetalle.CurrentCell = dgDetalle.Rows(0).Cells("ColProductoDescripcion")
+        ' The line's blank lot is filled in.
+        Dim dgInventario As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
+        Assert.Equal(1, dgInventario.Rows.Count)
+        Editar(dgInventario, 0, "ColUbicacion", UbicacionInicial)
+        Editar(dgInventario, 0, "ColLote", Unico("L"))
+        Editar(dgInventario, 0, "ColFechaExpira", "12" & (Date.Today.Year + 2))
+        Editar(dgInventario, 0, "ColCantidad", 4)
+        Control(Of TextBox)(frm, "txtControl").Text = Unico("C")
+        Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick(),
+                                                      Sub(dialogo) Totales(dialogo, frm))
+        Assert.Contains(mensajes, Function(m) m.Contains("Informacion Guardada con Exito"))
     End Sub
 
     <Fact>
@@ -236,15 +244,26 @@ Public Class RecepcionMercanciaTests
         Dim proveedor As Proveedor = ProveedorServicioWeb("Factura")
         Dim fila As ImportarInventarioProveedor = Datos.Fila(Unico("ATORVASTATINA "), 10D, 100)
         ProductosImportados(proveedor.Id, fila)
-        ' The day's rate (1, the rate the other receptions here confirm) before the download.
-        Confirmando(Sub() Assert.True(New LogicaNegocio.SDS.CtrlCaja().ActualizarTasa(1D)))
-        Dim factura As String = FacturaDescargada(proveedor, fila)
-
-        Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
-            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemBuscar.PerformClick(), Sub(catalogo) Elegir(catalogo, factura, "NumeroFactura"))
-            Assert.Equal({"1.00", "40.00", "44.80"}, {"txtTasaFact", "txtGravableDolar", "txtTotalDolar"}.Select(Function(t) Control(Of TextBox)(frm, t).Text))
-            Assert.Equal(10D, CType(Control(Of DataGridView)(frm, "dgDetalle").Rows(0).DataBoundItem, CompraDet).CostoBrutoD)
-        End Using
+        ' The day's rate before the download; afterwards it is 1 again, the rate the other receptions here confirm.
+        Confirmando(Sub() Assert.True(New LogicaNegocio.SDS.CtrlCaja().ActualizarTasa(10.32D)))
+        Dim compra As Integer
+        Try
+            Dim factura As String = FacturaDescargada(proveedor, fila)
+            Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
+                Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemBuscar.PerformClick(), Sub(catalogo) Elegir(catalogo, factura, "NumeroFactura"))
+                Assert.Equal({"10.32", "3.88", "4.34"}, {"txtTasaFact", "txtGravableDolar", "txtTotalDolar"}.Select(Function(t) Control(Of TextBox)(frm, t).Text))
+                Assert.Equal(0.969D, CType(Control(Of DataGridView)(frm, "dgDetalle").Rows(0).DataBoundItem, CompraDet).CostoBrutoD)
+                compra = CInt(Control(Of TextBox)(frm, "txtId").Text)
+                ' Its totals match its lines, so it is entered without the totals dialog.
+                RecibirDescargada(frm)
+            End Using
+        Finally
+            Confirmando(Sub() Assert.True(New LogicaNegocio.SDS.CtrlCaja().ActualizarTasa(1D)))
+        End Try
+        ' The header keeps its dollar totals, each amount at the invoice's rate, as the dialog gives them.
+        Dim cabecera As CompraCab = New CtrlCompra().ObtenerCompra(compra)
+        Assert.Equal({cabecera.SubtotalExento, cabecera.SubtotalGravado, cabecera.MontoImpuesto, cabecera.Total}.Select(Function(m) Decimal.Round(m / cabecera.TasaFactura, 4)),
+                     {cabecera.SubtotalExentoDolar, cabecera.SubtotalGravadoDolar, cabecera.MontoImpuestoDolar, cabecera.TotalDolar})
     End Sub
 
 End Class
