@@ -374,7 +374,8 @@ BEGIN
 END$$
 
 -- The lines of p_DEPOSITOS (DEPOSITOS/DETALLE, one attribute per field) go to deposit p_id: a
--- line with IDETDEPOSITO 0 is added, any other replaces that line of the deposit.
+-- line with IDETDEPOSITO 0 is added, any other replaces that line of the deposit. A deposit has
+-- one cash line (ITIPODEPOSITO 0, Efectivo): one sent with IDETDEPOSITO 0 replaces the stored one.
 DROP PROCEDURE IF EXISTS USP_FMS_GUARDARDETDEPOSITO$$
 CREATE PROCEDURE USP_FMS_GUARDARDETDEPOSITO(IN p_id INT, IN p_DEPOSITOS LONGTEXT)
 BEGIN
@@ -397,6 +398,10 @@ BEGIN
         SET v_numero = UFN_FMS_XML(p_DEPOSITOS, CONCAT(v_ruta, 'VNUMEROIDENTIFICADOR'));
         SET v_monto = UFN_FMS_NUMERO(UFN_FMS_XML(p_DEPOSITOS, CONCAT(v_ruta, 'NMONTO')));
         SET v_activo = UFN_FMS_NUMERO(UFN_FMS_XML(p_DEPOSITOS, CONCAT(v_ruta, 'BACTIVO'))) <> 0;
+        IF v_det = 0 AND v_tipo = 0 THEN
+            SELECT COALESCE(MIN(IDETDEPOSITO), 0) INTO v_det
+              FROM DETDEPOSITO WHERE IDEPOSITO = p_id AND ITIPODEPOSITO = 0;
+        END IF;
         IF v_det > 0 THEN
             UPDATE DETDEPOSITO
                SET ITIPODEPOSITO = v_tipo, IBANCO = v_banco, VNUMEROIDENTIFICADOR = v_numero,

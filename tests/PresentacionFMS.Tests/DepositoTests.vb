@@ -102,9 +102,16 @@ Public Class DepositoTests
                         End Sub)
             Assert.Equal(200D, CDec(Control(Of Label)(frm, "lblTotalDeposito").Text))
             Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+
+            ' Reopened and saved with other cash: the deposit keeps one cash line, now 175.
+            Confirmando(Sub() menu.mstpItemBuscar.PerformClick(),
+                        Sub(catalogo) Elegir(catalogo, "ID Deposito", CStr(Depositos(observacion).Single().Id)))
+            menu.mstpItemModificar.PerformClick()
+            Control(Of TextBox)(frm, "txtEfectivo").Text = "175"
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
         End Using
         Dim registrado As Deposito = Depositos(observacion).Single()
-        Assert.Equal(150D, New CtrlDetalleDeposito().VerDetDepositoEfectivo(registrado.Id, EnumTipos.TipoDeposito.Efectivo).Monto)
+        Assert.Equal(175D, New CtrlDetalleDeposito().ObtenerItems(registrado.Id).Single(Function(d) d.TipoDeposito = EnumTipos.TipoDeposito.Efectivo).Monto)
         Dim cheque As DetalleDeposito = New CtrlDetalleDeposito().VerDetDepositoCheque(registrado.Id, EnumTipos.TipoDeposito.Cheque).Single()
         Assert.Equal(50D, cheque.Monto)
         Assert.Equal("000123", cheque.NumeroIdentificador)
