@@ -190,7 +190,9 @@ Friend Class Ventanas
                 _atendidas.Add(ventana)
                 Mensajes.Add(TextoDe(ventana))
                 ventana.DialogResult = Respuesta
-            ElseIf _acciones.ContainsKey(ventana.GetType()) Then
+            ElseIf _acciones.ContainsKey(ventana.GetType()) AndAlso ventana Is Form.ActiveForm Then
+                ' Only once it is the active window: until then Mono drops a Close given to it while
+                ' the modal form that opened it is still the active one.
                 _atendidas.Add(ventana)
                 Dim accion As Action(Of Form) = _acciones(ventana.GetType())
                 _acciones.Remove(ventana.GetType())

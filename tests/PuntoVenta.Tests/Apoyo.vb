@@ -188,8 +188,10 @@ Friend Module Apoyo
                         If caja.GetType().Name.Contains("MessageBox") Then
                             mensajes.Add(caja.Text & ": " & TextoDe(caja))
                             caja.DialogResult = respuesta
-                        ElseIf dialogo IsNot Nothing AndAlso caja.Modal AndAlso caja.Visible AndAlso atendidos.Add(caja) Then
-                            ' Posted to the dialog's own loop, so a dialog it opens in turn is
+                        ElseIf dialogo IsNot Nothing AndAlso caja.Modal AndAlso caja.Visible AndAlso caja Is Form.ActiveForm AndAlso atendidos.Add(caja) Then
+                            ' Once it is the active window (until then Mono drops a Close given to
+                            ' it while the modal form that opened it is still the active one),
+                            ' posted to the dialog's own loop, so a dialog it opens in turn is
                             ' answered by a later tick.
                             caja.BeginInvoke(
                                 Sub()
