@@ -148,6 +148,19 @@ Public Class FrmPlantilla
 
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid keeps the keys of a cell being edited from the form's KeyPreview, so a function
+    ''' key (F10 Aceptar, F12 Cancelar) typed there reaches the form's KeyDown here, as on .NET.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        If KeyPreview AndAlso keyData >= Keys.F1 AndAlso keyData <= Keys.F24 AndAlso TypeOf ActiveControl Is IDataGridViewEditingControl Then
+            Dim e As New KeyEventArgs(keyData)
+            OnKeyDown(e)
+            If e.Handled Then Return True
+        End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     Public Sub ActualizarTasa()
         ' On any error the previous rate is kept silently.
         Try

@@ -250,9 +250,11 @@ Public Class frmAjusteDetalleProducto
     End Sub
 
     Private Sub dgInventario_CellLeave(sender As Object, e As DataGridViewCellEventArgs) Handles dgInventario.CellLeave
-        ' Leaving column 5 while the grid has focus goes through the same Enter handling as
-        ' ProcessCmdKey.
-        If (e.ColumnIndex = 5 And dgInventario.Focused) Then
+        ' Leaving column 6 while the grid has focus goes through the same Enter handling as
+        ' ProcessCmdKey. Mono's grid has already ended the edit when it raises CellLeave (.NET
+        ' ends it after), so the cell is put back in edit mode, with the amount typed, first.
+        If (e.ColumnIndex = 6 And dgInventario.Focused) Then
+            dgInventario.BeginEdit(False)
             Me.ProcessCmdKey(New Message, Keys.Enter)
 
         End If

@@ -168,7 +168,8 @@ Public Class InventarioTests
 
     ''' <summary>
     ''' A pack saved on the product card with a retail detail of 12 units is offered by the retail
-    ''' split screen; splitting one of its 5 packs leaves 4 packs and 12 units.
+    ''' split screen; splitting one of its 5 packs, typed and saved with F10, leaves 4 packs and 12
+    ''' units.
     ''' </summary>
     <Fact>
     Public Sub frmAjusteDetalleProducto_EmpaqueDeLaFichaSeDetallaEnSusUnidades()
@@ -196,16 +197,16 @@ Public Class InventarioTests
             Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
             Dim fila As DataGridViewRow = Assert.Single(dg.Rows.Cast(Of DataGridViewRow)())
             Assert.Equal(unidad, fila.Cells("Column2").Value)
-            ' One pack typed in "Cantidad a Detallar" and Enter, as the form reads it.
+            Editar(dg, 0, "celUbicacionD", ubicacion.Id)
+            Editar(dg, 0, "celMotivo", idMotivo)
+            ' One pack typed in "Cantidad a Detallar" and F10 pressed in the cell, without Enter, the
+            ' key going through the message loop as the keyboard's does.
             dg.Focus()
             dg.CurrentCell = fila.Cells("Column3")
             dg.BeginEdit(True)
             dg.EditingControl.Text = "1"
-            frm.GetType().GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {New Message, Keys.Enter})
-            Assert.Equal(12, fila.Cells("Column7").Value)
-            Editar(dg, 0, "celUbicacionD", ubicacion.Id)
-            Editar(dg, 0, "celMotivo", idMotivo)
-            Confirmando(Sub() Control(Of MenuAceptarCancelar)(frm, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+            Dim f10 As Message = Message.Create(dg.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
+            Confirmando(Sub() dg.EditingControl.PreProcessMessage(f10))
             Cerrar(frm)
         End Using
         Assert.Equal(4, Existencia(idCaja, ubicacion.Id))
