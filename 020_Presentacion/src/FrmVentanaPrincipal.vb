@@ -367,6 +367,18 @@ Public Class frmVentanaPrincipal
         End If
     End Sub
 
+    ''' <summary>
+    ''' Under Mono the window, active again (a message box closed), hands the focus to the active
+    ''' child window itself, so the child's control loses it (a grid ends the edit of its cell);
+    ''' the focus goes back to that control, or to the grid whose cell it edited, as .NET keeps it.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        Dim previo As Control = If(m.Msg = &H6 AndAlso m.WParam <> IntPtr.Zero AndAlso ActiveMdiChild IsNot Nothing, ActiveMdiChild.ActiveControl, Nothing)
+        If TypeOf previo Is IDataGridViewEditingControl Then previo = CType(previo, IDataGridViewEditingControl).EditingControlDataGridView
+        MyBase.WndProc(m)
+        If previo IsNot Nothing AndAlso previo.CanFocus AndAlso Not previo.Focused Then previo.Focus()
+    End Sub
+
     Private Sub mstpCerrarSesion_Click(sender As System.Object, e As System.EventArgs) Handles mstpSesion.Click
 
     End Sub
