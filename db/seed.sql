@@ -287,7 +287,7 @@ SET SESSION sql_mode = CONCAT(@@sql_mode, ',NO_AUTO_VALUE_ON_ZERO');
 INSERT INTO ALICUOTA (IALICUOTA, VREFERENCIA, VDESCRIPCION, NALICUOTA) VALUES
     (0, 'E', 'EXENTO',   0),
     (1, 'G', 'GENERAL',  16),
-    (2, 'R', 'REDUCIDA', 8),
+    (2, 'R', 'REDUCIDA', 12),
     (3, 'N/A', 'NO APLICA', 0);
 
 -- The reason a move between locations is recorded under (the first one the move takes).

@@ -4,8 +4,9 @@
 ' PrinterEPSON.diario.txt beside the program, which plays the printer's fiscal memory, and each
 ' command answers "OK". Status queries are answered by reading that journal back, so the last
 ' invoice number is the count of invoices printed, after the setting PrinterEPSON.UltimaFactura (the
-' last invoice of a printer in service before its journal began). The serial number is the setting
-' PrinterEPSON.Serial of the program's configuration.
+' last invoice of a printer in service before its journal began); the last credit note and Z report
+' likewise after PrinterEPSON.UltimaNotaCredito and PrinterEPSON.UltimoReporteZ. The serial number
+' is the setting PrinterEPSON.Serial of the program's configuration.
 Imports System.Configuration
 Imports System.IO
 
@@ -154,7 +155,9 @@ Public Class Impresora
     End Function
 
     Private Shared Function Leer() As Memoria
-        Dim m As New Memoria With {.Facturas = CInt(Val(ConfigurationManager.AppSettings("PrinterEPSON.UltimaFactura")))}
+        Dim m As New Memoria With {.Facturas = CInt(Val(ConfigurationManager.AppSettings("PrinterEPSON.UltimaFactura"))),
+            .NotasCredito = CInt(Val(ConfigurationManager.AppSettings("PrinterEPSON.UltimaNotaCredito"))),
+            .ReportesZ = CInt(Val(ConfigurationManager.AppSettings("PrinterEPSON.UltimoReporteZ")))}
         If Not File.Exists(Archivo) Then Return m
         For Each linea As String In File.ReadAllLines(Archivo)
             Dim campos As String() = linea.Split(CChar(vbTab))

@@ -4,8 +4,9 @@
 ' TfhkaNet.diario.txt beside the program, which plays the printer's fiscal memory. Status queries
 ' are answered by reading that journal back, so the last invoice number is the count of invoices
 ' printed, whichever instance or run printed them, after the setting TfhkaNet.UltimaFactura (the
-' last invoice of a printer in service before its journal began). The registered machine number
-' is the setting TfhkaNet.Serial of the program's configuration.
+' last invoice of a printer in service before its journal began); the last credit note and Z report
+' likewise after TfhkaNet.UltimaNotaCredito and TfhkaNet.UltimoReporteZ. The registered machine
+' number is the setting TfhkaNet.Serial of the program's configuration.
 Imports System.Configuration
 Imports System.Globalization
 Imports System.IO
@@ -213,7 +214,9 @@ Namespace [IF].VE
         ''' </summary>
         Private Function Leer() As Memoria
             If Not StatusPort Then Throw New IOException("Puerto cerrado: la impresora no responde")
-            Dim estado As New Memoria With {.Facturas = CInt(Val(ConfigurationManager.AppSettings("TfhkaNet.UltimaFactura")))}
+            Dim estado As New Memoria With {.Facturas = CInt(Val(ConfigurationManager.AppSettings("TfhkaNet.UltimaFactura"))),
+                .NotasCredito = CInt(Val(ConfigurationManager.AppSettings("TfhkaNet.UltimaNotaCredito"))),
+                .ReportesZ = CInt(Val(ConfigurationManager.AppSettings("TfhkaNet.UltimoReporteZ")))}
             If Not File.Exists(Archivo) Then Return estado
             For Each linea As String In File.ReadAllLines(Archivo)
                 Dim campos As String() = linea.Split(CChar(vbTab))

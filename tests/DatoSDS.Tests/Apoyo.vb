@@ -162,9 +162,9 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
-    ''' A new product taxed at 16% (tax rate 2), as the product sheet saves one.
+    ''' A new product taxed at 16% (tax rate 2) or at the rate iva, as the product sheet saves one.
     ''' </summary>
-    Public Function NuevoProducto() As Integer
+    Public Function NuevoProducto(Optional ByVal iva As Integer = 1) As Integer
         Dim ctrl As New LogicaNegocio.MMS.CtrlProducto()
         Dim descripcion As String = Unico("ACETAMINOFEN 500MG ")
         Dim producto As New Producto With {
@@ -172,7 +172,7 @@ Friend Module Apoyo
             .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo,
             .Fabricante = New Fabricante With {.Id = 1}, .Presentacion = New EntidadNegocio.MMS.Presentacion With {.IDPresentacion = 1},
             .PrincipioActivo = New PrincipioActivo With {.IdPrincipio = 1}, .Tipo = New TipoProducto With {.Id = 1},
-            .Categoria = New Categoria With {.Id = 1}, .Ubicacion = New Ubicacion With {.Id = 1}, .Iva = New Iva With {.Id = 1},
+            .Categoria = New Categoria With {.Id = 1}, .Ubicacion = New Ubicacion With {.Id = 1}, .Iva = New Iva With {.Id = iva},
             .Inventario = New Inventario With {.StockMinimo = 1, .StockMaximo = 50, .UnidadManejo = 1},
             .Prioridad = 5, .HastaDctoVenta = Date.Today}
         Assert.True(ctrl.Guardar(producto, ctrl.ObtenerComportamientos(0), ctrl.ObtenerProveedoresAsociados(0)))
@@ -183,8 +183,8 @@ Friend Module Apoyo
     ''' A new product with lot L1 holding cantidad units in location 1, put there by an inventory
     ''' adjustment.
     ''' </summary>
-    Public Function ProductoConExistencia(ByVal cantidad As Integer, ByRef idLote As Integer) As Integer
-        Dim id As Integer = NuevoProducto()
+    Public Function ProductoConExistencia(ByVal cantidad As Integer, ByRef idLote As Integer, Optional ByVal iva As Integer = 1) As Integer
+        Dim id As Integer = NuevoProducto(iva)
         Assert.True(New LogicaNegocio.MMS.CtrlLote().Guardar(New Lote With {.Id = id, .Codigo = "L1", .FechaExpiracion = Date.Today.AddYears(1)}))
         idLote = New LogicaNegocio.MMS.CtrlProducto().ObtenerProductoLote(id, "L1").Id
         Dim linea As New AjusteInventarioDet With {.ProductoId = id, .LoteId = idLote, .UbicacionId = 1, .Cantidad = 0,

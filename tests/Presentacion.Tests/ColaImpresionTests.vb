@@ -31,18 +31,37 @@ Public Class ColaImpresionTests
     ''' A sale of the opening, invoiced and put in the register's print queue as the point of sale
     ''' does; returns the invoice id.
     ''' </summary>
-    Private Function VentaEnCola() As Integer
-        Dim factura As Integer = Venta()
-        Assert.True(New CtrlImpresora().GuardarDocumentoColaImpresion(New ColaImpresion With {
-            .Caja = _caja.NumeroCaja.ToString(), .Tipo = EnumTipos.EnumTipoColaImpresion.Factura, .Numero = factura,
-            .NumeroAperturaCaja = _apertura.NumeroApertura}))
+    Private Function VentaEnCola(Optional ByVal iva As Integer = 1, Optional ByVal total As Double = 23.2) As Integer
+        Dim factura As Integer = Venta(iva, total)
+        Encolar(EnumTipos.EnumTipoColaImpresion.Factura, factura)
         Return factura
     End Function
 
-    Private Function Venta() As Integer
+    Private Sub Encolar(ByVal tipo As EnumTipos.EnumTipoColaImpresion, ByVal numero As Integer)
+        Assert.True(New CtrlImpresora().GuardarDocumentoColaImpresion(New ColaImpresion With {
+            .Caja = _caja.NumeroCaja.ToString(), .Tipo = tipo, .Numero = numero,
+            .NumeroAperturaCaja = _apertura.NumeroApertura}))
+    End Sub
+
+    Private Function Venta(Optional ByVal iva As Integer = 1, Optional ByVal total As Double = 23.2) As Integer
         Dim lote As Integer
-        Dim orden As Integer = Vender(_apertura, NuevoCliente().Codigo, ProductoConExistencia(5, lote), 2, 10D)
-        Return Facturar(orden, _apertura, New List(Of FacturaPago) From {Pago(_efectivo, 23.2, _apertura)})
+        Dim orden As Integer = Vender(_apertura, NuevoCliente().Codigo, ProductoConExistencia(5, lote, iva), 2, 10D)
+        Return Facturar(orden, _apertura, New List(Of FacturaPago) From {Pago(_efectivo, total, _apertura)})
+    End Function
+
+    ''' <summary>
+    ''' The whole invoice returned and refunded in cash, as the return screen saves it; returns the
+    ''' credit note's id.
+    ''' </summary>
+    Private Function Devolucion(ByVal id As Integer) As Integer
+        Dim factura As FacturaCab = New CtrlFactura().ObtenerItem(id)
+        Dim ctrl As New CtrlDevolucionVenta()
+        factura.FacturaDet.Single().CantDevolver = 2
+        factura.IdCajaBitacora = _apertura
+        factura.Observacion = "PRODUCTO DEFECTUOSO"
+        factura.OrigenAjuste = EnumTipos.OrigenAjuste.DevolucionVentas
+        ConfirmandoMensajes(Sub() Assert.True(ctrl.Guardar(factura, factura.FacturaDet, New List(Of FacturaPago) From {Pago(_efectivo, -factura.MontoTotal, _apertura)})))
+        Return ctrl.ObtenerIDNotaCredito(id, factura.Cliente.Codigo)
     End Function
 
     Private Function UltimaFacturaImpresa() As Integer
@@ -55,11 +74,13 @@ Public Class ColaImpresionTests
     <Fact>
     Public Sub Programa_ImprimeCadaVentaDeLaColaUnaVez_YSuNumeroQuedaTrasReiniciar()
         ' A new installation: no printer journal beside the program yet, on a printer in service
-        ' whose last invoice the program's configuration gives.
+        ' whose last invoice, credit note and Z report the program's configuration gives.
         Dim carpeta As String = Path.GetDirectoryName(GetType(ColaImpresionTests).Assembly.Location)
         File.Delete(Path.Combine(carpeta, "TfhkaNet.diario.txt"))
-        Dim ultima As Integer = CInt(ConfigurationManager.OpenExeConfiguration(Path.Combine(carpeta, "Presentacion.exe")).AppSettings.Settings("TfhkaNet.UltimaFactura").Value)
-        Dim facturas As Integer() = {VentaEnCola(), VentaEnCola()}
+        Dim ajustes As KeyValueConfigurationCollection = ConfigurationManager.OpenExeConfiguration(Path.Combine(carpeta, "Presentacion.exe")).AppSettings.Settings
+        Dim ultima As Integer = CInt(ajustes("TfhkaNet.UltimaFactura").Value)
+        ' The second sale is of a product at the reduced rate (12%: 20 + 2.40).
+        Dim facturas As Integer() = {VentaEnCola(), VentaEnCola(2, 22.4)}
 
         Dim salida As List(Of String) = ProgramaTests.Conducir("ESPERA=15")
 
@@ -68,11 +89,18 @@ Public Class ColaImpresionTests
         ' The journal holds the two (read here without the program's setting).
         Assert.Equal(2, UltimaFacturaImpresa())
 
-        ' Started again, the program prints neither again and the numbers stay.
-        ProgramaTests.Conducir("ESPERA=6")
+        ' The first sale returned (its credit note queued as the return screen does) and the day's Z
+        ' queued as the register's close does: started again, the program prints both at once,
+        ' neither sale again, and the numbers stay.
+        Dim nota As Integer = Devolucion(facturas(0))
+        Encolar(EnumTipos.EnumTipoColaImpresion.ImpresionNotaCreditoFiscal, nota)
+        Encolar(EnumTipos.EnumTipoColaImpresion.CierreZCaja, 0)
+        ProgramaTests.Conducir("ESPERA=8")
 
         Assert.Equal(2, UltimaFacturaImpresa())
         Assert.Equal({ultima + 1, ultima + 2}, facturas.Select(Function(f) New CtrlFactura().ObtenerItem(f).NumeroFactura).ToArray())
+        Assert.Equal(CInt(ajustes("TfhkaNet.UltimaNotaCredito").Value) + 1, New CtrlDevolucionVenta().ObtenerItem(nota).IdDevolucioncli)
+        Assert.Equal(CInt(ajustes("TfhkaNet.UltimoReporteZ").Value) + 1, CInt(Fila("SELECT INUMEROZ FROM CAJACIERREZ WHERE ICAJA = @p0", _caja.NumeroCaja)("INUMEROZ")))
     End Sub
 
     <Fact>
