@@ -74,7 +74,7 @@ Public Class ColaImpresionTests
     <Fact>
     Public Sub Programa_ImprimeCadaVentaDeLaColaUnaVez_YSuNumeroQuedaTrasReiniciar()
         ' A new installation: no printer journal beside the program yet, on a printer in service
-        ' whose last invoice, credit note and Z report the program's configuration gives.
+        ' whose last invoice and credit note the program's configuration gives.
         Dim carpeta As String = Path.GetDirectoryName(GetType(ColaImpresionTests).Assembly.Location)
         File.Delete(Path.Combine(carpeta, "TfhkaNet.diario.txt"))
         Dim ajustes As KeyValueConfigurationCollection = ConfigurationManager.OpenExeConfiguration(Path.Combine(carpeta, "Presentacion.exe")).AppSettings.Settings
@@ -89,18 +89,15 @@ Public Class ColaImpresionTests
         ' The journal holds the two (read here without the program's setting).
         Assert.Equal(2, UltimaFacturaImpresa())
 
-        ' The first sale returned (its credit note queued as the return screen does) and the day's Z
-        ' queued as the register's close does: started again, the program prints both at once,
-        ' neither sale again, and the numbers stay.
+        ' The first sale returned, its credit note queued as the return screen does: started again,
+        ' the program prints it at once, neither sale again, and the numbers stay.
         Dim nota As Integer = Devolucion(facturas(0))
         Encolar(EnumTipos.EnumTipoColaImpresion.ImpresionNotaCreditoFiscal, nota)
-        Encolar(EnumTipos.EnumTipoColaImpresion.CierreZCaja, 0)
         ProgramaTests.Conducir("ESPERA=8")
 
         Assert.Equal(2, UltimaFacturaImpresa())
         Assert.Equal({ultima + 1, ultima + 2}, facturas.Select(Function(f) New CtrlFactura().ObtenerItem(f).NumeroFactura).ToArray())
         Assert.Equal(CInt(ajustes("TfhkaNet.UltimaNotaCredito").Value) + 1, New CtrlDevolucionVenta().ObtenerItem(nota).IdDevolucioncli)
-        Assert.Equal(CInt(ajustes("TfhkaNet.UltimoReporteZ").Value) + 1, CInt(Fila("SELECT INUMEROZ FROM CAJACIERREZ WHERE ICAJA = @p0", _caja.NumeroCaja)("INUMEROZ")))
     End Sub
 
     <Fact>

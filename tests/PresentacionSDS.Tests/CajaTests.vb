@@ -114,11 +114,9 @@ Public Class CajaTests
     Public Sub CierreCaja_LaColaImprimeElZ_LoGuarda_YLaAperturaYaNoLoEspera()
         Dim apertura As AperturaCaja = AbrirCaja(_caja, 100D)
         CerrarCaja(_caja, apertura)
-        ' A fiscal printer in use has printed a Z before; a new journal has not.
-        Dim impresora As New CtrlImpresoraFiscal(_caja.TipoImpresoraFiscal, "COM1")
-        If impresora.ObtenerUltimoZ(_caja.TipoImpresoraFiscal, "") <= 0 Then Assert.True(impresora.ImprimirZ(_caja.TipoImpresoraFiscal))
-        Dim ultimoZ As Integer = impresora.ObtenerUltimoZ(_caja.TipoImpresoraFiscal, "")
-        impresora.CerrarPuertoSerial()
+        ' A new journal, on a fiscal printer in service whose last Z the configuration gives.
+        IO.File.Delete(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TfhkaNet.diario.txt"))
+        Dim ultimoZ As Integer = CInt(Configuration.ConfigurationManager.AppSettings("TfhkaNet.UltimoReporteZ"))
         Dim f As frmCierreCaja = Abrir(New frmCierreCaja())
         Responder(Sub() Aceptar(f), DialogResult.Yes,
             New Dictionary(Of Type, Action(Of Form)) From {{GetType(Presentacion.Plantilla.frmMensaje), Sub(m) m.Close()}})
