@@ -162,7 +162,8 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
-    ''' A new product taxed at 16% (tax rate 2) or at the rate iva, as the product sheet saves one.
+    ''' A new product taxed at 16% (GENERAL, tax rate 1) or at the tax rate iva, as the product sheet
+    ''' saves one.
     ''' </summary>
     Public Function NuevoProducto(Optional ByVal iva As Integer = 1) As Integer
         Dim ctrl As New LogicaNegocio.MMS.CtrlProducto()

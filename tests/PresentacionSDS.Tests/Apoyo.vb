@@ -131,7 +131,7 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
-    ''' A new product taxed at 16% (tax rate 2), as the product sheet saves one; with cantidad
+    ''' A new product taxed at 16% (GENERAL, tax rate 1), as the product sheet saves one; with cantidad
     ''' units of lot L1 in location 1 when cantidad is given, put there by an inventory adjustment.
     ''' </summary>
     Public Function NuevoProducto(Optional ByVal cantidad As Integer = 0) As EntidadNegocio.MMS.Producto
