@@ -375,7 +375,8 @@ END$$
 
 -- The lines of p_DEPOSITOS (DEPOSITOS/DETALLE, one attribute per field) go to deposit p_id: a
 -- line with IDETDEPOSITO 0 is added, any other replaces that line of the deposit. A deposit has
--- one cash line (ITIPODEPOSITO 0, Efectivo): one sent with IDETDEPOSITO 0 replaces the stored one.
+-- one cash line (ITIPODEPOSITO 0, Efectivo): one sent with IDETDEPOSITO 0 replaces the stored one,
+-- and lines sent without one (the cash box emptied) leave the deposit with no cash line.
 DROP PROCEDURE IF EXISTS USP_FMS_GUARDARDETDEPOSITO$$
 CREATE PROCEDURE USP_FMS_GUARDARDETDEPOSITO(IN p_id INT, IN p_DEPOSITOS LONGTEXT)
 BEGIN
@@ -390,6 +391,9 @@ BEGIN
     DECLARE v_activo BOOLEAN;
 
     SET v_n = ExtractValue(COALESCE(p_DEPOSITOS, ''), 'count(/DEPOSITOS/DETALLE)');
+    IF ExtractValue(COALESCE(p_DEPOSITOS, ''), 'count(/DEPOSITOS/DETALLE[@ITIPODEPOSITO="0"])') = 0 THEN
+        DELETE FROM DETDEPOSITO WHERE IDEPOSITO = p_id AND ITIPODEPOSITO = 0;
+    END IF;
     WHILE v_i <= v_n DO
         SET v_ruta = CONCAT('/DEPOSITOS/DETALLE[', v_i, ']/@');
         SET v_det = UFN_FMS_NUMERO(UFN_FMS_XML(p_DEPOSITOS, CONCAT(v_ruta, 'IDETDEPOSITO')));

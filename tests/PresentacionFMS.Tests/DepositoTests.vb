@@ -109,10 +109,18 @@ Public Class DepositoTests
             menu.mstpItemModificar.PerformClick()
             Control(Of TextBox)(frm, "txtEfectivo").Text = "175"
             Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+            Dim id As Integer = Depositos(observacion).Single().Id
+            Assert.Equal(175D, New CtrlDetalleDeposito().ObtenerItems(id).Single(Function(d) d.TipoDeposito = EnumTipos.TipoDeposito.Efectivo).Monto)
+
+            ' Reopened with the cash box emptied: the deposit is left with its cheque only.
+            Confirmando(Sub() menu.mstpItemBuscar.PerformClick(),
+                        Sub(catalogo) Elegir(catalogo, "ID Deposito", CStr(id)))
+            menu.mstpItemModificar.PerformClick()
+            Control(Of TextBox)(frm, "txtEfectivo").Text = ""
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
         End Using
-        Dim registrado As Deposito = Depositos(observacion).Single()
-        Assert.Equal(175D, New CtrlDetalleDeposito().ObtenerItems(registrado.Id).Single(Function(d) d.TipoDeposito = EnumTipos.TipoDeposito.Efectivo).Monto)
-        Dim cheque As DetalleDeposito = New CtrlDetalleDeposito().VerDetDepositoCheque(registrado.Id, EnumTipos.TipoDeposito.Cheque).Single()
+        Dim cheque As DetalleDeposito = New CtrlDetalleDeposito().ObtenerItems(Depositos(observacion).Single().Id).Single()
+        Assert.Equal(EnumTipos.TipoDeposito.Cheque, cheque.TipoDeposito)
         Assert.Equal(50D, cheque.Monto)
         Assert.Equal("000123", cheque.NumeroIdentificador)
     End Sub
