@@ -170,9 +170,9 @@ Public Class frmProductoServicio
     End Sub
 
     Private Sub dgProductoServicios_PreviewKeyDown(sender As Object, e As PreviewKeyDownEventArgs) Handles dgProductoServicios.PreviewKeyDown
-        ' Keys are passed to both menus so their shortcuts work while the grid has focus.
+        ' The form's KeyDown (KeyPreview) also gets every key the grid gets, so Insert and Delete
+        ' reach MenuInsertarSuprimir1 there, once; this menu acts once on a key given it twice.
         MenuAceptarCancelar1.TeclaPresionada(e.KeyCode)
-        MenuInsertarSuprimir1.TeclaPresionada(e.KeyCode)
     End Sub
 
     Private Sub Buscar()

@@ -24,4 +24,27 @@ Public Class ProductoServicioTests
         Assert.Equal("N/A", New CtrlIva().ObtenerIvas().Single(Function(i) i.Id = guardado.IdAlicuota).Codigo)
     End Sub
 
+    ''' <summary>
+    ''' One Supr on the focused list, the key going through the message loop as the keyboard's does
+    ''' (the grid's PreviewKeyDown, then the grid's window procedure and the form's KeyPreview),
+    ''' removes the current row only.
+    ''' </summary>
+    <Fact>
+    Public Sub frmProductoServicio_SuprQuitaSoloLaFilaActual()
+        Using frm As frmProductoServicio = Abrir(New frmProductoServicio)
+            Dim menu As MenuInsertarSuprimir = Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1")
+            Confirmando(Sub() menu.mstpItemInsert.PerformClick())
+            Confirmando(Sub() menu.mstpItemInsert.PerformClick())
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgProductoServicios")
+            Dim filas As Integer = dg.Rows.Count
+            dg.Focus()
+            Dim supr As Message = Message.Create(dg.Handle, &H100, New IntPtr(Keys.Delete), IntPtr.Zero)
+            If dg.PreProcessControlMessage(supr) <> PreProcessControlState.MessageProcessed Then
+                GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dg, New Object() {supr})
+            End If
+            Assert.Equal(filas - 1, dg.Rows.Count)
+            frm.Close()
+        End Using
+    End Sub
+
 End Class
