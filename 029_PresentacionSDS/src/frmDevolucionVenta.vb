@@ -448,16 +448,19 @@ Public Class frmDevolucionVenta
             If dgDetalle.SelectedCells.Count > 0 Then
                 If dgDetalle.CurrentRow.Cells(3).Selected Then
                     msg = Nothing
+                    ' The quantity is the editor's text while the cell is edited, else the cell's own
+                    ' (no editor has been shown on a cell not yet edited or read-only).
+                    Dim cantidad As String = If(dgDetalle.IsCurrentCellInEditMode AndAlso cellTextBox IsNot Nothing, cellTextBox.Text, CStr(dgDetalle.CurrentRow.Cells(3).Value))
                     ' Columns are read by position: 1 is the invoiced quantity, 2 is the quantity
                     ' already returned, 3 is the quantity to return, 8 is the net price, 10 is the
                     ' return tax and 11 is the return total, so a column reorder in the designer
                     ' silently breaks this check.
-                    If (Val(cellTextBox.Text) <= dgDetalle.CurrentRow.Cells(1).Value - dgDetalle.CurrentRow.Cells(2).Value) Then
+                    If (Val(cantidad) <= dgDetalle.CurrentRow.Cells(1).Value - dgDetalle.CurrentRow.Cells(2).Value) Then
                         ' The line total is rebuilt from the typed quantity, for example (10.00 +
                         ' 1.60) * 3 = 34.80, before the totals are summed again.
-                        dgDetalle.CurrentRow.Cells(11).Value = (dgDetalle.CurrentRow.Cells(8).Value + dgDetalle.CurrentRow.Cells(10).Value) * CInt(cellTextBox.Text)
+                        dgDetalle.CurrentRow.Cells(11).Value = (dgDetalle.CurrentRow.Cells(8).Value + dgDetalle.CurrentRow.Cells(10).Value) * CInt(cantidad)
                         cargarTotales()
-                        If Val(cellTextBox.Text) > 0 Then
+                        If Val(cantidad) > 0 Then
                             ' The concept cell is visited only when the quantity is above zero.
                             dgDetalle.CurrentRow.Cells(4).Selected = True
                         End If

@@ -71,15 +71,37 @@ Public Class VentaTests
                                              Sub(f) Control(Of RadioButton)(f, "RbnDevParcial").PerformClick())
     End Sub
 
+    ''' <summary>
+    ''' The older window starts partial. F10 before any quantity is typed is refused, and Enter then
+    ''' on the quantity cell not yet edited takes its 0, as after an edit; the return goes on.
+    ''' </summary>
     <Fact>
     Public Sub DevolucionVentaAnterior_ParcialConLaCantidadTecleada()
-        DevolverParcialConLaCantidadTecleada(Function() New frmDevolucionVenta(), Sub(f) Return)
+        DevolverParcialConLaCantidadTecleada(Function() New frmDevolucionVenta(),
+            Sub(f)
+                Dim dg As DataGridView = Control(Of DataGridView)(f, "dgDetalle")
+                Assert.Contains(Responder(Sub() Pulsar(dg, Keys.F10), DialogResult.OK), Function(m) m.Contains("Debe Indicar Los Productos a Devolver"))
+                Pulsar(dg, Keys.Enter)
+                Assert.Equal("0.00", Control(Of Label)(f, "lblTotalDev").Text)
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A key pressed on a control as the message loop hands it: pre-processed (PreviewKeyDown,
+    ''' ProcessCmdKey), then, unless taken there, to the control's window procedure.
+    ''' </summary>
+    Private Shared Sub Pulsar(ByVal destino As Control, ByVal tecla As Keys)
+        Dim m As Message = Message.Create(destino.Handle, &H100, New IntPtr(tecla), IntPtr.Zero)
+        If destino.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then
+            GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(destino, New Object() {m})
+        End If
+        Application.DoEvents()
     End Sub
 
     ''' <summary>
     ''' Sells 3 units, opens the return screen on that invoice, lets elegirParcial pick a partial
-    ''' return, types 2 in the line's Cantidad and saves: the credit note returns 2 and the stock
-    ''' gets them back.
+    ''' return (and act on it first), types 2 in the line's Cantidad and saves: the credit note
+    ''' returns 2 and the stock gets them back.
     ''' </summary>
     Private Sub DevolverParcialConLaCantidadTecleada(ByVal abrirForma As Func(Of Form), ByVal elegirParcial As Action(Of Form))
         Dim factura As Integer = Vender(_apertura, _cliente, _producto.Id, 3, 10D, _efectivo)
