@@ -64,6 +64,22 @@ Public Class ColaImpresionTests
         Return ctrl.ObtenerIDNotaCredito(id, factura.Cliente.Codigo)
     End Function
 
+    ''' <summary>
+    ''' The register's fiscal printer names slot 2 EFECTIVO, as Impresora Fiscal › Tipos de Pago saves it,
+    ''' and the cash form takes it in that printer's column, as Configurar Forma de Pago saves it.
+    ''' </summary>
+    Private Sub ConfigurarPagoImpresora()
+        Dim impresora As Integer = New CtrlImpresoraRALBETO().ObtenerImpresoraFiscal().Single(Function(i) i.ICaja = _caja.NumeroCaja).IImpresoraFiscal
+        Assert.True(New CtrlCaja().GuardarTipoPagoImpresora2(New List(Of TipoPagoImpresora) From {
+            New TipoPagoImpresora With {.IImpresoraFiscal = impresora, .Descripcion = "EFECTIVO", .TipoPagoImpresora = 2}}))
+        Dim ctrl As New LogicaNegocio.FMS.CtrlTipoPago()
+        Dim forma As TipoPago = ctrl.ObtenerItemsFormaTipoPago().Single(Function(f) f.IdTipoPago = _efectivo.IdTipoPago)
+        CallByName(forma, "TipoPago" & impresora, CallType.Set,
+                   ctrl.ObtenerItemsTipoPagoImpresora().Single(Function(t) t.NroImpresoraFiscal = impresora AndAlso t.TipoPagoImpresora = 2).TipoPago)
+        forma.Edicion = EnumEstatus.Edicion.Editado
+        ConfirmandoMensajes(Sub() Assert.True(ctrl.GuardarListaTipoPagos(New List(Of TipoPago) From {forma})))
+    End Sub
+
     Private Function UltimaFacturaImpresa() As Integer
         Dim impresora As New CtrlImpresoraFiscal(_caja.TipoImpresoraFiscal, "COM1")
         Dim ultima As Integer = impresora.ObtenerUltimaFactura(_caja.TipoImpresoraFiscal)
@@ -79,6 +95,7 @@ Public Class ColaImpresionTests
         File.Delete(Path.Combine(carpeta, "TfhkaNet.diario.txt"))
         Dim ajustes As KeyValueConfigurationCollection = ConfigurationManager.OpenExeConfiguration(Path.Combine(carpeta, "Presentacion.exe")).AppSettings.Settings
         Dim ultima As Integer = CInt(ajustes("TfhkaNet.UltimaFactura").Value)
+        ConfigurarPagoImpresora()
         ' The second sale is of a product at the reduced rate (12%: 20 + 2.40).
         Dim facturas As Integer() = {VentaEnCola(), VentaEnCola(2, 22.4)}
 
@@ -86,8 +103,12 @@ Public Class ColaImpresionTests
 
         Assert.Empty(ProgramaTests.Mensajes(salida))
         Assert.Equal({ultima + 1, ultima + 2}, facturas.Select(Function(f) New CtrlFactura().ObtenerItem(f).NumeroFactura).ToArray())
-        ' The journal holds the two (read here without the program's setting).
+        ' The journal holds the two (read here without the program's setting), each paid in cash
+        ' under the slot configured for it.
         Assert.Equal(2, UltimaFacturaImpresa())
+        Dim pagos As Func(Of String()) = Function() File.ReadAllLines(Path.Combine(carpeta, "TfhkaNet.diario.txt")).
+            Select(Function(l) l.Split(ControlChars.Tab)).Where(Function(c) c(1) = "SendCmd" AndAlso c(2).StartsWith("2")).Select(Function(c) c(2)).ToArray()
+        Assert.Equal({"202000000002320", "202000000002240"}, pagos())
 
         ' The first sale returned, its credit note queued as the return screen does: started again,
         ' the program prints it at once, neither sale again, and the numbers stay.
@@ -96,6 +117,7 @@ Public Class ColaImpresionTests
         ProgramaTests.Conducir("ESPERA=8")
 
         Assert.Equal(2, UltimaFacturaImpresa())
+        Assert.Equal({"202000000002320", "202000000002240", "202000000002320"}, pagos())
         Assert.Equal({ultima + 1, ultima + 2}, facturas.Select(Function(f) New CtrlFactura().ObtenerItem(f).NumeroFactura).ToArray())
         Assert.Equal(CInt(ajustes("TfhkaNet.UltimaNotaCredito").Value) + 1, New CtrlDevolucionVenta().ObtenerItem(nota).IdDevolucioncli)
     End Sub
