@@ -29,11 +29,15 @@ pantalla() {
 trap 'kill $xvfb 2>/dev/null' EXIT
 status=0
 rm -f "$BuildRoot"results-*.xml
+# the runners get a home of their own, made anew: Mono keeps its settings under ~/.mono (the file
+# dialog's last folder in mwf_config), and a folder named there that is gone stops its dialogs
+home="$BuildRoot"home
+rm -rf "$home"; mkdir -p "$home"
 # Mono at times never ends after an assembly's "Finished:" line, while it unloads the tests' domain
 # (a thread abort caught in the sort of its timer thread); such a runner is ended and run once more
 correr() {
   local log="$BuildRoot"runner-$t.log fin= rc=0
-  mono "$runner" "$BuildRoot"bin/$t.dll -noshadow -parallel none \
+  HOME="$home" mono "$runner" "$BuildRoot"bin/$t.dll -noshadow -parallel none \
     -xml "$BuildRoot"results-$t.xml > >(tee "$log") 2>&1 &
   local pid=$!
   while kill -0 $pid 2>/dev/null; do
