@@ -37,6 +37,8 @@ rm -rf "$home"; mkdir -p "$home"
 # (a thread abort caught in the sort of its timer thread); such a runner is ended and run once more
 correr() {
   local log="$BuildRoot"runner-$t.log fin= rc=0
+  # the log of an earlier run would show its "Finished:" line before this runner has written any
+  : > "$log"
   HOME="$home" mono "$runner" "$BuildRoot"bin/$t.dll -noshadow -parallel none \
     -xml "$BuildRoot"results-$t.xml > >(tee "$log") 2>&1 &
   local pid=$!
