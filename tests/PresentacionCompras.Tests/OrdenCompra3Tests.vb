@@ -51,11 +51,11 @@ Public Class OrdenCompra3Tests
     End Sub
 
     ''' <summary>
-    ''' Guardar: the order confirmed as ready to send, and the sending authorized with the first
-    ''' user's password; returns the boxes shown.
+    ''' Guardar (its menu item, or the given way): the order confirmed as ready to send, and the
+    ''' sending authorized with the first user's password; returns the boxes shown.
     ''' </summary>
-    Private Shared Function Grabar(ByVal frm As frmOrdenCompra3) As List(Of String)
-        Return Confirmando(Sub() Menu(frm).mstpItemGuardar.PerformClick(),
+    Private Shared Function Grabar(ByVal frm As frmOrdenCompra3, Optional ByVal guardar As Action = Nothing) As List(Of String)
+        Return Confirmando(If(guardar, Sub() Menu(frm).mstpItemGuardar.PerformClick()),
             Sub(autorizacion)
                 Control(Of TextBox)(autorizacion, "txtPassword").Text = "admin123"
                 Control(Of MenuAceptarCancelar)(autorizacion, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
@@ -105,6 +105,10 @@ Public Class OrdenCompra3Tests
         Assert.Equal(EnumEstatus.EstadoOrdenCompra.Enviada, New CtrlOrdenCompra3().ObtenerOrden(orden).Estatus)
     End Sub
 
+    ''' <summary>
+    ''' The line's 5 units changed to 7 in the cell and saved with F10 typed there, without Enter:
+    ''' the 7 is the quantity sent.
+    ''' </summary>
     <Fact>
     Public Sub FrmOrdenCompra3_GrabaYEnviaPorElServicioWebDelProveedor()
         Dim proveedor As Proveedor = ProveedorServicioWeb()
@@ -114,7 +118,13 @@ Public Class OrdenCompra3Tests
         Using frm As frmOrdenCompra3 = Abrir(New frmOrdenCompra3)
             orden = NuevaOrden(frm, proveedor)
             Agregar(frm, producto, 5)
-            Grabar(frm)
+            Dim dg As DataGridView = Lineas(frm)
+            dg.Focus()
+            dg.CurrentCell = dg.Rows(0).Cells("colCantidadOC")
+            dg.BeginEdit(True)
+            dg.EditingControl.Text = "7"
+            Dim f10 As Message = Message.Create(dg.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
+            Grabar(frm, Sub() dg.EditingControl.PreProcessMessage(f10))
             Cerrar(frm)
         End Using
 
@@ -122,7 +132,7 @@ Public Class OrdenCompra3Tests
         Assert.True(File.Exists(archivo), archivo)
         Dim pedido As JObject = JObject.Parse(File.ReadAllText(archivo))
         Assert.Equal("CLIENTE-1", CStr(pedido("CodigoCliente")))
-        Assert.Equal(5, CInt(Assert.Single(pedido("Detalles"))("Cantidad")))
+        Assert.Equal(7, CInt(Assert.Single(pedido("Detalles"))("Cantidad")))
     End Sub
 
     <Fact>
