@@ -253,10 +253,25 @@ Public Class frmAjusteDetalleProducto
         ' Leaving column 6 while the grid has focus goes through the same Enter handling as
         ' ProcessCmdKey. Mono's grid has already ended the edit when it raises CellLeave (.NET
         ' ends it after), so the cell is put back in edit mode, with the amount typed, first.
+        ' An amount refused there is left in edit mode with the available quantity, which is then
+        ' stored as Enter stores it, and the cell is taken back in edit mode once the grid has
+        ' moved on, as after a refused Enter, so the amount typed next is the one stored.
         If (e.ColumnIndex = 6 And dgInventario.Focused) Then
             dgInventario.BeginEdit(False)
             Me.ProcessCmdKey(New Message, Keys.Enter)
 
+            If dgInventario.IsCurrentCellInEditMode Then
+                Me.ProcessCmdKey(New Message, Keys.Enter)
+                Dim celda As DataGridViewCell = dgInventario.CurrentCell
+                BeginInvoke(Sub()
+                                ' Unless the rows were cleared meanwhile (Cancelar).
+                                If celda.DataGridView Is dgInventario Then
+                                    dgInventario.CurrentCell = celda
+                                    dgInventario.BeginEdit(True)
+                                    cellTextBox.Focus()
+                                End If
+                            End Sub)
+            End If
         End If
     End Sub
 

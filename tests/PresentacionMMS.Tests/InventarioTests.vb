@@ -168,8 +168,8 @@ Public Class InventarioTests
 
     ''' <summary>
     ''' A pack saved on the product card with a retail detail of 12 units is offered by the retail
-    ''' split screen; splitting one of its 5 packs, typed and saved with F10, leaves 4 packs and 12
-    ''' units.
+    ''' split screen; 9 of its 5 packs, typed and left by a click, are refused; 2 typed then and
+    ''' saved with F10 leave 3 packs and 24 units.
     ''' </summary>
     <Fact>
     Public Sub frmAjusteDetalleProducto_EmpaqueDeLaFichaSeDetallaEnSusUnidades()
@@ -199,18 +199,22 @@ Public Class InventarioTests
             Assert.Equal(unidad, fila.Cells("Column2").Value)
             Editar(dg, 0, "celUbicacionD", ubicacion.Id)
             Editar(dg, 0, "celMotivo", idMotivo)
-            ' One pack typed in "Cantidad a Detallar" and F10 pressed in the cell, without Enter, the
-            ' key going through the message loop as the keyboard's does.
+            ' Nine packs typed in "Cantidad a Detallar" and Lote clicked: refused. Two typed then and
+            ' F10 pressed in the cell, without Enter, the key going through the message loop as the
+            ' keyboard's does.
             dg.Focus()
             dg.CurrentCell = fila.Cells("Column3")
             dg.BeginEdit(True)
-            dg.EditingControl.Text = "1"
+            dg.EditingControl.Text = "9"
+            Assert.Contains(Responder(DialogResult.OK, Sub() dg.CurrentCell = fila.Cells("Column4")), Function(m) m.Contains("Excede"))
+            Application.DoEvents()
+            dg.EditingControl.Text = "2"
             Dim f10 As Message = Message.Create(dg.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
             Confirmando(Sub() dg.EditingControl.PreProcessMessage(f10))
             Cerrar(frm)
         End Using
-        Assert.Equal(4, Existencia(idCaja, ubicacion.Id))
-        Assert.Equal(12, Existencia(idUnidad, ubicacion.Id))
+        Assert.Equal(3, Existencia(idCaja, ubicacion.Id))
+        Assert.Equal(24, Existencia(idUnidad, ubicacion.Id))
     End Sub
 
 End Class
