@@ -148,24 +148,28 @@ Public Class FrmPlantilla
 
     End Sub
 
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Return TeclaDeCelda(Me, keyData, AddressOf OnKeyDown) OrElse MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     ''' <summary>
     ''' Mono's grid keeps the keys its cell editor wants (a text cell's function keys) from the
     ''' form's KeyPreview, so a function key (F10 Aceptar, F12 Cancelar) typed there reaches the
-    ''' form's KeyDown here, as on .NET, acting as after Enter: once the edit has ended and the
-    ''' cell's own handling, the posted part included, has run. The key is then spent (the ended
-    ''' edit's editor would hand it to the KeyPreview once more); an edit the cell refuses to end
-    ''' keeps it.
+    ''' form's KeyDown (alTeclear) from its ProcessCmdKey, as on .NET, acting as after Enter: once
+    ''' the edit has ended and the cell's own handling, the posted part included, has run. The key
+    ''' is then spent (the ended edit's editor would hand it to the KeyPreview once more); an edit
+    ''' the cell refuses to end keeps it. Shared, so a form not built on this one forwards alike.
     ''' </summary>
-    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-        Dim editor As IDataGridViewEditingControl = TryCast(ActiveControl, IDataGridViewEditingControl)
-        If KeyPreview AndAlso keyData >= Keys.F1 AndAlso keyData <= Keys.F24 AndAlso editor IsNot Nothing _
+    Public Shared Function TeclaDeCelda(ByVal forma As Form, ByVal keyData As Keys, ByVal alTeclear As Action(Of KeyEventArgs)) As Boolean
+        Dim editor As IDataGridViewEditingControl = TryCast(forma.ActiveControl, IDataGridViewEditingControl)
+        If forma.KeyPreview AndAlso keyData >= Keys.F1 AndAlso keyData <= Keys.F24 AndAlso editor IsNot Nothing _
          AndAlso Type.GetType("Mono.Runtime") IsNot Nothing AndAlso editor.EditingControlWantsInputKey(keyData, False) Then
             If Not editor.EditingControlDataGridView.EndEdit() Then Return True
             Application.DoEvents()
-            OnKeyDown(New KeyEventArgs(keyData))
+            alTeclear(New KeyEventArgs(keyData))
             Return True
         End If
-        Return MyBase.ProcessCmdKey(msg, keyData)
+        Return False
     End Function
 
     Public Sub ActualizarTasa()

@@ -175,6 +175,13 @@ Public Class frmTotalesFactura
         MenuAceptarCancelar1.TeclaPresionada(e.KeyCode)
     End Sub
 
+    ''' <summary>
+    ''' F10 or F12 typed in a cell being edited reaches KeyDown as on the template's screens.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        Return Plantilla.FrmPlantilla.TeclaDeCelda(Me, keyData, AddressOf OnKeyDown) OrElse MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     Private Sub txtTasaFacturada_TextChanged(sender As Object, e As EventArgs) Handles txtTasaFacturada.TextChanged
         Try
 

@@ -127,16 +127,32 @@ Public Class RecepcionMercanciaTests
         Assert.Equal(EnumEstatus.EstadoOrdenCompra.IngresadaTotal, New CtrlOrdenCompra3().ObtenerOrden(orden).Estatus)
     End Sub
 
+    ''' <summary>
+    ''' The invoice's tax typed in its totals cell and F10 pressed there without Enter is taken;
+    ''' the lot typed on its cells and left with Enter or Tab is saved as typed.
+    ''' </summary>
     <Fact>
-    Public Sub frmRecepcionMercancia2_ElLoteTecleadoConEnterYTabSeGuardaComoSeTeclea()
+    Public Sub frmRecepcionMercancia2_ElImpuestoConF10YElLoteConEnterYTabSeGuardanComoSeTeclean()
         Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
         Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("ATORVASTATINA "), 10D, 100)).Single()
         Dim orden As Integer = OrdenEnviada(proveedor, producto, 6)
         Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
             Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick(),
                 Sub(dialogo)
-                    If TypeOf dialogo Is frmCatalagoPlus Then Elegir(dialogo, proveedor.Rif, "Rif") Else Totales(dialogo, frm)
+                    If TypeOf dialogo Is frmCatalagoPlus Then Elegir(dialogo, proveedor.Rif, "Rif") : Exit Sub
+                    Control(Of TextBox)(dialogo, "txtTasaFacturada").Text = "1.00"
+                    Dim dgTotales As DataGridView = Control(Of DataGridView)(dialogo, "dgTotales")
+                    dgTotales.Focus()
+                    dgTotales.CurrentCell = dgTotales.Rows(2).Cells("Column2")
+                    Teclear(dgTotales, "12.80")
+                    ' F10 as the message loop hands it out: to the key processing, then to the editor.
+                    Dim f10 As Message = Message.Create(dgTotales.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
+                    If Not dgTotales.EditingControl.PreProcessMessage(f10) Then
+                        GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dgTotales.EditingControl, New Object() {f10})
+                    End If
+                    Assert.Equal(DialogResult.OK, dialogo.DialogResult)
                 End Sub)
+            Assert.Equal(12.8D, New CtrlCompra().ObtenerCompra(CInt(Control(Of TextBox)(frm, "txtId").Text)).MontoImpuesto)
             Confirmando(Sub() Campo(Of ToolStripButton)(frm, "tsbOrdenCompra").PerformClick(), Sub(catalogo) Elegir(catalogo, orden.ToString(), "Id"))
             Dim dgDetalle As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
             dgDetalle.CurrentCell = dgDetalle.Rows(0).Cells("ColProductoDescripcion")
