@@ -61,8 +61,8 @@ Partial Public Class frmPresupuesto
 
     ''' <summary>
     ''' Enter in the entry row looks its text up, Enter during a search takes the product chosen,
-    ''' Esc ends the search and Delete removes the current line. F10 saves, F12 cancels and Esc
-    ''' leaves, through the menu.
+    ''' Esc ends the search and Delete removes the current line; Esc otherwise leaves, through the
+    ''' menu.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         Try
@@ -89,15 +89,20 @@ Partial Public Class frmPresupuesto
                         MostrarTotales()
                         Return True
                     End If
-                Case Keys.F10, Keys.F12
-                    MenuGuardarCancelar1.TeclaPresionada(keyData)
-                    Return True
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
+
+    ''' <summary>
+    ''' F10 saves and F12 cancels, through the menu; typed in a cell being edited they come here
+    ''' once the edit has ended, so they act on the value typed.
+    ''' </summary>
+    Private Sub frmPresupuesto_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyData = Keys.F10 OrElse e.KeyData = Keys.F12 Then MenuGuardarCancelar1.TeclaPresionada(e.KeyData)
+    End Sub
 #End Region
 
 #Region "Cliente"

@@ -184,12 +184,17 @@ Public Class PuntoVentaAnteriorTests
             Tecla(cedula, Keys.Enter)
             Assert.Equal(_cliente.Nombre, Control(Of TextBox)(forma, "txtNombre").Text)
             Agregar(forma)
-            Editar(Control(Of DataGridView)(forma, "dgProductos"), 0, "Cantidad", 3)
             Dim orden As Integer = CInt(OrdenAbierta(True).NumeroOrdendespacho)
+            ' The 3 typed in the quantity cell and saved with F10 there, without Enter.
+            Dim dg As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            dg.CurrentCell = dg.Rows(0).Cells("Cantidad")
+            dg.BeginEdit(True)
+            dg.EditingControl.Text = "3"
+            Dim f10 As Message = Message.Create(dg.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
 
-            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() MenuPresupuesto(forma).mstpItemGuardar.PerformClick())
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() dg.EditingControl.PreProcessMessage(f10))
 
-            Assert.Contains(mensajes, Function(m) m.Contains("Presupuesto Nro. " & orden))
+            Assert.Single(mensajes, Function(m) m.Contains("Presupuesto Nro. " & orden))
             Dim presupuesto As FacturaCab = New CtrlOrdenDespacho().ObtenerItemsCabPresupuesto(orden, EnumBuscarPor.OrdenDespacho.Numero, True).Single()
             Assert.Equal(_cliente.Codigo, presupuesto.Cliente.Codigo)
             Dim linea As FacturaDet = New CtrlOrdenDespacho().ObtenerItemsDet(orden, True).Single()
