@@ -361,9 +361,9 @@ Partial Public Class frmPagoVenta
                     dgPagoPrincipal.Rows(i).Cells("PuntoVenta").ReadOnly = True
                     dgPagoPrincipal.Rows(i).Cells("PuntoVenta").Style.BackColor = Color.Silver
                 End If
-                ' The credit-note row's Monto can be edited only while GroupBox3 is visible. If no
-                ' NOTA DE CREDITO type was loaded, this line throws and the loop stops.
-                If CType(dgPagoPrincipal.Rows(i).DataBoundItem, FacturaPago).IdTipoPago = _tipopagoNotaCredito.IdTipoPago Then
+                ' The credit-note row's Monto can be edited only while GroupBox3 is visible. A
+                ' register without NOTA DE CREDITO has no such row.
+                If _tipopagoNotaCredito IsNot Nothing AndAlso CType(dgPagoPrincipal.Rows(i).DataBoundItem, FacturaPago).IdTipoPago = _tipopagoNotaCredito.IdTipoPago Then
                     If GroupBox3.Visible Then
                         dgPagoPrincipal.Rows(i).Cells("Monto").ReadOnly = False
                         dgPagoPrincipal.Rows(i).Cells("Monto").Style.BackColor = Color.White
@@ -433,9 +433,8 @@ Partial Public Class frmPagoVenta
                     Fila.Cells("PuntoVenta").ReadOnly = True
                     Fila.Cells("PuntoVenta").Style.BackColor = Color.Silver
                 End If
-                ' The credit-note rule is the same as above. It depends on the NOTA DE CREDITO
-                ' type having been found in InicializarListaDePagos.
-                If CType(Fila.DataBoundItem, FacturaPago).IdTipoPago = _tipopagoNotaCredito.IdTipoPago Then
+                ' The credit-note rule is the same as above.
+                If _tipopagoNotaCredito IsNot Nothing AndAlso CType(Fila.DataBoundItem, FacturaPago).IdTipoPago = _tipopagoNotaCredito.IdTipoPago Then
                     If GroupBox3.Visible Then
                         Fila.Cells("Monto").ReadOnly = False
                         Fila.Cells("Monto").Style.BackColor = Color.White

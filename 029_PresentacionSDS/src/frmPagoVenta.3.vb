@@ -311,7 +311,7 @@ Partial Public Class frmPagoVenta
                 With CType(dgPagoPrincipal.Rows(RowIndex).DataBoundItem, EntidadNegocio.SDS.FacturaPago)
                     ' A credit-note payment is capped at the available credit-note balance, and
                     ' the edit is cancelled so the capped value stays.
-                    If .IdTipoPago = _tipopagoNotaCredito.IdTipoPago AndAlso .Monto > CDbl(lblSaldoNotaCredito.Text) Then
+                    If _tipopagoNotaCredito IsNot Nothing AndAlso .IdTipoPago = _tipopagoNotaCredito.IdTipoPago AndAlso .Monto > CDbl(lblSaldoNotaCredito.Text) Then
                         .Monto = CDbl(lblSaldoNotaCredito.Text)
                         dgPagoPrincipal.CancelEdit()
                         dgPagoPrincipal.CurrentCell = dgPagoPrincipal.Rows(RowIndex).Cells(4)

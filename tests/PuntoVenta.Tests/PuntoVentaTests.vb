@@ -511,13 +511,18 @@ Public Class PuntoVentaTests
         Responder(DialogResult.Yes, Sub() Assert.True(New LogicaNegocio.FMS.CtrlBanco().GuardarBancos(New List(Of Banco) From {
             New Banco With {.Codigo = codigo, .Descripcion = "BANCO " & codigo, .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo}})))
         Dim banco As Banco = New LogicaNegocio.FMS.CtrlBanco().ObtenerItems().Single(Function(b) b.Codigo = codigo)
-        ' The register also takes a card and the dollars a new installation has (rate 1).
+        ' The register also takes a card and the dollars a new installation has (rate 1), and no
+        ' longer NOTA DE CREDITO, unticked as Configurar Cajas saves it.
         Dim tarjeta As New TipoPago With {.Descripcion = Unico("TARJETA "), .Banco = True, .Status = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.NuevoRegistro}
         Dim formas As New LogicaNegocio.FMS.CtrlTipoPago()
         formas.ObtenerItems()
         Responder(DialogResult.Yes, Sub() Assert.True(formas.Guardar(New List(Of TipoPago) From {tarjeta})))
         tarjeta = FormaDePago(tarjeta.Descripcion)
-        CajaAbierta({_efectivo, tarjeta, New LogicaNegocio.FMS.CtrlTipoPago().ObtenerItem("DOLARES"), FormaDePago("NOTA DE CREDITO")})
+        Dim dolares As TipoPago = New LogicaNegocio.FMS.CtrlTipoPago().ObtenerItem("DOLARES")
+        CajaAbierta({_efectivo, tarjeta, dolares})
+        Dim caja As Caja = New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name)
+        caja.ListaTipoPagos = New List(Of TipoPago) From {New TipoPago With {.IdTipoPago = FormaDePago("NOTA DE CREDITO").IdTipoPago, .Seleccionado = False, .Tasa = 1D}}
+        Responder(DialogResult.Yes, Sub() Assert.True(New CtrlCaja().GuardarTipoPago(caja)))
         Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
         Try
             Agregar(forma, _producto.CodigoBarras, Keys.Enter)
@@ -538,7 +543,9 @@ Public Class PuntoVentaTests
                     For Each otra As DataGridViewRow In pagos.Rows
                         If otra IsNot fila Then CType(otra.DataBoundItem, FacturaPago).Monto = 0
                     Next
-                    Editar(pagos, fila.Index, "Monto", 116)
+                    Editar(pagos, fila.Index, "Monto", 43)
+                    ' The dollars ask for no lot and no bank.
+                    Editar(pagos, pagos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, FacturaPago).IdTipoPago = dolares.IdTipoPago).Index, "Monto", 73)
                     Assert.Contains(banco.Id, CType(CType(pagos.Columns("Banco"), DataGridViewComboBoxColumn).DataSource, List(Of Banco)).Select(Function(b) b.Id))
                     fila.Cells("Banco").Value = banco.Id
                     Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
@@ -548,6 +555,7 @@ Public Class PuntoVentaTests
             Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
             Assert.True(idFactura > 0, String.Join(" | ", mensajes))
             Assert.Equal(banco.Id, CInt(Fila("SELECT ICUENTAENTIDAD FROM FACTURAPAGO WHERE IFACTURA = @p0 AND IFORMAPAGO = @p1", idFactura, tarjeta.IdTipoPago)("ICUENTAENTIDAD")))
+            Assert.Equal(73D, CDec(Fila("SELECT NMONTO FROM FACTURAPAGO WHERE IFACTURA = @p0 AND IFORMAPAGO = @p1", idFactura, dolares.IdTipoPago)("NMONTO")))
         Finally
             forma.Dispose()
         End Try
