@@ -150,10 +150,8 @@ Public Class frmComisiones
                 ' scheme is loaded together with its Detalle.
                 _comisionActiva = _ctrlComisiones.ObtenerItems(CType(Plantilla.frmCatalogo.ValorBuscar, EntidadNegocio.FMS.ComisionCab).Id.ToString, EntidadNegocio.General.EnumBuscarPor.Comision.BuscarPorId)(0)
                 txtDescripcion.Text = _comisionActiva.Descripcion
-                ' The dates go through their string form, so the text must parse in the current
-                ' culture.
-                dtpDesde.Text = CStr(_comisionActiva.FechaDesde)
-                dtpHasta.Text = CStr(_comisionActiva.FechaHasta)
+                dtpDesde.Value = _comisionActiva.FechaDesde
+                dtpHasta.Value = _comisionActiva.FechaHasta
                 chkEstatus.Checked = CBool(_comisionActiva.Estatus)
                 LlenarGrid()
                 MenuMaestro1.ControlBotonesMenu(Plantilla.MenuMaestro.AccionMenu.Buscar)

@@ -168,7 +168,7 @@ Public Class frmDevolucionCompra
             txtNroDev.Text = Me._devCompra.NumeroDevolucion
             txtFechaDev.Text = Me._devCompra.FechaDevolucion
             txtNroNota.Text = Me._devCompra.NumeroNota
-            dtpFechaNota.Text = Me._devCompra.FechaNota
+            dtpFechaNota.Value = Me._devCompra.FechaNota
             ' The location column gets its list before the grid binds, so stored destination ids
             ' have entries to show.
             LlenarComboGridUbicacionInventario()

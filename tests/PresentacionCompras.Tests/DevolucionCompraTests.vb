@@ -66,6 +66,22 @@ Public Class DevolucionCompraTests
         Assert.Equal(2, Assert.Single(ctrl.ObtenerProductosDev(devolucion.NumeroDevolucion, compra)).CantidadDevolucion)
         ' The invoice's line shows the units returned.
         Assert.Equal(2, Assert.Single(ctrl.ObtenerProductosCompra(compra)).CantidadDevuelta)
+
+        ' Once processed, the return is loaded again from its catalogue, with its note date and its line.
+        devolucion.EstatusDev = EnumEstatus.EstadoDevolucion.Procesado
+        devolucion.DetalleDevolucion = ctrl.ObtenerProductosDev(devolucion.NumeroDevolucion, compra)
+        ctrl.Guardar(devolucion)
+        Using frm As frmDevolucionCompra = Abrir(New frmDevolucionCompra)
+            Confirmando(Sub() Control(Of Button)(frm, "btnCatalogoDev").PerformClick(),
+                        Sub(catalogo)
+                            Dim buscarPor As ComboBox = Control(Of ComboBox)(catalogo, "cboBuscarPor")
+                            buscarPor.SelectedIndex = buscarPor.FindStringExact("NumeroDevolucion")
+                            Elegir(catalogo, devolucion.NumeroDevolucion.ToString(), "NumeroDevolucion")
+                        End Sub)
+            Assert.Equal(devolucion.FechaNota.Date, Control(Of DateTimePicker)(frm, "dtpFechaNota").Value.Date)
+            Assert.Equal(2, CInt(Assert.Single(Control(Of DataGridView)(frm, "dgProductos").Rows.Cast(Of DataGridViewRow)()).Cells("Column6").Value))
+            Cerrar(frm)
+        End Using
     End Sub
 
 End Class

@@ -52,6 +52,13 @@ Public Class ComisionTests
         Dim plan As ComisionCab = NuevoPlan()
         Assert.Equal(EnumEstatus.Registro.Activo, plan.Estatus)
         Assert.Equal(Date.Today.AddMonths(1), plan.FechaHasta.Date)
+        ' Reopened through Buscar, the plan shows its dates and its detail.
+        Using frm As frmComisiones = Abrir(New frmComisiones)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemBuscar.PerformClick(),
+                        Sub(catalogo) Elegir(catalogo, "Descripcion", plan.Descripcion))
+            Assert.Equal(Date.Today.AddMonths(1), Control(Of DateTimePicker)(frm, "dtpHasta").Value.Date)
+            Assert.Equal(1, Control(Of DataGridView)(frm, "dgTipoProducto").Rows.Count)
+        End Using
     End Sub
 
     <Fact>
