@@ -210,11 +210,13 @@ Partial Public Class frmPagoVenta
     ''' <summary>
     ''' A calculator's result is the amount of the payment row chosen, when it may be edited. It is
     ''' posted from the calculator's events, so it lands once the calculator has closed and this
-    ''' window is enabled again.
+    ''' window is enabled again. The F2 key that opened the calculator may have put the cell in edit
+    ''' with its old text by then; that edit is dropped so it cannot overwrite the result.
     ''' </summary>
     Private Sub AsignarMontoFilaActual(ByVal _monto As Object)
         If dgPagoPrincipal.CurrentRow Is Nothing OrElse Not dgPagoPrincipal.Enabled Then Exit Sub
         If dgPagoPrincipal.CurrentRow.Cells("Monto").ReadOnly Then Exit Sub
+        dgPagoPrincipal.CancelEdit()
         dgPagoPrincipal.CurrentRow.Cells("Monto").Value = CDbl(_monto)
         dgPagoPrincipal.EndEdit()
         Mostrartotales()

@@ -357,14 +357,14 @@ Public Class PuntoVentaTests
                                   Dim pagos As DataGridView = Control(Of DataGridView)(dialogo, "dgPagoPrincipal")
                                   Dim fila As DataGridViewRow = pagos.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, FacturaPago).IdTipoPago = _efectivo.IdTipoPago)
                                   pagos.CurrentCell = fila.Cells("Monto")
-                                  ' F2 opens the calculator, answered below; Esc then leaves.
-                                  Apoyo.Tecla(dialogo, Keys.F2)
+                                  ' F2 on the row opens the calculator, answered below; Esc then leaves.
+                                  Pulsar(pagos, Keys.F2)
                                   Application.DoEvents()
                                   monto = CType(fila.DataBoundItem, FacturaPago).Monto
                                   Apoyo.Tecla(dialogo, Keys.Escape)
                               Case "frmCalculadora"
                                   Control(Of TextBox)(dialogo, "txtOperacion").Text = "50+66"
-                                  Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                                  Pulsar(Control(Of TextBox)(dialogo, "txtOperacion"), Keys.F10)
                           End Select
                       End Sub)
 
@@ -407,6 +407,17 @@ Public Class PuntoVentaTests
         Finally
             forma.Dispose()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Presses tecla on the control: its key-down message goes through the message loop, as the
+    ''' keyboard's does.
+    ''' </summary>
+    Private Shared Sub Pulsar(ByVal destino As Control, ByVal tecla As Keys)
+        Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Dim mensaje As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.Msg")
+        xplat.GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic, Nothing, {GetType(IntPtr), mensaje, GetType(IntPtr), GetType(IntPtr)}, Nothing) _
+            .Invoke(Nothing, New Object() {destino.Handle, [Enum].ToObject(mensaje, &H100), New IntPtr(tecla), IntPtr.Zero})
     End Sub
 
     ''' <summary>
