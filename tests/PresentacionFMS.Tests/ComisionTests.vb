@@ -62,6 +62,26 @@ Public Class ComisionTests
     End Sub
 
     <Fact>
+    Public Sub frmComisiones_UnPlanEliminadoSeReabreInactivo()
+        Dim plan As ComisionCab = NuevoPlan()
+        Using frm As frmComisiones = Abrir(New frmComisiones)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+            Dim reabrir As Action = Sub() Confirmando(Sub() menu.mstpItemBuscar.PerformClick(),
+                                                      Sub(catalogo) Elegir(catalogo, "Descripcion", plan.Descripcion))
+            ' Modified and saved again, the plan reopens Activo; after Eliminar, Inactivo and locked.
+            reabrir()
+            menu.mstpItemModificar.PerformClick()
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+            reabrir()
+            Assert.Equal("Activo", Control(Of CheckBox)(frm, "chkEstatus").Text)
+            Confirmando(Sub() menu.mstpItemEliminar.PerformClick())
+            reabrir()
+            Assert.Equal("Inactivo", Control(Of CheckBox)(frm, "chkEstatus").Text)
+            Assert.False(menu.mstpItemModificar.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub frmAsignarComision_AsignaElPlanAUnUsuario()
         Dim plan As ComisionCab = NuevoPlan()
         Using frm As frmAsignarComision = Abrir(New frmAsignarComision)
