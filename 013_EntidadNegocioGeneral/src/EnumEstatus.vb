@@ -64,7 +64,7 @@ Public Class EnumEstatus
         Eliminado = 2
         Rechazado = 3
         Procesado = 4
-        Actualizar = 5
+        Actualizar = Registrado
         NotaCredito = 6
         Nuevo = Registrado
         ANULADA = Eliminado

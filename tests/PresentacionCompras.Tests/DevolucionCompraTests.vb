@@ -67,10 +67,7 @@ Public Class DevolucionCompraTests
         ' The invoice's line shows the units returned.
         Assert.Equal(2, Assert.Single(ctrl.ObtenerProductosCompra(compra)).CantidadDevuelta)
 
-        ' Once processed, the return is loaded again from its catalogue, with its note date and its line.
-        devolucion.EstatusDev = EnumEstatus.EstadoDevolucion.Procesado
-        devolucion.DetalleDevolucion = ctrl.ObtenerProductosDev(devolucion.NumeroDevolucion, compra)
-        ctrl.Guardar(devolucion)
+        ' As the screen saved it, the return is loaded again from its catalogue, with its note date and its line, still editable.
         Using frm As frmDevolucionCompra = Abrir(New frmDevolucionCompra)
             Confirmando(Sub() Control(Of Button)(frm, "btnCatalogoDev").PerformClick(),
                         Sub(catalogo)
@@ -80,6 +77,7 @@ Public Class DevolucionCompraTests
                         End Sub)
             Assert.Equal(devolucion.FechaNota.Date, Control(Of DateTimePicker)(frm, "dtpFechaNota").Value.Date)
             Assert.Equal(2, CInt(Assert.Single(Control(Of DataGridView)(frm, "dgProductos").Rows.Cast(Of DataGridViewRow)()).Cells("Column6").Value))
+            Assert.True(Control(Of DataGridView)(frm, "dgProductos").Enabled)
             Cerrar(frm)
         End Using
     End Sub
