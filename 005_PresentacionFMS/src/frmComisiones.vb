@@ -19,9 +19,16 @@ Public Class frmComisiones
 
         ' Llamada necesaria para el diseñador.
         InitializeComponent()
-        ' Detalle exists from the start so cargarDatosDetalle can add to it before any search.
-        _comisionActiva.Detalle = New List(Of EntidadNegocio.FMS.ComisionDet)
+        NuevaComision()
 
+    End Sub
+    ''' <summary>
+    ''' A new, empty header. Detalle exists from the start so cargarDatosDetalle can add to it
+    ''' before any search. The form opens with it and Nuevo starts again from it.
+    ''' </summary>
+    Private Sub NuevaComision()
+        _comisionActiva = New EntidadNegocio.FMS.ComisionCab
+        _comisionActiva.Detalle = New List(Of EntidadNegocio.FMS.ComisionDet)
     End Sub
 
     Private Sub frmComisiones_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -345,7 +352,10 @@ Public Class frmComisiones
 
     Private Sub MenuMaestro1_MenuNuevo(sender As Object, e As EventArgs) Handles MenuMaestro1.MenuNuevo
         MenuMaestro1.ControlBotonesMenu(Plantilla.MenuMaestro.AccionMenu.Nuevo)
-        ' The header is reused in place, and only its status and edit flag are reset here.
+        ' A new, empty header and cleared controls, as the form opens. Only Duplicar copies the
+        ' scheme on screen.
+        NuevaComision()
+        Plantilla.UtilidadPlantilla.LimpiarControles(tblpComisiones)
         _comisionActiva.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
         chkEstatus.Checked = True
         _comisionActiva.Edicion = EntidadNegocio.General.EnumEstatus.Edicion.Insercion

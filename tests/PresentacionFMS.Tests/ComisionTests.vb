@@ -77,4 +77,30 @@ Public Class ComisionTests
         Assert.Contains(New CtrlAsignarComision().ObtenerItems(), Function(a) a.IdComision = plan.Id AndAlso a.IdUsuario = 1)
     End Sub
 
+    <Fact>
+    Public Sub frmComisiones_NuevoTrasGuardarEmpiezaUnPlanVacio()
+        ' Two plans saved one after the other in one opening, F7 before each: each keeps only its own line.
+        Dim tipos() As EntidadNegocio.MMS.TipoProducto = {NuevoTipoDeProducto(), NuevoTipoDeProducto()}
+        Dim descripciones() As String = {Unico("PLAN "), Unico("PLAN ")}
+        Using frm As frmComisiones = Abrir(New frmComisiones)
+            For i As Integer = 0 To 1
+                Dim tipo As EntidadNegocio.MMS.TipoProducto = tipos(i)
+                Tecla(frm, Keys.F7)
+                Control(Of TextBox)(frm, "txtDescripcion").Text = descripciones(i)
+                Confirmando(Sub() Tecla(frm, Keys.Insert),
+                    Sub(catalogo)
+                        Control(Of TextBox)(catalogo, "txtBuscar").Text = tipo.Codigo
+                        Caracter(Control(Of TextBox)(catalogo, "txtBuscar"), ChrW(13))
+                        CallByName(Control(Of DataGridView)(catalogo, "dgCatalago").Rows(0).DataBoundItem, "Seleccionado", CallType.Let, True)
+                        Control(Of Button)(catalogo, "btnAceptar").PerformClick()
+                    End Sub)
+                Confirmando(Sub() Tecla(frm, Keys.F10))
+            Next
+        End Using
+        For i As Integer = 0 To 1
+            Dim plan As ComisionCab = New CtrlComision().ObtenerItems(descripciones(i), EnumBuscarPor.Comision.BuscarPorDescripcion).Single()
+            Assert.Equal(tipos(i).Id, New CtrlComision().ObtenerItems(plan.Id.ToString(), EnumBuscarPor.Comision.BuscarPorId).Single().Detalle.Single().Codigo)
+        Next
+    End Sub
+
 End Class
