@@ -215,6 +215,7 @@ Partial Class frmPresupuesto
         Me.dgProductos.Dock = DockStyle.Fill
         Me.dgProductos.AllowUserToAddRows = False
         Me.dgProductos.RowHeadersVisible = False
+        Me.dgProductos.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.dgProductos.Columns.AddRange(New DataGridViewColumn() {Me.Codigo, Me.Descripcion, Me.Cantidad, Me.Precio, Me.Descuento, Me.TotalNeto, Me.Impuesto, Me.Total, Me.Column13, Me.DescuentoUnitario})
         Me.Codigo.Name = "Codigo"
         Me.Codigo.HeaderText = "Código"
@@ -222,6 +223,7 @@ Partial Class frmPresupuesto
         Me.Descripcion.Name = "Descripcion"
         Me.Descripcion.HeaderText = "Descripción"
         Me.Descripcion.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        Me.Descripcion.FillWeight = 300
         Me.Cantidad.Name = "Cantidad"
         Me.Cantidad.HeaderText = "Cantidad"
         Me.Precio.Name = "Precio"

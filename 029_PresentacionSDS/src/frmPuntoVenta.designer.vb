@@ -188,6 +188,7 @@ Partial Class frmPuntoVenta
         Me.dgProductos.AllowUserToAddRows = False
         Me.dgProductos.AllowUserToDeleteRows = False
         Me.dgProductos.RowHeadersVisible = False
+        Me.dgProductos.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.dgProductos.Columns.AddRange(New DataGridViewColumn() {Me.Codigo, Me.Descripcion, Me.Cantidad, Me.Precio, Me.Descuento, Me.TotalNeto, Me.Impuesto, Me.Total, Me.Column17, Me.DescuentoUnitario})
         Me.Codigo.Name = "Codigo"
         Me.Codigo.HeaderText = "Código"
@@ -195,6 +196,7 @@ Partial Class frmPuntoVenta
         Me.Descripcion.Name = "Descripcion"
         Me.Descripcion.HeaderText = "Descripción"
         Me.Descripcion.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        Me.Descripcion.FillWeight = 300
         Me.Cantidad.Name = "Cantidad"
         Me.Cantidad.HeaderText = "Cantidad"
         Me.Precio.Name = "Precio"
