@@ -47,6 +47,12 @@ Public Class ComisionTests
         Return plan
     End Function
 
+    ''' <summary>The plan loaded again through Buscar, as the user reopens it.</summary>
+    Private Shared Sub Reabrir(ByVal frm As frmComisiones, ByVal plan As ComisionCab)
+        Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemBuscar.PerformClick(),
+                    Sub(catalogo) Elegir(catalogo, "Descripcion", plan.Descripcion))
+    End Sub
+
     <Fact>
     Public Sub frmComisiones_GuardaUnPlanConSuComisionPorTipoDeProducto()
         Dim plan As ComisionCab = NuevoPlan()
@@ -54,8 +60,7 @@ Public Class ComisionTests
         Assert.Equal(Date.Today.AddMonths(1), plan.FechaHasta.Date)
         ' Reopened through Buscar, the plan shows its dates and its detail.
         Using frm As frmComisiones = Abrir(New frmComisiones)
-            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemBuscar.PerformClick(),
-                        Sub(catalogo) Elegir(catalogo, "Descripcion", plan.Descripcion))
+            Reabrir(frm, plan)
             Assert.Equal(Date.Today.AddMonths(1), Control(Of DateTimePicker)(frm, "dtpHasta").Value.Date)
             Assert.Equal(1, Control(Of DataGridView)(frm, "dgTipoProducto").Rows.Count)
         End Using
@@ -66,16 +71,14 @@ Public Class ComisionTests
         Dim plan As ComisionCab = NuevoPlan()
         Using frm As frmComisiones = Abrir(New frmComisiones)
             Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
-            Dim reabrir As Action = Sub() Confirmando(Sub() menu.mstpItemBuscar.PerformClick(),
-                                                      Sub(catalogo) Elegir(catalogo, "Descripcion", plan.Descripcion))
             ' Modified and saved again, the plan reopens Activo; after Eliminar, Inactivo and locked.
-            reabrir()
+            Reabrir(frm, plan)
             menu.mstpItemModificar.PerformClick()
             Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
-            reabrir()
+            Reabrir(frm, plan)
             Assert.Equal("Activo", Control(Of CheckBox)(frm, "chkEstatus").Text)
             Confirmando(Sub() menu.mstpItemEliminar.PerformClick())
-            reabrir()
+            Reabrir(frm, plan)
             Assert.Equal("Inactivo", Control(Of CheckBox)(frm, "chkEstatus").Text)
             Assert.False(menu.mstpItemModificar.Enabled)
         End Using
