@@ -37,8 +37,7 @@ Partial Public Class frmPuntoVenta
 
     ''' <summary>
     ''' Enter in the entry row looks its text up, Enter during a search takes the product chosen
-    ''' and Esc ends the search. The sale keys (F7 pause, F10 invoice, F12 cancel, Esc exit) go to
-    ''' the menu.
+    ''' and Esc ends the search; Esc otherwise leaves, through the menu.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         Try
@@ -59,15 +58,20 @@ Partial Public Class frmPuntoVenta
                         MenuPuntoVenta1.TeclaPresionada(keyData)
                     End If
                     Return True
-                Case Keys.F7, Keys.F10, Keys.F12
-                    MenuPuntoVenta1.TeclaPresionada(keyData)
-                    Return True
             End Select
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
+
+    ''' <summary>
+    ''' F7 pauses, F10 invoices and F12 cancels, through the menu; typed in a cell being edited
+    ''' they come here once the edit has ended, so they act on the value typed.
+    ''' </summary>
+    Private Sub frmPuntoVenta_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyData = Keys.F7 OrElse e.KeyData = Keys.F10 OrElse e.KeyData = Keys.F12 Then MenuPuntoVenta1.TeclaPresionada(e.KeyData)
+    End Sub
 
     Private Sub tmrMensaje_Tick(sender As Object, e As EventArgs) Handles tmrMensaje.Tick
         tmrMensaje.Enabled = False

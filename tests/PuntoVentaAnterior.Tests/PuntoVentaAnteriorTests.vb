@@ -69,22 +69,30 @@ Public Class PuntoVentaAnteriorTests
         Dim forma As frmPuntoVenta = Pantalla(Of frmPuntoVenta)()
         Try
             Agregar(forma)
-            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
-            Editar(detalle, 0, "Cantidad", 2)
             Dim orden As Integer = CInt(OrdenAbierta(False).NumeroOrdendespacho)
-            Assert.Equal(2, New CtrlOrdenDespacho().ObtenerItemsDet(orden, True).Single().Cantidad)
-            ' 2 x 100 plus 16% tax.
-            Assert.Equal(Format(232D, "###,###0.00"), Control(Of Label)(forma, "lblTotalAPagar").Text)
+            ' The 2 typed in the quantity cell and invoiced with F10 there, without Enter.
+            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            detalle.CurrentCell = detalle.Rows(0).Cells("Cantidad")
+            detalle.BeginEdit(True)
+            detalle.EditingControl.Text = "2"
+            Dim f10 As Message = Message.Create(detalle.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
+            Dim totales As New List(Of String)
 
-            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() MenuVenta(forma).mstpItemFacturar.PerformClick(),
-                                                        Sub(dialogo) Pagar(dialogo, _cliente, _efectivo, 250D))
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() detalle.EditingControl.PreProcessMessage(f10),
+                                                        Sub(dialogo)
+                                                            If dialogo.Name = "frmPagoVenta" Then totales.Add(Control(Of Label)(dialogo, "lblTotalFactura").Text)
+                                                            Pagar(dialogo, _cliente, _efectivo, 250D)
+                                                        End Sub)
 
             Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error"))
             Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
             Assert.NotEqual(0, idFactura)
             Dim factura As FacturaCab = New CtrlFactura().ObtenerItem(idFactura)
             Assert.Equal(_cliente.Rif, factura.Cliente.Rif)
+            ' 2 x 100 plus 16% tax, paid once.
+            Assert.Equal(Format(232D, "###,###0.00"), Assert.Single(totales))
             Assert.Equal(232D, factura.MontoTotal)
+            Assert.Equal(2, factura.FacturaDet.Single().Cantidad)
             Assert.Equal(8, Existencia(_producto.Id))
             Assert.Null(OrdenAbierta(False))
             ' Only the entry row of the next sale is left.
