@@ -396,6 +396,8 @@ Public Class frmAgregarPago
 
     Private Sub cmbNotaCredito_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbNotaCredito.TextChanged
         Try
+            ' Cleared text clears the selection, as .NET does for a text no item has (Mono keeps it).
+            If cmbNotaCredito.Text = "" Then cmbNotaCredito.SelectedIndex = -1
 
             ' The first note whose Nro matches is used. With no match, Find returns Nothing, the
             ' first line throws, and none of the three fields changes.

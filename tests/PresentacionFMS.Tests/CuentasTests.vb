@@ -146,10 +146,11 @@ Public Class CuentasTests
 
     ''' <summary>
     ''' Ticks the document numero of the supplier in frmCuentas and pays it through
-    ''' frmPagoProveedor2 with one cash payment of monto added in frmAgregarPago; returns the
-    ''' messages shown and the dialogs opened, in order.
+    ''' frmPagoProveedor2 with one cash payment of monto added in frmAgregarPago, or one by the
+    ''' credit note nota when given; returns the messages shown and the dialogs opened, in order.
     ''' </summary>
-    Private Shared Function Pagar(ByVal proveedor As Proveedor, ByVal numero As String, ByVal monto As String, ByVal pasos As List(Of String)) As List(Of String)
+    Private Shared Function Pagar(ByVal proveedor As Proveedor, ByVal numero As String, ByVal monto As String, ByVal pasos As List(Of String),
+                                  Optional ByVal nota As Nota = Nothing) As List(Of String)
         Dim efectivo As FormaPagoProveedor = FormaEfectivo()
         Using frm As frmCuentas = Abrir(New frmCuentas("C"))
             Campo(Of ToolStripComboBox)(frm, "cmbLista").ComboBox.SelectedValue = proveedor.Id
@@ -166,10 +167,15 @@ Public Class CuentasTests
                         Control(Of MenuAceptarCancelar)(dialogo, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
                         If Not dialogo.IsDisposed AndAlso dialogo.Visible Then dialogo.Close()
                     ElseIf TypeOf dialogo Is frmAgregarPago Then
-                        ' EFECTIVO, the first item, picked directly under the prompt Load leaves.
                         Dim tipoPago As ComboBox = Control(Of ComboBox)(dialogo, "cmbTipoPago")
-                        tipoPago.SelectedValue = efectivo.Formapago
-                        Assert.Equal("EFECTIVO", tipoPago.Text)
+                        If nota Is Nothing Then
+                            ' EFECTIVO, the first item, picked directly under the prompt Load leaves.
+                            tipoPago.SelectedValue = efectivo.Formapago
+                            Assert.Equal("EFECTIVO", tipoPago.Text)
+                        Else
+                            tipoPago.Text = "NOTA DE CREDITO"
+                            Control(Of ComboBox)(dialogo, "cmbNotaCredito").SelectedValue = nota.Id
+                        End If
                         Assert.True(Control(Of TextBox)(dialogo, "txtMonto").Enabled)
                         Control(Of TextBox)(dialogo, "txtReferencia").Text = "RECIBO 1"
                         Control(Of TextBox)(dialogo, "txtMonto").Text = monto
@@ -184,11 +190,20 @@ Public Class CuentasTests
     Public Sub frmCuentas_SaldaUnDocumentoConUnPagoEnEfectivo()
         Dim proveedor As Proveedor = NuevoProveedor()
         Dim numero As String = AgregarNotaDeDebito(proveedor, "F-200", 250D)
+        ' An open credit note in frmAgregarPago's list, which a cash payment leaves alone.
+        Dim factura As String = NuevaFactura("C", proveedor.Id, 500D)
+        AgregarNotaDeCredito("C", proveedor.Id, factura, 300D)
+        Dim notas As String() = _ctrl.ObtenerNotasCredito().Select(Function(n) n.Id & ":" & n.Saldo).ToArray()
         Dim pasos As New List(Of String)
         Dim mensajes As List(Of String) = Pagar(proveedor, numero, "250", pasos)
         Assert.Equal({"frmPagoProveedor2", "frmAgregarPago"}, pasos.ToArray())
         Assert.Equal({"Guardar información: Información guardada con exito"}, mensajes.Select(Function(m) m.Trim()).ToArray())
         Assert.DoesNotContain(_ctrl.ObtenerCuentasPorPagar("C", "VES", proveedor.Id, "TODOS"), Function(d) d.NroDocumento = numero)
+        Assert.Equal(notas, _ctrl.ObtenerNotasCredito().Select(Function(n) n.Id & ":" & n.Saldo).ToArray())
+        ' A payment by the note lowers it.
+        Dim nota As Nota = _ctrl.ObtenerNotasCredito().Single(Function(n) n.Referencia = factura)
+        Pagar(proveedor, AgregarNotaDeDebito(proveedor, "F-201", 100D), "100", New List(Of String), nota)
+        Assert.Equal(200D, _ctrl.ObtenerNotasCredito().Single(Function(n) n.Id = nota.Id).Saldo)
     End Sub
 
     <Fact>
