@@ -273,12 +273,14 @@ Partial Class frmPresupuesto
         Me.dgCatalogo.ReadOnly = True
         Me.dgCatalogo.RowHeadersVisible = False
         Me.dgCatalogo.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.dgCatalogo.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.dgCatalogo.Columns.AddRange(New DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column5, Me.CDescuento, Me.Column4, Me.Column6, Me.Column14})
         Me.Column1.DataPropertyName = "Id"
         Me.Column1.HeaderText = "Código"
         Me.Column2.DataPropertyName = "Descripcion"
         Me.Column2.HeaderText = "Descripción"
         Me.Column2.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        Me.Column2.FillWeight = 300
         Me.Column3.DataPropertyName = "Cantidad"
         Me.Column3.HeaderText = "Existencia"
         Me.Column5.DataPropertyName = "PVP"
@@ -335,6 +337,7 @@ Partial Class frmPresupuesto
         Me.dgEquivalencias.ReadOnly = True
         Me.dgEquivalencias.AllowUserToAddRows = False
         Me.dgEquivalencias.RowHeadersVisible = False
+        Me.dgEquivalencias.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.dgEquivalencias.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
         Me.GroupBox11.Text = "Genéricos"
         Me.GroupBox11.Dock = DockStyle.Fill
@@ -344,6 +347,7 @@ Partial Class frmPresupuesto
         Me.dgGenericos.ReadOnly = True
         Me.dgGenericos.AllowUserToAddRows = False
         Me.dgGenericos.RowHeadersVisible = False
+        Me.dgGenericos.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.dgGenericos.Columns.AddRange(New DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15})
         For Each _columnas As DataGridViewTextBoxColumn() In {New DataGridViewTextBoxColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5},
                                                               New DataGridViewTextBoxColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15}}
@@ -352,6 +356,7 @@ Partial Class frmPresupuesto
             _columnas(1).DataPropertyName = "Descripcion"
             _columnas(1).HeaderText = "Descripción"
             _columnas(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+            _columnas(1).FillWeight = 300
             _columnas(2).DataPropertyName = "Cantidad"
             _columnas(2).HeaderText = "Existencia"
             _columnas(3).DataPropertyName = "PVP"

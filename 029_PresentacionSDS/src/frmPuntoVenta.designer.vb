@@ -251,12 +251,14 @@ Partial Class frmPuntoVenta
         Me.dgCatalogo.ReadOnly = True
         Me.dgCatalogo.RowHeadersVisible = False
         Me.dgCatalogo.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+        Me.dgCatalogo.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         Me.dgCatalogo.Columns.AddRange(New DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column5, Me.CDescuento, Me.Column4, Me.Column6, Me.Column16})
         Me.Column1.DataPropertyName = "Id"
         Me.Column1.HeaderText = "Código"
         Me.Column2.DataPropertyName = "Descripcion"
         Me.Column2.HeaderText = "Descripción"
         Me.Column2.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        Me.Column2.FillWeight = 300
         Me.Column3.DataPropertyName = "Cantidad"
         Me.Column3.HeaderText = "Existencia"
         Me.Column5.DataPropertyName = "PVP"
@@ -332,11 +334,13 @@ Partial Class frmPuntoVenta
             _grid.ReadOnly = True
             _grid.AllowUserToAddRows = False
             _grid.RowHeadersVisible = False
+            _grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             _grid.Columns(0).DataPropertyName = "Id"
             _grid.Columns(0).HeaderText = "Código"
             _grid.Columns(1).DataPropertyName = "Descripcion"
             _grid.Columns(1).HeaderText = "Descripción"
             _grid.Columns(1).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+            _grid.Columns(1).FillWeight = 300
             _grid.Columns(2).DataPropertyName = "Cantidad"
             _grid.Columns(2).HeaderText = "Existencia"
             _grid.Columns(3).DataPropertyName = "PVP"
