@@ -34,22 +34,24 @@ Public Class frmAjusteInventario
 
     ''' <summary>
     ''' The parameter _inventario hides the field of the same name, so the loop reads the list
-    ''' passed in and the field stays empty.
+    ''' passed in and the field stays empty. The lines are shown on Load to be given a motive, and
+    ''' Guardar stores them with the origin given.
     ''' </summary>
     Public Sub New(ByVal _inventario As List(Of Inventario), _origen As EnumTipos.OrigenAjuste)
         ' Llamada necesaria para el diseñador.
         InitializeComponent()
-        ' The header is always built as Manual here. The _origen argument is not read.
-        _ajuste = New AjusteInventarioCab(EnumTipos.OrigenAjuste.Manual)
+        _ajuste = New AjusteInventarioCab(_origen)
         _ajuste.Ajustes = New List(Of AjusteInventarioDet)
         For Each inv As Inventario In _inventario
             Dim invp As New AjusteInventarioDet
             With invp
                 .Producto = inv.Producto
+                .ProductoDescripcion = inv.Producto.Descripcion
                 .Lote = inv.Lote
                 .UbicacionDestino = inv.UbicacionDestino
                 .Ubicacion = inv.Ubicacion
                 .Precio = inv.Precio
+                .PrecioLote = inv.Precio
                 .Cantidad = inv.Cantidad
             End With
             _ajuste.Ajustes.Add(invp)
@@ -72,6 +74,15 @@ Public Class frmAjusteInventario
             ' until Buscar loads one.
             Me.StatusStrip1.Visible = False
             Me.HelpTopicID = 55
+            If _ajuste.Origen <> EnumTipos.OrigenAjuste.Manual Then
+                UtilidadPlantilla.HabilitarControles(Me.gbAjuste, True)
+                MenuMaestro1.ControlBotonesMenu(Plantilla.MenuMaestro.AccionMenu.Nuevo)
+                ' Only the lines handed in are saved, so none can be added to them.
+                MenuInsertarSuprimir1.Enabled = False
+                Me.dgInventario.ContextMenuStrip = Nothing
+                BloquearColumnas()
+                MostrarAjusteInventario()
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -225,7 +236,8 @@ Public Class frmAjusteInventario
     ''' <summary>
     ''' Checks each row in the grid. An empty motive cell compares equal to 0, so an unset motive is
     ''' caught. An adjustment of 0 is rejected only when the current quantity is also 0. A price of
-    ''' 0 is always rejected. An empty grid skips the loop and fails at the count check.
+    ''' 0 is rejected in a manual adjustment; lines handed in move stock of a stored lot, and Incluir
+    ''' reads a price only to make a new one. An empty grid skips the loop and fails at the count check.
     ''' </summary>
     Private Function ValidarGrid() As Boolean
         Try
@@ -238,7 +250,7 @@ Public Class frmAjusteInventario
                     MessageBox.Show("Introduzca una cantidad para Ajustar", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     item.Cells("celAjuste").Selected = True
                     Return False
-                ElseIf item.Cells("colPrecio").Value = 0 Then
+                ElseIf item.Cells("colPrecio").Value = 0 And _ajuste.Origen = EnumTipos.OrigenAjuste.Manual Then
                     MessageBox.Show("No Puede Ajustar Productos sin Precio", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
                 End If
@@ -329,8 +341,11 @@ Public Class frmAjusteInventario
             Me.dgInventario.EndEdit()
             If ValidarGrid() Then
                 ' Only Registro lines are sent. If Aceptar returns False, the lines stay in memory
-                ' so the save can be retried.
-                If _ctrlAjusteInventario.Aceptar(Me._ajuste.Ajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo).ToList(), _ajuste.Origen) Then
+                ' so the save can be retried. Lines handed in by another screen go through Incluir,
+                ' which writes the fields they carry.
+                If If(_ajuste.Origen = EnumTipos.OrigenAjuste.Manual,
+                      _ctrlAjusteInventario.Aceptar(Me._ajuste.Ajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo).ToList(), _ajuste.Origen),
+                      _ctrlAjusteInventario.Incluir(Me._ajuste.Ajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo), _ajuste.Origen)) Then
                     MessageBox.Show("Información guardada con exito", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     UtilidadPlantilla.LimpiarControles(Me.gbAjuste)
                     _ajuste.Ajustes.Clear()

@@ -294,7 +294,8 @@ Public Class frmDevolucionCompra
             ' Status names come from the enum member names. The string checks in
             ' cmbStatus_SelectedIndexChanged and RealizarAjuste, and the Enum.Parse in
             ' CargarDatosProcesar, all depend on these names, so renaming a member breaks them.
-            For Each estatus As Integer In [Enum].GetValues(GetType(EntidadNegocio.General.EnumEstatus.EstadoDevolucion))
+            ' GetValues repeats a value once for each of its names, so each value is taken once.
+            For Each estatus As Integer In [Enum].GetValues(GetType(EntidadNegocio.General.EnumEstatus.EstadoDevolucion)).Cast(Of Integer)().Distinct()
                 estatusRegistro = New EntidadNegocio.General.EstatusRegistro()
                 estatusRegistro.Descripcion = System.Enum.GetName(GetType(EntidadNegocio.General.EnumEstatus.EstadoDevolucion), estatus)
                 estatusRegistro.Estatus = estatus
@@ -406,9 +407,8 @@ Public Class frmDevolucionCompra
     End Sub
     Private Sub dgProductos_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles dgProductos.CellEndEdit
         Try
-            TotalizarFactura()
-
             CargarTotalRenglon()
+            TotalizarFactura()
             CargarTotalesDevolucion()
         Catch ex As Exception
 

@@ -78,8 +78,32 @@ Public Class DevolucionCompraTests
             Assert.Equal(devolucion.FechaNota.Date, Control(Of DateTimePicker)(frm, "dtpFechaNota").Value.Date)
             Assert.Equal(2, CInt(Assert.Single(Control(Of DataGridView)(frm, "dgProductos").Rows.Cast(Of DataGridViewRow)()).Cells("Column6").Value))
             Assert.True(Control(Of DataGridView)(frm, "dgProductos").Enabled)
+            ' Three typed and Enter: the total shown is the sum of its parts, 30.00 + 4.80.
+            Dim dgProductos As DataGridView = Control(Of DataGridView)(frm, "dgProductos")
+            EscribirYEnter(frm, dgProductos, 0, "Column6", 3)
+            Assert.Equal("34.80", Control(Of Label)(frm, "lblTotalDev").Text)
+            ' Then one typed and F10 pressed in the cell, the key going through the message loop as
+            ' the keyboard's does: the return is saved with one, and the stock adjustment window
+            ' opens with the unit that leaves the returns location, saved there with a motive.
+            dgProductos.Focus()
+            dgProductos.CurrentCell = dgProductos.Rows(0).Cells("Column6")
+            dgProductos.BeginEdit(True)
+            dgProductos.EditingControl.Text = "1"
+            Dim f10 As Message = Message.Create(dgProductos.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
+            Confirmando(Sub() dgProductos.EditingControl.PreProcessMessage(f10),
+                        Sub(ajuste)
+                            Dim dg As DataGridView = Control(Of DataGridView)(ajuste, "dgInventario")
+                            Assert.Equal(1, CInt(Assert.Single(dg.Rows.Cast(Of DataGridViewRow)()).Cells("colCantidad").Value))
+                            Editar(dg, 0, "celMotivo", 2)
+                            Control(Of MenuMaestro)(ajuste, "MenuMaestro1").mstpItemGuardar.PerformClick()
+                            ajuste.Close()
+                        End Sub)
             Cerrar(frm)
         End Using
+        Dim editada As DevolucionCompraCab = Assert.Single(ctrl.ObtenerItems(proveedor.Descripcion, EnumBuscarPor.DevolucionCompra.Proveedor))
+        Assert.Equal(1.6D, editada.MontoImpuesto)
+        Assert.Equal(11.6D, editada.Total)
+        Assert.Equal(1, Existencia(producto.ProductoID, UbicacionDevoluciones))
     End Sub
 
 End Class
