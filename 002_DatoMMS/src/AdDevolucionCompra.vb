@@ -117,7 +117,7 @@ Public Class AdDevolucionCompra
                 _NewDevolucionDet.Producto.Codigo = NewDetCompra.Producto.Codigo
                 _NewDevolucionDet.Producto.Descripcion = NewDetCompra.Producto.Descripcion
                 _NewDevolucionDet.Producto.Gravado = NewDetCompra.Producto.Gravado
-                _NewDevolucionDet.Producto.Precio = NewDetCompra.Producto.Precio
+                _NewDevolucionDet.Producto.Precio = NewDetCompra.Precio
                 ' Inventarios and Descuentos are assigned by reference. The return line and the
                 ' purchase line share the same list instances.
                 NewDetCompra.Inventarios = ObtenerUbicacionesProductosDevolucion(0, NewDetCompra.Producto.Id)

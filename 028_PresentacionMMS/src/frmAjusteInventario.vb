@@ -236,8 +236,7 @@ Public Class frmAjusteInventario
     ''' <summary>
     ''' Checks each row in the grid. An empty motive cell compares equal to 0, so an unset motive is
     ''' caught. An adjustment of 0 is rejected only when the current quantity is also 0. A price of
-    ''' 0 is rejected in a manual adjustment; lines handed in move stock of a stored lot, and Incluir
-    ''' reads a price only to make a new one. An empty grid skips the loop and fails at the count check.
+    ''' 0 is always rejected. An empty grid skips the loop and fails at the count check.
     ''' </summary>
     Private Function ValidarGrid() As Boolean
         Try
@@ -250,7 +249,7 @@ Public Class frmAjusteInventario
                     MessageBox.Show("Introduzca una cantidad para Ajustar", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     item.Cells("celAjuste").Selected = True
                     Return False
-                ElseIf item.Cells("colPrecio").Value = 0 And _ajuste.Origen = EnumTipos.OrigenAjuste.Manual Then
+                ElseIf item.Cells("colPrecio").Value = 0 Then
                     MessageBox.Show("No Puede Ajustar Productos sin Precio", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
                 End If

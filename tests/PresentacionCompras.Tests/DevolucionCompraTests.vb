@@ -33,6 +33,8 @@ Public Class DevolucionCompraTests
     Public Sub frmDevolucionCompra_DevuelveParteDeUnaFacturaASuUbicacionDeDevoluciones()
         Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
         Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("LOSARTAN "), 10D, 50)).Single()
+        ' Its sale price, which the purchase line and the return carry to a stock adjustment.
+        Assert.True(New CtrlProducto().GuardarListaPrecio(New List(Of ListaPrecio) From {New ListaPrecio With {.Id = producto.ProductoID, .Costo = 10D, .Precio = 12D}}))
         Dim compra As Integer = RecepcionMercanciaTests.Recibir(proveedor, RecepcionMercanciaTests.OrdenEnviada(proveedor, producto, 6),
                                                                Unico("L"), 6, RecepcionMercanciaTests.UbicacionInicial, 16D)
 
