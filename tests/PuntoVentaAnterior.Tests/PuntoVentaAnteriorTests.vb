@@ -64,6 +64,17 @@ Public Class PuntoVentaAnteriorTests
         Control(Of MenuInsertarSuprimir)(forma, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Types a quantity over the first line's, its cell left in edit, and gives the F10 key as the
+    ''' keyboard sends it to that cell's editor.
+    ''' </summary>
+    Private Shared Function F10EnCantidad(ByVal dg As DataGridView, ByVal cantidad As String) As Message
+        dg.CurrentCell = dg.Rows(0).Cells("Cantidad")
+        dg.BeginEdit(True)
+        dg.EditingControl.Text = cantidad
+        Return Message.Create(dg.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
+    End Function
+
     <Fact>
     Public Sub PuntoVenta_SeFacturaYSeDescargaElInventario()
         Dim forma As frmPuntoVenta = Pantalla(Of frmPuntoVenta)()
@@ -72,10 +83,7 @@ Public Class PuntoVentaAnteriorTests
             Dim orden As Integer = CInt(OrdenAbierta(False).NumeroOrdendespacho)
             ' The 2 typed in the quantity cell and invoiced with F10 there, without Enter.
             Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
-            detalle.CurrentCell = detalle.Rows(0).Cells("Cantidad")
-            detalle.BeginEdit(True)
-            detalle.EditingControl.Text = "2"
-            Dim f10 As Message = Message.Create(detalle.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
+            Dim f10 As Message = F10EnCantidad(detalle, "2")
             Dim totales As New List(Of String)
 
             Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() detalle.EditingControl.PreProcessMessage(f10),
@@ -195,10 +203,7 @@ Public Class PuntoVentaAnteriorTests
             Dim orden As Integer = CInt(OrdenAbierta(True).NumeroOrdendespacho)
             ' The 3 typed in the quantity cell and saved with F10 there, without Enter.
             Dim dg As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
-            dg.CurrentCell = dg.Rows(0).Cells("Cantidad")
-            dg.BeginEdit(True)
-            dg.EditingControl.Text = "3"
-            Dim f10 As Message = Message.Create(dg.EditingControl.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero)
+            Dim f10 As Message = F10EnCantidad(dg, "3")
 
             Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() dg.EditingControl.PreProcessMessage(f10))
 
