@@ -342,9 +342,10 @@ Public Class frmAjusteInventario
                 ' Only Registro lines are sent. If Aceptar returns False, the lines stay in memory
                 ' so the save can be retried. Lines handed in by another screen go through Incluir,
                 ' which writes the fields they carry.
+                Dim lineas As List(Of AjusteInventarioDet) = Me._ajuste.Ajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo).ToList()
                 If If(_ajuste.Origen = EnumTipos.OrigenAjuste.Manual,
-                      _ctrlAjusteInventario.Aceptar(Me._ajuste.Ajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo).ToList(), _ajuste.Origen),
-                      _ctrlAjusteInventario.Incluir(Me._ajuste.Ajustes.FindAll(Function(x) x.Estatus = EnumEstatus.Registro.Activo), _ajuste.Origen)) Then
+                      _ctrlAjusteInventario.Aceptar(lineas, _ajuste.Origen),
+                      _ctrlAjusteInventario.Incluir(lineas, _ajuste.Origen)) Then
                     MessageBox.Show("Información guardada con exito", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     UtilidadPlantilla.LimpiarControles(Me.gbAjuste)
                     _ajuste.Ajustes.Clear()
