@@ -2229,7 +2229,8 @@ BEGIN
 END$$
 
 -- Where a product can be returned from: its stock per lot and location outside the returns
--- warehouses, with what the return (0: a new one) takes from each and where it sends it.
+-- warehouses, with what the return (0: a new one) takes from each and where it sends it; the rows
+-- the return holds come first, as the stock adjustment of an edited return takes the first.
 DROP PROCEDURE IF EXISTS USP_CONDEVOLUCIONCOMPRAUBICACION$$
 CREATE PROCEDURE USP_CONDEVOLUCIONCOMPRAUBICACION(IN p_IDEVOLUCIONCOMPRA INT, IN p_IPRODUCTO INT)
 BEGIN
@@ -2255,7 +2256,7 @@ BEGIN
       LEFT JOIN INVENTARIO i ON i.IPRODUCTO = p_IPRODUCTO AND i.ILOTE = o.ILOTE AND i.IUBICACION = o.IUBICACION
       LEFT JOIN DEVOLUCIONCOMPRAINV d ON d.IDEVOLUCIONCOMPRA = p_IDEVOLUCIONCOMPRA AND d.IPRODUCTO = p_IPRODUCTO
                                      AND d.IUBICACIONORIGEN = o.IUBICACION AND d.ILOTE = o.ILOTE
-     ORDER BY l.DFECHAEXP, l.ILOTE, u.IUBICACION;
+     ORDER BY d.ILOTE IS NULL, l.DFECHAEXP, l.ILOTE, u.IUBICACION;
 END$$
 
 -- Reads a return's XML: the header (/DEVOLUCIONCAB/DEVOLUCION) into TMP_COM_DEVCAB, its lines

@@ -35,8 +35,11 @@ Public Class DevolucionCompraTests
         Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("LOSARTAN "), 10D, 50)).Single()
         ' Its sale price, which the purchase line and the return carry to a stock adjustment.
         Assert.True(New CtrlProducto().GuardarListaPrecio(New List(Of ListaPrecio) From {New ListaPrecio With {.Id = producto.ProductoID, .Costo = 10D, .Precio = 12D}}))
+        ' An earlier lot of the product, listed before the one the return takes.
+        RecepcionMercanciaTests.Recibir(proveedor, RecepcionMercanciaTests.OrdenEnviada(proveedor, producto, 6), Unico("L"), 6, RecepcionMercanciaTests.UbicacionInicial, 16D)
+        Dim lote As String = Unico("L")
         Dim compra As Integer = RecepcionMercanciaTests.Recibir(proveedor, RecepcionMercanciaTests.OrdenEnviada(proveedor, producto, 6),
-                                                               Unico("L"), 6, RecepcionMercanciaTests.UbicacionInicial, 16D)
+                                                               lote, 6, RecepcionMercanciaTests.UbicacionInicial, 16D)
 
         Using frm As frmDevolucionCompra = Abrir(New frmDevolucionCompra)
             ' The catalogue of the invoices that can be returned lists the received one.
@@ -51,7 +54,7 @@ Public Class DevolucionCompraTests
             Assert.Equal("3.20", Control(Of Label)(frm, "lblImpuesto").Text)
             ' The lot it leaves from, and where it goes: the returns warehouse, then its location.
             Dim dgInventario As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
-            Dim fila As Integer = Assert.Single(dgInventario.Rows.Cast(Of DataGridViewRow)()).Index
+            Dim fila As Integer = dgInventario.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("Column13").Value) = lote).Index
             Editar(dgInventario, fila, "Column10", 2)
             ElegirEnCombo(dgInventario, fila, "Column11", AlmacenDevoluciones)
             ElegirEnCombo(dgInventario, fila, "Column18", UbicacionDevoluciones)
@@ -60,7 +63,7 @@ Public Class DevolucionCompraTests
             Cerrar(frm)
         End Using
 
-        Assert.Equal(4, Existencia(producto.ProductoID, RecepcionMercanciaTests.UbicacionInicial))
+        Assert.Equal(10, Existencia(producto.ProductoID, RecepcionMercanciaTests.UbicacionInicial))
         Assert.Equal(2, Existencia(producto.ProductoID, UbicacionDevoluciones))
         Dim ctrl As New CtrlDevolucionCompra
         Dim devolucion As DevolucionCompraCab = Assert.Single(ctrl.ObtenerItems(proveedor.Descripcion, EnumBuscarPor.DevolucionCompra.Proveedor))
@@ -96,6 +99,7 @@ Public Class DevolucionCompraTests
                         Sub(ajuste)
                             Dim dg As DataGridView = Control(Of DataGridView)(ajuste, "dgInventario")
                             Assert.Equal(1, CInt(Assert.Single(dg.Rows.Cast(Of DataGridViewRow)()).Cells("colCantidad").Value))
+                            Assert.Equal(lote, CStr(dg.Rows(0).Cells("colLote").Value))
                             Editar(dg, 0, "celMotivo", 2)
                             Control(Of MenuMaestro)(ajuste, "MenuMaestro1").mstpItemGuardar.PerformClick()
                             ajuste.Close()
@@ -105,7 +109,7 @@ Public Class DevolucionCompraTests
         Dim editada As DevolucionCompraCab = Assert.Single(ctrl.ObtenerItems(proveedor.Descripcion, EnumBuscarPor.DevolucionCompra.Proveedor))
         Assert.Equal(1.6D, editada.MontoImpuesto)
         Assert.Equal(11.6D, editada.Total)
-        Assert.Equal(1, Existencia(producto.ProductoID, UbicacionDevoluciones))
+        Assert.Equal(1, New CtrlInventario().ObtenerInventario(producto.ProductoID, 0, 0, UbicacionDevoluciones).Where(Function(i) i.Lote.Codigo = lote).Sum(Function(i) i.Cantidad))
     End Sub
 
 End Class
