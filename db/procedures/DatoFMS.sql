@@ -1222,8 +1222,8 @@ END$$
 -- A payment of several documents with one list of payment forms, which CtrlCuentasPorPagar
 -- repeats under each CUENTASPORPAGAR/DOCUMENTOS: the forms (@IFORMAPAGO, @VREFERENCIAP, @NTASA,
 -- @IBANCO, @NPAGADO, @INOTAC, a credit note) pay the documents in their order, each up to its
--- balance, until the forms' amounts run out; the supplier's balance goes down with them. A credit
--- note loses what was paid with it.
+-- balance, until the forms' amounts run out; the supplier's balance goes down with them, but for
+-- a credit note's part (the note lowered it when stored). A credit note loses what was paid with it.
 DROP PROCEDURE IF EXISTS USP_ACTPAGOPROVEEDORXML3$$
 CREATE PROCEDURE USP_ACTPAGOPROVEEDORXML3(IN p_DOCUMENTOS LONGTEXT)
 BEGIN
@@ -1279,7 +1279,7 @@ BEGIN
                   FROM TMP_FMS_FORMASPAGO WHERE ORDEN = v_k;
                 UPDATE TMP_FMS_FORMASPAGO SET RESTANTE = RESTANTE - v_toma WHERE ORDEN = v_k;
                 UPDATE CUENTAS SET NSALDO = NSALDO - v_toma WHERE ICUENTA = v_cuenta;
-                UPDATE PROVEEDOR SET NSALDO = NSALDO - v_toma
+                UPDATE PROVEEDOR SET NSALDO = NSALDO - IF(v_nota > 0, 0, v_toma)
                  WHERE IPROVEEDOR = (SELECT IPROVEEDOR FROM CUENTAS WHERE ICUENTA = v_cuenta AND VTIPO = 'C');
                 IF v_nota > 0 THEN
                     UPDATE CUENTAS SET NSALDO = NSALDO - v_toma WHERE ICUENTA = v_nota AND VTIPODOC = 'NC';

@@ -194,16 +194,22 @@ Public Class CuentasTests
         Dim factura As String = NuevaFactura("C", proveedor.Id, 500D)
         AgregarNotaDeCredito("C", proveedor.Id, factura, 300D)
         Dim notas As String() = _ctrl.ObtenerNotasCredito().Select(Function(n) n.Id & ":" & n.Saldo).ToArray()
+        Dim saldo As Func(Of Decimal) = Function() New CtrlProveedor().ObtenerItemFull(proveedor.Rif, EnumBuscarPor.Proveedor.CodigoProveedor).Saldo
+        Dim antes As Decimal = saldo()
         Dim pasos As New List(Of String)
         Dim mensajes As List(Of String) = Pagar(proveedor, numero, "250", pasos)
+        Assert.Equal(antes - 250D, saldo())
         Assert.Equal({"frmPagoProveedor2", "frmAgregarPago"}, pasos.ToArray())
         Assert.Equal({"Guardar información: Información guardada con exito"}, mensajes.Select(Function(m) m.Trim()).ToArray())
         Assert.DoesNotContain(_ctrl.ObtenerCuentasPorPagar("C", "VES", proveedor.Id, "TODOS"), Function(d) d.NroDocumento = numero)
         Assert.Equal(notas, _ctrl.ObtenerNotasCredito().Select(Function(n) n.Id & ":" & n.Saldo).ToArray())
-        ' A payment by the note lowers it.
+        ' A payment by the note lowers it, and not the supplier's balance, which the note lowered when stored.
         Dim nota As Nota = _ctrl.ObtenerNotasCredito().Single(Function(n) n.Referencia = factura)
-        Pagar(proveedor, AgregarNotaDeDebito(proveedor, "F-201", 100D), "100", New List(Of String), nota)
+        Dim debito As String = AgregarNotaDeDebito(proveedor, "F-201", 100D)
+        antes = saldo()
+        Pagar(proveedor, debito, "100", New List(Of String), nota)
         Assert.Equal(200D, _ctrl.ObtenerNotasCredito().Single(Function(n) n.Id = nota.Id).Saldo)
+        Assert.Equal(antes, saldo())
     End Sub
 
     <Fact>
