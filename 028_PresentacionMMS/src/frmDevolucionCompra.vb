@@ -200,8 +200,9 @@ Public Class frmDevolucionCompra
 
     Private Sub ConvertirObjetoCabecera(_compraCab As EntidadNegocio.MMS.CompraCab)
         Dim _ctrlCompra As New LogicaNegocio.MMS.CtrlCompra
-        ' The return takes the purchase's Id. ObtenerProductosCompra and the product catalog then
+        ' A new return takes the purchase's Id. ObtenerProductosCompra and the product catalog then
         ' use it as the purchase key.
+        Me._devCompra = New EntidadNegocio.MMS.DevolucionCompraCab
         Me._devCompra.Id = _compraCab.Id
         Me._devCompra.NumeroFactura = _compraCab.NumeroFactura
         Me._devCompra.FechaFactura = _compraCab.FechaFactura

@@ -108,4 +108,51 @@ Public Class DevolucionCompraTests
         Assert.Equal(1, Existencia(producto.ProductoID, UbicacionDevoluciones))
     End Sub
 
+    ''' <summary>
+    ''' Begins a return of the purchase from the invoice button and saves its units, from the line's
+    ''' lot to the returns location, as a first return is saved: no stock adjustment window opens.
+    ''' </summary>
+    Private Shared Sub Devolver(ByVal frm As frmDevolucionCompra, ByVal compra As Integer, ByVal unidades As Integer)
+        Confirmando(Sub() Control(Of Button)(frm, "btnCatalogoFact").PerformClick(), Sub(catalogo) Elegir(catalogo, compra.ToString(), "Id"))
+        EscribirYEnter(frm, Control(Of DataGridView)(frm, "dgProductos"), 0, "Column6", unidades)
+        Dim dgInventario As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
+        Editar(dgInventario, 0, "Column10", unidades)
+        ElegirEnCombo(dgInventario, 0, "Column11", AlmacenDevoluciones)
+        ElegirEnCombo(dgInventario, 0, "Column18", UbicacionDevoluciones)
+        Assert.Contains(Confirmando(Sub() Control(Of MenuDevoluciones)(frm, "MenuDevoluciones1").mstpItemProcesar.PerformClick(),
+                                    Sub(ajuste) Assert.Fail("Ajuste de inventario abierto")), Function(m) m.Contains("Información guardada con exito"))
+    End Sub
+
+    <Fact>
+    Public Sub frmDevolucionCompra_UnaDevolucionNuevaTrasUnaCargadaEsOtra()
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
+        Dim productos As List(Of InventarioProveedor2) = ProductosImportados(proveedor.Id, Fila(Unico("LOSARTAN "), 10D, 50), Fila(Unico("ATENOLOL "), 10D, 50))
+        Dim compras As Integer() = productos.Select(Function(p) RecepcionMercanciaTests.Recibir(proveedor, RecepcionMercanciaTests.OrdenEnviada(proveedor, p, 6),
+                                                                                                 Unico("L"), 6, RecepcionMercanciaTests.UbicacionInicial)).ToArray()
+        Dim ctrl As New CtrlDevolucionCompra
+        ' In one opening: a return saved, loaded from its catalogue and saved again, then a return of the other purchase.
+        Using frm As frmDevolucionCompra = Abrir(New frmDevolucionCompra)
+            Devolver(frm, compras(0), 2)
+            Dim primera As DevolucionCompraCab = Assert.Single(ctrl.ObtenerItems(proveedor.Descripcion, EnumBuscarPor.DevolucionCompra.Proveedor))
+            Confirmando(Sub() Control(Of Button)(frm, "btnCatalogoDev").PerformClick(),
+                        Sub(catalogo)
+                            Dim buscarPor As ComboBox = Control(Of ComboBox)(catalogo, "cboBuscarPor")
+                            buscarPor.SelectedIndex = buscarPor.FindStringExact("NumeroDevolucion")
+                            Elegir(catalogo, primera.NumeroDevolucion.ToString(), "NumeroDevolucion")
+                        End Sub)
+            Confirmando(Sub() Control(Of MenuDevoluciones)(frm, "MenuDevoluciones1").mstpItemProcesar.PerformClick())
+            Devolver(frm, compras(1), 3)
+            Cerrar(frm)
+        End Using
+
+        ' Both stored, each with its purchase and its own line, and the second moved its units.
+        Dim devoluciones As List(Of DevolucionCompraCab) = ctrl.ObtenerItems(proveedor.Descripcion, EnumBuscarPor.DevolucionCompra.Proveedor)
+        For Each i As Integer In {0, 1}
+            Dim linea As DevolucionCompraDet = Assert.Single(ctrl.ObtenerProductosDev(Assert.Single(devoluciones, Function(d) d.Id = compras(i)).NumeroDevolucion, compras(i)))
+            Assert.Equal({productos(i).ProductoID, 2 + i}, {linea.Producto.Id, linea.CantidadDevolucion})
+            Assert.Equal(2 + i, Existencia(productos(i).ProductoID, UbicacionDevoluciones))
+            Assert.Equal(4 - i, Existencia(productos(i).ProductoID, RecepcionMercanciaTests.UbicacionInicial))
+        Next
+    End Sub
+
 End Class
