@@ -139,7 +139,7 @@ Partial Public Class AdProducto
     ''' <summary>
     ''' Loads full detail for one product id through USP_CONPRODUCTOVENTAMOSTRAR. Unlike the
     ''' dynamic search, it fills manufacturer, presentation, type, stock limits and modification
-    ''' date. It sets PVP_ANT but not PVP or PVF.
+    ''' date. PVP_ANT, PVP and PVF are all read from NPRECIO.
     ''' </summary>
     Public Function ObtenerItemsLightPorPrecio(ByVal _id As Integer, ByVal _pvp As Double) As List(Of ProductoDet)
         Dim dataReader As IDataReader = Nothing
@@ -193,8 +193,9 @@ Partial Public Class AdProducto
                 item.Ganancia = dataReader.GetDecimal(dataReader.GetOrdinal("GANANCIA"))
                 item.CostoBruto = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTOBRUTO"))
                 item.CostoNeto = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTONETO"))
-                ' Only the previous price is set from NPRECIO here.
                 item.PVP_ANT = dataReader.GetDecimal(dataReader.GetOrdinal("NPRECIO"))
+                item.PVP = dataReader.GetDecimal(dataReader.GetOrdinal("NPRECIO"))
+                item.PVF = dataReader.GetDecimal(dataReader.GetOrdinal("NPRECIO"))
                 item.Dcto = dataReader.GetDecimal(dataReader.GetOrdinal("DCTO"))
                 item.Cantidad = dataReader.GetInt32(dataReader.GetOrdinal("ICANTIDAD"))
                 productos.Add(item)
@@ -209,8 +210,7 @@ Partial Public Class AdProducto
 
     ''' <summary>
     ''' Lists the products that USP_CONPRODUCTOVENTAEQUIVALENTE returns for the given product
-    ''' id. The columns match ObtenerItemsLightPorPrecio, except that IALICUOTA and NALICUOTA
-    ''' are not read, so Iva is not set on these items.
+    ''' id. The columns match ObtenerItemsLightPorPrecio.
     ''' </summary>
     Public Function ObtenerEquivalentesPorPrecio(ByVal _id As Integer) As List(Of ProductoDet)
         Dim dataReader As IDataReader = Nothing
@@ -245,6 +245,9 @@ Partial Public Class AdProducto
                 item.Producto.Tipo = New TipoProducto
                 item.Producto.Tipo.Id = dataReader.GetInt32(dataReader.GetOrdinal("ITIPO"))
                 item.Producto.Tipo.Descripcion = dataReader.GetString(dataReader.GetOrdinal("TIPO"))
+                item.Producto.Iva = New Iva
+                item.Producto.Iva.Id = dataReader.GetInt32(dataReader.GetOrdinal("IALICUOTA"))
+                item.Producto.Iva.Valor = dataReader.GetDecimal(dataReader.GetOrdinal("NALICUOTA"))
                 ' Same runtime Boolean conversion of BACTIVO as in the other readers. A NULL
                 ' fails the row.
                 If dataReader.GetValue(dataReader.GetOrdinal("BACTIVO")) Then
@@ -256,6 +259,8 @@ Partial Public Class AdProducto
                 item.CostoBruto = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTOBRUTO"))
                 item.CostoNeto = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTONETO"))
                 item.PVP_ANT = dataReader.GetDecimal(dataReader.GetOrdinal("NPRECIO"))
+                item.PVP = dataReader.GetDecimal(dataReader.GetOrdinal("NPRECIO"))
+                item.PVF = dataReader.GetDecimal(dataReader.GetOrdinal("NPRECIO"))
                 item.Dcto = dataReader.GetDecimal(dataReader.GetOrdinal("DCTO"))
                 item.Cantidad = dataReader.GetInt32(dataReader.GetOrdinal("ICANTIDAD"))
                 productos.Add(item)
@@ -270,7 +275,7 @@ Partial Public Class AdProducto
 
     ''' <summary>
     ''' Lists the products that USP_CONPRODUCTOVENTAGENERICO returns for the given product id.
-    ''' The mapping is the same as ObtenerEquivalentesPorPrecio, also without Iva.
+    ''' The mapping is the same as ObtenerEquivalentesPorPrecio.
     ''' </summary>
     Public Function ObtenerGenericosPorPrecio(ByVal _id As Integer) As List(Of ProductoDet)
         Dim dataReader As IDataReader = Nothing
@@ -308,6 +313,9 @@ Partial Public Class AdProducto
                 item.Producto.Tipo = New TipoProducto
                 item.Producto.Tipo.Id = dataReader.GetInt32(dataReader.GetOrdinal("ITIPO"))
                 item.Producto.Tipo.Descripcion = dataReader.GetString(dataReader.GetOrdinal("TIPO"))
+                item.Producto.Iva = New Iva
+                item.Producto.Iva.Id = dataReader.GetInt32(dataReader.GetOrdinal("IALICUOTA"))
+                item.Producto.Iva.Valor = dataReader.GetDecimal(dataReader.GetOrdinal("NALICUOTA"))
                 If dataReader.GetValue(dataReader.GetOrdinal("BACTIVO")) Then
                     item.Producto.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo
                 Else
@@ -317,6 +325,8 @@ Partial Public Class AdProducto
                 item.CostoBruto = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTOBRUTO"))
                 item.CostoNeto = dataReader.GetDecimal(dataReader.GetOrdinal("NCOSTONETO"))
                 item.PVP_ANT = dataReader.GetDecimal(dataReader.GetOrdinal("NPRECIO"))
+                item.PVP = dataReader.GetDecimal(dataReader.GetOrdinal("NPRECIO"))
+                item.PVF = dataReader.GetDecimal(dataReader.GetOrdinal("NPRECIO"))
                 item.Dcto = dataReader.GetDecimal(dataReader.GetOrdinal("DCTO"))
                 item.Cantidad = dataReader.GetInt32(dataReader.GetOrdinal("ICANTIDAD"))
                 productos.Add(item)

@@ -598,6 +598,34 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub Venta_F1ListaElEquivalenteASuPrecioYSeFacturaConSuImpuesto()
+        Dim equivalente As Producto = ProductoEnVenta(45.5D, 10)
+        Call New Dato.MMS.AdProducto().ActualizarEquivalente(_producto.Id, New Producto With {.Id = equivalente.Id, .Edicion = EnumEstatus.Edicion.Modificado})
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            ' F2 finds the product, F1 lists its equivalent and Insert takes it.
+            Buscar(forma, _producto.CodigoBarras, Keys.F2)
+            Apoyo.Tecla(forma, Keys.F1)
+            Dim catalogo As DataGridView = Control(Of DataGridView)(forma, "dgCatalogo")
+            Assert.Equal(equivalente.Id, CType(Assert.Single(catalogo.Rows.Cast(Of DataGridViewRow)()).DataBoundItem, ProductoDet).Id)
+            Assert.Contains("P.V.F. Bs 45.50", Control(Of Label)(forma, "lblMensaje").Text)
+            Control(Of Presentacion.Plantilla.MenuInsertarSuprimir)(forma, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
+            Dim linea As FacturaDet = CType(Assert.Single(Control(Of DataGridView)(forma, "dgProductos").Rows.Cast(Of DataGridViewRow)()).DataBoundItem, FacturaDet)
+            Assert.Equal({45.5D, 16D}, {linea.PrecioBruto, linea.Alicuota})
+            Dim orden As Integer = CInt(OrdenAbierta().NumeroOrdendespacho)
+
+            ' 45.50 plus 16% tax: 52.78.
+            Responder(DialogResult.OK, Sub() Menu(forma).mstpItemFacturar.PerformClick(), Sub(dialogo) Pagar(dialogo, 52.78D, 0D))
+            Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
+            Assert.Equal(52.78D, New CtrlFactura().ObtenerItem(idFactura).MontoTotal)
+            Dim vendida As Dictionary(Of String, Object) = Fila("SELECT IPRODUCTO, NPRECIOBRUTO, NALICUOTA FROM FACTURADET WHERE IFACTURA = @p0", idFactura)
+            Assert.Equal({CDec(equivalente.Id), 45.5D, 16D}, {CDec(vendida("IPRODUCTO")), CDec(vendida("NPRECIOBRUTO")), CDec(vendida("NALICUOTA"))})
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ConsultaDePrecio_MuestraElPrecioSinVender()
         Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoConsultaPrecio)
         Try
