@@ -29,6 +29,18 @@ Public Class DevolucionCompraTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Loads the saved return numero from the returns' catalogue, searched by its number.
+    ''' </summary>
+    Private Shared Sub Cargar(ByVal frm As frmDevolucionCompra, ByVal numero As Integer)
+        Confirmando(Sub() Control(Of Button)(frm, "btnCatalogoDev").PerformClick(),
+                    Sub(catalogo)
+                        Dim buscarPor As ComboBox = Control(Of ComboBox)(catalogo, "cboBuscarPor")
+                        buscarPor.SelectedIndex = buscarPor.FindStringExact("NumeroDevolucion")
+                        Elegir(catalogo, numero.ToString(), "NumeroDevolucion")
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub frmDevolucionCompra_DevuelveParteDeUnaFacturaASuUbicacionDeDevoluciones()
         Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
@@ -74,12 +86,7 @@ Public Class DevolucionCompraTests
 
         ' As the screen saved it, the return is loaded again from its catalogue, with its note date and its line, still editable.
         Using frm As frmDevolucionCompra = Abrir(New frmDevolucionCompra)
-            Confirmando(Sub() Control(Of Button)(frm, "btnCatalogoDev").PerformClick(),
-                        Sub(catalogo)
-                            Dim buscarPor As ComboBox = Control(Of ComboBox)(catalogo, "cboBuscarPor")
-                            buscarPor.SelectedIndex = buscarPor.FindStringExact("NumeroDevolucion")
-                            Elegir(catalogo, devolucion.NumeroDevolucion.ToString(), "NumeroDevolucion")
-                        End Sub)
+            Cargar(frm, devolucion.NumeroDevolucion)
             Assert.Equal(devolucion.FechaNota.Date, Control(Of DateTimePicker)(frm, "dtpFechaNota").Value.Date)
             Assert.Equal(2, CInt(Assert.Single(Control(Of DataGridView)(frm, "dgProductos").Rows.Cast(Of DataGridViewRow)()).Cells("Column6").Value))
             Assert.True(Control(Of DataGridView)(frm, "dgProductos").Enabled)
@@ -138,12 +145,7 @@ Public Class DevolucionCompraTests
         Using frm As frmDevolucionCompra = Abrir(New frmDevolucionCompra)
             Devolver(frm, compras(0), 2)
             Dim primera As DevolucionCompraCab = Assert.Single(ctrl.ObtenerItems(proveedor.Descripcion, EnumBuscarPor.DevolucionCompra.Proveedor))
-            Confirmando(Sub() Control(Of Button)(frm, "btnCatalogoDev").PerformClick(),
-                        Sub(catalogo)
-                            Dim buscarPor As ComboBox = Control(Of ComboBox)(catalogo, "cboBuscarPor")
-                            buscarPor.SelectedIndex = buscarPor.FindStringExact("NumeroDevolucion")
-                            Elegir(catalogo, primera.NumeroDevolucion.ToString(), "NumeroDevolucion")
-                        End Sub)
+            Cargar(frm, primera.NumeroDevolucion)
             Confirmando(Sub() Control(Of MenuDevoluciones)(frm, "MenuDevoluciones1").mstpItemProcesar.PerformClick())
             Devolver(frm, compras(1), 3)
             Cerrar(frm)
