@@ -11,6 +11,20 @@ Public Class ComisionTests
     End Sub
 
     ''' <summary>
+    ''' Picks the product type in the catalogue frmComisiones opens: searched by its code, ticked,
+    ''' Aceptar.
+    ''' </summary>
+    Private Shared Sub ElegirTipo(ByVal catalogo As Form, ByVal tipo As EntidadNegocio.MMS.TipoProducto)
+        Dim buscar As TextBox = Control(Of TextBox)(catalogo, "txtBuscar")
+        buscar.Text = tipo.Codigo
+        Caracter(buscar, ChrW(13))
+        Dim fila As DataGridViewRow = Control(Of DataGridView)(catalogo, "dgCatalago").Rows.Cast(Of DataGridViewRow)().
+            Single(Function(r) CType(r.DataBoundItem, EntidadNegocio.MMS.TipoProducto).Id = tipo.Id)
+        CallByName(fila.DataBoundItem, "Seleccionado", CallType.Let, True)
+        Control(Of Button)(catalogo, "btnAceptar").PerformClick()
+    End Sub
+
+    ''' <summary>
     ''' A plan with a 5% commission for a new product type, typed in frmComisiones and the type
     ''' picked in the catalogue it opens, searched by its code.
     ''' </summary>
@@ -25,15 +39,7 @@ Public Class ComisionTests
             Control(Of DateTimePicker)(frm, "dtpHasta").Value = Date.Today.AddMonths(1)
             Confirmando(
                 Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
-                Sub(catalogo)
-                    Dim buscar As TextBox = Control(Of TextBox)(catalogo, "txtBuscar")
-                    buscar.Text = tipo.Codigo
-                    Caracter(buscar, ChrW(13))
-                    Dim fila As DataGridViewRow = Control(Of DataGridView)(catalogo, "dgCatalago").Rows.Cast(Of DataGridViewRow)().
-                        Single(Function(r) CType(r.DataBoundItem, EntidadNegocio.MMS.TipoProducto).Id = tipo.Id)
-                    CallByName(fila.DataBoundItem, "Seleccionado", CallType.Let, True)
-                    Control(Of Button)(catalogo, "btnAceptar").PerformClick()
-                End Sub)
+                Sub(catalogo) ElegirTipo(catalogo, tipo))
             Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgTipoProducto")
             Assert.Equal(1, dg.Rows.Count)
             Editar(dg, 0, "Column3", "5")
@@ -110,13 +116,7 @@ Public Class ComisionTests
                 Dim tipo As EntidadNegocio.MMS.TipoProducto = tipos(i)
                 Tecla(frm, Keys.F7)
                 Control(Of TextBox)(frm, "txtDescripcion").Text = descripciones(i)
-                Confirmando(Sub() Tecla(frm, Keys.Insert),
-                    Sub(catalogo)
-                        Control(Of TextBox)(catalogo, "txtBuscar").Text = tipo.Codigo
-                        Caracter(Control(Of TextBox)(catalogo, "txtBuscar"), ChrW(13))
-                        CallByName(Control(Of DataGridView)(catalogo, "dgCatalago").Rows(0).DataBoundItem, "Seleccionado", CallType.Let, True)
-                        Control(Of Button)(catalogo, "btnAceptar").PerformClick()
-                    End Sub)
+                Confirmando(Sub() Tecla(frm, Keys.Insert), Sub(catalogo) ElegirTipo(catalogo, tipo))
                 Confirmando(Sub() Tecla(frm, Keys.F10))
             Next
         End Using
