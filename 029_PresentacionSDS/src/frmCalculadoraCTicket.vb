@@ -160,8 +160,9 @@ Public Class frmCalculadoraCTicket
     Private Sub frmCalculadoraCTicket_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         dgCalculadoraCT.Focus()
         ' The invoice total seeds the first subtotal, so typing a face value yields the count,
-        ' e.g. 250 / 20 = 12.5 becomes 12 and the subtotal becomes 240.
-        dgCalculadoraCT.Rows(0).Cells(2).Value = _totalfactura
+        ' e.g. 250 / 20 = 12.5 becomes 12 and the subtotal becomes 240. It goes in a row of its
+        ' own: the row for new records reads its cells empty while its first edit is committed.
+        dgCalculadoraCT.Rows(dgCalculadoraCT.Rows.Add()).Cells(2).Value = _totalfactura
         dgCalculadoraCT.CurrentCell = dgCalculadoraCT.Rows(0).Cells(1)
         dgCalculadoraCT.BeginEdit(True)
     End Sub

@@ -446,6 +446,7 @@ Public Class PuntoVentaTests
     Public Sub Venta_LaCalculadoraTicketLlenaElPago()
         Dim monto As Double = -1
         Dim cambios As Integer = 0
+        Dim contados As Double() = Nothing
         EnElPago(Sub(dialogo, pagos, fila)
                      Campo(Of ToolStripMenuItem)(dialogo, "CalculadoraTicketToolStripMenuItem").PerformClick()
                      Application.DoEvents()
@@ -460,12 +461,15 @@ Public Class PuntoVentaTests
                                                            If cambios > 50 Then Throw New InvalidOperationException("CellValueChanged sin fin")
                                                        End Sub
                      Teclear(grid, "10", Keys.Tab)
+                     contados = {CDbl(grid.Rows(0).Cells(0).Value), CDbl(grid.Rows(0).Cells(2).Value)}
                      grid.CurrentCell = grid.Rows(0).Cells(0)
                      Teclear(grid, "5", Keys.Tab)
                      Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(calculadora, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
                  End Sub)
 
         Assert.InRange(cambios, 1, 50)
+        ' 116 / 10 gives 12 vouchers, 120.
+        Assert.Equal({12.0, 120.0}, contados)
         Assert.Equal(50.0, monto, 2)
     End Sub
 
