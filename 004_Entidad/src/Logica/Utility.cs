@@ -112,6 +112,7 @@ namespace Logica
                             }
                         }
                         objSw.WriteLine("Procedimiento = " + sNombreProcedimiento);
+                        objSw.WriteLine("Parametros = " + _Param);
                     }
                     objSw.WriteLine("ERROR     = " + sMensaje);
                     objSw.WriteLine("===========================================================================================================================");
