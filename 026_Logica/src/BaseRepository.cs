@@ -38,9 +38,9 @@ namespace Logica
             if (System.Configuration.ConfigurationManager.ConnectionStrings.Count > 0)
             {
                 // The argument is first read as a configuration name. It is kept as the literal
-                // connection string only when no connection strings are configured or the named
-                // entry's value is empty.
-                this.stringConnection = System.Configuration.ConfigurationManager.ConnectionStrings[stringConnection].ConnectionString;
+                // connection string when no connection strings are configured, the named entry
+                // is missing, or its value is empty.
+                this.stringConnection = System.Configuration.ConfigurationManager.ConnectionStrings[stringConnection]?.ConnectionString;
             }
             if (string.IsNullOrEmpty(this.stringConnection))
             {
@@ -54,7 +54,7 @@ namespace Logica
             ConnectionTimeout = timeout;
             if (System.Configuration.ConfigurationManager.ConnectionStrings.Count > 0)
             {
-                this.stringConnection = System.Configuration.ConfigurationManager.ConnectionStrings[stringConnection].ConnectionString;
+                this.stringConnection = System.Configuration.ConfigurationManager.ConnectionStrings[stringConnection]?.ConnectionString;
             }
             if (string.IsNullOrEmpty(this.stringConnection))
             {
