@@ -151,9 +151,9 @@ namespace Logica
 
         /// <summary>
         /// Downloads one invoice file, named by _parametroFactura, from the server folder into
-        /// destinoFactura. After any exception the loop goes back and tries again with no limit and
-        /// no delay. It leaves the loop only on success, on empty parameters, or when the name
-        /// fails the path check.
+        /// destinoFactura. Any exception is logged, sets the failure flag and leaves the loop
+        /// without trying again. It also leaves the loop on success, on empty parameters, or when
+        /// the name fails the path check.
         /// </summary>
         public void DescargarArchivoFacturaFTP(Proveedor prov, string urlDestinoFactura, string _parametroFactura = null)
         {
@@ -166,8 +166,8 @@ namespace Logica
                         string _nombreFactura = _parametroFactura;
                         string _destinoFactura = this.destinoFactura + _parametroFactura;
                         // The path check runs before any request is made. It stops a listed name
-                        // such as "../x" from writing outside the invoice folder, and it is the
-                        // only exit that sets the failure flag without retrying.
+                        // such as "../x" from writing outside the invoice folder, and it sets the
+                        // failure flag without making a request.
                         if (!ArchivoDentroDeDestinoFactura(_nombreFactura))
                         {
                             _fallodescargarFactura = true;
@@ -209,15 +209,15 @@ namespace Logica
                     _fallodescargarFactura = true;
                     Utility util = new Utility();
                     util.RegistrarExcepcion("ServicioFTP", "DescargarArchivoFacturaFTP", ex.Message.ToString(), "", null);
-                    // continue starts the same download again.
-                    continue;
+                    // break leaves the loop after the failure is logged.
+                    break;
                 }
                 catch (Exception ex)
                 {
                     _fallodescargarFactura = true;
                     Utility util = new Utility();
                     util.RegistrarExcepcion("ServicioFTP", "DescargarArchivoFacturaFTP", ex.Message, "", null);
-                    continue;
+                    break;
                 }
                 // Reached after a successful download or when a parameter is empty.
                 break;
@@ -1606,9 +1606,8 @@ namespace Logica
 
         #region "Procesos generales"
         /// <summary>
-        /// A null detail list makes EscribirPedidoTxt log and write nothing. enviarPedidoFTP then
-        /// fails to find the file, so the order stays pending. _pedidos.Clear() on null throws and
-        /// ends the loop for the remaining orders.
+        /// A null detail list skips that order, which stays pending, and the loop goes on with the
+        /// remaining orders.
         /// </summary>
         public void ProcesarEnvioOC(Proveedor prov)
         {
@@ -1619,6 +1618,10 @@ namespace Logica
                 {
                     string _nroPedido = item.NumeroPedido;
                     List<PedidosFTP> _pedidos = ConsultarDetalleOrdenesFTP(prov, _nroPedido);
+                    if (_pedidos == null)
+                    {
+                        continue;
+                    }
 
                     EscribirPedidoTxt(prov, _pedidos, _nroPedido);
                     enviarPedidoFTP(prov, _nroPedido);

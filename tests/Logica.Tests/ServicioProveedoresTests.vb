@@ -218,6 +218,14 @@ Public Class ServicioProveedoresTests
         ' The next pass finds the same file on the server and records it no second time.
         Call New ServicioFTP().IntercambioElectronicoFacturasFTP(Proveedor(rif))
         Assert.Equal(1, CInt(Valor("SELECT COUNT(*) FROM COMPRACAB WHERE IPROVEEDOR = @p0", id)))
+
+        ' An invoice that can't be written where it goes (a folder of its name stands there) is
+        ' logged once: the pass ends with the flag up instead of downloading it again and again.
+        File.WriteAllLines(Path.Combine(CarpetaFtp, rif, "facturas", "F2-" & rif & ".txt"), {String.Join(";", detalle), String.Join(";", resumen)})
+        Directory.CreateDirectory(Path.Combine(_entorno.Trabajo, "C:", "Proyectos", "ObvaRia_Beta", "Obvaria", "FTP", rif, "FACTURA", "F2-" & rif & ".txt"))
+        Dim fallida As New ServicioFTP()
+        Assert.True(Threading.Tasks.Task.Run(Sub() fallida.IntercambioElectronicoFacturasFTP(Proveedor(rif))).Wait(60000))
+        Assert.True(fallida._fallodescargarFactura)
     End Sub
 
     ''' <summary>
