@@ -493,7 +493,7 @@ namespace Logica
                 }
                 catch (Exception ex)
                 {
-                    new Utility().RegistrarExcepcion("Servicio", "IniciarProcesoFTPEnvioPedidos", ex.InnerException.ToString(), "", null);
+                    new Utility().RegistrarExcepcion("Servicio", "IniciarProcesoFTPEnvioPedidos", (ex.InnerException ?? ex).ToString(), "", null);
                     Thread.Sleep(_QuinceSegundos);
                 }
             }
