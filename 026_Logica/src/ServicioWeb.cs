@@ -94,7 +94,7 @@ namespace Logica
         /// <summary>
         /// Sends each pending order of the supplier to urlPedido as JSON and marks it sent once
         /// the service has taken it. A refused order stays pending and the error goes to the
-        /// caller.
+        /// caller; an order whose lines cannot be read stays pending and the others go on.
         /// </summary>
         public void EnviarOrdenesCompra(Proveedor prov)
         {
@@ -110,6 +110,10 @@ namespace Logica
                 foreach (OrdenCompra orden in ordenes)
                 {
                     List<PedidosFTP> lineas = ftp.ConsultarDetalleOrdenesFTP(prov, orden.NumeroPedido);
+                    if (lineas == null)
+                    {
+                        continue;
+                    }
                     orden.NOMBREAPP = app.Name;
                     orden.VERSIONAPP = app.Version.ToString();
                     orden.Detalles = new List<Detalles>();
@@ -226,7 +230,7 @@ namespace Logica
         /// <summary>
         /// Mails each pending order to the supplier as a spreadsheet (';'-separated, one line per
         /// product) written to RUTA_DOCUMENTO, with the mail settings of document type 1 (orders),
-        /// and marks it sent.
+        /// and marks it sent. An order whose lines cannot be read stays pending and the others go on.
         /// </summary>
         public void EnviarCorreoExel(Proveedor prov)
         {
@@ -239,12 +243,17 @@ namespace Logica
             Correo correo = ConsultarCorreo(1);
             foreach (OrdenCompra orden in ordenes)
             {
+                List<PedidosFTP> lineas = ftp.ConsultarDetalleOrdenesFTP(prov, orden.NumeroPedido);
+                if (lineas == null)
+                {
+                    continue;
+                }
                 string archivo = Path.Combine(correo.RUTA_DOCUMENTO, "ORDEN-" + orden.NumeroPedido + ".csv");
                 Directory.CreateDirectory(Path.GetFullPath(correo.RUTA_DOCUMENTO + "/"));
                 using (StreamWriter writer = new StreamWriter(archivo, false, Encoding.UTF8))
                 {
                     writer.WriteLine("Codigo;Descripcion;Cantidad");
-                    foreach (PedidosFTP linea in ftp.ConsultarDetalleOrdenesFTP(prov, orden.NumeroPedido))
+                    foreach (PedidosFTP linea in lineas)
                     {
                         writer.WriteLine(string.Concat(linea.codigoMaterial, ";", linea.descripcion, ";", linea.cantidad));
                     }
