@@ -209,17 +209,15 @@ namespace Logica
                     _fallodescargarFactura = true;
                     Utility util = new Utility();
                     util.RegistrarExcepcion("ServicioFTP", "DescargarArchivoFacturaFTP", ex.Message.ToString(), "", null);
-                    // break leaves the loop after the failure is logged.
-                    break;
                 }
                 catch (Exception ex)
                 {
                     _fallodescargarFactura = true;
                     Utility util = new Utility();
                     util.RegistrarExcepcion("ServicioFTP", "DescargarArchivoFacturaFTP", ex.Message, "", null);
-                    break;
                 }
-                // Reached after a successful download or when a parameter is empty.
+                // Reached after a successful download, a logged failure, or when a parameter is
+                // empty.
                 break;
             }
         }
