@@ -87,7 +87,9 @@ Public Class CtrlAlmacen
                     '*** GUARDAR INFORMACION ***
                     If MessageBox.Show("¿Está seguro de guardar la información?", "Guardar información", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                         'ADMINISTRADOR.GUARDAR
-                        _flag = _adAlmacen.Guardar(_almacen)
+                        For Each item In _listaAGuardar
+                            _flag = _adAlmacen.Guardar(item)
+                        Next
                     Else
 
                     End If

@@ -44,6 +44,15 @@ Public Class MaestrosTests
     End Sub
 
     <Fact>
+    Public Sub Almacen_GuardarEnviaLosAlmacenesEditados()
+        Dim ctrl As New CtrlAlmacen
+        Dim nombre = Unico("SUR")
+        GuardarConfirmando(Function() ctrl.Guardar(New List(Of Almacen) From {
+            New Almacen With {.Descripcion = nombre, .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Nuevo}}))
+        Assert.Contains(ctrl.ObtenerItems(), Function(a) a.Descripcion = nombre)
+    End Sub
+
+    <Fact>
     Public Sub Ubicacion_SeGuardaEnSuAlmacenSeListaYSeRechazaRepetida()
         Dim ctrl As New CtrlUbicacion
         Dim nombre = Unico("ESTANTE")
