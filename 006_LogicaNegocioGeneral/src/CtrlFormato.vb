@@ -115,12 +115,12 @@ Public Class CtrlFormato
             _dateProvider = System.Windows.Forms.Application.CurrentCulture
 
             Dim d As Date
-            ' In a .NET format string, "/" means the culture's date separator, so a culture with
-            ' another separator rejects slashed input.
-            If Not Date.TryParseExact(text.Text, "dd/MM/yyyy", _dateProvider, Globalization.DateTimeStyles.None, d) Then
+            ' In a .NET format string, "/" means the culture's date separator, so the slash is
+            ' quoted to read and write the slash the mask types, whatever the culture.
+            If Not Date.TryParseExact(text.Text, "dd'/'MM'/'yyyy", _dateProvider, Globalization.DateTimeStyles.None, d) Then
                 text.Clear()
             Else
-                text.Text = String.Format("{0:dd/MM/yyyy}", d)
+                text.Text = String.Format("{0:dd'/'MM'/'yyyy}", d)
             End If
 
         End If

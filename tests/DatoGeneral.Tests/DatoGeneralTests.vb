@@ -103,6 +103,19 @@ Public Class DatoGeneralTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FechaValida_AceptaLaFechaConBarrasEnUnaCulturaDeOtroSeparador()
+        Dim cultura = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Dim texto As New Windows.Forms.TextBox With {.Text = "15/03/2026"}
+            Call New CtrlFormato().FechaValida(texto, EventArgs.Empty)
+            Assert.Equal("15/03/2026", texto.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
+
     ''' <summary>
     ''' A port of this machine where nothing listens.
     ''' </summary>
