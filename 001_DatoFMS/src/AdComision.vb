@@ -97,7 +97,7 @@ Public Class AdComision
             If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Comision.FechaDesde Then
                 _accesoDatos.AgregarParametro("@VFECHADESDE", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
             End If
-            If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Comision.FechaDesde Then
+            If _buscarPor = EntidadNegocio.General.EnumBuscarPor.Comision.FechaHasta Then
                 _accesoDatos.AgregarParametro("@VFECHAHASTA", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
             End If
 

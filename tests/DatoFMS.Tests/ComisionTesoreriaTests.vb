@@ -29,6 +29,8 @@ Public Class ComisionTesoreriaTests
         Assert.Equal(2.5D, leida.Detalle.Single().Valor)
         Assert.Contains(ctrl.ObtenerItems("15/06/2024", EnumBuscarPor.Comision.FechaDesde), Function(c) c.Id = leida.Id)
         Assert.DoesNotContain(ctrl.ObtenerItems("15/06/2025", EnumBuscarPor.Comision.FechaDesde), Function(c) c.Id = leida.Id)
+        Assert.Contains(ctrl.ObtenerItems("15/06/2023", EnumBuscarPor.Comision.FechaDesde), Function(c) c.Id = leida.Id)
+        Assert.DoesNotContain(ctrl.ObtenerItems("15/06/2023", EnumBuscarPor.Comision.FechaHasta), Function(c) c.Id = leida.Id)
 
         Dim leidaLinea As ComisionDet = leida.Detalle.Single()
         leidaLinea.Valor = 3D
