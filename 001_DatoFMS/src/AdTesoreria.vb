@@ -146,10 +146,8 @@ Public Class AdTesoreria
                         Dim oTesoreriaCab As New List(Of TesoreriaCab)
                         oTesoreriaCab = Me.ObtenerItems(_tesoreria.IdCajaBitacora)
                         For Each _tesoreriaDet In _tesoreria.TesoreriaDetalle.FindAll(Function(x As TesoreriaDet) x.TipoPago.IdTipoPago <> Nothing)
-                            ' As on create, details are linked to the last header listed for
-                            ' IdCajaBitacora. The edited header's IdTesoreria is not used for
-                            ' them.
-                            _tesoreriaDet.IdTesoreria = oTesoreriaCab(oTesoreriaCab.Count - 1).IdTesoreria
+                            ' Details are linked to the edited header's IdTesoreria.
+                            _tesoreriaDet.IdTesoreria = _tesoreria.IdTesoreria
                             Me.GuardarDet(_tesoreriaDet)
                         Next
                     End If
@@ -179,7 +177,7 @@ Public Class AdTesoreria
                 Dim oTesoreriaCab As New List(Of TesoreriaCab)
                 oTesoreriaCab = Me.ObtenerItems(_tesoreria.IdCajaBitacora)
                 For Each _tesoreriaDet In _tesoreria.TesoreriaDetalle.FindAll(Function(x As TesoreriaDet) x.TipoPago.IdTipoPago <> Nothing)
-                    _tesoreriaDet.IdTesoreria = oTesoreriaCab(oTesoreriaCab.Count - 1).IdTesoreria
+                    _tesoreriaDet.IdTesoreria = _tesoreria.IdTesoreria
                     Me.GuardarDet(_tesoreriaDet)
                 Next
             End If

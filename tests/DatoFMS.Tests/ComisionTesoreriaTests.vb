@@ -112,6 +112,22 @@ Public Class ComisionTesoreriaTests
     End Sub
 
     <Fact>
+    Public Sub Tesoreria_ModificarGuardaLasLineasBajoLaCabeceraEditada()
+        Dim ctrl As New CtrlTesoreria()
+        Dim apertura As Integer = New Random().Next(100000, 900000)
+        For Each observacion As String In {"PRIMERA", "SEGUNDA"}
+            ConfirmandoMensajes(Sub() ctrl.Guardar(New TesoreriaCab With {.Tipo = New Atributo With {.Id = 39}, .IdCajaBitacora = apertura,
+                                                                          .Observacion = observacion, .Edicion = EnumEstatus.Edicion.Crear}))
+        Next
+        Dim primera As TesoreriaCab = ctrl.ObtenerItems(apertura).First()
+        primera.IdCajaBitacora = apertura
+        primera.Edicion = EnumEstatus.Edicion.Modificar
+        primera.TesoreriaDetalle = New List(Of TesoreriaDet) From {New TesoreriaDet With {.TipoPago = New TipoPago With {.IdTipoPago = 1}, .Monto = 25}}
+        ConfirmandoMensajes(Sub() ctrl.Guardar(primera))
+        Assert.Equal(primera.IdTesoreria, ctrl.ObtenerPases(apertura).Single().IdTesoreria)
+    End Sub
+
+    <Fact>
     Public Sub CuadreCaja_MuestraLoPasadoATesoreriaDeCadaFormaDeLaApertura()
         Dim formas As New CtrlTipoPago()
         formas.ObtenerItems()
