@@ -325,7 +325,7 @@ Public Class AdCompra
             If _buscarPor = EnumBuscarPor.Compra.Fecha Then
                 ' A date search sends the date as yyyy-MM-dd text, so the value reaching the
                 ' procedure does not depend on the culture of the process.
-                _accesoDatos.AgregarParametro("@DFECHAFAC", IIf(texto = String.Empty, DBNull.Value, CDate(texto).ToString("yyyy-MM-dd")), ParameterDirection.Input)
+                _accesoDatos.AgregarParametro("@DFECHAFAC", If(texto = String.Empty, DBNull.Value, CObj(CDate(texto).ToString("yyyy-MM-dd"))), ParameterDirection.Input)
             End If
             If _buscarPor = EnumBuscarPor.Compra.Proveedor Then
                 _accesoDatos.AgregarParametro("@PROVEEDOR", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input)

@@ -203,7 +203,7 @@ Public Class AdOrdenCompra
         Try
 
             If _buscarPor = EnumBuscarPor.OrdenCompraCab.IdOrden Then db.AgregarParametro("@IORDENCOMPRA", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, DbType.AnsiString)
-            If _buscarPor = EnumBuscarPor.OrdenCompraCab.Fecha Then db.AgregarParametro("@FECHA", IIf(texto = String.Empty, DBNull.Value, CDate(texto)), ParameterDirection.Input, DbType.AnsiString)
+            If _buscarPor = EnumBuscarPor.OrdenCompraCab.Fecha Then db.AgregarParametro("@FECHA", If(texto = String.Empty, DBNull.Value, CObj(CDate(texto))), ParameterDirection.Input, DbType.AnsiString)
 
             reader = db.EjecutarProcedimiento("USP_CONORDENCOMPRACABHIJAS")
 
@@ -279,7 +279,7 @@ Public Class AdOrdenCompra
         Try
 
             If _buscarPor = EnumBuscarPor.OrdenCompraCab.IdOrden Then db.AgregarParametro("@IORDENCOMPRA", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, DbType.AnsiString)
-            If _buscarPor = EnumBuscarPor.OrdenCompraCab.Fecha Then db.AgregarParametro("@FECHA", IIf(texto = String.Empty, DBNull.Value, CDate(texto)), ParameterDirection.Input, DbType.AnsiString)
+            If _buscarPor = EnumBuscarPor.OrdenCompraCab.Fecha Then db.AgregarParametro("@FECHA", If(texto = String.Empty, DBNull.Value, CObj(CDate(texto))), ParameterDirection.Input, DbType.AnsiString)
             If _buscarPor = EnumBuscarPor.OrdenCompraCab.Proveedor Then db.AgregarParametro("@PROVEEDOR", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, DbType.AnsiString)
 
             reader = db.EjecutarProcedimiento("USP_CONORDENCOMPRACABHIJAS")

@@ -86,6 +86,8 @@ Public Class CompraTests
         Assert.Equal(EnumEstatus.EstadoOrdenCompra.IngresadaTotal, New CtrlOrdenCompra3().ObtenerOrden(idOrden).Estatus)
         Dim retencion As CompraCab = Assert.Single(ctrl.ObtenerMonitorCompraRetencion(Date.Today, Date.Today, proveedor.Id, True, "IVA"))
         Assert.Equal(6.48D, retencion.MontoRetenido)
+        ' A date search with no date lists every purchase.
+        Assert.Contains(ctrl.ObtenerItems(String.Empty, EnumBuscarPor.Compra.Fecha), Function(c) c.Id = compra.Id)
 
         ' The same invoice of the supplier cannot come in twice.
         Dim otra As CompraCab = Recepcion(proveedor.Id, OrdenEnviada(producto, 1), Unico("L"), 1)

@@ -42,6 +42,7 @@ Public Class OrdenCompraTests
         ctrl.ActualizarEstatusOrden(orden.Id, EnumEstatus.EstadoOrdenCompra.Enviada)
         Dim enviada As OrdenCompraCab = Assert.Single(ctrl.ObtenerMaestrosLight(orden.Id.ToString(), EnumBuscarPor.OrdenCompraCab.IdOrden))
         Assert.Equal(EnumEstatus.EstadoOrdenCompra.Enviada, enviada.EstatusOrden)
+        Assert.Contains(ctrl.ObtenerMaestrosLight(String.Empty, EnumBuscarPor.OrdenCompraCab.Fecha), Function(o) o.Id = orden.Id)
         Assert.Contains(ctrl.ObtenerOrdenesTransito(), Function(o) o.Id = orden.Id)
 
         ' A sent order can no longer change.
