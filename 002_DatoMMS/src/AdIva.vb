@@ -40,13 +40,12 @@ Public Class AdIva
         Try
             Dim resultlist As New List(Of EntidadNegocio.MMS.Iva)
             Dim resultado As New EntidadNegocio.MMS.Iva
-            objConexion.AgregarParametro("@IALICUOTA", DBNull.Value, ParameterDirection.Input, 0)
+            objConexion.AgregarParametro("@IALICUOTA", _idIva, ParameterDirection.Input, 0)
             objConexion.AgregarParametro("@VREFERENCIA", DBNull.Value, ParameterDirection.Input, 0)
             objConexion.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input, 0)
             objConexion.AgregarParametro("@NALICUOTA", DBNull.Value, ParameterDirection.Input, 0)
             dr = objConexion.EjecutarProcedimiento("USP_CONALICUOTA")
-            ' Every row is copied into the same object, so the returned Iva holds the values of
-            ' the last row read. With no rows, it is a new, unfilled Iva.
+            ' Only the rate with _idIva comes back. With no such row, it is a new, unfilled Iva.
             While (dr.Read)
                 resultado.Id = dr.GetInt32(dr.GetOrdinal("IALICUOTA"))
                 resultado.Codigo = dr.GetString(dr.GetOrdinal("VREFERENCIA"))

@@ -55,6 +55,13 @@ Public Class ProductoTests
     End Sub
 
     <Fact>
+    Public Sub ObtenerIva_DevuelveLaTasaPedida()
+        Dim iva As Iva = New Dato.MMS.AdIva().ObtenerIva(1)
+        Assert.Equal("G", iva.Codigo)
+        Assert.Equal(16D, iva.Valor)
+    End Sub
+
+    <Fact>
     Public Sub Producto_SeCreaSeBuscaSeModificaYSeElimina()
         Dim descripcion = Unico("ACETAMINOFEN 500MG")
         Dim codigoBarras = Guid.NewGuid().ToString("N").Substring(0, 13)
