@@ -26,9 +26,9 @@ Public Class AdOrdenCompra2
             MAcceso.AgregarParametro("@IPROVEEDOR", _OrdenDetalle.Proveedor.Id)
             MAcceso.AgregarParametro("@ICANTIDAD", _OrdenDetalle.Cantidad)
             MAcceso.AgregarParametro("@ICANTIDADRECIBIDA", _OrdenDetalle.CantidadRecibida)
-            MAcceso.AgregarParametro("@NCOSTO NUMERIC(19, 2)", _OrdenDetalle.Costo)
-            MAcceso.AgregarParametro("@NPRECIO NUMERIC(19, 2)", _OrdenDetalle.Precio)
-            MAcceso.AgregarParametro("@NDCTO NUMERIC(19, 2)", _OrdenDetalle.Descuento)
+            MAcceso.AgregarParametro("@NCOSTO", _OrdenDetalle.Costo)
+            MAcceso.AgregarParametro("@NPRECIO", _OrdenDetalle.Precio)
+            MAcceso.AgregarParametro("@NDCTO", _OrdenDetalle.Descuento)
             ' Manual and Estatus are sent as 1 or 0, not as Boolean values.
             MAcceso.AgregarParametro("@BMANUAL", IIf(_OrdenDetalle.Manual, 1, 0))
             MAcceso.AgregarParametro("@TESTATUS", IIf(_OrdenDetalle.Estatus, 1, 0))

@@ -71,6 +71,8 @@ Public Class OrdenCompraTests
         linea.Cantidad = 6
         Assert.True(ctrl.ActualizarDetalle(linea))
         Assert.Equal(48D, linea.MontoNeto)
+        Assert.True(ctrl.ActualizarDetalleOrden(linea))
+        Assert.Equal(48D, linea.MontoNeto)
         ctrl.ActualizarTotalOrden(orden)
         Assert.Equal(48D, orden.Total)
 
