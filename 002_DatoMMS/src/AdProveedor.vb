@@ -1073,7 +1073,8 @@ Public Class AdProveedor
             _AccesoDatos.AgregarParametro("@INTERCAMBIOELECTRONICO", XmlIntercambioElectronico.ToString())
             _AccesoDatos.AgregarParametro("@NDCTORETENCIONISLR", _proveedor.RetISLR)
             _AccesoDatos.AgregarParametro("@IRETENCIONIVA", _proveedor.Retencion.IdIVA)
-            _AccesoDatos.AgregarParametro("@IRETENCIONISLR", 1)
+            ' A supplier without an ISLR withholding type (a new one) takes type 1.
+            _AccesoDatos.AgregarParametro("@IRETENCIONISLR", IIf(_proveedor.Retencion.IdISLR = 0, 1, _proveedor.Retencion.IdISLR))
             _AccesoDatos.AgregarParametro("@ITIPOPROVEEDOR", _proveedor.TipoProveedor.ITipoProveedor)
             _AccesoDatos.AgregarParametro("@FORMATOINVENTARIOPROVEEDOR", XmlFromatoInventarioProveedor.ToString())
             _AccesoDatos.AgregarParametro("@VCIUDAD", _proveedor.descripcionCiudad)

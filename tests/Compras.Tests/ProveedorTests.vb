@@ -16,6 +16,7 @@ Public Class ProveedorTests
                                              .Direccion = "AV. BOLIVAR", .descripcionCiudad = "VALENCIA",
                                              .Estatus = EnumEstatus.Registro.Activo, .Rent = 75, .RetISLR = 2}
         proveedor.Retencion.IdIVA = 1
+        proveedor.Retencion.IdISLR = 2
         proveedor.TipoProveedor.ITipoProveedor = 1
         Dim comportamiento As List(Of Comportamiento) = ctrl.ObtenerComportamiento(0)
         comportamiento.Single(Function(c) c.Descripcion = "I.E Ftp").Valor = True
@@ -37,6 +38,7 @@ Public Class ProveedorTests
         Assert.Equal(75D, leido.Rent)
         Assert.Equal(2D, leido.RetISLR)
         Assert.Equal(1, leido.Retencion.IdIVA)
+        Assert.Equal(2, leido.Retencion.IdISLR)
         Assert.Equal(1, leido.TipoProveedor.ITipoProveedor)
         Assert.Equal(EnumEstatus.Registro.Activo, leido.Estatus)
         Assert.Equal({"I.E Ftp"}, leido.Comportamiento.Where(Function(c) c.Valor).Select(Function(c) c.Descripcion))
@@ -49,6 +51,8 @@ Public Class ProveedorTests
     <Fact>
     Public Sub Guardar_ElRifDeOtroProveedorSeRechaza()
         Dim existente As Proveedor = NuevoProveedor()
+        ' Saved with no ISLR withholding type, it takes type 1.
+        Assert.Equal(1, existente.Retencion.IdISLR)
         Dim ctrl As New CtrlProveedor()
         Dim repetido As New Proveedor With {.Id = 0, .Rif = existente.Rif, .Descripcion = Unico("OTRA "),
                                             .Direccion = "CALLE 1", .descripcionCiudad = "", .Estatus = EnumEstatus.Registro.Activo}
