@@ -583,7 +583,7 @@ Public Class AdCompra
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerMonitorCompraRetencion" & ex.Message)
         Finally
-            If _dataReader.IsClosed Then
+            If _dataReader IsNot Nothing AndAlso _dataReader.IsClosed Then
 
             End If
         End Try
@@ -650,7 +650,7 @@ Public Class AdCompra
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: Obtener" & ex.Message)
         Finally
-            If Not _dataReader.IsClosed Then
+            If _dataReader IsNot Nothing AndAlso Not _dataReader.IsClosed Then
             End If
         End Try
     End Function

@@ -108,7 +108,7 @@ Public Class AdFabricante
             objExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
         Finally
-            If dr.IsClosed = False Then
+            If dr IsNot Nothing AndAlso dr.IsClosed = False Then
 
             End If
         End Try

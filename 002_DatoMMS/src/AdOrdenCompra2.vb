@@ -552,7 +552,7 @@ Public Class AdOrdenCompra2
             NEx.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerMaestrosLight")
         Finally
-            If Not ReadDataRecord.IsClosed Then
+            If ReadDataRecord IsNot Nothing AndAlso Not ReadDataRecord.IsClosed Then
 
             End If
         End Try
@@ -617,7 +617,7 @@ Public Class AdOrdenCompra2
             NEx.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerMaestrosLight")
         Finally
-            If Not ReadDataRecord.IsClosed Then
+            If ReadDataRecord IsNot Nothing AndAlso Not ReadDataRecord.IsClosed Then
 
             End If
         End Try
@@ -676,7 +676,7 @@ Public Class AdOrdenCompra2
             NEx.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerMaestrosLight")
         Finally
-            If Not ReadDataRecord.IsClosed Then
+            If ReadDataRecord IsNot Nothing AndAlso Not ReadDataRecord.IsClosed Then
 
             End If
         End Try

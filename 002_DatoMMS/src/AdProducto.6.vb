@@ -282,7 +282,7 @@ Partial Public Class AdProducto
             objException.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsAlfabetico" & ex.Message)
         Finally
-            If resultado.IsClosed = False Then
+            If resultado IsNot Nothing AndAlso resultado.IsClosed = False Then
             End If
         End Try
         ' The sort happens here, after the reader loop, and reorders lstEmpresa in place. Any

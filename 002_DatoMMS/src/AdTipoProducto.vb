@@ -70,7 +70,7 @@ Public Class AdTipoProducto
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
 
         Finally
-            If _RegistroTipo.IsClosed = False Then
+            If _RegistroTipo IsNot Nothing AndAlso _RegistroTipo.IsClosed = False Then
 
             End If
         End Try

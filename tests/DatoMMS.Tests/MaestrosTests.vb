@@ -1,3 +1,6 @@
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
 Imports System.Windows.Forms
 Imports EntidadNegocio.General
 Imports EntidadNegocio.MMS
@@ -149,6 +152,25 @@ Public Class MaestrosTests
         Assert.Contains(lista, Function(t) t.Descripcion = nombre)
         lista.Add(New TipoProducto With {.Descripcion = nombre, .Estatus = EnumEstatus.Registro.Activo})
         Assert.True(ctrl.DatoDuplicado(lista, nombre))
+    End Sub
+
+    <Fact>
+    Public Sub TipoProducto_SinServidorFallaConSuMensaje()
+        Dim confServidor As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ConfServidor.xml")
+        Dim original As String = File.ReadAllText(confServidor)
+        Dim escucha As New TcpListener(IPAddress.Loopback, 0)
+        escucha.Start()
+        Dim puerto As Integer = CType(escucha.LocalEndpoint, IPEndPoint).Port
+        escucha.Stop()
+        Try
+            Dim xml As XElement = XElement.Parse(original)
+            xml.Element("SERVIDOR").Value = "127.0.0.1," & puerto
+            xml.Save(confServidor)
+            Dim ex = Assert.Throws(Of ApplicationException)(Function() New CtrlTipoProducto().ObtenerItems())
+            Assert.StartsWith("ERROR EN: ObtenerItems", ex.Message)
+        Finally
+            File.WriteAllText(confServidor, original)
+        End Try
     End Sub
 
     <Fact>
