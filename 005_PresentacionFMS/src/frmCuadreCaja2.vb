@@ -721,9 +721,10 @@ Public Class frmCuadreCaja2
                 End If
             End If
 
-            If _ctrlCaja.EstatusVentasPausadas(_aperturaCaja.NumeroApertura) Then
+            If result AndAlso _ctrlCaja.EstatusVentasPausadas(_aperturaCaja.NumeroApertura) Then
                 ' Pending dispatch notes only ask; paused sales must be cancelled for the close to
-                ' go ahead.
+                ' go ahead. Once the close was declined for pending notes, nothing is asked or
+                ' cancelled here.
                 If MessageBox.Show("Existen Ventas Pausadas en el Punto de Venta. ¿Desea Cancelarlas?", "Cierre de Caja", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
                     result = False
                 Else

@@ -17,10 +17,12 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
-    ''' Runs accion while every message box it opens is answered with respuesta and every other
-    ''' dialog it opens is handed to dialogo; returns the text of each box, caption first.
+    ''' Runs accion while every message box it opens is answered with respuesta (or with what
+    ''' respuestaA gives for its text) and every other dialog it opens is handed to dialogo;
+    ''' returns the text of each box, caption first.
     ''' </summary>
-    Public Function Responder(ByVal respuesta As DialogResult, ByVal accion As Action, Optional ByVal dialogo As Action(Of Form) = Nothing) As List(Of String)
+    Public Function Responder(ByVal respuesta As DialogResult, ByVal accion As Action, Optional ByVal dialogo As Action(Of Form) = Nothing,
+                              Optional ByVal respuestaA As Func(Of String, DialogResult) = Nothing) As List(Of String)
         Dim mensajes As New List(Of String)
         Dim atendidos As New HashSet(Of Form)
         Dim fallo As Exception = Nothing
@@ -30,7 +32,7 @@ Friend Module Apoyo
                     For Each caja As Form In Application.OpenForms.Cast(Of Form)().ToList()
                         If caja.GetType().Name.Contains("MessageBox") Then
                             mensajes.Add(caja.Text & ": " & TextoDe(caja))
-                            caja.DialogResult = respuesta
+                            caja.DialogResult = If(respuestaA Is Nothing, respuesta, respuestaA(mensajes.Last()))
                         ElseIf dialogo IsNot Nothing AndAlso caja.Modal AndAlso caja.Visible AndAlso caja Is Form.ActiveForm AndAlso atendidos.Add(caja) Then
                             ' Once it is the active window (until then Mono drops a Close given to
                             ' it while the modal form that opened it is still the active one),

@@ -162,6 +162,38 @@ Public Class CuadreCajaTests
     End Sub
 
     <Fact>
+    Public Sub frmCuadreCaja2_NoCierraSiNoSeQuiereConNotasPendientes()
+        Dim caja As Caja = AbrirCajaDeEstaEstacion(FormaDePago(Unico("EFECTIVO ")), 100D)
+        Dim apertura As New AperturaCaja With {.NumeroApertura = _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja).NumeroApertura}
+        ' A note left pending and a sale paused, as the point of sale leaves them.
+        Dim ordenes As New CtrlOrdenDespacho()
+        Dim linea As New FacturaDet With {.PrecioBruto = 10D, .Cantidad = 1, .Estatus = EnumEstatus.Registro.Activo}
+        linea.Producto.Id = NuevoProducto(NuevoTipoDeProducto()).Id
+        Dim pendiente As Integer = 0
+        Dim pausada As Integer = 0
+        Assert.True(ordenes.ActualizarItem(linea, apertura, False, pendiente, 0, 0))
+        Assert.True(ordenes.ActualizarItem(linea, apertura, False, pausada, 0, 0))
+        Assert.True(ordenes.ActualizarCab(pausada, EnumEstatus.EstadoOrdenDespacho.Pausada, EnumBuscarPor.OrdenDespacho.Estatus))
+
+        Dim frm As frmCuadreCaja2 = Abrir(New frmCuadreCaja2(New StatusStrip, New ToolStripLabel))
+        Try
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgMovimientos")
+            For Each fila As DataGridViewRow In dg.Rows
+                Editar(dg, fila.Index, "colFisico", CType(fila.DataBoundItem, TipoPago).Apertura)
+            Next
+            ' No to closing with pending notes, yes to cancelling the paused sales.
+            Dim mensajes As List(Of String) = Responder(DialogResult.Yes, Sub() Control(Of Button)(frm, "btnCierre").PerformClick(),
+                respuestaA:=Function(m) If(m.Contains("Notas pendientes"), DialogResult.No, DialogResult.Yes))
+            Assert.Contains(mensajes, Function(m) m.Contains("Notas pendientes"))
+            Assert.DoesNotContain(mensajes, Function(m) m.Contains("Cierre de Caja Realizado"))
+            Assert.Equal("AB", _ctrlCaja.ObtenerUltimaApertura(caja.NumeroCaja).EstatusCaja)
+        Finally
+            frm.Dispose()
+            CerrarSiEstaAbierta(caja.NumeroCaja)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub frmCuadreCaja2_ConDiferenciaNoCierraSinUnSupervisorDelGrupo()
         Dim frm As frmCuadreCaja2 = Nothing
         Dim apertura As Caja = Nothing
