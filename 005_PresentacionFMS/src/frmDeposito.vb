@@ -246,8 +246,9 @@ Public Class frmDeposito
     ''' <summary>
     ''' Cash is stored as one more DetalleDeposito of type Efectivo with IdBanco 0 and
     ''' NumeroIdentificador "N.A.", appended to _Deposito.Detalle next to the cheques. Each call
-    ''' appends a new entry and leaves earlier ones in place. Callers reach it only when txtEfectivo
-    ''' holds text, because the Monto conversion would throw on an empty string.
+    ''' appends a new entry; MenuGuardar first drops one that an earlier, unsaved attempt left.
+    ''' Callers reach it only when txtEfectivo holds text, because the Monto conversion would throw
+    ''' on an empty string.
     ''' </summary>
     Private Sub TipoDepositoEfectivo()
         Try
@@ -609,7 +610,10 @@ Public Class frmDeposito
             Else
                 ' Three cases follow: cash only, cheques only, or both. In the cash cases
                 ' TipoDepositoEfectivo first appends the cash detail to Detalle. Within each case,
-                ' the Adicion/SinCambio branch and the other branch do the same work.
+                ' the Adicion/SinCambio branch and the other branch do the same work. A cash detail
+                ' an earlier declined or failed save left in Detalle is dropped first, so only the
+                ' cash now in txtEfectivo is saved.
+                _Deposito.Detalle.RemoveAll(Function(d) d.TipoDeposito = EnumTipos.TipoDeposito.Efectivo)
                 If txtEfectivo.Text.Length > 0 And dgDetalle.Rows.Count = 0 Then
 
                     If _Deposito.Edicion = EnumEstatus.Edicion.Adicion Or _Deposito.Edicion = EnumEstatus.Edicion.SinCambio Then

@@ -83,6 +83,34 @@ Public Class DepositoTests
     End Sub
 
     <Fact>
+    Public Sub frmDeposito_TrasUnGuardadoRechazadoNoGuardaElEfectivoQueSeQuito()
+        Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
+        Dim observacion As String = Unico("REINTENTO ")
+        Using frm As frmDeposito = Abrir(New frmDeposito)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+            menu.mstpItemNuevo.PerformClick()
+            Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
+            Control(Of TextBox)(frm, "txtEfectivo").Text = "150"
+            Control(Of TextBox)(frm, "txtObservaciones").Text = observacion
+            Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.NoProcesado)
+            ' The save is declined; the cash is then taken out and a cheque deposited instead.
+            Responder(DialogResult.No, Sub() menu.mstpItemGuardar.PerformClick())
+            Control(Of TextBox)(frm, "txtEfectivo").Text = ""
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+            Confirmando(Sub()
+                            Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
+                            Editar(dg, 0, "colBanco", cuenta.Banco.Id)
+                            Editar(dg, 0, "colCheque", "000456")
+                            Editar(dg, 0, "colMonto", "50")
+                        End Sub)
+            Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
+        End Using
+        Dim cheque As DetalleDeposito = New CtrlDetalleDeposito().ObtenerItems(Depositos(observacion).Single().Id).Single()
+        Assert.Equal(EnumTipos.TipoDeposito.Cheque, cheque.TipoDeposito)
+        Assert.Equal(50D, cheque.Monto)
+    End Sub
+
+    <Fact>
     Public Sub frmDeposito_GuardaUnDepositoConEfectivoYCheque()
         Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
         Dim observacion As String = Unico("CHEQUE ")
