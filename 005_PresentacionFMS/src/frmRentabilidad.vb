@@ -282,17 +282,17 @@ Public Class frmRentabilidad
             For Each pro As EntidadNegocio.MMS.ProductoDet In Me._lstProductos
                 'marcamos la fila
                 pro.Seleccionado = True
-                ' A zero in a field leaves that value unchanged on each product. Only positive
-                ' entries are copied.
-                If CDec(Me.txtDescuento.Text) > 0 Then
+                ' A zero or empty field leaves that value unchanged on each product. Only
+                ' positive entries are copied.
+                If Me.txtDescuento.Text <> "" AndAlso CDec(Me.txtDescuento.Text) > 0 Then
                     pro.Dcto = Me.txtDescuento.Text
                 End If
 
-                If CDec(Me.txtRentabilidad.Text) > 0 Then
+                If Me.txtRentabilidad.Text <> "" AndAlso CDec(Me.txtRentabilidad.Text) > 0 Then
                     pro.Rentabilidad = Me.txtRentabilidad.Text
                 End If
 
-                If CDec(Me.txtGanancia.Text) > 0 Then
+                If Me.txtGanancia.Text <> "" AndAlso CDec(Me.txtGanancia.Text) > 0 Then
                     pro.Ganancia = Me.txtGanancia.Text
                 End If
 
@@ -307,15 +307,15 @@ Public Class frmRentabilidad
         If Not IsNothing(Me._lstProductos) AndAlso rbSeleccionados.Checked Then
             ' Applies the positive fields only to rows already marked as selected.
             For Each pro As EntidadNegocio.MMS.ProductoDet In Me._lstProductos.Where(Function(s) s.Seleccionado = True).ToList
-                If CDec(Me.txtDescuento.Text) > 0 Then
+                If Me.txtDescuento.Text <> "" AndAlso CDec(Me.txtDescuento.Text) > 0 Then
                     pro.Dcto = Me.txtDescuento.Text
                 End If
 
-                If CDec(Me.txtRentabilidad.Text) > 0 Then
+                If Me.txtRentabilidad.Text <> "" AndAlso CDec(Me.txtRentabilidad.Text) > 0 Then
                     pro.Rentabilidad = Me.txtRentabilidad.Text
                 End If
 
-                If CDec(Me.txtGanancia.Text) > 0 Then
+                If Me.txtGanancia.Text <> "" AndAlso CDec(Me.txtGanancia.Text) > 0 Then
                     pro.Ganancia = Me.txtGanancia.Text
                 End If
 
@@ -477,8 +477,9 @@ Public Class frmRentabilidad
     '''     Metodo que ordena el DataGridview de acuerdo a la columna seleccionada
     ''' </summary>
     Private Sub OrdenarGrid()
-        ' Does nothing while the grid has no rows.
-        If Me.dgPrecios.Rows.Count > 0 Then
+        ' Does nothing until products are loaded. A search that matched nothing leaves the grid
+        ' without rows, so the next search text still filters the loaded list.
+        If Not IsNothing(Me._lstProductos) Then
             If rbAscendente.Checked Then
                 ' The case labels must match the column header texts that llenarComboOrdenar puts
                 ' in the combo. An unmatched text, including "% Rent", sorts by Rentabilidad.

@@ -18,7 +18,14 @@ Public Class RentabilidadTests
             Control(Of ComboBox)(frm, "cmbTipoProducto").SelectedValue = tipo.Id
             Confirmando(Sub() Control(Of Button)(frm, "btnCargar").PerformClick())
             Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgPrecios")
+            ' A search that matches nothing, then cleared, shows the loaded product again.
+            Control(Of TextBox)(frm, "txtBuscar").Text = "ZZZ"
+            Assert.Equal(0, dg.Rows.Count)
+            Control(Of TextBox)(frm, "txtBuscar").Text = ""
             Assert.Equal(producto.Id, CType(dg.Rows.Cast(Of DataGridViewRow)().Single().DataBoundItem, ProductoDet).Producto.Id)
+            ' An emptied discount box changes nothing when the margins go to every product.
+            Control(Of TextBox)(frm, "txtDescuento").Text = ""
+            Control(Of RadioButton)(frm, "rbTodos").Checked = True
             Editar(dg, 0, "Column9", "30")
             Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
         End Using
