@@ -59,11 +59,11 @@ Public Class frmRptLibroComprasInterno
 
             ' An end date of today sends the current time instead of the date, so entries made
             ' earlier today fall inside the range. The last branch covers a start date of today
-            ' and passes both values as dates.
+            ' with a later end date and passes both values as dates.
             If DateFechaInicio.Value <> Today And DateFechaFin.Value <> Today Then
                 rpt.Parametros.Add(rpt.AddParametrosDate("@FECHAI", DateFechaInicio))
                 rpt.Parametros.Add(rpt.AddParametrosDate("@FECHAF", DateFechaFin))
-            ElseIf DateFechaInicio.Value <> Today And DateFechaFin.Value = Today Then
+            ElseIf DateFechaFin.Value = Today Then
                 rpt.Parametros.Add(rpt.AddParametrosDate("@FECHAI", DateFechaInicio))
                 rpt.Parametros.Add(rpt.AddParametrosHour("@FECHAF", Now))
             Else

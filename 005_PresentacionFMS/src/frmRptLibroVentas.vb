@@ -57,15 +57,15 @@ Public Class frmRptLibroVentas
                 If DateFechaInicio.Value <> Today And DateFechaFin.Value <> Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
-                ElseIf DateFechaInicio.Value <> Today And DateFechaFin.Value = Today Then
+                ElseIf DateFechaFin.Value = Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
-                    ' Only the end date is today here. Now replaces it because the picker value
-                    ' for today starts at 00:00:00, so sales made later today still fall inside
-                    ' the range.
+                    ' The end date is today here, whatever the start. Now replaces it because the
+                    ' picker value for today starts at 00:00:00, so sales made later today still
+                    ' fall inside the range.
                     .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                 Else
-                    ' Reached whenever the start equals Today; both pickers are then passed as
-                    ' dates and Now is not used.
+                    ' Reached only when the start is today and the end is not; with start not
+                    ' after end and no future dates, that does not happen.
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
                 End If

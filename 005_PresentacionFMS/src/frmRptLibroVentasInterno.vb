@@ -62,12 +62,12 @@ Public Class frmRptLibroVentasInterno
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
 
-                ElseIf DateFechaInicio.Value <> Today And DateFechaFin.Value = Today Then
+                ElseIf DateFechaFin.Value = Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                 Else
-                    ' Reached only when the start is today; with start not after end and no future
-                    ' dates, both are today and plain dates are passed.
+                    ' Reached only when the start is today and the end is not; with start not
+                    ' after end and no future dates, that does not happen.
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
                 End If

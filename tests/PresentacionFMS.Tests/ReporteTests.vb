@@ -39,6 +39,19 @@ Public Class ReporteTests
     End Sub
 
     <Fact>
+    Public Sub LibrosConAmbasFechasEnHoy_LlevanLaHoraActualComoFechaFinal()
+        For Each forma As Form In {New frmRptLibroComprasInterno, New frmRptLibroVentasInterno, New frmRptLibroVentas}
+            Dim antes As Date = Now
+            Using frm As Form = Abrir(forma)
+                Confirmando(Sub() Control(Of MenuAceptarCancelar)(frm, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+            End Using
+            Using reporte As frmReporte = Application.OpenForms.OfType(Of frmReporte)().Single()
+                Assert.InRange(CDate(reporte.Parametros.Single(Function(p) p.NomParametro = "@FECHAF").Valor), antes, Now)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub frmReporteVentaVsCompra_AbreElReporteConSuRutaYSusFechas()
         Dim desde As Date = Date.Today.AddDays(-30)
         Dim hasta As Date = Date.Today.AddDays(-2)
