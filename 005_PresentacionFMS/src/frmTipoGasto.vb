@@ -62,6 +62,9 @@ Public Class frmTipoGasto
         ' Clearing the source first makes the grid rebind, so items added to or removed from the
         ' same List show up.
         dgTipoGasto.DataSource = Nothing
+        ' A fresh binding context, so the list bound again does not keep the position of a
+        ' removed row.
+        dgTipoGasto.BindingContext = New BindingContext
         dgTipoGasto.DataSource = _lstTipoGasto
     End Sub
 
@@ -102,6 +105,7 @@ Public Class frmTipoGasto
             ' The row index is used as the list index, which holds because the grid is bound
             ' directly to this list.
             _lstTipoGasto.RemoveAt(dgTipoGasto.CurrentRow.Index)
+            LlenarGrid()
         End If
         dgTipoGasto.Refresh()
     End Sub

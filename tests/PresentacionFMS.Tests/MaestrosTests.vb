@@ -45,8 +45,14 @@ Public Class MaestrosTests
         Dim descripcion As String = Unico("PAPELERIA ")
         Using frm As frmTipoGasto = Abrir(New frmTipoGasto)
             Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgTipoGasto")
-            Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
+            Dim menu As MenuInsertarSuprimir = Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1")
+            menu.mstpItemInsert.PerformClick()
             Editar(dg, dg.Rows.Count - 1, "Column2", descripcion)
+            ' A row inserted and removed before saving leaves the grid.
+            Dim filas As Integer = dg.Rows.Count
+            menu.mstpItemInsert.PerformClick()
+            Confirmando(Sub() menu.mstpItemSupr.PerformClick())
+            Assert.Equal(filas, dg.Rows.Count)
             Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
         End Using
         Dim guardado As Atributo = New CtrlTipoGasto().ObtenerItems(EnumTipos.TipoLista.TipoGasto, "FS_", String.Empty).
