@@ -98,6 +98,7 @@ Public Class frmTipoPago
     End Sub
 
     Private Sub MenuInsertarSuprimir1_MenuSuprimir(sender As System.Object, e As System.EventArgs) Handles MenuInsertarSuprimir1.MenuSuprimir
+        If dgTipoPago.CurrentRow Is Nothing Then Exit Sub
         ' Saved rows are only marked Inactivo and Modificado so that Guardar stores the change;
         ' unsaved new rows are dropped from the list instead.
         If CType(dgTipoPago.CurrentRow.DataBoundItem, EntidadNegocio.FMS.TipoPago).Edicion <> EntidadNegocio.General.EnumEstatus.Edicion.Nuevo Then
