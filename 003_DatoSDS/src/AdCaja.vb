@@ -84,8 +84,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCajaPorEstacion" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -153,8 +153,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaCaja" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
 
@@ -222,8 +222,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaCaja" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
 
@@ -257,8 +257,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaPuntoVenta" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -298,8 +298,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaTipoPago" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -344,8 +344,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCajaPuntoVentaDisponible" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -376,8 +376,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaUsuarios" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -407,8 +407,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerEstaciones" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -451,8 +451,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerSaldoNotaCreditoCliente: " & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -500,8 +500,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerFormaPago" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -634,8 +634,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenersDisplay" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -677,8 +677,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCajaDisplay" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -709,8 +709,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerModeloDisplay" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -740,8 +740,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerPuertoDisplay" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -771,8 +771,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerMarcaDisplay" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -836,8 +836,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerMovimientosTipoPagos " & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -915,8 +915,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: EstatusOrdenesDespachoCab" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -942,8 +942,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: EstatusVentasPausadas" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -964,8 +964,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: CancelarVentasPausadas" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1041,8 +1041,8 @@ Public Class AdCaja
             ' RegistrarExcepcion logs.
             Throw New ApplicationException("ERROR EN: ObtenerUltimaApertura")
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1073,8 +1073,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerFormaPagoApertura" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1118,8 +1118,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerIPServidorColaImpresion")
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1142,8 +1142,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerTotalCaja")
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1168,8 +1168,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ExistenCajasAbiertas")
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1234,8 +1234,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN:ObtenerUsuarioPorCaja ")
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1261,8 +1261,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerPullImpresion")
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1299,8 +1299,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerTipoPagoImpresora" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1341,8 +1341,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCierreDiarioValido")
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1366,8 +1366,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerNrosCaja" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1395,8 +1395,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerNrosCajaImpresora" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1422,8 +1422,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerConfiguracionTipoPago" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1454,8 +1454,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerTipoPagoImpresora" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1507,8 +1507,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerFormaPagoSistema" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function
@@ -1564,8 +1564,8 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerFormaPagoSistema" & ex.Message)
         Finally
-            rs.Close()
-            rs.Dispose()
+            If rs IsNot Nothing Then rs.Close()
+            If rs IsNot Nothing Then rs.Dispose()
             conn.Dispose()
         End Try
     End Function

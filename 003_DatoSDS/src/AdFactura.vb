@@ -483,8 +483,8 @@ Public Class AdFactura
             r.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" + ex.Message)
         Finally
-            drConsulta.Close()
-            drConsulta.Dispose()
+            If drConsulta IsNot Nothing Then drConsulta.Close()
+            If drConsulta IsNot Nothing Then drConsulta.Dispose()
             datos.Dispose()
         End Try
     End Function

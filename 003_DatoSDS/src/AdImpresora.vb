@@ -42,8 +42,8 @@ Public Class AdImpresora
             ' exception is not attached.
             Throw New ApplicationException("ERROR EN: ObtenerItemsMarca" & ex.Message)
         Finally
-            dr.Close()
-            dr.Dispose()
+            If dr IsNot Nothing Then dr.Close()
+            If dr IsNot Nothing Then dr.Dispose()
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -87,8 +87,8 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsModelo" & ex.Message)
         Finally
-            dr.Close()
-            dr.Dispose()
+            If dr IsNot Nothing Then dr.Close()
+            If dr IsNot Nothing Then dr.Dispose()
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -134,8 +134,8 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsModeloEspecificaciones" & ex.Message)
         Finally
-            dr.Close()
-            dr.Dispose()
+            If dr IsNot Nothing Then dr.Close()
+            If dr IsNot Nothing Then dr.Dispose()
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -213,8 +213,8 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemModelo" & ex.Message)
         Finally
-            dr.Close()
-            dr.Dispose()
+            If dr IsNot Nothing Then dr.Close()
+            If dr IsNot Nothing Then dr.Dispose()
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -266,8 +266,8 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerImpresoraCaja" & ex.Message)
         Finally
-            dr.Close()
-            dr.Dispose()
+            If dr IsNot Nothing Then dr.Close()
+            If dr IsNot Nothing Then dr.Dispose()
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -299,8 +299,8 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerImpresoraCaja" & ex.Message)
         Finally
-            dr.Close()
-            dr.Dispose()
+            If dr IsNot Nothing Then dr.Close()
+            If dr IsNot Nothing Then dr.Dispose()
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -337,8 +337,8 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsModeloImpresora" & ex.Message)
         Finally
-            dr.Close()
-            dr.Dispose()
+            If dr IsNot Nothing Then dr.Close()
+            If dr IsNot Nothing Then dr.Dispose()
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -363,8 +363,8 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: GuardarImpresoraCaja" & ex.Message)
         Finally
-            dr.Close()
-            dr.Dispose()
+            If dr IsNot Nothing Then dr.Close()
+            If dr IsNot Nothing Then dr.Dispose()
             _accesoDatos.Dispose()
         End Try
     End Function

@@ -1390,8 +1390,8 @@ Public Class AdOrdenDespacho
             ' The Finally block runs on success and also after the Catch has thrown. Here the
             ' reader and AccesoDatos are closed and disposed explicitly, which the other methods
             ' leave undone.
-            _item.Close()
-            _item.Dispose()
+            If _item IsNot Nothing Then _item.Close()
+            If _item IsNot Nothing Then _item.Dispose()
             _accesoDatos.Dispose()
         End Try
 

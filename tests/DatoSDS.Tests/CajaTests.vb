@@ -20,6 +20,8 @@ Public Class CajaTests
         Dim caja As Caja = ConfigurarCaja(estacion, "Z1B8000999", {efectivo})
         Assert.Equal(estacion, caja.NombreEstacion)
         Assert.Equal("Z1B8000999", caja.Serie)
+        ' Letters in a search by register number fail in the database; that failure is the one reported.
+        Assert.Throws(Of ApplicationException)(Function() ctrl.ObtenerItems("A", EnumBuscarPor.Caja.NumeroCaja))
         Assert.Equal(EnumImpresoras.Impresoras.HKA, caja.TipoImpresoraFiscal)
         Assert.True(caja.EsPullFiscal)
         Assert.Equal({efectivo.IdTipoPago}, ctrl.ObtenerFormaPagoApertura(caja.NumeroCaja).Select(Function(f) f.IdTipoPago).ToArray())
