@@ -112,7 +112,7 @@ Public Class AdImpresora
                 Dim Impresoras As New Impresora
                 Impresoras.IdMarca = dr.GetInt32(dr.GetOrdinal("IMARCA"))
                 Impresoras.Marca = dr.GetString(dr.GetOrdinal("VMARCA"))
-                Impresoras.IdImpresora = dr.GetInt32(dr.GetOrdinal("IMARCA"))
+                Impresoras.IdImpresora = dr.GetInt32(dr.GetOrdinal("IIMPRESORA"))
                 Impresoras.Modelo = dr.GetString(dr.GetOrdinal("VMODELO"))
                 Impresoras.CaracteresEncabezado = dr.GetInt32(dr.GetOrdinal("IENCABEZADO"))
                 Impresoras.LineasEncabezado = dr.GetInt32(dr.GetOrdinal("ILINEASENCABEZADO"))
@@ -193,7 +193,7 @@ Public Class AdImpresora
             Do While dr.Read
                 Impresoras.IdMarca = dr.GetInt32(dr.GetOrdinal("IMARCA"))
                 Impresoras.Marca = dr.GetString(dr.GetOrdinal("VMARCA"))
-                Impresoras.IdImpresora = dr.GetInt32(dr.GetOrdinal("IMARCA"))
+                Impresoras.IdImpresora = dr.GetInt32(dr.GetOrdinal("IIMPRESORA"))
                 Impresoras.Modelo = dr.GetString(dr.GetOrdinal("VMODELO"))
                 Impresoras.CaracteresEncabezado = dr.GetInt32(dr.GetOrdinal("IENCABEZADO"))
                 Impresoras.LineasEncabezado = dr.GetInt32(dr.GetOrdinal("ILINEASENCABEZADO"))

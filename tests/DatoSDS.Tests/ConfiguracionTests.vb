@@ -49,4 +49,15 @@ Public Class ConfiguracionTests
         Assert.Equal(2, ctrl.ObtenerMonitorPedidosWeb(Date.Today, Date.Today, 0).Single(Function(p) p.NroPedidoWeb = pedido).IEstatus)
     End Sub
 
+    <Fact>
+    Public Sub Impresora_UnModeloConSusEspecificacionesLlevaSuId()
+        Dim modelo As Impresora = New CtrlImpresora().ObtenerItemsModeloEspecificaciones("", "SRP-812").Single()
+        Assert.Equal(3, modelo.IdImpresora)
+        Assert.Equal(2, modelo.IdMarca)
+        ' A register given that model reads it back.
+        Dim caja As Caja = ConfigurarCaja(Unico("ESTACION"), "Z1B8000997", {FormaDePago(Unico("EFECTIVO "))})
+        Assert.True(New CtrlImpresora().GuardarImpresoraCaja(caja.NumeroCaja, 3, "COM1", "Z1B8000997", True))
+        Assert.Equal(3, New CtrlImpresora().ObtenerImpresoraCaja(caja).IdImpresora)
+    End Sub
+
 End Class
