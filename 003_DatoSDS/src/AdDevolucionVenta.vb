@@ -179,14 +179,13 @@ Public Class AdDevolucionVenta
 
         Try
 
-            ' For a NumeroFactura search the same text fills both @IFACTURA and @DFECHA, and the
-            ' @DFECHA value comes from CDate(texto) formatted year/month/day. Text that CDate
+            ' A NumeroFactura search fills @IFACTURA and a FechaDevolucion search fills @DFECHA,
+            ' whose value comes from CDate(texto) formatted year/month/day. Text that CDate
             ' cannot parse throws here and reaches the caller as an ApplicationException. Empty
-            ' text sends DBNull to every parameter the search type adds. A search type other than
-            ' NumeroFactura or Numero adds only @ICAJA.
+            ' text sends DBNull to every parameter the search type adds.
             If _buscarPor = EnumBuscarPor.DevolucionVenta.NumeroFactura Then accesoDatos.AgregarParametro("@IFACTURA", IIf(texto = String.Empty, DBNull.Value, texto))
             If _buscarPor = EnumBuscarPor.DevolucionVenta.Numero Then accesoDatos.AgregarParametro("@IDEVOLUCION", IIf(texto = String.Empty, DBNull.Value, texto))
-            If _buscarPor = EnumBuscarPor.DevolucionVenta.NumeroFactura Then accesoDatos.AgregarParametro("@DFECHA", IIf(texto = String.Empty, DBNull.Value, CDate(texto).ToString("yyyy/MM/dd")))
+            If _buscarPor = EnumBuscarPor.DevolucionVenta.FechaDevolucion Then accesoDatos.AgregarParametro("@DFECHA", If(texto = String.Empty, DBNull.Value, CDate(texto).ToString("yyyy/MM/dd")))
             ' A register number of 0 means no register filter and is sent as DBNull.
             accesoDatos.AgregarParametro("@ICAJA", IIf(_numeroCaja = 0, DBNull.Value, _numeroCaja))
 

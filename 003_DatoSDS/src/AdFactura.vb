@@ -40,7 +40,7 @@ Public Class AdFactura
                 ' CDate reads the text using the current culture. The result is sent as a
                 ' yyyy/MM/dd string, not as a Date, so the text must be a date the machine's
                 ' culture accepts.
-                ad.AgregarParametro("@DFECHA", IIf(texto = String.Empty, DBNull.Value, CDate(texto).ToString("yyyy/MM/dd")), ParameterDirection.Input)
+                ad.AgregarParametro("@DFECHA", If(texto = String.Empty, DBNull.Value, CDate(texto).ToString("yyyy/MM/dd")), ParameterDirection.Input)
             End If
 
             If _buscarPor = EnumBuscarPor.Factura.Cliente Then

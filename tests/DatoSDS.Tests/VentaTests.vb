@@ -46,6 +46,7 @@ Public Class VentaTests
         Assert.Equal(EnumEstatus.EstadoOrdenDespacho.Cerrada,
                      New CtrlOrdenDespacho().ObtenerItemCab(_apertura.NumeroCaja, orden, EnumBuscarPor.OrdenDespacho.Numero, False, True).EstadoOrdenDespacho)
         Assert.Contains(New CtrlFactura().ObtenerItems(), Function(c) c.Numero = id)
+        Assert.Contains(New CtrlFactura().ObtenerItems("", _apertura.NumeroCaja, EnumBuscarPor.Factura.Fecha), Function(f) f.IdFactura = id)
     End Sub
 
     <Fact>
@@ -101,6 +102,9 @@ Public Class VentaTests
         Assert.Equal(23.2D, nota.MontoTotal)
         Assert.Equal(2, nota.FacturaDet.Single().CantDevolver)
         Assert.Equal(23.2D, New CtrlCaja().ObtenerSaldoNotaCreditoCliente(_cliente.Rif))
+        ' Searched by its invoice's number, and with the search text left empty.
+        Assert.Equal(id, ctrl.ObtenerItems(CStr(id), _apertura.NumeroCaja, EnumBuscarPor.DevolucionVenta.NumeroFactura).Single().NumeroFactura)
+        Assert.Contains(ctrl.ObtenerItems("", _apertura.NumeroCaja, EnumBuscarPor.DevolucionVenta.NumeroFactura), Function(d) d.NumeroFactura = id)
 
         ' Only one unit is left to return: two more are refused and nothing moves.
         Assert.False(Devolver(ctrl, factura, 23.2D))
