@@ -83,12 +83,12 @@ Public Class AdCierreDiario
 
 
             fabrica.AgregarParametro("@ICIERREDIARIO", DBNull.Value)
-            fabrica.AgregarParametro("@ICAJA", DBNull.Value)
+            fabrica.AgregarParametro("@ICAJA", _numerocaja)
             fabrica.AgregarParametro("@IUSUARIO", DBNull.Value)
             fabrica.AgregarParametro("@VSERIE", DBNull.Value)
             fabrica.AgregarParametro("@VESTACION", DBNull.Value)
             fabrica.AgregarParametro("@INUMEROZ", DBNull.Value)
-            fabrica.AgregarParametro("@DFECHACIERRE", DBNull.Value)
+            fabrica.AgregarParametro("@DFECHACIERRE", _fechacierre)
             fabrica.AgregarParametro("@DFECHAREGISTRO", DBNull.Value)
 
             Dim dr As IDataReader = fabrica.EjecutarProcedimiento("USP_CONCAJACIERREZ")

@@ -66,6 +66,12 @@ Public Class CajaTests
         Assert.Equal("CE", New CtrlAperturaCaja().ObtenerAperturasPorFecha(caja.NumeroCaja, Date.Today).Single().Status)
         Assert.True(ctrl.ObtenerCierreDiarioValido(caja.NumeroCaja, 1))
         Assert.True(ctrl.ObtenerCierreDiarioValido(caja.NumeroCaja, 2))
+
+        ' The day's Z is found by its register and date, and no other date finds it.
+        Dim cierresZ As New CtrlCierreDiario()
+        Assert.True(cierresZ.Guardar(New CierreDiario With {.Caja = caja, .Usuario = cierre.Usuario, .FechaCierre = Date.Now, .NumeroReporteZ = 1}, 0))
+        Assert.NotNull(cierresZ.ObtenetItem(caja.NumeroCaja, Date.Today))
+        Assert.Null(cierresZ.ObtenetItem(caja.NumeroCaja, Date.Today.AddDays(1)))
     End Sub
 
 End Class
