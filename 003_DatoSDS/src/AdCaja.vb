@@ -658,11 +658,11 @@ Public Class AdCaja
                 Item.NombreEstacion = rs.GetString(rs.GetOrdinal("VESTACION"))
 
                 Item.TDisplay = New EntidadNegocio.SDS.TipoDisplay()
-                Item.TDisplay.IdDisplay = rs.GetInt32(rs.GetOrdinal("IMARCA"))
+                Item.TDisplay.IdDisplay = rs.GetInt32(rs.GetOrdinal("IDISPLAY"))
                 Item.TDisplay.Modelo = rs.GetString(rs.GetOrdinal("VMODELO"))
                 Item.TDisplay.Descripcion = rs.GetString(rs.GetOrdinal("VDESCRIPCION"))
 
-                Item.TDisplay.IdMarca = rs.GetInt32(rs.GetOrdinal("IDISPLAY"))
+                Item.TDisplay.IdMarca = rs.GetInt32(rs.GetOrdinal("IMARCA"))
                 Item.TDisplay.Marca = rs.GetString(rs.GetOrdinal("MARCA"))
 
                 Item.TDisplay.IdPuerto = rs.GetInt32(rs.GetOrdinal("IPUERTO"))

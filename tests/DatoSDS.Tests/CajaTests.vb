@@ -20,6 +20,12 @@ Public Class CajaTests
         Dim caja As Caja = ConfigurarCaja(estacion, "Z1B8000999", {efectivo})
         Assert.Equal(estacion, caja.NombreEstacion)
         Assert.Equal("Z1B8000999", caja.Serie)
+        ' The pole display saved for the register reads back as saved: model, brand and port.
+        caja.TDisplay = New TipoDisplay With {.IdDisplay = 2, .IdMarca = 3, .IdPuerto = 3}
+        caja.MensajeInicialDisplay1 = "A" : caja.MensajeInicialDisplay2 = "B"
+        ConfirmandoMensajes(Sub() Assert.True(ctrl.GuardarTipoDisplay(caja)))
+        Dim d As Caja = ctrl.ObtenerCajaDisplay(caja.NumeroCaja)
+        Assert.Equal("2 BCD-1100 3 BIXOLON COM2", d.TDisplay.IdDisplay & " " & d.TDisplay.Modelo & " " & d.TDisplay.IdMarca & " " & d.TDisplay.Marca & " " & d.TDisplay.Puerto)
         ' Letters in a search by register number fail in the database; that failure is the one reported.
         Assert.Throws(Of ApplicationException)(Function() ctrl.ObtenerItems("A", EnumBuscarPor.Caja.NumeroCaja))
         Assert.Equal(EnumImpresoras.Impresoras.HKA, caja.TipoImpresoraFiscal)
