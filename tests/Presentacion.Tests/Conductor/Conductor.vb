@@ -20,6 +20,7 @@ Module Conductor
     Private _cerrando As Boolean
     Private _ocupado As Boolean
     Private _esperarHasta As Date
+    Private _pantallaHasta As Date
 
     <STAThread>
     Function Main(ByVal args As String()) As Integer
@@ -103,11 +104,17 @@ Module Conductor
             If Not _sesion Then
                 _sesion = True
                 _intentoLogin = False
+                _pantallaHasta = Date.Now.AddSeconds(5)
                 Console.WriteLine("SESION " & principal.GetType().Name & " " & Item(principal, "lblNombreUsuario").Text)
-                ' The window lies on the screen, frame aside, so each of its items can be reached.
+            End If
+            If _pantallaHasta <> Date.MinValue Then
+                ' The window lies on the screen, frame aside, so each of its items can be reached;
+                ' the window manager is given a few seconds to maximize it.
                 Dim pantalla As Rectangle = Screen.FromControl(principal).Bounds
                 pantalla.Inflate(16, 16)
+                If Not pantalla.Contains(principal.Bounds) AndAlso Date.Now < _pantallaHasta Then Return
                 Console.WriteLine("PANTALLA " & principal.GetType().Name & " " & pantalla.Contains(principal.Bounds))
+                _pantallaHasta = Date.MinValue
             End If
             If Date.Now < _esperarHasta Then Return
             If _acciones.Count > 0 AndAlso _acciones.Peek().StartsWith("ESPERA=") Then
