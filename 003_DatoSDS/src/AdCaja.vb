@@ -84,8 +84,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCajaPorEstacion" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -153,8 +155,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaCaja" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
 
@@ -222,8 +226,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaCaja" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
 
@@ -257,8 +263,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaPuntoVenta" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -298,8 +306,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaTipoPago" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -344,8 +354,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCajaPuntoVentaDisponible" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -376,8 +388,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaUsuarios" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -407,8 +421,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerEstaciones" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -451,8 +467,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerSaldoNotaCreditoCliente: " & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -500,8 +518,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerFormaPago" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -634,8 +654,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenersDisplay" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -677,8 +699,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCajaDisplay" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -709,8 +733,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerModeloDisplay" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -740,8 +766,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerPuertoDisplay" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -771,8 +799,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerMarcaDisplay" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -836,8 +866,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerMovimientosTipoPagos " & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -915,8 +947,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: EstatusOrdenesDespachoCab" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -942,8 +976,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: EstatusVentasPausadas" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -964,8 +1000,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: CancelarVentasPausadas" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1041,8 +1079,10 @@ Public Class AdCaja
             ' RegistrarExcepcion logs.
             Throw New ApplicationException("ERROR EN: ObtenerUltimaApertura")
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1073,8 +1113,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerFormaPagoApertura" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1118,8 +1160,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerIPServidorColaImpresion")
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1142,8 +1186,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerTotalCaja")
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1168,8 +1214,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ExistenCajasAbiertas")
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1234,8 +1282,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN:ObtenerUsuarioPorCaja ")
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1261,8 +1311,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerPullImpresion")
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1299,8 +1351,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerTipoPagoImpresora" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1341,8 +1395,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCierreDiarioValido")
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1366,8 +1422,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerNrosCaja" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1395,8 +1453,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerNrosCajaImpresora" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1422,8 +1482,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerConfiguracionTipoPago" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1454,8 +1516,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerTipoPagoImpresora" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1507,8 +1571,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerFormaPagoSistema" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function
@@ -1564,8 +1630,10 @@ Public Class AdCaja
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerFormaPagoSistema" & ex.Message)
         Finally
-            If rs IsNot Nothing Then rs.Close()
-            If rs IsNot Nothing Then rs.Dispose()
+            If rs IsNot Nothing Then
+                rs.Close()
+                rs.Dispose()
+            End If
             conn.Dispose()
         End Try
     End Function

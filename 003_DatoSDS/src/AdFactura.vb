@@ -483,8 +483,10 @@ Public Class AdFactura
             r.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" + ex.Message)
         Finally
-            If drConsulta IsNot Nothing Then drConsulta.Close()
-            If drConsulta IsNot Nothing Then drConsulta.Dispose()
+            If drConsulta IsNot Nothing Then
+                drConsulta.Close()
+                drConsulta.Dispose()
+            End If
             datos.Dispose()
         End Try
     End Function

@@ -42,8 +42,10 @@ Public Class AdImpresora
             ' exception is not attached.
             Throw New ApplicationException("ERROR EN: ObtenerItemsMarca" & ex.Message)
         Finally
-            If dr IsNot Nothing Then dr.Close()
-            If dr IsNot Nothing Then dr.Dispose()
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr.Dispose()
+            End If
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -87,8 +89,10 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsModelo" & ex.Message)
         Finally
-            If dr IsNot Nothing Then dr.Close()
-            If dr IsNot Nothing Then dr.Dispose()
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr.Dispose()
+            End If
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -134,8 +138,10 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsModeloEspecificaciones" & ex.Message)
         Finally
-            If dr IsNot Nothing Then dr.Close()
-            If dr IsNot Nothing Then dr.Dispose()
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr.Dispose()
+            End If
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -213,8 +219,10 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemModelo" & ex.Message)
         Finally
-            If dr IsNot Nothing Then dr.Close()
-            If dr IsNot Nothing Then dr.Dispose()
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr.Dispose()
+            End If
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -266,8 +274,10 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerImpresoraCaja" & ex.Message)
         Finally
-            If dr IsNot Nothing Then dr.Close()
-            If dr IsNot Nothing Then dr.Dispose()
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr.Dispose()
+            End If
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -299,8 +309,10 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerImpresoraCaja" & ex.Message)
         Finally
-            If dr IsNot Nothing Then dr.Close()
-            If dr IsNot Nothing Then dr.Dispose()
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr.Dispose()
+            End If
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -337,8 +349,10 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsModeloImpresora" & ex.Message)
         Finally
-            If dr IsNot Nothing Then dr.Close()
-            If dr IsNot Nothing Then dr.Dispose()
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr.Dispose()
+            End If
             _accesoDatos.Dispose()
         End Try
     End Function
@@ -363,8 +377,10 @@ Public Class AdImpresora
             myLog.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: GuardarImpresoraCaja" & ex.Message)
         Finally
-            If dr IsNot Nothing Then dr.Close()
-            If dr IsNot Nothing Then dr.Dispose()
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr.Dispose()
+            End If
             _accesoDatos.Dispose()
         End Try
     End Function

@@ -1390,8 +1390,10 @@ Public Class AdOrdenDespacho
             ' The Finally block runs on success and also after the Catch has thrown. Here the
             ' reader and AccesoDatos are closed and disposed explicitly, which the other methods
             ' leave undone.
-            If _item IsNot Nothing Then _item.Close()
-            If _item IsNot Nothing Then _item.Dispose()
+            If _item IsNot Nothing Then
+                _item.Close()
+                _item.Dispose()
+            End If
             _accesoDatos.Dispose()
         End Try
 
