@@ -143,8 +143,6 @@ Public Class AdTesoreria
 
                     oAccesoDatos.EjecutarProcedimiento("USP_MODFLUJOCAJACAB")
                     If Not IsNothing(_tesoreria.TesoreriaDetalle) Then
-                        Dim oTesoreriaCab As New List(Of TesoreriaCab)
-                        oTesoreriaCab = Me.ObtenerItems(_tesoreria.IdCajaBitacora)
                         For Each _tesoreriaDet In _tesoreria.TesoreriaDetalle.FindAll(Function(x As TesoreriaDet) x.TipoPago.IdTipoPago <> Nothing)
                             ' Details are linked to the edited header's IdTesoreria.
                             _tesoreriaDet.IdTesoreria = _tesoreria.IdTesoreria
@@ -174,8 +172,6 @@ Public Class AdTesoreria
 
             oAccesoDatos.EjecutarProcedimiento("USP_MODFLUJOCAJACAB")
             If Not IsNothing(_tesoreria.TesoreriaDetalle) Then
-                Dim oTesoreriaCab As New List(Of TesoreriaCab)
-                oTesoreriaCab = Me.ObtenerItems(_tesoreria.IdCajaBitacora)
                 For Each _tesoreriaDet In _tesoreria.TesoreriaDetalle.FindAll(Function(x As TesoreriaDet) x.TipoPago.IdTipoPago <> Nothing)
                     _tesoreriaDet.IdTesoreria = _tesoreria.IdTesoreria
                     Me.GuardarDet(_tesoreriaDet)
