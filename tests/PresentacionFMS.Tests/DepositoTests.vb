@@ -15,18 +15,41 @@ Public Class DepositoTests
         Return _ctrl.ObtenerDepositos().FindAll(Function(d) d.Observacion = observacion)
     End Function
 
+    ''' <summary>
+    ''' Starts a new deposit on frm into cuenta with that cash, observation and status; returns
+    ''' the form's menu.
+    ''' </summary>
+    Private Function NuevoDeposito(ByVal frm As frmDeposito, ByVal cuenta As CuentaBanco, ByVal efectivo As String,
+                                   ByVal observacion As String, ByVal estatus As EnumEstatus.EstadoDeposito) As MenuMaestro
+        Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+        menu.mstpItemNuevo.PerformClick()
+        Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
+        Control(Of TextBox)(frm, "txtEfectivo").Text = efectivo
+        Control(Of TextBox)(frm, "txtObservaciones").Text = observacion
+        Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(estatus)
+        Return menu
+    End Function
+
+    ''' <summary>
+    ''' Adds a cheque of 50 from cuenta's bank with that number in the deposit's first line.
+    ''' </summary>
+    Private Sub AgregarCheque(ByVal frm As frmDeposito, ByVal cuenta As CuentaBanco, ByVal numero As String)
+        Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+        Confirmando(Sub()
+                        Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
+                        Editar(dg, 0, "colBanco", cuenta.Banco.Id)
+                        Editar(dg, 0, "colCheque", numero)
+                        Editar(dg, 0, "colMonto", "50")
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub frmDeposito_RegistraYProcesaUnDeposito()
         Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
         Dim observacion As String = Unico("DEPOSITO ")
         Dim numero As String = Unico("N")
         Using frm As frmDeposito = Abrir(New frmDeposito)
-            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
-            menu.mstpItemNuevo.PerformClick()
-            Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
-            Control(Of TextBox)(frm, "txtEfectivo").Text = "150"
-            Control(Of TextBox)(frm, "txtObservaciones").Text = observacion
-            Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.NoProcesado)
+            Dim menu As MenuMaestro = NuevoDeposito(frm, cuenta, "150", observacion, EnumEstatus.EstadoDeposito.NoProcesado)
             Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
 
             Dim registrado As Deposito = Depositos(observacion).Single()
@@ -54,12 +77,7 @@ Public Class DepositoTests
         Dim observacion As String = Unico("SIN NUMERO ")
         Dim mensajes As List(Of String)
         Using frm As frmDeposito = Abrir(New frmDeposito)
-            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
-            menu.mstpItemNuevo.PerformClick()
-            Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
-            Control(Of TextBox)(frm, "txtEfectivo").Text = "80"
-            Control(Of TextBox)(frm, "txtObservaciones").Text = observacion
-            Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.Procesado)
+            Dim menu As MenuMaestro = NuevoDeposito(frm, cuenta, "80", observacion, EnumEstatus.EstadoDeposito.Procesado)
             mensajes = Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
         End Using
         Assert.Contains(mensajes, Function(m) m.Contains("El N° de Deposito no puede ser vacio"))
@@ -87,22 +105,11 @@ Public Class DepositoTests
         Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
         Dim observacion As String = Unico("REINTENTO ")
         Using frm As frmDeposito = Abrir(New frmDeposito)
-            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
-            menu.mstpItemNuevo.PerformClick()
-            Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
-            Control(Of TextBox)(frm, "txtEfectivo").Text = "150"
-            Control(Of TextBox)(frm, "txtObservaciones").Text = observacion
-            Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.NoProcesado)
+            Dim menu As MenuMaestro = NuevoDeposito(frm, cuenta, "150", observacion, EnumEstatus.EstadoDeposito.NoProcesado)
             ' The save is declined; the cash is then taken out and a cheque deposited instead.
             Responder(DialogResult.No, Sub() menu.mstpItemGuardar.PerformClick())
             Control(Of TextBox)(frm, "txtEfectivo").Text = ""
-            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
-            Confirmando(Sub()
-                            Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
-                            Editar(dg, 0, "colBanco", cuenta.Banco.Id)
-                            Editar(dg, 0, "colCheque", "000456")
-                            Editar(dg, 0, "colMonto", "50")
-                        End Sub)
+            AgregarCheque(frm, cuenta, "000456")
             Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
         End Using
         Dim cheque As DetalleDeposito = New CtrlDetalleDeposito().ObtenerItems(Depositos(observacion).Single().Id).Single()
@@ -115,19 +122,8 @@ Public Class DepositoTests
         Dim cuenta As CuentaBanco = BancoTests.NuevaCuenta()
         Dim observacion As String = Unico("CHEQUE ")
         Using frm As frmDeposito = Abrir(New frmDeposito)
-            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
-            menu.mstpItemNuevo.PerformClick()
-            Control(Of ComboBox)(frm, "cmbCuenta").SelectedValue = cuenta.Id
-            Control(Of TextBox)(frm, "txtEfectivo").Text = "150"
-            Control(Of TextBox)(frm, "txtObservaciones").Text = observacion
-            Control(Of ComboBox)(frm, "cmbEstatus").SelectedValue = CInt(EnumEstatus.EstadoDeposito.NoProcesado)
-            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
-            Confirmando(Sub()
-                            Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
-                            Editar(dg, 0, "colBanco", cuenta.Banco.Id)
-                            Editar(dg, 0, "colCheque", "000123")
-                            Editar(dg, 0, "colMonto", "50")
-                        End Sub)
+            Dim menu As MenuMaestro = NuevoDeposito(frm, cuenta, "150", observacion, EnumEstatus.EstadoDeposito.NoProcesado)
+            AgregarCheque(frm, cuenta, "000123")
             Assert.Equal(200D, CDec(Control(Of Label)(frm, "lblTotalDeposito").Text))
             Confirmando(Sub() menu.mstpItemGuardar.PerformClick())
 
