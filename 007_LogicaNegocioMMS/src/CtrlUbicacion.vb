@@ -37,10 +37,10 @@ Public Class CtrlUbicacion
             Dim _idAlmacenes = From a In _lstAlmacenes
                                Where a.TipoAlmacen = EnumTipos.TipoAlmacen.Promocional
                                Select a.Id
-            ' Only locations of the first promotional warehouse are kept, even if several exist.
-            ' With no promotional warehouse, Item(0) throws ArgumentOutOfRangeException.
+            ' Locations of every promotional warehouse are kept. With no promotional warehouse the
+            ' list is empty.
             Return (From u In _lstUbicaciones
-                   Where u.IdAlmacen = _idAlmacenes.ToList.Item(0)
+                   Where _idAlmacenes.Contains(u.IdAlmacen)
                    Select u).ToList
         Catch ex As Exception
             Throw ex

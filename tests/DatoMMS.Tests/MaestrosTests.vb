@@ -75,6 +75,22 @@ Public Class MaestrosTests
     End Sub
 
     <Fact>
+    Public Sub Ubicacion_PorTipoAlmacenDaLasDeCadaAlmacenPromocional()
+        Dim ctrl As New CtrlUbicacion
+        Dim almacenes As New List(Of Almacen) From {New Almacen With {.Id = 1, .TipoAlmacen = EnumTipos.TipoAlmacen.Venta},
+                                                    New Almacen With {.Id = 2, .TipoAlmacen = EnumTipos.TipoAlmacen.Promocional},
+                                                    New Almacen With {.Id = 3, .TipoAlmacen = EnumTipos.TipoAlmacen.Promocional}}
+        Dim ubicaciones As New List(Of Ubicacion)
+        For Each id In {1, 2, 3}
+            ubicaciones.Add(New Ubicacion With {.Descripcion = "ESTANTE " & id, .IdAlmacen = id})
+        Next
+
+        Assert.Equal({"ESTANTE 2", "ESTANTE 3"}, ctrl.ObtenerItemsPorTipoAlmacen(ubicaciones, almacenes).Select(Function(u) u.Descripcion))
+        ' With no promotional warehouse there is no location to give.
+        Assert.Empty(ctrl.ObtenerItemsPorTipoAlmacen(ubicaciones, almacenes.Take(1).ToList()))
+    End Sub
+
+    <Fact>
     Public Sub Categoria_SeGuardaComoArbolConSuRuta()
         Dim ctrl As New CtrlCategoria
         Dim clase = Unico("MEDICAMENTOS")
