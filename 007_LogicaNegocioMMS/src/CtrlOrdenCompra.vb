@@ -543,13 +543,14 @@ Public Class CtrlOrdenCompra
             ' This reads _tProductos as left by the last CargarInformacionEnDatatables call,
             ' so that call must come first.
             _tProveedores = _adProducto.ObtenerProveedoresAsociados(ObtenerIdProductos(_tProductos))
+            _tSedes = _adProveedor.ObtenerSedes_table(ObtenerIdProveedores(_tProveedores))
 
             _dataSetProveedorSedes.Tables.Add(_tProveedores)
             _dataSetProveedorSedes.Tables.Add(_tSedes)
 
             Dim _relationProveedor_SedeCheck As New DataRelation("PROVEEDORSEDE",
-                                                            New DataColumn() {_dataSet.Tables("PROVEEDORES").Columns("IPROVEEDOR")},
-                                                            New DataColumn() {_dataSet.Tables("SEDES").Columns("IPROVEEDOR")}, False)
+                                                            New DataColumn() {_dataSetProveedorSedes.Tables("PROVEEDORES").Columns("IPROVEEDOR")},
+                                                            New DataColumn() {_dataSetProveedorSedes.Tables("SEDES").Columns("IPROVEEDOR")}, False)
             _dataSetProveedorSedes.Relations.Add(_relationProveedor_SedeCheck)
 
         Catch ex As Exception
@@ -615,7 +616,7 @@ Public Class CtrlOrdenCompra
 
             If _dataSetProveedorSedes.Tables.Count > 0 Then
                 For Each r As DataRow In _dataSetProveedorSedes.Tables("PROVEEDORES").Rows
-                    _itemInventroProveedor = ObtenerInventarioProductoSede(r.GetChildRows("SEDES"))
+                    _itemInventroProveedor.AddRange(ObtenerInventarioProductoSede(r.GetChildRows("PROVEEDORSEDE")))
                 Next
             End If
 
@@ -934,10 +935,11 @@ Public Class CtrlOrdenCompra
             inventarioProveedor.Proveedor.Descripcion = r.Item("PROVEEDOR")
             inventarioProveedor.Proveedor.ProductoAsociado = New EntidadNegocio.MMS.Producto
             inventarioProveedor.Proveedor.ProductoAsociado.Referencia = New EntidadNegocio.General.Referencia
-            inventarioProveedor.Proveedor.ProductoAsociado.Referencia.Descripcion = r.Item("CONEXIONPRODUCTO")
+            inventarioProveedor.Proveedor.ProductoAsociado.Referencia.Descripcion = String.Empty
             inventarioProveedor.Sede = New EntidadNegocio.CMS.Sucursal
             inventarioProveedor.Sede.Id = r.Item("ISEDE")
             inventarioProveedor.Sede.Descripcion = r.Item("SEDE")
+            _itemInventroProveedorSede.Add(inventarioProveedor)
         Next
 
         Return _itemInventroProveedorSede

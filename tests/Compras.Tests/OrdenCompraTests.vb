@@ -51,6 +51,17 @@ Public Class OrdenCompraTests
     End Sub
 
     <Fact>
+    Public Sub OrdenCompra_TrasElSugeridoDaLasSedesDeSusProveedores()
+        Dim proveedor As Proveedor = NuevoProveedor()
+        Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("LORATADINA "), 5D, 20)).Single()
+        Dim ctrl As New CtrlOrdenCompra()
+        ctrl.AgregarProductoAlDetalle(producto.ProductoID, EnumTipos.TipoOrden.Fallas, 7, 30, New List(Of OrdenCompraDet))
+
+        ' The suggested product's supplier has no branch yet, so there is none to give.
+        Assert.Empty(ctrl.ObtenerProveedorSedes())
+    End Sub
+
+    <Fact>
     Public Sub OrdenCompra2_SugeridaEntreProveedoresSeEnviaPorProveedorYSeCancelaEnElMonitor()
         Dim proveedor As Proveedor = NuevoProveedor()
         Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("IBUPROFENO "), 8D, 30)).Single()
