@@ -7,7 +7,7 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class CtrlDenominaciones
 #Region "Atributos"
-    Private _adDenominacion As AdDenominaciones
+    Private _adDenominacion As New AdDenominaciones
 #End Region
 #Region "Metodos-Privados"
     ''' <summary>

@@ -147,4 +147,17 @@ Public Class TipoPagoTests
         Assert.Equal(2D, ctrl.ObtenerItem(leida.IdDenominacion).Factor)
     End Sub
 
+    <Fact>
+    Public Sub Guardar_DenominacionSinHaberLeidoLaLista()
+        ' A controller that has listed nothing yet saves as well.
+        Dim ctrl As New CtrlDenominaciones()
+        Dim descripcion As String = Unico("MONEDA ")
+        Dim resultado As Boolean
+        ConfirmandoMensajes(Sub() resultado = ctrl.Guardar(New List(Of Denominaciones) From {
+            New Denominaciones With {.Orden = 8, .Factor = 1D, .Descripcion = descripcion,
+                                     .Status = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Habilitado}}))
+        Assert.True(resultado)
+        Assert.Contains(ctrl.ObtenerItems(), Function(d) d.Descripcion = descripcion)
+    End Sub
+
 End Class
