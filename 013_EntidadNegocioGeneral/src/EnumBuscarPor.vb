@@ -55,7 +55,7 @@ Public Class EnumBuscarPor
         NombreEstacion = 3
         Usuario = 4
         FechaCierre = 5
-        NumeroReporteZ = 5
+        NumeroReporteZ = 6
     End Enum
 
     Enum ConfiguracionTFI
