@@ -141,7 +141,7 @@ Public Class ListaPrecio
     End Function
     Private Function ObtenerMargenRentabilidad()
         Try
-            Dim rentabilidad As Integer
+            Dim rentabilidad As Decimal
             If Me.Precio = 0 Then
                 rentabilidad = 0
             Else

@@ -8,14 +8,19 @@ Public Class ListaPrecioTests
         Dim lista As New ListaPrecio With {.CostoProveedor = 80D, .Precio = 100D}
         Assert.Equal(20D, lista.MargenRent)
         Assert.Equal(0D, lista.DiferenciaRent)
-        ' The margin is kept in whole percents; the difference holds what the exact margin adds.
+        ' The margin keeps two decimals, so it differs from the exact margin by less than a cent.
         lista.CostoProveedor = 70D
         lista.Precio = 90D
-        Assert.Equal(22D, lista.MargenRent)
-        Assert.Equal(0.22D, lista.DiferenciaRent)
+        Assert.Equal(22.22D, lista.MargenRent)
+        Assert.Equal(0D, lista.DiferenciaRent)
         ' Cost above price gives a negative margin, not zero.
         lista.Precio = 50D
         Assert.Equal(-40D, lista.MargenRent)
+        ' Half a percent is kept: cost 87.5 and price 100 give 12.5, with nothing left over.
+        lista.CostoProveedor = 87.5D
+        lista.Precio = 100D
+        Assert.Equal(12.5D, lista.MargenRent)
+        Assert.Equal(0D, lista.DiferenciaRent)
         ' No cost or no price means no margin difference at all.
         lista.CostoProveedor = 0D
         Assert.Equal(0D, lista.DiferenciaRent)
