@@ -81,7 +81,7 @@ Public Class JSON
     Public Function JSONToEntity(ByVal _json As String, ByVal obj As Object) As Object
 
         Try
-            obj = JsonConvert.DeserializeAnonymousType(_json, obj)
+            obj = JsonConvert.DeserializeObject(_json, obj.GetType())
             Return obj
 
         Catch ex As Exception

@@ -134,4 +134,15 @@ Public Class ColaImpresionTests
         Assert.Equal(ultima + 1, New CtrlFactura().ObtenerItem(idFactura).NumeroFactura)
     End Sub
 
+    <Fact>
+    Public Sub JSONToEntity_DevuelveLaEntidadDelTipoDado()
+        Dim conversor As New Utilidad.JSON.JSON()
+        Dim texto As String = conversor.EntityToJSON(New ColaImpresion With {
+            .Caja = "3", .Cliente = "", .Tipo = EnumTipos.EnumTipoColaImpresion.Factura, .Numero = 41})
+        Dim leida As ColaImpresion = CType(conversor.JSONToEntity(texto, New ColaImpresion), ColaImpresion)
+        Assert.Equal("3", leida.Caja)
+        Assert.Equal(EnumTipos.EnumTipoColaImpresion.Factura, leida.Tipo)
+        Assert.Equal(41, leida.Numero)
+    End Sub
+
 End Class
