@@ -122,6 +122,7 @@ Public Class CtrlParametrosGenerales
                     Next
                     GuardarValores(_listaV)
                 Next
+                _resp = True
             End If
 
             Return _resp

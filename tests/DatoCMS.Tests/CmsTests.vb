@@ -188,7 +188,9 @@ Public Class CmsTests
         parametro.Valores = New List(Of ValoresParametros) From {
             New ValoresParametros With {.Valor = "10", .StatusReg = EnumEstatus.Edicion.Nuevo},
             New ValoresParametros With {.Valor = "20", .StatusReg = EnumEstatus.Edicion.Normal}}
-        ConfirmandoMensajes(Sub() ctrl.Guardar(New List(Of ParametrosGenerales) From {parametro}))
+        Dim guardado As Boolean
+        ConfirmandoMensajes(Sub() guardado = ctrl.Guardar(New List(Of ParametrosGenerales) From {parametro}))
+        Assert.True(guardado)
 
         Dim adValores As New AdValoresParametros
         Assert.Equal(-1, adValores.ExisteValor("10", idParametro))
