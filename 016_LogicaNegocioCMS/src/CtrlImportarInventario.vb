@@ -86,7 +86,7 @@ Public Class CtrlImportarInventario
                                        New XElement("IUBICACION", _item.Inventario.UbicacionId),
                                        New XElement("ICANTIDAD", _item.Cantidad),
                                        New XElement("IUSUARIO", Configuracion.Usuario.Codigo),
-                                       New XElement("ICANTIDAD", _item.Troquelado))
+                                       New XElement("BTROQUELADO", _item.Troquelado))
                        %>
                    </IMPORTARINV>
 

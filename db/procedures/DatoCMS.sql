@@ -403,7 +403,7 @@ END$$
 -- ---------------------------------------------------------------- inventory import
 
 -- <IMPORTARINV><INVENTARIO><IPRODUCTO/><NCOSTOBRUTO/><NCOSTONETO/><VLOTE/><DFECHAEXP/><IUBICACION/>
--- <ICANTIDAD/><IUSUARIO/><ICANTIDAD/></INVENTARIO>...</IMPORTARINV> (the second ICANTIDAD says whether
+-- <ICANTIDAD/><IUSUARIO/><BTROQUELADO/></INVENTARIO>...</IMPORTARINV> (BTROQUELADO says whether
 -- the lot is die-cut): each product's lot is made or updated, and its quantity enters the
 -- location as an inventory adjustment (origin 87).
 DROP PROCEDURE IF EXISTS USP_IMPORTARINVENTARIO$$
@@ -424,11 +424,11 @@ BEGIN
         INSERT INTO LOTE (IPRODUCTO, VLOTE, DFECHAEXP, NCOSTO, BTROQUELADO)
         VALUES (v_producto, v_vlote, COALESCE(STR_TO_DATE(v_fecha, '%d/%m/%Y'), STR_TO_DATE(v_fecha, '%Y-%m-%d')),
                 COALESCE(NULLIF(ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'NCOSTONETO')), ''), 0),
-                LOWER(ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'ICANTIDAD[2]'))) IN ('true', '1'))
+                LOWER(ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'BTROQUELADO'))) IN ('true', '1'))
         ON DUPLICATE KEY UPDATE DFECHAEXP = VALUES(DFECHAEXP), NCOSTO = VALUES(NCOSTO), BTROQUELADO = VALUES(BTROQUELADO);
         SELECT ILOTE INTO v_lote FROM LOTE WHERE IPRODUCTO = v_producto AND VLOTE = v_vlote;
         CALL USP_MMS_MOVERINVENTARIO(v_producto, v_lote, ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'IUBICACION')),
-                                     ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'ICANTIDAD[1]')), 87, 0,
+                                     ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'ICANTIDAD')), 87, 0,
                                      NULLIF(ExtractValue(p_IMPORTARINV_XML, CONCAT(v_nodo, 'IUSUARIO')), ''));
         SET i = i + 1;
     END WHILE;

@@ -214,6 +214,8 @@ Public Class CmsTests
             .Detalle = New List(Of ProductoDet), .Categoria = New Categoria, .Fabricante = New Fabricante,
             .Proveedores = New List(Of EntidadNegocio.MMS.Proveedor), .Atributos = New List(Of Atributo), .Iva = New Iva,
             .Genericos = New List(Of Producto)}
+        ' A die-cut product: its lot is stored as die-cut.
+        producto.Atributos.Add(New Atributo With {.Descripcion = "Troquelado", .TipoDato = EnumTipos.TipoDato.B, .Valor = "1"})
         producto.Inventario.UbicacionId = 1
         producto.Inventario.LoteCodigo = "L" & codigo
         producto.Inventario.LoteFechaExpiracion = "31/01/2030"
@@ -229,12 +231,13 @@ Public Class CmsTests
         Assert.Equal({1}, avance)
         Assert.NotEqual(0, producto.Id)
         Dim existencia As Dictionary(Of String, Object) = Fila(
-            "SELECT L.VLOTE, L.DFECHAEXP, L.NCOSTO, I.ICANTIDAD FROM LOTE L JOIN INVENTARIO I ON I.ILOTE = L.ILOTE " &
+            "SELECT L.VLOTE, L.DFECHAEXP, L.NCOSTO, L.BTROQUELADO, I.ICANTIDAD FROM LOTE L JOIN INVENTARIO I ON I.ILOTE = L.ILOTE " &
             "WHERE L.IPRODUCTO = @p0 AND I.IUBICACION = 1", producto.Id)
         Assert.Equal("L" & codigo, existencia("VLOTE"))
         Assert.Equal(New Date(2030, 1, 31), CDate(existencia("DFECHAEXP")))
         Assert.Equal(3.5D, CDec(existencia("NCOSTO")))
         Assert.Equal(12, CInt(existencia("ICANTIDAD")))
+        Assert.True(CBool(existencia("BTROQUELADO")))
 
         Dim sinCodigo As New Producto With {.Codigo = "X" & codigo, .Descripcion = "X", .CodigoBarras = " "}
         Assert.Throws(Of Exception)(Function() ctrl.Guardar(New List(Of Producto) From {sinCodigo}))
