@@ -524,7 +524,7 @@ Partial Public Class AdRestore
                     stMensaje = "El cliente proporcionado al servicio web, no esta registrado para OBVARIA"
                 ElseIf Respuesta = "5" Then
                     stMensaje = "El Token no es valido: Autenticacion Fallida"
-                ElseIf Respuesta.Substring(0, 5) = "ERROR" Then
+                ElseIf Left(Respuesta, 5) = "ERROR" Then
                     stMensaje = Respuesta.ToString
                 Else
                     stMensaje = Respuesta.ToString

@@ -327,6 +327,9 @@ Public Class CmsTests
             Assert.Equal("Exitoso", ctrl.MarcarCliente(7, claves))
             Assert.Equal("{""CodCliente"":""7"",""CLIENTES"":{""CLIENTE"":[{""NUMERO"":""" & id & """},{""NUMERO"":""" & id + 1 & """}]}}",
                          central.Recibidos("MarcarCliente"))
+            ' A short reply that is no code comes back as the server gave it.
+            central.Responder("MarcarCliente", 200, "12")
+            Assert.Equal("12", ctrl.MarcarCliente(7, claves))
 
             ' The next page is empty: the service answers 204 and the table is reported synchronised.
             central.Responder("ObtenerCliente", 204, "")
