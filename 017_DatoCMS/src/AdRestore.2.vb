@@ -103,7 +103,7 @@ Partial Public Class AdRestore
                                     New XAttribute("IPROVEEDOR", CType(eLe.Element("IPROVEEDOR").Value, Integer)),
                                     New XAttribute("VREFERENCIA", eLe.Element("VREFERENCIA").Value),
                                     New XAttribute("VDESCRIPCION", eLe.Element("VDESCRIPCION").Value),
-                                    New XAttribute("NSALDO", CType(eLe.Element("NSALDO").Value, Decimal)),
+                                    New XAttribute("NSALDO", CType(eLe.Element("NSALDO"), Decimal)),
                                     New XAttribute("ILOCALIDAD", CType(eLe.Element("ILOCALIDAD").Value, Integer)),
                                     New XAttribute("VDIRECCION", eLe.Element("VDIRECCION").Value),
                                     New XAttribute("BSYS", CType(eLe.Element("BSYS").Value, Integer)),

@@ -365,6 +365,28 @@ Public Class CmsTests
     End Sub
 
     <Fact>
+    Public Sub Restore_Proveedores_ElSaldoDelServidorSeLeeIgualBajoUnaCulturaDeComaDecimal()
+        Using central As New ServidorCentral
+            UsarServidorCentral(central.Url, central.Url)
+            central.Responder("ObtenerProveedor", 200,
+                "{""PROVEEDOR"":[{""IIDENTIFICADOR"":7,""IPROVEEDOR"":5,""VREFERENCIA"":""J1"",""VDESCRIPCION"":""DROGUERIA"",""NSALDO"":1234.5,""ILOCALIDAD"":3," &
+                """VDIRECCION"":""CALLE 1"",""BSYS"":0,""TCONTRIBUYENTE"":1,""DACTREG"":""2024-05-01T10:00:00"",""BACTIVO"":1}]}")
+            Dim coma As Globalization.CultureInfo = CType(Globalization.CultureInfo.InvariantCulture.Clone(), Globalization.CultureInfo)
+            coma.NumberFormat.NumberDecimalSeparator = ","
+            coma.NumberFormat.NumberGroupSeparator = "."
+            Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Dim pagina As XElement
+            Threading.Thread.CurrentThread.CurrentCulture = coma
+            Try
+                pagina = New CtrlRestore().XmlProveedor(1, 7, 100, "Restore")
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = cultura
+            End Try
+            Assert.Equal(1234.5D, CDec(Assert.Single(pagina.Elements).Attribute("NSALDO")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Restore_RespuestasDelServicioSinDatos_QuedanEnResult()
         Using central As New ServidorCentral
             UsarServidorCentral(central.Url, central.Url)
