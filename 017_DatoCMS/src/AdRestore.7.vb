@@ -315,7 +315,7 @@ Partial Public Class AdRestore
                                     New XAttribute("NPRECIONETO", CType(eLeDet.Element("NPRECIONETO").Value, Decimal)),
                                     New XAttribute("NMONTONETO", CType(eLeDet.Element("NMONTONETO").Value, Decimal)),
                                     New XAttribute("BACTIVO_DET", CType(eLeDet.Element("BACTIVO_DET").Value, Integer)),
-                                    IIf(IsNothing(eLeDet.Element("DESCUENTOS")), Nothing, ConvertirListaOrdenCompraConDescuentoToXML(eLeDet.Element("DESCUENTOS")))
+                                    If(IsNothing(eLeDet.Element("DESCUENTOS")), Nothing, ConvertirListaOrdenCompraConDescuentoToXML(eLeDet.Element("DESCUENTOS")))
                                 ))
                         )
                     ))

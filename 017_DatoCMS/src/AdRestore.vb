@@ -187,8 +187,8 @@ Partial Public Class AdRestore
                                             New XAttribute("NMONTONETO", CType(eLeDet.Element("NMONTONETO").Value, Decimal)),
                                             New XAttribute("BTROQUELADO", CType(eLeDet.Element("BTROQUELADO").Value, Integer)),
                                             New XAttribute("BACTIVO_DET", CType(eLeDet.Element("BACTIVO_DET").Value, Integer)),
-                                            IIf(IsNothing(eLeDet.Element("DESCUENTOS")), Nothing, ConvertirListaCompraConDescuentoToXML(eLeDet.Element("DESCUENTOS"))),
-                                            IIf(IsNothing(eLeDet.Element("LOTES")), Nothing, ConvertirListaCompraConLoteToXML(eLeDet.Element("LOTES")))
+                                            If(IsNothing(eLeDet.Element("DESCUENTOS")), Nothing, ConvertirListaCompraConDescuentoToXML(eLeDet.Element("DESCUENTOS"))),
+                                            If(IsNothing(eLeDet.Element("LOTES")), Nothing, ConvertirListaCompraConLoteToXML(eLeDet.Element("LOTES")))
                                         )
                                     )
                         )

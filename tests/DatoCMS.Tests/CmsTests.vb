@@ -387,6 +387,36 @@ Public Class CmsTests
     End Sub
 
     <Fact>
+    Public Sub Restore_Compras_YOrdenes_UnDetalleSinDescuentosOSinLotesSeConvierte()
+        Using central As New ServidorCentral
+            UsarServidorCentral(central.Url, central.Url)
+            Dim detalle As String = """ICOMPRA"":3,""IORDENCOMPRA"":-1,""IPRODUCTO"":4,""ICANTIDADFAC"":2,""ICANTIDADREC"":2,""ICANTIDADDEV"":0," &
+                """NCOSTOBRUTO"":10,""NCOSTONETO"":9,""BGRAVADO"":1,""NALICUOTA"":16,""NMONTOALICUOTA"":2.88,""NMONTONETO"":18,""BTROQUELADO"":0,""BACTIVO_DET"":1"
+            central.Responder("ObtenerCompra", 200,
+                "{""COMPRA"":{""IIDENTIFICADOR"":7,""ICOMPRA"":3,""IFACTURA"":100,""ICONTROL"":200,""IPROVEEDOR"":5,""IENTIDAD"":1,""TESTATUS"":1," &
+                """NMONTOTOTAL"":38.88,""NMONTOGRAVADO"":36,""NMONTOEXENTO"":0,""NMONTOALICUOTA"":2.88,""DFECHAFAC"":""2024-05-01T00:00:00""," &
+                """DFECHAING"":""2024-05-02T00:00:00"",""BACTIVO"":1,""DACTREG"":""2024-05-02T10:00:00"",""DETALLES"":{""DETALLE"":[" &
+                "{""ICOMPRADET"":1," & detalle & ",""LOTES"":{""LOTE"":{""ICOMPRADET"":1,""ILOTE"":8,""ICANTIDAD"":2,""BACTIVO_LOT"":1}}}," &
+                "{""ICOMPRADET"":2," & detalle & ",""DESCUENTOS"":{""DESCUENTO"":{""ICOMPRADET"":2,""IDESCUENTO"":1,""NDESCUENTO"":5,""IEMPAQUE"":0,""BLINEAL"":1,""BGLOBAL"":0,""BACTIVO_DES"":1}}}]}}}")
+            central.Responder("ObtenerOrdenCompra", 200,
+                "{""ORDEN"":{""IIDENTIFICADOR"":7,""IORDENCOMPRA"":6,""IPROVEEDOR"":5,""IENTIDAD"":1,""TESTATUS"":1,""NMONTO"":18,""DFECHA"":""2024-05-01T00:00:00""," &
+                """DACTREG"":""2024-05-01T10:00:00"",""BACTIVO"":1,""DETALLES"":{""DETALLE"":{""IPRODUCTO"":4,""ICANTIDAD"":2,""IDIAS"":0,""ICANTIDADSUGERIDA"":2," &
+                """ICANTIDADRECIBIDA"":0,""NPRECIOBRUTO"":10,""NPRECIONETO"":9,""NMONTONETO"":18,""BACTIVO_DET"":1}}}}")
+            Dim ctrl As New CtrlRestore
+
+            Dim detalles As List(Of XElement) = Assert.Single(ctrl.XmlCompra(1, 7, 100, "Restore").Elements).Element("DETALLES").Elements.ToList
+            Assert.Equal(2, detalles.Count)
+            Assert.Null(detalles(0).Element("DESCUENTOS"))
+            Assert.Equal("8", Assert.Single(detalles(0).Element("LOTES").Elements).@ILOTE)
+            Assert.Equal("5", Assert.Single(detalles(1).Element("DESCUENTOS").Elements).@NDESCUENTO)
+            Assert.Null(detalles(1).Element("LOTES"))
+            Dim orden As XElement = Assert.Single(Assert.Single(ctrl.XmlOrdenCompra(1, 7, 100, "Restore").Elements).Element("DETALLES").Elements)
+            Assert.Equal("4", orden.@IPRODUCTO)
+            Assert.Null(orden.Element("DESCUENTOS"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Restore_RespuestasDelServicioSinDatos_QuedanEnResult()
         Using central As New ServidorCentral
             UsarServidorCentral(central.Url, central.Url)
