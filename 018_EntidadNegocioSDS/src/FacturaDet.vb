@@ -360,13 +360,12 @@ Public Class FacturaDet
         End Get
     End Property
     ''' <summary>
-    ''' This mixes two nets. Cantidad * PrecioNeto uses the rounded per-unit discount, while
-    ''' Impuesto uses MontoNeto. In the example, Descuento 0.11 and PrecioNeto 0.94 give 2.82, plus
-    ''' Impuesto 0.45, so MontoTotal is 3.27 while MontoNeto + Impuesto is 3.28.
+    ''' The line's net plus the tax taken on that same net, as the invoice totals add them: 2.83 +
+    ''' 0.45 = 3.28 in the example.
     ''' </summary>
     Public ReadOnly Property MontoTotal() As Decimal
         Get
-            Return decimal.Round(Cantidad * PrecioNeto + Impuesto, 2, MidpointRounding.AwayFromZero)
+            Return decimal.Round(MontoNeto + Impuesto, 2, MidpointRounding.AwayFromZero)
         End Get
     End Property
     Public ReadOnly Property Impuesto() As Decimal
@@ -414,8 +413,8 @@ Public Class FacturaDet
     End Property
 
     ''' <summary>
-    ''' Same per-unit basis as MontoTotal, but driven by CantDevolver; it is 0 when CantDevolver is
-    ''' 0. With CantDevolver 2 the example gives 1.88 + 0.30 = 2.18.
+    ''' Per-unit basis (CantDevolver * PrecioNeto) plus ImpuestoDevolucion; it is 0 when
+    ''' CantDevolver is 0. With CantDevolver 2 the example gives 1.88 + 0.30 = 2.18.
     ''' </summary>
     Public ReadOnly Property MontoTotalDevolucion() As Decimal
         Get

@@ -156,6 +156,29 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub Venta_ElTotalDeLaLineaEsSuNetoMasSuImpuesto()
+        Dim producto As Producto = ProductoEnVenta(1.05D, 10)
+        Dim forma As frmPuntoVentaNew = Venta(EnumTipos.TipoModoPuntodeVenta.ModoVenta)
+        Try
+            Buscar(forma, producto.CodigoBarras, Keys.Enter)
+            Control(Of Presentacion.Plantilla.MenuInsertarSuprimir)(forma, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick()
+            Dim detalle As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            Editar(detalle, 0, "Cantidad", 3)
+            Responder(DialogResult.OK, Sub() Campo(Of ToolStripMenuItem)(forma, "CambiarDescuentoToolStripMenuItem").PerformClick(),
+                      Sub(prompt) Contestar(prompt, "10"))
+
+            ' 3 x 1.05 is 3.15, less 10% (0.32) is 2.83, plus 16% tax (0.45): 3.28, on the line as
+            ' in the total to pay.
+            Dim linea As FacturaDet = CType(Assert.Single(detalle.Rows.Cast(Of DataGridViewRow)()).DataBoundItem, FacturaDet)
+            Assert.Equal({2.83D, 0.45D}, {linea.MontoNeto, linea.Impuesto})
+            Assert.Equal(3.28D, CDec(detalle.Rows(0).Cells("Total").Value))
+            Assert.Equal(Format(3.28D, "###,###0.00"), Control(Of Label)(forma, "lblTotalAPagar").Text)
+        Finally
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Venta_EnCajaQueImprimeTicketsPoneSuNotaDeEntregaEnColaYSeImprime()
         ' The register takes a ticket printer, as frmImpresoraTiquera and the register screen save them.
         Dim tiqueras As New LogicaNegocio.RALBETO.CtrlImpresoraTiquera()
