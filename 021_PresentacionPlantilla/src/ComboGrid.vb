@@ -394,7 +394,7 @@ Public Class ComboGrid
             .AutomaticDelay = delay
             .IsBalloon = True
             .ToolTipIcon = ToolTipIcon.Info
-            .ToolTipTitle = dg(m_Columna, dg.CurrentRow.Index).Value.ToString()
+            .ToolTipTitle = Convert.ToString(dg(m_Columna, dg.CurrentRow.Index).Value)
             .SetToolTip(Me.m_ComboBox, Detalle)
         End With
 
