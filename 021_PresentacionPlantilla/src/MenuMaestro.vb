@@ -104,13 +104,13 @@ Public Class MenuMaestro
                 Me.mstpItemEliminar.Enabled = False
                 Me.mstpItemCancelar.Enabled = False
             ' Unlike Modificar, this leaves Nuevo and Buscar available, and it opens Eliminar
-            ' while keeping Modificar off.
+            ' (unless locked) while keeping Modificar off.
             Case AccionMenu.Editar
                 If Me.mstpItemNuevo.Tag <> "N" Then Me.mstpItemNuevo.Enabled = True
                 If Me.mstpItemBuscar.Tag <> "N" Then Me.mstpItemBuscar.Enabled = True
                 Me.mstpItemModificar.Enabled = False
                 Me.mstpItemGuardar.Enabled = True
-                Me.mstpItemEliminar.Enabled = True
+                If Me.mstpItemEliminar.Tag <> "N" Then Me.mstpItemEliminar.Enabled = True
                 Me.mstpItemCancelar.Enabled = True
         End Select
     End Sub

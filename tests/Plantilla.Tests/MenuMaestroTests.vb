@@ -105,6 +105,11 @@ Public Class MenuMaestroTests
         menu.ControlBotonesMenu(MenuMaestro.AccionMenu.Buscar)
         Assert.True(Boton(menu, "mstpItemModificar").Enabled)
         Assert.False(Boton(menu, "mstpItemEliminar").Enabled)
+
+        ' Editar, as frmRecepcionMercancia2 calls it on Modificar, opens Guardar but not a locked Eliminar.
+        menu.ControlBotonesMenu(MenuMaestro.AccionMenu.Editar)
+        Assert.True(Boton(menu, "mstpItemGuardar").Enabled)
+        Assert.False(Boton(menu, "mstpItemEliminar").Enabled)
     End Sub
 
 End Class
