@@ -242,7 +242,7 @@ Public Class FrmPlantilla
                 Dim txtbox As TextBox = CType(_obj, TextBox)
 
                 'Control de Solo Lectura
-                If ObjetosControlados.VerificarPermiso(ensamblado & txtbox.Name, TipoAcceso.Modificacion) = 1 Then
+                If ObjetosControlados.VerificarPermiso(ensamblado & txtbox.Name, TipoAcceso.Modificacion) = 2 Then
 
                     txtbox.ReadOnly = True
                 End If
@@ -264,7 +264,7 @@ Public Class FrmPlantilla
                 For Each col As DataGridViewColumn In dtgrid.Columns
 
                     'Control de Visibilidad
-                    If ObjetosControlados.VerificarPermiso(ensamblado & col.Name, TipoAcceso.Visibilidad) = 1 Then
+                    If ObjetosControlados.VerificarPermiso(ensamblado & col.Name, TipoAcceso.Visibilidad) = 2 Then
                         col.Visible = False
                     End If
 

@@ -1,7 +1,9 @@
 ''' <summary>
 ''' A MenuMaestro bar on a master form, wired as the master screens wire it (frmUsuario): the
 ''' function keys reach the bar through TeclaPresionada, Nuevo opens a record, Guardar saves it
-''' through 010 and the bar follows each step with ControlBotonesMenu.
+''' through 010 and the bar follows each step with ControlBotonesMenu. Beside it, what such forms
+''' take from the template too: FrmPlantilla's field permissions, MenuFiltro's keys and the tree
+''' helper.
 ''' </summary>
 Public Class MenuMaestroTests
 
@@ -110,6 +112,38 @@ Public Class MenuMaestroTests
         menu.ControlBotonesMenu(MenuMaestro.AccionMenu.Editar)
         Assert.True(Boton(menu, "mstpItemGuardar").Enabled)
         Assert.False(Boton(menu, "mstpItemEliminar").Enabled)
+    End Sub
+
+    ''' <summary>
+    ''' FrmPlantilla's check of a screen's fields on Load, each field's permissions as
+    ''' ObjetosControlados answers them (1 granted, 2 denied): a granted box stays editable and a
+    ''' granted grid column shown; a denied box is locked and a denied column hidden.
+    ''' </summary>
+    <Fact>
+    Public Sub FrmPlantilla_CamposControlados_SoloSeBloqueanAlNegarElPermiso()
+        Dim f As New FrmPlantilla With {.Name = "FrmCampos" & Guid.NewGuid().ToString("N").Substring(0, 10).ToUpper}
+        Dim txtPermitido As New TextBox With {.Name = "txtPermitido"}
+        Dim txtNegado As New TextBox With {.Name = "txtNegado", .Top = 30}
+        Dim dgDatos As New DataGridView With {.Name = "dgDatos", .Top = 60}
+        dgDatos.Columns.Add("colPermitida", "Permitida")
+        dgDatos.Columns.Add("colNegada", "Negada")
+        f.Controls.AddRange(New Control() {txtPermitido, txtNegado, dgDatos})
+        For Each campo As KeyValuePair(Of String, Boolean) In New Dictionary(Of String, Boolean) From {
+                {"txtPermitido", True}, {"txtNegado", False}, {"colPermitida", True}, {"colNegada", False}}
+            Dim objeto As New ObjetoControlado
+            objeto.ListaOperaciones.Add(New OperacionControlada("Modificacion", campo.Value, True))
+            objeto.ListaOperaciones.Add(New OperacionControlada("Visibilidad", campo.Value, True))
+            ObjetosControlados.Adicionar(f.Name & campo.Key, objeto)
+        Next
+
+        MostrarDialogo(f,
+            Sub()
+                Assert.False(txtPermitido.ReadOnly)
+                Assert.True(txtNegado.ReadOnly)
+                Assert.True(dgDatos.Columns("colPermitida").Visible)
+                Assert.False(dgDatos.Columns("colNegada").Visible)
+                f.Close()
+            End Sub)
     End Sub
 
 End Class
