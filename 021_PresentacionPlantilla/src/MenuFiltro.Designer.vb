@@ -75,7 +75,7 @@ Partial Class MenuFiltro
         Me.mstpItemEliminar.MergeAction = System.Windows.Forms.MergeAction.Insert
         Me.mstpItemEliminar.Name = "mstpItemEliminar"
         Me.mstpItemEliminar.Size = New System.Drawing.Size(63, 22)
-        Me.mstpItemEliminar.Text = "(Esc)"
+        Me.mstpItemEliminar.Text = "(F11)"
         Me.mstpItemEliminar.ToolTipText = "Eliminar"
         '
         'MenuFiltro

@@ -146,4 +146,25 @@ Public Class MenuMaestroTests
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' MenuFiltro (frmFiltro's bar): the key each button shows in its label raises that button's
+    ''' event.
+    ''' </summary>
+    <Fact>
+    Public Sub MenuFiltro_CadaBoton_RespondeALaTeclaDeSuEtiqueta()
+        Dim menu As New MenuFiltro
+        Dim teclas As New Dictionary(Of String, Keys) From {
+            {"(F10)", Keys.F10}, {"(F11)", Keys.F11}, {"(F12)", Keys.F12}, {"(Esc)", Keys.Escape}}
+        Dim pulsado As Object = Nothing
+        AddHandler menu.MenuAceptar, Sub(s, e) pulsado = s
+        AddHandler menu.MenuCancelar, Sub(s, e) pulsado = s
+        AddHandler menu.MenuEliminar, Sub(s, e) pulsado = s
+
+        For Each boton As ToolStripItem In {menu.mstpItemAceptar, menu.mstpItemCancelar, menu.mstpItemEliminar}
+            pulsado = Nothing
+            menu.TeclaPresionada(teclas(boton.Text.Trim()))
+            Assert.Same(boton, pulsado)
+        Next
+    End Sub
+
 End Class
