@@ -762,9 +762,9 @@ Public Class UtilidadPlantilla
         For Each _treeNode As TreeNode In coleccionNodos
             ' Only the direct children of the collection are searched. A match returns the
             ' existing node unchanged, and the new text, tag, check state and image are dropped.
-            ' In VB, Nothing and "" compare equal, so a call without nameNode returns the first
-            ' unnamed node.
-            If _treeNode.Name = nodeNew.Name Then
+            ' A call without nameNode searches nothing (Nothing and "" compare equal in VB, so
+            ' it would find the first unnamed node) and always adds its node.
+            If nameNode IsNot Nothing AndAlso _treeNode.Name = nodeNew.Name Then
                 Return _treeNode
             End If
         Next

@@ -167,4 +167,22 @@ Public Class MenuMaestroTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' AgregarNodoEnArbol (frmCategoria's tree): a node named as one already in the collection is
+    ''' that node, and each node added without a name is a node of its own.
+    ''' </summary>
+    <Fact>
+    Public Sub AgregarNodoEnArbol_NodosSinNombre_SeAgreganTodos()
+        Dim arbol As New TreeView
+        Dim clase As TreeNode = UtilidadPlantilla.AgregarNodoEnArbol("CLASE", arbol.Nodes, "CLASE")
+        Assert.Same(clase, UtilidadPlantilla.AgregarNodoEnArbol("CLASE", arbol.Nodes, "CLASE"))
+
+        UtilidadPlantilla.AgregarNodoEnArbol("PRIMERO", arbol.Nodes, tagNode:=1)
+        Dim segundo As TreeNode = UtilidadPlantilla.AgregarNodoEnArbol("SEGUNDO", arbol.Nodes, tagNode:=2)
+
+        Assert.Equal({"CLASE", "PRIMERO", "SEGUNDO"}, arbol.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+        Assert.Equal("SEGUNDO", segundo.Text)
+        Assert.Equal(2, segundo.Tag)
+    End Sub
+
 End Class
