@@ -3,7 +3,7 @@ Imports Dato.General
 Imports EntidadNegocio.General
 Imports EntidadNegocio.RALBETO
 Public Class CtrlTipoGasto
-    Private _adAtributo As AdAtributo
+    Private _adAtributo As New AdAtributo
 
     ''' <summary>
     ''' Throws instead of returning False when any description is empty. VB's = operator also treats

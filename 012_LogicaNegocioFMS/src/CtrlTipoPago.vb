@@ -6,7 +6,7 @@ Imports Dato.FMS
 Public Class CtrlTipoPago
 
 #Region "Atributos"
-    Private _adtipopago As AdTipoPago
+    Private _adtipopago As New AdTipoPago
 #End Region
 
 #Region "Propiedades"

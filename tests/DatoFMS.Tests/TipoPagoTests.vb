@@ -12,8 +12,6 @@ Public Class TipoPagoTests
     Private ReadOnly _ctrl As New CtrlTipoPago()
 
     Private Function CrearForma(ByVal descripcion As String) As TipoPago
-        ' The screens load the list first; Guardar saves through the data object that load made.
-        _ctrl.ObtenerItems()
         Dim forma As New TipoPago With {.Descripcion = descripcion, .Banco = True, .Documento = True,
                                         .Status = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.NuevoRegistro}
         Dim resultado As Boolean
@@ -148,8 +146,8 @@ Public Class TipoPagoTests
     End Sub
 
     <Fact>
-    Public Sub Guardar_DenominacionSinHaberLeidoLaLista()
-        ' A controller that has listed nothing yet saves as well.
+    Public Sub Guardar_SinHaberLeidoLaLista()
+        ' A controller that has listed nothing yet saves as well: denominations, payment forms (CrearForma) and expense types.
         Dim ctrl As New CtrlDenominaciones()
         Dim descripcion As String = Unico("MONEDA ")
         Dim resultado As Boolean
@@ -158,6 +156,14 @@ Public Class TipoPagoTests
                                      .Status = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Habilitado}}))
         Assert.True(resultado)
         Assert.Contains(ctrl.ObtenerItems(), Function(d) d.Descripcion = descripcion)
+        ' A new expense type controller too.
+        Dim gastos As New CtrlTipoGasto()
+        Dim gasto As String = Unico("PAPELERIA ")
+        ConfirmandoMensajes(Sub() resultado = gastos.Guardar(New List(Of Atributo) From {
+            New Atributo With {.IdPadre = EnumTipos.TipoLista.TipoGasto, .Atributo = Unico("FS_"),
+                               .Descripcion = gasto, .Edicion = EnumEstatus.Edicion.NuevoRegistro}}))
+        Assert.True(resultado)
+        Assert.Contains(gastos.ObtenerItems(EnumTipos.TipoLista.TipoGasto, "FS_", String.Empty), Function(a) a.Descripcion = gasto)
     End Sub
 
 End Class
