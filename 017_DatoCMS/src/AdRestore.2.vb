@@ -32,7 +32,7 @@ Partial Public Class AdRestore
                     From eLeDes In xML.Elements Select
                         (New XElement("DESCUENTO",
                                 New XAttribute("IDESCUENTO", CType(eLeDes.Element("IDESCUENTO").Value, Integer)),
-                                New XAttribute("NDESCUENTO", CType(eLeDes.Element("NDESCUENTO").Value, Decimal)),
+                                New XAttribute("NDESCUENTO", CType(eLeDes.Element("NDESCUENTO"), Decimal)),
                                 New XAttribute("BACTIVO_DES", CType(eLeDes.Element("BACTIVO_DES").Value, Integer))
                         )))
         Catch ErrorUso As ArgumentNullException

@@ -641,7 +641,7 @@ Public Class frmSincronizacion
                                 _ctrlRestore.SincronizarClientes(_row.Item("ICLIENTE"), _
                                                                  _row.Item("VREFERENCIA"), _
                                                                  _row.Item("VDESCRIPCION"), _
-                                                                 _row.Item("NSALDO"), _
+                                                                 Xml.XmlConvert.ToDecimal(_row.Item("NSALDO")), _
                                                                  _row.Item("IGRUPO"), _
                                                                  _row.Item("ILOCALIDAD"), _
                                                                  _row.Item("VDIRECCION"), _
@@ -755,7 +755,7 @@ Public Class frmSincronizacion
                                 _ctrlRestore.SincronizarProveedor(_row.Item("IPROVEEDOR"),
                                                               _row.Item("VREFERENCIA"),
                                                               _row.Item("VDESCRIPCION"),
-                                                              _row.Item("NSALDO"),
+                                                              Xml.XmlConvert.ToDecimal(_row.Item("NSALDO")),
                                                               _row.Item("ILOCALIDAD"),
                                                               _row.Item("VDIRECCION"),
                                                               _row.Item("BSYS"),
@@ -767,7 +767,7 @@ Public Class frmSincronizacion
                                 _ctrlRestore.SincronizarProveedor(_row.Item("IPROVEEDOR"),
                                                               _row.Item("VREFERENCIA"),
                                                               _row.Item("VDESCRIPCION"),
-                                                              _row.Item("NSALDO"),
+                                                              Xml.XmlConvert.ToDecimal(_row.Item("NSALDO")),
                                                               _row.Item("ILOCALIDAD"),
                                                               _row.Item("VDIRECCION"),
                                                               _row.Item("BSYS"),
@@ -1019,7 +1019,7 @@ Public Class frmSincronizacion
                                 _ctrlRestore.SincronizarInventario(_row.Item("IUBICACION"),
                                                                _row.Item("IPRODUCTO"),
                                                                _row.Item("ILOTE"),
-                                                               _row.Item("NPRECIO"),
+                                                               Xml.XmlConvert.ToDecimal(_row.Item("NPRECIO")),
                                                                _row.Item("IINVENTARIO"),
                                                                _row.Item("ICANTIDAD"),
                                                                _row.Item("IRESERVADO"),
@@ -1158,10 +1158,10 @@ Public Class frmSincronizacion
                                                             _row.Item("ILOCALIDAD"),
                                                             _row.Item("VDIRECCION"),
                                                             _row.Item("DFECHA"),
-                                                            _row.Item("NMONTOTOTAL"),
-                                                            _row.Item("NMONTOGRAVADO"),
-                                                            _row.Item("NMONTOEXENTO"),
-                                                            _row.Item("NMONTOALICUOTA"),
+                                                            Xml.XmlConvert.ToDecimal(_row.Item("NMONTOTOTAL")),
+                                                            Xml.XmlConvert.ToDecimal(_row.Item("NMONTOGRAVADO")),
+                                                            Xml.XmlConvert.ToDecimal(_row.Item("NMONTOEXENTO")),
+                                                            Xml.XmlConvert.ToDecimal(_row.Item("NMONTOALICUOTA")),
                                                             _row.Item("ICAJABITACORA"),
                                                             _row.Item("BACTIVO"),
                                                             Now.Date,
@@ -1290,10 +1290,10 @@ Public Class frmSincronizacion
                                                             _row.Item("ILOCALIDAD"),
                                                             _row.Item("VDIRECCION"),
                                                             _row.Item("DFECHA"),
-                                                            _row.Item("NMONTOTOTAL"),
-                                                            _row.Item("NMONTOGRAVADO"),
-                                                            _row.Item("NMONTOEXENTO"),
-                                                            _row.Item("NMONTOALICUOTA"),
+                                                            Xml.XmlConvert.ToDecimal(_row.Item("NMONTOTOTAL")),
+                                                            Xml.XmlConvert.ToDecimal(_row.Item("NMONTOGRAVADO")),
+                                                            Xml.XmlConvert.ToDecimal(_row.Item("NMONTOEXENTO")),
+                                                            Xml.XmlConvert.ToDecimal(_row.Item("NMONTOALICUOTA")),
                                                             _row.Item("ICAJABITACORA"),
                                                             _row.Item("VOBSERVACION"),
                                                             _row.Item("BACTIVO"),
@@ -1403,7 +1403,7 @@ Public Class frmSincronizacion
 
                             If Not IsNothing(_Detalle) Then
                                 'inserta las ordenes, recibe el detalle para hacer los inserts
-                                _ctrlRestore.SincronizarOrdenCompra(_row.Item("IORDENCOMPRA"), _row.Item("IPROVEEDOR"), _row.Item("IENTIDAD"), _row.Item("TESTATUS"), _row.Item("NMONTO"), _row.Item("DFECHA"), _row.Item("BACTIVO"), Now.Date, _Detalle)
+                                _ctrlRestore.SincronizarOrdenCompra(_row.Item("IORDENCOMPRA"), _row.Item("IPROVEEDOR"), _row.Item("IENTIDAD"), _row.Item("TESTATUS"), Xml.XmlConvert.ToDecimal(_row.Item("NMONTO")), _row.Item("DFECHA"), _row.Item("BACTIVO"), Now.Date, _Detalle)
                                 pbarRestauracion.Value = i
                                 i += 1
                                 Application.DoEvents()
@@ -1518,10 +1518,10 @@ Public Class frmSincronizacion
                                                                _row.Item("IPROVEEDOR"),
                                                                _row.Item("IENTIDAD"),
                                                                _row.Item("TESTATUS"),
-                                                               _row.Item("NMONTOTOTAL"),
-                                                               _row.Item("NMONTOGRAVADO"),
-                                                               _row.Item("NMONTOEXENTO"),
-                                                               _row.Item("NMONTOALICUOTA"),
+                                                               Xml.XmlConvert.ToDecimal(_row.Item("NMONTOTOTAL")),
+                                                               Xml.XmlConvert.ToDecimal(_row.Item("NMONTOGRAVADO")),
+                                                               Xml.XmlConvert.ToDecimal(_row.Item("NMONTOEXENTO")),
+                                                               Xml.XmlConvert.ToDecimal(_row.Item("NMONTOALICUOTA")),
                                                                _row.Item("DFECHAFAC"),
                                                                _row.Item("DFECHAING"),
                                                                _row.Item("BACTIVO"),

@@ -27,6 +27,12 @@ Public Class SincronizacionTests
         Dim raizCreada As Boolean = Not Directory.Exists(raiz)
         Dim id As Integer = 9000 + Azar.Next(1, 900)
         Directory.CreateDirectory(guiones)
+        ' As the older shell runs on a machine whose culture writes decimals with a comma.
+        Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Dim coma As Globalization.CultureInfo = CType(Globalization.CultureInfo.InvariantCulture.Clone(), Globalization.CultureInfo)
+        coma.NumberFormat.NumberDecimalSeparator = ","
+        coma.NumberFormat.NumberGroupSeparator = "."
+        Threading.Thread.CurrentThread.CurrentCulture = coma
         Try
             File.WriteAllText(guiones & "\7._ Deshabilitar Triggers.sql", "UPDATE CLIENTE SET VDIRECCION = VDIRECCION WHERE ICLIENTE = -1")
             File.WriteAllText(guiones & "\8._ Habilitar Triggers.sql", "UPDATE CLIENTE SET VDIRECCION = CONCAT(VDIRECCION, ' *') WHERE ICLIENTE = " & id)
@@ -82,6 +88,7 @@ Public Class SincronizacionTests
             Assert.Equal(antes.Element("SERVIDOR").Value, despues.Element("SERVIDOR").Value)
             Assert.Equal(New Encriptacion().Decrypt(antes.Element("CLAVE").Value), New Encriptacion().Decrypt(despues.Element("CLAVE").Value))
         Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
             Dim recurso As New DirectoryInfo(raiz & "\obvaria_dat$")
             recurso.Delete(True)
             If raizCreada Then recurso.Parent.Delete()
