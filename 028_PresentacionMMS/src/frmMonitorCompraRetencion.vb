@@ -398,11 +398,12 @@ Public Class frmMonitorCompraRetencion
             ' SmtpClient has already read, comes first; without one, the provider's server.
             If String.IsNullOrEmpty(smtp.Host) Then
                 smtp.Host = "smtp." & _correo.Host
-                ' Port 587 is used only for smtp.live.com. Every other host uses 465.
+                ' SmtpClient opens TLS only by STARTTLS, never implicitly as port 465 needs, so
+                ' smtp.live.com and every other host are reached on port 587.
                 If (smtp.Host = "smtp.live.com") Then
                     smtp.Port = 587
                 Else
-                    smtp.Port = 465
+                    smtp.Port = 587
                 End If
                 'Habilitar acceso SSL para SMTP
                 smtp.EnableSsl = True
