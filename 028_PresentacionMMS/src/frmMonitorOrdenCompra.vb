@@ -508,11 +508,12 @@ Public Class frmMonitorOrdenCompra
                 ' Host holds only the domain, so "example.com" becomes "smtp.example.com".
                 smtp.Host = "smtp." & _correo.Host
 
-                ' Port 587 is used only for smtp.live.com. Every other host uses 465.
+                ' SmtpClient opens TLS only by STARTTLS, never implicitly as port 465 needs, so
+                ' smtp.live.com and every other host are reached on port 587.
                 If smtp.Host = "smtp.live.com" Then
                     smtp.Port = 587 'Puerto 
                 Else
-                    smtp.Port = 465 'Puerto 
+                    smtp.Port = 587 'Puerto 
                 End If
                 smtp.EnableSsl = True 'Conexión segura mediante SSL 
             End If
