@@ -101,6 +101,8 @@ Public Class frmSociedad
             txtNroSerial.Text = _sociedad.NroSerial
             _IdSociedad = CInt(_sociedad.IdSociedad)
             nombreImagen = _sociedad.Logo
+            ' The shown company keeps its stored logo until one is chosen for it.
+            NombreRuta = String.Empty
 
             If File.Exists(RutaLogo + "\" + _IdSociedad.ToString + "\" + nombreImagen.ToString) Then
                 ' The old image is disposed before being replaced, so its memory and any file it

@@ -66,6 +66,87 @@ Public Class SociedadTests
         Assert.Equal("ventas@farmacia.com.ve", guardada.Correo)
     End Sub
 
+    ''' <summary>
+    ''' Finds the company by name with Buscar (F8), as a user picks it in the catalogue.
+    ''' </summary>
+    Private Shared Sub Buscar(ByVal f As frmSociedad, ByVal nombre As String)
+        AlAbrirse(Of frmCatalagoPlus)(
+            Sub(catalogo)
+                Dim grid As DataGridView = Control(Of DataGridView)(catalogo, "dgCatalago")
+                Caracter(Control(Of TextBox)(catalogo, "txtBuscar"), ChrW(13))
+                Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, Sociedad).Nombre = nombre)
+                grid.CurrentCell = fila.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+                fila.Selected = True
+                Control(Of Button)(catalogo, "btnAceptar").PerformClick()
+            End Sub)
+        Tecla(f, Keys.F8)
+    End Sub
+
+    ''' <summary>
+    ''' Picks a new one-colour JPEG as the logo with btnLogo and returns its path.
+    ''' </summary>
+    Private Shared Function ElegirLogo(ByVal f As frmSociedad, ByVal color As Color) As String
+        Dim ruta As String = IO.Path.Combine(IO.Path.GetTempPath(), "logo" & Unico() & ".jpg")
+        Using imagen As New Bitmap(8, 8)
+            Using g As Graphics = Graphics.FromImage(imagen)
+                g.Clear(color)
+            End Using
+            imagen.Save(ruta, Imaging.ImageFormat.Jpeg)
+        End Using
+        ElegirArchivo(ruta)
+        Control(Of Button)(f, "btnLogo").PerformClick()
+        Return ruta
+    End Function
+
+    <Fact>
+    Public Sub Sociedad_ElLogoElegidoParaOtraSociedadNoReemplazaElDeLaQueSeModifica()
+        Dim rif As String = CStr(Azar.Next(100000000, 999999990))
+        Dim nombre As String = "LOGO " & Unico()
+        Dim logo As String = Nothing
+        Dim otro As String = Nothing
+        Dim f As New frmSociedad
+        Dim mensajes As List(Of String) = MostrarDialogo(f,
+            Sub()
+                Tecla(f, Keys.F7)
+                Llenar(f, rif, nombre)
+                Tecla(f, Keys.F10)
+                ' Its logo is kept in the company's folder when it is chosen on the saved company.
+                Buscar(f, nombre)
+                Tecla(f, Keys.F9)
+                logo = ElegirLogo(f, Color.Red)
+                Tecla(f, Keys.F10)
+                ' Another company is saved with a logo of its own.
+                Tecla(f, Keys.F7)
+                Llenar(f, CStr(CInt(rif) + 1), "OTRA " & nombre)
+                otro = ElegirLogo(f, Color.Blue)
+                Tecla(f, Keys.F10)
+                ' The first one is modified without choosing a logo.
+                Buscar(f, nombre)
+                Tecla(f, Keys.F9)
+                Control(Of TextBox)(f, "txtPerContacto").Text = "LUIS ROJAS"
+                Tecla(f, Keys.F10)
+            End Sub)
+
+        ' Four saves, and no copy of a logo over the first company's.
+        Assert.Equal(Enumerable.Repeat({"Guardar información: ¿Está seguro de guardar la información?",
+                                        "Guardar información: Información guardada con exito"}, 4).SelectMany(Function(m) m) _
+                     .Concat({"Salir: ¿Está Seguro de Cerrar la Ventana?"}), SinImagen(mensajes))
+        Dim guardada As Sociedad = New CtrlSociedad().ObtenerItemsSociedad("J" & rif, EnumBuscarPor.Sociedad.Rif).Single()
+        Assert.Equal("LUIS ROJAS", guardada.PerContacto)
+        ' The folder the form keeps logos in, read here with this system's separator.
+        Dim carpeta As String = "C:\Proyetos\ImagenesDALDETRA\".Replace("\"c, IO.Path.DirectorySeparatorChar)
+        Dim copia As String = carpeta & guardada.IdSociedad & IO.Path.DirectorySeparatorChar & IO.Path.GetFileName(logo)
+        Try
+            Assert.Equal(IO.File.ReadAllBytes(logo), IO.File.ReadAllBytes(copia))
+        Finally
+            IO.File.Delete(copia)
+            IO.File.Delete(logo)
+            IO.File.Delete(otro)
+            ' A new company's logo is copied to the folder of Id 0.
+            IO.File.Delete(carpeta & "0" & IO.Path.DirectorySeparatorChar & IO.Path.GetFileName(otro))
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Sociedad_RifJuridicoCorto_NoSeGuarda()
         Dim rif As String = CStr(Azar.Next(10000000, 99999999))
