@@ -197,7 +197,7 @@ Public Class frmFabricante
         dgFabricantes.AutoGenerateColumns = False
         dgFabricantes.DataSource = Nothing
         ' The search ignores case. An empty search text matches every visible item.
-        dgFabricantes.DataSource = (From a In _fabricantes Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Editable = True And a.Estatus = EnumEstatus.Registro.Activo Select a).ToList
+        dgFabricantes.DataSource = (From a In _fabricantes Where If(a.Descripcion, "").ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Editable = True And a.Estatus = EnumEstatus.Registro.Activo Select a).ToList
     End Sub
     Private Sub LimpiarCamposBuscar()
         MenuInsertarSuprimir1.txtBuscar.Text = ""

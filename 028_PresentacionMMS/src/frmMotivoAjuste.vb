@@ -294,7 +294,7 @@ Public Class frmMotivoAjuste
             dgMotivoAjuste.DataSource = Nothing
             ' The search is case-insensitive and hides inactive and non-editable records, as
             ' MostrarMotivoAjuste does.
-            dgMotivoAjuste.DataSource = (From a In _listmotivoajustes Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Editable And a.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo Select a).ToList
+            dgMotivoAjuste.DataSource = (From a In _listmotivoajustes Where If(a.Descripcion, "").ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Editable And a.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo Select a).ToList
 
 
         Catch ex As Exception

@@ -210,7 +210,7 @@ Public Class frmPrincipioActivo
         dgPrincipioActivo.AutoGenerateColumns = False
         dgPrincipioActivo.DataSource = Nothing
         ' Case-insensitive substring match. Empty search text shows every active, editable entry.
-        dgPrincipioActivo.DataSource = _lstPrincipios.Where(Function(a) a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Editable = True And a.Estatus = EnumEstatus.Registro.Activo).Select(Function(a) a).ToList
+        dgPrincipioActivo.DataSource = _lstPrincipios.Where(Function(a) If(a.Descripcion, "").ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Editable = True And a.Estatus = EnumEstatus.Registro.Activo).Select(Function(a) a).ToList
 
     End Sub
     Private Sub MarcarLista(ByVal valor As Boolean)
