@@ -245,10 +245,10 @@ Partial Public Class FrmFichaProducto
             _buscarProducto.ShowDialog()
 
             If _buscarProducto.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                ' Only the first selected product is used. _idproducto is set even when
-                ' BuscarProductoBD finds nothing.
+                ' Only the first selected product is used. _idproducto follows the product
+                ' shown, which stays the previous one when BuscarProductoBD finds nothing.
                 BuscarProductoBD(_buscarProducto.Productos(0).Id)
-                _idproducto = _buscarProducto.Productos(0).Id
+                _idproducto = _producto.Id
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -262,14 +262,14 @@ Partial Public Class FrmFichaProducto
     ''' </summary>
     Private Sub BuscarProductoBD(ByVal productobuscar As Integer)
 
-        _producto = _ctrlProducto.ObtenerItemFull(productobuscar)
+        Dim _encontrado As Producto = _ctrlProducto.ObtenerItemFull(productobuscar)
 
-        ' Id 0 means not found. _producto now holds that empty result, while the controls still
-        ' show the previous product.
-        If _producto.Id = 0 Then
+        ' Id 0 means not found. _producto keeps the product the controls still show.
+        If _encontrado.Id = 0 Then
             MessageBox.Show("Debe buscar el producto original", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
+        _producto = _encontrado
 
         'Obtener los datos del comportamiento
         ObtenerComportamientos(_producto.Id)

@@ -121,4 +121,40 @@ Public Class FichaProductoTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A product picked in the catalogue but deleted at another station before it is read: the
+    ''' product on screen stays, so it is modified and saved as itself and its price history opens.
+    ''' </summary>
+    <Fact>
+    Public Sub FrmFichaProducto_BuscarUnProductoYaEliminadoConservaElMostrado()
+        Dim descripcion As String = Unico("CETIRIZINA 10MG ")
+        Dim id As Integer = CrearProducto(descripcion, 50D)
+        Dim otro As String = Unico("RANITIDINA 150MG ")
+        Dim idOtro As Integer = CrearProducto(otro)
+        Dim ctrl As New CtrlProducto
+        Using frm As FrmFichaProducto = Abrir(New FrmFichaProducto)
+            Dim menu As MenuMaestro = Control(Of MenuMaestro)(frm, "MenuMaestro1")
+            Confirmando(Sub() menu.mstpItemBuscar.PerformClick(), Sub(c) ElegirProducto(c, descripcion))
+            Dim eliminar As Action(Of Form) =
+                Sub(c)
+                    AddHandler c.FormClosed, Sub() Assert.True(ctrl.Eliminar(ctrl.ObtenerItemFull(idOtro), ctrl.ObtenerComportamientos(idOtro), New List(Of Proveedor)))
+                    ElegirProducto(c, otro)
+                End Sub
+            Assert.Contains(Confirmando(Sub() menu.mstpItemBuscar.PerformClick(), eliminar), Function(m) m.Contains("Debe buscar el producto original"))
+            Assert.Equal(CStr(id), Control(Of TextBox)(frm, "txtCodigo").Text)
+
+            Dim filas As Integer = -1
+            Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "VerHistóricoListaDePrecioToolStripMenuItem").PerformClick(),
+                Sub(h)
+                    filas = Control(Of DataGridView)(h, "dgHistoricoListaPrecio").Rows.Count
+                    h.Close()
+                End Sub)
+            Assert.True(filas > 0)
+            Confirmando(Sub() menu.mstpItemModificar.PerformClick())
+            Assert.Contains("Guardar información: Información guardada con exito", Confirmando(Sub() menu.mstpItemGuardar.PerformClick()).Select(Function(m) m.Trim()))
+            Assert.Equal(descripcion, ctrl.ObtenerItemFull(id).Descripcion)
+            Cerrar(frm)
+        End Using
+    End Sub
+
 End Class
