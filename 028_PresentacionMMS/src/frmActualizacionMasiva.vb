@@ -68,6 +68,7 @@ Public Class frmActualizacionMasiva
                         ' loop.
                         For Each Laboratorio As EntidadNegocio.General.ProductoLight In _listaProducto.Where(Function(s) s.Seleccionado).ToList
                             Laboratorio.Seleccionado = True
+                            Laboratorio.Editable = True
                             Laboratorio.Prioridad = tstPrioridad.Text
                         Next
                     End If

@@ -29,4 +29,24 @@ Public Class ActualizacionMasivaTests
         Assert.Equal({2, 5}, ids.Select(Function(i) ctrl.ObtenerItemFull(i).Prioridad).OrderBy(Function(p) p))
     End Sub
 
+    ''' <summary>
+    ''' The priority typed in the context menu's box and entered goes to every marked product, and
+    ''' Aceptar saves it.
+    ''' </summary>
+    <Fact>
+    Public Sub frmActualizacionMasiva_LaPrioridadDelMenuSeGuardaEnLosMarcados()
+        Dim prefijo As String = Unico("PRIORIDAD ")
+        Dim ids As Integer() = {CrearProducto(prefijo & " A"), CrearProducto(prefijo & " B")}
+        Using frm As frmActualizacionMasiva = Abrir(New frmActualizacionMasiva)
+            Control(Of TextBox)(frm, "txtBuscar").Text = prefijo
+            Campo(Of ToolStripMenuItem)(frm, "MarcarTodosToolStripMenuItem").PerformClick()
+            Dim prioridad As ToolStripTextBox = Campo(Of ToolStripTextBox)(frm, "tstPrioridad")
+            prioridad.Text = "3"
+            Caracter(prioridad.TextBox, ChrW(13))
+            Confirmando(Sub() Control(Of MenuAceptarCancelar)(frm, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+            Cerrar(frm)
+        End Using
+        Assert.All(ids, Sub(i) Assert.Equal(3, New CtrlProducto().ObtenerItemFull(i).Prioridad))
+    End Sub
+
 End Class
