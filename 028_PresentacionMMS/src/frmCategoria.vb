@@ -81,7 +81,6 @@ Public Class frmCategoria
     End Function
     Private Sub frmCategoria_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Call MenuGuardarCancelar1.TeclaPresionada(e.KeyCode)
-        Call MenuGuardarCancelar1.TeclaPresionada(e.KeyCode)
         Call MenuInsertarSuprimir1.TeclaPresionada(e.KeyCode)
     End Sub
 

@@ -148,4 +148,18 @@ Public Class MaestrosTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' F10 saves the categories once: one question, one confirmation.
+    ''' </summary>
+    <Fact>
+    Public Sub frmCategoria_F10GuardaUnaSolaVez()
+        Assert.True(New CtrlCategoria().GuardarCategoria(New Categoria With {.Descripcion = Unico("JARABES "), .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Modificado}))
+        Using frm As frmCategoria = Abrir(New frmCategoria)
+            Dim mensajes As List(Of String) = Confirmando(
+                Sub() frm.GetType().GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, New Object() {New KeyEventArgs(Keys.F10)}))
+            Assert.Single(mensajes, Function(m) m.Contains("¿Está seguro de guardar la información?"))
+            Cerrar(frm)
+        End Using
+    End Sub
+
 End Class
