@@ -70,8 +70,9 @@ Public Class frmDatosCategoria
                 Exit Sub
             End If
 
-            ' The new name is set before confirmation, so it stays on the entity even if the user
-            ' answers No.
+            ' The new name is set before confirmation; if the save is not confirmed, the previous
+            ' name is put back on the entity.
+            Dim _descripcionAnterior As String = _micategoria.Descripcion
             _micategoria.Descripcion = txtCategoria.Text.ToUpper
             ' A new name matching a removed entry reactivates that entry in the caller's list and
             ' closes with OK, without a database save.
@@ -81,6 +82,7 @@ Public Class frmDatosCategoria
                 Me.DialogResult = Windows.Forms.DialogResult.OK
             Else
                 guardarEnBaseDatos()
+                If Me.DialogResult <> Windows.Forms.DialogResult.OK Then _micategoria.Descripcion = _descripcionAnterior
             End If
 
         Catch ex As Exception

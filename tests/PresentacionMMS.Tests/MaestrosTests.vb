@@ -162,4 +162,32 @@ Public Class MaestrosTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A new name typed in frmDatosCategoria, accepted and then not confirmed, is not kept: the
+    ''' categories saved afterwards keep the old name.
+    ''' </summary>
+    <Fact>
+    Public Sub frmCategoria_NombreNoConfirmadoNoSeGuarda()
+        Dim descripcion As String = Unico("VITAMINAS ")
+        Using frm As frmCategoria = Abrir(New frmCategoria)
+            Dim arbol As TreeView = Control(Of TreeView)(frm, "tvCategoria")
+            arbol.SelectedNode = arbol.Nodes(0)
+            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+                Sub(datos)
+                    Control(Of TextBox)(datos, "txtCategoria").Text = descripcion
+                    Campo(Of ToolStripMenuItem)(datos, "mstpItemAceptar").PerformClick()
+                End Sub)
+            arbol.SelectedNode = arbol.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = descripcion)
+            Responder(DialogResult.No, Sub() Campo(Of ToolStripMenuItem)(frm, "ModificarCategoriaToolStripMenuItem").PerformClick(),
+                Sub(datos)
+                    Control(Of TextBox)(datos, "txtCategoria").Text = "OTRO " & descripcion
+                    Campo(Of ToolStripMenuItem)(datos, "mstpItemAceptar").PerformClick()
+                    Campo(Of ToolStripMenuItem)(datos, "mstpItemSalir").PerformClick()
+                End Sub)
+            Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+            Assert.Single(New CtrlCategoria().ObtenerItems().Where(Function(c) c.Descripcion = descripcion))
+            Cerrar(frm)
+        End Using
+    End Sub
+
 End Class
