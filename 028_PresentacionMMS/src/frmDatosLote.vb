@@ -112,8 +112,8 @@ Public Class frmDatosLote
                 Return False
             End If
 
-            ' Compares digit counts, not values: cost "1000" against price "999" is rejected.
-            If chkTroquelado.Checked = True And txtPrecio.Text.Length < txtCosto.Text.Length Then
+            ' Compares the amounts: cost "80" against price "50" is rejected.
+            If chkTroquelado.Checked = True And Val(txtPrecio.Text) < Val(txtCosto.Text) Then
                 MessageBox.Show("El costo debe ser menor al precio", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 txtCosto.Focus()
                 Return False

@@ -217,4 +217,24 @@ Public Class InventarioTests
         Assert.Equal(24, Existencia(idUnidad, ubicacion.Id))
     End Sub
 
+    ''' <summary>
+    ''' A die-cut lot whose cost (80) is above its price (50), both of two digits, is refused and
+    ''' not stored.
+    ''' </summary>
+    <Fact>
+    Public Sub frmDatosLote_TroqueladoConCostoMayorQueElPrecioSeRechaza()
+        Dim id As Integer = CrearProducto(Unico("ACETAMINOFEN 500MG "), 40D)
+        Dim lote As String = Unico("LT")
+        Using frm As frmDatosLote = Abrir(New frmDatosLote(New Lote, New List(Of Lote), "ACETAMINOFEN", id))
+            Control(Of TextBox)(frm, "txtLote").Text = lote
+            Control(Of TextBox)(frm, "txtFechaExpiracion").Text = "12" & (Date.Today.Year + 2)
+            Control(Of CheckBox)(frm, "chkTroquelado").Checked = True
+            Control(Of TextBox)(frm, "txtPrecio").Text = "50"
+            Control(Of TextBox)(frm, "txtCosto").Text = "80"
+            Assert.Contains(Responder(DialogResult.OK, Sub() Aceptar(frm)), Function(m) m.Contains("El costo debe ser menor al precio"))
+            Assert.Equal(0, New CtrlProducto().ObtenerProductoLote(id, lote).Id)
+            frm.Close()
+        End Using
+    End Sub
+
 End Class
