@@ -408,11 +408,9 @@ Public Class frmOrdenCompra3
                 'Guardar Orden
                 If MessageBox.Show("Esta la orden de compra lista para enviar?", "Guardar información", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
-                    ' The status is stored as Enviada before any sending is tried. A refused
-                    ' authorization, a URL mismatch or a send error still leaves the order saved
-                    ' as Enviada.
-                    _ordenCompra.Estatus = EstadoOrdenCompra.Enviada
-                    _ctrlOrden.GrabarOrden(_ordenCompra.Id, _ordenCompra.Estatus)
+                    ' The status is stored as Enviada only right before the order is sent (the
+                    ' sending takes the supplier's Enviada orders). A refused authorization or a
+                    ' URL mismatch leaves the order open.
 
                     'Enviar Orden según lo Configurado
                     CargarIntercambioElectronico()
@@ -426,6 +424,8 @@ Public Class frmOrdenCompra3
                                 ' The order goes out only when the supplier's own URL equals the
                                 ' web-service URL loaded at startup. Any other URL skips the send.
                                 If _proveedorWebService.UrlWebService = _proveedor.Url Then
+                                    _ordenCompra.Estatus = EstadoOrdenCompra.Enviada
+                                    _ctrlOrden.GrabarOrden(_ordenCompra.Id, _ordenCompra.Estatus)
                                     EnviarOrdenCompra()
                                     MessageBox.Show("Información guardada con exito", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                 Else
@@ -435,6 +435,8 @@ Public Class frmOrdenCompra3
                                 MessageBox.Show("Usuario no autorizado para enviar ordenes de compras", "Orden de Compra", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             End If
                         Else
+                            _ordenCompra.Estatus = EstadoOrdenCompra.Enviada
+                            _ctrlOrden.GrabarOrden(_ordenCompra.Id, _ordenCompra.Estatus)
                             EnviarOrdenCompra()
                             MessageBox.Show("Información guardada con exito", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End If

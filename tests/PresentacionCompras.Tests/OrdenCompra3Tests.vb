@@ -147,4 +147,31 @@ Public Class OrdenCompra3Tests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Sending left at the authorization (Salir), or authorized for a supplier whose address is
+    ''' not the web service's: nothing is transmitted, so each order stays open.
+    ''' </summary>
+    <Fact>
+    Public Sub FrmOrdenCompra3_OrdenNoEnviadaQuedaAbierta()
+        Dim proveedor As Proveedor = ProveedorServicioWeb()
+        Dim otro As Proveedor = NuevoProveedor({"I.E Orden Compra"}, New Dictionary(Of String, String) From {{"VURL", "http://127.0.0.1:9/"}})
+        Dim productos As String() = {Unico("ATENOLOL "), Unico("ENALAPRIL ")}
+        ProductosImportados(proveedor.Id, Fila(productos(0), 4D, 10))
+        ProductosImportados(otro.Id, Fila(productos(1), 4D, 10))
+        Dim ordenes As New List(Of Integer)
+        Using frm As frmOrdenCompra3 = Abrir(New frmOrdenCompra3)
+            ordenes.Add(NuevaOrden(frm, proveedor))
+            Agregar(frm, productos(0), 2)
+            Confirmando(Sub() Menu(frm).mstpItemGuardar.PerformClick(),
+                Sub(autorizacion) Control(Of MenuAceptarCancelar)(autorizacion, "MenuAceptarCancelar1").mstpItemSalir.PerformClick())
+            ordenes.Add(NuevaOrden(frm, otro))
+            Agregar(frm, productos(1), 2)
+            Assert.Contains(Grabar(frm), Function(m) m.Contains("No se enviará la Orden"))
+            Cerrar(frm)
+        End Using
+        For Each orden As Integer In ordenes
+            Assert.Equal(EnumEstatus.EstadoOrdenCompra.Abierta, New CtrlOrdenCompra3().ObtenerOrden(orden).Estatus)
+        Next
+    End Sub
+
 End Class
