@@ -277,6 +277,8 @@ Partial Public Class frmOrdenCompra2
             Dim diasSugerido As Integer
             If TSTBxDiasSugerido.Text = "" Then
                 diasSugerido = 1
+            Else
+                diasSugerido = TSTBxDiasSugerido.Text
             End If
 
             Dim catalogoSugerido As New frmOrdenCompraSugerir(dias, diasSugerido, IIf(TSLblFallas.BackColor = Color.LightGreen, True, False), IIf(TSLblExistencias.BackColor = Color.LightGreen, True, False))

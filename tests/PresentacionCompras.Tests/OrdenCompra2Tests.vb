@@ -79,4 +79,33 @@ Public Class OrdenCompra2Tests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Sugerir opens its dialog with the suggested days the screen shows (7, from the last
+    ''' suggestion), not with zero.
+    ''' </summary>
+    <Fact>
+    Public Sub frmOrdenCompra2_SugerirAbreConLosDiasSugeridosDeLaPantalla()
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
+        ProductosImportados(proveedor.Id, Fila(Unico("LORATADINA "), 8D, 30))
+        Using frm As frmOrdenCompra2 = Abrir(New frmOrdenCompra2)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick())
+            Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "DesmarcarTodosToolStripMenuProveedorItem").PerformClick())
+            Dim dgProveedores As DataGridView = Control(Of DataGridView)(frm, "dgProveedores")
+            ProveedorTests.Marcar(dgProveedores, FilaDe(dgProveedores, "colDesProd", proveedor.Descripcion), "conSeleccionado")
+            Dim dias As New List(Of String)
+            For Each valor As String In {"7", "5"}
+                Confirmando(Sub() Campo(Of ToolStripButton)(frm, "TSBtnSugerir").PerformClick(),
+                    Sub(sugerir)
+                        dias.Add(Control(Of TextBox)(sugerir, "txtDiasSugerido").Text)
+                        Control(Of RadioButton)(sugerir, "rbtnFallas").Checked = True
+                        Control(Of TextBox)(sugerir, "txtPromdioDias").Text = "30"
+                        Control(Of TextBox)(sugerir, "txtDiasSugerido").Text = valor
+                        Control(Of MenuAceptarCancelar)(sugerir, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                    End Sub)
+            Next
+            Assert.Equal("7", dias(1))
+            Cerrar(frm)
+        End Using
+    End Sub
+
 End Class
