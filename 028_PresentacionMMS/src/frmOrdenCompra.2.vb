@@ -66,11 +66,11 @@ Partial Public Class frmOrdenCompra
                                     ' again.
                                     Dim _ordenTotalizada = orden
                                     ' The sums cover every detail that has a purchase from this
-                                    ' supplier and branch, using each detail's full requested
-                                    ' quantity and net total. A detail is not split between
-                                    ' suppliers.
-                                    _ordenTotalizada.TotalUnidades = _orden_prov_sede.Sum(Function(d) d.CantidadSolicitada)
-                                    _ordenTotalizada.Total = _orden_prov_sede.Sum(Function(d) d.TotalNeto)
+                                    ' supplier and branch, using only the quantity and net total
+                                    ' bought from them, so a detail bought from several suppliers
+                                    ' is split between them.
+                                    _ordenTotalizada.TotalUnidades = _orden_prov_sede.Sum(Function(d) d.CalcularCantidadSolicitadaRenglonPorSede(pro, sed))
+                                    _ordenTotalizada.Total = _orden_prov_sede.Sum(Function(d) d.CalcularTotalSolicitadoRenglonPorSede(pro, sed))
 
                                 End If
                             End If

@@ -75,4 +75,40 @@ Public Class ComprasAnterioresTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A new older order of one product that two suppliers offer: 3 units from the first (at 4)
+    ''' and 2 from the second (at 5), each typed in the supplier's row.
+    ''' </summary>
+    Private Shared Function OrdenDeDosProveedores(ByRef proveedores As Proveedor()) As frmOrdenCompra
+        Dim linea As ImportarInventarioProveedor = Fila(Unico("LOSARTAN "), 4D, 20)
+        Dim otra As ImportarInventarioProveedor = Fila(linea.Producto, 5D, 20)
+        otra.CodigoBarra = linea.CodigoBarra
+        proveedores = {NuevoProveedor({"I.E Orden Compra"}), NuevoProveedor({"I.E Orden Compra"})}
+        ProductosImportados(proveedores(0).Id, linea)
+        ProductosImportados(proveedores(1).Id, otra)
+        Dim frm As frmOrdenCompra = Abrir(New frmOrdenCompra)
+        Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick())
+        Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+                    Sub(catalogo) Elegir(catalogo, linea.Producto))
+        Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgProveedores")
+        For Each proveedor As Proveedor In proveedores
+            Dim id As Integer = proveedor.Id
+            Editar(dg, dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, InventarioProveedor).Proveedor.Id = id).Index,
+                   "colCantidadp", If(proveedor Is proveedores(0), 3, 2))
+        Next
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub frmOrdenCompra_CadaProveedorSumaSoloLoQueSeLeCompra()
+        Dim proveedores As Proveedor() = Nothing
+        Using frm As frmOrdenCompra = OrdenDeDosProveedores(proveedores)
+            ' The orders per supplier and branch that the screen builds for its orders grid.
+            Dim ordenes = CType(GetType(frmOrdenCompra).GetField("_ordenesPorSede", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), List(Of OrdenCompraCab))
+            Assert.Equal({3, 2}, proveedores.Select(Function(p) ordenes.Single(Function(o) o.ProveedorID = p.Id).TotalUnidades))
+            Assert.Equal({12D, 10D}, proveedores.Select(Function(p) ordenes.Single(Function(o) o.ProveedorID = p.Id).Total))
+            Cerrar(frm)
+        End Using
+    End Sub
+
 End Class
