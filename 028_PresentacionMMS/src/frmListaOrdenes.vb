@@ -63,6 +63,7 @@ Public Class frmListaOrdenes
     End Sub
     Private Sub tmsEnviar_Click(sender As Object, e As EventArgs) Handles tmsEnviar.Click
         Dim msg As String
+        Dim enviadas As Boolean = True
 
         Try
             Me.Cursor = Cursors.WaitCursor
@@ -71,7 +72,7 @@ Public Class frmListaOrdenes
             dgOrdenes.EndEdit()
 
             ' Every order gets a fresh note. Unticked ones are marked as not selected, and only an
-            ' "OK" reply marks the order as sent.
+            ' "OK" reply marks the order as sent; any other reply keeps the list open with its note.
             For Each Fila In _ordenesGeneradas
 
                 Fila.Observacion = String.Empty
@@ -82,6 +83,8 @@ Public Class frmListaOrdenes
                     Fila.Observacion = "Envio: " + msg
                     If msg = "OK" Then
                         Fila.EstatusOrden = EnumEstatus.EstadoOrdenCompra.Enviada
+                    Else
+                        enviadas = False
                     End If
                     dgOrdenes.Refresh()
                 Else
@@ -91,6 +94,11 @@ Public Class frmListaOrdenes
             Next
 
             Me.Cursor = Cursors.Default
+
+            If Not enviadas Then
+                MessageBox.Show("No se enviaron todas las órdenes seleccionadas, revise la observación de cada una.", "Enviar Orden", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End If
 
             MessageBox.Show("Orden(es) Enviada(s) Exitosamente.!", "Enviar Orden", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Refresh()

@@ -111,4 +111,28 @@ Public Class ComprasAnterioresTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The saved orders, listed ticked after the save, sent to suppliers without the exchange's
+    ''' client code: each reply is a refusal, so no success is told and the list stays open with
+    ''' each order's note.
+    ''' </summary>
+    <Fact>
+    Public Sub frmListaOrdenes_EnvioRechazadoNoSeInformaComoEnviado()
+        Dim proveedores As Proveedor() = Nothing
+        Dim notas As New List(Of String)
+        Using frm As frmOrdenCompra = OrdenDeDosProveedores(proveedores)
+            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick(),
+                Sub(lista)
+                    Dim dg As DataGridView = Control(Of DataGridView)(lista, "dgOrdenes")
+                    Campo(Of ToolStripButton)(lista, "tmsEnviar").PerformClick()
+                    notas.AddRange(dg.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, OrdenCompraCab).Observacion))
+                    lista.Close()
+                End Sub)
+            Assert.DoesNotContain(mensajes, Function(m) m.Contains("Exitosamente"))
+            Assert.Equal(2, notas.Count)
+            Assert.All(notas, Sub(n) Assert.StartsWith("Envio: Configuración no establecida", n))
+            Cerrar(frm)
+        End Using
+    End Sub
+
 End Class
