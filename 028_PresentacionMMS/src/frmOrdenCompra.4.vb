@@ -174,10 +174,11 @@ Partial Public Class frmOrdenCompra
 
                 Else
                     MessageBox.Show("Se produjo un error al guardar la información", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
                 End If
 
-                ' This runs whether or not orders came back, so a failed save also discards the
-                ' order being edited and clears the screen.
+                ' This runs only after orders came back; a failed save keeps the order being
+                ' edited on screen.
                 _orden.DetalleOrden = Nothing
                 _orden = Nothing
                 LimpiarPantalla()
