@@ -198,6 +198,9 @@ Partial Public Class frmOrdenCompra
 
     Private Sub dgProveedorSede_SelectionChanged(sender As Object, e As EventArgs) Handles dgProveedorSede.SelectionChanged
 
+        ' The grid unbound by the supplier filter, or left without rows by it, has no current row.
+        If Me.dgProveedorSede.CurrentRow Is Nothing Then Exit Sub
+
         FiltrarProveedor()
 
         If Me.dgProductos.RowCount > 0 Then
