@@ -399,12 +399,8 @@ Public Class frmMonitorCompraRetencion
             If String.IsNullOrEmpty(smtp.Host) Then
                 smtp.Host = "smtp." & _correo.Host
                 ' SmtpClient opens TLS only by STARTTLS, never implicitly as port 465 needs, so
-                ' smtp.live.com and every other host are reached on port 587.
-                If (smtp.Host = "smtp.live.com") Then
-                    smtp.Port = 587
-                Else
-                    smtp.Port = 587
-                End If
+                ' every host is reached on port 587.
+                smtp.Port = 587
                 'Habilitar acceso SSL para SMTP
                 smtp.EnableSsl = True
             End If

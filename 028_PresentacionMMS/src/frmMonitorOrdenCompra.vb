@@ -509,12 +509,8 @@ Public Class frmMonitorOrdenCompra
                 smtp.Host = "smtp." & _correo.Host
 
                 ' SmtpClient opens TLS only by STARTTLS, never implicitly as port 465 needs, so
-                ' smtp.live.com and every other host are reached on port 587.
-                If smtp.Host = "smtp.live.com" Then
-                    smtp.Port = 587 'Puerto 
-                Else
-                    smtp.Port = 587 'Puerto 
-                End If
+                ' every host is reached on port 587.
+                smtp.Port = 587 'Puerto 
                 smtp.EnableSsl = True 'Conexión segura mediante SSL 
             End If
             ' 10 * 60 * 1000 = 600000 ms, which is ten minutes.

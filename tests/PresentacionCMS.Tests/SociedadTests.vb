@@ -34,23 +34,13 @@ Public Class SociedadTests
         Dim rif As String = CStr(Azar.Next(100000000, 999999999))
         Dim nombre As String = "INVERSIONES " & Unico()
         Dim f As New frmSociedad
-        AlAbrirse(Of frmCatalagoPlus)(
-            Sub(catalogo)
-                Dim grid As DataGridView = Control(Of DataGridView)(catalogo, "dgCatalago")
-                Caracter(Control(Of TextBox)(catalogo, "txtBuscar"), ChrW(13))
-                Dim fila As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, Sociedad).Nombre = nombre)
-                grid.CurrentCell = fila.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-                fila.Selected = True
-                Control(Of Button)(catalogo, "btnAceptar").PerformClick()
-            End Sub)
-
         Dim mensajes As List(Of String) = MostrarDialogo(f,
             Sub()
                 Tecla(f, Keys.F7)
                 Llenar(f, rif, nombre)
                 Tecla(f, Keys.F10)
 
-                Tecla(f, Keys.F8)
+                Buscar(f, nombre)
                 Assert.Equal(nombre, Control(Of TextBox)(f, "txtNombre").Text)
                 Assert.Equal(rif, Control(Of TextBox)(f, "txtRif").Text)
                 Assert.Equal("J", Control(Of ComboBox)(f, "cmbRif").Text)

@@ -114,6 +114,20 @@ Public Class MaestrosTests
     End Sub
 
     ''' <summary>
+    ''' Adds a category under the root with Insert and frmDatosCategoria, then selects its node.
+    ''' </summary>
+    Private Shared Sub InsertarYSeleccionar(ByVal frm As frmCategoria, ByVal descripcion As String)
+        Dim arbol As TreeView = Control(Of TreeView)(frm, "tvCategoria")
+        arbol.SelectedNode = arbol.Nodes(0)
+        Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
+            Sub(datos)
+                Control(Of TextBox)(datos, "txtCategoria").Text = descripcion
+                Campo(Of ToolStripMenuItem)(datos, "mstpItemAceptar").PerformClick()
+            End Sub)
+        arbol.SelectedNode = arbol.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = descripcion)
+    End Sub
+
+    ''' <summary>
     ''' A category deleted with Supr leaves the tree built again with no node selected, so Modificar
     ''' right after it renames nothing.
     ''' </summary>
@@ -121,15 +135,8 @@ Public Class MaestrosTests
     Public Sub frmCategoria_ModificarTrasSuprimirNoRenombraLaCategoriaEliminada()
         Dim descripcion As String = Unico("ANTIACIDOS ")
         Using frm As frmCategoria = Abrir(New frmCategoria)
-            Dim arbol As TreeView = Control(Of TreeView)(frm, "tvCategoria")
-            arbol.SelectedNode = arbol.Nodes(0)
-            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
-                Sub(datos)
-                    Control(Of TextBox)(datos, "txtCategoria").Text = descripcion
-                    Campo(Of ToolStripMenuItem)(datos, "mstpItemAceptar").PerformClick()
-                End Sub)
+            InsertarYSeleccionar(frm, descripcion)
             Dim id As Integer = New CtrlCategoria().ObtenerItems().Single(Function(c) c.Descripcion = descripcion).Id
-            arbol.SelectedNode = arbol.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = descripcion)
             Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemSupr.PerformClick())
 
             Confirmando(Sub() Campo(Of ToolStripMenuItem)(frm, "ModificarCategoriaToolStripMenuItem").PerformClick(),
@@ -170,14 +177,7 @@ Public Class MaestrosTests
     Public Sub frmCategoria_NombreNoConfirmadoNoSeGuarda()
         Dim descripcion As String = Unico("VITAMINAS ")
         Using frm As frmCategoria = Abrir(New frmCategoria)
-            Dim arbol As TreeView = Control(Of TreeView)(frm, "tvCategoria")
-            arbol.SelectedNode = arbol.Nodes(0)
-            Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick(),
-                Sub(datos)
-                    Control(Of TextBox)(datos, "txtCategoria").Text = descripcion
-                    Campo(Of ToolStripMenuItem)(datos, "mstpItemAceptar").PerformClick()
-                End Sub)
-            arbol.SelectedNode = arbol.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = descripcion)
+            InsertarYSeleccionar(frm, descripcion)
             Responder(DialogResult.No, Sub() Campo(Of ToolStripMenuItem)(frm, "ModificarCategoriaToolStripMenuItem").PerformClick(),
                 Sub(datos)
                     Control(Of TextBox)(datos, "txtCategoria").Text = "OTRO " & descripcion
