@@ -379,8 +379,8 @@ Public Class frmProductoServicio
                     MessageBox.Show("Existen registros con datos repetidos", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                     CType(dgProductoServicios.CurrentRow.DataBoundItem, EntidadNegocio.MMS.Producto).Descripcion = _descripcion
-                    dgProductoServicios.CurrentRow.Cells(1).Value = _descripcion
-                    dgProductoServicios.CurrentCell = dgProductoServicios.Rows(_index).Cells(1)
+                    dgProductoServicios.CurrentRow.Cells(2).Value = _descripcion
+                    dgProductoServicios.CurrentCell = dgProductoServicios.Rows(_index).Cells(2)
 
                     dgProductoServicios.BeginEdit(True)
 
@@ -399,6 +399,19 @@ Public Class frmProductoServicio
 
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' Saves the description (uppercased, or empty when Nothing) and the row index so CellEndEdit
+    ''' can restore them when a duplicate is rejected.
+    ''' </summary>
+    Private Sub dgProductoServicios_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles dgProductoServicios.CellBeginEdit
+        If Not CType(dgProductoServicios.CurrentRow.DataBoundItem, EntidadNegocio.MMS.Producto).Descripcion Is Nothing Then
+            _descripcion = CType(dgProductoServicios.CurrentRow.DataBoundItem, EntidadNegocio.MMS.Producto).Descripcion.ToUpper
+        Else
+            _descripcion = String.Empty
+        End If
+        _index = dgProductoServicios.CurrentRow.Index
     End Sub
 
 #End Region

@@ -47,4 +47,33 @@ Public Class ProductoServicioTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A saved item renamed to the name of another is refused and keeps its own name and code, so
+    ''' the list is accepted afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub frmProductoServicio_NombreRepetidoDejaElAnterior()
+        Dim primero As String = Unico("FLETE ")
+        Dim segundo As String = Unico("ACARREO ")
+        Using frm As frmProductoServicio = Abrir(New frmProductoServicio)
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgProductoServicios")
+            Dim aceptar As ToolStripMenuItem = Control(Of MenuAceptarCancelar)(frm, "MenuAceptarCancelar1").mstpItemAceptar
+            For Each servicio As String In {primero, segundo}
+                Confirmando(Sub() Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1").mstpItemInsert.PerformClick())
+                Editar(dg, dg.Rows.Count - 1, "Column3", servicio)
+            Next
+            Confirmando(Sub() aceptar.PerformClick())
+
+            Dim fila As DataGridViewRow = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("Column3").Value) = segundo)
+            Dim codigo As Object = fila.Cells("Column2").Value
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Editar(dg, fila.Index, "Column3", primero))
+            Assert.Contains(mensajes, Function(m) m.Contains("Existen registros con datos repetidos"))
+            Assert.Equal(segundo, fila.Cells("Column3").Value)
+            Assert.Equal(codigo, fila.Cells("Column2").Value)
+            Confirmando(Sub() aceptar.PerformClick())
+            frm.Close()
+        End Using
+        Assert.Single(New CtrlProducto().ObtenerItemsProductoServicios(1).Where(Function(p) p.Descripcion = segundo))
+    End Sub
+
 End Class
