@@ -514,8 +514,13 @@ Public Class frmUbicacion
     End Sub
 
     Private Sub dgUbicaciones_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles dgUbicaciones.CellBeginEdit
-        ' Row index at the start of an edit, used to return to that row when a duplicate name is
-        ' rejected.
+        ' Description (uppercased, or empty when Nothing) and row index at the start of an edit,
+        ' used to put the name back and return to that row when a duplicate name is rejected.
+        If Not CType(dgUbicaciones.CurrentRow.DataBoundItem, EntidadNegocio.MMS.Ubicacion).Descripcion Is Nothing Then
+            _descripcion = CType(dgUbicaciones.CurrentRow.DataBoundItem, EntidadNegocio.MMS.Ubicacion).Descripcion.ToUpper
+        Else
+            _descripcion = String.Empty
+        End If
         _index = dgUbicaciones.CurrentRow.Index
     End Sub
 End Class

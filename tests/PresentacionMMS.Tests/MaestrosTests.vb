@@ -47,6 +47,26 @@ Public Class MaestrosTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A saved location renamed to the name of another is refused and keeps its own name, so the
+    ''' list is saved afterwards.
+    ''' </summary>
+    <Fact>
+    Public Sub frmUbicacion_NombreRepetidoDejaElAnterior()
+        Dim primera As Ubicacion = CrearUbicacion()
+        Dim segunda As Ubicacion = CrearUbicacion()
+        Using frm As frmUbicacion = Abrir(New frmUbicacion)
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgUbicaciones")
+            Dim fila As DataGridViewRow = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colDescripcion").Value) = segunda.Descripcion)
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Editar(dg, fila.Index, "colDescripcion", primera.Descripcion))
+            Assert.Contains(mensajes, Function(m) m.Contains("Existen registros con datos repetidos"))
+            Assert.Equal(segunda.Descripcion, fila.Cells("colDescripcion").Value)
+            Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+            Cerrar(frm)
+        End Using
+        Assert.Single(New CtrlUbicacion().ObtenerItems().Where(Function(u) u.Descripcion = segunda.Descripcion))
+    End Sub
+
     <Fact>
     Public Sub frmFabricante_GuardaUnFabricanteYRechazaElRepetido()
         Using frm As frmFabricante = Abrir(New frmFabricante)
