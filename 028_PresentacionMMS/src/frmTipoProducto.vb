@@ -182,9 +182,9 @@ Public Class frmTipoProducto
         Dim valGrid As String
         Try
 
-            ' The count shown in the header of the tick column is the number of items in _tipos
-            ' whose description contains the search text.
-            valGrid = (From a In _tipos Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper)
+            ' The count shown in the header of the tick column is the number of active, editable
+            ' items in _tipos whose description contains the search text.
+            valGrid = (From a In _tipos Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Estatus = 1 And a.Editable = True
                         Select a).ToList.Count
             dgTipos.Columns(0).HeaderText = valGrid
 
@@ -216,8 +216,8 @@ Public Class frmTipoProducto
     Private Sub Buscar()
         dgTipos.AutoGenerateColumns = False
         dgTipos.DataSource = Nothing
-        ' The search filters all of _tipos by description, whatever their status or Editable flag.
-        dgTipos.DataSource = (From a In _tipos Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper)
+        ' The search filters the active, editable types of _tipos by description.
+        dgTipos.DataSource = (From a In _tipos Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Estatus = 1 And a.Editable = True
                            Select a).ToList
     End Sub
     Private Sub LimpiarCamposBuscar()

@@ -95,6 +95,27 @@ Public Class MaestrosTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The search lists only the active types: a type just deleted neither shows up nor is counted.
+    ''' </summary>
+    <Fact>
+    Public Sub frmTipoProducto_BuscarNoMuestraTiposEliminados()
+        Dim descripcion As String = Unico("GENERICO ")
+        Using frm As frmTipoProducto = Abrir(New frmTipoProducto)
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgTipos")
+            Dim menu As MenuInsertarSuprimir = Control(Of MenuInsertarSuprimir)(frm, "MenuInsertarSuprimir1")
+            menu.mstpItemInsert.PerformClick()
+            Editar(dg, dg.Rows.Count - 1, "Column2", descripcion)
+            Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+            dg.CurrentCell = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("Column2").Value) = descripcion).Cells("Column2")
+            Confirmando(Sub() menu.mstpItemSupr.PerformClick())
+            menu.txtBuscar.Text = descripcion
+            Assert.Equal(0, dg.Rows.Count)
+            Assert.Equal("0", dg.Columns(0).HeaderText)
+            Cerrar(frm)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub frmMotivoAjuste_GuardaUnMotivoYRechazaElRepetido()
         Using frm As frmMotivoAjuste = Abrir(New frmMotivoAjuste)
