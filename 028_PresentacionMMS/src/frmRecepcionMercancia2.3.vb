@@ -392,10 +392,10 @@ Partial Public Class frmRecepcionMercancia2
             If _compra.Proveedor.Servicio = False Then
                 dgInventario.EndEdit()
                 For Each row As DataGridViewRow In dgInventario.Rows
-                    ' An empty expiry ends the whole check as valid. Rows after it are not
+                    ' A row with an empty expiry is skipped; the rows after it are still
                     ' examined.
                     If row.Cells("ColFechaExpira").Value = "" Then
-                        Return True
+                        Continue For
                     End If
                     If row.Cells("ColFechaExpira").Value <> "" And ValidarFechaExp(row.Cells("ColFechaExpira").Value) = False Then
 

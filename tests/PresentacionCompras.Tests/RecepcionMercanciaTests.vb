@@ -196,6 +196,44 @@ Public Class RecepcionMercanciaTests
     End Sub
 
     ''' <summary>
+    ''' The line's blank lot is left as it is and the units go in a second lot whose expiry year is
+    ''' mistyped (1850): entering the invoice warns about the date and enters nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub frmRecepcionMercancia2_UnaFechaDeVencimientoInvalidaTrasUnLoteEnBlancoNoSeAcepta()
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
+        Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("ATORVASTATINA "), 10D, 100)).Single()
+        Dim orden As Integer = OrdenEnviada(proveedor, producto, 6)
+        Using frm As frmRecepcionMercancia2 = Abrir(New frmRecepcionMercancia2)
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemNuevo.PerformClick(),
+                Sub(dialogo)
+                    If TypeOf dialogo Is frmCatalagoPlus Then Elegir(dialogo, proveedor.Rif, "Rif") Else Totales(dialogo, frm)
+                End Sub)
+            Confirmando(Sub() Campo(Of ToolStripButton)(frm, "tsbOrdenCompra").PerformClick(), Sub(catalogo) Elegir(catalogo, orden.ToString(), "Id"))
+            Dim dgDetalle As DataGridView = Control(Of DataGridView)(frm, "dgDetalle")
+            dgDetalle.CurrentCell = dgDetalle.Rows(0).Cells("ColProductoDescripcion")
+            Dim dgInventario As DataGridView = Control(Of DataGridView)(frm, "dgInventario")
+            Campo(Of ToolStripMenuItem)(frm, "InsertarToolStripMenuItem1").PerformClick()
+            Assert.Equal(2, dgInventario.Rows.Count)
+            Editar(dgInventario, 1, "ColUbicacion", UbicacionInicial)
+            Editar(dgInventario, 1, "ColLote", Unico("L"))
+            Editar(dgInventario, 1, "ColFechaExpira", "121850")
+            Editar(dgInventario, 1, "ColCantidad", 6)
+            Control(Of TextBox)(frm, "txtFactura").Text = Unico("F")
+            Control(Of TextBox)(frm, "txtControl").Text = Unico("C")
+            For Each fecha As String In {"txtFecha", "txtFechaVenc"}
+                Confirmando(Sub() DobleClic(Control(Of TextBox)(frm, fecha)),
+                            Sub(d) Control(Of MenuAceptarCancelar)(d, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+            Next
+            Dim mensajes As List(Of String) = Responder(DialogResult.Yes, Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick(),
+                                                        Sub(dialogo) Totales(dialogo, frm))
+            Assert.Contains(mensajes, Function(m) m.Contains("La fecha  debe tener el formato: MMYYYY"))
+            Assert.DoesNotContain(mensajes, Function(m) m.Contains("Informacion Guardada con Exito"))
+        End Using
+        Assert.Equal(0, Existencia(producto.ProductoID, UbicacionInicial))
+    End Sub
+
+    ''' <summary>
     ''' The supplier's web service has an invoice, 4 units of the product at 10 with 12 % VAT, and the
     ''' exchange service's download loop takes it as a purchase in reception; returns its number.
     ''' </summary>
