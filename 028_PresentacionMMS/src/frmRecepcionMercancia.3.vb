@@ -531,7 +531,7 @@ Partial Public Class frmRecepcionMercancia
 
                 End If
 
-                Dim nomColumna As String = Me.dgInventario.Columns(Me.dgInventario.CurrentCell.ColumnIndex).Name
+                Dim nomColumna As String = Me.dgProductos.Columns(Me.dgProductos.CurrentCell.ColumnIndex).Name
 
                 If nomColumna = "celCantidadRecibida" Then
                     BorrarCantidadRecibidaEnInventario()
