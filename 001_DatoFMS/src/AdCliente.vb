@@ -85,7 +85,8 @@ Public Class AdCliente
             Call New Excepcion(Me.ToString & ".ObtenerAtributos").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerAtributos" & ex.Message)
         Finally
-            If Not _Reader.IsClosed Then
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
             End If
         End Try
     End Function
@@ -140,7 +141,8 @@ Public Class AdCliente
             Call New Excepcion(Me.ToString & ".ObtenerItems").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
         Finally
-            If Not _Reader.IsClosed Then
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
             End If
         End Try
     End Function
@@ -204,7 +206,8 @@ Public Class AdCliente
             Call New Excepcion(Me.ToString & ".ObtenerItems").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
         Finally
-            If Not _Reader.IsClosed Then
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
             End If
         End Try
     End Function
@@ -246,6 +249,10 @@ Public Class AdCliente
         Catch ex As Exception
             Call New Excepcion(Me.ToString & ".ObtenerContactos").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerContactos" & ex.Message)
+        Finally
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
+            End If
         End Try
     End Function
 
@@ -300,6 +307,10 @@ Public Class AdCliente
             ' Failures are logged under the name ObtenerClientePorCodigo, not ObtenerItem.
             Call New Excepcion(Me.ToString & ".ObtenerClientePorCodigo").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerClientePorCodigo" & ex.Message)
+        Finally
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
+            End If
         End Try
     End Function
 
@@ -324,6 +335,10 @@ Public Class AdCliente
         Catch ex As Exception
             Call New Excepcion(Me.ToString & "ValidarDatosCliente").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ValidarDatosCliente" & ex.Message)
+        Finally
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
+            End If
         End Try
     End Function
 
@@ -426,6 +441,10 @@ Public Class AdCliente
         Catch ex As Exception
             Call New Excepcion(Me.ToString & ".ObtenerValoresPermitidos").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: .ObtenerValoresPermitidos" & ex.Message)
+        Finally
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
+            End If
         End Try
         ' The list is returned after the Try, so an empty list means the procedure returned no
         ' rows.
@@ -467,6 +486,10 @@ Public Class AdCliente
         Catch ex As Exception
             Call New Excepcion(Me.ToString & ".ObtenerValorParametro").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerValorParametro" & ex.Message)
+        Finally
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
+            End If
         End Try
     End Function
 
@@ -487,6 +510,10 @@ Public Class AdCliente
         Catch ex As Exception
             Call New Excepcion(Me.ToString & ".ObtenerCiudades").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCiudades" & ex.Message)
+        Finally
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
+            End If
         End Try
     End Function
 
@@ -541,6 +568,10 @@ Public Class AdCliente
         Catch ex As Exception
             Call New Excepcion(Me.ToString & ".ObtenerClienteContacto").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerClienteContacto" & ex.Message)
+        Finally
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
+            End If
         End Try
     End Function
 
@@ -592,6 +623,10 @@ Public Class AdCliente
         Catch ex As Exception
             Call New Excepcion(Me.ToString & ".ActualizarCargaMasivaCliente").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ActualizarCargaMasivaCliente" & ex.Message)
+        Finally
+            If _Reader IsNot Nothing AndAlso Not _Reader.IsClosed Then
+                _Reader.Close()
+            End If
         End Try
 
     End Function

@@ -74,6 +74,20 @@ Friend Module Apoyo
     End Function
 
     ''' <summary>
+    ''' How many more connections to the program's database the server holds after accion runs
+    ''' five times, once it has run before: a connection given back is used again.
+    ''' </summary>
+    Public Function ConexionesQueDeja(ByVal accion As Action) As Long
+        Dim sql As String = "SELECT COUNT(*) AS N FROM information_schema.PROCESSLIST WHERE DB = 'PRD'"
+        accion()
+        Dim antes As Long = CLng(Fila(sql)("N"))
+        For i As Integer = 1 To 5
+            accion()
+        Next
+        Return CLng(Fila(sql)("N")) - antes
+    End Function
+
+    ''' <summary>
     ''' The first row of a query on the program's database, column by column.
     ''' </summary>
     Public Function Fila(ByVal sql As String, ParamArray parametros() As Object) As Dictionary(Of String, Object)

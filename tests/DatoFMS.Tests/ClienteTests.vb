@@ -91,6 +91,20 @@ Public Class ClienteTests
     End Sub
 
     <Fact>
+    Public Sub Consultas_DevuelvenSuConexionAlTerminar()
+        Dim cliente As Cliente = Crear(Unico("V-"))
+
+        Assert.Equal(0L, ConexionesQueDeja(Sub()
+                                               _ctrl.ObtenerAtributos(cliente.Codigo)
+                                               _ctrl.ObtenerItems()
+                                               _ctrl.ObtenerItem(cliente.Codigo)
+                                               _ctrl.ValidarDatosCliente(0, cliente.Rif)
+                                               _ctrl.ObtenerCiudades()
+                                               _ctrl.ObtenerClienteContacto(cliente.Codigo)
+                                           End Sub))
+    End Sub
+
+    <Fact>
     Public Sub ValidarDatosCliente_AvisaSoloCuandoElRifEsDeOtroCliente()
         Dim cliente As Cliente = Crear(Unico("G-"))
 
