@@ -46,6 +46,10 @@ Public Class AdCuadreCaja
             Dim objEx As New Excepcion(Me.ToString + ".ObtenerItems")
             objEx.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" + ex.Message)
+        Finally
+            If _idr IsNot Nothing AndAlso _idr.IsClosed = False Then
+                _idr.Close()
+            End If
         End Try
 
     End Function
@@ -82,6 +86,9 @@ Public Class AdCuadreCaja
             objEx.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsPorPasar" + ex.Message)
         Finally
+            If _idr IsNot Nothing AndAlso _idr.IsClosed = False Then
+                _idr.Close()
+            End If
             _idr = Nothing
         End Try
 

@@ -173,6 +173,10 @@ Public Class ComisionTesoreriaTests
         Assert.Equal(descripcion, porPasar.TipoPago.Descripcion)
         Assert.Equal(-40.0, porPasar.Monto)
         Assert.Equal(40, tesoreria.ObtenerPases(apertura).Single().Monto)
+        Assert.Equal(0L, ConexionesQueDeja(Sub()
+                                               cuadre.ObtenerItems(apertura)
+                                               cuadre.ObtenerItemsPorPasar(apertura)
+                                           End Sub))
     End Sub
 
 End Class
