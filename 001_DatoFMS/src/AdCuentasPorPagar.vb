@@ -79,7 +79,8 @@ Public Class AdCuentasPorPagar
             ' its stack trace, goes to RegistrarExcepcion.
             Throw New ApplicationException("ERROR EN: USP_CONCUENTASPORPAGAR" + ex.Message)
         Finally
-            If Not oIDataReader.IsClosed Then
+            If oIDataReader IsNot Nothing AndAlso Not oIDataReader.IsClosed Then
+                oIDataReader.Close()
             End If
         End Try
     End Function
@@ -120,6 +121,10 @@ Public Class AdCuentasPorPagar
             Dim oExcepcion As New Utilidad.Excepcion.Excepcion(Me.ToString + ".ObtenerProveedores")
             oExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: USP_CONPROVEEDOR" + ex.Message)
+        Finally
+            If oIDataReader IsNot Nothing AndAlso Not oIDataReader.IsClosed Then
+                oIDataReader.Close()
+            End If
         End Try
     End Function
 
@@ -156,6 +161,10 @@ Public Class AdCuentasPorPagar
             Dim oExcepcion As New Utilidad.Excepcion.Excepcion(Me.ToString + ".ObtenerListaPago")
             oExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: USP_ACTPAGODOCUMENTOPROVEEDOR" + ex.Message)
+        Finally
+            If oIDataReader IsNot Nothing AndAlso Not oIDataReader.IsClosed Then
+                oIDataReader.Close()
+            End If
         End Try
     End Function
 
@@ -184,7 +193,8 @@ Public Class AdCuentasPorPagar
             oExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: USP_CONFORMATIPOPAGOPROVEEDOR" + ex.Message)
         Finally
-            If Not oIDataReader.IsClosed Then
+            If oIDataReader IsNot Nothing AndAlso Not oIDataReader.IsClosed Then
+                oIDataReader.Close()
             End If
         End Try
     End Function
@@ -218,7 +228,8 @@ Public Class AdCuentasPorPagar
             oExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: USP_CONNOTACREDITO" + ex.Message)
         Finally
-            If Not oIDataReader.IsClosed Then
+            If oIDataReader IsNot Nothing AndAlso Not oIDataReader.IsClosed Then
+                oIDataReader.Close()
             End If
         End Try
     End Function
@@ -254,7 +265,8 @@ Public Class AdCuentasPorPagar
             oExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" + ex.Message)
         Finally
-            If Not oIDataReader.IsClosed Then
+            If oIDataReader IsNot Nothing AndAlso Not oIDataReader.IsClosed Then
+                oIDataReader.Close()
             End If
         End Try
     End Function
@@ -315,7 +327,8 @@ Public Class AdCuentasPorPagar
             oExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: USP_CONFORMAPAGOPROVEEDORVALOR" + ex.Message)
         Finally
-            If Not oIDataReader.IsClosed Then
+            If oIDataReader IsNot Nothing AndAlso Not oIDataReader.IsClosed Then
+                oIDataReader.Close()
             End If
         End Try
 
@@ -383,7 +396,8 @@ Public Class AdCuentasPorPagar
             oExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsClientes" + ex.Message)
         Finally
-            If Not oIDataReader.IsClosed Then
+            If oIDataReader IsNot Nothing AndAlso Not oIDataReader.IsClosed Then
+                oIDataReader.Close()
             End If
         End Try
     End Function

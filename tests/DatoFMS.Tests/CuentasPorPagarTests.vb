@@ -53,6 +53,19 @@ Public Class CuentasPorPagarTests
     End Sub
 
     <Fact>
+    Public Sub Consultas_DevuelvenSuConexionAlTerminar()
+        Dim cliente As Cliente = CrearCliente()
+
+        Assert.Equal(0L, ConexionesQueDeja(Sub()
+                                               _ctrl.ObtenerCuentasPorPagar("V", "VES", cliente.Codigo, "TODOS")
+                                               _ctrl.ObtenerItemsClientes()
+                                               _ctrl.ObtenerNotasCredito()
+                                               _ctrl.ObtenerFormaPagoProveedor()
+                                               _ctrl.ObtenerFormaPagoProveedorValor(1)
+                                           End Sub))
+    End Sub
+
+    <Fact>
     Public Sub Pagos_RebajanLosDocumentosEnOrdenYLaNotaDeCreditoUsada()
         Dim cliente As Cliente = CrearCliente()
         GuardarNotas(Nota("ND", cliente, 100D, "01-01-2099"), Nota("ND", cliente, 50D, "01-01-2099"))
