@@ -44,6 +44,7 @@ Public Class frmCargaMasivaCliente
                 Next
                 ' Dropping the designer columns lets the binding generate columns from the
                 ' CargaMasivaCliente properties; otherwise both sets of columns would show.
+                dgCargaMasivaCliente.DataSource = Nothing
                 dgCargaMasivaCliente.ColumnCount = 0
                 dgCargaMasivaCliente.DataSource = _lista
             End If

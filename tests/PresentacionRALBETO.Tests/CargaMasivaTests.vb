@@ -48,6 +48,21 @@ Public Class CargaMasivaTests
     End Sub
 
     <Fact>
+    Public Sub CargaMasivaCliente_UnSegundoLibroSeSumaALosClientesDeLaTabla()
+        Using v As New Ventanas
+            Dim f As New frmCargaMasivaCliente
+            Usar(f, Sub()
+                        Importar(v, "Clientes.xls")
+                        Control(Of Button)(f, "btnImportar").PerformClick()
+                        Importar(v, "Clientes.xls")
+                        Control(Of Button)(f, "btnImportar").PerformClick()
+                        Assert.Equal(4, Control(Of DataGridView)(f, "dgCargaMasivaCliente").Rows.Count)
+                    End Sub)
+            v.Verificar()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CargaMasivaProveedor_CreaYActualizaPorRifLosProveedoresDelLibro()
         ' One supplier of the book is already there under another name.
         Assert.Equal("", New CtrlProveedor().ActualizarCargaMasivaProveedor(New List(Of CargaMasivaProveedor) From {
