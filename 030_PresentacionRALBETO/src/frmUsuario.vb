@@ -552,7 +552,7 @@ Public Class frmUsuario
 
         Try
 
-            Dim idUsuario As Integer = CType(frmCatalogo.ValorBuscar, Usuario).Codigo
+            Dim idUsuario As Integer = _usuario.UsuarioActivo.Codigo
             Dim frmRolUser As New frmRolUsuario(idUsuario)
             frmRolUser.ShowDialog()
 

@@ -121,6 +121,29 @@ Public Class UsuarioTests
     End Sub
 
     <Fact>
+    Public Sub Roles_SonLosDelUsuarioEnPantallaTrasUnaBusquedaCancelada()
+        Dim usuario As Usuario = CrearUsuario("clave12345")
+        Assert.True(New CtrlGrupo().ActualizarGrupoUsuarios(2, usuario.Codigo, True))
+        Dim roles As List(Of String) = Nothing
+        Using v As New Ventanas
+            Dim f As New frmUsuario
+            Usar(f, Sub()
+                        Buscar(f, v, usuario.Login)
+                        v.Al(Of frmCatalogo)(Sub(c) Control(Of Button)(c, "btnCancelar").PerformClick())
+                        Menu(f).mstpItemBuscar.PerformClick()
+                        v.Al(Of frmRolUsuario)(Sub(r)
+                                                   roles = Control(Of DataGridView)(r, "dgRolUsuario").Rows.Cast(Of DataGridViewRow)().
+                                                       Where(Function(x) CBool(x.Cells("ColChk").Value)).Select(Function(x) CStr(x.Cells("Column2").Value)).ToList()
+                                                   r.Close()
+                                               End Sub)
+                        Opcion(f, "tsmRoles").PerformClick()
+                    End Sub)
+            v.Verificar()
+        End Using
+        Assert.Equal(New List(Of String) From {"CERRARCAJA"}, roles)
+    End Sub
+
+    <Fact>
     Public Sub ClonarRoles_DaAlUsuarioLosRolesDelDonador()
         Dim receptor As Usuario = CrearUsuario("clave12345")
         Dim donador As Usuario = CrearUsuario("clave12345")
