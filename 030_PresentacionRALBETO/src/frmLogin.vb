@@ -242,8 +242,6 @@ Public Class frmLogin
             AddHandler worker.DoWork, AddressOf MyWorker_DoWork
             AddHandler worker.RunWorkerCompleted, AddressOf MyWorker_RunWorkerCompleted
             worker.RunWorkerAsync()
-
-            Windows.Forms.Application.Exit()
         End If
 
     End Sub
@@ -260,6 +258,7 @@ Public Class frmLogin
     Private Sub MyWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs)
         ' We can update UI components here, when the BackgroundWorker is done.
         MessageBox.Show("Proceso culminado")
+        Windows.Forms.Application.Exit()
     End Sub
 
     Private Sub NotifyIcon1_BalloonTipClicked(sender As Object, e As EventArgs) Handles NotifyIcon1.BalloonTipClicked
@@ -271,7 +270,6 @@ Public Class frmLogin
             AddHandler worker.DoWork, AddressOf MyWorker_DoWork
             AddHandler worker.RunWorkerCompleted, AddressOf MyWorker_RunWorkerCompleted
             worker.RunWorkerAsync()
-            Windows.Forms.Application.Exit()
         End If
     End Sub
 

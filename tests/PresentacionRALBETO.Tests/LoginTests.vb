@@ -40,6 +40,36 @@ Public Class LoginTests
         Assert.Equal(1, ObjetosControlados.VerificarPermiso("Presentacion.RALBETO.dllPresentacion.RALBETO.frmUsuario".ToUpper, TipoAcceso.Habilitado))
     End Sub
 
+    ''' <summary>
+    ''' The tray icon shown when the server has another version: agreeing to update runs the install
+    ''' in the background, and the program is asked to exit only once it has finished. The exit is
+    ''' refused here, so the test goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub IconoDeActualizacion_SaleSoloAlTerminarLaInstalacion()
+        Dim terminadaAlSalir As Boolean? = Nothing
+        Using v As New Ventanas
+            Dim f As New frmLogin
+            AddHandler f.FormClosing, Sub(s, e)
+                                          If e.CloseReason <> CloseReason.ApplicationExitCall Then Return
+                                          If terminadaAlSalir Is Nothing Then terminadaAlSalir = v.Mostro("Proceso culminado")
+                                          e.Cancel = True
+                                      End Sub
+            MostrarDialogo(f, Sub()
+                                  f.GetType().GetMethod("NotifyIcon1_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                                      Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                                  Dim limite As Date = Now.AddSeconds(10)
+                                  While terminadaAlSalir Is Nothing AndAlso Now < limite
+                                      Application.DoEvents()
+                                      Threading.Thread.Sleep(50)
+                                  End While
+                                  f.Close()
+                              End Sub)
+            Assert.True(v.Mostro("Desea actualizar la ultima version"))
+        End Using
+        Assert.True(terminadaAlSalir)
+    End Sub
+
     <Fact>
     Public Sub Login_SinUsuario_PideElUsuario()
         Dim rechazo As String = Nothing
