@@ -74,9 +74,10 @@ Public Class frmActualizarTasa
         Try
 
             Dim _nuevaTasa As Decimal = 0
-            ' Val reads only the leading number and always uses a period as the decimal separator.
-            ' Empty or non-numeric text gives 0, and the > 0 check then does nothing.
-            _nuevaTasa = Val(txtTasa.Text)
+            ' Read with the current culture, so the thousands separator the label's text carries
+            ' (e.g. "1,234.50") is taken as such. Empty or non-numeric text gives 0, and the > 0
+            ' check then does nothing.
+            Decimal.TryParse(txtTasa.Text, _nuevaTasa)
             If _nuevaTasa > 0 Then
                 ' Checked before saving, so neither the rate nor the prices change while any
                 ' register is open.

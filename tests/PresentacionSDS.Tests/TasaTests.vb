@@ -63,4 +63,15 @@ Public Class TasaTests
         Assert.Equal("41.25", _etiqueta.Text)
     End Sub
 
+    <Fact>
+    Public Sub ActualizarTasa_UnaTasaDeMilOMasAceptadaSinCambiosQuedaIgual()
+        _etiqueta.Text = Format(1234.5D, "##,##0.00")
+        Dim f As frmActualizarTasa = Abrir(New frmActualizarTasa(_estado, _etiqueta))
+
+        Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
+
+        Assert.True(f.IsDisposed, String.Join(" | ", mensajes))
+        Assert.Equal(1234.5D, New LogicaNegocio.FMS.CtrlTipoPago().ObtenerTasaDelDia())
+    End Sub
+
 End Class
