@@ -138,6 +138,7 @@ Public Class frmCalculadoraCTicket
             If e.KeyCode = Keys.Delete Then
                 ' Removing the new-row placeholder throws, and the Catch ignores it.
                 dgCalculadoraCT.Rows.RemoveAt(dgCalculadoraCT.CurrentRow.Index)
+                Mostrartotales()
             End If
         Catch
         End Try

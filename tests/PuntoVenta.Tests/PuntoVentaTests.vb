@@ -497,6 +497,29 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub Venta_LaCalculadoraTicketSinLaFilaBorradaLlenaElPago()
+        Dim monto As Double = -1
+        EnElPago(Sub(dialogo, pagos, fila)
+                     Campo(Of ToolStripMenuItem)(dialogo, "CalculadoraTicketToolStripMenuItem").PerformClick()
+                     Application.DoEvents()
+                     monto = CType(fila.DataBoundItem, FacturaPago).Monto
+                 End Sub,
+                 Sub(calculadora)
+                     ' 12 vouchers of 10 (120), then a second row of 5 vouchers of 10 (50), deleted.
+                     Dim grid As DataGridView = Control(Of DataGridView)(calculadora, "dgCalculadoraCT")
+                     Teclear(grid, "10", Keys.Tab)
+                     grid.CurrentCell = grid.Rows(1).Cells(0)
+                     Teclear(grid, "5", Keys.Tab)
+                     Teclear(grid, "10", Keys.Tab)
+                     grid.CurrentCell = grid.Rows(1).Cells(0)
+                     Apoyo.Tecla(grid, Keys.Delete)
+                     Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(calculadora, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                 End Sub)
+
+        Assert.Equal(120.0, monto, 2)
+    End Sub
+
+    <Fact>
     Public Sub Venta_LaCalculadoraDeDenominacionesLlenaElPago()
         Dim descripcion As String = Unico("BILLETE ")
         Dim lista As New List(Of Denominaciones) From {New Denominaciones With {.Orden = 1, .Factor = 100D, .Descripcion = descripcion,
