@@ -233,11 +233,10 @@ Public Class frmFormaPago
                 Verificarchecks2(formapgo.IdTipoPago)
             End If
         ElseIf elemento = "Column7" Then
-            If formapgo.PtoVenta = True And formapgo.Seleccionado = True Then
-                Verificarchecks(formapgo.IdTipoPago)
-            Else
-                Verificarchecks2(formapgo.IdTipoPago)
-            End If
+            ' Only the clicked row's default is reset; another row's default stays.
+            If formapgo.PtoVenta = True Then formapgo.PtoVtaPredeterminado = False
+            dgFormaPago.EndEdit()
+            dgFormaPago.Refresh()
         End If
 
 

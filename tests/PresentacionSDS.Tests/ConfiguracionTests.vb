@@ -185,6 +185,30 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub FormaPago_DesmarcarOtraFormaNoQuitaLaPredeterminadaDelPuntoDeVenta()
+        Dim dolares As TipoPago = FormaDePago("DOLARES", 36.5D)
+        Dim caja As Caja = CajaDeEstaEstacion(_efectivo, dolares)
+        ' Both are taken at the point of sale, cash by default.
+        caja.ListaTipoPagos = {_efectivo, dolares}.Select(Function(t) New TipoPago With {.IdTipoPago = t.IdTipoPago, .Seleccionado = True, .PtoVenta = True,
+                                                                                     .Tasa = 1D, .PtoVtaPredeterminado = (t Is _efectivo)}).ToList()
+        Responder(Sub() Assert.True(New CtrlCaja().GuardarTipoPago(caja)))
+        Dim f As frmFormaPago = Abrir(New frmFormaPago(caja, New ToolStripLabel))
+        Dim grid As DataGridView = Control(Of DataGridView)(f, "dgFormaPago")
+        Dim filaDe As Func(Of TipoPago, DataGridViewRow) = Function(t) grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, TipoPago).IdTipoPago = t.IdTipoPago)
+
+        ' The dollars' tick clicked off.
+        grid.CurrentCell = filaDe(dolares).Cells("Column7")
+        grid.BeginEdit(True)
+        CType(grid.CurrentCell, IDataGridViewEditingCell).EditingCellFormattedValue = False
+        grid.NotifyCurrentCellDirty(True)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic) _
+            .Invoke(grid, New Object() {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, grid.CurrentCell.RowIndex)})
+
+        Assert.True(CType(filaDe(_efectivo).DataBoundItem, TipoPago).PtoVtaPredeterminado)
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub AbrirGaveta_AbreLaGavetaPorLaImpresoraFiscalDeLaCaja()
         Dim caja As Caja = CajaDeEstaEstacion(4, _efectivo)
         Assert.Equal(EnumImpresoras.Impresoras.EPSON, caja.TipoImpresoraFiscal)
