@@ -63,11 +63,11 @@ Public Class frmReporteVentaVsCompra
                     .PathSource = _parametro.Valor & "\RptVentaVsCompra.rpt"
                     .DisplayGroupTree = False
                     ' Start never follows end and end never passes today, so a start of today
-                    ' means end is today too, reaching the last branch.
+                    ' means end is today too, reaching the second branch.
                     If ((DateFechaInicio.Value) <> Today And (DateFechaFin.Value) <> Today) Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                         .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
-                    ElseIf ((DateFechaInicio.Value) <> Today And (DateFechaFin.Value) = Today) Then
+                    ElseIf DateFechaFin.Value = Today Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                         .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                     Else

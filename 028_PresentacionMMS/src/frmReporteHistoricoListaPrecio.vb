@@ -81,12 +81,12 @@ Public Class frmReporteHistoricoListaPrecio
                     .DisplayGroupTree = False
 
                     ' Pickers are reset to Today (midnight) and a picked date keeps that time, so
-                    ' these tests compare dates. When only the end is today, @FECHAF gets the
-                    ' current time, not the date.
+                    ' these tests compare dates. When the end is today, whatever the start, @FECHAF
+                    ' gets the current time, not the date.
                     If (DateFechaInicio.Value <> Today) And (DateFechaFin.Value <> Today) Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                         .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
-                    ElseIf ((DateFechaInicio.Value <> Today) And (DateFechaFin.Value = Today)) Then
+                    ElseIf DateFechaFin.Value = Today Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                         .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                     Else

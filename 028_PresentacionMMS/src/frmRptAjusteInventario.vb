@@ -195,13 +195,13 @@ Public Class frmRptAjusteInventario
                 .PathSource = _parametro.Valor & "\RptAjusteInventarioPorFecha.rpt"
                 .DisplayGroupTree = False
                 ' The comparisons are exact DateTime checks, so a picker counts as today only
-                ' while its time part is midnight, as inicializar sets it. When only the end date
-                ' is today, @FECHAF gets the current time from AddParametrosHour instead of a
-                ' plain date.
+                ' while its time part is midnight, as inicializar sets it. When the end date is
+                ' today, whatever the start, @FECHAF gets the current time from AddParametrosHour
+                ' instead of a plain date.
                 If DateFechaInicio.Value <> Today And DateFechaFin.Value <> Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
-                ElseIf DateFechaInicio.Value <> Today And DateFechaFin.Value = Today Then
+                ElseIf DateFechaFin.Value = Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                 Else

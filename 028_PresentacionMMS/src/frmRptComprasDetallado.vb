@@ -114,7 +114,7 @@ Public Class frmRptComprasDetallado
                     If Me.DateFechaInicio.Value <> Today And Me.DateFechaFin.Value <> Today Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", Me.DateFechaInicio))
                         .Parametros.Add(.AddParametrosDate("@FECHAF", Me.DateFechaFin))
-                    ElseIf Me.DateFechaInicio.Value <> Today And Me.DateFechaFin.Value = Today Then
+                    ElseIf Me.DateFechaFin.Value = Today Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", Me.DateFechaInicio))
                         .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                     Else
@@ -141,7 +141,7 @@ Public Class frmRptComprasDetallado
                     If Me.DateFechaInicio.Value <> Today And Me.DateFechaFin.Value <> Today Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", Me.DateFechaInicio))
                         .Parametros.Add(.AddParametrosDate("@FECHAF", Me.DateFechaFin))
-                    ElseIf Me.DateFechaInicio.Value <> Today And Me.DateFechaFin.Value = Today Then
+                    ElseIf Me.DateFechaFin.Value = Today Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", Me.DateFechaInicio))
                         .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                     Else

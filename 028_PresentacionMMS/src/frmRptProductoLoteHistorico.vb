@@ -66,7 +66,7 @@ Public Class frmRptProductoLoteHistorico
                         .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                         .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
 
-                    ElseIf DateFechaInicio.Value <> Today And DateFechaFin.Value = Today Then
+                    ElseIf DateFechaFin.Value = Today Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                         .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
 

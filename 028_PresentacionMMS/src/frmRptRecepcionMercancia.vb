@@ -66,14 +66,14 @@ Public Class frmRptRecepcionMercancia
                             .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                             .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
 
-                        ElseIf ((DateFechaInicio.Value <> Today) And (DateFechaFin.Value = Today)) Then
+                        ElseIf DateFechaFin.Value = Today Then
                             .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
-                            ' When only the end date is today, the upper bound is built from Now
-                            ' through AddParametrosHour instead of from the end picker.
+                            ' When the end date is today, the upper bound is built from Now through
+                            ' AddParametrosHour instead of from the end picker.
                             .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                         Else
-                            ' Reached whenever the start date is today. Both bounds then come from
-                            ' the pickers.
+                            ' Reached only when the start is today and the end is not. Both bounds
+                            ' then come from the pickers.
                             .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                             .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
                         End If
@@ -86,7 +86,7 @@ Public Class frmRptRecepcionMercancia
                             .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                             .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
 
-                        ElseIf ((DateFechaInicio.Value <> Today) And (DateFechaFin.Value = Today)) Then
+                        ElseIf DateFechaFin.Value = Today Then
                             .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                             .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                         Else

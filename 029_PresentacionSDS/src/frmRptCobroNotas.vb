@@ -145,13 +145,13 @@ Public Class frmRptCobroNotas
                 With frm
                     .PathSource = _parametro.Valor & "\RptCobroNotas.rpt"
                     .DisplayGroupTree = False
-                    ' When only the end date is today, @FECHAF gets the current time instead of
-                    ' the picked date. Every other valid range, including both dates being today,
-                    ' passes both picked dates as they are.
+                    ' When the end date is today, whatever the start, @FECHAF gets the current time
+                    ' instead of the picked date. Every other valid range passes both picked dates as
+                    ' they are.
                     If DateFechaInicio.Value <> Today And DateFechaFin.Value <> Today Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                         .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
-                    ElseIf DateFechaInicio.Value <> Today And DateFechaFin.Value = Today Then
+                    ElseIf DateFechaFin.Value = Today Then
                         .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                         .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                     Else

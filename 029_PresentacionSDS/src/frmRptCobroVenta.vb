@@ -153,14 +153,14 @@ Public Class frmRptCobroVenta
                     .Parametros.Add(New Plantilla.Reporte.Parametro With {.NomParametro = "@IFORMAPAGO", .Valor = _listaTipoPagos.Find(Function(x) x.Descripcion = cmbFormaPago.Text).IdTipoPago})
                 End If
 
-                ' When the start date is not today but the end date is, @FECHAF is sent as the
-                ' current time (Now) rather than the picker date. Example: start yesterday, end
-                ' today, Accept at 15:40 gives @FECHAF = today 15:40. Both days today, or both not
-                ' today, send the two picker dates.
+                ' When the end date is today, whatever the start, @FECHAF is sent as the current
+                ' time (Now) rather than the picker date. Example: start yesterday, end today,
+                ' Accept at 15:40 gives @FECHAF = today 15:40. Both not today send the two picker
+                ' dates.
                 If Me.DateFechaInicio.Value <> Today And Me.DateFechaFin.Value <> Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", Me.DateFechaInicio))
                     .Parametros.Add(.AddParametrosDate("@FECHAF", Me.DateFechaFin))
-                ElseIf Me.DateFechaInicio.Value <> Today And Me.DateFechaFin.Value = Today Then
+                ElseIf Me.DateFechaFin.Value = Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", Me.DateFechaInicio))
                     .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                 Else

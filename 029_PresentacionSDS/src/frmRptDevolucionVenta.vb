@@ -40,13 +40,12 @@ Public Class frmRptDevolucionVenta
                 .PathSource = _parametro.Valor & "\RptDevolucionVentas.rpt"
 
                 .DisplayGroupTree = False
-                ' Now is passed only when the end date is today and the start is earlier, so the
-                ' report runs to the current moment. If both dates are today, the Else branch
-                ' passes plain dates.
+                ' Now is passed whenever the end date is today, so the report runs to the current
+                ' moment.
                 If DateFechaInicio.Value <> Today And DateFechaFin.Value <> Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
-                ElseIf DateFechaInicio.Value <> Today And DateFechaFin.Value = Today Then
+                ElseIf DateFechaFin.Value = Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                 Else

@@ -132,13 +132,13 @@ Public Class frmRptNotadeEntregaporVendedor
       With frm
         .PathSource = _parametro.Valor & "\RptNotadeEntregaporVendedor.rpt"
         .DisplayGroupTree = False
-        ' Only when the range ends today but starts earlier is the end sent as the current time,
-        ' so today's notes up to now are included. In every other case both picker values are sent
-        ' as dates.
+        ' When the range ends today, whatever its start, the end is sent as the current time,
+        ' so today's notes up to now are included. Otherwise both picker values are sent as
+        ' dates.
         If DateFechaInicio.Value <> Today And DateFechaFin.Value <> Today Then
           .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
           .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
-        ElseIf DateFechaInicio.Value <> Today And DateFechaFin.Value = Today Then
+        ElseIf DateFechaFin.Value = Today Then
           .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
           .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
         Else

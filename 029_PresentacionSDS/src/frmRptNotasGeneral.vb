@@ -94,13 +94,12 @@ Public Class frmRptNotasGeneral
 
                 .PathSource = (_parametro.Valor & "\RptNotasGeneral.rpt")
                 .DisplayGroupTree = False
-                ' When only the end date is today, @FECHAF gets Now instead of the picker, through
-                ' AddParametrosHour. The Else branch covers every case where the start date is
-                ' today, and then both pickers are passed as they are.
+                ' When the end date is today, whatever the start, @FECHAF gets Now instead of the
+                ' picker, through AddParametrosHour. Otherwise both pickers are passed as they are.
                 If ((DateFechaInicio.Value <> Today) And (DateFechaFin.Value <> Today)) Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
-                ElseIf ((DateFechaInicio.Value <> Today) And (DateFechaFin.Value = Today)) Then
+                ElseIf DateFechaFin.Value = Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                 Else

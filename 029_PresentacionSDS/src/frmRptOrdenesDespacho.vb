@@ -138,13 +138,13 @@ Public Class frmRptOrdenesDespacho
                 .PathSource = _parametro.Valor() & "\RptOrdenesDespacho.rpt"
                 .DisplayGroupTree = False
 
-                ' Only an end date of today changes anything: @FECHAF then gets the current moment
-                ' Now. In every other case both pickers are passed as dates, so the first and last
-                ' branches give the same parameters.
+                ' Only an end date of today changes anything, whatever the start: @FECHAF then gets
+                ' the current moment Now. Otherwise both pickers are passed as dates. The last branch
+                ' is not reached: with a start of today the end is today too.
                 If DateFechaInicio.Value <> Today And DateFechaFin.Value <> Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosDate("@FECHAF", DateFechaFin))
-                ElseIf DateFechaInicio.Value <> Today And DateFechaFin.Value = Today Then
+                ElseIf DateFechaFin.Value = Today Then
                     .Parametros.Add(.AddParametrosDate("@FECHAI", DateFechaInicio))
                     .Parametros.Add(.AddParametrosHour("@FECHAF", Now))
                 Else

@@ -39,8 +39,8 @@ Public Class ReporteTests
     End Sub
 
     <Fact>
-    Public Sub LibrosConAmbasFechasEnHoy_LlevanLaHoraActualComoFechaFinal()
-        For Each forma As Form In {New frmRptLibroComprasInterno, New frmRptLibroVentasInterno, New frmRptLibroVentas}
+    Public Sub ReportesConAmbasFechasEnHoy_LlevanLaHoraActualComoFechaFinal()
+        For Each forma As Form In {New frmRptLibroComprasInterno, New frmRptLibroVentasInterno, New frmRptLibroVentas, New frmReporteVentaVsCompra}
             Dim antes As Date = Now
             Using frm As Form = Abrir(forma)
                 Confirmando(Sub() Control(Of MenuAceptarCancelar)(frm, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())

@@ -23,6 +23,20 @@ Public Class ReportesTests
     End Function
 
     <Fact>
+    Public Sub ReportesConAmbasFechasEnHoy_LlevanLaHoraActualComoFechaFinal()
+        For Each forma As Form In {New frmRptProductoLoteHistorico, New frmRptComprasDetallado, New frmRptRecepcionMercancia,
+                                   New frmReporteHistoricoListaPrecio, New frmRptAjusteInventario}
+            Dim antes As Date = Now
+            Using frm As Form = Abrir(forma)
+                Using reporte As Presentacion.FMS.frmReporte = AbrirReporte(frm)
+                    Assert.InRange(CDate(Valor(reporte, "@FECHAF")), antes, Now)
+                End Using
+                frm.Close()
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub frmRptInventario_EntregaElReporteConElProductoElegido()
         Dim descripcion As String = Unico("DICLOFENAC 50MG ")
         Dim id As Integer = CrearProducto(descripcion)

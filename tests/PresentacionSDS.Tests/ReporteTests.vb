@@ -34,6 +34,20 @@ Public Class ReporteTests
     End Sub
 
     <Fact>
+    Public Sub ReportesConAmbasFechasEnHoy_LlevanLaHoraActualComoFechaFinal()
+        For Each f As Form In {New frmRptOrdenesDespacho(False), New frmRptCobroVenta(), New frmRptCobroNotas(),
+                               New frmRptNotasGeneral(), New frmRptNotadeEntregaporVendedor(), New frmRptDevolucionVenta()}
+            Dim antes As Date = Now
+            Responder(Sub() Aceptar(Abrir(f)))
+
+            Using reporte As Presentacion.FMS.frmReporte = ReporteAbierto()
+                Assert.InRange(CDate(reporte.Parametros.Single(Function(p) p.NomParametro = "@FECHAF").Valor), antes, Now)
+            End Using
+            f.Dispose()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub RptVentasporVendedor_PasaElVendedorElegido()
         Dim vendedor As Usuario = EntidadNegocio.CMS.Configuracion.Usuario
         Dim f As frmRptVentasporVendedor = Abrir(New frmRptVentasporVendedor())
