@@ -378,9 +378,8 @@ Partial Public Class frmPresupuesto
                         If Configuracion.UsaLectorBarra = True Then
                             'Si usa lector de barra colocamos el valor 1:
                             dgProductos.Rows(f).Cells(2).Value += 1
-                            ' Grid and FacturaDet quantities are both incremented to keep them
-                            ' equal.
-                            _FacturaCab.FacturaDet(f).Cantidad = _FacturaCab.FacturaDet(f).Cantidad + 1
+                            ' FacturaDet takes the grid's new quantity, so the two stay equal.
+                            _FacturaCab.FacturaDet(f).Cantidad = dgProductos.Rows(f).Cells(2).Value
                             dgProductos.CurrentCell = dgProductos.Rows(dgProductos.Rows.Count - 1).Cells(1)
                             dgProductos.EndEdit()
                             cellTextBox.Text = strUltimoProducto

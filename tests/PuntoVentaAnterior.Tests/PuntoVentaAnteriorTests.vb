@@ -221,6 +221,27 @@ Public Class PuntoVentaAnteriorTests
     End Sub
 
     <Fact>
+    Public Sub Presupuesto_ConLectorDeBarras_ElProductoLeidoOtraVezSumaUnaUnidad()
+        Dim ajustes As List(Of EntidadNegocio.CMS.DetalleConfiguracion) = New LogicaNegocio.CMS.CtrlDetalleConfiguracion().ObtenerItems()
+        ajustes.First(Function(c) c.IdConfSist = 13).Valor = "SI"
+        EntidadNegocio.CMS.Configuracion.ListaConfiguracion = ajustes
+        Dim forma As frmPresupuesto = Pantalla(Of frmPresupuesto)()
+        Try
+            Dim dg As DataGridView = Control(Of DataGridView)(forma, "dgProductos")
+            ' The same barcode read twice: one line of 2 units.
+            Buscar(forma, dg, _producto.CodigoBarras)
+            Buscar(forma, dg, _producto.CodigoBarras)
+
+            Assert.Equal(2, CInt(dg.Rows(0).Cells("Cantidad").Value))
+            Dim cab As FacturaCab = CType(GetType(frmPresupuesto).GetField("_FacturaCab", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(forma), FacturaCab)
+            Assert.Equal(2, Assert.Single(cab.FacturaDet).Cantidad)
+        Finally
+            EntidadNegocio.CMS.Configuracion.ListaConfiguracion = New LogicaNegocio.CMS.CtrlDetalleConfiguracion().ObtenerItems()
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Presupuesto_SeCancelaYSeSale()
         Dim forma As frmPresupuesto = Pantalla(Of frmPresupuesto)()
         Agregar(forma)
