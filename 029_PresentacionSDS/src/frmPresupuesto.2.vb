@@ -377,6 +377,9 @@ Partial Public Class frmPresupuesto
                     If Val(dgCatalogo.CurrentRow.Cells(0).Value) = Val(dgProductos.Rows(f).Cells(0).Value) And CType(dgCatalogo.CurrentRow.Cells(3).Value, Double) = CType(dgProductos.Rows(f).Cells(3).Value, Double) Then
                         If Configuracion.UsaLectorBarra = True Then
                             'Si usa lector de barra colocamos el valor 1:
+                            ' The line is made current first, as the change handler updates the
+                            ' order line and the amounts of the current row.
+                            dgProductos.CurrentCell = dgProductos.Rows(f).Cells(2)
                             dgProductos.Rows(f).Cells(2).Value += 1
                             ' FacturaDet takes the grid's new quantity, so the two stay equal.
                             _FacturaCab.FacturaDet(f).Cantidad = dgProductos.Rows(f).Cells(2).Value

@@ -235,6 +235,9 @@ Public Class PuntoVentaAnteriorTests
             Assert.Equal(2, CInt(dg.Rows(0).Cells("Cantidad").Value))
             Dim cab As FacturaCab = CType(GetType(frmPresupuesto).GetField("_FacturaCab", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(forma), FacturaCab)
             Assert.Equal(2, Assert.Single(cab.FacturaDet).Cantidad)
+            ' The budget's order line and the total to pay (2 x 100 plus 16% tax) follow.
+            Assert.Equal(2, New CtrlOrdenDespacho().ObtenerItemsDet(CInt(OrdenAbierta(True).NumeroOrdendespacho), True).Single().Cantidad)
+            Assert.Equal(Format(232D, "###,###0.00"), Campo(Of Label)(forma, "lblTotalAPagar").Text)
         Finally
             EntidadNegocio.CMS.Configuracion.ListaConfiguracion = New LogicaNegocio.CMS.CtrlDetalleConfiguracion().ObtenerItems()
             forma.Dispose()
