@@ -270,6 +270,7 @@ Partial Public Class frmPuntoVenta
                         ' 1521.
                         intNumeroFactura = _ctrlimpresorafiscal.ObtenerUltimaFactura(_caja.TipoImpresoraFiscal) + 1
                         SendKeys.Send(Keys.Enter)
+                        imprimioFactura = _ctrlimpresorafiscal.ImprimirFacturaFiscal(_caja.TipoImpresoraFiscal, _FacturaCabAnt, _listfacturapago, 0, False)
                     Else
                         ' Without a fiscal printer there is no printer counter, so the number is
                         ' the sum of the current clock parts and the sale counts as printed.

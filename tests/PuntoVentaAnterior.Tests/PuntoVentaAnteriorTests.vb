@@ -156,6 +156,35 @@ Public Class PuntoVentaAnteriorTests
     End Sub
 
     <Fact>
+    Public Sub PuntoVenta_ConImpresoraFiscal_SeImprimeYSeGuardaConSuNumero()
+        Dim ajustes As List(Of EntidadNegocio.CMS.DetalleConfiguracion) = New LogicaNegocio.CMS.CtrlDetalleConfiguracion().ObtenerItems()
+        ajustes.First(Function(c) c.IdConfSist = 17).Valor = "SI"
+        EntidadNegocio.CMS.Configuracion.ListaConfiguracion = ajustes
+        Dim caja As Caja = New CtrlCaja().ObtenerCajaPorEstacion(My.Computer.Name)
+        Dim impresora As New CtrlImpresoraFiscal(caja.TipoImpresoraFiscal, "COM1")
+        Dim forma As frmPuntoVenta = Pantalla(Of frmPuntoVenta)()
+        Try
+            Dim antes As Integer = impresora.ObtenerUltimaFactura(caja.TipoImpresoraFiscal)
+            Agregar(forma)
+            Dim orden As Integer = CInt(OrdenAbierta(False).NumeroOrdendespacho)
+
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() MenuVenta(forma).mstpItemFacturar.PerformClick(), Sub(dialogo) Pagar(dialogo, _cliente, _efectivo, 120D))
+
+            Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error"))
+            ' Printed on the register's fiscal printer (its stand-in's journal), then saved with
+            ' the number after the printer's last.
+            Assert.Contains(_producto.Descripcion, IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TfhkaNet.diario.txt")))
+            Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
+            Assert.NotEqual(0, idFactura)
+            Assert.Equal(CLng(antes + 1), New CtrlFactura().ObtenerItem(idFactura).NumeroFactura)
+        Finally
+            EntidadNegocio.CMS.Configuracion.ListaConfiguracion = New LogicaNegocio.CMS.CtrlDetalleConfiguracion().ObtenerItems()
+            impresora.CerrarPuertoSerial()
+            forma.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PuntoVenta_LaVentaDejadaVuelveAlAbrirYSeCancela()
         Dim forma As frmPuntoVenta = Pantalla(Of frmPuntoVenta)()
         Agregar(forma)
