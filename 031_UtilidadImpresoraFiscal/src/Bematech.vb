@@ -69,7 +69,7 @@ Public Class Bematech
     End Function
     Public Overrides Function AbrirComprobanteFactura(_rif As String, _nombre As String, _direccion As String) As Integer
         Try
-            _iretorno = Libreria.Bematech.BemaFI32.Bematech_FI_AbreCupomMFD("61091013/0001-18", _nombre, _direccion)
+            _iretorno = Libreria.Bematech.BemaFI32.Bematech_FI_AbreCupomMFD(_rif, _nombre, _direccion)
             Libreria.Bematech.BemaFI32.Analisa_iRetorno(_iretorno)
             Libreria.Bematech.BemaFI32.Analisa_RetornoImpresora()
             Return _iretorno
