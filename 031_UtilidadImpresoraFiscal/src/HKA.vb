@@ -648,9 +648,9 @@ Public Class HKA
                 ' "000" gives "!000000125000003000" followed by the description.
                 Return String.Format("{0}{1:00000000}{2:00}{3:00000}{4:000}{5}", caracterAlicuota, CLng(Math.Truncate(precio)), (precio - CLng(Math.Truncate(precio))) * 100, cantidad, 0, descripcion)
             Case "01"
-                Return String.Format("{0}{1:0000000}{2:000}{3:00000}{4:000}{5}", caracterAlicuota, CLng(Math.Truncate(precio)), (precio - CLng(Math.Truncate(precio))) * 100, cantidad, 0, descripcion)
+                Return String.Format("{0}{1:0000000}{2:000}{3:00000}{4:000}{5}", caracterAlicuota, CLng(Math.Truncate(precio)), (precio - CLng(Math.Truncate(precio))) * 1000, cantidad, 0, descripcion)
             Case "02"
-                Return String.Format("{0}{1:000000}{2:0000}{3:00000}{4:000}{5}", caracterAlicuota, CLng(Math.Truncate(precio)), (precio - CLng(Math.Truncate(precio))) * 100, cantidad, 0, descripcion)
+                Return String.Format("{0}{1:000000}{2:0000}{3:00000}{4:000}{5}", caracterAlicuota, CLng(Math.Truncate(precio)), (precio - CLng(Math.Truncate(precio))) * 10000, cantidad, 0, descripcion)
             Case "11"
                 Return String.Format("{0}{1:000000000}{2:0}{3:00000}{4:000}{5}", caracterAlicuota, CLng(Math.Truncate(precio)), (precio - CLng(Math.Truncate(precio))) * 100, cantidad, 0, descripcion)
             Case "12"

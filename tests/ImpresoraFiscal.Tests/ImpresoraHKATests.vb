@@ -45,6 +45,24 @@ Public Class ImpresoraHKATests
         Assert.Equal(antes + 1, Impresora().ObtenerUltimaFactura())
     End Sub
 
+    ''' <summary>
+    ''' A printer programmed with flag 21 at 01 or 02 (the stand-in's flags are all 0) takes the
+    ''' price with 3 or 4 decimals: 5.50 is 5.500 or 5.5000.
+    ''' </summary>
+    <Theory>
+    <InlineData("01", " 000000550000001000GASA ESTERIL")>
+    <InlineData("02", " 000005500000001000GASA ESTERIL")>
+    Public Sub ImprimirFactura_ConFlagDeMasDecimales_LosCentimosLlenanSuCampo(ByVal flag As String, ByVal linea As String)
+        Dim fiscal As Utilidad.ImpresoraFiscal.ImpresoraFiscal = Impresora()
+        GetType(Utilidad.ImpresoraFiscal.HKA).GetField("_flag", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(fiscal.fc, flag)
+        Dim marca As Integer = Documentos.Marca(Libreria)
+
+        ' Paid whole with form 01.
+        Assert.True(fiscal.ImprimirFactura(Factura(""), New List(Of FacturaPago), 1, False))
+
+        Assert.Equal(linea, Comandos(marca)(4))
+    End Sub
+
     <Fact>
     Public Sub ImprimirNotaCredito_DevuelveYReintegra_AvanzaLaUltimaNotaCredito()
         Dim antes As Integer = Impresora().ObtenerUltimaNotaCredito()
