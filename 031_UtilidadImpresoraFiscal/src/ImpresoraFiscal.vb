@@ -256,7 +256,7 @@ Public Class ImpresoraFiscal
             Dim _resultado As Integer
             _accesoimpresora.AbrirPuerto()
 
-            _resultado = _accesoimpresora.UltimaFactura()
+            _resultado = _accesoimpresora.UltimaNotaCredito()
 
             _accesoimpresora.CerrarPuerto()
 

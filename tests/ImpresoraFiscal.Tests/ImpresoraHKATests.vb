@@ -66,6 +66,7 @@ Public Class ImpresoraHKATests
     <Fact>
     Public Sub ImprimirNotaCredito_DevuelveYReintegra_AvanzaLaUltimaNotaCredito()
         Dim antes As Integer = Impresora().ObtenerUltimaNotaCredito()
+        Dim devolucion As Integer = Impresora().ObtenerUltimaDevolucion()
         Dim nota As FacturaCab = Factura("")
         nota.FacturaDet.RemoveAt(1)
         Dim marca As Integer = Documentos.Marca(Libreria)
@@ -79,6 +80,8 @@ Public Class ImpresoraHKATests
         Assert.Equal("iD*" & Now.Day & "/" & Now.Month & "/" & Now.Year, enviados(3))
         Assert.Equal({"d1000000100000002000ACETAMINOFEN 500MG X 10", "3", "201000000002320"}, enviados.Skip(5))
         Assert.Equal(antes + 1, Impresora().ObtenerUltimaNotaCredito())
+        ' The return is that credit note.
+        Assert.Equal(devolucion + 1, Impresora().ObtenerUltimaDevolucion())
     End Sub
 
     <Fact>
