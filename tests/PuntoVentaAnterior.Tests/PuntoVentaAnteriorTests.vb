@@ -173,7 +173,10 @@ Public Class PuntoVentaAnteriorTests
             Assert.DoesNotContain(mensajes, Function(m) m.StartsWith("Error"))
             ' Printed on the register's fiscal printer (its stand-in's journal), then saved with
             ' the number after the printer's last.
-            Assert.Contains(_producto.Descripcion, IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TfhkaNet.diario.txt")))
+            Dim diario As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TfhkaNet.diario.txt"))
+            ' The item line starts with the 16% rate's character, as the printer reads it.
+            Assert.Contains(vbTab & "!00000100", diario)
+            Assert.Contains(_producto.Descripcion, diario)
             Dim idFactura As Integer = New CtrlFactura().ObtenerIDFactura(orden)
             Assert.NotEqual(0, idFactura)
             Assert.Equal(CLng(antes + 1), New CtrlFactura().ObtenerItem(idFactura).NumeroFactura)
