@@ -28,7 +28,7 @@ Partial Public Class frmPresupuesto
 			' The discount's fractional part is cut, not rounded, by keeping the first four
 			' characters of its fixed-point text: 12.3456 gives 0.3456, then "0.34", so the label
 			' shows 12.34 rather than 12.35; a float error such as 4.4E-16 gives "0.00".
-			If dec > 0 Then dec = CDbl(Mid(Format(dec, "0.0000000000"), 1, IIf(dec.ToString.Length > 4, 4, dec.ToString.Length)))
+			If dec > 0 Then dec = CDbl(Mid(Format(dec, "0.0000000000"), 1, 4))
 			lblDescuento.Text = entero + dec
 			lblDescuento.Text = Format(CDbl(lblDescuento.Text), "###,###0.00")
 			Dim subTotal As Double = Aggregate x As DataGridViewRow In dgProductos.Rows Into Sum(Convert.ToDouble(x.Cells("Precio").Value) * Convert.ToDouble(x.Cells("Cantidad").Value))
