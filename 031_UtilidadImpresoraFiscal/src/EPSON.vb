@@ -119,7 +119,6 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             ' "DIRECCION: " plus 29 characters, then 40-character lines for characters 29 to 68
             ' and 69 to 108. Example: a 75-character address prints 29, 40 and 6 characters.
             If resp = "OK" Then
-                'ISSUE:0001230
                 EnviarTexto("DIRECCION: " & _direccion.Substring(0, Math.Min(29, _direccion.Length)), 0, 0)
 
                 If _direccion.Length > 29 Then
@@ -1389,7 +1388,6 @@ Partial Public Class EPSON : Inherits ImpresoraBase
                 ' A description over 37 characters is cut to 37 so that, with the 3-character tag,
                 ' the line is exactly 40. Shorter descriptions get the tag and no padding.
                 If item.ProductoDescripcion.Length > 37 Then
-                    'ISSUE:0001230
                     _textoConsumo = item.ProductoDescripcion.Substring(0, 37)
 
                     If item.Alicuota <> 0 Then
@@ -1523,7 +1521,6 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             _espacios = ""
         End If
 
-        'ISSUE:0001484
         If _facturacab.MontoIGTF > 0 Then
             Dim _text_BaseIGTF As String = ""
 
