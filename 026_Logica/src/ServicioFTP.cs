@@ -1512,12 +1512,12 @@ namespace Logica
                             while (reader.Read())
                             {
                                 PedidosFTP _pedido = new PedidosFTP();
-                                _pedido.codigo = (string)reader["VCODCLIENTE"].ToString();
-                                _pedido.descripcion = (string)reader["NOMBRE"].ToString();
+                                _pedido.codigo = reader["VCODCLIENTE"].ToString();
+                                _pedido.descripcion = reader["NOMBRE"].ToString();
                                 _pedido.cantidad = Convert.ToInt32(reader["ICANTIDAD"].ToString());
-                                _pedido.codigoMaterial = (string)reader["CODIGO"].ToString();
-                                _pedido.nroPedido = (string)reader["IORDENCOMPRA"].ToString();
-                                _pedido.sucursal = (string)reader["VSUCURSAL"].ToString();
+                                _pedido.codigoMaterial = reader["CODIGO"].ToString();
+                                _pedido.nroPedido = reader["IORDENCOMPRA"].ToString();
+                                _pedido.sucursal = reader["VSUCURSAL"].ToString();
                                 _listpedidosFTP.Add(_pedido);
                             }
                             reader.Close();
