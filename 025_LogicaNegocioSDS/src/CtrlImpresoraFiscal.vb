@@ -134,8 +134,7 @@ Public Class CtrlImpresoraFiscal
             _impresorafiscal.CerrarPuertoSerial()
             Return True
         Catch ex As Exception
-            ' CInt(False) is 0, which converts back to a Boolean False.
-            Return CInt(False)
+            Return False
         End Try
     End Function
 
@@ -145,7 +144,7 @@ Public Class CtrlImpresoraFiscal
             _impresorafiscal.ImprimirMediosPago()
             Return True
         Catch ex As Exception
-            Return CInt(False)
+            Return False
         End Try
     End Function
 
