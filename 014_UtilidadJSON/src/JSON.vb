@@ -19,12 +19,9 @@ Public Class JSON
             Dim doc As New XmlDocument()
             doc.LoadXml(_xelemnt.ToString)
 
-            Dim txt As String
-
             ' Passing True omits the root element from the JSON, so the root name is lost and
             ' JSONToXML wraps the result under CABECERA instead.
-            txt = JsonConvert.SerializeXmlNode(doc, Newtonsoft.Json.Formatting.None, True)
-            Return txt
+            Return JsonConvert.SerializeXmlNode(doc, Newtonsoft.Json.Formatting.None, True)
         Catch ex As Exception
             ' Only the message is kept. Callers receive a plain Exception without the original
             ' type, inner exception or stack trace.
@@ -45,9 +42,7 @@ Public Class JSON
             ' original root only if that root was CABECERA.
             Dim doc As XmlDocument = JsonConvert.DeserializeXmlNode(_json, "CABECERA")
 
-            Dim xml As XElement = XElement.Parse(doc.InnerXml)
-
-            Return xml
+            Return XElement.Parse(doc.InnerXml)
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
@@ -63,10 +58,7 @@ Public Class JSON
 
         Try
 
-            Dim txt As String
-
-            txt = JsonConvert.SerializeObject(_reservar)
-            Return txt
+            Return JsonConvert.SerializeObject(_reservar)
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
@@ -91,10 +83,7 @@ Public Class JSON
     Public Function JSONToEntityColaImpresion(ByVal _json As String) As Object
 
         Try
-            Dim obj As ColaImpresion
-            obj = JsonConvert.DeserializeObject(Of ColaImpresion)(_json)
-
-            Return obj
+            Return JsonConvert.DeserializeObject(Of ColaImpresion)(_json)
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
