@@ -217,7 +217,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             Return 0
         End Try
     End Function
-#Region "ISSUE:0001230"
+#Region "Pago"
     Public Overrides Function EfectuarPago(_formapago As String, _valorformapago As String, _listpago As List(Of EntidadNegocio.SDS.FacturaPago), _tipoDocumento As Integer) As Integer
         Dim _efectivo As Double = 0
         Dim _punto As Double = 0
