@@ -529,9 +529,9 @@ Public Class frmConfigurarTomaFisica
         nodovalor.SelectedImageIndex = imgNode
         nodovalor.Name = nameNode
 
-        For Each hmtv As TreeNode In nodo.Nodes
-            If hmtv.Text = nodovalor.Text Then
-                Return hmtv
+        For Each nodoHijo As TreeNode In nodo.Nodes
+            If nodoHijo.Text = nodovalor.Text Then
+                Return nodoHijo
             End If
         Next
         nodo.Nodes.Add(nodovalor)
