@@ -62,8 +62,8 @@ Public Class frmComprarA
 
     Private Sub frmComprarA_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim NCRtrlOrdenCompraDet As New LogicaNegocio.MMS.CtrlOrdenCompra3
-            _proveedores = NCRtrlOrdenCompraDet.ObtenerProveedores()
+            Dim ctrlOrdenCompra As New LogicaNegocio.MMS.CtrlOrdenCompra3
+            _proveedores = ctrlOrdenCompra.ObtenerProveedores()
 
             dgProveedores.AutoGenerateColumns = False
             dgProveedores.DataSource = Nothing
