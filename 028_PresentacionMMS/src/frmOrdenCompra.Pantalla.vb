@@ -55,10 +55,10 @@ Partial Public Class frmOrdenCompra
     ''' </summary>
     Private Sub EstablecerTipoOrden(_tipoOrden As EntidadNegocio.General.EnumTipos.TipoOrden)
         Select Case _tipoOrden
-            Case 1 ' Fallas
+            Case EntidadNegocio.General.EnumTipos.TipoOrden.Fallas
                 ' _miTipoOrden is what ObtenerSugerido, AgregarProductoAlDetalle and
                 ' ActualizarDetalle receive, so it has to match the highlighted menu item.
-                _miTipoOrden = 1
+                _miTipoOrden = EntidadNegocio.General.EnumTipos.TipoOrden.Fallas
                 tsmFallas.BackColor = Color.Green
                 tsmRefuerzo.BackColor = Color.FromArgb(175, 214, 239)
                 tsmVentas.BackColor = Color.FromArgb(175, 214, 239)
@@ -69,8 +69,8 @@ Partial Public Class frmOrdenCompra
                 lblDiasPromedioVentas.Visible = False
                 nudDiasPromedio.Visible = False
                 nudDias.Visible = False
-            Case 2 ' Refuerzo
-                _miTipoOrden = 2
+            Case EntidadNegocio.General.EnumTipos.TipoOrden.Refuerzo
+                _miTipoOrden = EntidadNegocio.General.EnumTipos.TipoOrden.Refuerzo
                 tsmFallas.BackColor = Color.FromArgb(175, 214, 239)
                 tsmRefuerzo.BackColor = Color.Green
                 tsmVentas.BackColor = Color.FromArgb(175, 214, 239)
@@ -80,8 +80,8 @@ Partial Public Class frmOrdenCompra
                 lblDiasPromedioVentas.Visible = True
                 nudDiasPromedio.Visible = True
                 nudDias.Visible = True
-            Case 3 ' Ventas
-                _miTipoOrden = 3
+            Case EntidadNegocio.General.EnumTipos.TipoOrden.Ventas
+                _miTipoOrden = EntidadNegocio.General.EnumTipos.TipoOrden.Ventas
                 tsmFallas.BackColor = Color.FromArgb(175, 214, 239)
                 tsmRefuerzo.BackColor = Color.FromArgb(175, 214, 239)
                 tsmVentas.BackColor = Color.Green
@@ -92,8 +92,8 @@ Partial Public Class frmOrdenCompra
                 lblDiasPromedioVentas.Visible = False
                 nudDiasPromedio.Visible = False
                 nudDias.Visible = True
-            Case 4 ' Especial
-                _miTipoOrden = 4
+            Case EntidadNegocio.General.EnumTipos.TipoOrden.Especial
+                _miTipoOrden = EntidadNegocio.General.EnumTipos.TipoOrden.Especial
                 tsmFallas.BackColor = Color.FromArgb(175, 214, 239)
                 tsmRefuerzo.BackColor = Color.FromArgb(175, 214, 239)
                 tsmVentas.BackColor = Color.FromArgb(175, 214, 239)
