@@ -343,9 +343,9 @@ Partial Public Class frmOrdenCompra2
       If dgProductos.RowCount > 0 Then
         If dgProductos.CurrentCell.ColumnIndex = 10 Then
           'buscar la posicion del decimal y la cantidad de decimales que hay
-          FormatoCeldaGrid(dgProductos, e, 10, 1)
+          FormatoCeldaGrid(dgProductos, e, 10, UtilidadPlantilla.TipoFormato.Cantidad)
         ElseIf dgProductos.CurrentCell.ColumnIndex = 4 Then
-          FormatoCeldaGrid(dgProductos, e, 4, 2)
+          FormatoCeldaGrid(dgProductos, e, 4, UtilidadPlantilla.TipoFormato.Decimales)
         End If
       End If
     Catch ex As Exception
@@ -469,7 +469,7 @@ Partial Public Class frmOrdenCompra2
       ' inhabilitar botones
       _orden = New OrdenCompraCab2
       _orden.Fecha = DateTime.Now
-      _orden.Estatus = 0
+      _orden.Estatus = EntidadNegocio.General.EnumEstatus.EstadoOrdenCompra.Creado
       _orden.Detalle = New List(Of OrdenCompraDet2)
       LimpiarPantalla()
       DesBloquearPantalla(AccionMenu.Nuevo)
@@ -512,7 +512,7 @@ Partial Public Class frmOrdenCompra2
       Dim Resultado As frmCatalagoPlus
       _accion = AccionMenu.Buscar
 
-      Resultado = New frmCatalagoPlus(11, 3, False, New Integer() {2, 5}, Nothing, 0, Nothing)
+      Resultado = New frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.OrdenCompraCab, 3, False, New Integer() {2, 5}, Nothing, 0, Nothing)
 
       Resultado.ShowDialog()
       If Resultado.DialogResult = Windows.Forms.DialogResult.OK Then
@@ -524,7 +524,7 @@ Partial Public Class frmOrdenCompra2
 
         ' Status 0 is the state a new order starts in; only then are the marking and lookup menus
         ' shown and the screen opened for modification.
-        If _orden.Estatus = 0 Then
+        If _orden.Estatus = EntidadNegocio.General.EnumEstatus.EstadoOrdenCompra.Creado Then
           MarcarTodosToolStripMenuItem.Visible = True
           DesmarcarTodosToolStripMenuItem.Visible = True
           ComprarAToolStripMenuItem.Visible = True
@@ -554,7 +554,7 @@ Partial Public Class frmOrdenCompra2
         dgProveedores.Refresh()
         ' Edicion y eliminacion de productos
         ' inhabilitar botones
-        If _orden.Estatus = 0 Then
+        If _orden.Estatus = EntidadNegocio.General.EnumEstatus.EstadoOrdenCompra.Creado Then
           DesBloquearPantalla(AccionMenu.Modificar)
           MenuMaestro1.ControlBotonesMenu(AccionMenu.Modificar)
         Else
