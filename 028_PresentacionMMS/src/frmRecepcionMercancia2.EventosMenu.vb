@@ -19,7 +19,7 @@ Partial Public Class frmRecepcionMercancia2
     Private Sub MenuMaestro1_MenuBuscar(sender As Object, e As EventArgs) Handles MenuMaestro1.MenuBuscar, tsbAutomatico.Click
         Try
             Dim ordenCompraID As Integer
-            Dim frmBusqueda As New Plantilla.frmCatalagoPlus(12, 2, False, {4}, "Recepcion", 0, Nothing)
+            Dim frmBusqueda As New Plantilla.frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.CompraCab, 2, False, {4}, "Recepcion", 0, Nothing)
             frmBusqueda.ShowDialog()
 
             If frmBusqueda.DialogResult = DialogResult.OK Then
@@ -84,7 +84,7 @@ Partial Public Class frmRecepcionMercancia2
             ' supplier. The order search is filtered by that supplier.
             If (_compra.Id > 0) And (_compra.Proveedor.Id > 0) Then
                 Dim ctrlCompra As New CtrlCompra
-                Dim frmBusqueda As New Plantilla.frmCatalagoPlus(11, 1, False, {2, 5}, "Orden Compra Proveedor", _compra.ProveedorID, Nothing)
+                Dim frmBusqueda As New Plantilla.frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.OrdenCompraCab, 1, False, {2, 5}, "Orden Compra Proveedor", _compra.ProveedorID, Nothing)
                 frmBusqueda.ShowDialog()
 
                 If frmBusqueda.DialogResult = DialogResult.OK Then
@@ -156,7 +156,7 @@ Partial Public Class frmRecepcionMercancia2
             Dim ctrlCompra As New CtrlCompra
 
             If _compra.Proveedor.Id > 0 Then
-                Dim frmBusquedaProducto As New Plantilla.frmCatalagoPlus(15, 3, False, {6, 7, 9}, Nothing, _compra.Proveedor.Id, Nothing) ' esta en enumcatalogo
+                Dim frmBusquedaProducto As New Plantilla.frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.ProductoProv, 3, False, {6, 7, 9}, Nothing, _compra.Proveedor.Id, Nothing)
                 frmBusquedaProducto.ShowDialog()
 
                 If frmBusquedaProducto.DialogResult = DialogResult.OK Then
