@@ -332,7 +332,7 @@ Public Class frmAjusteDetalleProducto
 
     Private Sub MenuInsertarSuprimir1_MenuInsert(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuInsertarSuprimir1.MenuInsert
         Try
-            Dim frmBuscarPro As New frmCatalagoPlus(16, 3, False, Nothing, Nothing, 0, Nothing)
+            Dim frmBuscarPro As New frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.ProductoDetallado, 3, False, Nothing, Nothing, 0, Nothing)
             Dim _idProducto As Integer
 
             frmBuscarPro.ShowDialog()
