@@ -239,7 +239,7 @@ Partial Public Class frmOrdenCompra2
 
                 For Each proveedor As CatalogoProductosProveedor In _listaProveedores.FindAll(Function(x) x.Seleccionado = False)
                     For Each det As OrdenCompraDet2 In _orden.Detalle.Where(Function(b) b.Proveedor.Id = proveedor.ProveedorId)
-                        det.Estatus = 0
+                        det.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inhabilitado
                         _ctrlOrden.ActualizarDetalle(det)
                     Next
                 Next
@@ -278,7 +278,7 @@ Partial Public Class frmOrdenCompra2
                                        MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
 
                         For Each det As OrdenCompraDet2 In _orden.Detalle.Where(Function(b) b.Proveedor.Id = idProveedor)
-                            det.Estatus = 0
+                            det.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Inhabilitado
                             _ctrlOrden.ActualizarDetalle(det)
                         Next
                         ' First throws if the id is not among the controller's suppliers, and the
