@@ -25,7 +25,7 @@ Partial Public Class frmRecepcionMercancia2
         txtControl.Text = _compra.NumeroControl
         ' The comparison reads as (EstatusCompra = 1) = True. A status 1 purchase that is not
         ' automatic starts with empty dates for the user to fill in.
-        If _compra.EstatusCompra = 1 = True And _compra.Automatico = False Then
+        If _compra.EstatusCompra = EntidadNegocio.General.EnumEstatus.EstadoCompra.Abierta = True And _compra.Automatico = False Then
             txtFecha.Text = ""
             txtFechaVenc.Text = ""
         Else
@@ -33,7 +33,7 @@ Partial Public Class frmRecepcionMercancia2
             txtFechaVenc.Text = _compra.FechaVencimiento
         End If
         ' Dates are read-only for automatic purchases and for status 3 or 4.
-        If _compra.Automatico = True Or _compra.EstatusCompra = 3 Or _compra.EstatusCompra = 4 Then
+        If _compra.Automatico = True Or _compra.EstatusCompra = EntidadNegocio.General.EnumEstatus.EstadoCompra.Ingresada Or _compra.EstatusCompra = EntidadNegocio.General.EnumEstatus.EstadoCompra.Eliminada Then
             txtFecha.Enabled = False
             txtFechaVenc.Enabled = False
         Else
@@ -144,7 +144,7 @@ Partial Public Class frmRecepcionMercancia2
 
             ' Totals are recalculated only for status 1 or 2. Any other status keeps the header
             ' values shown by Mostrarcompra.
-            If _compra.EstatusCompra = 1 Or _compra.EstatusCompra = 2 Then
+            If _compra.EstatusCompra = EntidadNegocio.General.EnumEstatus.EstadoCompra.Abierta Or _compra.EstatusCompra = EntidadNegocio.General.EnumEstatus.EstadoCompra.Grabada Then
 
 
                 ' Only the highest porcentajeIVA among taxed lines is kept and applied to the
