@@ -302,7 +302,7 @@ Public Class frmPrincipioActivo
                     ' Sets both the item and the cell back to the old name, then reopens the edit
                     ' on the same row.
                     CType(dgPrincipioActivo.CurrentRow.DataBoundItem, PrincipioActivo).Descripcion = _descripcion
-                    dgPrincipioActivo.CurrentRow.Cells(1).Value = CType(_descripcion, String)
+                    dgPrincipioActivo.CurrentRow.Cells(1).Value = _descripcion
                     dgPrincipioActivo.CurrentCell = dgPrincipioActivo.Rows(_index).Cells(1)
                     dgPrincipioActivo.BeginEdit(True)
                     _regresar = True
