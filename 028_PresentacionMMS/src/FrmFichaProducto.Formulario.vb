@@ -436,7 +436,7 @@ Partial Public Class FrmFichaProducto
         Try
             ' Only manufacturers with Estatus 1 are listed, sorted by description. "NO DEFINIDO"
             ' with Id 1 is appended after the sort, so it is always last.
-            _listaFabricantes = _ctrlFabricantes.ObtenerItems.FindAll(Function(f) f.Estatus = 1).OrderBy(Function(f) f.Descripcion).ToList
+            _listaFabricantes = _ctrlFabricantes.ObtenerItems.FindAll(Function(f) f.Estatus = EnumEstatus.Registro.Activo).OrderBy(Function(f) f.Descripcion).ToList
             Dim _fabricante As New Fabricante
             _fabricante.Id = 1
             _fabricante.Descripcion = "NO DEFINIDO"
