@@ -30,7 +30,7 @@ Public Class frmTipoProducto
             dgTipos.DataSource = Nothing
             ' Only active, editable types are shown. Deactivated items stay in _tipos so a save
             ' still sends them.
-            dgTipos.DataSource = (From a In _tipos Where a.Estatus = 1 And a.Editable = True
+            dgTipos.DataSource = (From a In _tipos Where a.Estatus = EnumEstatus.Registro.Activo And a.Editable = True
                                  Select a).ToList
 
         Catch ex As Exception
@@ -184,7 +184,7 @@ Public Class frmTipoProducto
 
             ' The count shown in the header of the tick column is the number of active, editable
             ' items in _tipos whose description contains the search text.
-            valGrid = (From a In _tipos Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Estatus = 1 And a.Editable = True
+            valGrid = (From a In _tipos Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Estatus = EnumEstatus.Registro.Activo And a.Editable = True
                         Select a).ToList.Count
             dgTipos.Columns(0).HeaderText = valGrid
 
@@ -217,7 +217,7 @@ Public Class frmTipoProducto
         dgTipos.AutoGenerateColumns = False
         dgTipos.DataSource = Nothing
         ' The search filters the active, editable types of _tipos by description.
-        dgTipos.DataSource = (From a In _tipos Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Estatus = 1 And a.Editable = True
+        dgTipos.DataSource = (From a In _tipos Where a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Estatus = EnumEstatus.Registro.Activo And a.Editable = True
                            Select a).ToList
     End Sub
     Private Sub LimpiarCamposBuscar()
