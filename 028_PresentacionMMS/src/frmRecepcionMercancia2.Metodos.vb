@@ -467,7 +467,7 @@ Partial Public Class frmRecepcionMercancia2
         Try
             LimpiarPantalla()
             ObtenerValorAutomatico()
-            Dim OrdenCompraId As Integer
+            Dim compraId As Integer
             Dim ctrlCompra As New CtrlCompra
             Dim proveedor As Integer
             Dim catalogo As New frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.Proveedor, 2, False, Nothing, Nothing, 0, Nothing)
@@ -475,8 +475,8 @@ Partial Public Class frmRecepcionMercancia2
             If catalogo.DialogResult = Windows.Forms.DialogResult.OK Then
                 proveedor = catalogo.Proveedores(0).Id
                 ' The purchase is created immediately, then loaded into _compra and shown.
-                OrdenCompraId = ctrlCompra.CrearCompra(proveedor)
-                ObtenerCompra(OrdenCompraId)
+                compraId = ctrlCompra.CrearCompra(proveedor)
+                ObtenerCompra(compraId)
                 Mostrarcompra()
                 tsProveedor.Text = catalogo.Proveedores(0).Descripcion
                 MenuMaestro1.ControlBotonesMenu(Presentacion.Plantilla.MenuMaestro.AccionMenu.AccionNuevo)
