@@ -203,11 +203,11 @@ Partial Public Class frmCatalagoPlus
     Private Sub ObtenerItemsSociedad()
         If _multiSeleccion Then
             Me._sociedades.RemoveAll(Function(p) p.Seleccionado = False)
-            Dim idContador As Integer
+            Dim idSociedad As Integer
             For Each sociedad In Me._ctrlSociedad.ObtenerItemsSociedad(Me.txtBuscar.Text, Me.cboBuscarPor.SelectedValue)
-                idContador = sociedad.IdSociedad
+                idSociedad = sociedad.IdSociedad
                 ' Companies are matched by IdSociedad, so one found again keeps its tick.
-                If Not Me._sociedades.Exists(Function(p) p.IdSociedad = idContador) Then
+                If Not Me._sociedades.Exists(Function(p) p.IdSociedad = idSociedad) Then
                     Me._sociedades.Add(sociedad)
                 End If
             Next
