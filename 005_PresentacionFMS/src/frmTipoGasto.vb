@@ -28,12 +28,12 @@ Public Class frmTipoGasto
             ' item, with its name as text and its number as the value bound to Estatus.
             Dim cboEstatus As DataGridViewComboBoxColumn = dgTipoGasto.Columns(4)
             Dim lstEstatusRegistro As New List(Of EstatusRegistro)
-            Dim temporizador As EstatusRegistro
+            Dim itemEstatus As EstatusRegistro
             For Each _estatus As Integer In [Enum].GetValues(GetType(EnumEstatus.Registro))
-                temporizador = New EstatusRegistro
-                temporizador.Descripcion = [Enum].GetName(GetType(EnumEstatus.Registro), _estatus)
-                temporizador.Estatus = _estatus
-                lstEstatusRegistro.Add(temporizador)
+                itemEstatus = New EstatusRegistro
+                itemEstatus.Descripcion = [Enum].GetName(GetType(EnumEstatus.Registro), _estatus)
+                itemEstatus.Estatus = _estatus
+                lstEstatusRegistro.Add(itemEstatus)
             Next
             cboEstatus.DataSource = lstEstatusRegistro
             cboEstatus.DisplayMember = "Descripcion"
