@@ -67,15 +67,15 @@ Public Class frmComisiones
             ' again on every tab switch.
             Dim cbxEstatus As DataGridViewComboBoxColumn = CType(_dgComisiones.Columns(4), DataGridViewComboBoxColumn)
             Dim lst As New List(Of EntidadNegocio.General.EstatusRegistro)
-            Dim active As EntidadNegocio.General.EstatusRegistro
+            Dim itemEstatus As EntidadNegocio.General.EstatusRegistro
 
             ' Each entry shows the enum member name and stores its integer value, which must match
             ' the Estatus values bound from ComisionDet.
             For Each objetoEnum As Integer In [Enum].GetValues(GetType(EntidadNegocio.General.EnumEstatus.Registro))
-                active = New EntidadNegocio.General.EstatusRegistro
-                active.Descripcion = [Enum].GetName(GetType(EntidadNegocio.General.EnumEstatus.Registro), objetoEnum)
-                active.Estatus = objetoEnum
-                lst.Add(active)
+                itemEstatus = New EntidadNegocio.General.EstatusRegistro
+                itemEstatus.Descripcion = [Enum].GetName(GetType(EntidadNegocio.General.EnumEstatus.Registro), objetoEnum)
+                itemEstatus.Estatus = objetoEnum
+                lst.Add(itemEstatus)
             Next
 
             cbxEstatus.DataSource = lst
