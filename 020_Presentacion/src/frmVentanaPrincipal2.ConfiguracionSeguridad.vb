@@ -301,10 +301,10 @@ Partial Public Class frmVentanaPrincipal2
         Dim Registro As Microsoft.Win32.RegistryKey
         Registro = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Key)
         If Not Registro Is Nothing Then
-            For Each subKeyName As Microsoft.Win32.RegistryKey In Registro.GetSubKeyNames.Select(Function(nombre) Registro.OpenSubKey(nombre))
-                Dim AppName As String = TryCast(subKeyName.GetValue("DisplayName"), String)
+            For Each subKey As Microsoft.Win32.RegistryKey In Registro.GetSubKeyNames.Select(Function(nombre) Registro.OpenSubKey(nombre))
+                Dim AppName As String = TryCast(subKey.GetValue("DisplayName"), String)
                 If AppName IsNot Nothing AndAlso AppName.Equals("Soinfarma") Then
-                    _versionInstalada = TryCast(subKeyName.GetValue("DisplayVersion"), String)
+                    _versionInstalada = TryCast(subKey.GetValue("DisplayVersion"), String)
                 End If
             Next
             Registro.Close()
