@@ -210,7 +210,7 @@ Partial Public Class frmCuadreCaja
             detalleTesoreria = New TesoreriaDet
             detalleTesoreria.TipoPago = New TipoPago
             If CDbl(txtTotalEfectivo.Text) > 0 Then
-                detalleTesoreria.TipoPago.IdTipoPago = 1 'Efectivo
+                detalleTesoreria.TipoPago.IdTipoPago = EnumTipos.TipoPago.Efectivo
                 detalleTesoreria.Monto = CDec(txtTotalEfectivo.Text)
                 ' Only denominations whose Edicion is Activo are attached to the cash line.
                 Dim denominacionesActivas = From d As Denominaciones In _lstDenominaciones Where d.Edicion = EnumEstatus.Edicion.Activo
@@ -236,28 +236,28 @@ Partial Public Class frmCuadreCaja
                 If CDbl(txtTotalCheques.Text) > 0 Then
                     detalleTesoreria = New TesoreriaDet
                     detalleTesoreria.TipoPago = New TipoPago
-                    detalleTesoreria.TipoPago.IdTipoPago = 2 'Cheque
+                    detalleTesoreria.TipoPago.IdTipoPago = EnumTipos.TipoPago.Cheque
                     detalleTesoreria.Monto = CDbl(txtTotalCheques.Text)
                     paseTesoreria.TesoreriaDetalle.Add(detalleTesoreria)
                 End If
                 If CDbl(txtTotalTarjDeb.Text) > 0 Then
                     detalleTesoreria = New TesoreriaDet
                     detalleTesoreria.TipoPago = New TipoPago
-                    detalleTesoreria.TipoPago.IdTipoPago = 3 'Debito
+                    detalleTesoreria.TipoPago.IdTipoPago = EnumTipos.TipoPago.TarjetaDebito
                     detalleTesoreria.Monto = CDbl(txtTotalTarjDeb.Text)
                     paseTesoreria.TesoreriaDetalle.Add(detalleTesoreria)
                 End If
                 If CDbl(txtTotalTarjCred.Text) > 0 Then
                     detalleTesoreria = New TesoreriaDet
                     detalleTesoreria.TipoPago = New TipoPago
-                    detalleTesoreria.TipoPago.IdTipoPago = 4 'Credito
+                    detalleTesoreria.TipoPago.IdTipoPago = EnumTipos.TipoPago.TarjetaCredito
                     detalleTesoreria.Monto = CDbl(txtTotalTarjCred.Text)
                     paseTesoreria.TesoreriaDetalle.Add(detalleTesoreria)
                 End If
                 If CDbl(txtTotalCestaT.Text) > 0 Then
                     detalleTesoreria = New TesoreriaDet
                     detalleTesoreria.TipoPago = New TipoPago
-                    detalleTesoreria.TipoPago.IdTipoPago = 5 'Cestatickeck
+                    detalleTesoreria.TipoPago.IdTipoPago = EnumTipos.TipoPago.CestaTicket
                     detalleTesoreria.Monto = CDbl(txtTotalCestaT.Text)
                     paseTesoreria.TesoreriaDetalle.Add(detalleTesoreria)
                 End If
