@@ -223,7 +223,7 @@ Partial Public Class frmCuadreCaja
         ' The grid binds a filtered copy that leaves out payment type 1 and amounts of zero or
         ' less.
         dgDocumentos.DataSource = (From d As CuadreCaja In _lstDocumentos
-                                   Where d.TipoPago.IdTipoPago <> 1 And d.Monto > 0
+                                   Where d.TipoPago.IdTipoPago <> EnumTipos.TipoPago.Efectivo And d.Monto > 0
                                    Select d).ToList
     End Sub
     Private Sub dgEfectivo_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgEfectivo.CellEndEdit
