@@ -549,15 +549,15 @@ Public Class frmSociedad
         Select Case If(currH > currW, "portrait", "landscape").ToLower
             Case "portrait"
                 If (destH > destW) Then
-                    sngPercent = CDbl(CDbl(destW) / CDbl(currW))
+                    sngPercent = CDbl(destW) / CDbl(currW)
                 Else
-                    sngPercent = CDbl(CDbl(destH) / CDbl(currH))
+                    sngPercent = CDbl(destH) / CDbl(currH)
                 End If
             Case "landscape"
                 If (destH > destW) Then
-                    sngPercent = CDbl(CDbl(destW) / CDbl(currW))
+                    sngPercent = CDbl(destW) / CDbl(currW)
                 Else
-                    sngPercent = CDbl(CDbl(destH) / CDbl(currH))
+                    sngPercent = CDbl(destH) / CDbl(currH)
                 End If
         End Select
         ' A zero source width or height makes the ratio infinite or NaN, and CInt then throws;
