@@ -856,8 +856,7 @@ Public Class UtilidadPlantilla
             If pathArchivo <> String.Empty Then
                 ' An existing file is appended to, never truncated. The caller owns the writer and
                 ' must close it with Archivo_Cerrar.
-                Dim _sw As StreamWriter = File.AppendText(pathArchivo)
-                Return _sw
+                Return File.AppendText(pathArchivo)
             Else
                 Return Nothing
             End If
