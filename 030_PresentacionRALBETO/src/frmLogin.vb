@@ -275,8 +275,7 @@ Public Class frmLogin
 
     Public Function Win64() As Boolean
 
-        Dim i As Boolean = Dir("c:\Windows\SysWOW64\") <> ""
-        Return i
+        Return Dir("c:\Windows\SysWOW64\") <> ""
 
     End Function
 
