@@ -236,7 +236,7 @@ Public Class frmLogin
     Private Sub NotifyIcon1_Click(sender As Object, e As EventArgs) Handles NotifyIcon1.Click
         NotifyIcon1.Visible = False
         Dim _mesagge As String = MessageBox.Show("Desea actualizar la ultima version de Obvaria ?", "ACTUALIZADOR OBVARIA", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-        If _mesagge = 6 Then
+        If _mesagge = Windows.Forms.DialogResult.Yes Then
             'El usuario eligio actualizar
             Dim worker As BackgroundWorker = New BackgroundWorker
             AddHandler worker.DoWork, AddressOf MyWorker_DoWork
@@ -264,7 +264,7 @@ Public Class frmLogin
     Private Sub NotifyIcon1_BalloonTipClicked(sender As Object, e As EventArgs) Handles NotifyIcon1.BalloonTipClicked
         NotifyIcon1.Visible = False
         Dim _mesagge As String = MessageBox.Show("Desea actualizar la ultima version de Obvaria ?", "ACTUALIZADOR OBVARIA", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-        If _mesagge = 6 Then
+        If _mesagge = Windows.Forms.DialogResult.Yes Then
             'El usuario eligio actualizar
             Dim worker As BackgroundWorker = New BackgroundWorker
             AddHandler worker.DoWork, AddressOf MyWorker_DoWork
