@@ -303,7 +303,7 @@ Public Class frmUsuario
     Private Sub AsosciarControlesAObjeto()
 
         With _usuario.UsuarioActivo
-            .Status = CBool(chkActivo.Checked)
+            .Status = chkActivo.Checked
             .Login = txtLogin.Text.Trim()
             .Nombre = txtNombre.Text.Trim()
             .Password = _encriptacion.Encrypt(txtPassword.Text.Trim())
