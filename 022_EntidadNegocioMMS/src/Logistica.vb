@@ -590,8 +590,7 @@ Public Class Presentacion
 
     Public Property IDPresentacion() As Int32
         Get
-            Dim value_ As Int32 = Me._IDPresentacion
-            Return value_
+            Return Me._IDPresentacion
         End Get
         Set(ByVal Value As Int32)
             Me._IDPresentacion = Value
@@ -601,8 +600,7 @@ Public Class Presentacion
 
     Public Property Descripcion() As [String]
         Get
-            Dim value_ As [String] = Me._Descripcion
-            Return value_
+            Return Me._Descripcion
         End Get
         Set(ByVal Value As [String])
             Me._Descripcion = Value
@@ -622,8 +620,7 @@ Public Class Presentacion
 
     Public Property StatusEdicion() As EnumEstatus.Edicion
         Get
-            Dim value_ As EnumEstatus.Edicion = Me._StatusEdicion
-            Return value_
+            Return Me._StatusEdicion
         End Get
         Set(ByVal Value As EnumEstatus.Edicion)
             Me._StatusEdicion = Value
