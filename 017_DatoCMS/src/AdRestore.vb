@@ -68,21 +68,15 @@ Partial Public Class AdRestore
     End Function
     Private Function ConvertXmlToJson(ByVal Datos As XElement) As String
         Dim conversor As New Utilidad.JSON.JSON
-        Dim strjson As String
-        strjson = conversor.XMLToJSON(Datos)
-        Return strjson
+        Return conversor.XMLToJSON(Datos)
     End Function
     Private Function ConvertJsonToXml(ByVal strjson As String) As XElement
         Dim conversor As New Utilidad.JSON.JSON
-        Dim Datos As XElement
-        Datos = conversor.JSONToXML(strjson)
-        Return Datos
+        Return conversor.JSONToXML(strjson)
     End Function
     Private Function ConvertEntityToJSON(ByVal _obj As Object) As String
         Dim conversor As New Utilidad.JSON.JSON
-        Dim strjson As String
-        strjson = conversor.EntityToJSON(_obj)
-        Return strjson
+        Return conversor.EntityToJSON(_obj)
     End Function
     Private Function IsJSON(ByVal _jsonString As String) As Boolean
         Try
