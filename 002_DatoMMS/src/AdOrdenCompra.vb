@@ -422,7 +422,7 @@ Public Class AdOrdenCompra
                 producto.Codigo = reader.GetString(reader.GetOrdinal("VREFERENCIA"))
                 producto.Descripcion = reader.GetString(reader.GetOrdinal("VDESCRIPCION"))
                 producto.CodigoBarras = reader.GetString(reader.GetOrdinal("VCODBARRA"))
-                producto.FechaModificacion = CDate(reader.GetDateTime(reader.GetOrdinal("DACTREG")))
+                producto.FechaModificacion = reader.GetDateTime(reader.GetOrdinal("DACTREG"))
 
                 producto.Inventario = New EntidadNegocio.MMS.Inventario
                 producto.Inventario.Cantidad = reader.GetInt32(reader.GetOrdinal("ICANTIDAD"))
@@ -697,7 +697,7 @@ Public Class AdOrdenCompra
                 producto.Codigo = reader.GetString(reader.GetOrdinal("VREFERENCIA"))
                 producto.Descripcion = reader.GetString(reader.GetOrdinal("VDESCRIPCION"))
                 producto.CodigoBarras = reader.GetString(reader.GetOrdinal("VCODBARRA"))
-                producto.FechaModificacion = CDate(reader.GetDateTime(reader.GetOrdinal("DACTREG")))
+                producto.FechaModificacion = reader.GetDateTime(reader.GetOrdinal("DACTREG"))
 
                 producto.Inventario = New EntidadNegocio.MMS.Inventario
                 producto.Inventario.Cantidad = reader.GetInt32(reader.GetOrdinal("ICANTIDAD"))
