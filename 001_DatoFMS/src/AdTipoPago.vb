@@ -380,7 +380,7 @@ Public Class AdTipoPago
                 l_Item.TipoPago = _DR.GetInt32(_DR.GetOrdinal("IFORMAPAGOIMPRESORA"))
                 l_Item.Descripcion = _DR.GetString(_DR.GetOrdinal("VDESCRIPCION"))
                 l_Item.TipoPagoImpresora = _DR.GetInt32(_DR.GetOrdinal("IFORMAPAGOIMPRESORAFISICA"))
-                l_Item.Editable = CType(_DR.GetBoolean(_DR.GetOrdinal("BEDITABLE")), Boolean)
+                l_Item.Editable = _DR.GetBoolean(_DR.GetOrdinal("BEDITABLE"))
                 l_Item.NroImpresoraFiscal = _DR.GetInt32(_DR.GetOrdinal("IIMPRESORAFISCAL"))
 
                 _Items.Add(l_Item)
