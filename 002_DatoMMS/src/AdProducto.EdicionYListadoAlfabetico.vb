@@ -15,7 +15,7 @@ Partial Public Class AdProducto
             ' An Edicion of 1 inserts and keeps the reader so the generated IPRODUCTO can be read.
             ' Any other value updates the product by @IPRODUCTO and discards the procedure's
             ' result. Only the update sends @BACTIVO.
-            If _producto.Edicion = 1 Then
+            If _producto.Edicion = EnumEstatus.Edicion.Insertar Then
                 objAccesoDatos.AgregarParametro("@IFABRICANTE", _producto.Fabricante.Id, ParameterDirection.Input, 0)
                 objAccesoDatos.AgregarParametro("@VREFERENCIA", _producto.Codigo, ParameterDirection.Input, 0)
                 objAccesoDatos.AgregarParametro("@VDESCRIPCION", _producto.Descripcion, ParameterDirection.Input, 0)
@@ -75,25 +75,25 @@ Partial Public Class AdProducto
             ' in the database. The same rule applies to equivalents, generics and attributes
             ' below.
             For Each prov In _producto.Proveedores
-                If prov.Edicion <> 0 Then
+                If prov.Edicion <> EnumEstatus.Edicion.Normal Then
                     ActualizarProveedorAsociado(_producto.Id, prov)
                 End If
             Next
 
             For Each eql In _producto.Equivalentes
-                If eql.Edicion <> 0 Then
+                If eql.Edicion <> EnumEstatus.Edicion.Normal Then
                     ActualizarEquivalente(_producto.Id, eql)
                 End If
             Next
 
             For Each gnr In _producto.Genericos
-                If gnr.Edicion <> 0 Then
+                If gnr.Edicion <> EnumEstatus.Edicion.Normal Then
                     ActualizarGenerico(_producto.Id, gnr)
                 End If
             Next
 
             For Each prod In _producto.Atributos
-                If prod.Edicion <> 0 Then
+                If prod.Edicion <> EnumEstatus.Edicion.Normal Then
                     GuardarAtributoProducto(_producto.Id, prod)
                 End If
             Next
