@@ -147,9 +147,9 @@ Partial Public Class AdProducto
                 ' BACTIVO is mapped to Estatus 1 for active and 0 for anything CBool reads as
                 ' False.
                 If CBool(consulta.GetValue(consulta.GetOrdinal("BACTIVO"))) Then
-                    respuesta.Producto.Estatus = 1
+                    respuesta.Producto.Estatus = EnumEstatus.Registro.Activo
                 Else
-                    respuesta.Producto.Estatus = 0
+                    respuesta.Producto.Estatus = EnumEstatus.Registro.Inactivo
                 End If
 
                 respuesta.Ganancia = consulta.GetDecimal(consulta.GetOrdinal("GANANCIA"))
@@ -296,9 +296,9 @@ Partial Public Class AdProducto
                 respuesta.Producto.Iva.Valor = consulta.GetDecimal(consulta.GetOrdinal("NALICUOTA"))
 
                 If CBool(consulta.GetValue(consulta.GetOrdinal("BACTIVO"))) Then
-                    respuesta.Producto.Estatus = 1
+                    respuesta.Producto.Estatus = EnumEstatus.Registro.Activo
                 Else
-                    respuesta.Producto.Estatus = 0
+                    respuesta.Producto.Estatus = EnumEstatus.Registro.Inactivo
                 End If
 
                 ''''''''''''''''''''''''
