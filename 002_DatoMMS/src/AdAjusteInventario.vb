@@ -88,9 +88,9 @@ Public Class AdAjusteInventario
                 End If
                 ' The active flag is stored as Estatus 1 or 0 rather than as a Boolean.
                 If lector.GetValue(lector.GetOrdinal("BACTIVO")) Then
-                    item.Estatus = 1
+                    item.Estatus = EnumEstatus.Registro.Activo
                 Else
-                    item.Estatus = 0
+                    item.Estatus = EnumEstatus.Registro.Inactivo
                 End If
 
                 lista.Add(item)
