@@ -24,14 +24,14 @@ Public Class AdGrupo
             Dim _grupo As New EntidadNegocio.FMS.Grupo
             _grupo.IdGrupo = 1
             _grupo.Descripcion = "CLIENTE"
-            _grupo.Status = 1
+            _grupo.Status = EnumEstatus.Registro.Activo
             _listagrupo.Add(_grupo)
             ' A new instance is needed; reusing the first would leave both list entries pointing
             ' at EMPLEADO.
             _grupo = New EntidadNegocio.FMS.Grupo
             _grupo.IdGrupo = 2
             _grupo.Descripcion = "EMPLEADO"
-            _grupo.Status = 1
+            _grupo.Status = EnumEstatus.Registro.Activo
             _listagrupo.Add(_grupo)
             Return _listagrupo
         Catch ex As Exception
