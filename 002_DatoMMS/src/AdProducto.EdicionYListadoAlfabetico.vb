@@ -92,9 +92,9 @@ Partial Public Class AdProducto
                 End If
             Next
 
-            For Each prod In _producto.Atributos
-                If prod.Edicion <> EnumEstatus.Edicion.Normal Then
-                    GuardarAtributoProducto(_producto.Id, prod)
+            For Each atributo In _producto.Atributos
+                If atributo.Edicion <> EnumEstatus.Edicion.Normal Then
+                    GuardarAtributoProducto(_producto.Id, atributo)
                 End If
             Next
 
