@@ -145,8 +145,8 @@ Partial Public Class frmPagoVenta
                         ' Zeroing runs before the current row is written. Otherwise the total
                         ' would be added on top of amounts already entered elsewhere.
                         For Each FILA As DataGridViewRow In dgPagoPrincipal.Rows
-                            FILA.Cells("Monto").Value = CType(0, Integer)
-                            FILA.Cells("Cantidad").Value = CType(0, Integer)
+                            FILA.Cells("Monto").Value = 0
+                            FILA.Cells("Cantidad").Value = 0
                         Next
                         dgPagoPrincipal.CurrentRow.Cells("Monto").Value = CType(lblTotalFactura.Text, Double)
                         dgPagoPrincipal.EndEdit()
