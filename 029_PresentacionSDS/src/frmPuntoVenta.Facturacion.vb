@@ -250,7 +250,7 @@ Partial Public Class frmPuntoVenta
 
             Dim ctrlOrdenDespacho As New LogicaNegocio.SDS.CtrlOrdenDespacho
             Dim _FacturaCabAnt As New FacturaCab
-            _FacturaCabAnt = ctrlOrdenDespacho.ObtenerItemCab(_caja.NumeroCaja, 1, EntidadNegocio.General.EnumBuscarPor.OrdenDespacho.Estatus, False, True)
+            _FacturaCabAnt = ctrlOrdenDespacho.ObtenerItemCab(_caja.NumeroCaja, EntidadNegocio.General.EnumEstatus.EstadoOrdenDespacho.EnPedido, EntidadNegocio.General.EnumBuscarPor.OrdenDespacho.Estatus, False, True)
             ' The stored order keeps its header but takes the lines now on screen.
             _FacturaCabAnt.FacturaDet = _FacturaCab.FacturaDet
             ' The client is written to the order first. If that update fails, no number is taken
@@ -322,7 +322,7 @@ Partial Public Class frmPuntoVenta
             If strObservacion <> "" Then
                 Dim ctrlOrdenDespacho As New LogicaNegocio.SDS.CtrlOrdenDespacho
                 Dim _FacturaCabAnt As New FacturaCab
-                _FacturaCabAnt = ctrlOrdenDespacho.ObtenerItemCab(_caja.NumeroCaja, 1, EntidadNegocio.General.EnumBuscarPor.OrdenDespacho.Estatus, False, True)
+                _FacturaCabAnt = ctrlOrdenDespacho.ObtenerItemCab(_caja.NumeroCaja, EntidadNegocio.General.EnumEstatus.EstadoOrdenDespacho.EnPedido, EntidadNegocio.General.EnumBuscarPor.OrdenDespacho.Estatus, False, True)
                 ' The status becomes Pausada only if the note was saved first. If the status
                 ' update fails, the saved note stays on the order.
                 If ctrlOrdenDespacho.ActualizarCab(CInt(_FacturaCabAnt.NumeroOrdendespacho), strObservacion, EntidadNegocio.General.EnumBuscarPor.OrdenDespacho.Observacion) AndAlso _
@@ -407,7 +407,7 @@ Partial Public Class frmPuntoVenta
     ''' </summary>
     Private Sub ValidarSiExisteOrdenDeDespacho()
         Dim ctrlOrdenDespacho As New CtrlOrdenDespacho
-        Dim _orden As FacturaCab = ctrlOrdenDespacho.ObtenerItemCab(_caja.NumeroCaja, 1, EntidadNegocio.General.EnumBuscarPor.OrdenDespacho.Estatus, False, True)
+        Dim _orden As FacturaCab = ctrlOrdenDespacho.ObtenerItemCab(_caja.NumeroCaja, EntidadNegocio.General.EnumEstatus.EstadoOrdenDespacho.EnPedido, EntidadNegocio.General.EnumBuscarPor.OrdenDespacho.Estatus, False, True)
         If _orden Is Nothing Then Exit Sub
         _orden.FacturaDet = ctrlOrdenDespacho.ObtenerItemsDet(CInt(_orden.NumeroOrdendespacho), True)
         If _orden.FacturaDet Is Nothing OrElse _orden.FacturaDet.Count = 0 Then Exit Sub
