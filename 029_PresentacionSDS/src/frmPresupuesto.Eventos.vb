@@ -159,7 +159,7 @@ Partial Public Class frmPresupuesto
                 Exit Sub
             End If
             Dim ctrlorden As New CtrlOrdenDespacho
-            Dim ordendespacho As FacturaCab = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
+            Dim ordendespacho As FacturaCab = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, EnumEstatus.EstadoOrdenDespacho.EnPedido, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
             If ordendespacho Is Nothing Then Exit Sub
             Dim _numero As Integer = CInt(ordendespacho.NumeroOrdendespacho)
             Dim _codigocliente As Object = If(_FacturaCab.Cliente.Codigo > 0, CObj(_FacturaCab.Cliente.Codigo), Nothing)
@@ -194,7 +194,7 @@ Partial Public Class frmPresupuesto
 
     Private Sub AnularPresupuestoAbierto()
         Dim ctrlorden As New CtrlOrdenDespacho
-        Dim ordendespacho As FacturaCab = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
+        Dim ordendespacho As FacturaCab = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, EnumEstatus.EstadoOrdenDespacho.EnPedido, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
         If ordendespacho IsNot Nothing Then ctrlorden.Anular(CInt(ordendespacho.NumeroOrdendespacho), True)
     End Sub
 #End Region
