@@ -68,7 +68,7 @@ Partial Public Class frmPresupuesto
                 ' The open dispatch order for this till is fetched, and its detail line is matched
                 ' by product id and gross price, so one product at two prices gives two separate
                 ' lines.
-                ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
+                ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, EnumEstatus.EstadoOrdenDespacho.EnPedido, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
                 ordendespachodet = ctrlorden.ObtenerItemDet(ordendespacho.NumeroOrdendespacho, True,
                                                             _FacturaCab.FacturaDet(dgProductos.CurrentRow.Index).Producto.Id,
                                                             CType(_FacturaCab.FacturaDet(dgProductos.CurrentRow.Index).PrecioBruto, Double))
@@ -259,7 +259,7 @@ Partial Public Class frmPresupuesto
                 Dim ordendespacho As FacturaCab
                 Dim numeroordendespacho As Integer
 
-                ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
+                ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, EnumEstatus.EstadoOrdenDespacho.EnPedido, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
                 ' When the till has no open dispatch order, 0 is passed as the order number.
                 If IsNothing(ordendespacho) Then
                     numeroordendespacho = 0
@@ -321,7 +321,7 @@ Partial Public Class frmPresupuesto
             Dim ordendespacho As FacturaCab
 
             ctrlorden = New CtrlOrdenDespacho
-            ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
+            ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, EnumEstatus.EstadoOrdenDespacho.EnPedido, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
 
             Dim producto As New Producto
             ' This indexes _listcatalogoproductos by the grid row, which relies on dgCatalogo
@@ -646,7 +646,7 @@ Partial Public Class frmPresupuesto
                     Dim ordendespachodet As FacturaDet
 
                     ctrlorden = New CtrlOrdenDespacho
-                    ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, 1, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
+                    ordendespacho = ctrlorden.ObtenerItemCab(_caja.NumeroCaja, EnumEstatus.EstadoOrdenDespacho.EnPedido, EnumBuscarPor.OrdenDespacho.Estatus, True, True)
                     ordendespachodet = ctrlorden.ObtenerItemDet(ordendespacho.NumeroOrdendespacho, True, _FacturaCab.FacturaDet(dgProductos.CurrentRow.Index).Producto.Id,
                                                             CType(_FacturaCab.FacturaDet(dgProductos.CurrentRow.Index).PrecioBruto, Double))
 
