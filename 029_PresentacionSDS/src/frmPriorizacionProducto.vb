@@ -174,9 +174,9 @@ Public Class frmPriorizacionProducto
 
     Public Sub MostrarCantidadFilas()
         Try
-            Dim total As String = _lstPriorizacion.Count
+            Dim cantidadFilas As String = _lstPriorizacion.Count
             ' The header shows the total count of the loaded list, not the filtered count.
-            dgPriorizacionProducto.Columns(0).HeaderText = total
+            dgPriorizacionProducto.Columns(0).HeaderText = cantidadFilas
         Catch ex As Exception
 
         End Try
