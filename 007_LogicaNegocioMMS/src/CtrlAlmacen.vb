@@ -75,7 +75,7 @@ Public Class CtrlAlmacen
             Dim _flag As Boolean = False
             '*** VALIDAR DATOS ANTES DE GUARDAR Y TAMBIEN DE CONVERTIR ***
             Dim _listaAGuardar As List(Of EntidadNegocio.MMS.Almacen) = (From a In _lstAlmacenes
-                Where CInt(a.Edicion) <> 0
+                Where a.Edicion <> EntidadNegocio.General.EnumEstatus.Edicion.Normal
                 Select a).ToList
             ' Only records whose Edicion is nonzero are validated and sent, so unedited records
             ' are not compared against them for duplicates.
@@ -115,7 +115,7 @@ Public Class CtrlAlmacen
             Dim _flag As Boolean = False
             '*** VALIDAR DATOS ANTES DE GUARDAR Y TAMBIEN DE CONVERTIR ***
             Dim _listaAGuardar As List(Of EntidadNegocio.MMS.Almacen) = (From a In _lstAlmacenes
-                Where CInt(a.Edicion) <> 0
+                Where a.Edicion <> EntidadNegocio.General.EnumEstatus.Edicion.Normal
                 Select a).ToList
             ' Only records whose Edicion is nonzero are validated and serialized. An empty change
             ' set returns False before any prompt.

@@ -80,7 +80,7 @@ Public Class CtrlTipoProducto
             ' Only edited items (Edicion not 0) are validated and saved, so a clash with an
             ' unedited row is not detected here.
             Dim editValues As List(Of TipoProducto) = (From u In _tipos
-                                                       Where u.Edicion <> 0
+                                                       Where u.Edicion <> EnumEstatus.Edicion.Normal
                                                        Select u).ToList()
             If TiposValidos(editValues) Then
                 ' With nothing edited, returns False without asking the user.
@@ -112,7 +112,7 @@ Public Class CtrlTipoProducto
         Try
             Dim updated As Boolean = False
             Dim editValues As List(Of TipoProducto) = (From u In _listaTipos
-                                                       Where u.Edicion <> 0
+                                                       Where u.Edicion <> EnumEstatus.Edicion.Normal
                                                        Select u).ToList()
             If TiposValidos(editValues) Then
                 If editValues.Count = 0 Then

@@ -54,7 +54,7 @@ Public Class CtrlDenominaciones
             Dim estatus As Boolean = False
             ' Unedited rows are skipped, so they are neither validated nor saved.
             Dim elemento = (From P In _lista
-                            Where P.Edicion <> 0
+                            Where P.Edicion <> EntidadNegocio.General.EnumEstatus.Edicion.Normal
                             Select P).ToList
             If Validar(elemento) Then
                 ' With no edited rows, the method returns False and shows no prompt.

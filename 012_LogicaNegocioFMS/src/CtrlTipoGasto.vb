@@ -44,7 +44,7 @@ Public Class CtrlTipoGasto
     Public Function Guardar(ByRef _lista As List(Of Atributo)) As Boolean
         Try
             Dim Respuesta = False
-            Dim ListaGuardar = (From P In _lista Where P.Edicion <> 0 Select P).ToList
+            Dim ListaGuardar = (From P In _lista Where P.Edicion <> EnumEstatus.Edicion.Normal Select P).ToList
             If Validar(ListaGuardar) Then
                 If ListaGuardar.Count = 0 Then
                     Respuesta = False

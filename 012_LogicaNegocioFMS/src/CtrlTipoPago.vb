@@ -99,7 +99,7 @@ Public Class CtrlTipoPago
     Public Function Guardar(ByRef _lista As List(Of TipoPago)) As Boolean
         Try
             Dim Respuesta = False
-            Dim ListaGuardar = (From P In _lista Where P.Edicion <> 0 Select P).ToList
+            Dim ListaGuardar = (From P In _lista Where P.Edicion <> EnumEstatus.Edicion.Normal Select P).ToList
             ' Validation covers the whole list, including unedited entries, while only entries
             ' with Edicion other than 0 are saved.
             If Validar(_lista) Then
@@ -159,7 +159,7 @@ Public Class CtrlTipoPago
         Try
             Dim Respuesta As Boolean = False
 
-            Dim ListaGuardar = (From P In _listaTtipoPagos Where P.Edicion <> 0 Select P)
+            Dim ListaGuardar = (From P In _listaTtipoPagos Where P.Edicion <> EnumEstatus.Edicion.Normal Select P)
             Dim listaTipoPago = (From a In ListaGuardar Select a).ToList
             Dim TipoPago As New List(Of TipoPago)
             TipoPago = listaTipoPago
