@@ -90,6 +90,7 @@ Public Class AdCuentaBanco
             Throw New ApplicationException("ERROR EN: ObtenerItem" + ex.Message)
         Finally
             If _idr IsNot Nothing AndAlso _idr.IsClosed = False Then
+                _idr.Close()
             End If
         End Try
 
@@ -132,6 +133,7 @@ Public Class AdCuentaBanco
             Throw New ApplicationException("ERROR EN: ObtenerItems" + ex.Message)
         Finally
             If _idr IsNot Nothing AndAlso _idr.IsClosed = False Then
+                _idr.Close()
             End If
         End Try
 
@@ -170,6 +172,7 @@ Public Class AdCuentaBanco
             Throw New ApplicationException("ERROR EN: Guardar " + Chr(13) + ex.Message)
         Finally
             If _idr IsNot Nothing AndAlso _idr.IsClosed = False Then
+                _idr.Close()
             End If
         End Try
         Return True
