@@ -53,6 +53,8 @@ Public Class AdDetalleDeposito
             Dim _excepcion As New Excepcion(Me.ToString & ".VerDetDepositoEfectivo")
             _excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: VerDetDepositoEfectivo" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
     End Function
@@ -93,6 +95,8 @@ Public Class AdDetalleDeposito
             Dim _excepcion As New Excepcion(Me.ToString & ".VerDetDepositoCheque")
             _excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: VerDetDepositoCheque" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
@@ -138,6 +142,7 @@ Public Class AdDetalleDeposito
             _excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
         Finally
+            If dr IsNot Nothing Then dr.Close()
             dr = Nothing
         End Try
     End Function
