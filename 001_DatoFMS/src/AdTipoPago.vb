@@ -80,7 +80,11 @@ Public Class AdTipoPago
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
         Finally
-
+            If _DR IsNot Nothing Then
+                _DR.Close()
+                _DR.Dispose()
+            End If
+            _AccesoDatos.Dispose()
         End Try
 
     End Function
@@ -137,7 +141,11 @@ Public Class AdTipoPago
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
         Finally
-
+            If _DR IsNot Nothing Then
+                _DR.Close()
+                _DR.Dispose()
+            End If
+            _AccesoDatos.Dispose()
         End Try
 
     End Function
@@ -222,7 +230,11 @@ Public Class AdTipoPago
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
         Finally
-
+            If _DR IsNot Nothing Then
+                _DR.Close()
+                _DR.Dispose()
+            End If
+            _AccesoDatos.Dispose()
         End Try
     End Function
     Public Function ObtenerItem(ByRef _vreferencia As String) As TipoPago
@@ -264,7 +276,11 @@ Public Class AdTipoPago
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
         Finally
-
+            If _DR IsNot Nothing Then
+                _DR.Close()
+                _DR.Dispose()
+            End If
+            _AccesoDatos.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -432,7 +448,9 @@ Public Class AdTipoPago
             Throw New ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
         Finally
             If (_DR.IsClosed = False) Then
+                _DR.Close()
             End If
+            _AccesoDatos.Dispose()
         End Try
     End Function
 
@@ -539,8 +557,10 @@ Public Class AdTipoPago
         Finally
             ' The reader and the AccesoDatos instance are released on both the success and the
             ' exception path.
-            _DR.Close()
-            _DR.Dispose()
+            If _DR IsNot Nothing Then
+                _DR.Close()
+                _DR.Dispose()
+            End If
             _AccesoDatos.Dispose()
         End Try
     End Function
