@@ -234,7 +234,7 @@ Public Class AdAjusteInventario
                 item.LoteCodigo = lector.GetString(lector.GetOrdinal("VLOTE"))
                 item.PrecioLote = lector.GetDecimal(lector.GetOrdinal("NPRECIO"))
                 item.Lote.Costo = lector.GetDecimal(lector.GetOrdinal("NCOSTO"))
-                item.LoteFechaExpiracion = lector.GetDateTime(lector.GetOrdinal("DFECHAEXP"))
+                item.LoteFechaExpiracion = lector.GetString(lector.GetOrdinal("DFECHAEXP"))
                 item.Cantidad = lector.GetInt32(lector.GetOrdinal("ICANTIDAD"))
 
             End If
@@ -354,11 +354,13 @@ Public Class AdAjusteInventario
 
         Dim iajuste As Integer
         Try
-            If Integer.TryParse(texto, iajuste) Then
+            ' An empty text or another search mode lists every header; a text that is no number
+            ' matches no adjustment id, so no query runs.
+            If texto = String.Empty OrElse _buscarpor <> EntidadNegocio.General.EnumBuscarPor.AjusteInventarioCab.IdAjuste OrElse Integer.TryParse(texto, iajuste) Then
                 If _buscarpor = EntidadNegocio.General.EnumBuscarPor.AjusteInventarioCab.IdAjuste Then
                     manejador.AgregarParametro("@IAJUSTE", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
                 Else
-                    ' A numeric text with any other search mode sends @IAJUSTE as DBNull, so the
+                    ' Any text with any other search mode sends @IAJUSTE as DBNull, so the
                     ' call matches the one in ObtenerItemsAjusteInvCab.
                     manejador.AgregarParametro("@IAJUSTE", DBNull.Value, ParameterDirection.Input, 0)
                 End If
