@@ -96,6 +96,8 @@ Public Class AdDevolucionCompra
 
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
 
+        Finally
+            If _dato IsNot Nothing Then _dato.Close()
         End Try
     End Function
 
@@ -203,6 +205,8 @@ Public Class AdDevolucionCompra
             NewEx.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerProductosDevolucion" & ex.Message)
+        Finally
+            If _dato IsNot Nothing Then _dato.Close()
         End Try
     End Function
 
@@ -255,6 +259,8 @@ Public Class AdDevolucionCompra
             NewEx.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerUbicacionesProductosDevolucion" & ex.Message)
+        Finally
+            If _dato IsNot Nothing Then _dato.Close()
         End Try
     End Function
 
@@ -267,13 +273,14 @@ Public Class AdDevolucionCompra
     Public Function Guardar(ByVal _cabecera As DevolucionCompraCab) As Boolean
 
         Dim _AccesoDatos As New AccesoDatos
+        Dim _dato As IDataReader = Nothing
 
         Try
 
             If _cabecera.EstatusDev = EnumEstatus.EstadoDevolucion.ANULADA Or _cabecera.EstatusDev = EnumEstatus.EstadoDevolucion.PROCESADA Then
                 _AccesoDatos.AgregarParametro("@IDEVOLUCION", _cabecera.NumeroDevolucion, ParameterDirection.Input, 0)
                 _AccesoDatos.AgregarParametro("@TESTATUS", _cabecera.EstatusDev, ParameterDirection.Input, 0)
-                _AccesoDatos.EjecutarProcedimiento("USP_MODDEVOLUCIONCOMPRACAB")
+                _dato = _AccesoDatos.EjecutarProcedimiento("USP_MODDEVOLUCIONCOMPRACAB")
             Else
                 ' The XML is passed as a string. Element names in the two builders below must
                 ' match what the procedures read.
@@ -284,10 +291,10 @@ Public Class AdDevolucionCompra
                 _AccesoDatos.AgregarParametro("@IUSUARIO", Configuracion.Usuario.Codigo, ParameterDirection.Input, 0)
 
                 If _cabecera.Edicion = EnumEstatus.Edicion.MODIFICAR_ORDEN Then
-                    _AccesoDatos.EjecutarProcedimiento("USP_MODDEVOLUCIONCOMPRA")
+                    _dato = _AccesoDatos.EjecutarProcedimiento("USP_MODDEVOLUCIONCOMPRA")
 
                 Else
-                    _AccesoDatos.EjecutarProcedimiento("USP_INCDEVOLUCIONCOMPRA")
+                    _dato = _AccesoDatos.EjecutarProcedimiento("USP_INCDEVOLUCIONCOMPRA")
                 End If
 
             End If
@@ -301,6 +308,8 @@ Public Class AdDevolucionCompra
 
             Throw New ApplicationException("ERROR EN: Guardar" & ex.Message)
 
+        Finally
+            If _dato IsNot Nothing Then _dato.Close()
         End Try
     End Function
 
@@ -324,7 +333,7 @@ Public Class AdDevolucionCompra
                                     New XElement("VNOTA", cab.NumeroNota),
                                     New XElement("DFECHANOTA", cab.FechaNota),
                                     New XElement("TESTATUS", CInt(cab.EstatusDev)),
-                                    New XElement("NMONTOTOTAL", cab.SubTotal),
+                                    New XElement("NMONTOTOTAL", cab.Total),
                                     New XElement("NMONTOGRAVADO", cab.SubtotalGravado),
                                     New XElement("NMONTOEXENTO", cab.SubtotalExento),
                                     New XElement("NMONTOALICUOTA", cab.MontoImpuesto),
