@@ -50,6 +50,8 @@ Public Class AdLote
             Dim excepcion As New Utilidad.Excepcion.Excepcion(Me.ToString & ".ObtenerPrecioLista")
             excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerPrecioLista" + ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
