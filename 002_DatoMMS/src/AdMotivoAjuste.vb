@@ -49,6 +49,8 @@ Public Class AdMotivoAjuste
             Dim objExcepcion As New Excepcion(Me.ToString & ".ObtenerItem")
             objExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
@@ -88,6 +90,8 @@ Public Class AdMotivoAjuste
             Dim objExcepcion As New Excepcion(Me.ToString & ".ObtenerItems")
             objExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
@@ -95,7 +99,7 @@ Public Class AdMotivoAjuste
         Dim accesoDatos As New AccesoDatos
         Try
             accesoDatos.AgregarParametro("@DATOS", XmlGuardarMotivoAjute.ToString())
-            accesoDatos.EjecutarProcedimiento("USP_ACT_MOTIVOAJUSTE")
+            accesoDatos.EjecutarProcedimiento("USP_ACT_MOTIVOAJUSTE").Close()
             Return True
         Catch ex As Exception
             Dim objExcepcion As New Excepcion(Me.ToString & ".Guardar")
