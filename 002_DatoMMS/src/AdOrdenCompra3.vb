@@ -236,6 +236,8 @@ Public Class AdOrdenCompra3
             Dim objError As New Excepcion(Me.ToString & ".AgregarProductos")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: AgregarProductos" & ex.Message)
+        Finally
+            datos.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -251,6 +253,8 @@ Public Class AdOrdenCompra3
             Dim objError As New Excepcion(Me.ToString & ".EliminarProductos")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: EliminarProductos" & ex.Message)
+        Finally
+            datos.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -267,6 +271,8 @@ Public Class AdOrdenCompra3
             Dim objError As New Excepcion(Me.ToString & ".EliminarOrden")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: EliminarOrden" & ex.Message)
+        Finally
+            datos.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -333,6 +339,8 @@ Public Class AdOrdenCompra3
             Dim objError As New Excepcion(Me.ToString & ".GrabarOrden")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: GrabarOrden" & ex.Message)
+        Finally
+            datos.Dispose()
         End Try
     End Function
     Public Function ActualizarSugerido(ByVal _ordenCompra As EntidadNegocio.MMS.OrdenCompraCab3) As Boolean
@@ -350,6 +358,8 @@ Public Class AdOrdenCompra3
             Dim objError As New Excepcion(Me.ToString & ".ActualizarSugerido")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ActualizarSugerido" & ex.Message)
+        Finally
+            datos.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -379,6 +389,8 @@ Public Class AdOrdenCompra3
             Dim objError As New Excepcion(ToString & ".ObtenerDetalleMonitor")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: .ObtenerDetalleMonitor" & ex.Message)
+        Finally
+            datos.Dispose()
         End Try
     End Function
     ''' <summary>
@@ -403,6 +415,8 @@ Public Class AdOrdenCompra3
             Dim objError As New Excepcion(Me.ToString & ".ObtenerProveedorWebService")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: .ObtenerProveedorWebService" & ex.Message)
+        Finally
+            datos.Dispose()
         End Try
     End Function
 End Class
