@@ -68,6 +68,8 @@ Public Class AdPrincipioActivoDetalle
             Dim objError As New Excepcion(Me.ToString & ".ObtenerItems")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
@@ -102,11 +104,11 @@ Public Class AdPrincipioActivoDetalle
         Try
             If _principio.Edicion = EntidadNegocio.General.EnumEstatus.Edicion.Nuevo Then
                 datos.AgregarParametro("@VLISTAPRINCIPIOSACTIVOS", _principio.IdPrincipios, ParameterDirection.Input)
-                datos.EjecutarProcedimiento("USP_INCPRINCIPIOACTIVODETALLE")
+                datos.EjecutarProcedimiento("USP_INCPRINCIPIOACTIVODETALLE").Close()
             Else
                 datos.AgregarParametro("@IPRINCIPIOACTIVODETALLE", _principio.IdPrincipio, ParameterDirection.Input)
                 datos.AgregarParametro("@VLISTAPRINCIPIOSACTIVOS", _principio.IdPrincipios, ParameterDirection.Input)
-                datos.EjecutarProcedimiento("USP_MODPRINCIPIOACTIVODETALLE")
+                datos.EjecutarProcedimiento("USP_MODPRINCIPIOACTIVODETALLE").Close()
             End If
             Guardar = True
         Catch ex As Exception
