@@ -58,6 +58,8 @@ Partial Public Class AdProducto
             Dim nuevaExcepcion As Excepcion = New Excepcion(ToString() & ".ObtenerGenericos")
             nuevaExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerGenericos" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
 
@@ -180,6 +182,8 @@ Partial Public Class AdProducto
             Dim nuevaExcepcion As Excepcion = New Excepcion(ToString() & ".ObtenerItemsLight")
             nuevaExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsLight" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
 
@@ -270,6 +274,8 @@ Partial Public Class AdProducto
             Dim nuevaExcepcion As Excepcion = New Excepcion(ToString() & ".ObtenerItemsParaOrdenCompra")
             nuevaExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsParaOrdenCompra" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
 
@@ -345,6 +351,8 @@ Partial Public Class AdProducto
             Dim nuevaExcepcion As Excepcion = New Excepcion(ToString() & ".ObtenerProductosEnTransito")
             nuevaExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerProductosEnTransito" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
 
