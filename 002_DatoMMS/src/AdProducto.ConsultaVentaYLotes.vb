@@ -133,6 +133,8 @@ Partial Public Class AdProducto
             Dim exec As New Excepcion(Me.ToString & ".ObtenerItemsLightPorPrecioParaVentaNuevo")
             exec.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsLightPorPrecioParaVentaNuevo" & ex.Message())
+        Finally
+            If dataReader IsNot Nothing Then dataReader.Close()
         End Try
     End Function
 
@@ -205,6 +207,8 @@ Partial Public Class AdProducto
             Dim exec As New Excepcion(Me.ToString & ".ObtenerItemsLightPorPrecio")
             exec.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsLightPorPrecio" & ex.Message())
+        Finally
+            If dataReader IsNot Nothing Then dataReader.Close()
         End Try
     End Function
 
@@ -270,6 +274,8 @@ Partial Public Class AdProducto
             Dim exec As New Excepcion(Me.ToString & ".ObtenerEquivalentesPorPrecio")
             exec.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerEquivalentesPorPrecio" & ex.Message())
+        Finally
+            If dataReader IsNot Nothing Then dataReader.Close()
         End Try
     End Function
 
@@ -336,6 +342,8 @@ Partial Public Class AdProducto
             Dim exec As New Excepcion(Me.ToString & ".ObtenerGenericosPorPrecio")
             exec.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerGenericosPorPrecio" & ex.Message())
+        Finally
+            If dataReader IsNot Nothing Then dataReader.Close()
         End Try
     End Function
 
@@ -375,6 +383,8 @@ Partial Public Class AdProducto
             Dim _Excepcion As New Excepcion(Me.ToString & ".ObtenerLotes")
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerLotes" & ex.Message())
+        Finally
+            If dataReader IsNot Nothing Then dataReader.Close()
         End Try
     End Function
 
