@@ -92,7 +92,7 @@ Partial Public Class AdProducto
             ' @IPRODUCTO is sent as NULL here, while the single-product overload sends an id.
             ' This overload builds one IndicadorStock per returned row.
             acceso.AgregarParametro("@IPRODUCTO", DBNull.Value, ParameterDirection.Input)
-            acceso.AgregarParametro("@NDIASACONSULTAR", _diasaconsultar, ParameterDirection.Input)
+            acceso.AgregarParametro("@IDIASACONSULTAR", _diasaconsultar, ParameterDirection.Input)
             dr = acceso.EjecutarProcedimiento("USP_CONINDICADORSTOCK")
 
             While dr.Read()
