@@ -85,6 +85,8 @@ Public Class AdTFI
             Dim objError As New Excepcion(Me.ToString & ".ObtenerItemsConteoDet")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsConteoDet" & ex.Message)
+        Finally
+            If _Dr IsNot Nothing Then _Dr.Close()
         End Try
     End Function
 
@@ -150,6 +152,8 @@ Public Class AdTFI
             Dim objError As New Excepcion(Me.ToString & ".ObtenerItemsConteoDet")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsConteoDet" & ex.Message)
+        Finally
+            If _Dr IsNot Nothing Then _Dr.Close()
         End Try
     End Function
 
@@ -214,6 +218,8 @@ Public Class AdTFI
             Dim objError As New Excepcion(Me.ToString & ".ObtenerItemConteoDet")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemConteoDet" & ex.Message)
+        Finally
+            If _Dr IsNot Nothing Then _Dr.Close()
         End Try
     End Function
 
@@ -291,6 +297,8 @@ Public Class AdTFI
             Dim objError As New Excepcion(Me.ToString & ".ObtenerItems")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
+        Finally
+            If _Dr IsNot Nothing Then _Dr.Close()
         End Try
     End Function
 
@@ -360,6 +368,8 @@ Public Class AdTFI
             Dim objError As New Excepcion(Me.ToString & ".ObtenerItem")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
+        Finally
+            If _Dr IsNot Nothing Then _Dr.Close()
         End Try
     End Function
 
@@ -399,6 +409,8 @@ Public Class AdTFI
             Dim objError As New Excepcion(Me.ToString & ".ObtenerDetalleUbicacion")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerDetalleUbicacion" & ex.Message)
+        Finally
+            If _Dr IsNot Nothing Then _Dr.Close()
         End Try
     End Function
 
@@ -435,6 +447,8 @@ Public Class AdTFI
             Dim objError As New Excepcion(Me.ToString & ".ObtenerUbicacionConteoUsuario")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerUbicacionConteoUsuario" & ex.Message)
+        Finally
+            If _Dr IsNot Nothing Then _Dr.Close()
         End Try
     End Function
 
@@ -472,6 +486,8 @@ Public Class AdTFI
             Dim objError As New Excepcion(Me.ToString & ".ObtenerUbicacionPorConteo")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerUbicacionPorConteo" & ex.Message)
+        Finally
+            If _Dr IsNot Nothing Then _Dr.Close()
         End Try
     End Function
 #End Region
