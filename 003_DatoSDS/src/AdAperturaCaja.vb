@@ -39,7 +39,7 @@ Public Class AdAperturaCaja
                     oAccesoDatos.AgregarParametro("@IUSUARIO", _aperturacaja.UsuarioCajero.Codigo, Data.ParameterDirection.Input)
                     oAccesoDatos.AgregarParametro("@ICAJA", _aperturacaja.NumeroCaja, Data.ParameterDirection.Input)
                     oAccesoDatos.AgregarParametro("@NMONTO", _aperturacaja.MontoApertura, Data.ParameterDirection.Input)
-                    oAccesoDatos.EjecutarProcedimiento("USP_INCCAJABITACORA")
+                    oAccesoDatos.EjecutarProcedimiento("USP_INCCAJABITACORA").Close()
                 Case "BL", "CE"
                     ' The update is keyed by the shift number, so NumeroApertura must already hold
                     ' a value read back from the database.
@@ -50,7 +50,7 @@ Public Class AdAperturaCaja
                     oAccesoDatos.AgregarParametro("@CESTATUS", _aperturacaja.Status, Data.ParameterDirection.Input)
                     ' This path always sends @BACTIVO as 1, whether blocking or closing.
                     oAccesoDatos.AgregarParametro("@BACTIVO", 1, Data.ParameterDirection.Input)
-                    oAccesoDatos.EjecutarProcedimiento("USP_MODCAJABITACORA")
+                    oAccesoDatos.EjecutarProcedimiento("USP_MODCAJABITACORA").Close()
             End Select
             Return True
         Catch ex As Exception
@@ -97,6 +97,8 @@ Public Class AdAperturaCaja
             oExcepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerUltimaApertura" & ex.Message)
 
+        Finally
+            If dt IsNot Nothing Then dt.Close()
         End Try
     End Function
     ''' <summary>
@@ -148,6 +150,8 @@ Public Class AdAperturaCaja
             oExcepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
 
+        Finally
+            If dt IsNot Nothing Then dt.Close()
         End Try
     End Function
     ''' <summary>
@@ -196,6 +200,8 @@ Public Class AdAperturaCaja
             oExcepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
 
+        Finally
+            If dt IsNot Nothing Then dt.Close()
         End Try
     End Function
     Public Function ObtenerItems(ByVal _textoabuscar As Object, ByVal _buscarpor As EnumBuscarPor.AperturaCaja) As System.Collections.Generic.List(Of EntidadNegocio.SDS.AperturaCaja)
@@ -266,6 +272,8 @@ Public Class AdAperturaCaja
             oExcepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
 
+        Finally
+            If dt IsNot Nothing Then dt.Close()
         End Try
     End Function
     Public Function ObtenerAperturasPorFecha(ByVal _numerocaja As Object, ByVal _fecha As Date) As System.Collections.Generic.List(Of EntidadNegocio.SDS.AperturaCaja)
@@ -310,6 +318,8 @@ Public Class AdAperturaCaja
             oExcepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerAperturasPorFecha" & ex.Message)
 
+        Finally
+            If dt IsNot Nothing Then dt.Close()
         End Try
     End Function
 
@@ -323,7 +333,7 @@ Public Class AdAperturaCaja
             ' XElement.ToString writes the element with indentation and without an XML
             ' declaration.
             oAccesoDatos.AgregarParametro("@DATOS", _xmlCajaBitacora.ToString, Data.ParameterDirection.Input)
-            oAccesoDatos.EjecutarProcedimiento("USP_ACT_CAJABITACORAXML")
+            oAccesoDatos.EjecutarProcedimiento("USP_ACT_CAJABITACORAXML").Close()
             Return True
         Catch ex As Exception
             Dim oExcepcion As New Excepcion(Me.ToString() & ".GuardarCuadreCaja")
