@@ -48,6 +48,10 @@ Public Class AdOrdenPuntoVenta
             ' The cause is logged first. The new message appends ex.Message right after the method
             ' name with no separator.
             Throw New ApplicationException("ERROR EN: ObtenerItems" + ex.Message)
+        Finally
+            If _dataReader IsNot Nothing Then
+                _dataReader.Close()
+            End If
         End Try
         Return _Resultado
     End Function
