@@ -53,6 +53,7 @@ Public Class AdPedidosWeb
             Throw New ApplicationException("ERROR EN: ObtenerMonitorPedidosWeb")
         Finally
             If _dataReader IsNot Nothing AndAlso _dataReader.IsClosed = False Then
+                _dataReader.Close()
             End If
         End Try
 
@@ -87,6 +88,7 @@ Public Class AdPedidosWeb
             Throw New ApplicationException("ERROR EN: ObtenerEstatusPedidosWeb")
         Finally
             If _dataReader IsNot Nothing AndAlso _dataReader.IsClosed = False Then
+                _dataReader.Close()
             End If
         End Try
 
