@@ -43,6 +43,7 @@ Public Class AdPedidosWebDetalle
             Throw New ApplicationException("ERROR EN: ObtenerDetalleMonitorPedidosWeb")
         Finally
             If _dataReader IsNot Nothing AndAlso _dataReader.IsClosed = False Then
+                _dataReader.Close()
             End If
         End Try
 
