@@ -37,6 +37,8 @@ Public Class AdPriorizacionProducto
             Dim objError As New Utilidad.Excepcion.Excepcion(ToString() & ".ObtenerPriorizacionProductos")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerPriorizacionProductos" + ex.Message)
+        Finally
+            If _dataReader IsNot Nothing Then _dataReader.Close()
         End Try
         Return _Resultado
     End Function
