@@ -113,10 +113,9 @@ Public Class frmAgregarPago
             ' The balance check runs only when the selected method's Codigo is "NC".
             If txtCodigo.Text = "NC" Then
 
-                ' Val reads the amount with "." as the decimal mark, and Format rounds it to one
-                ' decimal before the comparison. For example, 150.26 compares as 150.3 and is
-                ' rejected against a balance of 150.25.
-                If Format(Val(txtMonto.Text), "#,##0.0") > Convert.ToDouble(CDec(txtSaldo.Text)) Then
+                ' Val reads the amount with "." as the decimal mark, and the value is compared
+                ' without rounding. For example, 150.26 is rejected against a balance of 150.25.
+                If Val(txtMonto.Text) > Convert.ToDouble(CDec(txtSaldo.Text)) Then
                     MessageBox.Show("El monto no puede ser mayor que el saldo", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Return False
                 End If
@@ -132,8 +131,8 @@ Public Class frmAgregarPago
 
     Private Sub frmAgregarPago_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            ' If loading payment methods or credit notes throws, the empty Catch skips every later
-            ' step, including the field reset. MostrarBanco shows its own message instead.
+            ' If loading payment methods or credit notes throws, the Catch shows a message and
+            ' applies the Cancel reset. MostrarBanco shows its own message instead.
             MostrarTipoPago()
             MostrarNotaCredito()
             MostrarBanco()
@@ -165,6 +164,8 @@ Public Class frmAgregarPago
             cmbTipoPago.Focus()
 
         Catch ex As Exception
+            MessageBox.Show("Se produjo un error al cargar la información", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MenuAceptarCancelar1_MenuCancelar(Me, System.EventArgs.Empty)
         End Try
     End Sub
 
@@ -211,6 +212,7 @@ Public Class frmAgregarPago
             End If
             Exit Sub
         Catch ex As Exception
+            MessageBox.Show("Verifique los datos ingresados", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
