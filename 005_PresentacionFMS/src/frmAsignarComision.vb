@@ -147,9 +147,9 @@ Public Class frmAsignarComision
 #End Region
 
     ''' <summary>
-    ''' Returns the existing child when one with the same Text is already there, so adding the same
-    ''' user twice is a no-op. The match is on Text, not Name, so two plans with the same
-    ''' description and dates collapse into one node.
+    ''' Returns the existing child when one with the same Text and Name is already there, so adding
+    ''' the same user twice is a no-op. The match is on both Text and Name, so two plans with the
+    ''' same description and dates stay as separate nodes.
     ''' </summary>
     Private Function AgregarNodo(ByVal textNode As String, ByRef nodo As TreeNode, Optional ByVal nameNode As String = Nothing,
                                       Optional ByVal tagNode As Object = Nothing, Optional ByVal checkedNode As Boolean = False,
@@ -162,7 +162,7 @@ Public Class frmAsignarComision
         nodovalor.SelectedImageIndex = imgNode
         nodovalor.Name = nameNode
         For Each n As TreeNode In nodo.Nodes
-            If n.Text = nodovalor.Text Then
+            If n.Text = nodovalor.Text AndAlso n.Name = nodovalor.Name Then
                 Return n
             End If
         Next
