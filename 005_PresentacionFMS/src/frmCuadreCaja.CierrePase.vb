@@ -135,8 +135,8 @@ Partial Public Class frmCuadreCaja
                 _caja.FechaCierre = _aperturacaja.FechaCierre
                 _caja.Usuario.Codigo = Configuracion.Usuario.Codigo
                 _ctrlcaja.GuardarCierre(_caja, New List(Of EntidadNegocio.FMS.TipoPago))
-                ' Both cancel routines show their own errors and do not rethrow, so the success
-                ' message below appears even if a cancellation failed.
+                ' Both cancel routines rethrow their errors, so the success message below only
+                ' appears when both cancellations succeeded.
                 AnularOrdenDespacho()
                 AnularPresupuesto()
                 MessageBox.Show("Información guardada con exito" & vbCr & "Cierre de Caja Realizado", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -161,7 +161,7 @@ Partial Public Class frmCuadreCaja
             ctrlOrden = Nothing
             facturaCabecera = Nothing
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 
@@ -179,7 +179,7 @@ Partial Public Class frmCuadreCaja
             ctrlOrden = Nothing
             facturaCabecera = Nothing
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 
