@@ -283,9 +283,9 @@ Public Class frmCuentas
                 Dim _cuentasPorPagar As New CuentasPorPagar
                 _cuentasPorPagar = dgCuentasPorPagar.CurrentRow.DataBoundItem
 
-                ' Only the current row's check is tested here. The whole list, with every row's
+                ' Any checked row in the list allows the payment. The whole list, with every row's
                 ' Seleccionado flag, is passed to ObtenerListaPago.
-                If _cuentasPorPagar.Seleccionado Then
+                If _listaCuentasPorPagar.Any(Function(c) c.Seleccionado) Then
 
 
                     ListaPagos = _ctrlCuentasPorPagar.ObtenerListaPago(_listaCuentasPorPagar)
