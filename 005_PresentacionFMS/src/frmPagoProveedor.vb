@@ -155,7 +155,6 @@ Public Class frmPagoProveedor
                 dgFormaPagoProveedor.Rows(iFormaPagoProveedor).Cells("ColMonto").ReadOnly = True
                 dgFormaPagoProveedor.Rows(iFormaPagoProveedor).Cells("ColMonto").Style.BackColor = Color.Silver
             End If
-            Text = Nothing
         Next
     End Sub
     Private Function ValidarGrid() As Boolean
@@ -191,8 +190,10 @@ Public Class frmPagoProveedor
                     If notaCredito.Seleccionado = True And CType(notaCredito.Monto, Double) > 0 Then
                         If notaCredito.Monto > notaCredito.Saldo Then
                             MessageBox.Show("Ingrese el monto completo de la nota de credito", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            Return False
                         ElseIf notaCredito.Monto < notaCredito.Saldo Then
                             MessageBox.Show("Ingrese el monto completo de la nota de credito", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            Return False
                         End If
                     End If
                 Next
@@ -469,7 +470,7 @@ Public Class frmPagoProveedor
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
