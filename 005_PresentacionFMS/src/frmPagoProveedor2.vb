@@ -143,7 +143,7 @@ Public Class frmPagoProveedor2
                 MessageBox.Show("Debe cancelar el monto total de las facturas", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -195,7 +195,7 @@ Public Class frmPagoProveedor2
         Try
             ' The test compares text, so a negative pending amount still allows another payment.
             If txtPendienteBs.Text <> Format(0.0, "##,##0.00") Then
-                Dim FrmAgregarPago As New frmAgregarPago
+                Using FrmAgregarPago As New frmAgregarPago
 
                 FrmAgregarPago.ShowDialog()
 
@@ -204,8 +204,6 @@ Public Class frmPagoProveedor2
                     Dim _reg As New EntidadNegocio.FMS.FormaPagoProveedor
                     _reg.Formapago = FrmAgregarPago.cmbTipoPago.SelectedValue
                     _reg.Codigo = FrmAgregarPago.txtCodigo.Text
-
-                    FrmAgregarPago.cmbNotaCredito.Enabled = True
 
                     If FrmAgregarPago.cmbNotaCredito.Enabled Then
                         _reg.IdNC = FrmAgregarPago.cmbNotaCredito.SelectedValue
@@ -260,6 +258,7 @@ Public Class frmPagoProveedor2
                     End If
                     _reg.StatusEdicion = EntidadNegocio.General.EnumEstatus.Edicion.Inserción
                 End If
+                End Using
             End If
         Catch ex As Exception
 
