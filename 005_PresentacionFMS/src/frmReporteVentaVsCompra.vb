@@ -80,7 +80,7 @@ Public Class frmReporteVentaVsCompra
                 inicializar()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
     End Sub
