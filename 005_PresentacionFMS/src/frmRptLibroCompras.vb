@@ -101,7 +101,7 @@ Public Class frmRptLibroCompras
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
     End Sub
