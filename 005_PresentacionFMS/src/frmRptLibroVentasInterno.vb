@@ -78,7 +78,7 @@ Public Class frmRptLibroVentasInterno
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
