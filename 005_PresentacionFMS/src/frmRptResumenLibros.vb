@@ -85,6 +85,8 @@ Public Class frmRptResumenLibros
 
         Catch ex As Exception
 
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
         End Try
 
 
