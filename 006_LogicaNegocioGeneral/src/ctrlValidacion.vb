@@ -102,6 +102,11 @@ Public Class ctrlValidacion
 
             End If
 
+        Catch ex As WebException When ex.Status <> WebExceptionStatus.ProtocolError
+            RaiseEvent ErrorAlValidar("Error al consultar el RIF en el Portal del SENIAT: " & ex.Message)
+            RaiseEvent Finalizar()
+            SendKeys.SendWait("{ENTER}")
+            Return String.Empty
         Catch
             RaiseEvent ErrorAlValidar("No Existe el RIF Solicitado.")
             RaiseEvent Finalizar()
