@@ -66,10 +66,11 @@ Public Class CtrlPrincipioActivoDetalle
                 ElseIf _listasave.Count > 0 Then
                     ' Answering No returns False, which is the same result as a failed save.
                     If MessageBox.Show("¿Está seguro de guardar la información?", "Guardar información", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                        _return = True
                         For Each item In _listasave
-                            ' Rows are saved one at a time, and _return keeps only the last row's
-                            ' result.
-                            _return = _adprincipioActivoDetalle.Guardar(item)
+                            ' Rows are saved one at a time, and _return stays True only if every
+                            ' row is saved.
+                            _return = _adprincipioActivoDetalle.Guardar(item) AndAlso _return
                         Next
                     End If
                 Else
