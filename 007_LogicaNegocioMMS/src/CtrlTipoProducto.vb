@@ -89,8 +89,9 @@ Public Class CtrlTipoProducto
                 ElseIf editValues.Count > 0 Then
                     ' Answering No leaves updated False and saves nothing.
                     If MessageBox.Show("¿Está seguro de guardar la información?", "Guardar información", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                        updated = True
                         For Each itemTipo As TipoProducto In editValues
-                            updated = _adTipo.Guardar(itemTipo)
+                            If Not _adTipo.Guardar(itemTipo) Then updated = False
                         Next
                     Else
                         'No se desea guardar
