@@ -263,7 +263,7 @@ Public Class ctrlParametro
                             ' If the stored value is not among the allowed values, the cell is
                             ' left empty.
                             If _parametro.ValoresPermitidos.Exists(Function(x) x.Valor = idValor) Then
-                                comboCell.Value = _parametro.ValoresPermitidos.Find(Function(x) x.Valor = idValor).Descripcion
+                                comboCell.Value = _parametro.ValoresPermitidos.Find(Function(x) x.Valor = idValor).Valor
 
                             End If
 
