@@ -62,10 +62,11 @@ Public Class CtrlBanco
                 ElseIf itemsGuardar.Count > 0 Then
                     ' Answering No saves nothing and returns False.
                     If MessageBox.Show("¿Está seguro de guardar la información?", "Guardar información", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                        b = True
                         For Each _banco As Banco In itemsGuardar
-                            ' Each bank is saved on its own call; the returned value is only
-                            ' the last call's result.
-                            b = _adBanco.Guardar(_banco)
+                            ' Each bank is saved on its own call; the returned value is True
+                            ' only when every call succeeds.
+                            b = _adBanco.Guardar(_banco) AndAlso b
                         Next
 
                     End If
