@@ -54,7 +54,7 @@ Public Class CtrlCuentaBanco
     ''' count, so a single entry equal to cuenta is not reported.
     ''' </summary>
     Public Function DatoDuplicado(_cuentas As List(Of CuentaBanco), cuenta As String) As Boolean
-        If _cuentas.FindAll(Function(o) o.Cuenta.ToUpper.Trim = cuenta.ToUpper.Trim).Count > 1 Then
+        If _cuentas.FindAll(Function(o) o.Cuenta IsNot Nothing AndAlso o.Cuenta.ToUpper.Trim = cuenta.ToUpper.Trim).Count > 1 Then
             Return True
         Else
             Return False
@@ -75,10 +75,11 @@ Public Class CtrlCuentaBanco
                 ElseIf _listadoCuentas.Count > 0 Then
                     If MessageBox.Show("¿Está seguro de guardar la información?", "Guardar información",
                                    MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                        ' Each account is saved in its own call, and _resultado holds only the
-                        ' outcome of the last one.
+                        ' Each account is saved in its own call, and _resultado is True only if
+                        ' every save succeeds.
+                        _resultado = True
                         For Each obj As CuentaBanco In _listadoCuentas
-                            _resultado = _adCuenta.Guardar(obj)
+                            _resultado = _adCuenta.Guardar(obj) AndAlso _resultado
                         Next
                     End If
                 Else
