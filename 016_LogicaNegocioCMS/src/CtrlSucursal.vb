@@ -72,10 +72,11 @@ Public Class CtrlSucursal
                     _exito = False
                 ElseIf _sucursalesModificados.Count > 0 Then
                     If MessageBox.Show("¿Está seguro de guardar la información?", "Guardar información", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+                        _exito = True
                         For Each _sucursal As Sucursal In _sucursalesModificados
-                            ' Each call overwrites _exito, so the result is that of the last
-                            ' branch saved.
-                            _exito = _adSucursal.Guardar(_sucursal)
+                            ' Every branch is saved; _exito stays True only if all saves
+                            ' succeed.
+                            _exito = _adSucursal.Guardar(_sucursal) AndAlso _exito
                         Next
                     End If
                 Else
