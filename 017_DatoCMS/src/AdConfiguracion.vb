@@ -49,6 +49,8 @@ Public Class AdConfiguracion
             Dim objExcepcion As New Excepcion(Me.ToString() & "ObtenerUltimaActualizacionInventarioForaneo")
             objExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerUltimaActualizacionInventarioForaneo" & ex.Message)
+        Finally
+            If rs IsNot Nothing Then rs.Close()
         End Try
     End Function
     ''' <summary>
@@ -77,6 +79,8 @@ Public Class AdConfiguracion
             Dim objExcepcion As New Excepcion(Me.ToString() & ".ObtenerFechaServidor")
             objExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerFechaServidor" & ex.Message)
+        Finally
+            If rs IsNot Nothing Then rs.Close()
         End Try
     End Function
     Public Function ObtenerCabConfiguracionDet(_sdist As Integer) As EntidadNegocio.CMS.Configuracion
@@ -115,6 +119,8 @@ Public Class AdConfiguracion
             Dim objExcepcion As New Excepcion(Me.ToString() & ".ObtenerCabConfiguracionDet")
             objExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerCabConfiguracionDet" & ex.Message)
+        Finally
+            If rs IsNot Nothing Then rs.Close()
         End Try
     End Function
     Public Function ObtenerConfiguracionPorSistema(_sdist As Integer) As List(Of EntidadNegocio.CMS.Configuracion)
@@ -147,6 +153,8 @@ Public Class AdConfiguracion
             Dim objExcepcion As New Excepcion(Me.ToString() & ".ObtenerConfiguracionPorSistema")
             objExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerConfiguracionPorSistema" & ex.Message)
+        Finally
+            If rs IsNot Nothing Then rs.Close()
         End Try
     End Function
     ''' <summary>
@@ -187,7 +195,7 @@ Public Class AdConfiguracion
                 Acceso.AgregarParametro("@BMULTIVALOR", _Configuracion.MultiValor, ParameterDirection.Input)
                 ' XElement.ToString formats the XML with indentation.
                 Acceso.AgregarParametro("@DETCONFIGURACION", myCabConfiguracion.ToString, ParameterDirection.Input)
-                Acceso.EjecutarProcedimiento("USP_INCCONFIGURACION")
+                Acceso.EjecutarProcedimiento("USP_INCCONFIGURACION").Close()
             Else
                 Acceso.AgregarParametro("@ICONFIGURACIONSISTEMA", _Configuracion.Id, ParameterDirection.Input)
                 Acceso.AgregarParametro("@SDSIST", _Configuracion.IdSistema, ParameterDirection.Input)
@@ -196,7 +204,7 @@ Public Class AdConfiguracion
                 ' CBool on the enum is False only when Estatus has the numeric value 0.
                 Acceso.AgregarParametro("@BACTIVO", CBool(_Configuracion.Estatus), ParameterDirection.Input)
                 Acceso.AgregarParametro("@DETCONFIGURACION", myCabConfiguracion.ToString, ParameterDirection.Input)
-                Acceso.EjecutarProcedimiento("USP_MODCONFIGURACION")
+                Acceso.EjecutarProcedimiento("USP_MODCONFIGURACION").Close()
             End If
             ' True is the only return value; every failure surfaces as an exception.
             Return True
@@ -239,6 +247,8 @@ Public Class AdConfiguracion
             Dim objExcepcion As New Excepcion(Me.ToString() & ".ObtenerItemsDet")
             objExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsDet" & ex.Message)
+        Finally
+            If rs IsNot Nothing Then rs.Close()
         End Try
     End Function
     ''' <summary>
@@ -275,6 +285,8 @@ Public Class AdConfiguracion
             Dim objExcepcion As New Excepcion(Me.ToString() & ".ObtenerItemsDet")
             objExcepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemsDet" & ex.Message)
+        Finally
+            If rs IsNot Nothing Then rs.Close()
         End Try
     End Function
 #End Region
