@@ -49,6 +49,10 @@ Public Class AdDetalleConfiguracion
             Dim _Excepcion As New Excepcion(Me.ToString & ".ObtenerItems")
             _Excepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
+        Finally
+            If Reader IsNot Nothing Then
+                Reader.Close()
+            End If
         End Try
     End Function
 
@@ -91,6 +95,10 @@ Public Class AdDetalleConfiguracion
             Dim _Excepcion As New Excepcion(Me.ToString & ".ObtenerItems")
             _Excepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
+        Finally
+            If Reader IsNot Nothing Then
+                Reader.Close()
+            End If
         End Try
     End Function
 #End Region
