@@ -60,6 +60,8 @@ Public Class AdEmpresa
             Dim _Excepcion As New Excepcion(Me.ToString & ".ObtenerItems")
             _Excepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
         End Try
     End Function
 
@@ -100,6 +102,8 @@ Public Class AdEmpresa
             Dim _Excepcion As New Excepcion(Me.ToString & ".ObtenerItem")
             _Excepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
         End Try
     End Function
 
@@ -138,6 +142,8 @@ Public Class AdEmpresa
             Dim _Excepcion As New Excepcion(Me.ToString & ".ObtenerItem")
             _Excepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
         End Try
     End Function
 
@@ -154,7 +160,7 @@ Public Class AdEmpresa
                 ' A missing logo is stored as an empty string instead of NULL.
                 _Acceso.AgregarParametro("@LOGO", IIf(IsNothing(_empresa.Logo), String.Empty, _empresa.Logo), ParameterDirection.Input)
                 _Acceso.AgregarParametro("@CODREGENCIASANIDAD", _empresa.CodRegenciaSanidad, ParameterDirection.Input)
-                _Acceso.EjecutarProcedimiento("USP_INCSOCIEDAD")
+                _Acceso.EjecutarProcedimiento("USP_INCSOCIEDAD").Close()
             Else
                 _Acceso.AgregarParametro("@ISOCIEDAD", _empresa.Id, ParameterDirection.Input)
                 _Acceso.AgregarParametro("@VREFERENCIA", _empresa.Rif, ParameterDirection.Input)
@@ -164,7 +170,7 @@ Public Class AdEmpresa
                 ' CBool turns the enum's underlying value into the flag: zero gives False,
                 ' anything else True.
                 _Acceso.AgregarParametro("@BACTIVO", CBool(_empresa.Status), ParameterDirection.Input)
-                _Acceso.EjecutarProcedimiento("USP_MODSOCIEDAD")
+                _Acceso.EjecutarProcedimiento("USP_MODSOCIEDAD").Close()
             End If
 
             ' Success always returns True; every failure throws instead.
