@@ -50,6 +50,8 @@ Public Class AdFLPConfiguracion
             Dim _Excepcion As New Excepcion(Me.ToString & ".ObtenerConfiguracion")
             _Excepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerConfiguracion" & ex.Message)
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
         End Try
     End Function
 
@@ -91,6 +93,8 @@ Public Class AdFLPConfiguracion
             Dim _Excepcion As New Excepcion(Me.ToString & ".ObtenerConfiguracionDet")
             _Excepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerConfiguracionDet" & ex.Message)
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
         End Try
     End Function
 
@@ -133,6 +137,8 @@ Public Class AdFLPConfiguracion
             Dim _Excepcion As New Excepcion(Me.ToString & ".ObtenerConfiguracionDet")
             _Excepcion.RegistrarExcepcion(ex)
             Throw New System.ApplicationException("ERROR EN: ObtenerConfiguracionDet" & ex.Message)
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
         End Try
     End Function
 
@@ -186,7 +192,8 @@ Public Class AdFLPConfiguracion
             ' Sent as text; XElement.ToString produces indented XML.
             _Acceso.AgregarParametro("@DETCONFIGURACION", _xmlDetConf.ToString, ParameterDirection.Input)
 
-            _Acceso.EjecutarProcedimiento("USP_FLPMODCONFIGURACION")
+            Dim Reader As IDataReader = _Acceso.EjecutarProcedimiento("USP_FLPMODCONFIGURACION")
+            If Reader IsNot Nothing Then Reader.Close()
 
             ' Success always returns True; every failure throws.
             Return True
