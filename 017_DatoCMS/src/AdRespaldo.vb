@@ -18,7 +18,7 @@ Public Class AdRespaldo
                 ' @CREARFICHERO.
                 _conexion.AgregarParametro("@EJECUTARRESPALDO", _respaldo.RespaldoCompleto, ParameterDirection.Input, 0)
                 _conexion.AgregarParametro("@CREARFICHERO", _respaldo.CrearFichero, ParameterDirection.Input, 0)
-                _conexion.EjecutarProcedimiento("USP_BACKUP")
+                _conexion.EjecutarProcedimiento("USP_BACKUP").Close()
                 Return True
             Else
                 Return False
@@ -58,6 +58,8 @@ Public Class AdRespaldo
             Dim _exception As New Excepcion(Me.ToString() + ".ObtenerItem")
             _exception.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItem" + ex.Message)
+        Finally
+            If _lector IsNot Nothing Then _lector.Close()
         End Try
     End Function
 End Class
