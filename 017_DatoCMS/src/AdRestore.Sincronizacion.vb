@@ -69,7 +69,7 @@ Partial Public Class AdRestore
                 Return _Return
             End Using
         Catch ex As Exception
-            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarProveedor --> USP_SINC_PROVEEDOR " & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia.ToString)
+            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarProveedor --> USP_SINC_PROVEEDOR " & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia)
             _Excepcion.RegistrarExcepcion(ex)
             ' The new exception carries only the message text, appended with no separator and
             ' with no inner exception. The stack trace and SQL error details survive only in
@@ -135,7 +135,7 @@ Partial Public Class AdRestore
                 Return _Return
             End Using
         Catch ex As Exception
-            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarProductos --> USP_SINC_CLIENTE" & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia.ToString)
+            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarProductos --> USP_SINC_CLIENTE" & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia)
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: SincronizarProductos" & ex.Message)
         End Try
@@ -238,7 +238,7 @@ Partial Public Class AdRestore
         Catch ex As Exception
             ' The sync date, id and reference are joined with commas, so a reference that
             ' contains a comma makes the logged fields ambiguous.
-            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarFactura --> USP_SINC_FACTURA " & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia.ToString)
+            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarFactura --> USP_SINC_FACTURA " & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia)
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: SincronizarFactura" & ex.Message)
         End Try
@@ -296,7 +296,7 @@ Partial Public Class AdRestore
                 Return _Return
             End Using
         Catch ex As Exception
-            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarDevolucion --> USP_SINC_DEVOLUCION " & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia.ToString)
+            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarDevolucion --> USP_SINC_DEVOLUCION " & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia)
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: SincronizarDevolucion" & ex.Message)
         End Try
@@ -401,7 +401,7 @@ Partial Public Class AdRestore
                 Return _Return
             End Using
         Catch ex As Exception
-            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarConfiguracion --> USP_SINC_CONFIGURACION " & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia.ToString)
+            Dim _Excepcion As New Excepcion(Me.ToString & ".SincronizarConfiguracion --> USP_SINC_CONFIGURACION " & _dUltSin.ToString & "," & _id.ToString & "," & _vReferencia)
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: SincronizarConfiguracion" & ex.Message)
         End Try
