@@ -74,6 +74,8 @@ Public Class AdSistemas
             Dim objError As New Excepcion(Me.ToString & ".ObtenerItemPorId")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemPorId" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
@@ -103,6 +105,8 @@ Public Class AdSistemas
             Dim objError As New Excepcion(Me.ToString & ".ObtenerItemPorCodigo")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemPorCodigo" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
@@ -137,6 +141,8 @@ Public Class AdSistemas
             Dim objError As New Excepcion(Me.ToString & ".ObtenerItems")
             objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 End Class
