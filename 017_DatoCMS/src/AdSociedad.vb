@@ -92,6 +92,12 @@ Public Class AdSociedad
             objError.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerItemsSociedad" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr.Dispose()
+            End If
+            _sociedad.Dispose()
         End Try
 
     End Function
