@@ -79,6 +79,8 @@ Public Class AdSucursal
             objError.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
@@ -143,6 +145,8 @@ Public Class AdSucursal
             objError.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
@@ -167,7 +171,7 @@ Public Class AdSucursal
                 _ad.AgregarParametro("@ILOCALIDAD", _sucursal.Ciudad.Id, ParameterDirection.Input)
                 _ad.AgregarParametro("@VDIRECCION", _sucursal.Direccion, ParameterDirection.Input)
                 ' The insert sends neither @IENTIDAD nor @BACTIVO.
-                _ad.EjecutarProcedimiento("USP_INCENTIDAD")
+                _ad.EjecutarProcedimiento("USP_INCENTIDAD").Close()
             Else
                 _ad.AgregarParametro("@IENTIDAD", _sucursal.Id, ParameterDirection.Input)
                 _ad.AgregarParametro("@ISOCIEDAD", _sucursal.Empresa.Id, ParameterDirection.Input)
@@ -178,7 +182,7 @@ Public Class AdSucursal
                 _ad.AgregarParametro("@VDIRECCION", _sucursal.Direccion, ParameterDirection.Input)
                 ' CBool gives False for a zero Estatus and True for any other value.
                 _ad.AgregarParametro("@BACTIVO", CBool(_sucursal.Estatus), ParameterDirection.Input)
-                _ad.EjecutarProcedimiento("USP_MODENTIDAD")
+                _ad.EjecutarProcedimiento("USP_MODENTIDAD").Close()
             End If
 
             Return True
