@@ -21,13 +21,13 @@ Public Class AdValoresParametros
             _adc.AgregarParametro("@VALOR", _valor, ParameterDirection.Input)
             _adc.AgregarParametro("@IPARAMETRO", _idParametro, ParameterDirection.Input)
             _adc.AgregarParametro("@MENSAJE", "", ParameterDirection.Input)
-            Dim drE As IDataReader = _adc.EjecutarProcedimiento("USP_CONVALOR")
-
-            If drE.Read Then
-                Return -1
-            Else
-                Return 0
-            End If
+            Using drE As IDataReader = _adc.EjecutarProcedimiento("USP_CONVALOR")
+                If drE.Read Then
+                    Return -1
+                Else
+                    Return 0
+                End If
+            End Using
 
         Catch ex As Exception
             Dim objError As New Excepcion(Me.ToString & ".ExisteValor")
@@ -50,13 +50,13 @@ Public Class AdValoresParametros
                 _ad.AgregarParametro("@IDPARAMETRO", _val.IdParametro, ParameterDirection.Input)
                 _ad.AgregarParametro("@VALOR", _val.Valor, ParameterDirection.Input)
                 _ad.AgregarParametro("@MENSAJE", "", ParameterDirection.Input)
-                _ad.EjecutarProcedimiento("USP_INCVALORES")
+                _ad.EjecutarProcedimiento("USP_INCVALORES").Close()
             Else
                 _ad.AgregarParametro("@IVALOR", _val.IdValor, ParameterDirection.Input)
                 _ad.AgregarParametro("@IDPARAMETRO", _val.IdParametro, ParameterDirection.Input)
                 _ad.AgregarParametro("@VALOR", _val.Valor, ParameterDirection.Input)
                 _ad.AgregarParametro("@MENSAJE", "", ParameterDirection.Input)
-                _ad.EjecutarProcedimiento("USP_MODVALORES")
+                _ad.EjecutarProcedimiento("USP_MODVALORES").Close()
             End If
 
             Return True
