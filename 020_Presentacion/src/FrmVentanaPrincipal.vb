@@ -54,11 +54,13 @@ Public Class frmVentanaPrincipal
                     If opcion.Items.Count > 0 Then
                         CargarOpcionesMenu(nodo, opcion)
                     Else
+                        nodo.Name = opcion.NombreVentana & "%" & opcion.Opcion
+                        nodo.Visible = Me.VerificarSeguridadNivel1(opcion.Ensamblado & opcion.NombreVentana)
                         AddHandler nodo.Click, AddressOf tstpMenuPrincipal_Click
                     End If
                 Next
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -217,6 +219,8 @@ Public Class frmVentanaPrincipal
             Visible = False
             _frmlogin = New frmLogin
             _frmlogin.ShowDialog()
+            _frmlogin.Dispose()
+            _frmlogin = Nothing
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
