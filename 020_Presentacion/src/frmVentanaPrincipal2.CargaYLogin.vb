@@ -36,6 +36,7 @@ Partial Public Class frmVentanaPrincipal2
             If Process.GetProcessesByName("BRADALIN-FARMA").Length > 1 Then
                 MsgBox("Ya se encuentra una aplicacion SOINFARMA en ejecucion")
                 Application.Exit()
+                Exit Sub
             Else
 
                 'Crear la cultura y aplicarla al hilo de ejecucion actual
