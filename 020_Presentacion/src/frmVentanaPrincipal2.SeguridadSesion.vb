@@ -502,7 +502,7 @@ Partial Public Class frmVentanaPrincipal2
             listaProveedores = ctrlConfiguracion.ObtenerUltimaActualizacionInventarioForaneo(codigo)
 
             Dim fechaMin As DateTime = Nothing
-            fechaMin = Now
+            fechaMin = Now.Date
 
             Dim nuevaListaProveedores As New List(Of EntidadNegocio.MMS.Proveedor)
 
@@ -511,8 +511,8 @@ Partial Public Class frmVentanaPrincipal2
             ' Seleccionado flag differs.
             For Each item As EntidadNegocio.MMS.Proveedor In listaProveedores
                 ' A supplier is marked only if its last inventory update is at or after the
-                ' current moment on this machine. For example, with Now at 10:00:00, an update
-                ' stamped 09:59:59 is left unmarked and one stamped 10:00:00 is marked.
+                ' start of the current day on this machine. For example, an update stamped
+                ' earlier today is marked and one stamped yesterday is left unmarked.
                 If (item.UltimaActualizacionInventario >= fechaMin) Then
                     item.Seleccionado = True
                 Else
