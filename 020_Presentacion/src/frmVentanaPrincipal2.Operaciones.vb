@@ -332,7 +332,7 @@ Partial Public Class frmVentanaPrincipal2
                 MessageBox.Show("Opción ya está cargada", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -347,7 +347,7 @@ Partial Public Class frmVentanaPrincipal2
                 MessageBox.Show("Opción ya está cargada", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public Class frmVentanaPrincipal2
                 MessageBox.Show("Opción ya está cargada", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -502,7 +502,7 @@ Partial Public Class frmVentanaPrincipal2
                 MessageBox.Show("Opción ya está cargada", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -517,7 +517,7 @@ Partial Public Class frmVentanaPrincipal2
                 MessageBox.Show("Opción ya está cargada", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
