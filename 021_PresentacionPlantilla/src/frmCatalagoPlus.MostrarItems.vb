@@ -15,8 +15,8 @@ Partial Public Class frmCatalagoPlus
     ''' <summary>
     ''' Runs the loader that matches _miCatalago. The branches are separate Ifs rather than ElseIf,
     ''' but only one can match because each tests a different value. A catalog with no branch here
-    ''' loads nothing. Any exception from a loader is caught below and neither rethrown nor shown,
-    ''' so the caller gets no sign that loading failed.
+    ''' loads nothing. Any exception from a loader is caught below and its message is shown to the
+    ''' user; it is not rethrown.
     ''' </summary>
     Private Sub ObtenerItems()
         Try
@@ -67,7 +67,7 @@ Partial Public Class frmCatalagoPlus
                 ObtenerItemsSociedad()
             End If
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
 
     End Sub
