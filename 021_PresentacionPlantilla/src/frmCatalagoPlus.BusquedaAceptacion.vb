@@ -119,7 +119,7 @@ Partial Public Class frmCatalagoPlus
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Catalogo", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -663,6 +663,7 @@ Partial Public Class frmCatalagoPlus
         _devolucionesCab = Nothing
         _ordenesCompra = Nothing
         _comprasCab = Nothing
+        _devComprasCab = Nothing
         _comprasDet = Nothing
 
         _sociedades = Nothing
