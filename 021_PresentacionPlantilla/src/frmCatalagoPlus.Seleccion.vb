@@ -17,8 +17,8 @@ Partial Public Class frmCatalagoPlus
 
             ' The three product catalogues share the single _productos list.
             If Me._miCatalago = EnumCatalago.Catalogo.Productos Or Me._miCatalago = EnumCatalago.Catalogo.ProductosActivos Or Me._miCatalago = EnumCatalago.Catalogo.ProductosPorSociedad Then
-                ' If the list for the current catalogue is Nothing, For Each throws, the empty
-                ' Catch absorbs it and MostrarItems is skipped, so the grid keeps its old state.
+                ' If the list for the current catalogue is Nothing, For Each throws, the Catch
+                ' reports it and MostrarItems is skipped, so the grid keeps its old state.
                 For Each p As Producto In _productos
                     p.Seleccionado = True
                 Next
@@ -96,6 +96,7 @@ Partial Public Class frmCatalagoPlus
             ' Redraw only after every flag is set, so the grid reflects the whole change at once.
             MostrarItems()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -185,6 +186,7 @@ Partial Public Class frmCatalagoPlus
             ' Redraw after clearing, or the grid would still show the old marks.
             MostrarItems()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -220,6 +222,7 @@ Partial Public Class frmCatalagoPlus
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
