@@ -402,15 +402,15 @@ Public Class CompraDet
     End Function
 
     ''' <summary>
-    ''' Line total rounded to two places. Any exception gives 0, including Descuentos being
-    ''' Nothing.
+    ''' Line total rounded to two places. Any exception gives 0. A Nothing Descuentos list
+    ''' counts as having no discounts.
     ''' </summary>
     Public Function CalcularTotalRenglon() As Decimal
         Try
             Dim total As Decimal = 0
             Dim _unidEmpaque As Integer = 0
 
-            If _descuentos.Exists(Function(d) d.UnidadEmpaque > 0) Then
+            If _descuentos IsNot Nothing AndAlso _descuentos.Exists(Function(d) d.UnidadEmpaque > 0) Then
                 _unidEmpaque = _descuentos.Find(Function(d) d.UnidadEmpaque > 0).UnidadEmpaque
             End If
 
@@ -440,7 +440,7 @@ Public Class CompraDet
         Try
             ' Only global discounts with a positive Valor lower the taxable base. Each is a
             ' percentage of the same TotalNeto and is not compounded on the previous one.
-            Dim desctos As List(Of DescuentoProveedor) = _det.Descuentos.Where(Function(_pd) _pd.Valor > 0 And _pd.EsGlobal).ToList()
+            Dim desctos As List(Of DescuentoProveedor) = If(_det.Descuentos, New List(Of DescuentoProveedor)()).Where(Function(_pd) _pd.Valor > 0 And _pd.EsGlobal).ToList()
             Dim descuentoglobal As Double = 0
 
             For i = 0 To desctos.Count - 1
@@ -450,7 +450,7 @@ Public Class CompraDet
             Next
 
             ' Continuing the example, (200 − 30) × 16 / 100 = 27.20. A Nothing Descuentos list
-            ' throws, and the catch returns 0.
+            ' counts as having no discounts.
             Dim total As Double = ((_det.TotalNeto - descuentoglobal) * _det.PorcImpuesto) / 100
             Return Math.Round(total, 2)
 
@@ -462,7 +462,7 @@ Public Class CompraDet
         Try
             ' Same rule as the DevolucionCompraDet overload: positive global discounts, each
             ' taken from the full TotalNeto, rounded and summed before applying PorcImpuesto.
-            Dim desctos As List(Of DescuentoProveedor) = _detcompra.Descuentos.Where(Function(_pd) _pd.Valor > 0 And _pd.EsGlobal).ToList()
+            Dim desctos As List(Of DescuentoProveedor) = If(_detcompra.Descuentos, New List(Of DescuentoProveedor)()).Where(Function(_pd) _pd.Valor > 0 And _pd.EsGlobal).ToList()
             Dim descuentoglobal As Double = 0
 
             For i = 0 To desctos.Count - 1

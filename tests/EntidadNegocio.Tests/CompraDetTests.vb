@@ -51,9 +51,9 @@ Public Class CompraDetTests
             Descuento(1, 10D, esGlobal:=True), Descuento(2, 5D, esGlobal:=True), Descuento(3, 30D)}
         ' (200 - 20 - 10) x 16% = 27.20
         Assert.Equal(27.2D, det.CalcularMontoImpuesto(det))
-        ' A line with no discount list gives no tax amount.
+        ' A line with no discount list is taxed on its whole amount: 200 x 16% = 32.
         det.Descuentos = Nothing
-        Assert.Equal(0D, det.CalcularMontoImpuesto(det))
+        Assert.Equal(32D, det.CalcularMontoImpuesto(det))
     End Sub
 
 End Class
