@@ -229,17 +229,17 @@ Public Class OrdenCompraCab
     ''' requested, the line is 20 × PrecioNetoEmpaque + 5 × PrecioNeto.
     ''' </summary>
     Function CalcularTotalOrdenPorSede(ByVal idProveedor As Integer, ByVal idSede As Integer) As Decimal
-        ' Declared outside both loops, so it keeps the last pack size found until a later line
-        ' sets a new one.
+        ' Declared outside both loops and set again for every line, to 0 when the line has no
+        ' pack discount.
         Dim cantxEmpq As Integer = 0
         Try
             Dim sub_total As Decimal = 0D
             For Each itemDetalle As OrdenCompraDet In Me._detalle
-                ' VB And evaluates both sides, so a line with no Sede throws here even when the
-                ' supplier differs. The exception is caught below.
-                For Each itemCompras As InventarioProveedor In itemDetalle.ComprasProveedor.FindAll(Function(i) i.Proveedor.Id = idProveedor And i.Sede.Id = idSede)
+                ' AndAlso skips the Sede check for lines of other suppliers, so their Sede may be
+                ' unset.
+                For Each itemCompras As InventarioProveedor In itemDetalle.ComprasProveedor.FindAll(Function(i) i.Proveedor.Id = idProveedor AndAlso i.Sede.Id = idSede)
                     ' Only the first discount with UnidadEmpaque > 0 supplies the pack size.
-                    If (itemCompras.Descuentos.Exists(Function(d) d.UnidadEmpaque > 0)) Then cantxEmpq = itemCompras.Descuentos.Find(Function(d) d.UnidadEmpaque > 0).UnidadEmpaque
+                    If (itemCompras.Descuentos.Exists(Function(d) d.UnidadEmpaque > 0)) Then cantxEmpq = itemCompras.Descuentos.Find(Function(d) d.UnidadEmpaque > 0).UnidadEmpaque Else cantxEmpq = 0
                     If (cantxEmpq > 0 And itemCompras.PrecioNetoEmpaque > 0) Then
                         sub_total +=
                             (itemDetalle.ObtenerCantidadesConEmpaque(itemCompras.CantidadSolicitada, cantxEmpq) * itemCompras.PrecioNetoEmpaque) +
