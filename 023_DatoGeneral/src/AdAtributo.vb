@@ -83,6 +83,8 @@ Public Class AdAtributo
             obj.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerAtributos" & ex.Message)
 
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
     End Function
@@ -157,6 +159,8 @@ Public Class AdAtributo
             obj.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerAtributos" & ex.Message)
 
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
     End Function
@@ -178,7 +182,7 @@ Public Class AdAtributo
                 acceso.AgregarParametro("@VDESCRIPCION", _atributo.Descripcion, ParameterDirection.Input, 0)
                 acceso.AgregarParametro("@ITIPO_F", _atributo.IdPadre, ParameterDirection.Input, 0)
 
-                acceso.EjecutarProcedimiento("USP_INCTIPOLISTA")
+                acceso.EjecutarProcedimiento("USP_INCTIPOLISTA").Close()
             Else
                 acceso.AgregarParametro("@ITIPO", _atributo.Id, ParameterDirection.Input, 0)
                 acceso.AgregarParametro("@VREFERENCIA", _atributo.Atributo, ParameterDirection.Input, 0)
@@ -186,7 +190,7 @@ Public Class AdAtributo
                 ' The Estatus enum value is passed as the active flag.
                 acceso.AgregarParametro("@BACTIVO", _atributo.Estatus, ParameterDirection.Input, 0)
 
-                acceso.EjecutarProcedimiento("USP_MODTIPOLISTA")
+                acceso.EjecutarProcedimiento("USP_MODTIPOLISTA").Close()
             End If
 
             Return True
