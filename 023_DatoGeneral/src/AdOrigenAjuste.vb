@@ -44,6 +44,11 @@ Public Class AdOrigenAjuste
             obj.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItems" & ex.Message)
 
+        Finally
+            If reader IsNot Nothing Then
+                reader.Close()
+            End If
+
         End Try
 
     End Function
