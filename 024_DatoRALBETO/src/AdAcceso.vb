@@ -69,6 +69,8 @@ Public Class AdAcceso
             Dim miExc As New Utilidad.Excepcion.Excepcion(Me.ToString & ".ObtenerAccesos")
             miExc.RegistrarExcepcion(Ex)
             Throw New ApplicationException("ERROR EN: ObtenerAccesos" & Ex.Message)
+        Finally
+            If DR IsNot Nothing Then DR.Close()
         End Try
 
     End Function
@@ -126,6 +128,7 @@ Public Class AdAcceso
             miExc.RegistrarExcepcion(Ex)
             Throw New ApplicationException("ERROR EN: ObtenerObjetosControlados" & Ex.Message)
         Finally
+            If DR IsNot Nothing Then DR.Close()
             DR = Nothing
         End Try
         Return bol
@@ -159,6 +162,8 @@ Public Class AdAcceso
             Dim miExc As New Utilidad.Excepcion.Excepcion(Me.ToString & ".Permite")
             miExc.RegistrarExcepcion(Ex)
             Throw New ApplicationException("ERROR EN: Permite" & Ex.Message)
+        Finally
+            If DR IsNot Nothing Then DR.Close()
         End Try
     End Function
 
