@@ -32,6 +32,8 @@ Public Class AdControlVersion
             Dim miExc As New Utilidad.Excepcion.Excepcion(Me.ToString & ".ConsultarVersionInstalada")
             miExc.RegistrarExcepcion(Ex)
             Throw New ApplicationException("ERROR EN: ConsultarVersionInstalada" & Ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 End Class
