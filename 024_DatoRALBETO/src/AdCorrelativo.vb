@@ -39,6 +39,8 @@ Public Class AdCorrelativo
             Dim miExc As New Utilidad.Excepcion.Excepcion(Me.ToString & ".ObtenerCorrelativos")
             miExc.RegistrarExcepcion(Ex)
             Throw New ApplicationException("ERROR EN: ObtenerCorrelativos" & Ex.Message)
+        Finally
+            If DR IsNot Nothing Then DR.Close()
         End Try
     End Function
 
@@ -60,7 +62,7 @@ Public Class AdCorrelativo
             ad.AgregarParametro("@DATOS", XmlCorrelativo.ToString, ParameterDirection.Input, 0)
             ' This update runs through EjecutarProcedimiento rather than the NonQuery variant, and
             ' the returned reader is never read.
-            ad.EjecutarProcedimiento("USP_ACTCORRELATIVOXML")
+            ad.EjecutarProcedimiento("USP_ACTCORRELATIVOXML").Close()
             ' True whenever no exception occurs; failures always throw instead of returning False.
             ActualizarCorrelativo = True
         Catch Ex As Exception
