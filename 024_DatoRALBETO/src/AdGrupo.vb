@@ -320,6 +320,7 @@ ByVal idgrupo As Integer) As Boolean
                 grupo.ClaseGrupo.Codigo = lector.GetString(lector.GetOrdinal("CLASEGRUPO"))
                 ListaRoles.Add(grupo)
             End While
+            lector.Close()
 
             Return ListaRoles
 
@@ -393,6 +394,7 @@ ByVal idgrupo As Integer) As Boolean
             If lector.Read Then
                 idGrupo = lector.GetInt32(lector.GetOrdinal("ID"))
             End If
+            lector.Close()
             Return idGrupo
         Catch ex As Exception
             Dim excp As New Utilidad.Excepcion.Excepcion(Me.ToString & ".ObtenerIdGrupoPorNombre")
@@ -424,6 +426,7 @@ ByVal idgrupo As Integer) As Boolean
                 grupo.ClaseGrupo.Codigo = lector.GetString(lector.GetOrdinal("CLASEGRUPO"))
                 ListaRoles.Add(grupo)
             End While
+            lector.Close()
             Return ListaRoles
 
         Catch ex As Exception
