@@ -37,6 +37,9 @@ Public Class AdImpresoraRALBETO
             Dim excp As New Utilidad.Excepcion.Excepcion(Me.ToString & ".ObtenerImpresoraFiscal")
             excp.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: " & "ObtenerImpresoraFiscal" & ex.Message)
+        Finally
+            If lector IsNot Nothing Then lector.Close()
+            adoLectura.Dispose()
         End Try
 
     End Function
