@@ -34,6 +34,12 @@ Public Class AdImpresoraTiquera
             Dim excp As New Utilidad.Excepcion.Excepcion(Me.ToString & ".ObtenerImpresoraTiquera")
             excp.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: " & "ObtenerImpresoraTiquera" & ex.Message)
+        Finally
+            If lector IsNot Nothing Then
+                lector.Close()
+                lector.Dispose()
+            End If
+            adoLectura.Dispose()
         End Try
 
     End Function
@@ -87,8 +93,10 @@ Public Class AdImpresoraTiquera
         Finally
             ' This also runs after the Return above. The list is already filled by then, so
             ' closing the reader here loses no rows.
-            lector.Close()
-            lector.Dispose()
+            If lector IsNot Nothing Then
+                lector.Close()
+                lector.Dispose()
+            End If
             ado.Dispose()
         End Try
 
