@@ -95,6 +95,7 @@ Public Class AdObjetoControlado
 
             Throw New ApplicationException("ERROR EN: ObtenerListaObjControl" & ex.Message)
         Finally
+            If drObjControlado IsNot Nothing Then drObjControlado.Close()
             drObjControlado = Nothing
         End Try
 
@@ -140,6 +141,7 @@ Public Class AdObjetoControlado
 
             Throw New ApplicationException("ERROR EN: ObtenerSistemas" & ex.Message)
         Finally
+            If drSistema IsNot Nothing Then drSistema.Close()
             drSistema = Nothing
 
         End Try
@@ -212,6 +214,7 @@ Public Class AdObjetoControlado
 
             Throw New ApplicationException("ERROR EN: ActualziarObjeto" & ex.Message)
         Finally
+            If drObjeto IsNot Nothing Then drObjeto.Close()
             drObjeto = Nothing
         End Try
     End Function
@@ -256,6 +259,7 @@ Public Class AdObjetoControlado
             Throw New ApplicationException("ERROR EN: revisarCantidadUsuarios" & ex.Message)
 
         Finally
+            If drFormulario IsNot Nothing Then drFormulario.Close()
             drFormulario = Nothing
         End Try
     End Function
@@ -348,6 +352,8 @@ Public Class AdObjetoControlado
             Dim myex As New Excepcion(Me.ToString & ".ObtenerIdObjetoPorEnsambladoyReflexion")
             myex.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerIdObjetoPorEnsambladoyReflexion" & ex.Message)
+        Finally
+            If drObjetoControlado IsNot Nothing Then drObjetoControlado.Close()
         End Try
     End Function
 End Class
