@@ -61,6 +61,8 @@ Public Class AdParametro
             myex.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerParametros" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
 
@@ -114,6 +116,8 @@ Public Class AdParametro
             myex.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerParametros" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
 
@@ -131,7 +135,8 @@ Public Class AdParametro
             ' single call. The procedure's result set is not read.
             ad.AgregarParametro("@PARAMETROS", xElement.ToString(), ParameterDirection.Input)
 
-            ad.EjecutarProcedimiento("USP_ACT_PARAMETROXML")
+            Dim dr As IDataReader = ad.EjecutarProcedimiento("USP_ACT_PARAMETROXML")
+            If dr IsNot Nothing Then dr.Close()
 
 
             ' True is returned whenever no exception occurs. Failures reach the caller only as the
@@ -201,6 +206,8 @@ Public Class AdParametro
 
             Throw New ApplicationException("ERROR EN: ObtenerValoresPermitidos" & ex.Message)
 
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
         Return lista
@@ -243,6 +250,8 @@ Public Class AdParametro
             myex.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerValoresPermitidos" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
 
 
