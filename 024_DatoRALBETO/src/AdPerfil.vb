@@ -44,6 +44,8 @@ Public Class AdPerfil
             myex.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerListaClaseUsuario" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
@@ -79,6 +81,8 @@ Public Class AdPerfil
             myex.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerListaClaseGrupo" & ex.Message)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Function
 
