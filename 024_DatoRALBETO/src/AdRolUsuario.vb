@@ -36,6 +36,8 @@ Public Class AdRolUsuario
             Dim exnegocio As Excepcion = New Excepcion(Me.ToString & ".ObtenerListaRolUsuario")
             exnegocio.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerListaRolUsuario" & ex.Message)
+        Finally
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
         End Try
     End Function
 
