@@ -78,6 +78,7 @@ Public Class CtrlCaja
                     Dim _XDetalle As New XElement(XName.Get("DETALLE"))
                     With _XDetalle
                         .Add(New XElement(XName.Get("ICAJABITACORA"), ""))
+                        .Add(New XElement(XName.Get("ICAJABITACORADET"), ""))
                         .Add(New XElement(XName.Get("IUSUARIO"), ""))
                         .Add(New XElement(XName.Get("ICAJA"), ""))
                         .Add(New XElement(XName.Get("IFORMAPAGO"), ""))
