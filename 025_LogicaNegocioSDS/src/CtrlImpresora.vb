@@ -133,6 +133,7 @@ Public Class CtrlImpresora
 
             Return _Dato.GuardarDocumentoProcesadoColaImpresion(_colaImpresion)
         Catch ex As Exception
+            Return False
         Finally
             _Dato = Nothing
         End Try
