@@ -376,6 +376,7 @@ Partial Class frmConfiguracion
         Me.colCodigoFina.DataPropertyName = "Codigo"
         Me.colCodigoFina.HeaderText = "Codigo"
         Me.colCodigoFina.Name = "colCodigoFina"
+        Me.colCodigoFina.ReadOnly = True
         Me.colCodigoFina.Width = 150
         '
         'colDescripcionFina
