@@ -87,8 +87,9 @@ Public Class frmImportarInventario
                 End If
             End If
         Catch ex As Exception
-            ' Any read failure, including a wrong sheet name, is reported only with the file path.
-            Throw New System.ApplicationException("Ha ocurrido un error leyendo plantilla de convenio excel: " & ruta)
+            ' Any read failure, including a wrong sheet name, is reported with the file path; the
+            ' original error goes with it as the inner exception.
+            Throw New System.ApplicationException("Ha ocurrido un error leyendo plantilla de convenio excel: " & ruta, ex)
         End Try
         Return myTable
     End Function
@@ -149,6 +150,8 @@ Public Class frmImportarInventario
     Private Sub LlenarGrid()
         Dim Contador As Integer = 0
         Dim Product As New List(Of EntidadNegocio.MMS.Producto)
+        dgProductos.DataSource = Nothing
+        _lstProductos.Clear()
         ' The catalogue is loaded once before the loop, so each spreadsheet row is matched by
         ' barcode in memory rather than with one query per row.
         Product = _ctrlProducto.ObtenerItemsLight("", EntidadNegocio.General.EnumBuscarPor.Producto.CodigoBarras) 'BUSCAR POR CODIGO DE BARRAS
@@ -270,18 +273,20 @@ Public Class frmImportarInventario
                         End If
                     End If
                     ' New products start from the default attribute set, which must contain B_3,
-                    ' D_1 and D_2 for the lines below.
+                    ' D_1 and D_2, and B_7 or B_8 when flagged, for the lines below.
                     p.Atributos = _ctrlProducto.ObtenerAtributos()
                     If IsDBNull(dr(6)) = False Then
                         ' Only the exact text "SI" sets the flag. Any other value leaves it False.
                         If dr(6) = "SI" Then
                             p.Regulado = True
+                            p.Atributos.FindAll(Function(b) b.Atributo.Contains("B_7"))(0).Valor = 1 'REGULADO = 1
                         End If
                     End If
                     If IsDBNull(dr(7)) = False Then
                         If dr(7) = "SI" Then
                             p.Gravado = True
                             p.Iva.Id = 1
+                            p.Atributos.FindAll(Function(b) b.Atributo.Contains("B_8"))(0).Valor = 1 'GRAVADO = 1
                         End If
                     End If
                     If IsDBNull(dr(10)) = False Then
@@ -539,13 +544,20 @@ Public Class frmImportarInventario
         End If
     End Sub
 
+    Private Sub ComboProveedor_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        ComboProveedorChange()
+    End Sub
+
     Private Sub dgProductos_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles dgProductos.EditingControlShowing
         Dim i As Integer = dgProductos.CurrentCell.ColumnIndex 'DEVUELVE EL INDICE DE LA CELDA EN EDICION
+        If _cellcombobox IsNot Nothing Then
+            RemoveHandler _cellcombobox.SelectedIndexChanged, AddressOf ComboProveedor_SelectedIndexChanged
+        End If
         Select Case i
             ' Index 20 is the Proveedor combo in the designer column order.
             Case 20 'PROVEEDOR
                 _cellcombobox = TryCast(e.Control, DataGridViewComboBoxEditingControl)
-                AddHandler _cellcombobox.SelectedIndexChanged, AddressOf ComboProveedorChange
+                AddHandler _cellcombobox.SelectedIndexChanged, AddressOf ComboProveedor_SelectedIndexChanged
         End Select
     End Sub
 
