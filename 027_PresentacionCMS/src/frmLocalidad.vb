@@ -90,6 +90,7 @@ Public Class frmLocalidad
             _listLocalMunicipio = _ctrlLocalidad.ObtenerItemsPorNivel(_inivel, _idLocalidadF)
 
         Catch ex As Exception
+            _listLocalMunicipio = New List(Of EntidadNegocio.CMS.Localidad)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
