@@ -20,8 +20,9 @@ Public Class frmRespaldoBD
             _respaldo = _ctrlRespaldo.ObtenerItem
 
         Catch ex As Exception
-            ' On failure _respaldo keeps its previous instance.
+            ' On failure the error is shown and passed on to the caller.
             MessageBox.Show("Se produjo un error al cargar la información", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -100,7 +101,7 @@ Public Class frmRespaldoBD
             txtNombreUsuario.Text = _respaldo.NombreUsuario
             txtDescripcionBackup.Text = "RESPALDO REALIZADO EL " & _respaldo.FechaRespaldo & " CON EL NOMBRE DE: " & txtNombreBackup.Text & " EN LA ESTACION: " & _respaldo.NombreEstacion & " CON EL USUARIO: " & _respaldo.NombreUsuario
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
 
     End Sub
