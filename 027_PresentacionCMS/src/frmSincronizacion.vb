@@ -1167,9 +1167,9 @@ Public Class frmSincronizacion
                                                             Now.Date,
                                                             _Detalle)
                                 pbarRestauracion.Value = i
-                                i += 1
                                 Application.DoEvents()
                             End If
+                            i += 1
 
                         Next
 
@@ -1300,9 +1300,9 @@ Public Class frmSincronizacion
                                                             Now.Date,
                                                             _Detalle)
                                 pbarRestauracion.Value = i
-                                i += 1
                                 Application.DoEvents()
                             End If
+                            i += 1
 
                         Next
 
@@ -1405,9 +1405,9 @@ Public Class frmSincronizacion
                                 'inserta las ordenes, recibe el detalle para hacer los inserts
                                 _ctrlRestore.SincronizarOrdenCompra(_row.Item("IORDENCOMPRA"), _row.Item("IPROVEEDOR"), _row.Item("IENTIDAD"), _row.Item("TESTATUS"), Xml.XmlConvert.ToDecimal(_row.Item("NMONTO")), _row.Item("DFECHA"), _row.Item("BACTIVO"), Now.Date, _Detalle)
                                 pbarRestauracion.Value = i
-                                i += 1
                                 Application.DoEvents()
                             End If
+                            i += 1
                         Next
                     Else
                         EscribirFinlvNotiRestauracion("Sincronizando Ordenes de Compra", "No Arroja Información")
@@ -1528,9 +1528,9 @@ Public Class frmSincronizacion
                                                                Now.Date,
                                                                _Detalle)
                                 pbarRestauracion.Value = i
-                                i += 1
                                 Application.DoEvents()
                             End If
+                            i += 1
                         Next
                     Else
                         EscribirFinlvNotiRestauracion("Sincronizando Compra", "No Arroja Información")
@@ -1640,9 +1640,9 @@ Public Class frmSincronizacion
                                                                        _Detalle)
 
                                 pbarRestauracion.Value = i
-                                i += 1
                                 Application.DoEvents()
                             End If
+                            i += 1
 
                         Next
 
