@@ -221,6 +221,8 @@ Public Class frmSociedad
             chkActivo.Enabled = False
             ' Zero marks the form as holding an unsaved record.
             _IdSociedad = 0
+            nombreImagen = String.Empty
+            NombreRuta = String.Empty
             MenuMaestro1.ControlBotonesMenu(MenuMaestro.AccionMenu.Nuevo)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -380,13 +382,14 @@ Public Class frmSociedad
             ' Guardar call, with none of the save checks.
             AsociarDatosSociedad()
             _sociedad.Estatus = EnumEstatus.Registro.Desactivo
-            _ctrlSociedad.Guardar(_sociedad)
-            LimpiarControles(Me.tabSociedad)
-            cmbRif.SelectedValue = 0
-            DesHabilitarControles(Me.tabSociedad, True)
-            MenuMaestro1.ControlBotonesMenu(MenuMaestro.AccionMenu.Eliminar)
+            If _ctrlSociedad.Guardar(_sociedad) = True Then
+                LimpiarControles(Me.tabSociedad)
+                cmbRif.SelectedValue = 0
+                DesHabilitarControles(Me.tabSociedad, True)
+                MenuMaestro1.ControlBotonesMenu(MenuMaestro.AccionMenu.Eliminar)
 
-            MessageBox.Show("Información eliminada con exito", "Eliminar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show("Información eliminada con exito", "Eliminar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -533,9 +536,11 @@ Public Class frmSociedad
             ImageNew = New Bitmap(_image, Size.Width, Size.Height)
             Dim graphic As Graphics = Graphics.FromImage(_image)
             graphic.InterpolationMode = InterpolationMode.HighQualityBicubic
+            graphic.Dispose()
             pb.Image = Nothing
             pb.SizeMode = PictureBoxSizeMode.CenterImage
             pb.Image = ImageNew
+            _image.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -543,18 +548,18 @@ Public Class frmSociedad
     Public Function GenerateImageDimensions(ByVal currW As Integer, ByVal currH As Integer, ByVal destW As Integer, ByVal destH As Integer) As Size
         Dim sngPercent As Double = 0
 
-        ' Both branches pick the same ratio, so only the box shape decides it: width ratio when
-        ' the box is taller than wide, height ratio otherwise. Example: a 400x200 image in the
-        ' 145x133 box gives 133/200 = 0.665 and a size of 266x133.
+        ' Both branches pick the smaller of the width and height ratios, so the image fits the
+        ' box. Example: a 400x200 image in the 145x133 box gives 145/400 = 0.3625 and a width
+        ' of 145.
         Select Case If(currH > currW, "portrait", "landscape").ToLower
             Case "portrait"
-                If (destH > destW) Then
+                If (CDbl(destW) / CDbl(currW) < CDbl(destH) / CDbl(currH)) Then
                     sngPercent = CDbl(destW) / CDbl(currW)
                 Else
                     sngPercent = CDbl(destH) / CDbl(currH)
                 End If
             Case "landscape"
-                If (destH > destW) Then
+                If (CDbl(destW) / CDbl(currW) < CDbl(destH) / CDbl(currH)) Then
                     sngPercent = CDbl(destW) / CDbl(currW)
                 Else
                     sngPercent = CDbl(destH) / CDbl(currH)
