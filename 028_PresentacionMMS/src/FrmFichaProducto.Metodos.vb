@@ -495,9 +495,9 @@ Partial Public Class FrmFichaProducto
         cmbPresentacion.Text = "NO DEFINIDO"
         cmbTipo.Text = "NO DEFINIDO"
         cmbCategoria.Text = "NO DEFINIDO"
-        ' Active locations come first and the "NO DEFINIDO" entry is appended last. Index 0 is
-        ' therefore the placeholder only when no location is active.
-        cmbUbicacion.SelectedValue = _listaUbicaciones(0).Id
+        ' Active locations come first and the "NO DEFINIDO" entry is appended last, so the
+        ' last index is always the placeholder.
+        cmbUbicacion.SelectedValue = _listaUbicaciones(_listaUbicaciones.Count - 1).Id
         _producto.Iva = New EntidadNegocio.MMS.Iva
         _producto.Fecha = DateTime.Now
         _producto.HastaDctoVenta = DateTime.Now
