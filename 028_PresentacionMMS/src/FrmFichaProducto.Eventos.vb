@@ -342,7 +342,7 @@ Partial Public Class FrmFichaProducto
                 txtPrecioDetallado.Text = "0,00"
                 txtDolar.Text = "0,00"
             Else
-                If _producto.ListaPrecio.Exists(Function(x) x.Precio = 0) Then
+                If _producto.ListaPrecio.Count = 0 OrElse _producto.ListaPrecio.Exists(Function(x) x.Precio = 0) Then
                     txtPrecioDetallado.Text = "0,00"
                     txtDolar.Text = "0,00"
                 Else
@@ -433,7 +433,7 @@ Partial Public Class FrmFichaProducto
                 txtPrecioDetallado.Text = "0,00"
                 txtDolar.Text = "0,00"
             Else
-                If _producto.ListaPrecio.Exists(Function(x) x.Precio = 0) Then
+                If _producto.ListaPrecio.Count = 0 OrElse _producto.ListaPrecio.Exists(Function(x) x.Precio = 0) Then
                     txtPrecioDetallado.Text = "0,00"
                     txtDolar.Text = "0,00"
                 Else
@@ -545,7 +545,7 @@ Partial Public Class FrmFichaProducto
             ' Only the first price list entry carries the dolarizado flag. An empty list is
             ' skipped.
             If _producto.Comportamiento.Exists(Function(a) a.Descripcion = "DOLARIZADO" And a.Valor = True) Then
-                If _producto.ListaPrecio.Count > 0 Then
+                If _producto.ListaPrecio IsNot Nothing AndAlso _producto.ListaPrecio.Count > 0 Then
                     _producto.ListaPrecio(0).ProductoDolarizado = True
                 End If
                 'Si es dolarizado mostrar el gris Precio dólares
@@ -554,7 +554,7 @@ Partial Public Class FrmFichaProducto
                 dgListaPrecio.Columns("ColRent").DefaultCellStyle.ForeColor = Color.White
                 dgListaPrecioDolar.Columns("ColRentD").DefaultCellStyle.ForeColor = Color.Black
             ElseIf _producto.Comportamiento.Exists(Function(a) a.Descripcion = "DOLARIZADO" And a.Valor = False) Then
-                If _producto.ListaPrecio.Count > 0 Then
+                If _producto.ListaPrecio IsNot Nothing AndAlso _producto.ListaPrecio.Count > 0 Then
                     _producto.ListaPrecio(0).ProductoDolarizado = False
                 End If
                 'si no es dolarizado mostrar el azul suave Precio bolivares 
