@@ -18,6 +18,11 @@ Partial Public Class FrmFichaProducto
             ' Valor would still hold the state from before the click.
             dgComportamiento.EndEdit()
             Estilo = dgComportamiento.CurrentRow.DataBoundItem
+            ' A product with no price list yet (a new one) only has its grids switched.
+            If _producto.ListaPrecio Is Nothing OrElse _producto.ListaPrecio.Count = 0 Then
+                ValidarGridListaPrecio()
+                Exit Sub
+            End If
 
             If Estilo.Descripcion = "DOLARIZADO" And Estilo.Valor Then
 
@@ -49,7 +54,7 @@ Partial Public Class FrmFichaProducto
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
