@@ -111,7 +111,7 @@ Partial Public Class frmOrdenCompra2
 
   Private Sub PintarGrid()
     Try
-      If Not IsNothing(_orden.Detalle) And _orden.Detalle.Count > 0 Then
+      If Not IsNothing(_orden.Detalle) AndAlso _orden.Detalle.Count > 0 Then
         ' Row i of the grid is assumed to be detail line i, so the grid must be bound to
         ' _orden.Detalle in the same order.
         For i As Integer = 0 To _orden.Detalle.Count - 1
@@ -299,7 +299,7 @@ Partial Public Class frmOrdenCompra2
           End If
 
           If dgProductos.CurrentCell.EditedFormattedValue.ToString = "" Then
-            dgProductos.CurrentCell.Value = montoAnt
+            dgProductos.CurrentCell.Value = cantAnt
             DirectCast(dgProductos.CurrentRow.DataBoundItem, OrdenCompraDet2).Cantidad = cantAnt
           End If
 
