@@ -48,6 +48,7 @@ Public Class frmAgregarProductoOC
             _cargandoLaboratorios = False
 
         Catch ex As Exception
+            _cargandoLaboratorios = False
         End Try
     End Sub
 
@@ -60,6 +61,7 @@ Public Class frmAgregarProductoOC
             ' manufacturer combo.
             rbtnTodos_CheckedChanged(Nothing, Nothing)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub 'LOAD
@@ -93,7 +95,7 @@ Public Class frmAgregarProductoOC
 
     Private Sub MostrarDatos()
         Try
-            If _inventario.Count > 0 Then
+            If _inventarioFiltrado.Count > 0 Then
                 dgProductos.AutoGenerateColumns = False
                 dgProductos.DataSource = _inventarioFiltrado
                 dgProductos.Focus()
@@ -152,6 +154,7 @@ Public Class frmAgregarProductoOC
                 ' earlier filters are sent too.
                 If _inventario.Exists(Function(x) x.Pedido > 0) Then
                     _ctrlOrdenCompra.AgregarProductos(_orden.Id, _inventario.FindAll(Function(x) x.Pedido > 0))
+                    _inventario.ForEach(Sub(x) x.Pedido = 0)
 
                     MessageBox.Show("Productos Agregados", "Actualizar Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -160,6 +163,7 @@ Public Class frmAgregarProductoOC
                 End If
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
