@@ -161,7 +161,8 @@ Public Class frmAjusteDetalleProducto
     Private Sub MenuAceptarCancelar1_MenuAceptar(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAceptarCancelar1.MenuAceptar
         Try
             ' Moving the current cell to column 8 ends any edit in progress. With no rows,
-            ' CurrentRow is Nothing, and the Catch ends the save with no message.
+            ' CurrentRow is Nothing and there is nothing to save.
+            If dgInventario.CurrentRow Is Nothing Then Exit Sub
             dgInventario.CurrentCell = dgInventario(8, dgInventario.CurrentRow.Index)
             ' Outside purchase mode, rows left at zero are dropped, so untouched lots do not block
             ' the save. In purchase mode every row must be filled in.
@@ -190,6 +191,7 @@ Public Class frmAjusteDetalleProducto
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -315,6 +317,7 @@ Public Class frmAjusteDetalleProducto
         ' The editor is kept so that ProcessCmdKey can read the text while it is still being
         ' typed.
         cellTextBox = TryCast(e.Control, DataGridViewTextBoxEditingControl)
+        If cellTextBox IsNot Nothing Then RemoveHandler cellTextBox.KeyPress, AddressOf OnlyNumbers_KeyPress
 
         Select Case dgInventario.CurrentCell.ColumnIndex
             Case 6
@@ -375,6 +378,7 @@ Public Class frmAjusteDetalleProducto
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
