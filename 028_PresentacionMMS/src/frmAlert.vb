@@ -114,12 +114,14 @@ Public Class frmAlert
                         dgInventarioProveeAct.Refresh()
                         RaiseEvent Cerrar()
                         Me.Close()
+                        Exit Sub
                     End If
                     If CType(dgInventarioProveeAct.CurrentRow.DataBoundItem, Proveedor).Descripcion = "Catalogo" And dgInventarioProveeAct.Columns(dgInventarioProveeAct.CurrentCell.ColumnIndex).Name = "ColActualizar" Then
                         obj.ActualizarCatalogoProveedor(_iProveedor)
                         dgInventarioProveeAct.Refresh()
                         RaiseEvent Cerrar()
                         Me.Close()
+                        Exit Sub
 
                     End If
                     If CType(dgInventarioProveeAct.CurrentRow.DataBoundItem, Proveedor).Descripcion = "Factura" And dgInventarioProveeAct.Columns(dgInventarioProveeAct.CurrentCell.ColumnIndex).Name = "ColActualizar" Then
@@ -127,6 +129,7 @@ Public Class frmAlert
                         dgInventarioProveeAct.Refresh()
                         RaiseEvent Cerrar()
                         Me.Close()
+                        Exit Sub
                     End If
 
                     ' Abrir ventana para cargar Inventario del Proveedor en el Sistema desde un archivo Excel
@@ -135,6 +138,7 @@ Public Class frmAlert
                             ' Modal, and this form stays open during the import.
                             With New frmImportarInventario(_iProveedor)
                                 .ShowDialog()
+                                .Dispose()
                             End With
                         Catch ex As Exception
                         End Try
@@ -143,7 +147,7 @@ Public Class frmAlert
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
