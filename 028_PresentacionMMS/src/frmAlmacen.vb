@@ -289,8 +289,11 @@ Public Class frmAlmacen
                     ' cell, then reopens editing on the original row.
                     CType(dgAlmacenes.CurrentRow.DataBoundItem, Almacen).Descripcion = _descripcion
                     dgAlmacenes.CurrentRow.Cells(1).Value = _descripcion
-                    dgAlmacenes.CurrentCell = dgAlmacenes.Rows(_index).Cells(1)
-                    dgAlmacenes.BeginEdit(True)
+                    Dim fila As Integer = _index
+                    Me.BeginInvoke(New MethodInvoker(Sub()
+                                                         dgAlmacenes.CurrentCell = dgAlmacenes.Rows(fila).Cells(1)
+                                                         dgAlmacenes.BeginEdit(True)
+                                                     End Sub))
                     ' Tells SelectionChanged to pull the selection back to the edited row once,
                     ' since the user may have moved off it.
                     _regresar = True
