@@ -25,7 +25,7 @@ Public Class frmAuditoriaOrdenCompra
         Try
             _listAuditoriaOrdenCompra = _ctrlAuditoriaOrdenCompra.ObtenerAuditoriaOrdenCompra(CInt(IdOrden))
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
