@@ -35,6 +35,7 @@ Public Class frmColaImpresion
 
     Private Server As System.Net.Sockets.TcpListener
     Private Clients As New List(Of System.Net.Sockets.TcpClient)
+    Private _bloqueoListas As New Object
 
     Public Event Cerrar()
 
@@ -207,6 +208,7 @@ Public Class frmColaImpresion
                 System.Threading.ThreadPool.QueueUserWorkItem(AddressOf Handler_Client)
             Catch ex As System.Exception
                 ServerStatus = False
+                MessageBox.Show(ex.Message, "Cola de Impresión", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             ServerTrying = False
         End If
@@ -219,7 +221,9 @@ Public Class frmColaImpresion
             Using _client As Net.Sockets.TcpClient = Server.AcceptTcpClient
                 client = _client
                 If ServerTrying = False Then System.Threading.ThreadPool.QueueUserWorkItem(AddressOf Handler_Client)
-                Clients.Add(_client)
+                SyncLock _bloqueoListas
+                    Clients.Add(_client)
+                End SyncLock
 
                 Dim writer As New System.IO.StreamWriter(_client.GetStream) ' Allows to response to client
                 Dim reader As New System.IO.StreamReader(_client.GetStream) ' Allows to read client data.
@@ -233,34 +237,42 @@ Public Class frmColaImpresion
                             Dim i As String = _msg.Length.ToString
                             _cola = New ColaImpresion
                             _cola = clase.JSONToEntityColaImpresion(_msg)
-                            If Not _listaColaImpresion.Exists(Function(x) x.Numero = _cola.Numero And x.Tipo = _cola.Tipo) Then
-                                _contador = _contador + 1
-                                _cola.Id = _contador
-                                _cola.HoraLlegada = Date.Now
-                                _cola.PuntoConectado = _client
-                                _listaColaImpresion.Add(_cola)
-                            End If
+                            SyncLock _bloqueoListas
+                                If Not _listaColaImpresion.Exists(Function(x) x.Numero = _cola.Numero And x.Tipo = _cola.Tipo) Then
+                                    _contador = _contador + 1
+                                    _cola.Id = _contador
+                                    _cola.HoraLlegada = Date.Now
+                                    _cola.PuntoConectado = _client
+                                    _listaColaImpresion.Add(_cola)
+                                End If
+                            End SyncLock
                         End While
                     End If
 
                     'At this point there's no more data to read. Server can response or keep listening.
                 Catch ex As Exception
-                    If Clients.Contains(_client) Then
-                        Clients.Remove(_client)
-                        _client.Close()
-                    End If
+                    SyncLock _bloqueoListas
+                        If Clients.Contains(_client) Then
+                            Clients.Remove(_client)
+                            _client.Close()
+                        End If
+                    End SyncLock
                 End Try
 
             End Using
-            If Clients.Contains(client) Then
-                Clients.Remove(client)
-                client.Close()
-            End If
+            SyncLock _bloqueoListas
+                If Clients.Contains(client) Then
+                    Clients.Remove(client)
+                    client.Close()
+                End If
+            End SyncLock
         Catch ex As Exception
-            If (Not client Is Nothing) AndAlso Clients.Contains(client) Then
-                Clients.Remove(client)
-                client.Close()
-            End If
+            SyncLock _bloqueoListas
+                If (Not client Is Nothing) AndAlso Clients.Contains(client) Then
+                    Clients.Remove(client)
+                    client.Close()
+                End If
+            End SyncLock
         End Try
         Return True
     End Function
@@ -286,9 +298,11 @@ Public Class frmColaImpresion
 
             ServerTrying = True
             Try
-                For Each _c As System.Net.Sockets.TcpClient In Clients
-                    _c.Close()
-                Next
+                SyncLock _bloqueoListas
+                    For Each _c As System.Net.Sockets.TcpClient In Clients
+                        _c.Close()
+                    Next
+                End SyncLock
                 Server.Stop()
                 ServerStatus = False
             Catch ex As System.Exception
@@ -324,19 +338,21 @@ Public Class frmColaImpresion
         If ServerStatus AndAlso Clients.Count > 0 Then
             'Send data
             Try
-                For Each _c As System.Net.Sockets.TcpClient In Clients
-                    If _c.Client.RemoteEndPoint.Equals(_colaImpresion.PuntoConectado.Client.RemoteEndPoint) Then
-                        Dim writer As New System.IO.StreamWriter(_c.GetStream)
-                        Dim _documento As New ColaImpresion
-                        _documento = _colaImpresion
-                        _documento.PuntoConectado = Nothing
-                        Dim jsonestado As String = clase.EntityToJSON(_documento)
-                        writer.WriteLine(jsonestado)
-                        writer.Flush()
-                    End If
-                Next
+                Dim _puntoRemoto As System.Net.EndPoint = _colaImpresion.PuntoConectado.Client.RemoteEndPoint
+                SyncLock _bloqueoListas
+                    For Each _c As System.Net.Sockets.TcpClient In Clients
+                        If _c.Client.RemoteEndPoint.Equals(_puntoRemoto) Then
+                            Dim writer As New System.IO.StreamWriter(_c.GetStream)
+                            Dim _documento As New ColaImpresion
+                            _documento = _colaImpresion
+                            _documento.PuntoConectado = Nothing
+                            Dim jsonestado As String = clase.EntityToJSON(_documento)
+                            writer.WriteLine(jsonestado)
+                            writer.Flush()
+                        End If
+                    Next
+                End SyncLock
             Catch ex As Exception
-                EnviarEstadoCliente(_colaImpresion)
             End Try
         End If
         Return True
@@ -351,13 +367,18 @@ Public Class frmColaImpresion
             'Send data
             Try
                 Dim jsonestado As String = clase.EntityToJSON(_colaImpresion)
-                For Each _c As System.Net.Sockets.TcpClient In Clients
-                    Dim writer As New System.IO.StreamWriter(_c.GetStream)
-                    writer.WriteLine(jsonestado)
-                    writer.Flush()
-                Next
+                SyncLock _bloqueoListas
+                    For Each _c As System.Net.Sockets.TcpClient In Clients
+                        ' A terminal whose connection dropped does not keep the others from hearing it.
+                        Try
+                            Dim writer As New System.IO.StreamWriter(_c.GetStream)
+                            writer.WriteLine(jsonestado)
+                            writer.Flush()
+                        Catch ex As Exception
+                        End Try
+                    Next
+                End SyncLock
             Catch ex As Exception
-                ActualizarEstadosClientes(_colaImpresion)
             End Try
         End If
         Return True
@@ -376,7 +397,10 @@ Public Class frmColaImpresion
         dgCajasConectadas.AutoGenerateColumns = False
         dgCajasConectadas.DataSource = Nothing
         Dim x As List(Of Caja) = _listaCajas.ToList
-        Dim y As List(Of System.Net.Sockets.TcpClient) = Clients.ToList
+        Dim y As List(Of System.Net.Sockets.TcpClient)
+        SyncLock _bloqueoListas
+            y = Clients.ToList
+        End SyncLock
         Dim h As List(Of Caja) = (From C In x Join Cl In y On C.IpCaja Equals Cl.Client.RemoteEndPoint.ToString.Substring(0, Cl.Client.RemoteEndPoint.ToString.IndexOf(":")) Select C).ToList
         dgCajasConectadas.DataSource = h
         dgCajasConectadas.Refresh()
@@ -393,29 +417,31 @@ Public Class frmColaImpresion
                     Me.Invoke(New refrescarlistadg(AddressOf refrescarlista), _listaColaImpresion)
                 End If
             Else
-                If _pausarImpresion = False Then
-                    If _imprimiendo = False Then
-                        If _listaColaImpresion.Count > 0 Then
-                            salirrefrescarEstadoImpresora = True
-                            _documentoImprimir = _listaColaImpresion.ElementAt(0)
-                            _imprimiendo = True
-                            _finImpresion = False
-                            procesar()
-                        End If
-                    Else
-                        If _listaColaImpresion.Count > 0 And _finImpresion = True Then
-                            salir = False
-                            _listaColaImpresion.RemoveAt(0)
-                            _imprimiendo = False
+                SyncLock _bloqueoListas
+                    If _pausarImpresion = False Then
+                        If _imprimiendo = False Then
+                            If _listaColaImpresion.Count > 0 Then
+                                salirrefrescarEstadoImpresora = True
+                                _documentoImprimir = _listaColaImpresion.ElementAt(0)
+                                _imprimiendo = True
+                                _finImpresion = False
+                                procesar()
+                            End If
+                        Else
+                            If _listaColaImpresion.Count > 0 And _finImpresion = True Then
+                                salir = False
+                                _listaColaImpresion.RemoveAt(0)
+                                _imprimiendo = False
+                            End If
                         End If
                     End If
-                End If
-                dgFacturas.AutoGenerateColumns = False
-                dgFacturas.DataSource = Nothing
-                dgFacturas.DataSource = _listaColaImpresion.ToList
-                dgFacturas.Refresh()
-                _label.Text = " Impresora en linea / Facturas en cola (" + _listaColaImpresion.Count.ToString + ")"
-                _status.Refresh()
+                    dgFacturas.AutoGenerateColumns = False
+                    dgFacturas.DataSource = Nothing
+                    dgFacturas.DataSource = _listaColaImpresion.ToList
+                    dgFacturas.Refresh()
+                    _label.Text = " Impresora en linea / Facturas en cola (" + _listaColaImpresion.Count.ToString + ")"
+                    _status.Refresh()
+                End SyncLock
             End If
         Catch ex As Exception
             Exit Sub
@@ -603,6 +629,10 @@ Public Class frmColaImpresion
                         _label.BackColor = Color.LightCoral
                         _label.Text = " No hay comunicacion con la impresora"
                         _status.Refresh()
+
+                        _documentoImprimir.EstadoColaImpresion = EnumEstatus.EstadoColaImpresion.ErrorConImpresora
+                        _documentoImprimir.EstadoImpresora = EnumEstatus.EstadoImpresora.Desconocido
+                        EnviarEstado(_documentoImprimir)
 
                         If Not _ctrlimpresorafiscal Is Nothing Then
                             _ctrlimpresorafiscal.CerrarPuertoSerial()
@@ -854,10 +884,14 @@ Public Class frmColaImpresion
 
     Private Sub btnReiniciar_Click(sender As System.Object, e As System.EventArgs) Handles btnReiniciar.Click
         _pausarImpresion = True
-        Do While _imprimiendo = True
+        Do While _imprimiendo = True And _finImpresion = False
+            Application.DoEvents()
             Thread.Sleep(200)
         Loop
-        _listaColaImpresion = Nothing
+        _imprimiendo = False
+        SyncLock _bloqueoListas
+            _listaColaImpresion = New List(Of ColaImpresion)
+        End SyncLock
         dgFacturas.DataSource = Nothing
         ObtenerDocumentosPendientes()
         _pausarImpresion = False
@@ -881,19 +915,21 @@ Public Class frmColaImpresion
     End Sub
 
     Private Sub AgregarListaColaImpresion(_listaPendientes As List(Of ColaImpresion), _tipo As EnumTipos.EnumTipoColaImpresion)
-        If _listaColaImpresion Is Nothing Then
-            _listaColaImpresion = New List(Of ColaImpresion)
-        End If
-        For Each _f As ColaImpresion In _listaPendientes
-            _contador = _contador + 1
-            _f.Tipo = _tipo
-            _f.Id = _contador
-            _f.HoraLlegada = Date.Now
-            _f.PuntoConectado = Nothing
-            If Not _listaColaImpresion.Exists(Function(x) x.Numero = _f.Numero And x.Tipo = _tipo) Then
-                _listaColaImpresion.Add(_f)
+        SyncLock _bloqueoListas
+            If _listaColaImpresion Is Nothing Then
+                _listaColaImpresion = New List(Of ColaImpresion)
             End If
-        Next
+            For Each _f As ColaImpresion In _listaPendientes
+                _contador = _contador + 1
+                _f.Tipo = _tipo
+                _f.Id = _contador
+                _f.HoraLlegada = Date.Now
+                _f.PuntoConectado = Nothing
+                If Not _listaColaImpresion.Exists(Function(x) x.Numero = _f.Numero And x.Tipo = _tipo) Then
+                    _listaColaImpresion.Add(_f)
+                End If
+            Next
+        End SyncLock
     End Sub
 
     Private Sub AgregarLista(_listaPendientes As List(Of ColaImpresion), _tipo As EnumTipos.EnumTipoColaImpresion)
