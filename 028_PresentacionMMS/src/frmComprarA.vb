@@ -47,7 +47,7 @@ Public Class frmComprarA
             Me.DialogResult = DialogResult.OK
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -71,7 +71,7 @@ Public Class frmComprarA
             ' accept handler filters.
             dgProveedores.DataSource = _proveedores
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
