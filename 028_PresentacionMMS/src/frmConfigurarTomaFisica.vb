@@ -199,6 +199,7 @@ Public Class frmConfigurarTomaFisica
                         btnFinalizarTomaFisica.Enabled = True
                         btnFinalizarConteo1.Enabled = False
                         btnImprimirConteo1.Enabled = False
+                        Me.CargarDatosFinalizarTomaFisica()
                     Case 1
                         btnFinalizarTomaFisica.Enabled = False
                         btnFinalizarConteo1.Enabled = True
@@ -286,6 +287,7 @@ Public Class frmConfigurarTomaFisica
                         btnFinalizarTomaFisica.Enabled = True
                         btnFinalizarConteo2.Enabled = False
                         btnImprimirConteo2.Enabled = False
+                        Me.CargarDatosFinalizarTomaFisica()
                     Case 1
                         btnFinalizarConteo2.Enabled = True
                         btnImprimirConteo2.Enabled = True
@@ -544,6 +546,9 @@ Public Class frmConfigurarTomaFisica
     ''' tree.
     ''' </summary>
     Private Sub btnnuevotfi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnnuevotfi.Click
+        If IsNothing(_conftfi) Then
+            _conftfi = New ConfiguracionTFICab
+        End If
         optUnidadTributaria.Checked = True
         ' A blank header has no assignments yet; CargarUbicaciones reads them from Detalle.
         _conftfi.Detalle = New List(Of ConfiguracionTFIDet)
