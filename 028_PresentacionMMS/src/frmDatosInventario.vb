@@ -41,13 +41,14 @@ Public Class frmDatosInventario
     Private Sub btnBuscar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuscar.Click
 
         Try
-            Dim frmBuscarProducto As New Plantilla.frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.Producto, 3, False, {6, 7}, Nothing, 0, Nothing)
+            Using frmBuscarProducto As New Plantilla.frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.Producto, 3, False, {6, 7}, Nothing, 0, Nothing)
 
-            frmBuscarProducto.ShowDialog()
-            If frmBuscarProducto.DialogResult = System.Windows.Forms.DialogResult.OK Then
-                'Búsqueda en BD
-                BuscarProductoBD(frmBuscarProducto.Productos(0).Id)
-            End If
+                frmBuscarProducto.ShowDialog()
+                If frmBuscarProducto.DialogResult = System.Windows.Forms.DialogResult.OK Then
+                    'Búsqueda en BD
+                    BuscarProductoBD(frmBuscarProducto.Productos(0).Id)
+                End If
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -121,14 +122,14 @@ Public Class frmDatosInventario
         End If
 
         ' The text holds only digits, but a value above Integer.MaxValue throws here. The Aceptar
-        ' handler's catch swallows it and the dialog stays open.
+        ' handler's catch shows it and the dialog stays open.
         _inventario.AjusteCantidad = CType(txtCantidad.Text, Integer)
 
     End Sub
     ''' <summary>
     ''' Starts from the product's list-price lot with an empty code and expiry, saves it, then reads
-    ''' it back by product id and empty code to get the stored lot. Errors are only shown, and
-    ''' Aceptar goes on.
+    ''' it back by product id and empty code to get the stored lot. Errors are passed on to
+    ''' Aceptar, which shows them and stops.
     ''' </summary>
     Private Sub CrearLote()
         Try
@@ -141,7 +142,7 @@ Public Class frmDatosInventario
             _ctrlLote.GuardarLote(_lote)
             _inventario.Lote = _ctrlProducto.ObtenerProductoLote(_lote.Producto.Id, _lote.Codigo)
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 
@@ -314,7 +315,7 @@ Public Class frmDatosInventario
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
