@@ -11,7 +11,7 @@ Public Class frmDetalleMonitorOrdenCompra
             ' On failure the previous list stays, which starts empty, so no rows show.
             _listDetalleMonitor = _ctrlDetalleMonitor.ObtenerDetalleMonitor(IdOrden)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Public Sub MostrarDetalleMonitor()
