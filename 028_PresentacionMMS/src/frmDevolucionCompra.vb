@@ -17,6 +17,7 @@ Public Class frmDevolucionCompra
     Private cellComboBox As ComboBox
 
     Private WithEvents _catalogo As Presentacion.Plantilla.frmCatalogo
+    Private manejadorCambioAlmacen As EventHandler = AddressOf ChangeComboBoxIndex
 
 
 #Region "INIT"
@@ -258,9 +259,10 @@ Public Class frmDevolucionCompra
         dgProductos.DataSource = Me._lstProductos
 
         dgProductos.Focus()
-        ' Column 3 is the returned-quantity cell. Row 0 must exist, which the loaders ensure by
-        ' checking Count > 0 first.
-        dgProductos.CurrentCell = dgProductos.Item(3, 0)
+        ' Column 3 is the returned-quantity cell. It is selected only when row 0 exists.
+        If dgProductos.Rows.Count > 0 Then
+            dgProductos.CurrentCell = dgProductos.Item(3, 0)
+        End If
     End Sub
 
 #End Region
@@ -472,7 +474,8 @@ Public Class frmDevolucionCompra
                 ' column 8 is then filtered by the warehouse picked, and at once by the one the combo
                 ' opens on (Mono's combo may open on the only item, so picking it changes nothing).
                 Me.cellComboBox = TryCast(e.Control, ComboBox)
-                AddHandler cellComboBox.SelectedIndexChanged, AddressOf Me.ChangeComboBoxIndex
+                RemoveHandler cellComboBox.SelectedIndexChanged, Me.manejadorCambioAlmacen
+                AddHandler cellComboBox.SelectedIndexChanged, Me.manejadorCambioAlmacen
                 ChangeComboBoxIndex()
         End Select
     End Sub
@@ -679,9 +682,9 @@ Public Class frmDevolucionCompra
             inventarioAjuste.Lote = producto.Inventarios.Item(0).Lote
             diferencia = producto.CantidadDevolucion - producto.CantidadDevAnterior
             ' With an Eliminado or Rechazado status and no quantity change, the whole returned
-            ' quantity goes into the adjustment instead of nothing.
+            ' quantity is reversed in the adjustment instead of nothing.
             If diferencia = 0 And (Me.cmbStatus.Text = "Eliminado" Or Me.cmbStatus.Text = "Rechazado") Then
-                diferencia = producto.CantidadDevolucion
+                diferencia = producto.CantidadDevolucion * (-1)
             End If
             inventarioAjuste.Ubicacion = New EntidadNegocio.MMS.Ubicacion
             inventarioAjuste.UbicacionDestino = New EntidadNegocio.MMS.Ubicacion
