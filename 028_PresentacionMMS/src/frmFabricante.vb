@@ -113,7 +113,7 @@ Public Class frmFabricante
             dgFabricantes.EndEdit()
             ' Only active rows are checked. A deleted row named NO DEFINIDO does not block the
             ' save.
-            If _fabricantes.Exists(Function(x) x.Descripcion.ToUpper = "NO DEFINIDO" And x.Estatus = EnumEstatus.Registro.Activo) Then
+            If _fabricantes.Exists(Function(x) x.Descripcion.ToUpper = "NO DEFINIDO" And x.Estatus = EnumEstatus.Registro.Activo And x.Editable = True) Then
                 MessageBox.Show("Dato Invalido. La Descipcion NO DEFINIDO esta reservada por el sistema ", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 dgFabricantes.Focus()
                 Exit Sub
@@ -245,15 +245,14 @@ Public Class frmFabricante
             If e.ColumnIndex = 1 Then
                 ' Descriptions are stored in upper case, so the duplicate check and the
                 ' reserved-name check both ignore case.
-                DirectCast(dgFabricantes.CurrentRow.DataBoundItem, Fabricante).Descripcion = DirectCast(dgFabricantes.CurrentRow.DataBoundItem, Fabricante).Descripcion.ToUpper
+                DirectCast(dgFabricantes.CurrentRow.DataBoundItem, Fabricante).Descripcion = If(DirectCast(dgFabricantes.CurrentRow.DataBoundItem, Fabricante).Descripcion, String.Empty).ToUpper
                 If _ctrlfabricante.DatoDuplicado(_fabricantes, DirectCast(dgFabricantes.CurrentRow.DataBoundItem, Fabricante).Descripcion) Then
                     MessageBox.Show("Existen registros con datos repetidos", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ' On a duplicate, the cell gets back the upper-cased value saved in
                     ' CellBeginEdit. For a new row that value is an empty string.
                     DirectCast(dgFabricantes.CurrentRow.DataBoundItem, Fabricante).Descripcion = _descripcion
                     dgFabricantes.CurrentRow.Cells(1).Value = _descripcion
-                    dgFabricantes.CurrentCell = dgFabricantes.Rows(_index).Cells(1)
-                    dgFabricantes.BeginEdit(True)
+                    Me.BeginInvoke(New MethodInvoker(AddressOf VolverAFilaRechazada))
                     ' Tells SelectionChanged to pull the cursor back to the rejected row once, so
                     ' leaving the cell cannot move the user off the duplicate.
                     _regresar = True
@@ -268,6 +267,15 @@ Public Class frmFabricante
 
             dgFabricantes.Refresh()
 
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub VolverAFilaRechazada()
+        Try
+            dgFabricantes.CurrentCell = dgFabricantes.Rows(_index).Cells(1)
+            dgFabricantes.BeginEdit(True)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
