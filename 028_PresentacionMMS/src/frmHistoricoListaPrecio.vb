@@ -25,7 +25,7 @@ Public Class frmHistoricoListaPrecio
         Try
             _lstListaPrecio = _ctrlListaPrecio.obtenerHistoricoListaPrecio(_productoHistorico)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Public Sub MostarListaPrecio()
