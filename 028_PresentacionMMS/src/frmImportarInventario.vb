@@ -74,17 +74,19 @@ Public Class frmImportarInventario : Inherits Plantilla.FrmPlantilla
             dgCargaMasivaFormato.DataSource = Nothing
             _lista = New List(Of EntidadNegocio.MMS.ImportarInventarioProveedor)
             Me.MostarInventarioProveedor()
-            Dim _frmCargaMasiva As New Presentacion.Plantilla.frmImportar("Inventario Proveedor")
+            Using _frmCargaMasiva As New Presentacion.Plantilla.frmImportar("Inventario Proveedor")
             ' Ordering by Posicion keeps the import columns in the supplier's mapped order.
             ' Positions with a blank name are skipped.
+            Dim IndexC As Integer = 0
             For Each Posicion In _InventarioProveedorPosicion.OrderBy(Function(x) x.Posicion)
                 If Posicion.NombreColumna <> "" Then
                     _frmCargaMasiva.CrearColumna(Posicion.NombreColumna, GetType(System.String), CBool(IIf(Posicion.NombreColumna <> "", True, False)))
                     If Posicion.DescripcionFormato = "CODIGOBARRA" Then
-                        ' The guide column index is zero-based, so mapping position 2 becomes
-                        ' column index 1.
-                        _frmCargaMasiva.DefinirColumnGuia(Posicion.Posicion - 1)
+                        ' The guide column index is zero-based and counts only the columns
+                        ' actually created.
+                        _frmCargaMasiva.DefinirColumnGuia(IndexC)
                     End If
+                    IndexC = IndexC + 1
                 End If
             Next
             _frmCargaMasiva.ShowDialog()
@@ -125,6 +127,7 @@ Public Class frmImportarInventario : Inherits Plantilla.FrmPlantilla
                 ' as "1,234.50".
                 dgCargaMasivaFormato.Columns(2).DefaultCellStyle.Format = "###,###0.00"
             End If
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -179,7 +182,7 @@ Public Class frmImportarInventario : Inherits Plantilla.FrmPlantilla
                 MessageBox.Show("Debe Importar Primero el Archivo Excel", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
