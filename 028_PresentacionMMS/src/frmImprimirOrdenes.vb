@@ -70,6 +70,7 @@ Public Class frmImprimirOrdenes
     Private Sub Inicializar()
 
         Dim _proveedor As New Proveedor()
+        _listaproveedores = New List(Of Proveedor)
         For Each _idproveedor As Integer In _listacodproveedores
             _proveedor = _ctrlProveedores.ObtenerItemFull(_idproveedor.ToString, EntidadNegocio.General.EnumBuscarPor.Proveedor.Codigo)
             _listaproveedores.Add(_proveedor)
