@@ -31,10 +31,10 @@ Public Class frmMonitorOrdenCompra
 
     Sub ObtenerMonitorOrdenCompra()
         Try
-            ' On failure the previous list stays, and no message is shown.
+            ' On failure the previous list stays, and the error is shown.
             _listMonitorOrdenCompra = _ctrlMonitorOrdencompra.ObtenerMonitorOrdenCompra()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -83,8 +83,8 @@ Public Class frmMonitorOrdenCompra
 
     End Sub
     ''' <summary>
-    ''' Parameters and web service settings load after the grid. Their own errors are shown, while
-    ''' list loading errors are silent.
+    ''' Parameters and web service settings load after the grid. Their own errors are shown, as are
+    ''' list loading errors.
     ''' </summary>
     Private Sub MonitorOrdenCompra_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
@@ -229,7 +229,7 @@ Public Class frmMonitorOrdenCompra
             Next
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -363,13 +363,17 @@ Public Class frmMonitorOrdenCompra
                     ' One mail configuration serves every order in the batch.
                     correo = _ctrlParametro.ObtenerParametroCorreo(1)
                     ' PDF first, then mail, for each order. A mail failure clears _validarEnvio
-                    ' but the loop goes on. A PDF failure does not clear the flag, because
-                    ' CrearPDF swallows its own errors.
+                    ' but the loop goes on. A PDF failure skips that order's mail and clears
+                    ' the flag too.
                     For Each compra In _listMonitorOrdenCompra.FindAll(Function(x) x.Seleccionado = True)
                         ''1ro crear pdf 
                         CrearPDF(compra)
                         ''2do enviar correo
-                        EnviarCorreo(correo, compra.Proveedor.CorreoElectronico, "ORDEN-" + compra.Id.ToString + ".pdf")
+                        If compra.Enviar Then
+                            EnviarCorreo(correo, compra.Proveedor.CorreoElectronico, "ORDEN-" + compra.Id.ToString + ".pdf")
+                        Else
+                            _validarEnvio = False
+                        End If
                     Next
                 End If
             End If
@@ -393,7 +397,7 @@ Public Class frmMonitorOrdenCompra
             Dim _archivo As String = ""
             Dim _param As New Dictionary(Of String, Object)
 
-            ' Marked for sending before the export, so the flag is set even if the PDF fails.
+            ' Marked for sending before the export, and cleared again if the PDF fails.
             _compra.Enviar = True
 
             _param.Clear()
@@ -406,10 +410,12 @@ Public Class frmMonitorOrdenCompra
             Dim _ruta As String = _parametro.Valor & "\RptOrdenCompra.rpt"
             _archivo = _parametroPdf.Valor & "\ORDEN-" & _compra.Id.ToString & ".pdf"
 
-            ImprimirCrystalReportToPdf(_ruta, _archivo, _param)
+            If Not ImprimirCrystalReportToPdf(_ruta, _archivo, _param) Then
+                _compra.Enviar = False
+            End If
 
         Catch ex As Exception
-
+            _compra.Enviar = False
         End Try
     End Sub
 
@@ -417,9 +423,10 @@ Public Class frmMonitorOrdenCompra
                                                       Optional ByVal _Parametros As Dictionary(Of String, Object) = Nothing,
                                                       Optional ByVal _TamañoLegal As Boolean = False,
                                                       Optional ByVal _OrientacionHorizontal As Boolean = False) As Boolean
+        Dim rp As ReportDocument = Nothing
         Try
 
-            Dim rp As New ReportDocument
+            rp = New ReportDocument
             Dim ti As TableLogOnInfo
             Dim ci As ConnectionInfo
             Dim tablas As Tables
@@ -475,6 +482,10 @@ Public Class frmMonitorOrdenCompra
             ' The message has already been shown to the user, and False tells the caller the
             ' export failed.
             Return False
+        Finally
+            If rp IsNot Nothing Then
+                rp.Dispose()
+            End If
         End Try
     End Function
 
@@ -482,8 +493,8 @@ Public Class frmMonitorOrdenCompra
         Try
 
             ' Crear instancia de Paquete 
-            Dim msg As New MailMessage
-            Dim smtp As New SmtpClient
+            Using msg As New MailMessage
+            Using smtp As New SmtpClient
 
             ' Configurar mensaje 
             msg.From = New MailAddress(_correo.CorreoRemitente, _correo.NombreRemitente, System.Text.Encoding.UTF8)
@@ -517,6 +528,8 @@ Public Class frmMonitorOrdenCompra
             smtp.Timeout = 10 * 60 * 1000
             smtp.Send(msg) 'Enviar mensaje 
             smtp.Dispose() 'Liberar recursos usados 
+            End Using
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
