@@ -108,6 +108,7 @@ Partial Public Class frmOrdenCompra
                 tsmFallas.BackColor = Color.FromArgb(175, 214, 239)
                 tsmRefuerzo.BackColor = Color.FromArgb(175, 214, 239)
                 tsmVentas.BackColor = Color.FromArgb(175, 214, 239)
+                tsmEspecial.BackColor = Color.FromArgb(175, 214, 239)
         End Select
 
     End Sub
@@ -408,10 +409,9 @@ Partial Public Class frmOrdenCompra
                 For Each Producto As EntidadNegocio.MMS.Producto In form.Productos
                     Try
                         If Producto.EnTransito Then
-                            ' Any answer but Yes for an in-transit product leaves the whole
-                            ' method. Products later in the selection are skipped, and the grids
-                            ' are not rebound even for products already added.
-                            If MessageBox.Show("El producto se encuentra en transito. Desea Incluir igualmente.", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Exit Sub
+                            ' Any answer but Yes for an in-transit product skips only that
+                            ' product; the rest of the selection is still processed.
+                            If MessageBox.Show("El producto se encuentra en transito. Desea Incluir igualmente.", "", MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> Windows.Forms.DialogResult.Yes Then Continue For
                         End If
                         Dim Ctrl As LogicaNegocio.MMS.CtrlProducto = New LogicaNegocio.MMS.CtrlProducto
                         Producto.Atributos = Ctrl.ObtenerAtributos(Producto.Id)
@@ -430,10 +430,12 @@ Partial Public Class frmOrdenCompra
                 TotalizarOrden()
                 ' This selects column 2 of the last row, where the newly added products are. The
                 ' selection handler is then called directly so the supplier and info panels
-                ' follow. Both grids need at least one row here.
-                dgProductos.CurrentCell = dgProductos(2, dgProductos.RowCount - 1)
-                dgProductos_SelectionChanged(dgProductos, Nothing)
-                dgProveedores.CurrentCell = dgProveedores(2, 0)
+                ' follow. Each grid's cell is set only when that grid has rows.
+                If dgProductos.RowCount > 0 Then
+                    dgProductos.CurrentCell = dgProductos(2, dgProductos.RowCount - 1)
+                    dgProductos_SelectionChanged(dgProductos, Nothing)
+                End If
+                If dgProveedores.RowCount > 0 Then dgProveedores.CurrentCell = dgProveedores(2, 0)
                 dgProveedores.Focus()
 
             End If
@@ -572,8 +574,8 @@ Partial Public Class frmOrdenCompra
 
         Try
             ' A supplier Id of 0 on the selected branch-supplier row means the detail line is
-            ' updated without a supplier.
-            If CType(dgProveedorSede.CurrentRow.DataBoundItem, EntidadNegocio.MMS.InventarioProveedor).Proveedor.Id <> 0 Then
+            ' updated without a supplier, as does having no selected branch-supplier row.
+            If dgProveedorSede.CurrentRow IsNot Nothing AndAlso CType(dgProveedorSede.CurrentRow.DataBoundItem, EntidadNegocio.MMS.InventarioProveedor).Proveedor.Id <> 0 Then
                 _ctrlOrden.ActualizarDetalle(dgProductos.CurrentRow.DataBoundItem, _miTipoOrden, CType(dgProveedorSede.CurrentRow.DataBoundItem, EntidadNegocio.MMS.InventarioProveedor))
             Else
                 _ctrlOrden.ActualizarDetalle(dgProductos.CurrentRow.DataBoundItem, _miTipoOrden)
@@ -583,7 +585,7 @@ Partial Public Class frmOrdenCompra
             dgDescuentos.Refresh()
             TotalizarOrden()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
