@@ -21,8 +21,8 @@ Partial Public Class frmOrdenCompra
             ' With no supplier rows the detail grid is only cleared.
             If Me.dgOrdenesProv.Rows.Count > 0 Then
 
-                Dim _proveedor = CType(dgOrdenes.CurrentRow.DataBoundItem, OrdenCompraCab).ProveedorID
-                Dim _sede = CType(dgOrdenes.CurrentRow.DataBoundItem, OrdenCompraCab).SedeId
+                Dim _proveedor = CType(dgOrdenesProv.CurrentRow.DataBoundItem, OrdenCompraCab).ProveedorID
+                Dim _sede = CType(dgOrdenesProv.CurrentRow.DataBoundItem, OrdenCompraCab).SedeId
 
                 ' Pairs each order line with its per-supplier purchases and keeps only pairs with
                 ' a requested quantity above zero for the chosen supplier and branch. Each kept
@@ -56,7 +56,7 @@ Partial Public Class frmOrdenCompra
             dgDetalleOrden.Refresh()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Detalle Orden", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -87,7 +87,7 @@ Partial Public Class frmOrdenCompra
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Liberar Transito", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -203,7 +203,7 @@ Partial Public Class frmOrdenCompra
 
         FiltrarProveedor()
 
-        If Me.dgProductos.RowCount > 0 Then
+        If Me.dgProductos.RowCount > 0 AndAlso Me.dgProveedorSede.CurrentRow IsNot Nothing Then
 
             ' A row whose supplier Id is 0 is passed on as Nothing rather than as a supplier.
             If CType(Me.dgProveedorSede.CurrentRow.DataBoundItem, InventarioProveedor).Proveedor.Id <> 0 Then
