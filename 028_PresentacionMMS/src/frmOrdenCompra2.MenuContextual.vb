@@ -108,17 +108,17 @@ Partial Public Class frmOrdenCompra2
                                                                       producto.Precio, producto.PrecioEmpaque, False, 1))
                 Next
 
+                _producto = CType(dgProductos.CurrentRow.DataBoundItem, OrdenCompraDet2).Producto.Id
+                ' Suppliers that already have a line for this product are dropped here, before the
+                ' empty check, so the dialog never opens with an empty list.
+                For Each fila In _orden.Detalle.FindAll(Function(x) x.Producto.Id = _producto)
+                    catproveedores.RemoveAll(Function(x) x.ProveedorId = fila.Proveedor.Id)
+                Next
+
                 If catproveedores.Count < 1 Then
                     MessageBox.Show("Operación invalida, no hay otros proveedores tildados que suministren el producto", "Operación invalida", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End If
-
-                _producto = CType(dgProductos.CurrentRow.DataBoundItem, OrdenCompraDet2).Producto.Id
-                ' Suppliers that already have a line for this product are dropped here, after the
-                ' empty check, so the dialog can open with an empty list.
-                For Each fila In _orden.Detalle.FindAll(Function(x) x.Producto.Id = _producto)
-                    catproveedores.RemoveAll(Function(x) x.ProveedorId = fila.Proveedor.Id)
-                Next
                 Dim frm As Form = New frmComprarA(catproveedores)
                 frm.ShowDialog()
                 ' Only a Yes result applies changes, and only entries with ComprarA set are passed
@@ -140,6 +140,7 @@ Partial Public Class frmOrdenCompra2
                                 "Existen datos o registros con información incompleta", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
