@@ -27,7 +27,7 @@ Partial Public Class frmOrdenCompra2
 
     Private Sub dgProveedores_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgProveedores.CellContentClick
         Try
-            If e.ColumnIndex = 0 Then
+            If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
                 Dim x As New CatalogoProductosProveedor
                 x = CType(dgProveedores.Rows(e.RowIndex).DataBoundItem, CatalogoProductosProveedor)
 
@@ -47,7 +47,7 @@ Partial Public Class frmOrdenCompra2
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
     End Sub
