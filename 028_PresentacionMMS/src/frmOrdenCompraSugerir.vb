@@ -54,6 +54,7 @@ Public Class frmOrdenCompraSugerir
             Me.DialogResult = Windows.Forms.DialogResult.OK
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
