@@ -173,10 +173,16 @@ Public Class frmPresentacion
                     MessageBox.Show("Existen registros con datos repetidos", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     CType(dgPresentacion.CurrentRow.DataBoundItem, EntidadNegocio.MMS.Presentacion).Descripcion = _descripcion
                     dgPresentacion.CurrentRow.Cells(1).Value = _descripcion
-                    dgPresentacion.CurrentCell = dgPresentacion.Rows(_index).Cells(1)
+                    ' Posted, so it runs after the grid has finished its own move; no pull-back
+                    ' by SelectionChanged is needed then.
+                    Me.BeginInvoke(New MethodInvoker(Sub()
+                                                         Try
+                                                             dgPresentacion.CurrentCell = dgPresentacion.Rows(_index).Cells(1)
 
-                    dgPresentacion.BeginEdit(True)
-                    _regresar = True
+                                                             dgPresentacion.BeginEdit(True)
+                                                         Catch exDiferida As Exception
+                                                         End Try
+                                                     End Sub))
                 End If
 
             End If
@@ -320,7 +326,7 @@ Public Class frmPresentacion
 
             ' Both sides are uppercased, so the search ignores case. Empty text shows every
             ' active, editable row.
-            dgPresentacion.DataSource = _lstPresentacion.Where(Function(a) a.Descripcion.ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Editable = True And a.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo).Select(Function(a) a).ToList
+            dgPresentacion.DataSource = _lstPresentacion.Where(Function(a) If(a.Descripcion, String.Empty).ToUpper.Contains(MenuInsertarSuprimir1.txtBuscar.Text.ToUpper) And a.Editable = True And a.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo).Select(Function(a) a).ToList
 
         Catch ex As Exception
 
