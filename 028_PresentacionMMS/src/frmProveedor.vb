@@ -224,9 +224,8 @@ Public Class frmProveedor
     End Function
 
     Private Function ValidarTelefono(ByVal Telefono As String) As Boolean
-        ' With the anchors as written, the first alternative only needs eight leading digits. With
-        ' digits-only typing and MaxLength 11, inputs of 8 to 11 digits pass, e.g. 02512325489.
-        Return Regex.IsMatch(Telefono, "^([0-9]{4}[0-9]{4})|([0-9]{3}[0-9]{4}[0-9]{10})$")
+        ' The whole value must be eight digits or 11 digits, e.g. 02512325489.
+        Return Regex.IsMatch(Telefono, "^([0-9]{4}[0-9]{4}|[0-9]{4}[0-9]{7})$")
     End Function
 
     ''' <summary>
@@ -325,12 +324,13 @@ Public Class frmProveedor
     Private Sub BuscarProveedores()
         Try
             ' Only the first selected supplier is opened.
-            Dim catalogo As New Plantilla.frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.Proveedor, 3, False, Nothing, Nothing, 0, Nothing)
+            Using catalogo As New Plantilla.frmCatalagoPlus(EntidadNegocio.General.EnumCatalago.Catalogo.Proveedor, 3, False, Nothing, Nothing, 0, Nothing)
             catalogo.ShowDialog()
 
             If catalogo.DialogResult = Windows.Forms.DialogResult.OK Then
                 MostrarProveedorB(catalogo.Proveedores.Item(0).Id)
             End If
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
