@@ -33,7 +33,7 @@ Partial Public Class frmRecepcionMercancia
             ' uses them. Only active suppliers are listed.
             cmbProveedor.DataSource = proveedores.FindAll(Function(p) p.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -107,6 +107,7 @@ Partial Public Class frmRecepcionMercancia
                 dgProductos.Refresh()
             End With
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -138,6 +139,7 @@ Partial Public Class frmRecepcionMercancia
                 TotalizarRenglones()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
