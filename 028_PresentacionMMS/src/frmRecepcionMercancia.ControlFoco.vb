@@ -187,7 +187,7 @@ Partial Public Class frmRecepcionMercancia
                 Case Else
                     If Not dgProductos.IsCurrentCellInEditMode Then
                         DirigirFoco(dgInventario, "celUbicacion")
-                        SendKeys.SendWait("SPACE")
+                        SendKeys.SendWait(" ")
                     End If
 
             End Select
@@ -563,7 +563,7 @@ Partial Public Class frmRecepcionMercancia
             ' Focus returns to the invoice box whether or not an invoice was chosen.
             txtFactura.Focus()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
