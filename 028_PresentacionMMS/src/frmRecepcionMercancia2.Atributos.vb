@@ -58,10 +58,10 @@ Partial Public Class frmRecepcionMercancia2
         Try
             Dim _ctrlCompra As New CtrlCompra
 
-            ' If the lookup throws, the error is swallowed and _compra keeps its previous value.
+            ' If the lookup throws, the user sees the message and _compra keeps its previous value.
             _compra = _ctrlCompra.ObtenerCompra(_idcompra)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Stop)
         End Try
     End Sub
 
