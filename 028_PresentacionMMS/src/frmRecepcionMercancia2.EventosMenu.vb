@@ -216,6 +216,7 @@ Partial Public Class frmRecepcionMercancia2
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -241,7 +242,7 @@ Partial Public Class frmRecepcionMercancia2
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -323,8 +324,9 @@ Partial Public Class frmRecepcionMercancia2
                     _filaAtual = e.RowIndex
                     _celdaAtual = e.ColumnIndex
                     ' Focus moves one cell to the right of the edited cell, in the same row index.
-                    ' This assumes the reloaded list keeps its row order.
-                    dgDetalle.CurrentCell = dgDetalle.Rows(_filaAtual).Cells(_celdaAtual + 1)
+                    ' This assumes the reloaded list keeps its row order. A hidden cell (right of
+                    ' the tax column) cannot be made current, so focus then stays where it is.
+                    If dgDetalle.Columns(_celdaAtual + 1).Visible Then dgDetalle.CurrentCell = dgDetalle.Rows(_filaAtual).Cells(_celdaAtual + 1)
 
 
                 End If
@@ -332,7 +334,7 @@ Partial Public Class frmRecepcionMercancia2
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -531,7 +533,7 @@ Partial Public Class frmRecepcionMercancia2
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
@@ -647,7 +649,7 @@ Partial Public Class frmRecepcionMercancia2
                 e.SuppressKeyPress = True
                 dgInventario.Focus()
                 dgInventario.CurrentCell = dgInventario.Rows(0).Cells(0)
-                SendKeys.Send(Keys.Space)
+                SendKeys.Send(" ")
                 dgInventario.CurrentCell.Selected = True
                 dgDetalle.ClearSelection()
             End If
