@@ -109,6 +109,7 @@ Partial Public Class frmRecepcionMercancia2
 
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 #End Region
@@ -185,6 +186,7 @@ Partial Public Class frmRecepcionMercancia2
 
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 #End Region
@@ -197,11 +199,12 @@ Partial Public Class frmRecepcionMercancia2
             Dim _compraDet As New EntidadNegocio.MMS.CompraDet
             Dim _ctrlCompra As New LogicaNegocio.MMS.CtrlCompra
             ' Column 1 writes its line straight away, independent of the main save.
-            If e.ColumnIndex = 1 Then
+            If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
                 _compraDet = CType(dgDetalle.CurrentRow.DataBoundItem, EntidadNegocio.MMS.CompraDet)
                 _ctrlCompra.ActualizarDetalleCompra(_compraDet)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -364,7 +367,7 @@ Partial Public Class frmRecepcionMercancia2
     ''' </summary>
     Public Function tolerancia() As Boolean
         ' CDec reads txtTotal with the current culture; empty or non-numeric text throws to the
-        ' caller, whose Catch ends the save without a message.
+        ' caller, whose Catch ends the save and shows the message.
         If (Math.Abs(_compra.Total - CDec(txtTotal.Text))) = 0 Then
             Return True
         ElseIf MessageBox.Show("Existen diferencias entre el total factura calculado y el total factura confirmado. ¿Desea Continuar?", "Guardar información", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -521,7 +524,11 @@ Partial Public Class frmRecepcionMercancia2
                     ' message below.
                     _compra.TasaFactura = _frm.txtTasaFacturada.Text
                     Dim _ctrlCompra As New LogicaNegocio.MMS.CtrlCompra
-                    _ctrlCompra.Guardar(False, _compra)
+                    Dim _mensaje As String = _ctrlCompra.Guardar(False, _compra)
+                    If _mensaje <> "" Then
+                        MessageBox.Show(_mensaje, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        Exit Sub
+                    End If
 
                     MostrarTotalesFactura()
 
@@ -531,7 +538,11 @@ Partial Public Class frmRecepcionMercancia2
                 Else
                     _compra.TasaFactura = _frm.txtTasaFacturada.Text
                     Dim _ctrlCompra As New LogicaNegocio.MMS.CtrlCompra
-                    _ctrlCompra.Guardar(False, _compra)
+                    Dim _mensaje As String = _ctrlCompra.Guardar(False, _compra)
+                    If _mensaje <> "" Then
+                        MessageBox.Show(_mensaje, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        Exit Sub
+                    End If
                     MostrarTotalesFactura()
                 End If
             End If
