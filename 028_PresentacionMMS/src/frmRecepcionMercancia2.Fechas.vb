@@ -33,7 +33,7 @@ Partial Public Class frmRecepcionMercancia2
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -41,19 +41,26 @@ Partial Public Class frmRecepcionMercancia2
 
     Private Sub txtFecha_DoubleClick(sender As System.Object, e As System.EventArgs) Handles txtFecha.DoubleClick
         Try
-            Dim frm As New frmFechaFactura
-            frm.ShowDialog()
-            If frm.DialogResult = Windows.Forms.DialogResult.OK Then
-                ' The time part is dropped with .Date.
-                _compra.FechaFactura = frm.dtpFechaFactura.Value.Date
-                Dim ctrl As New CtrlCompra()
-                ' _compra gets the new date before saving. If Guardar throws, the catch swallows
-                ' it, so the object keeps the new date while the text box shows the old one.
-                ctrl.Guardar(False, _compra)
-                txtFecha.Text = _compra.FechaFactura
-            End If
+            Using frm As New frmFechaFactura
+                frm.ShowDialog()
+                If frm.DialogResult = Windows.Forms.DialogResult.OK Then
+                    ' The time part is dropped with .Date.
+                    Dim fechaAnterior As Object = _compra.FechaFactura
+                    _compra.FechaFactura = frm.dtpFechaFactura.Value.Date
+                    Dim ctrl As New CtrlCompra()
+                    ' _compra gets the new date before saving. If Guardar throws, the previous
+                    ' date is put back and the error is shown.
+                    Try
+                        ctrl.Guardar(False, _compra)
+                    Catch
+                        _compra.FechaFactura = fechaAnterior
+                        Throw
+                    End Try
+                    txtFecha.Text = _compra.FechaFactura
+                End If
+            End Using
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -65,16 +72,23 @@ Partial Public Class frmRecepcionMercancia2
 
     Private Sub txtFechaVenc_DoubleClick(sender As System.Object, e As System.EventArgs) Handles txtFechaVenc.DoubleClick
         Try
-            Dim frm As New frmFechaVencimiento()
-            frm.ShowDialog()
-            If frm.DialogResult = Windows.Forms.DialogResult.OK Then
-                _compra.FechaVencimiento = frm.dtpFechaVenc.Value.Date
-                Dim ctrl As New CtrlCompra()
-                ctrl.Guardar(False, _compra)
-                txtFechaVenc.Text = _compra.FechaVencimiento
-            End If
+            Using frm As New frmFechaVencimiento()
+                frm.ShowDialog()
+                If frm.DialogResult = Windows.Forms.DialogResult.OK Then
+                    Dim fechaAnterior As Object = _compra.FechaVencimiento
+                    _compra.FechaVencimiento = frm.dtpFechaVenc.Value.Date
+                    Dim ctrl As New CtrlCompra()
+                    Try
+                        ctrl.Guardar(False, _compra)
+                    Catch
+                        _compra.FechaVencimiento = fechaAnterior
+                        Throw
+                    End Try
+                    txtFechaVenc.Text = _compra.FechaVencimiento
+                End If
+            End Using
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
