@@ -64,6 +64,21 @@ Public Class InventarioTests
         Return resultado
     End Function
 
+    ''' <summary>
+    ''' The stock of a product as the adjustment reads it, with its lot's expiry as text.
+    ''' </summary>
+    <Fact>
+    Public Sub AjusteInventario_ObtenerInventarioLeeLaExistenciaConSuVencimiento()
+        Dim idLote As Integer
+        Dim id = CrearProductoConLote(idLote)
+        Dim ubicacion = CrearUbicacion()
+        Assert.True(Aceptar(New List(Of AjusteInventarioDet) From {Linea(id, idLote, ubicacion.Id, 0, 7)}))
+
+        Dim existencia As Inventario = New CtrlAjusteInventario().ObtenerInventario(id)
+        Assert.Equal(7, existencia.Cantidad)
+        Assert.Equal(Date.Today.AddYears(1).ToString("dd/MM/yyyy"), existencia.LoteFechaExpiracion)
+    End Sub
+
     <Fact>
     Public Sub Lote_SeCreaYSuExistenciaSeLeePorUbicacion()
         Dim idLote As Integer
