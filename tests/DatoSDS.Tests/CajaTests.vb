@@ -80,4 +80,18 @@ Public Class CajaTests
         Assert.Null(cierresZ.ObtenetItem(caja.NumeroCaja, Date.Today.AddDays(1)))
     End Sub
 
+    ''' <summary>
+    ''' The last opening of a register, asked more times than the connection pool holds (100) as
+    ''' the sale screens ask it, is still answered: each call gives its connection back.
+    ''' </summary>
+    <Fact>
+    Public Sub ObtenerUltimaApertura_RepetidaNoAgotaLasConexiones()
+        Dim caja As Caja = ConfigurarCaja(Unico("ESTACION"), "Z1B8000998", {FormaDePago(Unico("EFECTIVO "))})
+        AbrirCaja(caja, 50D)
+        Dim ctrl As New CtrlAperturaCaja()
+        For i As Integer = 1 To 150
+            Assert.Equal("AB", ctrl.ObtenerUltimaApertura(caja.NumeroCaja).Status)
+        Next
+    End Sub
+
 End Class
