@@ -50,6 +50,8 @@ Public Class AdBanco
         Catch ex As Exception
             Call New Excepcion(Me.ToString & ".ObtenerItem").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
+        Finally
+            _accesoDatos.Dispose()
         End Try
 
     End Function
