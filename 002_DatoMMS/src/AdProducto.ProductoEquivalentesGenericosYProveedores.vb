@@ -266,6 +266,8 @@ Partial Public Class AdProducto
         Catch ex As Exception
             Call New Excepcion(Me.ToString() & ".ObtenerItemLight").RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItemLight" & ex.Message)
+        Finally
+            If _drLista IsNot Nothing Then _drLista.Close()
         End Try
     End Function
 
