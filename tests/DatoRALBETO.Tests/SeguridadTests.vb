@@ -117,6 +117,16 @@ Public Class SeguridadTests
     End Sub
 
     <Fact>
+    Public Sub Parametros_LeidosEnCadaPantalla_NoAgotanLasConexiones()
+        ' The start and many screens read the parameters; more reads than the pool's 100
+        ' connections must each give their connection back.
+        Dim ctrl As New ctrlParametro
+        For i As Integer = 1 To 200
+            Assert.NotEmpty(ctrl.ObtenerParametros(""))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Correlativos_LeenElNumeroGuardado()
         Dim ctrl As New CtrlCorrelativo
         Dim islr As Correlativo = ctrl.ObtenerCorrelativos().Single(Function(c) c.NombreCorrlativo = "RETENCIONISLR")
