@@ -250,6 +250,15 @@ Public Class CmsTests
     End Sub
 
     <Fact>
+    Public Sub DetalleConfiguracion_LeidoEnCadaInicio_NoAgotaLasConexiones()
+        ' Every login reads the settings; more reads than the pool's 100 connections must each
+        ' give their connection back.
+        For i As Integer = 1 To 200
+            Assert.NotEmpty(New CtrlDetalleConfiguracion().ObtenerItems())
+        Next
+    End Sub
+
+    <Fact>
     Public Sub Respaldo_LeeElServidorYRegistraLaSolicitud_YSinNombreNoSePide()
         Dim ctrl As New CtrlRespaldo
         Dim respaldo As Respaldo = ctrl.ObtenerItem()
