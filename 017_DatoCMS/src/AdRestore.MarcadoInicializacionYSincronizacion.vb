@@ -432,7 +432,7 @@ Partial Public Class AdRestore
                 Return pResultado
             End Using
         Catch ex As Exception
-            Call New Excepcion(ToString() & ".SincronizarCorrelativos --> USP_ETL_CORRELATIVO " + _dUltSin.ToString + "," + _id.ToString + "," + _vReferencia.ToString).RegistrarExcepcion(ex)
+            Call New Excepcion(ToString() & ".SincronizarCorrelativos --> USP_ETL_CORRELATIVO " + _dUltSin.ToString + "," + _id.ToString + "," + _vReferencia).RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: SincronizarCorrelativos" & ex.Message)
         End Try
     End Function
@@ -468,7 +468,7 @@ Partial Public Class AdRestore
                 Return pResultado
             End Using
         Catch ex As Exception
-            Call New Excepcion(ToString() & ".SincronizarTipoLista --> USP_ETL_TIPOLISTA " + _id.ToString + "," + _vReferencia.ToString).RegistrarExcepcion(ex)
+            Call New Excepcion(ToString() & ".SincronizarTipoLista --> USP_ETL_TIPOLISTA " + _id.ToString + "," + _vReferencia).RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: SincronizarTipoLista" & ex.Message)
         End Try
     End Function
@@ -510,7 +510,7 @@ Partial Public Class AdRestore
                 Return pResultado
             End Using
         Catch ex As Exception
-            Call New Excepcion(ToString() & ".SincronizarClientes --> USP_SINC_CLIENTE " + _dUltSin.ToString + "," + _id.ToString + "," + _vReferencia.ToString).RegistrarExcepcion(ex)
+            Call New Excepcion(ToString() & ".SincronizarClientes --> USP_SINC_CLIENTE " + _dUltSin.ToString + "," + _id.ToString + "," + _vReferencia).RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: SincronizarClientes" & ex.Message)
         End Try
     End Function
