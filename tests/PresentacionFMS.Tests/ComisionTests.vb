@@ -126,4 +126,28 @@ Public Class ComisionTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub frmAsignarComision_UnPlanDuplicadoTieneSuPropioNodo()
+        ' Duplicar copies the plan with its description and dates; the copy, listed first, kept the
+        ' only node and took the users given to the plan.
+        Dim plan As ComisionCab = NuevoPlan()
+        Using frm As frmComisiones = Abrir(New frmComisiones)
+            Reabrir(frm, plan)
+            Control(Of Button)(frm, "btnDuplicar").PerformClick()
+            Confirmando(Sub() Control(Of MenuMaestro)(frm, "MenuMaestro1").mstpItemGuardar.PerformClick())
+        End Using
+        Assert.Equal(2, New CtrlComision().ObtenerItems(plan.Descripcion, EnumBuscarPor.Comision.BuscarPorDescripcion).Count)
+        Using frm As frmAsignarComision = Abrir(New frmAsignarComision)
+            Dim arbol As TreeView = Control(Of TreeView)(frm, "tvComiUsr")
+            arbol.SelectedNode = arbol.Nodes(0).Nodes(plan.Id.ToString())
+            Assert.NotNull(arbol.SelectedNode)
+            Dim usuarios As DataGridView = Control(Of DataGridView)(frm, "dgUsuarios")
+            usuarios.ClearSelection()
+            usuarios.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells("colId").Value) = 1).Selected = True
+            Control(Of Button)(frm, "btnAsignar").PerformClick()
+            Confirmando(Sub() Control(Of MenuGuardarCancelar)(frm, "MenuGuardarCancelar1").mstpItemGuardar.PerformClick())
+        End Using
+        Assert.Contains(New CtrlAsignarComision().ObtenerItems(), Function(a) a.IdComision = plan.Id AndAlso a.IdUsuario = 1)
+    End Sub
+
 End Class
