@@ -221,4 +221,27 @@ Public Class CuentasTests
         Assert.Equal(250D, _ctrl.ObtenerCuentasPorPagar("C", "VES", proveedor.Id, "TODOS").Single(Function(d) d.NroDocumento = numero).Saldo)
     End Sub
 
+    <Fact>
+    Public Sub frmAgregarPago_NoPagaConUnaNotaMasQueSuSaldo()
+        ' 300.04 by a note of 300: rounded to one decimal it read 300.0 and passed. The check is for
+        ' the form whose code is NC; no stored form has that code, so it is set as such a form sets it.
+        Dim proveedor As Proveedor = NuevoProveedor()
+        Dim facturas As String() = {NuevaFactura("C", proveedor.Id, 500D), NuevaFactura("C", proveedor.Id, 500D)}
+        For Each factura As String In facturas
+            AgregarNotaDeCredito("C", proveedor.Id, factura, 300D)
+        Next
+        Using frm As frmAgregarPago = Abrir(New frmAgregarPago)
+            Control(Of ComboBox)(frm, "cmbTipoPago").Text = "NOTA DE CREDITO"
+            ' The later of the two notes, as Mono raises no change for the note bound first.
+            Dim notas As ComboBox = Control(Of ComboBox)(frm, "cmbNotaCredito")
+            notas.SelectedIndex = CType(notas.DataSource, List(Of Nota)).FindLastIndex(Function(n) facturas.Contains(n.Referencia))
+            Control(Of TextBox)(frm, "txtCodigo").Text = "NC"
+            Control(Of TextBox)(frm, "txtMonto").Text = "300.04"
+            Assert.Equal(300D, CDec(Control(Of TextBox)(frm, "txtSaldo").Text))
+            Dim mensajes As List(Of String) = Confirmando(Sub() Control(Of MenuAceptarCancelar)(frm, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+            Assert.Contains(mensajes, Function(m) m.Contains("El monto no puede ser mayor que el saldo"))
+            Assert.NotEqual(DialogResult.OK, frm.DialogResult)
+        End Using
+    End Sub
+
 End Class
