@@ -244,4 +244,27 @@ Public Class CuentasTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub frmCuentas_PagaLoTildadoAunqueLaFilaActualNoLoEste()
+        Dim proveedor As Proveedor = NuevoProveedor()
+        Dim numero As String = AgregarNotaDeDebito(proveedor, "F-500", 80D)
+        AgregarNotaDeDebito(proveedor, "F-501", 90D)
+        Dim pasos As New List(Of String)
+        Using frm As frmCuentas = Abrir(New frmCuentas("C"))
+            Campo(Of ToolStripComboBox)(frm, "cmbLista").ComboBox.SelectedValue = proveedor.Id
+            Application.DoEvents()
+            Dim dg As DataGridView = Control(Of DataGridView)(frm, "dgCuentasPorPagar")
+            Dim fila As Integer = dg.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CType(r.DataBoundItem, CuentasPorPagar).NroDocumento = numero).Index
+            Editar(dg, fila, "Column1", True)
+            ' The current row moves to the other document, left unticked.
+            dg.CurrentCell = dg.Rows(1 - fila).Cells("Column1")
+            Confirmando(Sub() Campo(Of ToolStripButton)(frm, "btnPagarDocumento").PerformClick(),
+                        Sub(dialogo)
+                            pasos.Add(dialogo.GetType().Name)
+                            dialogo.Close()
+                        End Sub)
+        End Using
+        Assert.Equal({"frmPagoProveedor2"}, pasos.ToArray())
+    End Sub
+
 End Class
