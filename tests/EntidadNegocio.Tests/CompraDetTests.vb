@@ -56,4 +56,27 @@ Public Class CompraDetTests
         Assert.Equal(32D, det.CalcularMontoImpuesto(det))
     End Sub
 
+    <Fact>
+    Public Sub TotalRenglonSinListaDeDescuentos()
+        Dim det As New CompraDet With {.CantidadFacturada = 3, .CostoNeto = 2.5D, .Descuentos = Nothing}
+        Assert.Equal(7.5D, det.CalcularTotalRenglon())
+    End Sub
+
+    <Fact>
+    Public Sub TotalOrdenPorSedeCadaRenglonConSuPropioEmpaque()
+        Dim sede As New EntidadNegocio.CMS.Sucursal With {.Id = 1}
+        Dim proveedor As New Proveedor With {.Id = 1}
+        Dim conEmpaque As New InventarioProveedor With {.Proveedor = proveedor, .Sede = sede, .CantidadSolicitada = 24,
+            .PrecioNeto = 2D, .PrecioNetoEmpaque = 1.5D, .Descuentos = New List(Of DescuentoProveedor) From {Descuento(6, 4D, empaque:=12)}}
+        ' A line of another supplier, with no branch set.
+        Dim otro As New InventarioProveedor With {.Proveedor = New Proveedor With {.Id = 2}, .Descuentos = New List(Of DescuentoProveedor)}
+        Dim sinEmpaque As New InventarioProveedor With {.Proveedor = proveedor, .Sede = sede, .CantidadSolicitada = 12,
+            .PrecioNeto = 3D, .PrecioNetoEmpaque = 2.5D, .Descuentos = New List(Of DescuentoProveedor)}
+        Dim orden As New OrdenCompraCab With {.DetalleOrden = New List(Of OrdenCompraDet) From {
+            New OrdenCompraDet With {.ComprasProveedor = New List(Of InventarioProveedor) From {conEmpaque}},
+            New OrdenCompraDet With {.ComprasProveedor = New List(Of InventarioProveedor) From {otro, sinEmpaque}}}}
+        ' 24 x 1.50 in packages, then 12 x 3.00 at the unit price.
+        Assert.Equal(72D, orden.CalcularTotalOrdenPorSede(1, 1))
+    End Sub
+
 End Class
