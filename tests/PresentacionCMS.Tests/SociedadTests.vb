@@ -153,4 +153,26 @@ Public Class SociedadTests
         Assert.Empty(New CtrlSociedad().ObtenerItemsSociedad("J" & rif, EnumBuscarPor.Sociedad.Rif))
     End Sub
 
+    <Fact>
+    Public Sub Sociedad_UnaNuevaSinLogoNoGuardaElLogoDeLaAnterior()
+        Dim rif As String = CStr(Azar.Next(100000000, 999999990))
+        Dim logo As String = Nothing
+        Dim f As New frmSociedad
+        MostrarDialogo(f,
+            Sub()
+                Tecla(f, Keys.F7)
+                Llenar(f, rif, "CON LOGO " & rif)
+                logo = ElegirLogo(f, Color.Green)
+                Tecla(f, Keys.F10)
+                Tecla(f, Keys.F7)
+                Llenar(f, CStr(CInt(rif) + 1), "SIN LOGO " & rif)
+                Tecla(f, Keys.F10)
+            End Sub)
+        Dim carpeta As String = "C:\Proyetos\ImagenesDALDETRA\0\".Replace("\"c, IO.Path.DirectorySeparatorChar)
+        IO.File.Delete(carpeta & IO.Path.GetFileName(logo))
+        IO.File.Delete(logo)
+        Assert.Equal(IO.Path.GetFileName(logo), New CtrlSociedad().ObtenerItemsSociedad("J" & rif, EnumBuscarPor.Sociedad.Rif).Single().Logo)
+        Assert.Equal("", New CtrlSociedad().ObtenerItemsSociedad("J" & CStr(CInt(rif) + 1), EnumBuscarPor.Sociedad.Rif).Single().Logo)
+    End Sub
+
 End Class
