@@ -79,4 +79,23 @@ Public Class ImportarInventarioTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub ImportarInventario_UnLibroCargadoDosVecesSeGuardaUnaVez()
+        Configuracion.Usuario = New EntidadNegocio.RALBETO.Usuario With {.Codigo = 1, .Login = "ADMIN"}
+        Configuracion.ListaConfiguracion = New CtrlDetalleConfiguracion().ObtenerItems()
+        Dim principal As New Form With {.IsMdiContainer = True}
+        Dim f As New frmImportarInventario With {.MdiParent = principal}
+        MostrarDialogo(principal,
+            Sub()
+                f.Show()
+                For vez As Integer = 1 To 2
+                    ElegirArchivo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Hojas", "Alicuotas.xlsx"))
+                    Control(Of Button)(f, "Button1").PerformClick()
+                Next
+                Assert.Equal("2 Producto(s) Importado(s)", Control(Of Label)(f, "lblTotalProd").Text)
+                Tecla(f, Keys.F10)
+            End Sub)
+        Assert.Equal(1, CInt(Fila("SELECT COUNT(*) AS N FROM PRODUCTO WHERE VCODBARRA = @p0", "7590000000073")("N")))
+    End Sub
+
 End Class
