@@ -72,4 +72,27 @@ Public Class MonitorOrdenCompraTests
         Assert.Equal(EnumEstatus.EstadoOrdenCompra.CERRADA, New CtrlOrdenCompra3().ObtenerOrden(orden).Estatus)
     End Sub
 
+    ''' <summary>
+    ''' The supplier's web service refuses the order (its key is not the one the service takes):
+    ''' the send is told as failed, not as saved.
+    ''' </summary>
+    <Fact>
+    Public Sub frmMonitorOrdenCompra_EnvioRechazadoNoSeInformaComoGuardado()
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E WebService", "I.E Orden Compra"}, New Dictionary(Of String, String) From {
+            {"VURL", UrlServicioWeb}, {"VURLWEBSERVICE", UrlServicioWeb}, {"VLOGIN", "farmacia"}, {"VPASSWORD", "errada"},
+            {"VCONEXIONCLI", "CLIENTE-1"}, {"VCONEXIONPROV", "SEDE-1"}})
+        Dim orden As Integer = OrdenGrabada(proveedor, ProductosImportados(proveedor.Id, Fila(Unico("LORATADINA "), 5D, 40)).Single(), 2)
+        Using frm As frmMonitorOrdenCompra = Abrir(New frmMonitorOrdenCompra)
+            Tildar(Control(Of DataGridView)(frm, "dgMonitorOrdenCompra"), orden)
+            Dim mensajes As List(Of String) = Responder(DialogResult.Yes, Sub() Campo(Of ToolStripMenuItem)(frm, "EnviarToolStripMenuItem").PerformClick(),
+                Sub(autorizacion)
+                    Control(Of TextBox)(autorizacion, "txtPassword").Text = "admin123"
+                    Control(Of MenuAceptarCancelar)(autorizacion, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick()
+                End Sub)
+            Assert.DoesNotContain(mensajes, Function(m) m.Contains("guardada con exito"))
+            Assert.Contains(mensajes, Function(m) m.Contains("Error al Enviar Orden de Compra"))
+            frm.Close()
+        End Using
+    End Sub
+
 End Class
