@@ -447,7 +447,7 @@ Public Class AdTipoPago
             _Excepcion.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerItem" & ex.Message)
         Finally
-            If (_DR.IsClosed = False) Then
+            If _DR IsNot Nothing AndAlso _DR.IsClosed = False Then
                 _DR.Close()
             End If
             _AccesoDatos.Dispose()
