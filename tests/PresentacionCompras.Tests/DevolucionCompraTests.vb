@@ -161,4 +161,31 @@ Public Class DevolucionCompraTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' A processed return loaded again and saved as Eliminado: its stock adjustment takes the
+    ''' returned units back out of the returns location.
+    ''' </summary>
+    <Fact>
+    Public Sub frmDevolucionCompra_EliminadaSacaLasUnidadesDeLaUbicacionDeDevoluciones()
+        Dim proveedor As Proveedor = NuevoProveedor({"I.E Orden Compra"})
+        Dim producto As InventarioProveedor2 = ProductosImportados(proveedor.Id, Fila(Unico("ENALAPRIL "), 10D, 50)).Single()
+        Assert.True(New CtrlProducto().GuardarListaPrecio(New List(Of ListaPrecio) From {New ListaPrecio With {.Id = producto.ProductoID, .Costo = 10D, .Precio = 12D}}))
+        Dim compra As Integer = RecepcionMercanciaTests.Recibir(proveedor, RecepcionMercanciaTests.OrdenEnviada(proveedor, producto, 6),
+                                                               Unico("L"), 6, RecepcionMercanciaTests.UbicacionInicial)
+        Using frm As frmDevolucionCompra = Abrir(New frmDevolucionCompra)
+            Devolver(frm, compra, 2)
+            Assert.Equal(2, Existencia(producto.ProductoID, UbicacionDevoluciones))
+            Cargar(frm, New CtrlDevolucionCompra().ObtenerItems(proveedor.Descripcion, EnumBuscarPor.DevolucionCompra.Proveedor).Single().NumeroDevolucion)
+            Control(Of ComboBox)(frm, "cmbStatus").SelectedValue = CInt(EnumEstatus.EstadoDevolucion.Eliminado)
+            Confirmando(Sub() Control(Of MenuDevoluciones)(frm, "MenuDevoluciones1").mstpItemProcesar.PerformClick(),
+                        Sub(ajuste)
+                            Editar(Control(Of DataGridView)(ajuste, "dgInventario"), 0, "celMotivo", 2)
+                            Control(Of MenuMaestro)(ajuste, "MenuMaestro1").mstpItemGuardar.PerformClick()
+                            ajuste.Close()
+                        End Sub)
+            Cerrar(frm)
+        End Using
+        Assert.Equal(0, Existencia(producto.ProductoID, UbicacionDevoluciones))
+    End Sub
+
 End Class
