@@ -67,6 +67,7 @@ Public Class frmReciboPago
             Dim rpt As String = _parametro.Valor & "\RptReciboPago.rpt"
             Dim pdfFile As String = ""
             Dim parametros As New Dictionary(Of String, Object)
+            Dim errores As New List(Of String)
             ' Only ticked receipts numbered above 1104 are exported, one PDF each; when none
             ' match, the success message still appears.
             For Each item In _listRecibosPagos.FindAll(Function(x) x.Seleccionado = True And x.NroRecibo > 1104)
@@ -80,12 +81,18 @@ Public Class frmReciboPago
                 End If
                 ' File name is NroCasa-NroRecibo, e.g. house 12, receipt 1200 gives "12-1200.pdf".
                 pdfFile = _parametroPdf.Valor & "\" & item.NroCasa & "-" & item.NroRecibo.ToString & ".pdf"
-                ImprimirCrystalReportToPdf(rpt, pdfFile, parametros)
+                If Not ImprimirCrystalReportToPdf(rpt, pdfFile, parametros) Then
+                    errores.Add(pdfFile)
+                End If
             Next
 
-            MessageBox.Show("Archivos Generados Exitosamente", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            If errores.Count > 0 Then
+                MessageBox.Show("No se pudieron generar: " & String.Join(", ", errores), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Else
+                MessageBox.Show("Archivos Generados Exitosamente", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -95,8 +102,8 @@ Public Class frmReciboPago
     ''' </summary>
     Public Shared Function ImprimirCrystalReportToPdf(_rpt As String, _pdf As String, Optional _Parametros As Dictionary(Of String, Object) = Nothing, Optional _TamañoLegal As Boolean = False,
                                                       Optional _OrientacionHorizontal As Boolean = False) As Boolean
+        Dim Report As CrystalDecisions.CrystalReports.Engine.ReportDocument = Nothing
         Try
-            Dim Report As CrystalDecisions.CrystalReports.Engine.ReportDocument
             Report = New CrystalDecisions.CrystalReports.Engine.ReportDocument
             ' Only the first data source connection is pointed at the configured server and
             ' database; True selects integrated security.
@@ -125,6 +132,10 @@ Public Class frmReciboPago
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            If Report IsNot Nothing Then
+                Report.Dispose()
+            End If
         End Try
     End Function
 
@@ -142,6 +153,7 @@ Public Class frmReciboPago
         dgRecibos.EndEdit()
 
         'obtenemos recibopago seleccionado de la grilla
+        If dgRecibos.CurrentRow Is Nothing Then Return
         _recibo = CType(dgRecibos.CurrentRow.DataBoundItem, ReciboPago)
 
         If Not IsNothing(_listRecibosPagos) Then
