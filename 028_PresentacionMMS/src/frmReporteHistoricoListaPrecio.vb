@@ -100,10 +100,14 @@ Public Class frmReporteHistoricoListaPrecio
                             .NomParametro = "@IPRODUCTO", .Valor = 0})
                     Else
                         ' Matching is exact on Descripcion and the box uppercases input. With no
-                        ' match Find returns Nothing, reading Id throws, and the empty Catch below
-                        ' means no report opens.
+                        ' match the user is told and no report opens.
+                        Dim productoSel As Producto = _listaProductos.Find(Function(x) x.Descripcion = txtProductos.Text)
+                        If productoSel Is Nothing Then
+                            MessageBox.Show("El producto no existe", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Exit Sub
+                        End If
                         .Parametros.Add(New Plantilla.Reporte.Parametro() With {
-                            .NomParametro = "@IPRODUCTO", .Valor = _listaProductos.Find(Function(x) x.Descripcion = txtProductos.Text).Id})
+                            .NomParametro = "@IPRODUCTO", .Valor = productoSel.Id})
                     End If
                 End With
 
