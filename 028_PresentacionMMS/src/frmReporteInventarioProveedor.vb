@@ -35,7 +35,7 @@ Public Class frmReporteInventarioProveedor
             Dim ctrlProveedor As New LogicaNegocio.MMS.CtrlProveedor
             _listaProveedores = ctrlProveedor.ObtenerProveedor()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
     Sub MostrarProveedor()
@@ -125,7 +125,7 @@ Public Class frmReporteInventarioProveedor
             End With
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
