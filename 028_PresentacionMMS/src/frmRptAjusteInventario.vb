@@ -214,8 +214,8 @@ Public Class frmRptAjusteInventario
                     .Parametros.Add(.AddParametrosNull("@IPRODUCTO"))
                 Else
                     ' The text must match a loaded product description exactly. Otherwise Find
-                    ' returns Nothing, .Id throws, and the empty Catch ends the handler without
-                    ' showing the report.
+                    ' returns Nothing, .Id throws, and the Catch shows the error message instead
+                    ' of the report.
                     .Parametros.Add(New Presentacion.Plantilla.Reporte.Parametro With {.NomParametro = "@IPRODUCTO", .Valor = _listaProductos.Find(Function(x) x.Descripcion = txtProducto.Text).Id})
                 End If
                 If chkOrigen.Checked Then
@@ -238,7 +238,7 @@ Public Class frmRptAjusteInventario
             ' Resets the filters after the viewer opens, so the next run starts from the defaults.
             inicializar()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
