@@ -101,6 +101,11 @@ Public Class frmRptComprasDetallado
                 Exit Sub
             End If
 
+            If Not chkProducto.Checked AndAlso _listaProductos.Find(Function(x) x.Descripcion = txtProducto.Text) Is Nothing Then
+                MessageBox.Show("El producto no existe", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
+
             With _rptCompraDetallado
                 .PathSource = Me._parametro.Valor & "\RptComprasDetallado.rpt"
                 .DisplayGroupTree = False
@@ -161,6 +166,7 @@ Public Class frmRptComprasDetallado
             ' The form returns to its defaults after each report opens.
             Me.Inicializar()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
