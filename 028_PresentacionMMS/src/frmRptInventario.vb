@@ -231,7 +231,7 @@ Public Class frmRptInventario
             _frmReporte.Show()
             inicializar()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
