@@ -79,9 +79,14 @@ Public Class frmRptProductoLoteHistorico
                     If chkProducto.Checked Then
                         .Parametros.Add(.AddParametrosNull("@IPRODUCTO"))
                     Else
-                        ' The description must match a product exactly; otherwise Find returns
-                        ' Nothing, .Id throws, and the empty Catch ends the run with no report.
-                        .Parametros.Add(.AddParametrosInt("@IPRODUCTO", _listaProductos.Find(Function(x) x.Descripcion = txtProducto.Text).Id))
+                        ' The description must match a product exactly; otherwise the user is
+                        ' told and no report opens.
+                        Dim productoSeleccionado As Producto = _listaProductos.Find(Function(x) x.Descripcion = txtProducto.Text)
+                        If productoSeleccionado Is Nothing Then
+                            MessageBox.Show("El producto capturado no existe o no está activo", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Exit Sub
+                        End If
+                        .Parametros.Add(.AddParametrosInt("@IPRODUCTO", productoSeleccionado.Id))
                     End If
                 End With
                 vistaPreliminar.Show()
