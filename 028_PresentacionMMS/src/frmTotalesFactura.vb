@@ -236,7 +236,7 @@ Public Class frmTotalesFactura
         If txtTasaFacturada.Text = "0.00" Or txtTasaFacturada.Text = "0" Or txtTasaFacturada.Text = "" Then
 
             ' Editing is refused until a rate is typed, because every conversion depends on it.
-            dgTotales.Enabled = False
+            e.Cancel = True
             MessageBox.Show("Debe ingresar el monto de la Tasa Factura", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
             dgTotales.ClearSelection()
             txtTasaFacturada.Focus()
