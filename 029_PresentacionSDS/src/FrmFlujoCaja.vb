@@ -44,8 +44,16 @@ Public Class frmFlujoCaja
             If Not IsNothing(_caja) Then
 
                 _cajaApertura = _ctrlcaja.ObtenerUltimaApertura(_caja.NumeroCaja)
-                ' When no opening is returned, both checks are skipped and the data is still
-                ' shown.
+                ' When no opening is returned, no cash flow may be recorded and the form is
+                ' closed.
+                If IsNothing(_cajaApertura) Then
+                    MessageBox.Show("No Existe Apertura de Caja.!", "Flujo de Caja" _
+                    , MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
+                    Me.Dispose()
+                    Exit Sub
+                End If
+
                 If Not IsNothing(_cajaApertura) Then
                     ' A last opening with status "CE" means the register is closed, so no cash
                     ' flow may be recorded.
@@ -175,6 +183,7 @@ Public Class frmFlujoCaja
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -218,6 +227,7 @@ Public Class frmFlujoCaja
             Next
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
