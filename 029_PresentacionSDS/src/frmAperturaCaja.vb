@@ -332,6 +332,7 @@ Public Class frmAperturaCaja
         Try
             _listaFactor = _ctrlTipoPagos.ObtenerItems()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Sub AsociarDatos()
@@ -394,7 +395,7 @@ Public Class frmAperturaCaja
             _caja.MontoApertura = Format(_Monto, "##,##0.00")
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
 
     End Sub
