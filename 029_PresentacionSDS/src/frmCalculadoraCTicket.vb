@@ -121,6 +121,7 @@ Public Class frmCalculadoraCTicket
 
     Private Sub MenuAceptarCancelar1_MenuCancelar(sender As Object, e As EventArgs) Handles MenuAceptarCancelar1.MenuCancelar
         dgCalculadoraCT.Rows.Clear()
+        Mostrartotales()
         dgCalculadoraCT.Focus()
         ' Rows(0) is the new-row placeholder left after Clear.
         dgCalculadoraCT.CurrentCell = dgCalculadoraCT.Rows(0).Cells(0)
