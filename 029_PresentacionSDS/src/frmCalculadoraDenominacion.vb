@@ -74,6 +74,7 @@ Public Class frmCalculadoraDenominacion
 
     Private Sub MenuAceptarCancelar1_MenuCancelar(sender As Object, e As EventArgs) Handles MenuAceptarCancelar1.MenuCancelar
         CargarDenominaciones()
+        MostrarTotales()
         EditarPrimeraFila()
     End Sub
 
