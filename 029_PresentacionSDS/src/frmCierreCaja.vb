@@ -114,6 +114,8 @@ Public Class frmCierreCaja
                 _cierrediario.NumeroReporteZ = 0
                 ImprimirCierreZ()
                 Me.Dispose()
+            Else
+                Me.Cursor = Cursors.Default
             End If
 
 
@@ -127,7 +129,9 @@ Public Class frmCierreCaja
 
         If VerificarCajasAbiertasPull() Then
             ' Number 0 asks for a new Z. A reprint passes the report number instead.
-            EnviarAColaImpresion(0, EnumTipos.EnumTipoColaImpresion.CierreZCaja)
+            If Not CBool(EnviarAColaImpresion(0, EnumTipos.EnumTipoColaImpresion.CierreZCaja)) Then
+                Throw New Exception("No se pudo enviar el Cierre Z a la cola de impresión.")
+            End If
             _ComenzandoImpresion("Imprimiendo Cierre Z", "Cierre Z enviado a la impresora fiscal")
         End If
     End Sub
@@ -137,8 +141,11 @@ Public Class frmCierreCaja
         If VerificarCajasAbiertasPull() Then
             ' The click handler has already checked that this text is a positive integer, so the
             ' conversion does not fail from that path.
-            EnviarAColaImpresion(CType(TBxReimprimirZ.Text, Integer), EnumTipos.EnumTipoColaImpresion.ReimprimirZCaja)
-            _ComenzandoImpresion("Reimprimiendo Cierre Z", "Cierre Z enviado a la impresora fiscal")
+            If CBool(EnviarAColaImpresion(CType(TBxReimprimirZ.Text, Integer), EnumTipos.EnumTipoColaImpresion.ReimprimirZCaja)) Then
+                _ComenzandoImpresion("Reimprimiendo Cierre Z", "Cierre Z enviado a la impresora fiscal")
+            Else
+                MessageBox.Show("No se pudo enviar el Cierre Z a la cola de impresión.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         End If
     End Sub
 
@@ -265,7 +272,7 @@ Public Class frmCierreCaja
             _cola.NumeroAperturaCaja = _aperturacaja.NumeroApertura
             _ctrlImpresora.GuardarDocumentoColaImpresion(_cola)
         Catch ex As Exception
-
+            Return False
         End Try
         Return True
     End Function
