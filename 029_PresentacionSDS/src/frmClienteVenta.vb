@@ -133,6 +133,11 @@ Public Class frmClienteVenta
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If _catalago IsNot Nothing Then
+                RemoveHandler _catalago.BuscarDato, AddressOf ObtenerBindingClientes
+                _catalago.Dispose()
+            End If
         End Try
 
     End Sub
