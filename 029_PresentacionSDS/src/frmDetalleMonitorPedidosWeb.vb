@@ -26,7 +26,7 @@ Public Class frmDetalleMonitorPedidosWeb
             ' If this throws, the earlier list stays, so a first load shows an empty grid.
             _listDetalleMonitor = _ctrlDetalleMonitor.ObtenerDetalleMonitorPedidosWeb(IdPedidoWeb)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
