@@ -238,7 +238,7 @@ Public Class frmDevolucionVenta2
                             Dim frm As New frmPagoVentaVuelto(lblTotalDev.Text, lblTotalDev.Text * 2, lblTotalDev.Text, True)
                             frm.StartPosition = FormStartPosition.CenterParent
                             frm.ShowDialog()
-                            SendKeys.Send(13)
+                            SendKeys.Send("{ENTER}")
                             ' If the payment dialog is cancelled, the method returns before
                             ' anything is saved.
                             If frm.DialogResult = Windows.Forms.DialogResult.OK Then
@@ -253,8 +253,10 @@ Public Class frmDevolucionVenta2
                                     pago.Monto = pago.Monto * -1
                                     lstFacturaPago.Add(pago)
                                 Next
+                                frm.Dispose()
                                 frm = Nothing
                             Else
+                                frm.Dispose()
                                 frm = Nothing
                                 Return
                             End If
@@ -281,10 +283,11 @@ Public Class frmDevolucionVenta2
                                 ' The credit note id is looked up after the save, using the
                                 ' invoice id and the client code.
                                 idnotacredito = _ctrlDevolucionVenta.ObtenerIDNotaCredito(_facturaCab.IdFactura, _facturaCab.Cliente.Codigo)
-                                Me.EnviarAColaImpresion(idnotacredito, _facturaCab.Cliente.Nombre)
-                                ' This dialog is modal, so the controls are cleared only after the
-                                ' user closes it.
-                                _ComenzandoImpresion("Imprimiendo Nota de Credito Fiscal", "Nota de Credito Fiscal enviada a la impresora fiscal")
+                                If Me.EnviarAColaImpresion(idnotacredito, _facturaCab.Cliente.Nombre) Then
+                                    ' This dialog is modal, so the controls are cleared only after the
+                                    ' user closes it.
+                                    _ComenzandoImpresion("Imprimiendo Nota de Credito Fiscal", "Nota de Credito Fiscal enviada a la impresora fiscal")
+                                End If
 
                                 Me.tblpDevoluciones.LimpiarControles()
                                 Me.tblpTotales.LimpiarControles()
@@ -412,6 +415,7 @@ Public Class frmDevolucionVenta2
             Case 3
                 ' Column 3 is the only editable text column, so the digit filter is attached only
                 ' there.
+                RemoveHandler cellTextBox.KeyPress, AddressOf OnlyNumbers_KeyPress
                 AddHandler cellTextBox.KeyPress, AddressOf OnlyNumbers_KeyPress
                 dgDetalle.Refresh()
         End Select
@@ -556,9 +560,11 @@ Public Class frmDevolucionVenta2
     Private Sub _ComenzandoImpresion(ByVal Titulo As String, ByVal Mensaje As String)
         _frmmensajeimpresorafiscal = New frmMensaje(Titulo, Mensaje, frmMensaje.TipoMensaje.Imprimiendo, True)
         _frmmensajeimpresorafiscal.ShowDialog(Me)
+        _frmmensajeimpresorafiscal.Dispose()
+        _frmmensajeimpresorafiscal = Nothing
     End Sub
     ''' <summary>
-    ''' The exception is discarded and True is returned in every case.
+    ''' The error is shown and False is returned when the job cannot be queued.
     ''' </summary>
     Public Function EnviarAColaImpresion(ByVal _idNotaCredito As Integer, ByVal _cliente As String)
         Try
@@ -572,7 +578,8 @@ Public Class frmDevolucionVenta2
             colaImpresora.NumeroAperturaCaja = _aperturacaja.NumeroApertura
             _ctrlImpresora.GuardarDocumentoColaImpresion(colaImpresora)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
         End Try
         Return True
     End Function
