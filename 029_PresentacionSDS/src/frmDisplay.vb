@@ -48,6 +48,7 @@ Public Class frmDisplay
         Try
             _listaDisplay = _ctrlCajaDisplay.ObtenerMarcaDisplay()
         Catch ex As Exception
+            _listaDisplay = New List(Of TipoDisplay)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -66,7 +67,8 @@ Public Class frmDisplay
         Try
             _listaDisplay = _ctrlCajaDisplay.ObtenerPuertoDisplay
         Catch ex As Exception
-
+            _listaDisplay = New List(Of TipoDisplay)
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -181,6 +183,7 @@ Public Class frmDisplay
         Try
             _listaDisplay = _ctrlCajaDisplay.ObtenerModeloDisplay(CInt(cmbTipoDisplay.SelectedValue))
         Catch ex As Exception
+            _listaDisplay = New List(Of TipoDisplay)
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
