@@ -33,7 +33,7 @@ Partial Public Class frmPagoVenta
                     Dim _frmPagoVentaVuelto As New frmPagoVentaVuelto(lblTotalFacturaIGTF.Text, lblTotalPago.Text, lblCambio.Text, False)
                     _frmPagoVentaVuelto.StartPosition = FormStartPosition.CenterParent
                     _frmPagoVentaVuelto.ShowDialog()
-                    SendKeys.Send(Keys.Enter)
+                    SendKeys.Send("{ENTER}")
                     If _frmPagoVentaVuelto.DialogResult = Windows.Forms.DialogResult.OK Then
                         Dim ListaDevolucion As IEnumerable(Of EntidadNegocio.SDS.FacturaPago)
                         ListaDevolucion = From f As EntidadNegocio.SDS.FacturaPago In _frmPagoVentaVuelto.Pagos
@@ -50,9 +50,11 @@ Partial Public Class frmPagoVenta
                     Else
                         ' Cancelling the change dialog leaves this form open with no result set,
                         ' so the cashier can adjust payments.
+                        _frmPagoVentaVuelto.Dispose()
                         Exit Sub
                     End If
 
+                    _frmPagoVentaVuelto.Dispose()
                     _frmPagoVentaVuelto = Nothing
                 End If
 
@@ -79,6 +81,7 @@ Partial Public Class frmPagoVenta
 
             _ctrlProducto.ActualizarDescuentoVenta(_Origen)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
