@@ -13,6 +13,7 @@ Public Class frmPriorizacionProducto
         Try
             _lstPriorizacion = _ctrlPriorizacion.ObtenerPriorizacionProductos
         Catch ex As Exception
+            MessageBox.Show("No se pudieron obtener las priorizaciones: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -67,7 +68,7 @@ Public Class frmPriorizacionProducto
             If e.KeyChar = Chr("13") And tstPrioridad.Text <> "" AndAlso IsNothing(_lstPriorizacion) = False Then
                 ' Only an Enter key press with some text applies the value. The accepted range is
                 ' 1 to 5.
-                If CDbl(tstPrioridad.Text) = 0 Or CDbl(tstPrioridad.Text) > 5 Then
+                If Not IsNumeric(tstPrioridad.Text) OrElse CDbl(tstPrioridad.Text) < 1 OrElse CDbl(tstPrioridad.Text) > 5 Then
                     MessageBox.Show("La prioridad debe tener un valor entre 1 y 5", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Else
                     ' This walks the whole list, not the grid, so ticked products hidden by the
@@ -109,6 +110,7 @@ Public Class frmPriorizacionProducto
                 MessageBox.Show("Información guardada con exito", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Catch ex As Exception
+            MessageBox.Show("No se pudo guardar la información: " & ex.Message, "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
