@@ -21,7 +21,7 @@ Partial Public Class frmPuntoVenta
 #End Region
 
     ''' <summary>
-    ''' Any exception is swallowed, so labels set before the failing step keep their new values and
+    ''' Any exception is shown to the cashier; labels set before the failing step keep their new values and
     ''' the rest keep their old ones. Counts by kind come from _FacturaCab.FacturaDet, not from the
     ''' grid.
     ''' </summary>
@@ -64,23 +64,24 @@ Partial Public Class frmPuntoVenta
             lblPsicotropicos.Text = intCantidadPsicotropicos
 
             ' Contains is a case-sensitive substring match on the type description.
+            ' A line read back from its dispatch order has no type and counts in none.
             Dim intCantidadMiscelaneos As Integer = Aggregate _fact In _FacturaCab.FacturaDet
-                                                    Where _fact.Producto.Tipo.Descripcion.Contains("Miscelaneos")
+                                                    Where _fact.Producto.Tipo IsNot Nothing AndAlso _fact.Producto.Tipo.Descripcion.Contains("Miscelaneos")
                                                     Into Sum(_fact.Cantidad)
             lblMiscelaneos.Text = intCantidadMiscelaneos
 
             Dim intCantidadMedicinas As Integer = Aggregate _fact In _FacturaCab.FacturaDet
-                                                  Where _fact.Producto.Tipo.Descripcion.Contains("Medicinas")
+                                                  Where _fact.Producto.Tipo IsNot Nothing AndAlso _fact.Producto.Tipo.Descripcion.Contains("Medicinas")
                                                   Into Sum(_fact.Cantidad)
             lblMedicinas.Text = intCantidadMedicinas
 
             Dim intCantidadNaturales As Integer = Aggregate _fact In _FacturaCab.FacturaDet
-                                                  Where _fact.Producto.Tipo.Descripcion.Contains("Naturales")
+                                                  Where _fact.Producto.Tipo IsNot Nothing AndAlso _fact.Producto.Tipo.Descripcion.Contains("Naturales")
                                                   Into Sum(_fact.Cantidad)
             lblNaturales.Text = intCantidadNaturales
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
