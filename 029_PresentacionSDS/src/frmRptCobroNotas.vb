@@ -62,7 +62,7 @@ Public Class frmRptCobroNotas
     End Sub
 
     ''' <summary>
-    ''' Any failure is ignored and leaves the list empty with no message.
+    ''' Any failure shows a message and leaves the list empty.
     ''' </summary>
     Private Sub ObtenerCajas()
         Try
@@ -72,11 +72,12 @@ Public Class frmRptCobroNotas
             cmbCaja.DisplayMember = "NumeroCaja"
             cmbCaja.ValueMember = "NumeroCaja"
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Any failure is ignored and leaves the list empty with no message.
+    ''' Any failure shows a message and leaves the list empty.
     ''' </summary>
     Private Sub ObtenerUsuarios()
         Try
@@ -86,6 +87,7 @@ Public Class frmRptCobroNotas
             cmbUsuario.DisplayMember = "Nombre"
             cmbUsuario.ValueMember = "Codigo"
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -177,16 +179,18 @@ Public Class frmRptCobroNotas
                     If chkUsuario.Checked Then
                         .Parametros.Add(.AddParametrosNull("@IUSUARIO"))
                     Else
-                        ' The lookup is by name but the value sent is Codigo. With duplicate
-                        ' names, the first match wins.
+                        ' The picked item is sent while the text is its name, so with duplicate
+                        ' names the chosen user's Codigo goes; typed text takes the first match.
+                        Dim elegido As Usuario = TryCast(cmbUsuario.SelectedItem, Usuario)
                         .Parametros.Add(New Presentacion.Plantilla.Reporte.Parametro With {.NomParametro = "@IUSUARIO",
-                                 .Valor = _listaUsuarios.Find(Function(x) x.Nombre = cmbUsuario.Text).Codigo})
+                                 .Valor = If(elegido IsNot Nothing AndAlso elegido.Nombre = cmbUsuario.Text, elegido, _listaUsuarios.Find(Function(x) x.Nombre = cmbUsuario.Text)).Codigo})
                     End If
                 End With
                 frm.Show()
                 Call Inicializar()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
