@@ -69,6 +69,7 @@ Public Class frmRptCobroVenta
             Me.cmbCaja.DisplayMember = "NumeroCaja"
             Me.cmbCaja.ValueMember = "NumeroCaja"
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -81,6 +82,7 @@ Public Class frmRptCobroVenta
             Me.cmbUsuario.DisplayMember = "Nombre"
             Me.cmbUsuario.ValueMember = "Codigo"
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -148,8 +150,8 @@ Public Class frmRptCobroVenta
                     .Parametros.Add(.AddParametrosNull("@IFORMAPAGO"))
                 Else
                     ' The choice is mapped back by display text. If no item matches, Find returns
-                    ' Nothing, reading IdTipoPago throws, and the empty Catch means no report
-                    ' opens and no message is shown.
+                    ' Nothing, reading IdTipoPago throws, and the Catch shows the error without
+                    ' opening a report.
                     .Parametros.Add(New Plantilla.Reporte.Parametro With {.NomParametro = "@IFORMAPAGO", .Valor = _listaTipoPagos.Find(Function(x) x.Descripcion = cmbFormaPago.Text).IdTipoPago})
                 End If
 
@@ -172,16 +174,16 @@ Public Class frmRptCobroVenta
                     .Parametros.Add(.AddParametrosNull("@ICAJA"))
                 Else
                     ' Same lookup by text as the payment method: no matching cash register means
-                    ' no report and no message.
+                    ' no report, only an error message.
                     .Parametros.Add(New Plantilla.Reporte.Parametro With {.NomParametro = "@ICAJA", .Valor = _listaCaja.Find(Function(x) x.NumeroCaja = cmbCaja.Text).NumeroCaja})
                 End If
 
                 If Me.chkUsuario.Checked = True Then
                     .Parametros.Add(.AddParametrosNull("@IUSUARIO"))
                 Else
-                    ' Users are matched by Nombre, so two users with the same name always resolve
-                    ' to the first one in the list.
-                    .Parametros.Add(New Plantilla.Reporte.Parametro With {.NomParametro = "@IUSUARIO", .Valor = _listaUsuarios.Find(Function(x) x.Nombre = cmbUsuario.Text).Codigo})
+                    ' Users are taken from the selected item, so the chosen user's code is sent
+                    ' even when two users share the same name.
+                    .Parametros.Add(New Plantilla.Reporte.Parametro With {.NomParametro = "@IUSUARIO", .Valor = CType(cmbUsuario.SelectedItem, Usuario).Codigo})
                 End If
 
             End With
@@ -190,6 +192,7 @@ Public Class frmRptCobroVenta
             Me.Inicializar()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
