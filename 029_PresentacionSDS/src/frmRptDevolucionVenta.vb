@@ -58,7 +58,7 @@ Public Class frmRptDevolucionVenta
             frm.Show()
             Inicializar()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
