@@ -115,7 +115,7 @@ Public Class frmRptListadePrecio
             frmRptListaPrecio.Show()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
