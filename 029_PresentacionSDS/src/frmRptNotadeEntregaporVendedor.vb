@@ -56,7 +56,7 @@ Public Class frmRptNotadeEntregaporVendedor
       cmbCaja.DisplayMember = "NumeroCaja"
       cmbCaja.ValueMember = "NumeroCaja"
     Catch ex As Exception
-
+      MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
 
   End Sub
@@ -69,7 +69,7 @@ Public Class frmRptNotadeEntregaporVendedor
       cmbUsuario.DisplayMember = "Nombre"
       cmbUsuario.ValueMember = "Codigo"
     Catch ex As Exception
-
+      MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
 
   End Sub
@@ -149,21 +149,22 @@ Public Class frmRptNotadeEntregaporVendedor
           .Parametros.Add(.AddParametrosNull("@ICAJA"))
         Else
           ' Since typing is blocked, the text comes from a list item. If it matches no loaded
-          ' entry, the lookup yields Nothing, the exception is swallowed below and no report
+          ' entry, the lookup yields Nothing, the exception is reported below and no report
           ' opens.
           .Parametros.Add(New Plantilla.Reporte.Parametro With {.NomParametro = "@ICAJA", .Valor = _listaCaja.Find(Function(x) x.NumeroCaja = cmbCaja.Text).NumeroCaja})
         End If
         If chkUsuario.Checked Then
           .Parametros.Add(.AddParametrosNull("@IUSUARIO"))
         Else
-          ' The user is matched by display name, so with duplicate names the first match's code is
-          ' sent.
-          .Parametros.Add(New Plantilla.Reporte.Parametro With {.NomParametro = "@IUSUARIO", .Valor = _listaUsuarios.Find(Function(x) x.Nombre = cmbUsuario.Text).Codigo})
+          ' The user is taken from the selected list item, so duplicate display names still send
+          ' the chosen user's code.
+          .Parametros.Add(New Plantilla.Reporte.Parametro With {.NomParametro = "@IUSUARIO", .Valor = DirectCast(cmbUsuario.SelectedItem, Usuario).Codigo})
         End If
       End With
       frm.Show()
       inicializar()
     Catch ex As Exception
+      MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
   End Sub
 
