@@ -125,13 +125,15 @@ Public Class frmTasas
                 End If
                 If _ctrlFormaTipoPago.GuardarListaTasas(Me._lista) Then
                     MessageBox.Show("Tasas Actualizadas", "Actualización de Tasas", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    ' If no row is described exactly "DOLARES", Find returns Nothing and reading
-                    ' Tasa throws after the rates are already saved; the catch shows the message
-                    ' and the form stays open.
-                    nTasa = _lista.Find(Function(x) x.Descripcion = "DOLARES").Tasa
-                    _ctrlCaja.ActualizarPrecios(nTasa)
-                    ' Uses the same format as colTasa.
-                    _label.Text = Format(nTasa, "##,##0.00")
+                    ' If no row is described exactly "DOLARES", prices and the label are left as
+                    ' they are and the form still closes.
+                    Dim itemDolar As TipoPago = _lista.Find(Function(x) x.Descripcion = "DOLARES")
+                    If itemDolar IsNot Nothing Then
+                        nTasa = itemDolar.Tasa
+                        _ctrlCaja.ActualizarPrecios(nTasa)
+                        ' Uses the same format as colTasa.
+                        _label.Text = Format(nTasa, "##,##0.00")
+                    End If
                     Me.Close()
                 End If
             End If
