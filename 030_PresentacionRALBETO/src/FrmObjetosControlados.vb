@@ -57,6 +57,7 @@ Public Class frmObjetosControlados
             frmCatalogoBuscar.Columnas = New DataGridViewColumn() {dgvobjeto, dgvensamblado, dgvrefleccion, dgvidobjeto}
 
             frmCatalogoBuscar.ShowDialog()
+            frmCatalogoBuscar.Dispose()
 
             ' ValorBuscar is read through the frmCatalogo class after the dialog closes. An empty
             ' or missing value leaves the current fields untouched.
