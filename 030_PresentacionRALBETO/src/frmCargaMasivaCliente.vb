@@ -49,6 +49,7 @@ Public Class frmCargaMasivaCliente
                 dgCargaMasivaCliente.DataSource = _lista
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
     Private Sub btnProcesar_Click(sender As Object, e As EventArgs) Handles btnProcesar.Click
@@ -69,6 +70,7 @@ Public Class frmCargaMasivaCliente
                 MessageBox.Show("Debe Importar Primero el Archivo Excel", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
     Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
