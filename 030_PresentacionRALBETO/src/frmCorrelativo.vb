@@ -22,7 +22,7 @@ Public Class frmCorrelativo
             Dim Controlador As New CtrlCorrelativo
             _listaCorrelativo = Controlador.ObtenerCorrelativos
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Correlativos", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub txtIVA_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtIVA.KeyPress
@@ -44,7 +44,8 @@ Public Class frmCorrelativo
             e.Handled = True
         End If
         ' Runs on every key, rejected ones included, so any keystroke marks this entry as edited.
-        _listaCorrelativo.Find(Function(a) a.NombreCorrlativo = "RETENCIONIVA").Editable = True
+        Dim corrIVA = _listaCorrelativo.Find(Function(a) a.NombreCorrlativo = "RETENCIONIVA")
+        If corrIVA IsNot Nothing Then corrIVA.Editable = True
     End Sub
 
     Private Sub txtNuevoISLR_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNuevoISLR.KeyPress
@@ -56,12 +57,13 @@ Public Class frmCorrelativo
         Else
             e.Handled = True
         End If
-        _listaCorrelativo.Find(Function(a) a.NombreCorrlativo = "RETENCIONISLR").Editable = True
+        Dim corrISLR = _listaCorrelativo.Find(Function(a) a.NombreCorrlativo = "RETENCIONISLR")
+        If corrISLR IsNot Nothing Then corrISLR.Editable = True
     End Sub
     Sub AsociarDatos()
         If txtNuevoIVA.Text <> "" Then
-            ' CInt throws for a number beyond Integer range. The empty Catch in the accept handler
-            ' then skips the save with no message.
+            ' CInt throws for a number beyond Integer range. The Catch in the accept handler
+            ' then skips the save and shows the error.
             _listaCorrelativo.Find(Function(a) a.NombreCorrlativo = "RETENCIONIVA").NuevoNumeroCorrlativo = CInt(txtNuevoIVA.Text)
         End If
         If txtNuevoISLR.Text <> "" Then
@@ -88,7 +90,7 @@ Public Class frmCorrelativo
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
