@@ -15,7 +15,7 @@ Public Class frmImpresoraTiquera
         Try
             _listaImpresoraTiquera = _ctrlImpresoraTiquera.ObtenerImpresoraTiquera
         Catch ex As Exception
-
+            MessageBox.Show("Se produjo un error al cargar la información", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -132,7 +132,7 @@ Public Class frmImpresoraTiquera
                 MessageBox.Show("Información guardada con exito", "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Se produjo un error al guardar la información", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
