@@ -17,6 +17,7 @@ Public Class frmParametro
             _listParametro = _ctrlParametro.ObtenerParametrosEditable("")
             _sistemas = _ctrlParametro.ObtenerSistemas("", "")
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         End Try
 
@@ -32,6 +33,7 @@ Public Class frmParametro
             _listParametro = _ctrlParametro.ObtenerParametrosEditable(_codModulo)
             _sistemas = _ctrlParametro.ObtenerSistemas("", "")
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
         End Try
 
@@ -77,7 +79,7 @@ Public Class frmParametro
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
