@@ -25,7 +25,7 @@ Public Class frmRolUsuario
             ' If loading fails, the previous list stays, which is empty on first load.
             _listaRolUsuario = _ctrlRolUsuario.ObtenerRoles(IdUsuario)
         Catch ex As Exception
-
+            MessageBox.Show("No se pudieron cargar los roles del usuario: " & ex.Message, "Cargar información", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -74,7 +74,7 @@ Public Class frmRolUsuario
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show("No se pudo guardar la información: " & ex.Message, "Guardar información", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
