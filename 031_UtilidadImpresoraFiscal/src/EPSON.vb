@@ -1188,7 +1188,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             strPago = String.Format("{0,-" & espacios.ToString() & "}", strPago)
 
             strNeto = _formapago & strPago & _valorformapago
-            Return IIf(_obj.ImprimirComprobanteNoFiscal(strNeto) = "1", 1, 0)
+            Return IIf(_obj.ImprimirComprobanteNoFiscal(strNeto) = "OK", 1, 0)
         Catch ex As Exception
             Return 0
         End Try
@@ -1311,12 +1311,12 @@ Partial Public Class EPSON : Inherits ImpresoraBase
                 Dim textodescripcionproducto As String = ""
                 textodescripcionproducto = item.ProductoDescripcion
 
-                ' The width is chosen by the length of the unformatted PrecioNeto text. Each case
+                ' The width is chosen by the length of the PrecioNeto text as printed. Each case
                 ' cuts the description to N characters, adds "(G)" when Alicuota is non-zero or
                 ' "(E)" when it is zero, and pads to N+5. Example for length 4: 31 characters plus
-                ' "(G)" is 34, padded to 36. Lengths 7 and any length outside 4 to 9 match no
-                ' case, so the description is printed uncut and without a tag.
-                Select Case item.PrecioNeto.ToString.Length
+                ' "(G)" is 34, padded to 36. A printed price is never 7 long, and one of 100,000 or
+                ' more matches no case, so the description is printed uncut and without a tag.
+                Select Case item.PrecioNeto.ToString("##,##0.00").Length
                     Case 4
                         If textodescripcionproducto.Length > 31 Then
                             textodescripcionproducto = textodescripcionproducto.Substring(0, 31)
@@ -1446,7 +1446,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
 
             'TEXTO BASE GRAVADA
             Dim _textoBasegrabada1 As String = "BI G 16.00%"
-            _cantidadaddigit = _textoBasegrabada1.Length + _facturacab.MontoGravado.ToString.Length
+            _cantidadaddigit = _textoBasegrabada1.Length + _facturacab.MontoGravado.ToString("##,##0.00").Length
             _longitud = 40 - _cantidadaddigit
             _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
             textobasegrabada = _textoBasegrabada1 & _espacios & _facturacab.MontoGravado.ToString("##,##0.00")
@@ -1458,7 +1458,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
 
             'TEXTO EXENTO
             Dim _textoexento As String = "Exento"
-            _cantidadaddigit = _textoexento.Length + _facturacab.MontoExento.ToString.Length
+            _cantidadaddigit = _textoexento.Length + _facturacab.MontoExento.ToString("##,##0.00").Length
             _longitud = 40 - _cantidadaddigit
             _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
             textoexento = _textoexento & _espacios & _facturacab.MontoExento.ToString("##,##0.00")
@@ -1470,7 +1470,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
 
             'TEXTO IMPUESTO
             Dim _textoImpuesto As String = "IVA G 16.00%"
-            _cantidadaddigit = _textoImpuesto.Length + _facturacab.MontoImpuesto.ToString.Length
+            _cantidadaddigit = _textoImpuesto.Length + _facturacab.MontoImpuesto.ToString("##,##0.00").Length
             _longitud = 40 - _cantidadaddigit
             _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
             textoimpuesto = _textoImpuesto & _espacios & _facturacab.MontoImpuesto.ToString("##,##0.00")
@@ -1485,7 +1485,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             Dim textoimpuesto As String = ""
 
             Dim _textoBasegrabada2 As String = "BI G 16.00%"
-            _cantidadaddigit = _textoBasegrabada2.Length + _facturacab.MontoGravado.ToString.Length
+            _cantidadaddigit = _textoBasegrabada2.Length + _facturacab.MontoGravado.ToString("##,##0.00").Length
             _longitud = 40 - _cantidadaddigit
             _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
             textobasegrabada = _textoBasegrabada2 & _espacios & _facturacab.MontoGravado.ToString("##,##0.00")
@@ -1496,7 +1496,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             _espacios = ""
 
             Dim _textoimpuesto As String = "IVA G 16.00%"
-            _cantidadaddigit = _textoimpuesto.Length + _facturacab.MontoImpuesto.ToString.Length
+            _cantidadaddigit = _textoimpuesto.Length + _facturacab.MontoImpuesto.ToString("##,##0.00").Length
             _longitud = 40 - _cantidadaddigit
             _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
             textoimpuesto = _textoimpuesto & _espacios & _facturacab.MontoImpuesto.ToString("##,##0.00")
@@ -1510,7 +1510,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             Dim textoexento As String = ""
 
             Dim _textoexento As String = "Exento"
-            _cantidadaddigit = _textoexento.Length + _facturacab.MontoExento.ToString.Length
+            _cantidadaddigit = _textoexento.Length + _facturacab.MontoExento.ToString("##,##0.00").Length
             _longitud = 40 - _cantidadaddigit
             _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
             textoexento = _textoexento & _espacios & _facturacab.MontoExento.ToString("##,##0.00")
@@ -1525,7 +1525,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             Dim _text_BaseIGTF As String = ""
 
             Dim _text_BaseIGTF2 As String = "PAGO DIVISA"
-            _cantidadaddigit = _text_BaseIGTF2.Length + _facturacab.BaseIGTF.ToString.Length
+            _cantidadaddigit = _text_BaseIGTF2.Length + _facturacab.BaseIGTF.ToString("##,##0.00").Length
             _longitud = 40 - _cantidadaddigit
             _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
             _text_BaseIGTF = _text_BaseIGTF2 & _espacios & _facturacab.BaseIGTF.ToString("##,##0.00")
@@ -1539,7 +1539,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             ' "IGTF 3%" is fixed label text. The amount printed is MontoIGTF as stored, not a
             ' value computed here.
             Dim _text_MontoIGTF2 As String = "IGTF 3%"
-            _cantidadaddigit = _text_MontoIGTF2.Length + _facturacab.MontoIGTF.ToString.Length
+            _cantidadaddigit = _text_MontoIGTF2.Length + _facturacab.MontoIGTF.ToString("##,##0.00").Length
             _longitud = 40 - _cantidadaddigit
             _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
             _text_MontoIGTF = _text_MontoIGTF2 & _espacios & _facturacab.MontoIGTF.ToString("##,##0.00")
@@ -1572,7 +1572,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
             Dim _textmontototal As String = ""
 
             Dim _textmontototal2 As String = "TTL. Bs:"
-            _cantidadaddigit = _textmontototal2.Length + _facturacab.MontoTotal.ToString.Length
+            _cantidadaddigit = _textmontototal2.Length + _facturacab.MontoTotal.ToString("##,##0.00").Length
             _longitud = 40 - _cantidadaddigit
             _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
             _textmontototal = _textmontototal2 & _espacios & _facturacab.MontoTotal.ToString("##,##0.00")
