@@ -320,4 +320,28 @@ Public Class RecepcionMercanciaTests
                      {cabecera.SubtotalExentoDolar, cabecera.SubtotalGravadoDolar, cabecera.MontoImpuestoDolar, cabecera.TotalDolar})
     End Sub
 
+    ''' <summary>
+    ''' A totals cell begun before the invoice's rate is typed is refused with a message; once the
+    ''' rate is typed, the cell is edited and its dollar amount worked out at that rate.
+    ''' </summary>
+    <Fact>
+    Public Sub frmTotalesFactura_TrasPedirLaTasaLasCeldasSiguenEditandose()
+        Dim totales As New List(Of TotalFactura) From {New TotalFactura With {.Monto = "Exento"}, New TotalFactura With {.Monto = "Gravado"},
+            New TotalFactura With {.Monto = "Impuesto"}, New TotalFactura With {.Monto = "Total"}, New TotalFactura}
+        Using dialogo As frmTotalesFactura = Abrir(New frmTotalesFactura(totales))
+            Dim dg As DataGridView = Control(Of DataGridView)(dialogo, "dgTotales")
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub()
+                                                                             dg.CurrentCell = dg.Rows(0).Cells("Column2")
+                                                                             dg.BeginEdit(True)
+                                                                         End Sub)
+            Assert.Contains(mensajes, Function(m) m.Contains("Debe ingresar el monto de la Tasa Factura"))
+            Control(Of TextBox)(dialogo, "txtTasaFacturada").Text = "25.00"
+            ' The grid can still be clicked.
+            Assert.True(dg.Enabled)
+            Editar(dg, 0, "Column2", "500")
+            Assert.Equal(20D, totales(0).ValorDolar)
+            Cerrar(dialogo)
+        End Using
+    End Sub
+
 End Class
