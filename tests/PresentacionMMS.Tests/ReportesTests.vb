@@ -53,6 +53,21 @@ Public Class ReportesTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A product typed that matches none is told to the user, and no report opens.
+    ''' </summary>
+    <Fact>
+    Public Sub frmRptComprasDetallado_UnProductoInexistenteSeAvisaYNoAbreReporte()
+        Using frm As frmRptComprasDetallado = Abrir(New frmRptComprasDetallado)
+            Control(Of CheckBox)(frm, "chkProducto").Checked = False
+            Control(Of TextBox)(frm, "txtProducto").Text = Unico("NO EXISTE ")
+            Dim mensajes As List(Of String) = Responder(DialogResult.OK, Sub() Control(Of MenuAceptarCancelar)(frm, "MenuAceptarCancelar1").mstpItemAceptar.PerformClick())
+            Assert.Contains(mensajes, Function(m) m.Contains("El producto no existe"))
+            Assert.Empty(Application.OpenForms.OfType(Of Presentacion.FMS.frmReporte)())
+            frm.Close()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub frmRptResumenInventario_EntregaElReporteDelAlmacenElegido()
         Dim almacen As Almacen = CrearAlmacen()
