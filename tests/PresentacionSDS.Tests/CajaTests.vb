@@ -74,6 +74,14 @@ Public Class CajaTests
         Assert.Equal(80.0, Flujo(apertura, _dolares, "2").Apertura)
     End Sub
 
+    <Fact>
+    Public Sub FlujoCaja_SinAperturaNoSeAbre()
+        Dim f As frmFlujoCaja = Abrir(New frmFlujoCaja())
+
+        Assert.True(f.IsDisposed)
+        Assert.Contains(MensajesAlAbrir, Function(m) m.Contains("No Existe Apertura"))
+    End Sub
+
     ''' <summary>
     ''' Types monto in the row of the payment form tipo in Flujo de Caja and accepts it: the screen
     ''' closes, and that form's movements on the opening are returned.
