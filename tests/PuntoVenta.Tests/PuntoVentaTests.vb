@@ -520,6 +520,25 @@ Public Class PuntoVentaTests
     End Sub
 
     <Fact>
+    Public Sub Venta_LaCalculadoraTicketCanceladaNoLlenaElPago()
+        Dim monto As Double = -1
+        EnElPago(Sub(dialogo, pagos, fila)
+                     Campo(Of ToolStripMenuItem)(dialogo, "CalculadoraTicketToolStripMenuItem").PerformClick()
+                     Application.DoEvents()
+                     monto = CType(fila.DataBoundItem, FacturaPago).Monto
+                 End Sub,
+                 Sub(calculadora)
+                     ' 12 vouchers of 10 (120), cancelled, then accepted.
+                     Teclear(Control(Of DataGridView)(calculadora, "dgCalculadoraCT"), "10", Keys.Tab)
+                     Dim botones As Presentacion.Plantilla.MenuAceptarCancelar = Control(Of Presentacion.Plantilla.MenuAceptarCancelar)(calculadora, "MenuAceptarCancelar1")
+                     botones.mstpItemCancelar.PerformClick()
+                     botones.mstpItemAceptar.PerformClick()
+                 End Sub)
+
+        Assert.Equal(0.0, monto, 2)
+    End Sub
+
+    <Fact>
     Public Sub Venta_LaCalculadoraDeDenominacionesLlenaElPago()
         Dim descripcion As String = Unico("BILLETE ")
         Dim lista As New List(Of Denominaciones) From {New Denominaciones With {.Orden = 1, .Factor = 100D, .Descripcion = descripcion,
