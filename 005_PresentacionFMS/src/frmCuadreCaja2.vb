@@ -161,7 +161,7 @@ Public Class frmCuadreCaja2
     End Sub
 
     ''' <summary>
-    ''' Errors while queueing are ignored and the result is always True.
+    ''' Returns False when the entry could not be queued.
     ''' </summary>
     Function EnviarAColaImpresion() As Object
         Try
@@ -174,7 +174,7 @@ Public Class frmCuadreCaja2
             c.NumeroAperturaCaja = _aperturaCaja.NumeroApertura
             _ctrlImpresora.GuardarDocumentoColaImpresion(c)
         Catch ex As Exception
-
+            Return False
         End Try
 
         Return True
@@ -230,8 +230,11 @@ Public Class frmCuadreCaja2
         Try
             ' The X report is only queued here. The dialog that follows is modal until the user
             ' closes it.
-            EnviarAColaImpresion()
-            _ComenzandoImpresion("Imprimiendo Cierre X", "Cierre X enviado a la impresora fiscal")
+            If CBool(EnviarAColaImpresion()) Then
+                _ComenzandoImpresion("Imprimiendo Cierre X", "Cierre X enviado a la impresora fiscal")
+            Else
+                MessageBox.Show("No se pudo enviar el Cierre X a la cola de impresión.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         Catch ex As Exception
 
         End Try
