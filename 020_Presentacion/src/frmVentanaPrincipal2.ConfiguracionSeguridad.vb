@@ -476,8 +476,11 @@ Partial Public Class frmVentanaPrincipal2
             Dim ctrlCaja As New LogicaNegocio.SDS.CtrlCaja()
             _caja = ctrlCaja.ObtenerCajaPorEstacion(My.Computer.Name)
             _aperturaCaja = ctrlCaja.ObtenerUltimaApertura(_caja.NumeroCaja)
-            EnviarAColaImpresion()
-            _ComenzandoImpresion("Imprimiendo Cierre X", "Cierre X enviado a la impresora fiscal")
+            If CBool(EnviarAColaImpresion()) Then
+                _ComenzandoImpresion("Imprimiendo Cierre X", "Cierre X enviado a la impresora fiscal")
+            Else
+                MessageBox.Show("No se pudo enviar el Cierre X a la cola de impresión.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         Catch ex As Exception
 
         End Try
@@ -496,6 +499,7 @@ Partial Public Class frmVentanaPrincipal2
             cola.NumeroAperturaCaja = _aperturaCaja.NumeroApertura
             _ctrlImpresora.GuardarDocumentoColaImpresion(cola)
         Catch ex As Exception
+            Return False
         End Try
         Return True
     End Function
