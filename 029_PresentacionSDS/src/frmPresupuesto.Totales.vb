@@ -89,7 +89,7 @@ Partial Public Class frmPresupuesto
 
 
 		Catch ex As Exception
-
+			MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 		End Try
 	End Sub
 
