@@ -56,10 +56,9 @@ Public Class frmActualizacionMasiva
 
 
                 If Not IsNothing(_listaProducto) Then
-                    ' The text is compared as a number. Non-numeric text throws, the empty Catch
-                    ' swallows it, and the box keeps its text. After the range warning the box is
+                    ' Text that is not a number from 1 to 5 gets the warning. After it the box is
                     ' still cleared and the menu closed.
-                    If tstPrioridad.Text = 0 Or tstPrioridad.Text > 5 Then
+                    If Not IsNumeric(tstPrioridad.Text) OrElse tstPrioridad.Text < 1 OrElse tstPrioridad.Text > 5 Then
                         MessageBox.Show("La prioridad debe tener un valor entre 1 y 5", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Else
                         ' Bulk actions walk _listaProducto, not the grid, so products still marked
