@@ -48,6 +48,29 @@ Public Class ProductoTests
         f.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' A priority below 1 typed in the context menu's box is refused at Enter, so saving keeps the
+    ''' product's priority.
+    ''' </summary>
+    <Fact>
+    Public Sub PriorizacionProducto_RechazaLaPrioridadMenorQueUnoDelMenu()
+        Dim producto As EntidadNegocio.MMS.Producto = NuevoProducto()
+        Dim antes As Integer = New CtrlPriorizacionProducto().ObtenerPriorizacionProductos().Single(Function(p) p.Codigo = producto.Id).Prioridad
+        Dim f As frmPriorizacionProducto = Abrir(New frmPriorizacionProducto())
+        Dim miembro As Func(Of String, Object) = Function(n) GetType(frmPriorizacionProducto).GetProperty(n, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
+
+        Control(Of TextBox)(f, "txtBuscar").Text = producto.Descripcion
+        CType(miembro("MarcarTodosToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+        Dim prioridad As ToolStripTextBox = CType(miembro("tstPrioridad"), ToolStripTextBox)
+        prioridad.Text = "-2"
+        Dim mensajes As List(Of String) = Responder(Sub() Caracter(prioridad.TextBox, ChrW(13)))
+        Responder(Sub() Aceptar(f))
+
+        Assert.Contains(mensajes, Function(m) m.Contains("entre 1 y 5"))
+        Assert.Equal(antes, New CtrlPriorizacionProducto().ObtenerPriorizacionProductos().Single(Function(p) p.Codigo = producto.Id).Prioridad)
+        f.Dispose()
+    End Sub
+
     <Fact>
     Public Sub MonitorPedidosWeb_CambiaElEstatusDelPedido()
         Dim cliente As String = Unico("CLIENTE WEB ")
