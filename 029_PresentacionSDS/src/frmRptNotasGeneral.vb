@@ -129,9 +129,9 @@ Public Class frmRptNotasGeneral
                 If (chkUsuario.Checked = True) Then
                     .Parametros.Add(.AddParametrosNull("@IUSUARIO"))
                 Else
-                    ' Matches on Nombre, so the first user with that name wins, and its Codigo is
-                    ' sent.
-                    .Parametros.Add(New Presentacion.Plantilla.Reporte.Parametro With {.NomParametro = "@IUSUARIO", .Valor = _listaUsuarios.Find(Function(x) x.Nombre = cmbUsuario.Text).Codigo})
+                    ' The selected item's Codigo is sent, so with duplicate names the chosen user
+                    ' is the one sent.
+                    .Parametros.Add(New Presentacion.Plantilla.Reporte.Parametro With {.NomParametro = "@IUSUARIO", .Valor = CType(cmbUsuario.SelectedItem, Usuario).Codigo})
                 End If
 
             End With
