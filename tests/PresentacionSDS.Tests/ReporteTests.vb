@@ -65,6 +65,40 @@ Public Class ReporteTests
     End Sub
 
     <Fact>
+    Public Sub Reportes_DeDosUsuariosDeIgualNombre_PasanElElegido()
+        Dim nombre As String = EntidadNegocio.CMS.Configuracion.Usuario.Nombre
+        Dim ctrl As New LogicaNegocio.RALBETO.CtrlUsuario
+        ctrl.UsuarioActivo = New Usuario With {.Login = Unico("C"), .Nombre = nombre, .Password = New Encriptacion().Encrypt("clave1234"),
+                                               .Status = EnumEstatus.Registro.Activo, .CedulaRif = Unico(""), .Email = ""}
+        Assert.True(ctrl.Actualizar())
+        For Each f As Form In {New frmRptCobroVenta(), New frmRptCobroNotas(), New frmRptNotasGeneral(), New frmRptNotadeEntregaporVendedor()}
+            Abrir(f)
+            Control(Of CheckBox)(f, "chkUsuario").Checked = False
+            Dim lista As ComboBox = Control(Of ComboBox)(f, "cmbUsuario")
+            Dim elegido As Usuario = lista.Items.Cast(Of Usuario)().Last(Function(u) u.Nombre = nombre)
+            lista.SelectedItem = elegido
+            Responder(Sub() Aceptar(f))
+
+            Using reporte As Presentacion.FMS.frmReporte = ReporteAbierto()
+                Assert.Equal(elegido.Codigo, CInt(reporte.Parametros.Single(Function(p) p.NomParametro = "@IUSUARIO").Valor))
+            End Using
+            f.Dispose()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RptListadePrecio_ConUnProductoQueNoEsta_AvisaYNoAbreReporte()
+        Dim f As frmRptListadePrecio = Abrir(New frmRptListadePrecio())
+        Control(Of CheckBox)(f, "chkProducto").Checked = False
+        Control(Of TextBox)(f, "txtProducto").Text = Unico("NO ESTA ")
+        Dim mensajes As List(Of String) = Responder(Sub() Aceptar(f))
+
+        Assert.NotEmpty(mensajes)
+        Assert.Empty(Application.OpenForms.OfType(Of Presentacion.FMS.frmReporte)())
+        f.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub Reportes_FiltranPorLaPrimeraEntradaDeSuLista()
         CajaDeEstaEstacion(FormaDePago("EFECTIVO"))
         Dim pantallas As New Dictionary(Of Func(Of Form), String()) From {
