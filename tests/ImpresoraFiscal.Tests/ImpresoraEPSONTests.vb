@@ -85,6 +85,22 @@ Public Class ImpresoraEPSONTests
     End Sub
 
     <Fact>
+    Public Sub ReimprimirFactura_PreciosDeMilesEnCuarentaColumnasConSuAlicuota()
+        Dim cab As FacturaCab = Factura("")
+        cab.FacturaDet(0).Cantidad = 1
+        cab.FacturaDet(0).PrecioBruto = 12345.25D
+        cab.FacturaDet(1).PrecioBruto = 1234.25D
+        cab.Facturapago = Pagos()
+        Dim marca As Integer = Documentos.Marca(Libreria)
+
+        Assert.True(Impresora().ReimprimirFactura(cab))
+
+        Dim enviados As List(Of String) = Desde(Libreria, marca)
+        Assert.Contains("ImprimirComprobanteNoFiscal" & vbTab & "ACETAMINOFEN 500MG X 10(G)".PadRight(31) & 12345.25D.ToString("##,##0.00"), enviados)
+        Assert.Contains("ImprimirComprobanteNoFiscal" & vbTab & "GASA ESTERIL(E)".PadRight(32) & 1234.25D.ToString("##,##0.00"), enviados)
+    End Sub
+
+    <Fact>
     Public Sub ObtenerSerialImpresora_EsElDeLaImpresora()
         Assert.Equal(Serial(Libreria), Impresora().ObtenerSerialImpresora())
     End Sub
