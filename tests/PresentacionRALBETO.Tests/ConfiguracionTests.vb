@@ -114,6 +114,22 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub Correlativo_UnNumeroFueraDeRango_AvisaYNoGuarda()
+        Dim ctrl As New CtrlCorrelativo
+        Dim iva As Integer = ctrl.ObtenerCorrelativos().Single(Function(c) c.NombreCorrlativo = "RETENCIONIVA").NumeroCorrlativo
+        Using v As New Ventanas
+            Dim f As New frmCorrelativo
+            Usar(f, Sub()
+                        Escribir(Control(Of TextBox)(f, "txtNuevoIVA"), "99999999999")
+                        Aceptar(f).PerformClick()
+                    End Sub)
+            Assert.True(v.Mostro("Guardar información"))
+            Assert.False(v.Mostro("Información guardada con exito"))
+        End Using
+        Assert.Equal(iva, ctrl.ObtenerCorrelativos().Single(Function(c) c.NombreCorrlativo = "RETENCIONIVA").NumeroCorrlativo)
+    End Sub
+
+    <Fact>
     Public Sub ImpresoraTiquera_GuardaLaFilaEditadaYRechazaCajasRepetidas()
         Dim caja As Integer = New Random().Next(1000, 900000)
         CrearCaja(caja)
