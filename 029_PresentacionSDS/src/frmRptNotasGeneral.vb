@@ -50,8 +50,8 @@ Public Class frmRptNotasGeneral
     End Sub
     Private Sub ObtenerUsuarios()
         Try
-            Dim _ctrlCaja As New CtrlUsuario
-            _listaUsuarios = _ctrlCaja.ObtenerItems()
+            Dim _ctrlUsuario As New CtrlUsuario
+            _listaUsuarios = _ctrlUsuario.ObtenerItems()
             cmbUsuario.DataSource = _listaUsuarios
             cmbUsuario.DisplayMember = "Nombre"
             cmbUsuario.ValueMember = "Codigo"
@@ -61,8 +61,8 @@ Public Class frmRptNotasGeneral
     End Sub
     Private Sub ObtenerFormaPago()
         Try
-            Dim _ctrlCaja As New CtrlTipoPago
-            _listaTipoPagos = _ctrlCaja.ObtenerItemsFormaTipoPago()
+            Dim _ctrlTipoPago As New CtrlTipoPago
+            _listaTipoPagos = _ctrlTipoPago.ObtenerItemsFormaTipoPago()
             cmbFormaPago.DataSource = _listaTipoPagos
             cmbFormaPago.DisplayMember = "Descripcion"
             cmbFormaPago.ValueMember = "IdTipoPago"
