@@ -76,8 +76,8 @@ Public Class frmRptCobroVenta
 
     Private Sub ObtenerUsuarios()
         Try
-            Dim ctrlI As New CtrlUsuario
-            _listaUsuarios = ctrlI.ObtenerItems()
+            Dim ctrlUsuario As New CtrlUsuario
+            _listaUsuarios = ctrlUsuario.ObtenerItems()
             Me.cmbUsuario.DataSource = _listaUsuarios
             Me.cmbUsuario.DisplayMember = "Nombre"
             Me.cmbUsuario.ValueMember = "Codigo"
