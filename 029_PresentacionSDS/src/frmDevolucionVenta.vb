@@ -383,11 +383,11 @@ Public Class frmDevolucionVenta
         FormatoNumeroEntero(e)
         If e.KeyChar = ChrW(Keys.Enter) Then
             If txtNroFactura.Text <> "" Then
-                Dim _lstProducto As New List(Of FacturaCab)
+                Dim _lstFacturaCab As New List(Of FacturaCab)
                 ' The lookup is limited to invoices of this station's register.
-                _lstProducto = _ctrlFactura.ObtenerItems(txtNroFactura.Text, _caja.NumeroCaja, EnumBuscarPor.Factura.NumeroFactura)
-                If _lstProducto.Count > 0 Then
-                    _facturaCab = _lstProducto(0)
+                _lstFacturaCab = _ctrlFactura.ObtenerItems(txtNroFactura.Text, _caja.NumeroCaja, EnumBuscarPor.Factura.NumeroFactura)
+                If _lstFacturaCab.Count > 0 Then
+                    _facturaCab = _lstFacturaCab(0)
                     _lstFacturaDet = (From d In _ctrlFactura.ObtenerItemsDet(_facturaCab.IdFactura) _
                                      Where d.Cantidad > d.CantDevuelta _
                                      Select d).ToList
