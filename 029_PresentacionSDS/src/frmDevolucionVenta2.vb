@@ -371,7 +371,7 @@ Public Class frmDevolucionVenta2
     End Sub
     Private Sub txtNroFactura_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNroFactura.KeyPress
         FormatoNumeroEntero(e)
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             ' Pressing Enter on an empty box opens the catalogue instead of searching.
             If txtNroFactura.Text <> "" Then
                 Dim ListaFacturaCab As New List(Of FacturaCab)
