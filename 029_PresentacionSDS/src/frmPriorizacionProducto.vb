@@ -65,7 +65,7 @@ Public Class frmPriorizacionProducto
     Private Sub tstPrioridad_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tstPrioridad.KeyPress
         Try
             dgPriorizacionProducto.EndEdit()
-            If e.KeyChar = Chr("13") And tstPrioridad.Text <> "" AndAlso IsNothing(_lstPriorizacion) = False Then
+            If e.KeyChar = ChrW(Keys.Enter) And tstPrioridad.Text <> "" AndAlso IsNothing(_lstPriorizacion) = False Then
                 ' Only an Enter key press with some text applies the value. The accepted range is
                 ' 1 to 5.
                 If Not IsNumeric(tstPrioridad.Text) OrElse CDbl(tstPrioridad.Text) < 1 OrElse CDbl(tstPrioridad.Text) > 5 Then
