@@ -1258,18 +1258,18 @@ Partial Public Class EPSON : Inherits ImpresoraBase
         _longitud = 0
         _espacios = ""
 
-        Dim rif As Integer = 0
-        Dim nombre As Integer = 0
+        Dim rifmargen As Integer = 0
+        Dim nombremargen As Integer = 0
         Dim rifTexto As String = ""
         Dim nombreTexto As String = ""
 
-        rif = IIf(_facturacab.CedulaRif.Length > 12, 12, _facturacab.CedulaRif.Length)
+        rifmargen = IIf(_facturacab.CedulaRif.Length > 12, 12, _facturacab.CedulaRif.Length)
         ' The name is cut to 26 so that "RAZON SOCIAL: " (14 characters) plus the name fits in 40.
         ' The RIF is cut to 12.
-        nombre = IIf(_facturacab.ClienteNombre.Length >= 26, 26, _facturacab.ClienteNombre.Length)
+        nombremargen = IIf(_facturacab.ClienteNombre.Length >= 26, 26, _facturacab.ClienteNombre.Length)
 
-        rifTexto = "RIF: " & _facturacab.CedulaRif.Substring(0, rif)
-        nombreTexto = "RAZON SOCIAL: " & _facturacab.ClienteNombre.Substring(0, nombre)
+        rifTexto = "RIF: " & _facturacab.CedulaRif.Substring(0, rifmargen)
+        nombreTexto = "RAZON SOCIAL: " & _facturacab.ClienteNombre.Substring(0, nombremargen)
         '-----------------------------SE ABRE EL COMPROBANTE--------------------------------
         resp = _obj.AbrirComprobanteNoFiscal()
         ' The reprint is a non-fiscal receipt. The reply of each print call is overwritten and not
