@@ -1382,7 +1382,7 @@ Partial Public Class EPSON : Inherits ImpresoraBase
                 _obj.ImprimirComprobanteNoFiscal(textodescripcionproducto & item.PrecioNeto.ToString("##,##0.00"))
 
             ElseIf item.Cantidad > 1 Then
-                Dim margenAplicaCalculoDescuento As Double = 0
+                Dim totalLinea As Double = 0
                 Dim _textoConsumo As String = ""
 
                 ' A description over 37 characters is cut to 37 so that, with the 3-character tag,
@@ -1406,18 +1406,18 @@ Partial Public Class EPSON : Inherits ImpresoraBase
                 End If
 
                 ' Line total, for example 3 x 2.50 = 7.50.
-                margenAplicaCalculoDescuento = item.PrecioNeto * item.Cantidad
+                totalLinea = item.PrecioNeto * item.Cantidad
 
                 Dim _textoCalculo As String = ""
 
                 ' Width for the quantity line. The 37 leaves room for the 3 characters of " x ",
                 ' giving 40 in total. Example: Cantidad 3 and PrecioNeto 2.50 give 1 + 4 + 4 = 9,
                 ' so 28 spaces, and the line is "3 x 2.50" then 28 spaces then "7.50".
-                _cantidadaddigit = item.Cantidad.ToString.Length + item.PrecioNeto.ToString("##,##0.00").Length + margenAplicaCalculoDescuento.ToString("##,##0.00").Length
+                _cantidadaddigit = item.Cantidad.ToString.Length + item.PrecioNeto.ToString("##,##0.00").Length + totalLinea.ToString("##,##0.00").Length
                 _longitud = 37 - _cantidadaddigit
                 _espacios = String.Format("{0,-" & _longitud.ToString() & "}", _espacios)
 
-                _textoCalculo = item.Cantidad.ToString & " x " & item.PrecioNeto.ToString("##,##0.00") & _espacios & margenAplicaCalculoDescuento.ToString("##,##0.00")
+                _textoCalculo = item.Cantidad.ToString & " x " & item.PrecioNeto.ToString("##,##0.00") & _espacios & totalLinea.ToString("##,##0.00")
 
                 _obj.ImprimirComprobanteNoFiscal(_textoCalculo)
 
