@@ -42,7 +42,6 @@ Public Class CtrlFabricante
     ''' Returns True or throws, and the message says which rule failed.
     ''' </summary>
     Public Function FabricantesValidos(_fabricantes As List(Of Fabricante)) As Boolean
-        Dim result As Boolean
         Dim estatus As Boolean = True
         ' Null or empty Descripcion is rejected first, because the grouping below calls ToUpper on
         ' it and would fail on Nothing.
@@ -69,8 +68,7 @@ Public Class CtrlFabricante
         If listaFabV.Count > 0 Then
             Throw New Exception("Existen registros con datos repetidos")
         End If
-        result = True
-        Return result
+        Return True
     End Function
 
     ''' <summary>
