@@ -52,13 +52,11 @@ Public Class CtrlUbicacion
     ''' exception instead, and an empty list passes.
     ''' </summary>
     Public Function UbicacionesValidos(ByVal _lstUbicaciones As List(Of Ubicacion)) As Boolean
-        Dim _return As Boolean = True
         If (From u In _lstUbicaciones
             Where (String.IsNullOrEmpty(u.Descripcion)) Or u.IdAlmacen < 1 Select u.Descripcion).Count > 0 Then
             Throw New Exception("Existen datos o registros con información incompleta")
         End If
-        _return = True
-        Return _return
+        Return True
     End Function
 
     Public Function DatoDuplicado(ByVal _lstUbicaciones As List(Of Ubicacion), ByVal Descripcion As String) As Boolean
