@@ -1236,10 +1236,7 @@ Public Class CtrlOrdenCompra
     ''' <remarks></remarks>
     Public Function ObtenerOrdenesTransito() As List(Of EntidadNegocio.MMS.OrdenCompraCab)
         Try
-            Dim _ordenes As New List(Of EntidadNegocio.MMS.OrdenCompraCab)
-            _ordenes = _adOrden.ObtenerOrdenesTransito()
-
-            Return _ordenes
+            Return _adOrden.ObtenerOrdenesTransito()
 
         Catch ex As Exception
             Throw New Exception("Se produjo un error al cargar la información")
