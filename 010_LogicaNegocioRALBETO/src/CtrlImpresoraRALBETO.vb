@@ -23,10 +23,8 @@ Public Class CtrlImpresoraRALBETO
         ' This local hides the field of the same name, so the save uses a new data-access
         ' instance instead of the one built in the constructor.
         Dim _adImpresoraFiscal As New Dato.RALBETO.AdImpresoraRALBETO
-        Dim _efectuado As Boolean
         Try
-            _efectuado = _adImpresoraFiscal.GuardarImpresoraFiscal(Me.ObtenerXml_ImpresoraFiscal(_listaImpresoraFiscal))
-            Return _efectuado
+            Return _adImpresoraFiscal.GuardarImpresoraFiscal(Me.ObtenerXml_ImpresoraFiscal(_listaImpresoraFiscal))
         Catch ex As Exception
             Throw ex
         End Try
