@@ -54,20 +54,16 @@ Public Class CtrlObjetoControlado
     End Property
 
     Public Function ObtenerListaObjControl(ByVal valorBuscar As String, ByVal campo As String) As List(Of ObjetoControlado)
-        Dim _lista As List(Of ObjetoControlado) = Nothing
         Try
-            _lista = Me.adObj.ObtenerListaObjControl(valorBuscar, campo)
-            Return _lista
+            Return Me.adObj.ObtenerListaObjControl(valorBuscar, campo)
         Catch ex As Exception
             Throw ex
         End Try
     End Function
 
     Public Function ObtenerSistemas() As List(Of Sistema)
-        Dim _lista As List(Of Sistema) = Nothing
         Try
-            _lista = Me.adObj.ObtenerSistemas()
-            Return _lista
+            Return Me.adObj.ObtenerSistemas()
         Catch ex As Exception
             Throw ex
         End Try
