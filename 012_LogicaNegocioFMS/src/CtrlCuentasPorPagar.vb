@@ -46,14 +46,11 @@ Public Class CtrlCuentasPorPagar
     Public Function ObtenerListaPago(ByVal _listaPago As List(Of CuentasPorPagar)) As List(Of CuentasPorPagar)
         Try
             Dim _adCuentasxPagar As New AdCuentasPorPagar
-            Dim _listaCuentasxPagar As List(Of CuentasPorPagar)
             Dim _XmlListaPago As XElement
 
             _XmlListaPago = ObtenerXml_ListaPago(_listaPago)
 
-            _listaCuentasxPagar = _adCuentasxPagar.ObtenerListaPago(_XmlListaPago)
-
-            Return _listaCuentasxPagar
+            Return _adCuentasxPagar.ObtenerListaPago(_XmlListaPago)
         Catch ex As Exception
             Throw New Exception("Se produjo un error al cargar la información")
         End Try
