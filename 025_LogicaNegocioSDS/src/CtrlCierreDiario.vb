@@ -11,16 +11,16 @@ Imports EntidadNegocio.CMS
 Public Class CtrlCierreDiario
 
     Public Function ObtenerUltimoZ(ByVal _iCaja As Integer) As Integer
-        Dim flag As Integer
-        Dim adUsuario As New AdCierreDiario
+        Dim ultimoZ As Integer
+        Dim adCierre As New AdCierreDiario
         Try
-            flag = adUsuario.ObtenerUltimoZ(_iCaja)
+            ultimoZ = adCierre.ObtenerUltimoZ(_iCaja)
         Catch ex As Exception
             ' A failure in the data layer reaches the caller. No default Z number is returned in
             ' its place.
             Throw ex
         End Try
-        Return flag
+        Return ultimoZ
     End Function
     Public Function Guardar(ByVal _cierrediario As CierreDiario, ByVal _icola As Integer) As Boolean
         ' False comes back only when the data layer reports False. A save that fails surfaces as
