@@ -148,15 +148,15 @@ Public Class CtrlImpresora
     ''' </summary>
     Public Function ValidarUltimoDocumentoEnBD(_icola As Integer, _nroDocumento As Integer) As Boolean
         Dim _Adato As New AdImpresora
-        Dim ex As Boolean = False
+        Dim valido As Boolean = False
         Try
-            ex = _Adato.ValidarUltimoDocumentoEnBD(_icola, _nroDocumento)
+            valido = _Adato.ValidarUltimoDocumentoEnBD(_icola, _nroDocumento)
             _Adato = Nothing
         Catch ex1 As Exception
 
         End Try
 
-        Return ex
+        Return valido
 
     End Function
 
