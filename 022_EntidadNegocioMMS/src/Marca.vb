@@ -17,10 +17,10 @@ Public Class Marca
     ''' </summary>
     Private _estatus As EnumEstatus.Registro
     ''' <summary>
-    ''' Explicitly set to the Edicion member with value 0, which is also the default for an enum
-    ''' field.
+    ''' Explicitly set to Normal, the Edicion member with value 0, which is also the default for an
+    ''' enum field.
     ''' </summary>
-    Private _edicion As EnumEstatus.Edicion = 0
+    Private _edicion As EnumEstatus.Edicion = EnumEstatus.Edicion.Normal
 
 #End Region
 
