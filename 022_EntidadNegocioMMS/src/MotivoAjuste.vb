@@ -14,9 +14,10 @@ Public Class MotivoAjuste
     Private _descripcion As String
     Private _estatus As EnumEstatus.Registro
     ''' <summary>
-    ''' Set to the Edicion member with value 0. Estatus has no initializer and also starts at 0.
+    ''' Set to Normal, the Edicion member with value 0. Estatus has no initializer and also starts
+    ''' at 0.
     ''' </summary>
-    Private _edicion As EnumEstatus.Edicion = 0
+    Private _edicion As EnumEstatus.Edicion = EnumEstatus.Edicion.Normal
 
 
     ''' <summary>
