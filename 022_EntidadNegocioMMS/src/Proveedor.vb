@@ -181,10 +181,10 @@ Public Class Proveedor
     End Property
 
     ''' <summary>
-    ''' Zero is the enum's default anyway. It is written out so a new supplier starts at the first
-    ''' Edicion value.
+    ''' Normal (0) is the enum's default anyway. It is written out so a new supplier starts at the
+    ''' first Edicion value.
     ''' </summary>
-    Private _edicion As General.EnumEstatus.Edicion = 0
+    Private _edicion As General.EnumEstatus.Edicion = General.EnumEstatus.Edicion.Normal
     Property Edicion() As General.EnumEstatus.Edicion
         Get
             Return _edicion
