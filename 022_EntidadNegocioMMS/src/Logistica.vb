@@ -19,9 +19,9 @@ Public Class OrdenCompraCab
     Private _sucursal As CMS.Sucursal
     Private _sede As CMS.Sucursal
     ''' <summary>
-    ''' Starts at the member whose value is 0.
+    ''' Starts at Abierta, the member whose value is 0.
     ''' </summary>
-    Private _estatus As General.EnumEstatus.EstadoOrdenCompra = 0
+    Private _estatus As General.EnumEstatus.EstadoOrdenCompra = General.EnumEstatus.EstadoOrdenCompra.Abierta
     Private _detalle As List(Of OrdenCompraDet)
     ''' <summary>
     ''' New headers start selected.
