@@ -28,9 +28,9 @@ Public Class OrdenCompraCab2
     Private _detalle As New List(Of OrdenCompraDet2)
     Private _observacion As String = String.Empty
     ''' <summary>
-    ''' Defaults to the EstadoOrdenCompra value 0.
+    ''' Defaults to Abierta, the EstadoOrdenCompra value 0.
     ''' </summary>
-    Private _estatus As EstadoOrdenCompra = 0
+    Private _estatus As EstadoOrdenCompra = EstadoOrdenCompra.Abierta
     Private _seleccionado As Boolean = False
     Private _Fechaenvio As String
     Private _EstatusNombre As String
