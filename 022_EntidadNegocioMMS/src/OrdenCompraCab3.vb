@@ -16,9 +16,9 @@ Public Class OrdenCompraCab3
     ''' </summary>
     Private _proveedor As New Proveedor
     ''' <summary>
-    ''' Defaults to the EstadoOrdenCompra value 0.
+    ''' Defaults to Abierta, the EstadoOrdenCompra value 0.
     ''' </summary>
-    Private _estatus As EstadoOrdenCompra = 0
+    Private _estatus As EstadoOrdenCompra = EstadoOrdenCompra.Abierta
     Private _detalle As New List(Of OrdenCompraDet3)
     Private _Falla As Boolean
     Public Property Falla() As Boolean
