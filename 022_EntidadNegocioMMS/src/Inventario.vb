@@ -24,11 +24,11 @@ Public Class Inventario
     Private _precio As Decimal
     Private _ubicacion As New Ubicacion
     ''' <summary>
-    ''' Defaults to the enum member with value 1, not 0. The same holds for TipoReposicion
-    ''' below.
+    ''' Defaults to ExistenciaCero, the enum member with value 1, not 0. The same holds for
+    ''' TipoReposicion below, which starts at Ventas.
     ''' </summary>
-    Private _tipoFalla As TipoFalla = 1
-    Private _tipoReposicion As TipoReposicion = 1
+    Private _tipoFalla As TipoFalla = EnumTipos.TipoFalla.ExistenciaCero
+    Private _tipoReposicion As TipoReposicion = EnumTipos.TipoReposicion.Ventas
     ''' <summary>
     ''' Defaults to 1. ProductoDetalUnidadManejo, by contrast, falls back to 0.
     ''' </summary>
@@ -62,13 +62,13 @@ Public Class Inventario
 
     ''' <summary>
     ''' The list and the MotivoAjuste are created here so callers can add to or read them
-    ''' without a null check. Estatus starts at the Registro member with value 1, while Marca
-    ''' and MotivoAjuste start at 0.
+    ''' without a null check. Estatus starts at Activo, the Registro member with value 1, while
+    ''' Marca and MotivoAjuste start at 0.
     ''' </summary>
     Public Sub New()
         ListaInventario = New List(Of Inventario)
         Me.MotivoAjuste = New MotivoAjuste
-        Estatus = 1
+        Estatus = EnumEstatus.Registro.Activo
     End Sub
 
     Public Property Producto() As Producto
