@@ -29,9 +29,9 @@ Public Class CtrlFormato
     End Sub
 
     Public Sub NumeroDecimal(e As System.Windows.Forms.KeyPressEventArgs, Text As System.Windows.Forms.TextBox)
-        ' This is the length the text would have after the key, not the caret position; a value of
-        ' 1 means the box is empty.
-        Dim cursorPosition As Integer = Len(Text.Text & e.KeyChar)
+        ' This is the length the text would have after the key; a value of 1 means the box is
+        ' empty.
+        Dim longitudNueva As Integer = Len(Text.Text & e.KeyChar)
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Back) Then
             e.Handled = False
             Exit Sub
@@ -52,7 +52,7 @@ Public Class CtrlFormato
             End If
         End If
         'Si es el primer caracter no puede ser "."
-        If cursorPosition = 1 And e.KeyChar = "." Then
+        If longitudNueva = 1 And e.KeyChar = "." Then
             e.Handled = True
         End If
 
@@ -63,7 +63,7 @@ Public Class CtrlFormato
         If Text.SelectedText = "" Then
             ' Counting starts at the dot, so the dot plus two decimals gives 3; "12.34" plus "5"
             ' reaches 4 and is rejected, as is a second dot.
-            For i = 0 To cursorPosition - 1
+            For i = 0 To longitudNueva - 1
                 If (Text.Text & e.KeyChar).Substring(i, 1) = "." Then
                     punt = punt + 1
                     bpunto = True
