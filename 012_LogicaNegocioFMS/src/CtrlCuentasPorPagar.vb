@@ -100,9 +100,9 @@ Public Class CtrlCuentasPorPagar
 
     Public Function ObtenerFormaPagoProveedor() As List(Of FormaPagoProveedor)
         Try
-            Dim _autorizacion As New AdCuentasPorPagar
+            Dim _adCuentasxPagar As New AdCuentasPorPagar
 
-            Return _autorizacion.ObtenerFormaPagoProveedor
+            Return _adCuentasxPagar.ObtenerFormaPagoProveedor
 
         Catch ex As Exception
             Throw New Exception("Se produjo un error al cargar la información")
@@ -111,9 +111,9 @@ Public Class CtrlCuentasPorPagar
 
     Public Function ObtenerNotasCredito() As List(Of Nota)
         Try
-            Dim _autorizacion As New AdCuentasPorPagar
+            Dim _adCuentasxPagar As New AdCuentasPorPagar
 
-            Return _autorizacion.ObtenerNotasCredito
+            Return _adCuentasxPagar.ObtenerNotasCredito
 
         Catch ex As Exception
             Throw New Exception("Se produjo un error al cargar la información")
@@ -207,12 +207,12 @@ Public Class CtrlCuentasPorPagar
 
     Public Function GuardarPagoProveedor2(ByVal _listaCuentasxPagar As List(Of CuentasPorPagar), ByVal _listaPago As List(Of FormaPagoProveedor)) As Boolean
         Try
-            Dim _adCuentasVenta As New AdCuentasPorPagar()
+            Dim _adCuentasxPagar As New AdCuentasPorPagar()
             Dim _xmlFactura As XElement
 
             _xmlFactura = GuardarXml_PagoProveedor2(_listaCuentasxPagar, _listaPago)
 
-            Return _adCuentasVenta.GuardarPagoProveedor2(_xmlFactura)
+            Return _adCuentasxPagar.GuardarPagoProveedor2(_xmlFactura)
         Catch ex As Exception
             Throw New Exception("Se produjo un error al cargar la información")
         End Try
@@ -314,9 +314,9 @@ Public Class CtrlCuentasPorPagar
 
     Public Function ObtenerFormaPagoProveedorValor(ByVal _tipoPago As Integer) As FormaPagoProveedor
         Try
-            Dim _autorizacion As New AdCuentasPorPagar
+            Dim _adCuentasxPagar As New AdCuentasPorPagar
 
-            Return _autorizacion.ObtenerFormaPagoProveedorValor(_tipoPago)
+            Return _adCuentasxPagar.ObtenerFormaPagoProveedorValor(_tipoPago)
 
         Catch ex As Exception
             Throw New Exception("Se produjo un error al cargar la información")
