@@ -12,9 +12,9 @@ Public Class CtrlDeposito
 #Region "Metodos-Públicos"
     Public Function ObtenerDepositos() As List(Of Deposito)
         Dim result As New List(Of Deposito)
-        Dim _deposito As New AdDeposito
+        Dim _adDeposito As New AdDeposito
         Try
-            result = _deposito.ObtenerDepositos
+            result = _adDeposito.ObtenerDepositos
         Catch ex As Exception
             Throw ex
         End Try
@@ -23,13 +23,13 @@ Public Class CtrlDeposito
 
     Public Function ObtenerItems(texto As String, _buscarPor As EnumBuscarPor.Deposito) As List(Of Deposito)
         Dim result As New List(Of Deposito)
-        Dim _deposito As New AdDeposito
+        Dim _adDeposito As New AdDeposito
         Try
-            result = _deposito.ObtenerItems(texto, _buscarPor)
+            result = _adDeposito.ObtenerItems(texto, _buscarPor)
         Catch ex As Exception
             Throw ex
         Finally
-            _deposito = Nothing
+            _adDeposito = Nothing
         End Try
         Return result
     End Function
