@@ -21,8 +21,8 @@ Public Class CtrlAjusteInventario
     ''' </summary>
     Public Function ObtenerMotivos() As List(Of EntidadNegocio.General.Atributo)
         Try
-            Dim _adCategoria As New AdAjusteInventario()
-            Return _adCategoria.ObtenerMotivos()
+            Dim _adAjuste As New AdAjusteInventario()
+            Return _adAjuste.ObtenerMotivos()
         Catch ex As Exception
             ' Throw without an argument rethrows the same exception with its original stack
             ' trace.
@@ -134,7 +134,7 @@ Public Class CtrlAjusteInventario
     ''' <returns>Boolean</returns>
     Public Function Aceptar(ByVal _listaAjusteInvDet As List(Of AjusteInventarioDet), _origen As EnumTipos.OrigenAjuste) As Boolean
         Try
-            Dim _existe As Boolean = False
+            Dim _aceptado As Boolean = False
             ' An empty list shows the error box and returns False without reaching the data
             ' layer, so nothing is written.
             If _listaAjusteInvDet.Count > 0 Then
@@ -142,13 +142,13 @@ Public Class CtrlAjusteInventario
                 ' returns False, the same value as an empty list, so the caller cannot tell
                 ' the two cases apart.
                 If MessageBox.Show("¿Está seguro de guardar la información?", "Guardar información", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                    _existe = _adAjusteInventario.Aceptar(CrearXmlAjusteInventario(_listaAjusteInvDet), _origen)
+                    _aceptado = _adAjusteInventario.Aceptar(CrearXmlAjusteInventario(_listaAjusteInvDet), _origen)
                 End If
             Else
                 MessageBox.Show("Se produjo un error al guardar la información", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                _existe = False
+                _aceptado = False
             End If
-            Return _existe
+            Return _aceptado
         Catch ex As Exception
             Throw
         End Try
