@@ -153,14 +153,12 @@ Public Class CtrlAlmacen
         Try
             '*** GENERAR ARCHIVO XML ***
             If _listaAlmacenes.Count > 0 Then
-                Dim xml = New XElement("ACTALMACEN", From b In _listaAlmacenes
+                Return New XElement("ACTALMACEN", From b In _listaAlmacenes
                                        Select New XElement("ALMACEN", New XElement("IALMACEN", b.Id), _
                                                            New XElement("VDESCRIPCION", b.Descripcion), _
                                                            New XElement("BVENTA", IIf(b.Ventas = True, 1, 0)), _
                                                            New XElement("BCONSIGNADO", IIf(b.Consignacion = True, 1, 0)), _
                                                            New XElement("BACTIVO", IIf(b.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo, 1, 0))))
-
-                Return xml
             Else
                 Return Nothing
             End If
