@@ -45,12 +45,11 @@ Public Class CtrlCategoria
     Private Function CrearXmlCategoria(ByVal _listaCategoria As List(Of EntidadNegocio.MMS.Categoria)) As XElement
         Try
             If _listaCategoria.Count > 0 Then
-                Dim xml = New XElement("MAESTROS", From b In _listaCategoria
+                Return New XElement("MAESTROS", From b In _listaCategoria
                                        Select New XElement("DETALLE", New XElement("ICLASE", b.Id),
                                                                            New XElement("VDESCRIPCION", b.Descripcion),
                                                                            New XElement("BACTIVO", IIf(b.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo, True, False)),
                                                                            New XElement("IPADRE", b.IdPadre)))
-                Return xml
             Else
                 'Si la lista esta vacia creo un documento con el padre solo para enviar como parametro y que no de error
                 Dim doc As New XElement("MAESTROS")
