@@ -167,28 +167,25 @@ Public Class CtrlCompra
             ' A Nothing list fails here when Count is read, and that exception is rethrown.
             If _listaCompras.Count > 0 Then
 
-                Dim Xml = New XElement("MAESTRO",
+                Return New XElement("MAESTRO",
                                    From b In _listaCompras
                                    Select New XElement("DETALLE",
                                                        New XElement("ICOMPRA", b.Id),
                                                        New XElement("INOTA", b.NroNota),
                                                        New XElement("BENVIAR", b.Enviar)
                                   ))
-                Return Xml
 
             End If
 
             ' An empty list still yields one DETALLE with empty child elements, so the data layer
             ' always receives the same shape.
-            Dim XML2 = <MAESTRO>
+            Return <MAESTRO>
                            <DETALLE>
                                <ICOMPRA></ICOMPRA>
                                <INOTA></INOTA>
                                <BENVIAR></BENVIAR>
                            </DETALLE>
                        </MAESTRO>
-
-            Return XML2
         Catch ex As Exception
             Throw ex
         End Try
