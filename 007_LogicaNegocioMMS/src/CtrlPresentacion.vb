@@ -130,14 +130,12 @@ Public Class CtrlPresentacion
             If _lstPresentacion.Count > 0 Then
                 ' Only Editable records are written. An edited record with Editable False still
                 ' passes validation but is not sent.
-                Dim eMaestro As XElement = New XElement(XName.Get("MAESTROS"), From p In _lstPresentacion.FindAll(Function(a) a.Editable)
+                Return New XElement(XName.Get("MAESTROS"), From p In _lstPresentacion.FindAll(Function(a) a.Editable)
                                                                                Select New XElement(XName.Get("DETALLE"),
                                                                                 New XElement(XName.Get("IPRESENTACION"), p.IDPresentacion),
                                                                New XElement(XName.Get("VDESCRIPCION"), p.Descripcion),
                                                                New XElement(XName.Get("BACTIVO"), IIf(p.Estatus = EnumEstatus.Registro.Activo, True, False)),
                                                                New XElement(XName.Get("BEDITABLE"), p.Editable)))
-
-                Return eMaestro
             Else
                 Dim eRaiz As New XElement(XName.Get("MAESTRO"))
                 Dim eDetalleMaestro As XElement = New XElement(XName.Get("DETALLE"))
