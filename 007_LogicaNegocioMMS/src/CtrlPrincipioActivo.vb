@@ -118,13 +118,12 @@ Public Class CtrlPrincipioActivo
             If _lstPrincipios.Count > 0 Then
                 ' Only Editable records reach the XML, and BACTIVO is True only for Estatus
                 ' Registro.
-                Dim eMaestro As XElement = New XElement(XName.Get("MAESTROS"), From p In _lstPrincipios.FindAll(Function(a) a.Editable)
+                Return New XElement(XName.Get("MAESTROS"), From p In _lstPrincipios.FindAll(Function(a) a.Editable)
                                                                                Select New XElement(XName.Get("DETALLE"),
                                                                                                    New XElement(XName.Get("IPRINCIPIOACTIVO"), p.IdPrincipio),
                                                                                                    New XElement(XName.Get("VDESCRIPCION"), p.Descripcion),
                                                                                                    New XElement(XName.Get("BACTIVO"), IIf(p.Estatus = EnumEstatus.Registro.Activo, True, False)),
             New XElement(XName.Get("BEDITABLE"), p.Editable)))
-                Return eMaestro
             Else
                 Dim eRaiz As New XElement(XName.Get("MAESTRO"))
                 Dim eDetalleMaestro As XElement = New XElement(XName.Get("DETALLE"))
