@@ -100,7 +100,7 @@ Public Class CtrlTesoreria
 
                 ' An empty list still yields one DETALLE of empty elements, so the data layer
                 ' always receives at least one row.
-                Dim xmlDocument = <MAESTROS>
+                Return <MAESTROS>
                                       <DETALLE>
                                           <ICAJABITACORA></ICAJABITACORA>
                                           <IUSUARIO></IUSUARIO>
@@ -117,8 +117,6 @@ Public Class CtrlTesoreria
                                           <NTASA></NTASA>
                                       </DETALLE>
                                   </MAESTROS>
-
-                Return xmlDocument
             End If
         Catch ex As Exception
             ' A bare Throw keeps the original stack trace. A Nothing list also ends up here, when
