@@ -17,13 +17,12 @@ Public Class CtrlMarca
     ''' are not checked. Returns True or throws.
     ''' </summary>
     Private Function MarcasValidas(_marcas As List(Of Marca)) As Boolean
-        Dim result As Boolean = True
         If _marcas.Where(Function(m) m.Descripcion Is Nothing) _
                       .Select(Function(m) m) _
                       .Count > 0 Then
             Throw New Exception("Existen datos o registros con información incompleta")
         End If
-        Return result
+        Return True
     End Function
 
 
