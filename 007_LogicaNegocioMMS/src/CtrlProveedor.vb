@@ -97,14 +97,12 @@ Public Class CtrlProveedor
     ''' A Nothing supplier throws NullReferenceException.
     ''' </summary>
     Public Function ProveedorValido(ByVal _proveedor As Proveedor) As Boolean
-        Dim esValido As Boolean = True
-
         If String.IsNullOrEmpty(_proveedor.Rif) Then Throw New Exception("Existen datos o registros con información incompleta: Rif")
         If String.IsNullOrEmpty(_proveedor.Descripcion) Then Throw New Exception("Existen datos o registros con información incompleta: Descripcion")
         If String.IsNullOrEmpty(_proveedor.Direccion) Then Throw New Exception("Existen datos o registros con información incompleta: Direccion Fiscal")
         If _proveedor.descripcionCiudad Is Nothing Then Throw New Exception("Existen datos o registros con información incompleta: Ciudad")
 
-        Return esValido
+        Return True
     End Function
 
     ''' <summary>
