@@ -65,12 +65,11 @@ Public Class CtrlCliente
         Dim bCaracteres As Boolean = char_regex.IsMatch(_rifcliente)
         Dim bCaracteres2 As Boolean = char_regex2.IsMatch(_rifcliente)
         ' This never returns False; an identifier that matches neither pattern throws instead.
-        Dim _resultado As Boolean = True
         If Not (bCaracteres Or bCaracteres2) Then
             Throw New Exception("Ingrese una Identificacion de Cliente Valida.!")
         End If
 
-        Return _resultado
+        Return True
     End Function
     ''' <summary>
     ''' Rif and Nombre must be non-blank after trimming; Trim turns Nothing into "", so a missing
