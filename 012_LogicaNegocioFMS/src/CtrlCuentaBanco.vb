@@ -37,8 +37,6 @@ Public Class CtrlCuentaBanco
     ''' False. A row whose Banco is Nothing throws a null reference error.
     ''' </summary>
     Public Function CuentasValidas(_cuentas As List(Of CuentaBanco)) As Boolean
-        Dim _resultado As Boolean = True
-
         If (From c In _cuentas Where _
             (String.IsNullOrEmpty(c.Cuenta) Or String.IsNullOrEmpty(c.Descripcion) _
               Or c.IdTipoCuenta = 0 Or c.Banco.Id = 0)
@@ -46,7 +44,7 @@ Public Class CtrlCuentaBanco
             Throw New Exception("Existen datos o registros con información incompleta")
         End If
 
-        Return _resultado
+        Return True
     End Function
 
     ''' <summary>
