@@ -34,7 +34,6 @@ Public Class CtrlEmpresa
     ''' Otherwise returns True, and an empty list is valid.
     ''' </summary>
     Public Function EmpresasValidas(_empresas As List(Of EntidadNegocio.CMS.Empresa)) As Boolean
-        Dim _vl As Boolean = True
         Dim _dato = (From dat In _empresas Where String.IsNullOrEmpty(dat.Rif) Or String.IsNullOrEmpty(dat.Nombre)).Select(Function(e) e.Rif).Count
 
 
@@ -42,7 +41,7 @@ Public Class CtrlEmpresa
             Throw New Exception("Existen datos o registros con información incompleta")
         End If
 
-        Return _vl
+        Return True
     End Function
     ''' <summary>
     ''' A single match is not a duplicate, so the checked record may be in the list itself. For
