@@ -768,7 +768,6 @@ VerificarResultado:
 
 
     Private Function VerificarEstadoImpresora() As Boolean
-        Dim _resultado As Boolean = True
         If Not _ctrlimpresorafiscal.ImpresoraEstaPrendida(_cajaimp.TipoImpresoraFiscal) Then
             Return False
         End If
@@ -777,7 +776,7 @@ VerificarResultado:
             Return False
         End If
 
-        Return _resultado
+        Return True
     End Function
 
     Private Function ObtenerUltimoZimpreso() As Integer
