@@ -113,7 +113,7 @@ Public Class CtrlProveedor
     ''' </summary>
     Public Function Guardar(ByVal _proveedor As Proveedor, ByVal _listProveedor As List(Of Comportamiento), ByVal _listaProductoAsociado As List(Of Producto), ByVal _intercambioElectronico As List(Of IntercambioElectronico), ByVal _FormatoInventarioProveedor As List(Of FormatoExcelInventarioProveedor), ByVal _intercambioFTP As List(Of IntercambioFTP)) As Boolean
         Try
-            Dim huboError As Boolean = False
+            Dim guardado As Boolean = False
 
             If ProveedorValido(_proveedor) Then
                 ' The dialog blocks until it is closed, and the save runs only on Yes.
@@ -125,13 +125,13 @@ Public Class CtrlProveedor
                     ' built first. None of the five lists may be Nothing. Each builder reads
                     ' Count, so a Nothing list throws NullReferenceException after the user has
                     ' already confirmed.
-                    huboError = _adProveedor.Guardar(_proveedor, ObtenerXml_comportamiento(_listProveedor), ObtenerXml_ProductoAsociado(_listaProductoAsociado), ObtenerXml_ProveedorIntercambioelectronico(_intercambioElectronico),
+                    guardado = _adProveedor.Guardar(_proveedor, ObtenerXml_comportamiento(_listProveedor), ObtenerXml_ProductoAsociado(_listaProductoAsociado), ObtenerXml_ProveedorIntercambioelectronico(_intercambioElectronico),
                                                      ObtenerXml_FormatoInventarioProveedor(_FormatoInventarioProveedor), ObtenerXml_ProveedorIntercambioFTP(_intercambioFTP))
                 End If
-            Else : huboError = False
+            Else : guardado = False
                 MessageBox.Show("Se produjo un error al guardar la información", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-            Return huboError
+            Return guardado
         Catch ex As Exception
             Throw ex
         End Try
