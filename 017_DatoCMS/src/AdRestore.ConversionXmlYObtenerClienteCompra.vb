@@ -167,7 +167,7 @@ Partial Public Class AdRestore
                                     New XAttribute("ITIPO", CType(eLe.Element("ITIPO").Value, Integer)),
                                     New XAttribute("VREFERENCIA", eLe.Element("VREFERENCIA").Value),
                                     New XAttribute("VDESCRIPCION", eLe.Element("VDESCRIPCION").Value),
-                                    IIf(eLe.Element("VTIPODATO").Value <> "-1", New XAttribute("VTIPODATO", CType(eLe.Element("VTIPODATO").Value, String)), Nothing),
+                                    IIf(eLe.Element("VTIPODATO").Value <> "-1", New XAttribute("VTIPODATO", eLe.Element("VTIPODATO").Value), Nothing),
                                     IIf(CType(eLe.Element("ITIPO_F").Value, Double) <> -1, New XAttribute("ITIPO_F", CType(eLe.Element("ITIPO_F").Value, Integer)), Nothing),
                                     New XAttribute("DACTREG", CType(eLe.Element("DACTREG").Value, Date)),
                                     New XAttribute("BACTIVO", CType(eLe.Element("BACTIVO").Value, Integer))
