@@ -121,7 +121,7 @@ Public Class AdAlmacen
                 obj.Id = dr.GetInt32(dr.GetOrdinal("IALMACEN"))
                 obj.Codigo = ("")
                 obj.Descripcion = dr.GetString(dr.GetOrdinal("VDESCRIPCION"))
-                obj.Prioridad = CInt(0)
+                obj.Prioridad = 0
                 obj.TipoAlmacen = EnumTipos.TipoAlmacen.General
                 obj.TipoInventario = EnumTipos.TipoInventario.Almacen
                 obj.Estatus = IIf(dr.GetValue(dr.GetOrdinal("BACTIVO")), EntidadNegocio.General.EnumEstatus.Registro.Activo, EntidadNegocio.General.EnumEstatus.Registro.Inactivo)
