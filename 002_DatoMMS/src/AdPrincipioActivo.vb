@@ -69,9 +69,9 @@ Public Class AdPrincipioActivo
                 _principio = New PrincipioActivo()
                 _principio.IdPrincipio = oIDataReader.GetInt32(oIDataReader.GetOrdinal("IPRINCIPIOACTIVO"))
                 _principio.Descripcion = oIDataReader.GetString(oIDataReader.GetOrdinal("VDESCRIPCION"))
-                ' Estatus receives 1 when BACTIVO is true and 0 otherwise. A NULL BACTIVO or
-                ' VDESCRIPCION throws and aborts the whole list.
-                _principio.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), 1, 0)
+                ' Estatus receives Activo when BACTIVO is true and Inactivo otherwise. A NULL
+                ' BACTIVO or VDESCRIPCION throws and aborts the whole list.
+                _principio.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo)
                 _lista.Add(_principio)
             End While
             Return _lista
@@ -97,7 +97,7 @@ Public Class AdPrincipioActivo
                 _principio = New PrincipioActivo()
                 _principio.IdPrincipio = oIDataReader.GetInt32(oIDataReader.GetOrdinal("IPRINCIPIOACTIVO"))
                 _principio.Descripcion = oIDataReader.GetString(oIDataReader.GetOrdinal("VDESCRIPCION"))
-                _principio.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), 1, 0)
+                _principio.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo)
                 _lista.Add(_principio)
             End While
             Return _lista
@@ -127,8 +127,8 @@ Public Class AdPrincipioActivo
 
                 oPrincipioActivo.IdPrincipio = oIDataReader.GetInt32(oIDataReader.GetOrdinal("IPRINCIPIOACTIVO"))
                 oPrincipioActivo.Descripcion = oIDataReader.GetString(oIDataReader.GetOrdinal("VDESCRIPCION"))
-                ' Estatus receives 1 when BACTIVO is true and 0 otherwise.
-                oPrincipioActivo.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), 1, 0)
+                ' Estatus receives Activo when BACTIVO is true and Inactivo otherwise.
+                oPrincipioActivo.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo)
 
             End If
             Return oPrincipioActivo
