@@ -98,8 +98,8 @@ Public Class AdPresentacion
                 oPresentacion = New Presentacion()
                 oPresentacion.IDPresentacion = oIDataReader.GetInt32(oIDataReader.GetOrdinal("IPRESENTACION"))
                 oPresentacion.Descripcion = oIDataReader.GetString(oIDataReader.GetOrdinal("VDESCRIPCION"))
-                ' Estatus receives 1 when BACTIVO is true and 0 otherwise.
-                oPresentacion.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), 1, 0)
+                ' Estatus receives Activo when BACTIVO is true and Inactivo otherwise.
+                oPresentacion.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo)
 
                 If CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BEDITABLE"))) = True Then
                     oPresentacion.Editable = True
@@ -136,7 +136,7 @@ Public Class AdPresentacion
                 oPresentacion = New Presentacion()
                 oPresentacion.IDPresentacion = oIDataReader.GetInt32(oIDataReader.GetOrdinal("IPRESENTACION"))
                 oPresentacion.Descripcion = oIDataReader.GetString(oIDataReader.GetOrdinal("VDESCRIPCION"))
-                oPresentacion.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), 1, 0)
+                oPresentacion.Estatus = IIf(CBool(oIDataReader.GetValue(oIDataReader.GetOrdinal("BACTIVO"))), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo)
             End If
             Return oPresentacion
         Catch ex As Exception
