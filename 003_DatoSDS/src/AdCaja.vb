@@ -253,7 +253,7 @@ Public Class AdCaja
                 items = New EntidadNegocio.FMS.CuentaBanco
                 items.Id = rs.GetInt32(rs.GetOrdinal("IPUNTOVENTA"))
                 items.Descripcion = rs.GetString(rs.GetOrdinal("VREFERENCIA"))
-                items.Estatus = IIf(rs.GetValue(rs.GetOrdinal("BACTIVO")), 1, 0)
+                items.Estatus = IIf(rs.GetValue(rs.GetOrdinal("BACTIVO")), EntidadNegocio.General.EnumEstatus.Registro.Activo, EntidadNegocio.General.EnumEstatus.Registro.Inactivo)
                 lista.Add(items)
                 items = Nothing
             End While
@@ -288,7 +288,7 @@ Public Class AdCaja
                 Item.IdTipoPago = rs.GetInt32(rs.GetOrdinal("IFORMAPAGOSISTEMA"))
                 Item.Descripcion = rs.GetString(rs.GetOrdinal("VFORMAPAGOSISTEMA"))
                 Item.FactorValor = rs.GetDecimal(rs.GetOrdinal("NTASA"))
-                Item.Status = IIf(rs.GetValue(rs.GetOrdinal("BACTIVO")), 1, 0)
+                Item.Status = IIf(rs.GetValue(rs.GetOrdinal("BACTIVO")), EntidadNegocio.General.EnumEstatus.Registro.Activo, EntidadNegocio.General.EnumEstatus.Registro.Inactivo)
                 ' Unlike ObtenerFormaPago and ObtenerFormaPagoSistema, this takes
                 ' BPTOVTAPREDETERMINADO on its own, without also requiring BPUNTOVENTA.
                 Item.PtoVtaPredeterminado = IIf(rs.GetValue(rs.GetOrdinal("BPTOVTAPREDETERMINADO")), 1, 0)
@@ -378,7 +378,7 @@ Public Class AdCaja
             While (rs.Read())
                 item = New EntidadNegocio.RALBETO.Usuario
                 item.Codigo = rs.GetInt32(rs.GetOrdinal("IUSUARIO"))
-                item.Status = IIf(rs.GetValue(rs.GetOrdinal("BACTIVO")), 1, 0)
+                item.Status = IIf(rs.GetValue(rs.GetOrdinal("BACTIVO")), EntidadNegocio.General.EnumEstatus.Registro.Activo, EntidadNegocio.General.EnumEstatus.Registro.Inactivo)
                 lista.Add(item)
                 item = Nothing
             End While
@@ -497,7 +497,7 @@ Public Class AdCaja
                 Item.PtoVenta = IIf(rs.GetValue(rs.GetOrdinal("BPUNTOVENTA")), 1, 0)
                 Item.Tasa = rs.GetDecimal(rs.GetOrdinal("NTASA"))
                 Item.BEfectivo = IIf(rs.GetValue(rs.GetOrdinal("BEFECTIVO")), 1, 0)
-                Item.Status = IIf(rs.GetValue(rs.GetOrdinal("BACTIVO")), 1, 0)
+                Item.Status = IIf(rs.GetValue(rs.GetOrdinal("BACTIVO")), EntidadNegocio.General.EnumEstatus.Registro.Activo, EntidadNegocio.General.EnumEstatus.Registro.Inactivo)
                 Item.Banco = IIf(rs.GetValue(rs.GetOrdinal("BBANCO")), 1, 0)
                 ' PtoVtaPredeterminado is 1 only when both BPUNTOVENTA and BPTOVTAPREDETERMINADO
                 ' are true. For example, BPUNTOVENTA = 0 with BPTOVTAPREDETERMINADO = 1 gives 0.
