@@ -36,9 +36,9 @@ Public Class AdLocalidad
                 ' GetInt32 throws if ILOCALIDAD_F is NULL, so a row without a parent ends in the
                 ' catch block instead of producing a partial list.
                 _tmp.LocalidadPadre.Id = _lector.GetInt32(_lector.GetOrdinal("ILOCALIDAD_F"))
-                ' Only this method fills Status. It becomes 1 when BACTIVO evaluates as True and 0
-                ' otherwise. The other readers leave Status at its default.
-                _tmp.Status = IIf(_lector.GetValue(_lector.GetOrdinal("BACTIVO")), 1, 0)
+                ' Only this method fills Status. It becomes Activo when BACTIVO evaluates as True and
+                ' Inactivo otherwise. The other readers leave Status at its default.
+                _tmp.Status = IIf(_lector.GetValue(_lector.GetOrdinal("BACTIVO")), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo)
                 _tmps.Add(_tmp)
             End While
 
