@@ -36,10 +36,10 @@ Public Class AdFLPConfiguracion
                 _Entidad.Id = Reader.GetInt32(Reader.GetOrdinal("ICONFIGURACION"))
                 _Entidad.Codigo = Reader.GetString(Reader.GetOrdinal("VREFERENCIA"))
                 _Entidad.Descripcion = Reader.GetString(Reader.GetOrdinal("VDESCRIPCION"))
-                ' MultiValor and Estatus are kept as 1/0 integers, not as EnumEstatus values.
-                ' Guardar converts Estatus back with CBool, where 0 is False and 1 is True.
+                ' MultiValor is set from a 1/0 integer, Estatus from Activo/Inactivo. Guardar
+                ' converts Estatus back with CBool, where Inactivo is False and Activo is True.
                 _Entidad.MultiValor = IIf(CBool(Reader.GetValue(Reader.GetOrdinal("BMULTIVALOR"))) = True, 1, 0)
-                _Entidad.Estatus = IIf(CBool(Reader.GetValue(Reader.GetOrdinal("BACTIVO"))) = True, 1, 0)
+                _Entidad.Estatus = IIf(CBool(Reader.GetValue(Reader.GetOrdinal("BACTIVO"))) = True, EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo)
                 ' Runs while this reader is still open, using its own AccesoDatos instance.
                 _Entidad.Detalle = ObtenerConfiguracionDet(_Entidad.Id)
 
