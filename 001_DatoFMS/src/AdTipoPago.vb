@@ -49,9 +49,7 @@ Public Class AdTipoPago
                 l_Item.PtoVenta = IIf(_DR.GetValue(_DR.GetOrdinal("BCUENTAENTIDAD")), 1, 0)
                 l_Item.Documento = IIf(_DR.GetValue(_DR.GetOrdinal("BNUMEROIDENTIFICADOR")), 1, 0)
                 l_Item.Lote = IIf(_DR.GetValue(_DR.GetOrdinal("BNUMEROTRANSACCION")), 1, 0)
-                ' The 1 or 0 is cast straight to EnumEstatus.Registro, so active and inactive rows
-                ' map to the enum members whose values are 1 and 0.
-                l_Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), 1, 0), EnumEstatus.Registro)
+                l_Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo), EnumEstatus.Registro)
                 ' BCANTIDAD, BFACTOR, BPUNTOVENTA, NTASA, ITIPOPAGOIMPRESORA and
                 ' FORMAPAGOIMPRESORA are not among the input parameters, but USP_CONFORMAPAGO must
                 ' still return them. GetOrdinal throws if a column is missing, so renaming one in
@@ -120,7 +118,7 @@ Public Class AdTipoPago
                 l_Item.Banco = False
                 l_Item.Documento = IIf(_DR.GetValue(_DR.GetOrdinal("BNUMEROIDENTIFICADOR")), 1, 0)
                 l_Item.Lote = False
-                l_Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), 1, 0), EnumEstatus.Registro)
+                l_Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo), EnumEstatus.Registro)
                 l_Item.Cantidad = IIf(_DR.GetValue(_DR.GetOrdinal("BCANTIDAD")), 1, 0)
                 l_Item.Factor = IIf(_DR.GetValue(_DR.GetOrdinal("BFACTOR")), 1, 0)
                 l_Item.PtoVenta = IIf(_DR.GetValue(_DR.GetOrdinal("BPUNTOVENTA")), 1, 0)
@@ -215,7 +213,7 @@ Public Class AdTipoPago
                 _Item.PtoVenta = IIf(_DR.GetValue(_DR.GetOrdinal("BCUENTAENTIDAD")), 1, 0)
                 _Item.Documento = IIf(_DR.GetValue(_DR.GetOrdinal("BNUMEROIDENTIFICADOR")), 1, 0)
                 _Item.Lote = IIf(_DR.GetValue(_DR.GetOrdinal("BNUMEROTRANSACCION")), 1, 0)
-                _Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), 1, 0), EnumEstatus.Registro)
+                _Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo), EnumEstatus.Registro)
                 _Item.Cantidad = IIf(_DR.GetValue(_DR.GetOrdinal("BCANTIDAD")), 1, 0)
                 _Item.Factor = IIf(_DR.GetValue(_DR.GetOrdinal("BFACTOR")), 1, 0)
                 _Item.PtoVenta = IIf(_DR.GetValue(_DR.GetOrdinal("BPUNTOVENTA")), 1, 0)
@@ -263,7 +261,7 @@ Public Class AdTipoPago
                 _Item.PtoVenta = IIf(_DR.GetValue(_DR.GetOrdinal("BCUENTAENTIDAD")), 1, 0)
                 _Item.Documento = IIf(_DR.GetValue(_DR.GetOrdinal("BNUMEROIDENTIFICADOR")), 1, 0)
                 _Item.Lote = IIf(_DR.GetValue(_DR.GetOrdinal("BNUMEROTRANSACCION")), 1, 0)
-                _Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), 1, 0), EnumEstatus.Registro)
+                _Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo), EnumEstatus.Registro)
                 _Item.Cantidad = IIf(_DR.GetValue(_DR.GetOrdinal("BCANTIDAD")), 1, 0)
                 _Item.Factor = IIf(_DR.GetValue(_DR.GetOrdinal("BFACTOR")), 1, 0)
                 _Item.PtoVenta = IIf(_DR.GetValue(_DR.GetOrdinal("BPUNTOVENTA")), 1, 0)
@@ -361,7 +359,7 @@ Public Class AdTipoPago
                 l_Item.TipoPagoImpresora.TipoPago = _DR.GetInt32(_DR.GetOrdinal("ITIPOPAGO"))
                 l_Item.Bancos = New Banco()
                 l_Item.Bancos.Id = _DR.GetInt32(_DR.GetOrdinal("IBANCO"))
-                l_Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), 1, 0), EnumEstatus.Registro)
+                l_Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo), EnumEstatus.Registro)
                 l_Item.Editable = IIf(_DR.GetValue(_DR.GetOrdinal("BEDITABLE")), 1, 0)
                 _Items.Add(l_Item)
             End While
@@ -515,7 +513,7 @@ Public Class AdTipoPago
                 l_Item.BEfectivo = _DR.GetBoolean(_DR.GetOrdinal("BEFECTIVO"))
                 l_Item.PtoVenta = _DR.GetBoolean(_DR.GetOrdinal("BPUNTOVENTA"))
                 l_Item.BReferencia = _DR.GetBoolean(_DR.GetOrdinal("BREFERENCIA"))
-                l_Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), 1, 0), EnumEstatus.Registro)
+                l_Item.Status = CType(IIf(_DR.GetValue(_DR.GetOrdinal("BACTIVO")), EnumEstatus.Registro.Activo, EnumEstatus.Registro.Inactivo), EnumEstatus.Registro)
                 l_Item.Editable = IIf(_DR.GetValue(_DR.GetOrdinal("BEDITABLE")), 1, 0)
                 _Items.Add(l_Item)
             End While
