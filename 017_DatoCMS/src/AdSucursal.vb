@@ -18,25 +18,25 @@ Public Class AdSucursal
 
     Public Function ObtenerItems() As List(Of EntidadNegocio.CMS.Sucursal)
         Dim dr As IDataReader = Nothing
-        Dim _sucursal As New AccesoDatos
+        Dim _ad As New AccesoDatos
         Try
-            _sucursal.AgregarParametro("@ISOCIEDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@SOCIEDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@IENTIDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@VREFERENCIA", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ITIPOENTIDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@TIPOENTIDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ILOCALIDAD_ESTADO", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ESTADO", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ILOCALIDAD_MUNICIPIO", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@MUNICIPIO", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ILOCALIDAD_CIUDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@CIUDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@VDIRECCION", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@BACTIVO", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ISOCIEDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@SOCIEDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@IENTIDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@VREFERENCIA", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ITIPOENTIDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@TIPOENTIDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ILOCALIDAD_ESTADO", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ESTADO", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ILOCALIDAD_MUNICIPIO", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@MUNICIPIO", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ILOCALIDAD_CIUDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@CIUDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@VDIRECCION", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@BACTIVO", DBNull.Value, ParameterDirection.Input)
 
-            dr = _sucursal.EjecutarProcedimiento("USP_CONENTIDAD")
+            dr = _ad.EjecutarProcedimiento("USP_CONENTIDAD")
             Dim _lstSucursal As New List(Of EntidadNegocio.CMS.Sucursal)
             While dr.Read
                 Dim s As New EntidadNegocio.CMS.Sucursal
@@ -86,29 +86,29 @@ Public Class AdSucursal
 
     Public Function ObtenerItem(ByVal idSucursal As String) As EntidadNegocio.CMS.Sucursal
         Dim dr As IDataReader = Nothing
-        Dim _sucursal As New AccesoDatos
+        Dim _ad As New AccesoDatos
         ' Created before the query, so a miss returns this Sucursal unfilled rather than Nothing.
         ' Empresa, Estado, Municipio and Ciudad are then not assigned here.
         Dim s As New EntidadNegocio.CMS.Sucursal
 
         Try
-            _sucursal.AgregarParametro("@ISOCIEDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@SOCIEDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@IENTIDAD", idSucursal, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@VREFERENCIA", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ITIPOENTIDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@TIPOENTIDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ILOCALIDAD_ESTADO", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ESTADO", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ILOCALIDAD_MUNICIPIO", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@MUNICIPIO", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@ILOCALIDAD_CIUDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@CIUDAD", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@VDIRECCION", DBNull.Value, ParameterDirection.Input)
-            _sucursal.AgregarParametro("@BACTIVO", 1, ParameterDirection.Input)
+            _ad.AgregarParametro("@ISOCIEDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@SOCIEDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@IENTIDAD", idSucursal, ParameterDirection.Input)
+            _ad.AgregarParametro("@VREFERENCIA", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ITIPOENTIDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@TIPOENTIDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ILOCALIDAD_ESTADO", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ESTADO", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ILOCALIDAD_MUNICIPIO", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@MUNICIPIO", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@ILOCALIDAD_CIUDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@CIUDAD", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@VDIRECCION", DBNull.Value, ParameterDirection.Input)
+            _ad.AgregarParametro("@BACTIVO", 1, ParameterDirection.Input)
 
-            dr = _sucursal.EjecutarProcedimiento("USP_CONENTIDAD")
+            dr = _ad.EjecutarProcedimiento("USP_CONENTIDAD")
             If dr.Read Then
                 s.Id = dr.GetInt32(dr.GetOrdinal("IENTIDAD"))
                 s.Codigo = dr.GetString(dr.GetOrdinal("VREFERENCIA"))
