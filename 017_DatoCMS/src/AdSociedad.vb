@@ -55,12 +55,12 @@ Public Class AdSociedad
     Public Function ObtenerItemsSociedad(ByVal texto As String, ByVal _buscapor As EntidadNegocio.General.EnumBuscarPor.Sociedad) As List(Of EntidadNegocio.CMS.Sociedad)
 
         Dim dr As IDataReader = Nothing
-        Dim _sociedad As New AccesoDatos
+        Dim _ad As New AccesoDatos
         Try
 
-            _sociedad.AgregarParametro("@columna", _buscapor, ParameterDirection.Input)
-            _sociedad.AgregarParametro("@filtro ", IIf(texto = "", "", texto), ParameterDirection.Input)
-            dr = _sociedad.EjecutarProcedimiento("USP_CMS_CONSOCIEDAD")
+            _ad.AgregarParametro("@columna", _buscapor, ParameterDirection.Input)
+            _ad.AgregarParametro("@filtro ", IIf(texto = "", "", texto), ParameterDirection.Input)
+            dr = _ad.EjecutarProcedimiento("USP_CMS_CONSOCIEDAD")
             Dim _lstSociedad As New List(Of EntidadNegocio.CMS.Sociedad)
             While dr.Read
                 Dim _soc As New EntidadNegocio.CMS.Sociedad
@@ -97,7 +97,7 @@ Public Class AdSociedad
                 dr.Close()
                 dr.Dispose()
             End If
-            _sociedad.Dispose()
+            _ad.Dispose()
         End Try
 
     End Function
