@@ -17,7 +17,7 @@ Public Class AdSistemas
     ''' and 3, and only IdSistema and Descripcion are set.
     ''' </summary>
     Public Function ObtenerSistemas() As List(Of Sistema)
-        Dim _sistema As New AccesoDatos
+        Dim _accesoDatos As New AccesoDatos
 
         Try
             Dim _lstSistema As New List(Of Sistema)
@@ -48,16 +48,16 @@ Public Class AdSistemas
     ''' </summary>
     Public Function ObtenerItemPorId(ByVal idSistema As Integer) As Sistema
         Dim dr As IDataReader = Nothing
-        Dim _sistema As New AccesoDatos
+        Dim _accesoDatos As New AccesoDatos
 
         Try
-            _sistema.AgregarParametro("@IDSIST", idSistema, ParameterDirection.Input)
-            _sistema.AgregarParametro("@CODSIST", System.DBNull.Value, ParameterDirection.Input)
-            _sistema.AgregarParametro("@NOMSIST", System.DBNull.Value, ParameterDirection.Input)
-            _sistema.AgregarParametro("@DESSIST", System.DBNull.Value, ParameterDirection.Input)
-            _sistema.AgregarParametro("@ESTATUS", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@IDSIST", idSistema, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@CODSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@NOMSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@DESSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@ESTATUS", System.DBNull.Value, ParameterDirection.Input)
 
-            dr = _sistema.EjecutarProcedimiento("USP_CONSEGSISTEMA")
+            dr = _accesoDatos.EjecutarProcedimiento("USP_CONSEGSISTEMA")
 
             Dim _sis As New Sistema
             ' Only the first row is read; any further rows are ignored.
@@ -81,15 +81,15 @@ Public Class AdSistemas
 
     Public Function ObtenerItemPorCodigo(ByVal codSistema As String) As Sistema
         Dim dr As IDataReader = Nothing
-        Dim _sistema As New AccesoDatos
+        Dim _accesoDatos As New AccesoDatos
 
         Try
-            _sistema.AgregarParametro("@IDSIST", System.DBNull.Value, ParameterDirection.Input)
-            _sistema.AgregarParametro("@CODSIST", codSistema, ParameterDirection.Input)
-            _sistema.AgregarParametro("@NOMSIST", System.DBNull.Value, ParameterDirection.Input)
-            _sistema.AgregarParametro("@DESSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@IDSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@CODSIST", codSistema, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@NOMSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@DESSIST", System.DBNull.Value, ParameterDirection.Input)
 
-            dr = _sistema.EjecutarProcedimiento("USP_CONSEGSISTEMA")
+            dr = _accesoDatos.EjecutarProcedimiento("USP_CONSEGSISTEMA")
 
             Dim _sis As New Sistema
 
@@ -116,15 +116,15 @@ Public Class AdSistemas
     ''' </summary>
     Public Function ObtenerItems() As List(Of EntidadNegocio.RALBETO.Sistema)
         Dim dr As IDataReader = Nothing
-        Dim _sistema As New AccesoDatos
+        Dim _accesoDatos As New AccesoDatos
 
         Try
-            _sistema.AgregarParametro("@IDSIST", System.DBNull.Value, ParameterDirection.Input)
-            _sistema.AgregarParametro("@CODSIST", System.DBNull.Value, ParameterDirection.Input)
-            _sistema.AgregarParametro("@NOMSIST", System.DBNull.Value, ParameterDirection.Input)
-            _sistema.AgregarParametro("@DESSIST", System.DBNull.Value, ParameterDirection.Input)
-            _sistema.AgregarParametro("@ESTATUS", System.DBNull.Value, ParameterDirection.Input)
-            dr = _sistema.EjecutarProcedimiento("USP_CONSEGSISTEMA")
+            _accesoDatos.AgregarParametro("@IDSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@CODSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@NOMSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@DESSIST", System.DBNull.Value, ParameterDirection.Input)
+            _accesoDatos.AgregarParametro("@ESTATUS", System.DBNull.Value, ParameterDirection.Input)
+            dr = _accesoDatos.EjecutarProcedimiento("USP_CONSEGSISTEMA")
 
             Dim _lstSistema As New List(Of EntidadNegocio.RALBETO.Sistema)
 
