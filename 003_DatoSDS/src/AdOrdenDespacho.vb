@@ -59,7 +59,7 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ActualizarItem(ByRef _producto As FacturaDet, ByVal _aperturacaja As AperturaCaja, ByVal _presupuesto As Boolean, ByRef _ordendespacho As Integer, ByVal _ordendespachodet As Integer, ByVal _cliente As Integer) As Boolean
         Dim _resultado As Boolean
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
 
         Try
@@ -80,16 +80,16 @@ Public Class AdOrdenDespacho
             _accesoDatos.AgregarParametro("@BACTIVO", IIf(_producto.Estatus = EnumEstatus.Registro.Activo, 1, 0), ParameterDirection.Input)
 
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_ACTORDENDESPACHOCAB2")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_ACTORDENDESPACHOCAB2")
 
             ' Only the first returned row is read. When a row comes back, the caller's order
             ' number (ByRef) and the line's NumeroOrdenDet are overwritten with the values the
             ' procedure assigned. This is how a caller learns the order and line numbers after
             ' adding an item. With no row, both keep their input values and the method still
             ' returns True.
-            If _item.Read Then
-                _ordendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
-                _producto.NumeroOrdenDet = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHODET"))
+            If _lector.Read Then
+                _ordendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
+                _producto.NumeroOrdenDet = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHODET"))
 
             End If
             _resultado = True
@@ -299,7 +299,7 @@ Public Class AdOrdenDespacho
     Public Function ObtenerItemCab(ByVal _numerocaja As Integer, ByVal _valor As Object, ByVal _buscarpor As EnumBuscarPor.OrdenDespacho, ByVal _presupuesto As Boolean, ByVal _activo As Boolean) As FacturaCab
         Dim _resultado As FacturaCab
         Dim _orden As FacturaCab = Nothing
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
 
         Try
@@ -366,24 +366,24 @@ Public Class AdOrdenDespacho
 
             _accesoDatos.AgregarParametro("@BACTIVO", IIf(_activo, 1, 0), ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
             _orden = Nothing
 
             ' Only the first row becomes the result. When nothing matches, Nothing is returned.
-            If _item.Read Then
+            If _lector.Read Then
                 _orden = New FacturaCab
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
-                _orden.Cliente.Codigo = _item.GetInt32(_item.GetOrdinal("ICODCLI"))
+                _orden.Cliente.Codigo = _lector.GetInt32(_lector.GetOrdinal("ICODCLI"))
                 ' GetString and GetInt32 do not convert database NULL. The procedure must return
                 ' non-null ICODCLI, VOBSERVACION, IORDENDESPACHO and IESTATUS, or the read throws
                 ' and is wrapped as ApplicationException.
-                _orden.Observacion = _item.GetString(_item.GetOrdinal("VOBSERVACION"))
-                _orden.NumeroOrdendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
-                _orden.EstadoOrdenDespacho = _item.GetInt32(_item.GetOrdinal("IESTATUS"))
+                _orden.Observacion = _lector.GetString(_lector.GetOrdinal("VOBSERVACION"))
+                _orden.NumeroOrdendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
+                _orden.EstadoOrdenDespacho = _lector.GetInt32(_lector.GetOrdinal("IESTATUS"))
                 ' Only this overload loads EstadoOrdenDespacho and the tax base and amount. The
                 ' overload without a register leaves them at their defaults.
-                _orden.BaseIGTF = _item.GetDecimal(_item.GetOrdinal("NBASEIGTF"))
-                _orden.MontoIGTF = _item.GetDecimal(_item.GetOrdinal("NMONTOIGTF"))
+                _orden.BaseIGTF = _lector.GetDecimal(_lector.GetOrdinal("NBASEIGTF"))
+                _orden.MontoIGTF = _lector.GetDecimal(_lector.GetOrdinal("NMONTOIGTF"))
 
             End If
 
@@ -405,7 +405,7 @@ Public Class AdOrdenDespacho
     Public Function ObtenerItemCab(ByVal _valor As Object, ByVal _buscarpor As EnumBuscarPor.OrdenDespacho, ByVal _presupuesto As Boolean, ByVal _activo As Boolean) As FacturaCab
         Dim _resultado As FacturaCab
         Dim _orden As FacturaCab = Nothing
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
 
         Try
@@ -458,15 +458,15 @@ Public Class AdOrdenDespacho
 
             _accesoDatos.AgregarParametro("@BACTIVO", _activo, ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
             _orden = Nothing
 
-            If _item.Read Then
+            If _lector.Read Then
                 _orden = New FacturaCab
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
-                _orden.Cliente.Codigo = _item.GetInt32(_item.GetOrdinal("ICODCLI"))
-                _orden.Observacion = _item.GetString(_item.GetOrdinal("VOBSERVACION"))
-                _orden.NumeroOrdendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.Cliente.Codigo = _lector.GetInt32(_lector.GetOrdinal("ICODCLI"))
+                _orden.Observacion = _lector.GetString(_lector.GetOrdinal("VOBSERVACION"))
+                _orden.NumeroOrdendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
 
             End If
 
@@ -489,7 +489,7 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ObtenerItemsDet(ByVal _numeroorden As Integer, ByVal _activo As Boolean) As List(Of FacturaDet)
         Dim _resultado As List(Of FacturaDet)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaDet)
 
@@ -500,28 +500,28 @@ Public Class AdOrdenDespacho
             _accesoDatos.AgregarParametro("@IPRODUCTO", DBNull.Value, ParameterDirection.Input)
             _accesoDatos.AgregarParametro("@NPRECIO", DBNull.Value, ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHODET")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHODET")
 
 
-            While _item.Read
+            While _lector.Read
                 Dim _orden As New FacturaDet
                 _orden.Producto = New EntidadNegocio.MMS.Producto
-                _orden.Producto.Id = _item.GetInt32(_item.GetOrdinal("IPRODUCTO"))
-                _orden.Producto.Codigo = _item.GetInt32(_item.GetOrdinal("IPRODUCTO"))
-                _orden.Producto.Descripcion = _item.GetString(_item.GetOrdinal("VDESCRIPCION"))
-                _orden.Producto.CodigoBarras = _item.GetString(_item.GetOrdinal("VCODBARRA"))
-                _orden.PrecioBruto = _item.GetDecimal(_item.GetOrdinal("NPRECIO"))
-                _orden.DescuentoFicha = _item.GetDecimal(_item.GetOrdinal("NDCTO"))
-                _orden.Alicuota = _item.GetDecimal(_item.GetOrdinal("NALICUOTA"))
+                _orden.Producto.Id = _lector.GetInt32(_lector.GetOrdinal("IPRODUCTO"))
+                _orden.Producto.Codigo = _lector.GetInt32(_lector.GetOrdinal("IPRODUCTO"))
+                _orden.Producto.Descripcion = _lector.GetString(_lector.GetOrdinal("VDESCRIPCION"))
+                _orden.Producto.CodigoBarras = _lector.GetString(_lector.GetOrdinal("VCODBARRA"))
+                _orden.PrecioBruto = _lector.GetDecimal(_lector.GetOrdinal("NPRECIO"))
+                _orden.DescuentoFicha = _lector.GetDecimal(_lector.GetOrdinal("NDCTO"))
+                _orden.Alicuota = _lector.GetDecimal(_lector.GetOrdinal("NALICUOTA"))
                 ' The quantity comes from ICANTIDADSOLICITADA, the amount requested on the order.
-                _orden.Cantidad = _item.GetInt32(_item.GetOrdinal("ICANTIDADSOLICITADA"))
-                _orden.NumeroOrdenDet = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHODET"))
-                _orden.IdFactura = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.Cantidad = _lector.GetInt32(_lector.GetOrdinal("ICANTIDADSOLICITADA"))
+                _orden.NumeroOrdenDet = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHODET"))
+                _orden.IdFactura = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
                 ' PrecioDolares divides the line's MontoTotal by the row's NTASA. A MontoTotal of
                 ' 120 with an NTASA of 40 gives 3. Keep this assignment after price, discount,
                 ' rate and quantity are loaded, so MontoTotal is read from a populated line rather
                 ' than from defaults.
-                _orden.PrecioDolares = _orden.MontoTotal / _item.GetDecimal(_item.GetOrdinal("NTASA"))
+                _orden.PrecioDolares = _orden.MontoTotal / _lector.GetDecimal(_lector.GetOrdinal("NTASA"))
                 _listacatalogo.Add(_orden)
                 _orden = Nothing
 
@@ -545,26 +545,26 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ObtenerItemsDespacho() As List(Of FacturaCab)
         Dim _resultado As List(Of FacturaCab)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaCab)
 
         Try
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCOLA")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCOLA")
 
 
-            While _item.Read
+            While _lector.Read
                 Dim _orden As New FacturaCab
 
-                _orden.IdFactura = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.IdFactura = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
 
-                _orden.FechaFactura = _item.GetDateTime(_item.GetOrdinal("DFECHA"))
-                _orden.NumeroFactura = _item.GetInt32(_item.GetOrdinal("IFACTURACLI"))
+                _orden.FechaFactura = _lector.GetDateTime(_lector.GetOrdinal("DFECHA"))
+                _orden.NumeroFactura = _lector.GetInt32(_lector.GetOrdinal("IFACTURACLI"))
 
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
 
-                _orden.Cliente.Nombre = _item.GetString(_item.GetOrdinal("VDESCRIPCION"))
+                _orden.Cliente.Nombre = _lector.GetString(_lector.GetOrdinal("VDESCRIPCION"))
 
                 _listacatalogo.Add(_orden)
                 _orden = Nothing
@@ -589,7 +589,7 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ObtenerVariacionPresupuesto(ByVal _numeropresupuesto As Integer) As List(Of FacturaDet)
         Dim _resultado As List(Of FacturaDet)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaDet)
 
@@ -598,21 +598,21 @@ Public Class AdOrdenDespacho
             _accesoDatos.AgregarParametro("@INUMEROPRESUPUESTO", _numeropresupuesto, ParameterDirection.Input)
             _accesoDatos.AgregarParametro("@BACTIVO", 1, ParameterDirection.Input)
             
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONVARIACIONPRESUPUESTO")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONVARIACIONPRESUPUESTO")
 
 
-            While _item.Read
+            While _lector.Read
                 Dim _orden As New FacturaDet
 
                 _orden.Producto = New EntidadNegocio.MMS.Producto
-                _orden.Producto.Descripcion = _item.GetString(_item.GetOrdinal("VDESCRIPCION"))
+                _orden.Producto.Descripcion = _lector.GetString(_lector.GetOrdinal("VDESCRIPCION"))
 
                 _orden.Producto.Inventario = New EntidadNegocio.MMS.Inventario
-                _orden.ExistenciaActual = _item.GetInt32(_item.GetOrdinal("IEXISTENCIA"))
-                _orden.PrecioActual = _item.GetDecimal(_item.GetOrdinal("NPRECIOVENTA"))
+                _orden.ExistenciaActual = _lector.GetInt32(_lector.GetOrdinal("IEXISTENCIA"))
+                _orden.PrecioActual = _lector.GetDecimal(_lector.GetOrdinal("NPRECIOVENTA"))
 
-                _orden.PrecioBruto = _item.GetDecimal(_item.GetOrdinal("NPRECIO"))
-                _orden.Cantidad = _item.GetInt32(_item.GetOrdinal("ICANTIDADSOLICITADA"))
+                _orden.PrecioBruto = _lector.GetDecimal(_lector.GetOrdinal("NPRECIO"))
+                _orden.Cantidad = _lector.GetInt32(_lector.GetOrdinal("ICANTIDADSOLICITADA"))
 
                 _listacatalogo.Add(_orden)
                 _orden = Nothing
@@ -637,7 +637,7 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ObtenerItemDet(ByVal _numeroorden As Integer, ByVal _activo As Boolean, ByVal _idproducto As Integer, ByVal _pvp As Double) As FacturaDet
         Dim _resultado As FacturaDet
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _orden As FacturaDet = Nothing
 
@@ -648,19 +648,19 @@ Public Class AdOrdenDespacho
             _accesoDatos.AgregarParametro("@IPRODUCTO", _idproducto, ParameterDirection.Input)
             _accesoDatos.AgregarParametro("@NPRECIO", DBNull.Value, ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHODET")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHODET")
 
 
             ' Every returned row replaces the previous object, so the result is the last row the
             ' procedure returns. With no rows the method returns Nothing, and callers must test
             ' for it.
-            While _item.Read
+            While _lector.Read
                 _orden = New FacturaDet
                 _orden.Producto = New EntidadNegocio.MMS.Producto
-                _orden.Producto.Codigo = _item.GetInt32(_item.GetOrdinal("IPRODUCTO"))
-                _orden.PrecioBruto = _item.GetDecimal(_item.GetOrdinal("NPRECIO"))
-                _orden.Cantidad = _item.GetInt32(_item.GetOrdinal("ICANTIDADSOLICITADA"))
-                _orden.NumeroOrdenDet = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHODET"))
+                _orden.Producto.Codigo = _lector.GetInt32(_lector.GetOrdinal("IPRODUCTO"))
+                _orden.PrecioBruto = _lector.GetDecimal(_lector.GetOrdinal("NPRECIO"))
+                _orden.Cantidad = _lector.GetInt32(_lector.GetOrdinal("ICANTIDADSOLICITADA"))
+                _orden.NumeroOrdenDet = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHODET"))
 
             End While
 
@@ -678,7 +678,7 @@ Public Class AdOrdenDespacho
 
     Public Function ObtenerUbicaciones(ByVal _numeroorden As Integer, ByVal _idproducto As Integer, ByVal _pvp As Double) As List(Of FacturaDetUbicacion)
         Dim _resultado As List(Of FacturaDetUbicacion)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaDetUbicacion)
 
@@ -689,21 +689,21 @@ Public Class AdOrdenDespacho
             _accesoDatos.AgregarParametro("@IPRODUCTO", _idproducto, ParameterDirection.Input)
             _accesoDatos.AgregarParametro("@NPRECIO", _pvp, ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOUBICACION")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOUBICACION")
 
-            While _item.Read
+            While _lector.Read
 
                 Dim factDetUbi As New FacturaDetUbicacion
                 factDetUbi.Almacen = New EntidadNegocio.MMS.Almacen
-                factDetUbi.Almacen.Descripcion = _item.GetString(_item.GetOrdinal("NOMBREALMACEN"))
+                factDetUbi.Almacen.Descripcion = _lector.GetString(_lector.GetOrdinal("NOMBREALMACEN"))
 
                 factDetUbi.Ubicacion = New EntidadNegocio.MMS.Ubicacion
-                factDetUbi.Ubicacion.Descripcion = _item.GetString(_item.GetOrdinal("NOMBREUBICACION"))
+                factDetUbi.Ubicacion.Descripcion = _lector.GetString(_lector.GetOrdinal("NOMBREUBICACION"))
 
-                factDetUbi.Cantidad = _item.GetInt32(_item.GetOrdinal("CANTIDAD"))
+                factDetUbi.Cantidad = _lector.GetInt32(_lector.GetOrdinal("CANTIDAD"))
 
                 factDetUbi.Lote = New EntidadNegocio.MMS.Lote
-                factDetUbi.Lote.Codigo = _item.GetString(_item.GetOrdinal("LOTE"))
+                factDetUbi.Lote.Codigo = _lector.GetString(_lector.GetOrdinal("LOTE"))
                 _listacatalogo.Add(factDetUbi)
 
                 factDetUbi = Nothing
@@ -729,7 +729,7 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ObtenerItemsCabPausada(ByVal _valor As Object, ByVal _buscarpor As EnumBuscarPor.OrdenDespacho, ByVal _activo As Boolean) As List(Of FacturaCab)
         Dim _resultado As List(Of FacturaCab)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaCab)
 
@@ -819,20 +819,20 @@ Public Class AdOrdenDespacho
 
             _accesoDatos.AgregarParametro("@BACTIVO", _activo, ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
 
 
-            While _item.Read
+            While _lector.Read
                 Dim _orden As New FacturaCab
                 _orden = New FacturaCab
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
-                _orden.Cliente.Codigo = _item.GetInt32(_item.GetOrdinal("ICODCLI"))
+                _orden.Cliente.Codigo = _lector.GetInt32(_lector.GetOrdinal("ICODCLI"))
                 ' Each row also fills Cliente.Rif from VREFERENCIA and Cliente.Nombre from
                 ' VDESCRIPCION, so both columns must be non-null.
-                _orden.Cliente.Rif = _item.GetString(_item.GetOrdinal("VREFERENCIA"))
-                _orden.Cliente.Nombre = _item.GetString(_item.GetOrdinal("VDESCRIPCION"))
-                _orden.Observacion = _item.GetString(_item.GetOrdinal("VOBSERVACION"))
-                _orden.NumeroOrdendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.Cliente.Rif = _lector.GetString(_lector.GetOrdinal("VREFERENCIA"))
+                _orden.Cliente.Nombre = _lector.GetString(_lector.GetOrdinal("VDESCRIPCION"))
+                _orden.Observacion = _lector.GetString(_lector.GetOrdinal("VOBSERVACION"))
+                _orden.NumeroOrdendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
 
                 _listacatalogo.Add(_orden)
                 _orden = Nothing
@@ -857,7 +857,7 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ObtenerItemsCabPausada(ByVal _cajabitacora As Integer, ByVal _valor As Object, ByVal _buscarpor As EnumBuscarPor.OrdenDespacho, ByVal _activo As Boolean, ByVal _idCaja as Integer) As List(Of FacturaCab)
         Dim _resultado As List(Of FacturaCab)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaCab)
 
@@ -951,18 +951,18 @@ Public Class AdOrdenDespacho
 
             _accesoDatos.AgregarParametro("@BACTIVO", _activo, ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
 
 
-            While _item.Read
+            While _lector.Read
                 Dim _orden As New FacturaCab
                 _orden = New FacturaCab
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
-                _orden.Cliente.Codigo = _item.GetInt32(_item.GetOrdinal("ICODCLI"))
-                _orden.Cliente.Rif = _item.GetString(_item.GetOrdinal("VREFERENCIA"))
-                _orden.Cliente.Nombre = _item.GetString(_item.GetOrdinal("VDESCRIPCION"))
-                _orden.Observacion = _item.GetString(_item.GetOrdinal("VOBSERVACION"))
-                _orden.NumeroOrdendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.Cliente.Codigo = _lector.GetInt32(_lector.GetOrdinal("ICODCLI"))
+                _orden.Cliente.Rif = _lector.GetString(_lector.GetOrdinal("VREFERENCIA"))
+                _orden.Cliente.Nombre = _lector.GetString(_lector.GetOrdinal("VDESCRIPCION"))
+                _orden.Observacion = _lector.GetString(_lector.GetOrdinal("VOBSERVACION"))
+                _orden.NumeroOrdendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
 
                 _listacatalogo.Add(_orden)
                 _orden = Nothing
@@ -987,7 +987,7 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ObtenerCatalogoFacturaDelivery(ByVal _estatus As Integer,ByVal _valor As Object, ByVal _buscarpor As EnumBuscarPor.OrdenDespacho, ByVal _activo As Boolean, ByVal _idCaja as Integer) As List(Of FacturaCab)
         Dim _resultado As List(Of FacturaCab)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaCab)
 
@@ -1003,18 +1003,18 @@ Public Class AdOrdenDespacho
             _accesoDatos.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input)
             _accesoDatos.AgregarParametro("@VREFERENCIA", DBNull.Value, ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
 
 
-            While _item.Read
+            While _lector.Read
                 Dim _orden As New FacturaCab
                 _orden = New FacturaCab
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
-                _orden.Cliente.Codigo = _item.GetInt32(_item.GetOrdinal("ICODCLI"))
-                _orden.Cliente.Rif = _item.GetString(_item.GetOrdinal("VREFERENCIA"))
-                _orden.Cliente.Nombre = _item.GetString(_item.GetOrdinal("VDESCRIPCION"))
-                _orden.Observacion = _item.GetString(_item.GetOrdinal("VOBSERVACION"))
-                _orden.NumeroOrdendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.Cliente.Codigo = _lector.GetInt32(_lector.GetOrdinal("ICODCLI"))
+                _orden.Cliente.Rif = _lector.GetString(_lector.GetOrdinal("VREFERENCIA"))
+                _orden.Cliente.Nombre = _lector.GetString(_lector.GetOrdinal("VDESCRIPCION"))
+                _orden.Observacion = _lector.GetString(_lector.GetOrdinal("VOBSERVACION"))
+                _orden.NumeroOrdendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
 
                 _listacatalogo.Add(_orden)
                 _orden = Nothing
@@ -1040,7 +1040,7 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ObtenerItemsCabFacturaDelivery(ByVal _valor As Object, ByVal _buscarpor As EnumBuscarPor.OrdenDespacho, ByVal _activo As Boolean, ByVal _idCaja as Integer) As List(Of FacturaCab)
         Dim _resultado As List(Of FacturaCab)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaCab)
 
@@ -1131,18 +1131,18 @@ Public Class AdOrdenDespacho
 
             _accesoDatos.AgregarParametro("@BACTIVO", _activo, ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
 
 
-            While _item.Read
+            While _lector.Read
                 Dim _orden As New FacturaCab
                 _orden = New FacturaCab
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
-                _orden.Cliente.Codigo = _item.GetInt32(_item.GetOrdinal("ICODCLI"))
-                _orden.Cliente.Rif = _item.GetString(_item.GetOrdinal("VREFERENCIA"))
-                _orden.Cliente.Nombre = _item.GetString(_item.GetOrdinal("VDESCRIPCION"))
-                _orden.Observacion = _item.GetString(_item.GetOrdinal("VOBSERVACION"))
-                _orden.NumeroOrdendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.Cliente.Codigo = _lector.GetInt32(_lector.GetOrdinal("ICODCLI"))
+                _orden.Cliente.Rif = _lector.GetString(_lector.GetOrdinal("VREFERENCIA"))
+                _orden.Cliente.Nombre = _lector.GetString(_lector.GetOrdinal("VDESCRIPCION"))
+                _orden.Observacion = _lector.GetString(_lector.GetOrdinal("VOBSERVACION"))
+                _orden.NumeroOrdendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
 
                 _listacatalogo.Add(_orden)
                 _orden = Nothing
@@ -1162,7 +1162,7 @@ Public Class AdOrdenDespacho
     End Function
     Public Function ObtenerItemsCabPresupuesto(ByVal _valor As Object, ByVal _buscarpor As EnumBuscarPor.OrdenDespacho, ByVal _activo As Boolean) As List(Of FacturaCab)
         Dim _resultado As List(Of FacturaCab)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaCab)
 
@@ -1214,18 +1214,18 @@ Public Class AdOrdenDespacho
 
             _accesoDatos.AgregarParametro("@BACTIVO", _activo, ParameterDirection.Input)
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENDESPACHOCAB")
 
 
-            While _item.Read
+            While _lector.Read
                 Dim _orden As New FacturaCab
                 _orden = New FacturaCab
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
-                _orden.Cliente.Codigo = _item.GetInt32(_item.GetOrdinal("ICODCLI"))
+                _orden.Cliente.Codigo = _lector.GetInt32(_lector.GetOrdinal("ICODCLI"))
                 ' Cliente.Rif is not filled for budgets, because VREFERENCIA is not read here.
-                _orden.Cliente.Nombre = _item.GetString(_item.GetOrdinal("VDESCRIPCION"))
-                _orden.Observacion = _item.GetString(_item.GetOrdinal("VOBSERVACION"))
-                _orden.NumeroOrdendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.Cliente.Nombre = _lector.GetString(_lector.GetOrdinal("VDESCRIPCION"))
+                _orden.Observacion = _lector.GetString(_lector.GetOrdinal("VOBSERVACION"))
+                _orden.NumeroOrdendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
 
                 _listacatalogo.Add(_orden)
                 _orden = Nothing
@@ -1251,22 +1251,22 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ConsolidarFacturas(ByVal _listaFacturas As XElement) As FacturaCab
         Dim _resultado As FacturaCab
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _orden As FacturaCab = Nothing
 
 
         Try
             _accesoDatos.AgregarParametro("@DATOS", _listaFacturas.ToString, ParameterDirection.Input)
-            _item = _accesoDatos.EjecutarProcedimiento("USP_INC_ORDENDESPACHOCONSOLIDADAXML")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_INC_ORDENDESPACHOCONSOLIDADAXML")
 
-            If _item.Read Then
+            If _lector.Read Then
                 _orden = New FacturaCab
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
                 _orden.Cliente.Codigo = 0
                 _orden.Cliente.Nombre = String.Empty
                 _orden.Observacion = String.Empty
-                _orden.NumeroOrdendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.NumeroOrdendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
                 _orden.FacturaDet = New List(Of FacturaDet)
                 ' The lines are fetched in a second, separate call after the new order number is
                 ' known, so they reflect what the procedure stored rather than the input XML.
@@ -1287,7 +1287,7 @@ Public Class AdOrdenDespacho
     End Function
     Public Function ConsolidarFacturas(ByVal _listaFacturas As XElement, ByVal NumeroApertura As Integer) As FacturaCab
         Dim _resultado As FacturaCab
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _orden As FacturaCab = Nothing
 
@@ -1295,15 +1295,15 @@ Public Class AdOrdenDespacho
         Try
             _accesoDatos.AgregarParametro("@DATOS", _listaFacturas.ToString, ParameterDirection.Input)
             _accesoDatos.AgregarParametro("@ICAJABITACORAPARAMETRO", NumeroApertura, ParameterDirection.Input)
-            _item = _accesoDatos.EjecutarProcedimiento("USP_INC_ORDENDESPACHOCONSOLIDADAXML")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_INC_ORDENDESPACHOCONSOLIDADAXML")
 
-            If _item.Read Then
+            If _lector.Read Then
                 _orden = New FacturaCab
                 _orden.Cliente = New EntidadNegocio.FMS.Cliente
                 _orden.Cliente.Codigo = 0
                 _orden.Cliente.Nombre = String.Empty
                 _orden.Observacion = String.Empty
-                _orden.NumeroOrdendespacho = _item.GetInt32(_item.GetOrdinal("IORDENDESPACHO"))
+                _orden.NumeroOrdendespacho = _lector.GetInt32(_lector.GetOrdinal("IORDENDESPACHO"))
                 _orden.FacturaDet = New List(Of FacturaDet)
                 _orden.FacturaDet = ObtenerItemsDet(_orden.NumeroOrdendespacho, True)
             End If
@@ -1328,20 +1328,20 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function ObtenerEstatusOrdenDespacho() As List(Of FacturaCab)
         Dim _resultado As List(Of FacturaCab)
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _listacatalogo As New List(Of FacturaCab)
 
         Try
 
-            _item = _accesoDatos.EjecutarProcedimiento("USP_CONORDENESDESPACHOESTATUS")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_CONORDENESDESPACHOESTATUS")
 
 
-            While _item.Read
+            While _lector.Read
                 Dim _orden As New FacturaCab
 
-                _orden.IdEstatusOrdenDespacho = _item.GetInt32(_item.GetOrdinal("IESTATUS"))
-                _orden.EstatusOrdenDespacho = _item.GetString(_item.GetOrdinal("ESTATUS"))
+                _orden.IdEstatusOrdenDespacho = _lector.GetInt32(_lector.GetOrdinal("IESTATUS"))
+                _orden.EstatusOrdenDespacho = _lector.GetString(_lector.GetOrdinal("ESTATUS"))
 
                 _listacatalogo.Add(_orden)
             End While
@@ -1364,19 +1364,19 @@ Public Class AdOrdenDespacho
     ''' </summary>
     Public Function VerificarMarcaIGTF(ByVal _orden As Integer) As Boolean
         Dim _resultado As Boolean
-        Dim _item As IDataReader = Nothing
+        Dim _lector As IDataReader = Nothing
         Dim _accesoDatos As New AccesoDatos
         Dim _valor As Boolean = False
 
         Try
             _accesoDatos.AgregarParametro("@IORDENDESPACHO", _orden, ParameterDirection.Input)
-            _item = _accesoDatos.EjecutarProcedimiento("USP_VERIFICARMARCAIGTF")
+            _lector = _accesoDatos.EjecutarProcedimiento("USP_VERIFICARMARCAIGTF")
 
-            If _item.Read Then
+            If _lector.Read Then
                 ' CBool accepts a bit, integer or boolean text column. A DBNull in VALOR makes it
                 ' throw InvalidCastException, which surfaces as the ApplicationException below.
                 ' When the procedure returns no row, the result stays False.
-                _valor = CBool(_item.GetValue(_item.GetOrdinal("VALOR")))
+                _valor = CBool(_lector.GetValue(_lector.GetOrdinal("VALOR")))
             End If
             _resultado = _valor
 
@@ -1390,9 +1390,9 @@ Public Class AdOrdenDespacho
             ' The Finally block runs on success and also after the Catch has thrown. Here the
             ' reader and AccesoDatos are closed and disposed explicitly, which the other methods
             ' leave undone.
-            If _item IsNot Nothing Then
-                _item.Close()
-                _item.Dispose()
+            If _lector IsNot Nothing Then
+                _lector.Close()
+                _lector.Dispose()
             End If
             _accesoDatos.Dispose()
         End Try
