@@ -141,10 +141,10 @@ Public Class AdCierreDiario
             ' At most one row is read, so the list holds zero or one item.
             If dr.Read Then
 
-                Dim cat As New CierreDiario
+                Dim cierre As New CierreDiario
 
-                col.Add(cat)
-                cat = Nothing
+                col.Add(cierre)
+                cierre = Nothing
 
             End If
 
@@ -188,10 +188,10 @@ Public Class AdCierreDiario
 
             If dr.Read Then
 
-                Dim cat As New CierreDiario
+                Dim cierre As New CierreDiario
 
-                col.Add(cat)
-                cat = Nothing
+                col.Add(cierre)
+                cierre = Nothing
 
             End If
 
