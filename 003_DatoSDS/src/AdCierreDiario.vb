@@ -34,8 +34,8 @@ Public Class AdCierreDiario
             accesodatos.EjecutarProcedimiento("USP_INCCAJACIERREZ")
             resp_bool = True
         Catch ex As Exception
-            Dim General As New Excepcion(Me.ToString() + ".Guardar")
-            General.RegistrarExcepcion(ex)
+            Dim objError As New Excepcion(Me.ToString() + ".Guardar")
+            objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: Guardar" + ex.Message)
         Finally
 
@@ -65,8 +65,8 @@ Public Class AdCierreDiario
             End If
 
         Catch ex As Exception
-            Dim General As New Excepcion(Me.ToString() + ".ObtenerUltimoZ")
-            General.RegistrarExcepcion(ex)
+            Dim objError As New Excepcion(Me.ToString() + ".ObtenerUltimoZ")
+            objError.RegistrarExcepcion(ex)
             Throw New ApplicationException("ERROR EN: ObtenerUltimoZ" + ex.Message)
         Finally
 
@@ -101,8 +101,8 @@ Public Class AdCierreDiario
 
 
         Catch ex As Exception
-            Dim General As New Excepcion(Me.ToString() + ".ObtenerItem")
-            General.RegistrarExcepcion(ex)
+            Dim objError As New Excepcion(Me.ToString() + ".ObtenerItem")
+            objError.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerItem" + ex.Message)
 
@@ -151,8 +151,8 @@ Public Class AdCierreDiario
             Return col
 
         Catch ex As Exception
-            Dim General As New Excepcion(Me.ToString() + ".ObtenerItems")
-            General.RegistrarExcepcion(ex)
+            Dim objError As New Excepcion(Me.ToString() + ".ObtenerItems")
+            objError.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerItems" + ex.Message)
 
@@ -198,8 +198,8 @@ Public Class AdCierreDiario
             Return col
 
         Catch ex As Exception
-            Dim General As New Excepcion(Me.ToString() + ".ObtenerItems")
-            General.RegistrarExcepcion(ex)
+            Dim objError As New Excepcion(Me.ToString() + ".ObtenerItems")
+            objError.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerItems" + ex.Message)
 
@@ -241,8 +241,8 @@ Public Class AdCierreDiario
             End If
 
         Catch ex As Exception
-            Dim General As New Excepcion(Me.ToString() + ".ObtenerCierrePorCajaYFecha")
-            General.RegistrarExcepcion(ex)
+            Dim objError As New Excepcion(Me.ToString() + ".ObtenerCierrePorCajaYFecha")
+            objError.RegistrarExcepcion(ex)
 
             Throw New ApplicationException("ERROR EN: ObtenerCierrePorCajaYFecha" + ex.Message)
         Finally
