@@ -129,7 +129,7 @@ Public Class frmTipoProducto
             dgTipos.EndEdit()
             ' An active type may not use the reserved description. The save is stopped and nothing
             ' changes.
-            If _tipos.Exists(Function(x) CType(x.Descripcion.ToUpper = "NO DEFINIDO", Boolean) And x.Estatus = EnumEstatus.Registro.Activo) Then
+            If _tipos.Exists(Function(x) x.Descripcion.ToUpper = "NO DEFINIDO" And x.Estatus = EnumEstatus.Registro.Activo) Then
                 MessageBox.Show("Dato Invalido. La Descipcion NO DEFINIDO esta reservada por el sistema ", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 dgTipos.Focus()
                 Exit Sub
