@@ -172,7 +172,7 @@ Partial Public Class frmRecepcionMercancia2
             _frmcatalago.ShowDialog()
             If _frmcatalago.DialogResult = Windows.Forms.DialogResult.OK Then
                 ' Only the first supplier chosen in the catalogue is used.
-                _idProveedor = CType(_frmcatalago.Proveedores(0).Id, Integer)
+                _idProveedor = _frmcatalago.Proveedores(0).Id
                 ' Picking the same supplier makes no database call.
                 If _idProveedor <> _compra.Proveedor.Id Then
                     ' The change is stored at once, before any save, and header and detail are
