@@ -51,7 +51,7 @@ Public Class frmDetallar
             _listaUbicaciones = ctrlUbicacion.ObtenerItems
 
             ' Only locations that are active (Estatus = 1) and editable can be chosen.
-            cmbUbicacion.DataSource = _listaUbicaciones.Where(Function(a) a.Estatus = 1 And a.Editable = True).Select(Function(a) a).ToList
+            cmbUbicacion.DataSource = _listaUbicaciones.Where(Function(a) a.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo And a.Editable = True).Select(Function(a) a).ToList
             cmbUbicacion.DisplayMember = "Descripcion"
             cmbUbicacion.ValueMember = "Id"
 
@@ -231,7 +231,7 @@ Public Class frmDetallar
                 ' Duplicates are matched by product description among entries with Estatus = 1.
                 ' AsociarDatos has already run at this point, so its values stay on _invPadre and
                 ' _invHijo even when the item is rejected.
-                If Not _listaAjusteInvDet.Exists(Function(b) b.ProductoDescripcion = nomcompleto And b.Estatus = 1) Then
+                If Not _listaAjusteInvDet.Exists(Function(b) b.ProductoDescripcion = nomcompleto And b.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo) Then
                     ' Setting DialogResult closes a dialog shown with ShowDialog. The caller then
                     ' reads the adjusted _invPadre and _invHijo.
                     Me.DialogResult = DialogResult.OK
