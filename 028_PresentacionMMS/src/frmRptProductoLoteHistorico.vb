@@ -27,7 +27,7 @@ Public Class frmRptProductoLoteHistorico
     Private Sub CargarProductos()
         Try
             ' Only products with Estatus 1 are suggested and can be matched.
-            _listaProductos = _ctrlProducto.ObtenerProductosConDetalle().Where(Function(u) u.Estatus = 1).ToList
+            _listaProductos = _ctrlProducto.ObtenerProductosConDetalle().Where(Function(u) u.Estatus = EntidadNegocio.General.EnumEstatus.Registro.Activo).ToList
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
