@@ -165,7 +165,6 @@ Public Class frmPresentacion
 
             If e.ColumnIndex = 1 Then
 
-                'CODIGO PARA EL WF-0070
                 CType(dgPresentacion.CurrentRow.DataBoundItem, EntidadNegocio.MMS.Presentacion).Descripcion = CType(dgPresentacion.CurrentRow.DataBoundItem, EntidadNegocio.MMS.Presentacion).Descripcion.ToUpper
 
 
