@@ -156,8 +156,7 @@ Public Class frmPresentacion
 
     ''' <summary>
     ''' Uppercases the description, then undoes the edit if the name is duplicated: it restores the
-    ''' value saved in CellBeginEdit, goes back to the same row and reopens the editor. _regresar
-    ''' lets SelectionChanged pull the focus back once more.
+    ''' value saved in CellBeginEdit, goes back to the same row and reopens the editor.
     ''' </summary>
     Private Sub dgPresentacion_CellEndEdit(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgPresentacion.CellEndEdit
 
@@ -374,7 +373,7 @@ Public Class frmPresentacion
     End Sub
 
     Private Sub dgPresentacion_SelectionChanged(sender As Object, e As EventArgs) Handles dgPresentacion.SelectionChanged
-        ' One-shot flag set by CellEndEdit after a duplicate was refused.
+        ' One-shot flag: when set, the selection goes back to the row saved in CellBeginEdit.
         If _regresar Then
             _regresar = False
             dgPresentacion.CurrentCell = dgPresentacion.Rows(_index).Cells(1)
