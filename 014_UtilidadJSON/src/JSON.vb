@@ -54,11 +54,11 @@ Public Class JSON
     ''' </summary>
     ''' <returns>JSON STRING</returns>
     ''' <remarks>En caso de error lanza una Exception con el mensaje original</remarks>
-    Public Function EntityToJSON(ByVal _reservar As Object) As String
+    Public Function EntityToJSON(ByVal _entidad As Object) As String
 
         Try
 
-            Return JsonConvert.SerializeObject(_reservar)
+            Return JsonConvert.SerializeObject(_entidad)
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
