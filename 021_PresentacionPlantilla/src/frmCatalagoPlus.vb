@@ -275,8 +275,8 @@ Partial Public Class frmCatalagoPlus
             Return Me._clientes
         End Get
 
-        Set(ByVal _prov As List(Of Cliente))
-            Me._clientes = _prov
+        Set(ByVal _cli As List(Of Cliente))
+            Me._clientes = _cli
         End Set
     End Property
     Dim _ctrlCliente As CtrlCliente
@@ -300,8 +300,8 @@ Partial Public Class frmCatalagoPlus
             Return Me._categorias
         End Get
 
-        Set(ByVal _prod As List(Of Categoria))
-            Me._categorias = _prod
+        Set(ByVal _cat As List(Of Categoria))
+            Me._categorias = _cat
         End Set
     End Property
     Dim _ctrlCategoria As CtrlCategoria
@@ -312,8 +312,8 @@ Partial Public Class frmCatalagoPlus
             Return Me._subCategorias
         End Get
 
-        Set(ByVal _prod As List(Of Categoria))
-            Me._subCategorias = _prod
+        Set(ByVal _subcat As List(Of Categoria))
+            Me._subCategorias = _subcat
         End Set
     End Property
 
@@ -396,8 +396,8 @@ Partial Public Class frmCatalagoPlus
             Return Me._comprasCab
         End Get
 
-        Set(ByVal _or As List(Of CompraCab))
-            Me._comprasCab = _or
+        Set(ByVal _comp As List(Of CompraCab))
+            Me._comprasCab = _comp
         End Set
     End Property
     Dim _ctrlCompra As CtrlCompra
@@ -411,8 +411,8 @@ Partial Public Class frmCatalagoPlus
             Return Me._devComprasCab
         End Get
 
-        Set(ByVal _or As List(Of DevolucionCompraCab))
-            Me._devComprasCab = _or
+        Set(ByVal _devComp As List(Of DevolucionCompraCab))
+            Me._devComprasCab = _devComp
         End Set
     End Property
     Dim _ctrlDevCompra As CtrlDevolucionCompra
@@ -424,8 +424,8 @@ Partial Public Class frmCatalagoPlus
             Return Me._comprasDet
         End Get
 
-        Set(ByVal _or As List(Of CompraDet))
-            Me._comprasDet = _or
+        Set(ByVal _compDet As List(Of CompraDet))
+            Me._comprasDet = _compDet
         End Set
     End Property
 
