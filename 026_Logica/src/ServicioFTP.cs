@@ -1357,8 +1357,8 @@ namespace Logica
                 foreach (string _archivo in _archivos)
                 {
                     DateTime lwd = File.GetLastWriteTime(_archivo).Date;
-                    DateTime wdora = DateTime.Now.AddDays(-15).Date;
-                    if (lwd < wdora)
+                    DateTime fechaLimite = DateTime.Now.AddDays(-15).Date;
+                    if (lwd < fechaLimite)
                     {
                         File.Delete(_archivo);
                     }
