@@ -74,7 +74,7 @@ Public Class frmLogin
         _resultadoautenticacion = _autenticacion.Autenticar(txtLogin.Text.Trim, txtPassword.Text.Trim)
         If _resultadoautenticacion = True Then
             _usuario = _autenticacion.UsuarioAutenticado
-            If _usuario.Status = 0 Then  'usuario inactivo
+            If _usuario.Status = EntidadNegocio.General.EnumEstatus.Registro.Inactivo Then  'usuario inactivo
                 txtLogin.Enabled = False
                 txtPassword.Enabled = False
                 lblMensaje.Text = "Usuario Inactivo.!"
