@@ -288,11 +288,11 @@ Public Class frmLogin
                 appDirectory = ConfigurationManager.AppSettings("UrlAplicacion").ToString + " " + _nuevaVersion + "/x86"
             End If
 
-            Dim filePath2 As String = ConfigurationManager.AppSettings("UrlConfig").ToString() & ""
+            Dim configDirectory As String = ConfigurationManager.AppSettings("UrlConfig").ToString() & ""
 
             Dim source As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(appDirectory, FileIO.SearchOption.SearchTopLevelOnly, "*.msi")
 
-            Dim filecontent3 As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(filePath2, FileIO.SearchOption.SearchTopLevelOnly, "*.bat")
+            Dim batFiles As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(configDirectory, FileIO.SearchOption.SearchTopLevelOnly, "*.bat")
 
             Dim myProcess As Process
 
@@ -318,7 +318,7 @@ Public Class frmLogin
 
             Dim exitCode2 As Integer = -1
 
-            myProcess2 = System.Diagnostics.Process.Start(filecontent3(0))
+            myProcess2 = System.Diagnostics.Process.Start(batFiles(0))
 
             Dim pid2 As Integer = myProcess2.Id
             ' ... wait until the process is finished
