@@ -951,7 +951,7 @@ Public Class UtilidadPlantilla
         Dim nomHoja As String = "Hoja1"
 
         'creamos el objeto opendialog nos servira para elegir el fichero de origen
-        Dim e As New OpenFileDialog
+        Dim dialogo As New OpenFileDialog
         'Creamos el datatable que recibira los datos
         Dim dataTa As New DataTable
         Dim dtbtemp As New DataTable
@@ -959,14 +959,14 @@ Public Class UtilidadPlantilla
 
         Try
 
-            e.InitialDirectory = "c:\"
-            e.Filter = "Excel (*.xls);(*.xlsx)|*.xls;*xlsx"
-            e.FilterIndex = 2
-            e.RestoreDirectory = True
+            dialogo.InitialDirectory = "c:\"
+            dialogo.Filter = "Excel (*.xls);(*.xlsx)|*.xls;*xlsx"
+            dialogo.FilterIndex = 2
+            dialogo.RestoreDirectory = True
 
-            If e.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                If e.FileName.Length > 0 Then
-                    ruta = e.FileName
+            If dialogo.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                If dialogo.FileName.Length > 0 Then
+                    ruta = dialogo.FileName
                     'una vez cargado el excel para exportarlo procedemos a realizar la extraccion
                     'Antes de iniciar el proceso validaremos que el fichero exista y no este abierto
                     If IO.File.Exists(ruta) Then
