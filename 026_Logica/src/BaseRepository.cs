@@ -100,23 +100,19 @@ namespace Logica
         {
             // Only an exact empty string falls back to the stored connection string. A null
             // cadenaConexion is returned as null.
-            string str =
+            return
                 (_ConexionEnvioOrdenCompra.cadenaConexion == string.Empty ?
                     stringConnection : _ConexionEnvioOrdenCompra.cadenaConexion);
-
-            return str;
         }
 
         public string urlAutorizacion()
         {
             // A passed-in address wins. Only an empty one falls back to AppSettings, where a
             // missing key makes ToString throw NullReferenceException.
-            string str =
+            return
                 (_ConexionEnvioOrdenCompra.urlAutorizacion == string.Empty ?
                     System.Configuration.ConfigurationManager.AppSettings["urlAutorizacion"].ToString() :
                     _ConexionEnvioOrdenCompra.urlAutorizacion);
-
-            return str;
         }
 
         public string urlCatalogo()
@@ -133,11 +129,9 @@ namespace Logica
 
         public string urlPedido()
         {
-            string str =
+            return
                 (_ConexionEnvioOrdenCompra.urlPedido == string.Empty ?
                     System.Configuration.ConfigurationManager.AppSettings["urlPedido"].ToString() : _ConexionEnvioOrdenCompra.urlPedido);
-
-            return str;
         }
 
         public string urlPresentacion()
