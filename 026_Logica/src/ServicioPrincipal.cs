@@ -18,10 +18,7 @@ namespace Logica
         Task _tareaFTPCatalogoInventario;
         Task _tareaFTPFacturas;
 
-        /// <summary>
-        /// The name says infinite, but this value is 20 minutes.
-        /// </summary>
-        TimeSpan InfiniteTimeSpan = new TimeSpan(0, 20, 0);
+        TimeSpan _VeinteMinutos = new TimeSpan(0, 20, 0);
         TimeSpan _QuinceHoras = new TimeSpan(15, 0, 0);
         TimeSpan _QuinceMinutos = new TimeSpan(0, 15, 0);
         TimeSpan _QuinceSegundos = new TimeSpan(0, 0, 15);
