@@ -128,8 +128,8 @@ Public Class ComisionTests
 
     <Fact>
     Public Sub frmAsignarComision_UnPlanDuplicadoTieneSuPropioNodo()
-        ' Duplicar copies the plan with its description and dates; the copy, listed first, kept the
-        ' only node and took the users given to the plan.
+        ' Duplicar copies the plan with its description and dates; each plan keeps a node of its own,
+        ' so the users given to the plan go to it and not to the copy listed first.
         Dim plan As ComisionCab = NuevoPlan()
         Using frm As frmComisiones = Abrir(New frmComisiones)
             Reabrir(frm, plan)
