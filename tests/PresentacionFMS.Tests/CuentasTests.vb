@@ -223,8 +223,8 @@ Public Class CuentasTests
 
     <Fact>
     Public Sub frmAgregarPago_NoPagaConUnaNotaMasQueSuSaldo()
-        ' 300.04 by a note of 300: rounded to one decimal it read 300.0 and passed. The check is for
-        ' the form whose code is NC; no stored form has that code, so it is set as such a form sets it.
+        ' 300.04 by a note of 300 is compared unrounded and refused. The check is for the form whose
+        ' code is NC; no stored form has that code, so it is set as such a form sets it.
         Dim proveedor As Proveedor = NuevoProveedor()
         Dim facturas As String() = {NuevaFactura("C", proveedor.Id, 500D), NuevaFactura("C", proveedor.Id, 500D)}
         For Each factura As String In facturas
