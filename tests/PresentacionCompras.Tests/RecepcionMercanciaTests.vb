@@ -40,7 +40,7 @@ Public Class RecepcionMercanciaTests
     Private Shared Sub Teclear(ByVal dg As DataGridView, ByVal texto As String)
         Dim procesar As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
         For Each c As Char In texto
-            Dim destino As Control = If(dg.EditingControl, CType(dg, Control))
+            Dim destino As Control = If(dg.EditingControl, dg)
             procesar.Invoke(destino, New Object() {Message.Create(destino.Handle, &H100, New IntPtr(AscW(Char.ToUpper(c))), IntPtr.Zero)})
             procesar.Invoke(destino, New Object() {Message.Create(destino.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
             Application.DoEvents()
