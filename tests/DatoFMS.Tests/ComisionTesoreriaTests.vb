@@ -13,7 +13,7 @@ Public Class ComisionTesoreriaTests
     Public Sub Guardar_ComisionConSusLineas_SeLeeYSeModifica()
         Dim ctrl As New CtrlComision()
         Dim descripcion As String = Unico("COMISION ")
-        Dim linea As New ComisionDet With {.IdTipo = 64, .Codigo = 10, .Descripcion = "ANALGESICOS", .Valor = 2.5D,
+        Dim linea As New ComisionDet With {.IdTipo = EnumTipoComision.Producto, .Codigo = 10, .Descripcion = "ANALGESICOS", .Valor = 2.5D,
                                            .Estatus = EnumEstatus.Registro.Activo, .Edicion = EnumEstatus.Edicion.Agregar}
         Dim comision As New ComisionCab With {.Descripcion = descripcion, .FechaDesde = New Date(2024, 1, 1),
                                               .FechaHasta = New Date(2024, 12, 31), .TipoComision = 1,
