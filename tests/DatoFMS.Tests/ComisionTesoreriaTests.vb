@@ -64,7 +64,7 @@ Public Class ComisionTesoreriaTests
     Public Sub Gasto_SeGuardaEnLaAperturaYUnMontoEnCeroSeRechaza()
         Dim ctrl As New CtrlGasto()
         Dim apertura As Integer = New Random().Next(100000, 900000)
-        Dim tipo As Atributo = NuevoItemDeLista(41, Unico("G"), "PAPELERIA")
+        Dim tipo As Atributo = NuevoItemDeLista(EnumTipos.TipoLista.TipoGasto, Unico("G"), "PAPELERIA")
         Dim gasto As New TesoreriaCab With {.Tipo = tipo, .Monto = 25.5, .FechaPase = Date.Now, .IdCajaBitacora = apertura,
                                             .Observacion = "RESMAS", .Estatus = EnumEstatus.EstadoPaseTesoreria.Transito,
                                             .Edicion = EnumEstatus.Edicion.Crear}
