@@ -42,7 +42,7 @@ Public Class ClienteTests
 
     <Fact>
     Public Sub Guardar_ModificaElClienteYAgregaSusContactos()
-        Dim medio As Atributo = NuevoItemDeLista(69, Unico("TEL"), "TELEFONO MOVIL")
+        Dim medio As Atributo = NuevoItemDeLista(EnumTipos.TipoLista.MediosContacto, Unico("TEL"), "TELEFONO MOVIL")
         Dim cliente As Cliente = Crear(Unico("V-"))
 
         Dim contacto As Atributo = _ctrl.ObtenerAtributos(cliente.Codigo).Single(Function(a) a.Id = medio.Id)
@@ -68,7 +68,7 @@ Public Class ClienteTests
 
     <Fact>
     Public Sub GuardarCliente_ReemplazaLosContactosPorLosDeLaLista()
-        Dim medio As Atributo = NuevoItemDeLista(69, Unico("MAIL"), "CORREO")
+        Dim medio As Atributo = NuevoItemDeLista(EnumTipos.TipoLista.MediosContacto, Unico("MAIL"), "CORREO")
         Dim rif As String = Unico("E-")
         Dim cliente As Cliente = NuevoCliente(rif)
         cliente.Telefono = "0241-8000000"
