@@ -48,7 +48,7 @@ Public Class BancoDepositoTests
     Public Sub GuardarCuentasBancos_GuardaLaCuentaConSuBancoYSuTipo()
         Dim ctrl As New CtrlCuentaBanco()
         Dim banco As Banco = CrearBanco()
-        Dim tipo As Atributo = NuevoItemDeLista(1, Unico("BCT"), "CORRIENTE")
+        Dim tipo As Atributo = NuevoItemDeLista(EnumTipos.TipoLista.TipoCuenta, Unico("BCT"), "CORRIENTE")
         Assert.Contains(ctrl.ObtenerTiposDeCuentas(), Function(t) t.Id = tipo.Id)
         Dim numero As String = Unico("0102-")
         Dim cuenta As New CuentaBanco With {.Banco = banco, .Cuenta = numero, .Descripcion = "NOMINA",
