@@ -16,10 +16,9 @@ Partial Public Class AdProducto
 
         Try
             If _buscarPor = EnumBuscarPor.Producto.Referencia Then
-                ' IIf evaluates both branches and returns Object, so the text is cast to
-                ' Object to match DBNull.Value. VB's string = treats Nothing as empty, so both
-                ' Nothing and "" are sent as NULL rather than an empty string.
-                accesoDatos.AgregarParametro("@IPRODUCTO", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
+                ' VB's string = treats Nothing as empty, so both Nothing and "" are sent as NULL
+                ' rather than an empty string.
+                accesoDatos.AgregarParametro("@IPRODUCTO", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
                 accesoDatos.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input, 0)
                 accesoDatos.AgregarParametro("@VCODBARRA", DBNull.Value, ParameterDirection.Input, 0)
                 ' The flag is sent as the integer 1 or 0, not as a Boolean.
@@ -28,7 +27,7 @@ Partial Public Class AdProducto
             If _buscarPor = EnumBuscarPor.Producto.Codigobarras Then
                 accesoDatos.AgregarParametro("@IPRODUCTO", DBNull.Value, ParameterDirection.Input, 0)
                 accesoDatos.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input, 0)
-                accesoDatos.AgregarParametro("@VCODBARRA", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
+                accesoDatos.AgregarParametro("@VCODBARRA", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
                 accesoDatos.AgregarParametro("@BMOSTRARCANTIDADCERO", IIf(_mostrarcantidadcero, 1, 0), ParameterDirection.Input, 0)
             End If
             If _buscarPor = EnumBuscarPor.Producto.Descripcion Then
@@ -36,8 +35,8 @@ Partial Public Class AdProducto
                 ' In this mode the same text goes to both @VDESCRIPCION and @VCODBARRA, so one
                 ' typed value is offered to the procedure as either a description or a
                 ' barcode.
-                accesoDatos.AgregarParametro("@VDESCRIPCION", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
-                accesoDatos.AgregarParametro("@VCODBARRA", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
+                accesoDatos.AgregarParametro("@VDESCRIPCION", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
+                accesoDatos.AgregarParametro("@VCODBARRA", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
                 accesoDatos.AgregarParametro("@BMOSTRARCANTIDADCERO", IIf(_mostrarcantidadcero, 1, 0), ParameterDirection.Input, 0)
             End If
             ' This mode leaves @VDESCRIPCION as NULL and sends the text as barcode and as
@@ -45,16 +44,16 @@ Partial Public Class AdProducto
             If _buscarPor = EnumBuscarPor.Producto.Descripcion_Comercial Then
                 accesoDatos.AgregarParametro("@IPRODUCTO", DBNull.Value, ParameterDirection.Input, 0)
                 accesoDatos.AgregarParametro("@VDESCRIPCION", DBNull.Value, ParameterDirection.Input, 0)
-                accesoDatos.AgregarParametro("@VCODBARRA", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
+                accesoDatos.AgregarParametro("@VCODBARRA", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
                 accesoDatos.AgregarParametro("@BMOSTRARCANTIDADCERO", IIf(_mostrarcantidadcero, 1, 0), ParameterDirection.Input, 0)
-                accesoDatos.AgregarParametro("@VPRINCIPIOACTIVO", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
+                accesoDatos.AgregarParametro("@VPRINCIPIOACTIVO", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
             End If
             If _buscarPor = EnumBuscarPor.Producto.Todo Then
                 accesoDatos.AgregarParametro("@IPRODUCTO", DBNull.Value, ParameterDirection.Input, 0)
-                accesoDatos.AgregarParametro("@VDESCRIPCION", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
-                accesoDatos.AgregarParametro("@VCODBARRA", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
+                accesoDatos.AgregarParametro("@VDESCRIPCION", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
+                accesoDatos.AgregarParametro("@VCODBARRA", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
                 accesoDatos.AgregarParametro("@BMOSTRARCANTIDADCERO", IIf(_mostrarcantidadcero, 1, 0), ParameterDirection.Input, 0)
-                accesoDatos.AgregarParametro("@VPRINCIPIOACTIVO", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
+                accesoDatos.AgregarParametro("@VPRINCIPIOACTIVO", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
                 ' Only this mode sends @BTIPOBUSQUEDA, fixed at 0. It is separate from
                 ' @ITIPOBUSQUEDA, which every mode sends.
                 accesoDatos.AgregarParametro("@BTIPOBUSQUEDA", 0, ParameterDirection.Input, 0)
@@ -62,7 +61,7 @@ Partial Public Class AdProducto
             If _buscarPor = EnumBuscarPor.Producto.PrincipioActivo Then
                 ' This mode sends only @IPRINCIPIOACTIVO plus @ITIPOBUSQUEDA. No product,
                 ' description, barcode or zero-quantity parameter is added.
-                accesoDatos.AgregarParametro("@IPRINCIPIOACTIVO", IIf(texto = String.Empty, DBNull.Value, CType(texto, Object)), ParameterDirection.Input, 0)
+                accesoDatos.AgregarParametro("@IPRINCIPIOACTIVO", IIf(texto = String.Empty, DBNull.Value, texto), ParameterDirection.Input, 0)
             End If
             ' Added after the mode blocks, for every mode, with the enum value as given.
             accesoDatos.AgregarParametro("@ITIPOBUSQUEDA", _tipoBusqueda, ParameterDirection.Input, 0)
