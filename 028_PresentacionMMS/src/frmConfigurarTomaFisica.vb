@@ -500,8 +500,8 @@ Public Class frmConfigurarTomaFisica
             For Each _ubicacion As Ubicacion In _lstubicacionesdeun_almacen
                 Dim nivel2 As TreeNode = AgregarNodo(_ubicacion.Descripcion, nivel1, _ubicacion.Id, "Ubicacion", False, 2)
                 Dim _codubic As Integer = _ubicacion.Id
-                Dim _lstDetalledeuUIA As List(Of ConfiguracionTFIDet) = (From s As ConfiguracionTFIDet In _conftfi.Detalle Where s.Ubicacion.Id = _codubic Select s).ToList
-                For Each _confitfidet As ConfiguracionTFIDet In _lstDetalledeuUIA
+                Dim _lstDetalleUbicacion As List(Of ConfiguracionTFIDet) = (From s As ConfiguracionTFIDet In _conftfi.Detalle Where s.Ubicacion.Id = _codubic Select s).ToList
+                For Each _confitfidet As ConfiguracionTFIDet In _lstDetalleUbicacion
                     _ctrlusuario = New CtrlUsuario
                     _usuario = _ctrlusuario.ObtenerItem(_confitfidet.Usuario.Codigo)
                     AgregarNodo(_usuario.Nombre, nivel2, _usuario.Codigo, "Usuario", False, 3)
