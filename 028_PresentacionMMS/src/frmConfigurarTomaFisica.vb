@@ -1024,7 +1024,7 @@ Public Class frmConfigurarTomaFisica
     ''' </summary>
     Private Sub CargarGridDelConteo(ByVal _ubicacion As Integer, ByVal _numerocoteo As Integer)
         _ctrltfi = New CtrlTFI
-        Dim _lstInventarioita As List(Of Inventario)
+        Dim _lstInventarioConteo As List(Of Inventario)
         Dim _dgconteo As New DataGridView
         Select Case _numerocoteo
             Case 1
@@ -1034,11 +1034,11 @@ Public Class frmConfigurarTomaFisica
             Case 3
                 _dgconteo = dgConteo3
         End Select
-        _lstInventarioita = _ctrltfi.ObtenerItemsConteoDet(_conftfi.ITFI, _numerocoteo, _ubicacion)
+        _lstInventarioConteo = _ctrltfi.ObtenerItemsConteoDet(_conftfi.ITFI, _numerocoteo, _ubicacion)
         _dgconteo.AutoGenerateColumns = False
         _dgconteo.DataSource = Nothing
-        _dgconteo.DataSource = _lstInventarioita
-        _lstInventarioita = Nothing
+        _dgconteo.DataSource = _lstInventarioConteo
+        _lstInventarioConteo = Nothing
         _ctrltfi = Nothing
     End Sub
 
