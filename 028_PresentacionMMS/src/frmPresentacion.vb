@@ -152,7 +152,6 @@ Public Class frmPresentacion
     ''' </summary>
     Dim _descripcion As String
     Dim _index As Integer
-    Dim _regresar As Boolean = False
 
     ''' <summary>
     ''' Uppercases the description, then undoes the edit if the name is duplicated: it restores the
@@ -370,14 +369,6 @@ Public Class frmPresentacion
 
         _index = dgPresentacion.CurrentRow.Index
 
-    End Sub
-
-    Private Sub dgPresentacion_SelectionChanged(sender As Object, e As EventArgs) Handles dgPresentacion.SelectionChanged
-        ' One-shot flag: when set, the selection goes back to the row saved in CellBeginEdit.
-        If _regresar Then
-            _regresar = False
-            dgPresentacion.CurrentCell = dgPresentacion.Rows(_index).Cells(1)
-        End If
     End Sub
 
     Private Sub LimpiarCamposBuscar()
